@@ -1,0 +1,55 @@
+Partial Class Frm_Gu_Ad
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents Txt_EM_Name3 As TextBox
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents Txt_Bath_Day As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents Txt_EM_Name2 As TextBox
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents Btn_Reset As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Txt_Add_Name As TextBox
+    Friend WithEvents Txt_Cus_Name As TextBox
+    Friend WithEvents Txt_EM_Name As TextBox
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Cus_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Add_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Bil_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btn_Save As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Combo_Type_Pay As ComboBox
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Product_Detail As TextBox
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Product_Name As TextBox
+    Friend WithEvents Combo_Type_Dok As ComboBox
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Combo_Dok_Persen As ComboBox
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_Amout_Day As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Combo3_Amout_Day As ComboBox
+    Friend WithEvents ComboBo1_Type_Cycle As ComboBox
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBox2_Cycle As ComboBox
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Reset_Cycle As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,55 @@
+Partial Class Frm_Guarantee_Ful_Ad
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Txt_PriceC As TextBox
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Reset As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Save As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Txt_Add_Name As TextBox
+    Friend WithEvents Txt_Cus_Name As TextBox
+    Friend WithEvents Txt_EM_Name As TextBox
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Cus_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Add_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Bil_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_Name2 As TextBox
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Product_Name As TextBox
+    Friend WithEvents Txt_Money_Dow As TextBox
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_PriceS As TextBox
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBox1_Persen As ComboBox
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBox2_Cycle As ComboBox
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Reset_Cycle As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Txt_PriceS_Net As TextBox
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Price_Cycle As TextBox
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Type_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents Txt_Type_Name As TextBox
+    Friend WithEvents Txt_EM_Name3 As TextBox
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_ID3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents Btn_Return_Status As ToolStripMenuItem
+    Friend WithEvents ComboBo1_Type_Cycle As ComboBox
+End Class

@@ -1,0 +1,439 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_Tranfer_Detail2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_Tranfer_Detail2))
+        Me.Lbl_Title = New System.Windows.Forms.Label()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Check_Serial_Show = New System.Windows.Forms.CheckBox()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Lbl_Shop = New DevExpress.XtraEditors.LabelControl()
+        Me.Txt_Shop_Name = New System.Windows.Forms.ComboBox()
+        Me.txt_Search = New System.Windows.Forms.TextBox()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.Btn_Search = New DevExpress.XtraEditors.CheckButton()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.ListView2 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader11 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader12 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader13 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader14 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.SplitterControl1 = New DevExpress.XtraEditors.SplitterControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader5 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader6 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader7 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader8 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader9 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader15 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Lbl_Title
+        '
+        Me.Lbl_Title.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Lbl_Title.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Lbl_Title.Font = New System.Drawing.Font("JasmineUPC", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Title.ForeColor = System.Drawing.Color.LavenderBlush
+        Me.Lbl_Title.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Lbl_Title.Location = New System.Drawing.Point(0, 0)
+        Me.Lbl_Title.Name = "Lbl_Title"
+        Me.Lbl_Title.Size = New System.Drawing.Size(1298, 20)
+        Me.Lbl_Title.TabIndex = 52
+        Me.Lbl_Title.Text = "รายละเอียดการรับโอนสินค้า"
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.GroupBox1)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 20)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(1298, 121)
+        Me.PanelControl1.TabIndex = 114
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.Check_Serial_Show)
+        Me.GroupBox1.Controls.Add(Me.LabelControl3)
+        Me.GroupBox1.Controls.Add(Me.LabelControl2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox1.Controls.Add(Me.Lbl_Shop)
+        Me.GroupBox1.Controls.Add(Me.Txt_Shop_Name)
+        Me.GroupBox1.Controls.Add(Me.txt_Search)
+        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.Btn_Search)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 2)
+        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Size = New System.Drawing.Size(1274, 114)
+        Me.GroupBox1.TabIndex = 63
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = " ค้นหาข้อมูล"
+        '
+        'Check_Serial_Show
+        '
+        Me.Check_Serial_Show.AutoSize = True
+        Me.Check_Serial_Show.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Check_Serial_Show.ForeColor = System.Drawing.Color.Blue
+        Me.Check_Serial_Show.Location = New System.Drawing.Point(729, 81)
+        Me.Check_Serial_Show.Name = "Check_Serial_Show"
+        Me.Check_Serial_Show.Size = New System.Drawing.Size(188, 20)
+        Me.Check_Serial_Show.TabIndex = 267
+        Me.Check_Serial_Show.Text = " แสดงหมายเลขประจำตัวสินค้า"
+        Me.Check_Serial_Show.UseVisualStyleBackColor = True
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl3.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl3.Appearance.Options.UseFont = True
+        Me.LabelControl3.Appearance.Options.UseForeColor = True
+        Me.LabelControl3.Location = New System.Drawing.Point(341, 23)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(37, 16)
+        Me.LabelControl3.TabIndex = 221
+        Me.LabelControl3.Text = "ถึงวันที่"
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl2.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl2.Appearance.Options.UseFont = True
+        Me.LabelControl2.Appearance.Options.UseForeColor = True
+        Me.LabelControl2.Location = New System.Drawing.Point(61, 19)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(44, 16)
+        Me.LabelControl2.TabIndex = 220
+        Me.LabelControl2.Text = "จากวันที่"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker2.Location = New System.Drawing.Point(401, 17)
+        Me.DateTimePicker2.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 25)
+        Me.DateTimePicker2.TabIndex = 219
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker1.Location = New System.Drawing.Point(122, 16)
+        Me.DateTimePicker1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 25)
+        Me.DateTimePicker1.TabIndex = 218
+        '
+        'Lbl_Shop
+        '
+        Me.Lbl_Shop.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Shop.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Lbl_Shop.Appearance.Options.UseFont = True
+        Me.Lbl_Shop.Appearance.Options.UseForeColor = True
+        Me.Lbl_Shop.Location = New System.Drawing.Point(6, 52)
+        Me.Lbl_Shop.Name = "Lbl_Shop"
+        Me.Lbl_Shop.Size = New System.Drawing.Size(36, 16)
+        Me.Lbl_Shop.TabIndex = 217
+        Me.Lbl_Shop.Text = "ชื่อร้าน"
+        '
+        'Txt_Shop_Name
+        '
+        Me.Txt_Shop_Name.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Txt_Shop_Name.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Txt_Shop_Name.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Txt_Shop_Name.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Txt_Shop_Name.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Shop_Name.ForeColor = System.Drawing.Color.Black
+        Me.Txt_Shop_Name.FormattingEnabled = True
+        Me.Txt_Shop_Name.Location = New System.Drawing.Point(122, 47)
+        Me.Txt_Shop_Name.Name = "Txt_Shop_Name"
+        Me.Txt_Shop_Name.Size = New System.Drawing.Size(479, 26)
+        Me.Txt_Shop_Name.TabIndex = 216
+        '
+        'txt_Search
+        '
+        Me.txt_Search.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txt_Search.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_Search.Location = New System.Drawing.Point(122, 79)
+        Me.txt_Search.Name = "txt_Search"
+        Me.txt_Search.Size = New System.Drawing.Size(479, 27)
+        Me.txt_Search.TabIndex = 7
+        Me.txt_Search.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Appearance.Options.UseForeColor = True
+        Me.LabelControl1.Location = New System.Drawing.Point(18, 85)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(87, 16)
+        Me.LabelControl1.TabIndex = 8
+        Me.LabelControl1.Text = "เลขบิล/ชื่อสินค้า"
+        '
+        'Btn_Search
+        '
+        Me.Btn_Search.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Search.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Search.Appearance.Options.UseFont = True
+        Me.Btn_Search.Appearance.Options.UseForeColor = True
+        Me.Btn_Search.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Btn_Search.ImageOptions.Image = My.Resources.Resources.refresh_16x16
+        Me.Btn_Search.Location = New System.Drawing.Point(607, 78)
+        Me.Btn_Search.Name = "Btn_Search"
+        Me.Btn_Search.Size = New System.Drawing.Size(93, 28)
+        Me.Btn_Search.TabIndex = 57
+        Me.Btn_Search.Text = "ค้นหา"
+        '
+        'GroupControl2
+        '
+        Me.GroupControl2.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl2.AppearanceCaption.ForeColor = System.Drawing.Color.Blue
+        Me.GroupControl2.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl2.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl2.CaptionImageOptions.Image = CType(resources.GetObject("GroupControl2.CaptionImageOptions.Image"), System.Drawing.Image)
+        Me.GroupControl2.Controls.Add(Me.ListView2)
+        Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.GroupControl2.Location = New System.Drawing.Point(774, 141)
+        Me.GroupControl2.Name = "GroupControl2"
+        Me.GroupControl2.Size = New System.Drawing.Size(524, 482)
+        Me.GroupControl2.TabIndex = 119
+        Me.GroupControl2.Text = "2.  หมายเลข Serial number รับแล้ว"
+        Me.GroupControl2.Visible = False
+        '
+        'ListView2
+        '
+        Me.ListView2.Activation = System.Windows.Forms.ItemActivation.OneClick
+        Me.ListView2.AllowColumnReorder = True
+        Me.ListView2.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14})
+        Me.ListView2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListView2.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ListView2.FullRowSelect = True
+        Me.ListView2.GridLines = True
+        Me.ListView2.HideSelection = False
+        Me.ListView2.Location = New System.Drawing.Point(2, 24)
+        Me.ListView2.Name = "ListView2"
+        Me.ListView2.Size = New System.Drawing.Size(520, 456)
+        Me.ListView2.TabIndex = 4
+        Me.ListView2.UseCompatibleStateImageBehavior = False
+        Me.ListView2.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader11
+        '
+        Me.ColumnHeader11.Text = "*"
+        Me.ColumnHeader11.Width = 40
+        '
+        'ColumnHeader12
+        '
+        Me.ColumnHeader12.Text = "  รหัส/บาร์โค้ด"
+        Me.ColumnHeader12.Width = 140
+        '
+        'ColumnHeader13
+        '
+        Me.ColumnHeader13.Text = "  ชื่อสินค้า"
+        Me.ColumnHeader13.Width = 180
+        '
+        'ColumnHeader14
+        '
+        Me.ColumnHeader14.Text = "เลข Serial Number"
+        Me.ColumnHeader14.Width = 200
+        '
+        'SplitterControl1
+        '
+        Me.SplitterControl1.Dock = System.Windows.Forms.DockStyle.Right
+        Me.SplitterControl1.Location = New System.Drawing.Point(768, 141)
+        Me.SplitterControl1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.SplitterControl1.Name = "SplitterControl1"
+        Me.SplitterControl1.Size = New System.Drawing.Size(6, 482)
+        Me.SplitterControl1.TabIndex = 120
+        Me.SplitterControl1.TabStop = False
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Blue
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.CaptionImageOptions.Image = CType(resources.GetObject("GroupControl1.CaptionImageOptions.Image"), System.Drawing.Image)
+        Me.GroupControl1.Controls.Add(Me.ListView1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 141)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(768, 482)
+        Me.GroupControl1.TabIndex = 121
+        Me.GroupControl1.Text = " 1. รายการสินค้าที่รับโอน"
+        '
+        'ListView1
+        '
+        Me.ListView1.Activation = System.Windows.Forms.ItemActivation.OneClick
+        Me.ListView1.AllowColumnReorder = True
+        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6, Me.ColumnHeader7, Me.ColumnHeader8, Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader15})
+        Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListView1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ListView1.FullRowSelect = True
+        Me.ListView1.GridLines = True
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(2, 24)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(764, 456)
+        Me.ListView1.TabIndex = 3
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ListView1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "*"
+        Me.ColumnHeader1.Width = 40
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "วันที่"
+        Me.ColumnHeader2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader2.Width = 120
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "ขื่อหน้าร้าน"
+        Me.ColumnHeader3.Width = 250
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "เลขที่บิล"
+        Me.ColumnHeader4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader4.Width = 140
+        '
+        'ColumnHeader5
+        '
+        Me.ColumnHeader5.Text = "รหัสสินค้า"
+        Me.ColumnHeader5.Width = 120
+        '
+        'ColumnHeader6
+        '
+        Me.ColumnHeader6.Text = "ชื่อสินค้า"
+        Me.ColumnHeader6.Width = 250
+        '
+        'ColumnHeader7
+        '
+        Me.ColumnHeader7.Text = "จำนวน"
+        Me.ColumnHeader7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader7.Width = 100
+        '
+        'ColumnHeader8
+        '
+        Me.ColumnHeader8.Text = "หน่วยนับ"
+        Me.ColumnHeader8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader8.Width = 100
+        '
+        'ColumnHeader9
+        '
+        Me.ColumnHeader9.Text = "ต้นทุน/หน่วย"
+        Me.ColumnHeader9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader9.Width = 100
+        '
+        'ColumnHeader10
+        '
+        Me.ColumnHeader10.Text = "รวมต้นทุน"
+        Me.ColumnHeader10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ColumnHeader10.Width = 120
+        '
+        'ColumnHeader15
+        '
+        Me.ColumnHeader15.Text = "สถานะ"
+        Me.ColumnHeader15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader15.Width = 100
+        '
+        'frm_Tranfer_Detail2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1298, 623)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.SplitterControl1)
+        Me.Controls.Add(Me.GroupControl2)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.Lbl_Title)
+        Me.Name = "frm_Tranfer_Detail2"
+        Me.Text = "รายละเอียดการรับโอน"
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Check_Serial_Show As CheckBox
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents Lbl_Shop As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Shop_Name As ComboBox
+    Friend WithEvents txt_Search As TextBox
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Search As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ListView2 As ListView
+    Friend WithEvents ColumnHeader11 As ColumnHeader
+    Friend WithEvents ColumnHeader12 As ColumnHeader
+    Friend WithEvents ColumnHeader13 As ColumnHeader
+    Friend WithEvents ColumnHeader14 As ColumnHeader
+    Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents ColumnHeader5 As ColumnHeader
+    Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents ColumnHeader7 As ColumnHeader
+    Friend WithEvents ColumnHeader8 As ColumnHeader
+    Friend WithEvents ColumnHeader9 As ColumnHeader
+    Friend WithEvents ColumnHeader10 As ColumnHeader
+    Friend WithEvents ColumnHeader15 As ColumnHeader
+End Class

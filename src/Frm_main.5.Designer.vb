@@ -1,0 +1,4 @@
+Partial Class Frm_main
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,43 @@
+Module M_cdreport
+    ''' <summary>
+    ''' Built once from settings when the module is first used, so later changes to these settings
+    ''' are not picked up.
+    ''' </summary>
+    Public Cn_Report2 As String = "Data Source=" & My.Settings.ServerName_Cn_Stock &
+                           ";Initial Catalog=" & My.Settings.Databass_Cn_Stock &
+                           ";user id=" & My.Settings.UserName_Cn_Stock &
+                           ";password=" & My.Settings.Password_Cn_Stock
+    ''' <summary>
+    ''' Attaches the file named in CN_Parth to LocalDB using Windows authentication.
+    ''' </summary>
+    Public Cn_Report As String = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth & ";Integrated Security=True;Connect Timeout=30"
+    ''' <summary>
+    ''' Empty Swicht_ConnectionString_Stock uses the local database file; any other value uses the
+    ''' server. The DataTable keeps its rows after the connection closes.
+    ''' </summary>
+    Public Function executeSql(ByVal Sql As String) As DataTable
+        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            Dim Cn_Ads As New SqlClient.SqlConnection
+            Dim da As SqlClient.SqlDataAdapter
+            Dim Rs_Report As New DataTable
+            Cn_Ads.ConnectionString = Cn_Report
+            Cn_Ads.Open()
+            da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
+            da.Fill(Rs_Report)
+            Cn_Ads.Close()
+            Cn_Ads = Nothing
+            Return Rs_Report
+        Else
+            Dim Cn_Ads As New SqlClient.SqlConnection
+            Dim da As SqlClient.SqlDataAdapter
+            Dim Rs_Report As New DataTable
+            Cn_Ads.ConnectionString = Cn_Report2
+            Cn_Ads.Open()
+            da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
+            da.Fill(Rs_Report)
+            Cn_Ads.Close()
+            Cn_Ads = Nothing
+            Return Rs_Report
+        End If
+    End Function
+End Module

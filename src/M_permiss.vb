@@ -1,0 +1,85 @@
+Module M_permiss
+    Public Show_ShopID As String
+    Public Show_ShopName As String
+    Public Login_userid As String
+    Public Login_username As String
+    Public Login_Fullname As String
+    Public Supervisor_name As String
+    Public Division As String
+    Public Classified As String
+    Public Admin As String
+    Public Manage As String
+    Public Permissions As New Dictionary(Of String, Boolean)
+
+    ''' <summary>
+    ''' Fills the module fields from the shop/user row, then rebuilds Permissions for that user.
+    ''' Errors are only shown in a message box and never raised to the caller.
+    ''' </summary>
+    Sub LoadUserPermissions(shopID As String, username As String)
+        Try
+            '' โหลดบัญชีผู้ใช้งาน
+            Sql = String.Format("SELECT 
+                Tus.Shop_ID,Ts.Shop_Name , Tus.user_id, Tus.Username, 
+                (Tus.FirstName+' '+Tus.LastName)as Fullname,
+                Tus.Supervisor_name , Tus.Division, Tus.Classified, 
+                Tus.admin, Tus.manage
+                FROM dbo.tb_Shop AS Ts 
+                INNER JOIN dbo.tb_User_Account AS Tus ON Ts.Shop_ID = Tus.Shop_ID 
+                WHERE Ts.Shop_ID = '" & If(shopID, "").Replace("'", "''") & "' AND Tus.Username = '" & If(username, "").Replace("'", "''") & "'")
+            Dim dt_User As DataTable = cmd_excuteTeDataTable()
+
+            ' Only the first matching row is used. With no match, the login fields keep their
+            ' earlier values.
+            If dt_User.Rows.Count > 0 Then
+                Dim rowUser = dt_User.Rows(0)
+                Show_ShopID = rowUser("Shop_ID").ToString()
+                Show_ShopName = rowUser("Shop_Name").ToString()
+                Login_userid = rowUser("user_id").ToString()
+                Login_username = rowUser("Username").ToString()
+                Login_Fullname = rowUser("Fullname").ToString()
+                Supervisor_name = rowUser("Supervisor_name").ToString()
+                Division = rowUser("Division").ToString()
+                Classified = rowUser("Classified").ToString()
+                Admin = rowUser("Admin").ToString()
+                Manage = rowUser("Manage").ToString()
+            End If
+
+            Dim userId = dt_User.Rows(0)("user_id").ToString()
+            ' โหลดสิทธิ์การใช้งาน
+            Sql = String.Format("select 
+                user_id,
+                permiss_code,
+                permiss_value 
+                from tb_User_Permission_access 
+                WHERE user_id = '" & userId.Replace("'", "''") & "'")
+            Dim dt As DataTable = cmd_excuteTeDataTable()
+
+            ' Permissions is cleared only after the permission query returns. If that query
+            ' throws, the previous rights stay in place.
+            Permissions.Clear()
+            For Each row As DataRow In dt.Rows
+                ' Keys get a "chk_" prefix, so code "A01" is looked up as "chk_A01".
+                Dim key As String = "chk_" & row("permiss_code").ToString()
+                Dim value As String = row("permiss_value").ToString().Trim()
+                ' Only "1" or "true", in any case, grant access. Anything else, including empty,
+                ' stores False. A repeated code keeps its last row.
+                Permissions(key) = (value = "1" OrElse value.ToLower() = "true")
+            Next
+        Catch ex As Exception
+            MessageBox.Show("เกิดข้อผิดพลาด: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ' สถาณะการทำงานแต่ละหน้า
+    Function HasPermission(permissionKey As String) As Boolean
+        ' The match ignores case and surrounding spaces. An unknown key denies access, and a
+        ' Nothing key throws.
+        permissionKey = permissionKey.Trim().ToLower()
+        For Each key In Permissions.Keys
+            If key.Trim().ToLower() = permissionKey Then
+                Return Permissions(key)
+            End If
+        Next
+        Return False
+    End Function
+End Module

@@ -1,0 +1,4 @@
+Partial Public Class Preview_Emproyee
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Print_Preview_Gu_M
+    Inherits Telerik.Reporting.Report
+
+End Class

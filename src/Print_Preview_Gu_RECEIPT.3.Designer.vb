@@ -1,0 +1,7 @@
+Partial Class Print_Preview_Gu_RECEIPT
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class Print_Preview_RECEIPT
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Service_Ad_New
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txt_Bil_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Cus_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Cus_Add As TextBox
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Cus_Name As TextBox
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents btn_Sen_Pic As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Del_Pic As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Selec_Pic As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Txt_Prd_IMEI_Serieal As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Name_Model As ComboBox
+    Friend WithEvents Txt_Prd_Type As ComboBox
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Bran As ComboBox
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Color As ComboBox
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Stock As ComboBox
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Remark As ComboBox
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_EM_Name As ComboBox
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ColumnHeader0 As ColumnHeader
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ContextMenuStrip1_Ad_Picture As ContextMenuStrip
+    Friend WithEvents Btn_Open_CamCapture As ToolStripMenuItem
+    Friend WithEvents Btn_Open_FileLocation As ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents ContextMenuStrip1_Delete_List As ContextMenuStrip
+    Friend WithEvents Btn_Add_List As ToolStripMenuItem
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker1_Bil As DateTimePicker
+    Friend WithEvents Btn_Delete_List As ToolStripMenuItem
+    Friend WithEvents Btn_Exit As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents CheckButton1 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Btn_Save As DevExpress.XtraEditors.DropDownButton
+End Class

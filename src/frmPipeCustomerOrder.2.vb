@@ -1,0 +1,4 @@
+Partial Public Class frmPipeCustomerOrder
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,261 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmPipelocation_create_update
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.Lbl_Title = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.txt_name_wh = New System.Windows.Forms.TextBox()
+        Me.txt_code_wh = New DevExpress.XtraEditors.ButtonEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.ToggleSwitch1 = New DevExpress.XtraEditors.ToggleSwitch()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.txt_remark = New System.Windows.Forms.TextBox()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.txt_code = New DevExpress.XtraEditors.ButtonEdit()
+        Me.txt_name = New System.Windows.Forms.TextBox()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.btn_confirm = New DevExpress.XtraEditors.CheckButton()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.txt_code_wh.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ToggleSwitch1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt_code.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Lbl_Title
+        '
+        Me.Lbl_Title.BackColor = System.Drawing.Color.SteelBlue
+        Me.Lbl_Title.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Lbl_Title.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Title.ForeColor = System.Drawing.Color.LavenderBlush
+        Me.Lbl_Title.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Lbl_Title.Location = New System.Drawing.Point(0, 0)
+        Me.Lbl_Title.Name = "Lbl_Title"
+        Me.Lbl_Title.Padding = New System.Windows.Forms.Padding(5, 0, 0, 0)
+        Me.Lbl_Title.Size = New System.Drawing.Size(483, 20)
+        Me.Lbl_Title.TabIndex = 129
+        Me.Lbl_Title.Text = "สถานที่เก็บสินค้า"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.txt_name_wh)
+        Me.GroupBox1.Controls.Add(Me.txt_code_wh)
+        Me.GroupBox1.Controls.Add(Me.LabelControl2)
+        Me.GroupBox1.Controls.Add(Me.LabelControl4)
+        Me.GroupBox1.Controls.Add(Me.ToggleSwitch1)
+        Me.GroupBox1.Controls.Add(Me.LabelControl3)
+        Me.GroupBox1.Controls.Add(Me.txt_remark)
+        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.txt_code)
+        Me.GroupBox1.Controls.Add(Me.txt_name)
+        Me.GroupBox1.Controls.Add(Me.LabelControl5)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 33)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(459, 258)
+        Me.GroupBox1.TabIndex = 282
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "จัดการข้อมูล"
+        '
+        'txt_name_wh
+        '
+        Me.txt_name_wh.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.txt_name_wh.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_name_wh.Location = New System.Drawing.Point(231, 18)
+        Me.txt_name_wh.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.txt_name_wh.Name = "txt_name_wh"
+        Me.txt_name_wh.ReadOnly = True
+        Me.txt_name_wh.Size = New System.Drawing.Size(210, 26)
+        Me.txt_name_wh.TabIndex = 289
+        '
+        'txt_code_wh
+        '
+        Me.txt_code_wh.EditValue = ""
+        Me.txt_code_wh.Location = New System.Drawing.Point(80, 20)
+        Me.txt_code_wh.Name = "txt_code_wh"
+        Me.txt_code_wh.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_code_wh.Properties.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txt_code_wh.Properties.Appearance.Options.UseFont = True
+        Me.txt_code_wh.Properties.Appearance.Options.UseForeColor = True
+        Me.txt_code_wh.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.txt_code_wh.Size = New System.Drawing.Size(143, 24)
+        Me.txt_code_wh.TabIndex = 287
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl2.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.LabelControl2.Appearance.Options.UseFont = True
+        Me.LabelControl2.Appearance.Options.UseForeColor = True
+        Me.LabelControl2.Location = New System.Drawing.Point(15, 25)
+        Me.LabelControl2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(59, 16)
+        Me.LabelControl2.TabIndex = 288
+        Me.LabelControl2.Text = "รหัสโกดัง :"
+        '
+        'LabelControl4
+        '
+        Me.LabelControl4.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl4.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.LabelControl4.Appearance.Options.UseFont = True
+        Me.LabelControl4.Appearance.Options.UseForeColor = True
+        Me.LabelControl4.Location = New System.Drawing.Point(10, 216)
+        Me.LabelControl4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(63, 16)
+        Me.LabelControl4.TabIndex = 286
+        Me.LabelControl4.Text = "การใช้งาน :"
+        '
+        'ToggleSwitch1
+        '
+        Me.ToggleSwitch1.EditValue = True
+        Me.ToggleSwitch1.Location = New System.Drawing.Point(80, 212)
+        Me.ToggleSwitch1.Name = "ToggleSwitch1"
+        Me.ToggleSwitch1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToggleSwitch1.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.ToggleSwitch1.Properties.Appearance.Options.UseFont = True
+        Me.ToggleSwitch1.Properties.Appearance.Options.UseForeColor = True
+        Me.ToggleSwitch1.Properties.OffText = "Off"
+        Me.ToggleSwitch1.Properties.OnText = "On"
+        Me.ToggleSwitch1.Size = New System.Drawing.Size(162, 25)
+        Me.ToggleSwitch1.TabIndex = 285
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl3.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.LabelControl3.Appearance.Options.UseFont = True
+        Me.LabelControl3.Appearance.Options.UseForeColor = True
+        Me.LabelControl3.Location = New System.Drawing.Point(14, 120)
+        Me.LabelControl3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(59, 16)
+        Me.LabelControl3.TabIndex = 284
+        Me.LabelControl3.Text = "หมายเหตุ :"
+        '
+        'txt_remark
+        '
+        Me.txt_remark.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_remark.Location = New System.Drawing.Point(80, 116)
+        Me.txt_remark.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.txt_remark.Multiline = True
+        Me.txt_remark.Name = "txt_remark"
+        Me.txt_remark.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txt_remark.Size = New System.Drawing.Size(361, 89)
+        Me.txt_remark.TabIndex = 3
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Appearance.Options.UseForeColor = True
+        Me.LabelControl1.Location = New System.Drawing.Point(10, 87)
+        Me.LabelControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(64, 16)
+        Me.LabelControl1.TabIndex = 280
+        Me.LabelControl1.Text = "ชื่อสถานที่ :"
+        '
+        'txt_code
+        '
+        Me.txt_code.EditValue = ""
+        Me.txt_code.Location = New System.Drawing.Point(80, 51)
+        Me.txt_code.Name = "txt_code"
+        Me.txt_code.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_code.Properties.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txt_code.Properties.Appearance.Options.UseFont = True
+        Me.txt_code.Properties.Appearance.Options.UseForeColor = True
+        Me.txt_code.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.txt_code.Size = New System.Drawing.Size(361, 24)
+        Me.txt_code.TabIndex = 1
+        '
+        'txt_name
+        '
+        Me.txt_name.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_name.Location = New System.Drawing.Point(80, 82)
+        Me.txt_name.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.txt_name.Name = "txt_name"
+        Me.txt_name.Size = New System.Drawing.Size(361, 26)
+        Me.txt_name.TabIndex = 2
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl5.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.LabelControl5.Appearance.Options.UseFont = True
+        Me.LabelControl5.Appearance.Options.UseForeColor = True
+        Me.LabelControl5.Location = New System.Drawing.Point(42, 56)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(31, 16)
+        Me.LabelControl5.TabIndex = 277
+        Me.LabelControl5.Text = "รหัส :"
+        '
+        'btn_confirm
+        '
+        Me.btn_confirm.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_confirm.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.btn_confirm.Appearance.Options.UseFont = True
+        Me.btn_confirm.Appearance.Options.UseForeColor = True
+        Me.btn_confirm.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btn_confirm.ImageOptions.Image = Global.ElvoVio._0._0.My.Resources.Resources.apply_32x32
+        Me.btn_confirm.Location = New System.Drawing.Point(168, 302)
+        Me.btn_confirm.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btn_confirm.Name = "btn_confirm"
+        Me.btn_confirm.Size = New System.Drawing.Size(149, 36)
+        Me.btn_confirm.TabIndex = 283
+        Me.btn_confirm.Text = "บันทึกข้อมูล"
+        '
+        'frmPipelocation_create_update
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(483, 357)
+        Me.Controls.Add(Me.btn_confirm)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Lbl_Title)
+        Me.Name = "frmPipelocation_create_update"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "สถานที่เก็บ"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.txt_code_wh.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ToggleSwitch1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt_code.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ToggleSwitch1 As DevExpress.XtraEditors.ToggleSwitch
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_remark As TextBox
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_code As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txt_name As TextBox
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btn_confirm As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents txt_name_wh As TextBox
+    Friend WithEvents txt_code_wh As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_Ad_New_Car
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,379 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_Bil_Recive_List
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_Bil_Recive_List))
+        Me.Lbl_Title = New System.Windows.Forms.Label()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Lbl_Shop = New DevExpress.XtraEditors.LabelControl()
+        Me.Txt_Shop_Name = New System.Windows.Forms.ComboBox()
+        Me.txt_Search = New System.Windows.Forms.TextBox()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.Btn_Search = New DevExpress.XtraEditors.CheckButton()
+        Me.Btn_Open = New DevExpress.XtraEditors.CheckButton()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader5 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader6 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader7 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.Btn_Open_Bill = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Btn_Print_Preview = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Btn_Export_Excel = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        Me.ContextMenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Lbl_Title
+        '
+        Me.Lbl_Title.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Lbl_Title.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Lbl_Title.Font = New System.Drawing.Font("JasmineUPC", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Title.ForeColor = System.Drawing.Color.LavenderBlush
+        Me.Lbl_Title.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Lbl_Title.Location = New System.Drawing.Point(0, 0)
+        Me.Lbl_Title.Name = "Lbl_Title"
+        Me.Lbl_Title.Size = New System.Drawing.Size(1298, 24)
+        Me.Lbl_Title.TabIndex = 48
+        Me.Lbl_Title.Text = "รายการบิลรับเข้าสินค้า"
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.GroupBox1)
+        Me.PanelControl1.Controls.Add(Me.Btn_Open)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 24)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(1298, 128)
+        Me.PanelControl1.TabIndex = 110
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.LabelControl3)
+        Me.GroupBox1.Controls.Add(Me.LabelControl2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox1.Controls.Add(Me.Lbl_Shop)
+        Me.GroupBox1.Controls.Add(Me.Txt_Shop_Name)
+        Me.GroupBox1.Controls.Add(Me.txt_Search)
+        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.Btn_Search)
+        Me.GroupBox1.Location = New System.Drawing.Point(203, 4)
+        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Size = New System.Drawing.Size(1083, 119)
+        Me.GroupBox1.TabIndex = 63
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = " ค้นหาข้อมูล"
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl3.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl3.Appearance.Options.UseFont = True
+        Me.LabelControl3.Appearance.Options.UseForeColor = True
+        Me.LabelControl3.Location = New System.Drawing.Point(315, 23)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(37, 16)
+        Me.LabelControl3.TabIndex = 221
+        Me.LabelControl3.Text = "ถึงวันที่"
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl2.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl2.Appearance.Options.UseFont = True
+        Me.LabelControl2.Appearance.Options.UseForeColor = True
+        Me.LabelControl2.Location = New System.Drawing.Point(44, 19)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(44, 16)
+        Me.LabelControl2.TabIndex = 220
+        Me.LabelControl2.Text = "จากวันที่"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker2.Location = New System.Drawing.Point(358, 16)
+        Me.DateTimePicker2.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 25)
+        Me.DateTimePicker2.TabIndex = 219
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker1.Location = New System.Drawing.Point(109, 16)
+        Me.DateTimePicker1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 25)
+        Me.DateTimePicker1.TabIndex = 218
+        '
+        'Lbl_Shop
+        '
+        Me.Lbl_Shop.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Shop.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Lbl_Shop.Appearance.Options.UseFont = True
+        Me.Lbl_Shop.Appearance.Options.UseForeColor = True
+        Me.Lbl_Shop.Location = New System.Drawing.Point(6, 51)
+        Me.Lbl_Shop.Name = "Lbl_Shop"
+        Me.Lbl_Shop.Size = New System.Drawing.Size(69, 16)
+        Me.Lbl_Shop.TabIndex = 217
+        Me.Lbl_Shop.Text = "ชื่อร้าน/สาขา"
+        '
+        'Txt_Shop_Name
+        '
+        Me.Txt_Shop_Name.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Txt_Shop_Name.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Txt_Shop_Name.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Txt_Shop_Name.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Txt_Shop_Name.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Shop_Name.ForeColor = System.Drawing.Color.Black
+        Me.Txt_Shop_Name.FormattingEnabled = True
+        Me.Txt_Shop_Name.Location = New System.Drawing.Point(109, 46)
+        Me.Txt_Shop_Name.Name = "Txt_Shop_Name"
+        Me.Txt_Shop_Name.Size = New System.Drawing.Size(449, 26)
+        Me.Txt_Shop_Name.TabIndex = 216
+        '
+        'txt_Search
+        '
+        Me.txt_Search.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txt_Search.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_Search.Location = New System.Drawing.Point(109, 78)
+        Me.txt_Search.Name = "txt_Search"
+        Me.txt_Search.Size = New System.Drawing.Size(449, 27)
+        Me.txt_Search.TabIndex = 7
+        Me.txt_Search.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Appearance.Options.UseForeColor = True
+        Me.LabelControl1.Location = New System.Drawing.Point(35, 83)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(53, 18)
+        Me.LabelControl1.TabIndex = 8
+        Me.LabelControl1.Text = "ค้นหาบิล"
+        '
+        'Btn_Search
+        '
+        Me.Btn_Search.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Search.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Search.Appearance.Options.UseFont = True
+        Me.Btn_Search.Appearance.Options.UseForeColor = True
+        Me.Btn_Search.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Btn_Search.ImageOptions.Image = My.Resources.Resources.refresh_16x16
+        Me.Btn_Search.Location = New System.Drawing.Point(564, 78)
+        Me.Btn_Search.Name = "Btn_Search"
+        Me.Btn_Search.Size = New System.Drawing.Size(80, 28)
+        Me.Btn_Search.TabIndex = 57
+        Me.Btn_Search.Text = "ค้นหา"
+        '
+        'Btn_Open
+        '
+        Me.Btn_Open.Appearance.Font = New System.Drawing.Font("JasmineUPC", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Open.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Open.Appearance.Options.UseFont = True
+        Me.Btn_Open.Appearance.Options.UseForeColor = True
+        Me.Btn_Open.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Btn_Open.ImageOptions.Image = My.Resources.Resources.Delivery_30
+        Me.Btn_Open.Location = New System.Drawing.Point(7, 23)
+        Me.Btn_Open.Name = "Btn_Open"
+        Me.Btn_Open.Size = New System.Drawing.Size(157, 61)
+        Me.Btn_Open.TabIndex = 4
+        Me.Btn_Open.Text = " + เปิดบิลรับเข้า"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Blue
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.CaptionImageOptions.Image = CType(resources.GetObject("GroupControl1.CaptionImageOptions.Image"), System.Drawing.Image)
+        Me.GroupControl1.Controls.Add(Me.ListView1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 152)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(1298, 471)
+        Me.GroupControl1.TabIndex = 111
+        Me.GroupControl1.Text = " รายการบิลรับเข้า"
+        '
+        'ListView1
+        '
+        Me.ListView1.Activation = System.Windows.Forms.ItemActivation.OneClick
+        Me.ListView1.AllowColumnReorder = True
+        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6, Me.ColumnHeader7})
+        Me.ListView1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListView1.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ListView1.FullRowSelect = True
+        Me.ListView1.GridLines = True
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(2, 25)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(1294, 444)
+        Me.ListView1.TabIndex = 3
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ListView1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "*"
+        Me.ColumnHeader1.Width = 40
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "วันที่"
+        Me.ColumnHeader2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader2.Width = 140
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "เลขที่บิล"
+        Me.ColumnHeader3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader3.Width = 160
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "ผู้จำหน่าย"
+        Me.ColumnHeader4.Width = 300
+        '
+        'ColumnHeader5
+        '
+        Me.ColumnHeader5.Text = "จำนวนสินค้า"
+        Me.ColumnHeader5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ColumnHeader5.Width = 120
+        '
+        'ColumnHeader6
+        '
+        Me.ColumnHeader6.Text = "รวมราคาสินค้า"
+        Me.ColumnHeader6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ColumnHeader6.Width = 160
+        '
+        'ColumnHeader7
+        '
+        Me.ColumnHeader7.Text = "หน้าร้าน/สาขา"
+        Me.ColumnHeader7.Width = 300
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Btn_Open_Bill, Me.Btn_Print_Preview, Me.Btn_Export_Excel})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(273, 166)
+        '
+        'Btn_Open_Bill
+        '
+        Me.Btn_Open_Bill.Font = New System.Drawing.Font("JasmineUPC", 16.2!, System.Drawing.FontStyle.Bold)
+        Me.Btn_Open_Bill.ForeColor = System.Drawing.Color.Red
+        Me.Btn_Open_Bill.Image = My.Resources.Resources.Reset1
+        Me.Btn_Open_Bill.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Btn_Open_Bill.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Btn_Open_Bill.Name = "Btn_Open_Bill"
+        Me.Btn_Open_Bill.Size = New System.Drawing.Size(272, 54)
+        Me.Btn_Open_Bill.Text = "1. Return แก้ใขเอกสาร"
+        '
+        'Btn_Print_Preview
+        '
+        Me.Btn_Print_Preview.Font = New System.Drawing.Font("JasmineUPC", 16.2!, System.Drawing.FontStyle.Bold)
+        Me.Btn_Print_Preview.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Print_Preview.Image = My.Resources.Resources.Print_48
+        Me.Btn_Print_Preview.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Btn_Print_Preview.Name = "Btn_Print_Preview"
+        Me.Btn_Print_Preview.Size = New System.Drawing.Size(272, 54)
+        Me.Btn_Print_Preview.Text = "2. Print พิมพ์เอกสาร"
+        '
+        'Btn_Export_Excel
+        '
+        Me.Btn_Export_Excel.Font = New System.Drawing.Font("JasmineUPC", 16.2!, System.Drawing.FontStyle.Bold)
+        Me.Btn_Export_Excel.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Export_Excel.Image = My.Resources.Resources.Excel_icon
+        Me.Btn_Export_Excel.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Btn_Export_Excel.Name = "Btn_Export_Excel"
+        Me.Btn_Export_Excel.Size = New System.Drawing.Size(272, 54)
+        Me.Btn_Export_Excel.Text = "3. ส่งออก Export Excel"
+        '
+        'frm_Bil_Recive_List
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1298, 623)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.Lbl_Title)
+        Me.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Name = "frm_Bil_Recive_List"
+        Me.Text = "รายการบิลรับเข้าสินค้า"
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.ContextMenuStrip1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Lbl_Shop As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Shop_Name As ComboBox
+    Friend WithEvents txt_Search As TextBox
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Search As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Btn_Open As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents ColumnHeader5 As ColumnHeader
+    Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents ColumnHeader7 As ColumnHeader
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents Btn_Open_Bill As ToolStripMenuItem
+    Friend WithEvents Btn_Print_Preview As ToolStripMenuItem
+    Friend WithEvents Btn_Export_Excel As ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+End Class

@@ -1,0 +1,117 @@
+Public Class frm_Edit_Cus_ID
+    Private Sub Btn_Chang_Acount_Name_Click(sender As Object, e As EventArgs) Handles Btn_Chang_Acount_Name.Click
+
+        If txt_Cus_ID_New.Text = "" Then
+            msg_confirm("กรุณาใส่รหัสใหม่ !", "แจ้งเตือน")
+            Exit Sub
+        End If
+
+        Sql = "select count (*) from tb_Customer where Cus_ID='" & txt_Cus_ID_New.Text & "'"
+        If cmd_excuteScalar() > 0 Then
+            msg_confirm("หมายเลขนี้มีอยู่แล้ว ไม่ควรไปช้ำกันกัน  !", "แจ้งเตือน")
+            txt_Cus_ID_New.Focus()
+            txt_Cus_ID_New.SelectAll()
+            Exit Sub
+        End If
+
+        If confirm("คุณต้องการ เปลี่ยนแปลงหมายเลข จาก " & txt_Cus_ID_OLD.Text & " เป็นหมายเลข " & txt_Cus_ID_New.Text & "   ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+
+        Cursor.Current = Cursors.WaitCursor
+
+
+        '''''''' BilLing '''''''''''''
+        Try
+            Sql = "Update tb_BilLing Set Bil_Cus_ID='" & txt_Cus_ID_New.Text & "' where Bil_Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_BilLing ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+
+        '''''''' Book_Bank '''''''''''''
+        Try
+            Sql = "Update tb_Book_Bank Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Book_Bank ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+
+        '''''''''Customer''''''''''''''''''''
+        Try
+            Sql = "Update tb_Customer Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Customer ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+        ''''''''' Delivery_Note '''''''''''''''
+        Try
+            Sql = "Update tb_Delivery_Note Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Delivery_Note ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+        ''''''' Jumnum ''''''''''''''
+        Try
+            Sql = "Update tb_Jumnum Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Jumnum ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+
+        ''''''''''''''''''' Quotation '''''''''''''''
+        Try
+            Sql = "Update tb_Quotation Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Quotation ไม่สำเร็จ !", "ผิดพลาด")
+            End If
+        Catch ex As Exception
+        End Try
+
+
+        ''''''''''''''''' Sale '''''''''''
+        Try
+            Sql = "Update tb_Sale Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            cmd_excuteNonquery()
+            Dim cmd_count = cmd.ExecuteNonQuery
+            If cmd_count > 0 Then
+                msg_error("แก้ไขข้อมูล tb_Sale ไม่สำเร็จ !", "ผิดพลาด")
+            Else
+                frm_Customer.Search_Data()
+                msg_ok("เปลี่ยนหมายเลข สำเร็จ ", "สำเร็จ")
+                Me.Close()
+            End If
+        Catch ex As Exception
+        End Try
+
+
+    End Sub
+
+    Private Sub frm_Edit_Cus_ID_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        txt_Cus_ID_OLD.Text = ""
+        Txt_Cus_Name.Text = ""
+        txt_Cus_ID_New.Text = ""
+    End Sub
+End Class

@@ -1,0 +1,57 @@
+Partial Class frm_New_Product
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Prd_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txt_Prd_Detail As TextBox
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Prd_Name As TextBox
+    Friend WithEvents Cmb_Unit As ComboBox
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Price_Sale As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txt_Price_Cos As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btn_Edit As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Ad_Save As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Prd_Low As TextBox
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Prd_Discount As TextBox
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Prd_Point As TextBox
+    Friend WithEvents TableAdapterManager1 As DatabassV2DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Chk_Prd_Link As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Group_Prd_Link As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ColumnHeader18 As ColumnHeader
+    Friend WithEvents ColumnHeader19 As ColumnHeader
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader33 As ColumnHeader
+    Friend WithEvents ColumnHeader34 As ColumnHeader
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents Btn_Prd_Link_OK As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Amount_Link As TextBox
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_Unit_Link As TextBox
+    Friend WithEvents Txt_Prd_Name_Link As TextBox
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Prd_ID_Link As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Btn_Prd_Confrim As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_del As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Del_All As DevExpress.XtraEditors.CheckButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_New_Quotation_prd
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

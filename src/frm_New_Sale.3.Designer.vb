@@ -1,0 +1,63 @@
+Partial Class frm_New_Sale
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_shp_Address2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents LabelControl31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_DiscouBil_Persen As System.Windows.Forms.TextBox
+    Friend WithEvents LabelControl32 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_DiscouBil_Baht As System.Windows.Forms.TextBox
+    Friend WithEvents LabelControl33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Total_Nex_discount As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Total_Qty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_NEW_point As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_แต้ม As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_แต้มใหม่ As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Discount As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Group_Remark As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Chk_Credit As System.Windows.Forms.CheckBox
+    Friend WithEvents XtraTabControl3 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LabelControl44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl45 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl39 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage9 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ListView5_SN As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader33 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader34 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader51 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader53 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents PrintDocument5 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument6 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents Btn_Print As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents ContextMenuStrip4_Preview As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDocument7 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Money_Cas As System.Windows.Forms.TextBox
+    Friend WithEvents LabelControl55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl54 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Money_Chang As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Money_Credit As System.Windows.Forms.TextBox
+    Friend WithEvents LabelControl56 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ShowPriceSaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Lbl_Old_Recive_Money_Cas As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Confirm As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents ContextMenuStrip5_Confirm As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem5_Delivery_Note As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Btn_CutStock_1 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

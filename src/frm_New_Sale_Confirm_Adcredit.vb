@@ -1,0 +1,143 @@
+Imports System.Data.SqlClient
+Public Class frm_New_Sale_Confirm_Adcredit
+
+
+    Private Sub txt_Cus_ID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Cus_ID.KeyPress
+
+        If e.KeyChar = Chr(13) Then
+            e.Handled = True
+
+            Dim Cus_Key As String = Replace(txt_Cus_ID.Text, "'", "''")
+            Sql = "select count (*) from tb_Customer where Cus_ID='" & Cus_Key & "' OR Cus_Phone='" & Cus_Key & "'"
+            ' Count first so dt.Rows(0) below always exists; an ID or phone matching several rows
+            ' uses the first.
+            If cmd_excuteScalar() > 0 Then
+                Sql = "select * from tb_Customer where Cus_ID='" & Cus_Key & "' OR Cus_Phone='" & Cus_Key & "'"
+                Dim dt As DataTable = cmd_excuteTeDataTable()
+                ' Replace the typed phone with Cus_ID, because the later update matches on Cus_ID
+                ' only.
+                txt_Cus_ID.Text = dt.Rows(0)("Cus_ID").ToString
+                txt_Cus_Name.Text = dt.Rows(0)("Cus_Name_Last").ToString
+                Dim Cus_Credit As Integer = dt.Rows(0)("Cus_Credit")
+                ' Only Cus_Credit = 1 fills the amounts; other customers leave them unchanged.
+                If Cus_Credit = 1 Then
+                    txt_Mouney_Credit.Text = CDbl(dt.Rows(0)("Cus_Mouney")).ToString("#,##0.00")
+                    txt_Mouney_Credit_Pay.Text = CDbl(dt.Rows(0)("Cus_Mouney")).ToString("#,##0.00")
+                    txt_Mouney_Credit.Select()
+                Else
+                    msg_confirm("ไม่ใช่ลูกค้าเครดิต !", "แจ้งเตือน")
+                End If
+            End If
+        End If
+
+
+    End Sub
+
+    Private Sub btn_Ad_Save_Click(sender As Object, e As EventArgs) Handles btn_Ad_Save.Click
+
+        ConfirmSave_Mouney()
+
+    End Sub
+
+    Private Sub txt_Mouney_Credit_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Mouney_Credit.KeyPress
+
+        If e.KeyChar = Chr(13) Then
+            e.Handled = True
+            ' Offer the whole remaining credit as the default amount to use.
+            txt_Mouney_Credit_Pay.Text = txt_Mouney_Credit.Text
+            txt_Mouney_Credit_Pay.Focus()
+            txt_Mouney_Credit_Pay.SelectAll()
+        End If
+    End Sub
+    Private Sub ConfirmSave_Mouney()
+        ' Answering No exits before any database write.
+        If confirm("ระบบจะทำการอัพเดท ยอดวงเงินลูกค้า  " & txt_Cus_Name.Text & " เป็นวงเงิน " & txt_Mouney_Credit.Text & "  บาท แล้วจะนำยอดเงิน " & txt_Mouney_Credit_Pay.Text & " ไปใช้งาน  คุณต้องการดำเนินการต่อ ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
+            Exit Sub
+        End If
+        connect()
+        Sql = "update tb_Customer Set Cus_Mouney=@Cus_Mouney where Cus_ID=@Cus_ID"
+        ' An empty setting selects Cn; any other value selects Cn2.
+        If My.Settings.Swicht_ConnectionString_POS = "" Then
+            cmd = New SqlCommand(Sql, Cn)
+        Else
+            cmd = New SqlCommand(Sql, Cn2)
+        End If
+        cmd.Parameters.Clear()
+        ' The card balance comes from txt_Mouney_Credit as text, so it must already hold the
+        ' reduced remainder when saved.
+        cmd.Parameters.AddWithValue("Cus_Mouney", txt_Mouney_Credit.Text)
+        cmd.Parameters.AddWithValue("Cus_ID", txt_Cus_ID.Text)
+
+        ' If no card row matched, stop here so the sale customer's balance is left unchanged.
+        If cmd.ExecuteNonQuery = 0 Then
+            Exit Sub
+        End If
+
+        Update_Cus_Credit_Adcredit()
+    End Sub
+    ''' <summary>
+    ''' Adds the amount used to the balance of the customer on frm_New_Sale, not the card looked up
+    ''' here: 200 + 400 = 600.
+    ''' </summary>
+    Private Sub Update_Cus_Credit_Adcredit()
+        '----------------ยอดหลัก--------------------
+        Sql = "select * from tb_Customer where Cus_ID='" & Replace(frm_New_Sale.txt_Cus_ID.Text, "'", "''") & "'"
+        Dim dt As DataTable = cmd_excuteTeDataTable()
+        Dim Mouney_ol As Double = dt.Rows(0)("Cus_Mouney")
+
+
+        '--------------3.ยอดเบิกมาใส่บัตรหลัก
+        Dim Mouney_add As Double = txt_Mouney_Credit_Pay.Text
+        '--------------4.บวกยอดเบิกเข้าบัตรหลัก
+        Dim Mouney_New As Double = Mouney_ol + Mouney_add
+        '--------------5.เอาบวกแล้ว--->Update_Cus_Credit
+        Sql = "update tb_Customer set Cus_Mouney=@Cus_Mouney where Cus_ID=@Cus_ID"
+        If My.Settings.Swicht_ConnectionString_POS = "" Then
+            cmd = New SqlClient.SqlCommand(Sql, Cn)
+        Else
+            cmd = New SqlClient.SqlCommand(Sql, Cn2)
+        End If
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("Cus_Mouney", Mouney_New)
+        cmd.Parameters.AddWithValue("Cus_ID", frm_New_Sale.txt_Cus_ID.Text)
+        If cmd.ExecuteNonQuery = 0 Then
+            msg_error("Update_tb_Customer อับเดทบัตรลูกค้าใบที่ 2 ไม่สำเร็จ", "ผิดพลาด")
+        Else
+            Me.Close()
+            frm_New_Sale.Check_Customer_Nomal_Credit()
+            frm_New_Sale_Confirm_Dilevery_Adcredit.Close()
+        End If
+    End Sub
+    Private Sub txt_Mouney_Credit_Pay_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Mouney_Credit_Pay.KeyPress
+        If e.KeyChar = Chr(13) Then
+            e.Handled = True
+            Dim Mouney_all As Double = txt_Mouney_Credit.Text
+            ' Card remainder = remaining minus amount to use, e.g. 1,500.00 − 400 = 1100, which
+            ' ConfirmSave_Mouney then writes as the card balance.
+            txt_Mouney_Credit.Text = Mouney_all - txt_Mouney_Credit_Pay.Text
+            ConfirmSave_Mouney()
+        End If
+        btn_Ad_Save.Focus()
+    End Sub
+
+    Private Sub txt_Mouney_Credit_Click(sender As Object, e As EventArgs) Handles txt_Mouney_Credit.Click
+        txt_Mouney_Credit.SelectAll()
+    End Sub
+
+    Private Sub txt_Mouney_Credit_Pay_Click(sender As Object, e As EventArgs) Handles txt_Mouney_Credit_Pay.Click
+        txt_Mouney_Credit_Pay.SelectAll()
+    End Sub
+
+    Private Sub frm_New_Sale_Confirm_Adcredit_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        txt_Cus_ID.Focus()
+    End Sub
+
+    Private Sub CheckButton1_Click(sender As Object, e As EventArgs) Handles CheckButton1.Click
+        txt_Cus_ID.Text = ""
+        txt_Cus_Name.Clear()
+
+        txt_Mouney_Credit.Text = "0"
+        txt_Mouney_Credit_Pay.Text = "0"
+        txt_Cus_ID.Focus()
+    End Sub
+End Class

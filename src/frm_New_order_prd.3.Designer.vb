@@ -1,0 +1,4 @@
+Partial Class frm_New_order_prd
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,103 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_New_order_prd
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_DL_Email As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_DL_Phone As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Order_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents CheckButton1 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents txt_DL_Name As TextBox
+    Friend WithEvents txt_DL_ID As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Lbl_DL_Address As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_DL_Name As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_DL_id As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Lbl_shp_Email As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_shp_Phone As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_shp_Address As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_shp_Name As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_shp_ID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Comb_grp As ComboBox
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Chk_Show_Pic As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckButton3 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents txt_Search As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ColumnHeader9 As ColumnHeader
+    Friend WithEvents ColumnHeader15 As ColumnHeader
+    Friend WithEvents ColumnHeader14 As ColumnHeader
+    Friend WithEvents ColumnHeader12 As ColumnHeader
+    Friend WithEvents ColumnHeader11 As ColumnHeader
+    Friend WithEvents ColumnHeader10 As ColumnHeader
+    Friend WithEvents ListView_Prd As ListView
+    Friend WithEvents ColumnHeader13 As ColumnHeader
+    Friend WithEvents ImageList1 As ImageList
+    Friend WithEvents ListView_prd_Pic As ListView
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btn_del As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents btn_Del_All As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ColumnHeader8 As ColumnHeader
+    Friend WithEvents ColumnHeader7 As ColumnHeader
+    Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents ColumnHeader5 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txt_Total_Qty As TextBox
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckButton2 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As Printing.PrintDocument
+    Friend WithEvents CheckButton4 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Lbl_DL_TaxID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_Shp_TaxID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lbl_DL_Address2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Total_Cos As TextBox
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt_Total_Cos_Vat As TextBox
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Txt_Vat As TextBox
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ColumnHeader16 As ColumnHeader
+    Friend WithEvents Btn_Search As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Lbl_shp_Address2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Vat_Type As ComboBox
+    Friend WithEvents CheckButton5 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents PrintDialog1 As PrintDialog
+End Class

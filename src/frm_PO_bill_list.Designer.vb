@@ -1,0 +1,687 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frm_PO_bill_list
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_PO_bill_list))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle9 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle16 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle17 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle18 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle19 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.Lbl_Title = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.LabelControl12 = New DevExpress.XtraEditors.LabelControl()
+        Me.Combo_payment = New System.Windows.Forms.ComboBox()
+        Me.combo_H_Home = New System.Windows.Forms.ComboBox()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.combo_PJ_Name = New System.Windows.Forms.ComboBox()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.Btn_Open_OR = New DevExpress.XtraEditors.CheckButton()
+        Me.Btn_Search = New DevExpress.XtraEditors.CheckButton()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.combo_dealer_Name = New System.Windows.Forms.ComboBox()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.Btn_po_Print = New System.Windows.Forms.ToolStripMenuItem()
+        Me.btn_print_pr = New System.Windows.Forms.ToolStripMenuItem()
+        Me.btn_print_po = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Btn_po_Edit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.btn_po_cancle = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.CheckEdit_ex_colum = New DevExpress.XtraEditors.CheckEdit()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GroupBox1.SuspendLayout()
+        Me.ContextMenuStrip1.SuspendLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.CheckEdit_ex_colum.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Lbl_Title
+        '
+        Me.Lbl_Title.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Lbl_Title.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Lbl_Title.Font = New System.Drawing.Font("JasmineUPC", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.Lbl_Title.ForeColor = System.Drawing.Color.LavenderBlush
+        Me.Lbl_Title.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Lbl_Title.Location = New System.Drawing.Point(0, 0)
+        Me.Lbl_Title.Name = "Lbl_Title"
+        Me.Lbl_Title.Size = New System.Drawing.Size(1209, 22)
+        Me.Lbl_Title.TabIndex = 53
+        Me.Lbl_Title.Text = "ใบสั่งซื้อวัสดุ"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.LabelControl12)
+        Me.GroupBox1.Controls.Add(Me.Combo_payment)
+        Me.GroupBox1.Controls.Add(Me.combo_H_Home)
+        Me.GroupBox1.Controls.Add(Me.LabelControl4)
+        Me.GroupBox1.Controls.Add(Me.combo_PJ_Name)
+        Me.GroupBox1.Controls.Add(Me.LabelControl5)
+        Me.GroupBox1.Controls.Add(Me.Btn_Open_OR)
+        Me.GroupBox1.Controls.Add(Me.Btn_Search)
+        Me.GroupBox1.Controls.Add(Me.LabelControl1)
+        Me.GroupBox1.Controls.Add(Me.combo_dealer_Name)
+        Me.GroupBox1.Controls.Add(Me.LabelControl3)
+        Me.GroupBox1.Controls.Add(Me.LabelControl2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker2)
+        Me.GroupBox1.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 22)
+        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.GroupBox1.Size = New System.Drawing.Size(1209, 82)
+        Me.GroupBox1.TabIndex = 68
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = " กรองข้อมูล"
+        '
+        'LabelControl12
+        '
+        Me.LabelControl12.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.LabelControl12.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.LabelControl12.Appearance.Options.UseFont = True
+        Me.LabelControl12.Appearance.Options.UseForeColor = True
+        Me.LabelControl12.Location = New System.Drawing.Point(860, 54)
+        Me.LabelControl12.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.LabelControl12.Name = "LabelControl12"
+        Me.LabelControl12.Size = New System.Drawing.Size(55, 16)
+        Me.LabelControl12.TabIndex = 266
+        Me.LabelControl12.Text = "การชำระ :"
+        '
+        'Combo_payment
+        '
+        Me.Combo_payment.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Combo_payment.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Combo_payment.BackColor = System.Drawing.Color.White
+        Me.Combo_payment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Combo_payment.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Combo_payment.ForeColor = System.Drawing.Color.Black
+        Me.Combo_payment.FormattingEnabled = True
+        Me.Combo_payment.Location = New System.Drawing.Point(919, 49)
+        Me.Combo_payment.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.Combo_payment.Name = "Combo_payment"
+        Me.Combo_payment.Size = New System.Drawing.Size(164, 25)
+        Me.Combo_payment.TabIndex = 265
+        '
+        'combo_H_Home
+        '
+        Me.combo_H_Home.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.combo_H_Home.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.combo_H_Home.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.combo_H_Home.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.combo_H_Home.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.combo_H_Home.ForeColor = System.Drawing.Color.Black
+        Me.combo_H_Home.FormattingEnabled = True
+        Me.combo_H_Home.Location = New System.Drawing.Point(671, 47)
+        Me.combo_H_Home.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.combo_H_Home.Name = "combo_H_Home"
+        Me.combo_H_Home.Size = New System.Drawing.Size(164, 26)
+        Me.combo_H_Home.TabIndex = 264
+        '
+        'LabelControl4
+        '
+        Me.LabelControl4.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl4.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl4.Appearance.Options.UseFont = True
+        Me.LabelControl4.Appearance.Options.UseForeColor = True
+        Me.LabelControl4.Location = New System.Drawing.Point(121, 55)
+        Me.LabelControl4.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(55, 16)
+        Me.LabelControl4.TabIndex = 263
+        Me.LabelControl4.Text = "โครงการ :"
+        '
+        'combo_PJ_Name
+        '
+        Me.combo_PJ_Name.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.combo_PJ_Name.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.combo_PJ_Name.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.combo_PJ_Name.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.combo_PJ_Name.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.combo_PJ_Name.ForeColor = System.Drawing.Color.Black
+        Me.combo_PJ_Name.FormattingEnabled = True
+        Me.combo_PJ_Name.Location = New System.Drawing.Point(182, 48)
+        Me.combo_PJ_Name.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.combo_PJ_Name.Name = "combo_PJ_Name"
+        Me.combo_PJ_Name.Size = New System.Drawing.Size(412, 26)
+        Me.combo_PJ_Name.TabIndex = 262
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
+        Me.LabelControl5.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl5.Appearance.Options.UseFont = True
+        Me.LabelControl5.Appearance.Options.UseForeColor = True
+        Me.LabelControl5.Location = New System.Drawing.Point(616, 53)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(47, 16)
+        Me.LabelControl5.TabIndex = 261
+        Me.LabelControl5.Text = "ชื่อบ้าน :"
+        '
+        'Btn_Open_OR
+        '
+        Me.Btn_Open_OR.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Open_OR.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Open_OR.Appearance.Options.UseFont = True
+        Me.Btn_Open_OR.Appearance.Options.UseForeColor = True
+        Me.Btn_Open_OR.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Btn_Open_OR.ImageOptions.Image = CType(resources.GetObject("Btn_Open_OR.ImageOptions.Image"), System.Drawing.Image)
+        Me.Btn_Open_OR.Location = New System.Drawing.Point(4, 23)
+        Me.Btn_Open_OR.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Btn_Open_OR.Name = "Btn_Open_OR"
+        Me.Btn_Open_OR.Size = New System.Drawing.Size(109, 48)
+        Me.Btn_Open_OR.TabIndex = 260
+        Me.Btn_Open_OR.Text = "+ ใบสั่งซื้อ"
+        '
+        'Btn_Search
+        '
+        Me.Btn_Search.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Search.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_Search.Appearance.Options.UseFont = True
+        Me.Btn_Search.Appearance.Options.UseForeColor = True
+        Me.Btn_Search.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Btn_Search.ImageOptions.Image = Global.ElvoVio._0._0.My.Resources.Resources.refresh_16x16
+        Me.Btn_Search.Location = New System.Drawing.Point(1089, 49)
+        Me.Btn_Search.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Btn_Search.Name = "Btn_Search"
+        Me.Btn_Search.Size = New System.Drawing.Size(70, 26)
+        Me.Btn_Search.TabIndex = 249
+        Me.Btn_Search.Text = "ค้นหา"
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Appearance.Options.UseForeColor = True
+        Me.LabelControl1.Location = New System.Drawing.Point(605, 21)
+        Me.LabelControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(60, 16)
+        Me.LabelControl1.TabIndex = 223
+        Me.LabelControl1.Text = "ผู้จำหน่าย :"
+        '
+        'combo_dealer_Name
+        '
+        Me.combo_dealer_Name.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.combo_dealer_Name.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.combo_dealer_Name.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.combo_dealer_Name.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.combo_dealer_Name.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.combo_dealer_Name.ForeColor = System.Drawing.Color.Black
+        Me.combo_dealer_Name.FormattingEnabled = True
+        Me.combo_dealer_Name.Location = New System.Drawing.Point(671, 17)
+        Me.combo_dealer_Name.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.combo_dealer_Name.Name = "combo_dealer_Name"
+        Me.combo_dealer_Name.Size = New System.Drawing.Size(412, 26)
+        Me.combo_dealer_Name.TabIndex = 222
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl3.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl3.Appearance.Options.UseFont = True
+        Me.LabelControl3.Appearance.Options.UseForeColor = True
+        Me.LabelControl3.Location = New System.Drawing.Point(372, 22)
+        Me.LabelControl3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(37, 16)
+        Me.LabelControl3.TabIndex = 71
+        Me.LabelControl3.Text = "ถึงวันที่"
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl2.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.LabelControl2.Appearance.Options.UseFont = True
+        Me.LabelControl2.Appearance.Options.UseForeColor = True
+        Me.LabelControl2.Location = New System.Drawing.Point(123, 22)
+        Me.LabelControl2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(53, 16)
+        Me.LabelControl2.TabIndex = 70
+        Me.LabelControl2.Text = "จากวันที่ :"
+        '
+        'DateTimePicker2
+        '
+        Me.DateTimePicker2.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker2.Location = New System.Drawing.Point(415, 16)
+        Me.DateTimePicker2.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker2.Name = "DateTimePicker2"
+        Me.DateTimePicker2.Size = New System.Drawing.Size(179, 25)
+        Me.DateTimePicker2.TabIndex = 69
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Font = New System.Drawing.Font("Tahoma", 10.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker1.Location = New System.Drawing.Point(182, 16)
+        Me.DateTimePicker1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(184, 25)
+        Me.DateTimePicker1.TabIndex = 68
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Btn_po_Print, Me.Btn_po_Edit, Me.btn_po_cancle})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(204, 118)
+        '
+        'Btn_po_Print
+        '
+        Me.Btn_po_Print.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btn_print_pr, Me.btn_print_po})
+        Me.Btn_po_Print.Font = New System.Drawing.Font("Tahoma", 11.25!)
+        Me.Btn_po_Print.ForeColor = System.Drawing.Color.Blue
+        Me.Btn_po_Print.Image = Global.ElvoVio._0._0.My.Resources.Resources.saledetalis_32x32
+        Me.Btn_po_Print.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Btn_po_Print.Name = "Btn_po_Print"
+        Me.Btn_po_Print.Size = New System.Drawing.Size(203, 38)
+        Me.Btn_po_Print.Text = "1. พิมพ์บิลเอกสาร"
+        '
+        'btn_print_pr
+        '
+        Me.btn_print_pr.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_print_pr.ForeColor = System.Drawing.Color.Blue
+        Me.btn_print_pr.Image = Global.ElvoVio._0._0.My.Resources.Resources.print_32x32
+        Me.btn_print_pr.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btn_print_pr.Name = "btn_print_pr"
+        Me.btn_print_pr.Size = New System.Drawing.Size(158, 38)
+        Me.btn_print_pr.Text = "1.ใบขอซื้อ"
+        '
+        'btn_print_po
+        '
+        Me.btn_print_po.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_print_po.ForeColor = System.Drawing.Color.Blue
+        Me.btn_print_po.Image = Global.ElvoVio._0._0.My.Resources.Resources.print_32x32
+        Me.btn_print_po.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btn_print_po.Name = "btn_print_po"
+        Me.btn_print_po.Size = New System.Drawing.Size(158, 38)
+        Me.btn_print_po.Text = "2.ใบสั่งซื้อ"
+        '
+        'Btn_po_Edit
+        '
+        Me.Btn_po_Edit.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_po_Edit.ForeColor = System.Drawing.Color.Red
+        Me.Btn_po_Edit.Image = Global.ElvoVio._0._0.My.Resources.Resources.edit_32x32
+        Me.Btn_po_Edit.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Btn_po_Edit.Name = "Btn_po_Edit"
+        Me.Btn_po_Edit.Size = New System.Drawing.Size(203, 38)
+        Me.Btn_po_Edit.Text = "2. แก้ใขใบสั่งซื้อ"
+        '
+        'btn_po_cancle
+        '
+        Me.btn_po_cancle.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_po_cancle.ForeColor = System.Drawing.Color.Red
+        Me.btn_po_cancle.Image = Global.ElvoVio._0._0.My.Resources.Resources.refresh_32x32
+        Me.btn_po_cancle.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btn_po_cancle.Name = "btn_po_cancle"
+        Me.btn_po_cancle.Size = New System.Drawing.Size(203, 38)
+        Me.btn_po_cancle.Text = "3. ยกเลิก/ลบบิล"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.AppearanceCaption.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupControl1.AppearanceCaption.ForeColor = System.Drawing.Color.Blue
+        Me.GroupControl1.AppearanceCaption.Options.UseFont = True
+        Me.GroupControl1.AppearanceCaption.Options.UseForeColor = True
+        Me.GroupControl1.CaptionImageOptions.Image = CType(resources.GetObject("GroupControl1.CaptionImageOptions.Image"), System.Drawing.Image)
+        Me.GroupControl1.Controls.Add(Me.CheckEdit_ex_colum)
+        Me.GroupControl1.Controls.Add(Me.DataGridView1)
+        Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 104)
+        Me.GroupControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(1209, 469)
+        Me.GroupControl1.TabIndex = 116
+        Me.GroupControl1.Text = " ใบสั่งซื้อวัสดุ "
+        '
+        'CheckEdit_ex_colum
+        '
+        Me.CheckEdit_ex_colum.Location = New System.Drawing.Point(121, 2)
+        Me.CheckEdit_ex_colum.Name = "CheckEdit_ex_colum"
+        Me.CheckEdit_ex_colum.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.CheckEdit_ex_colum.Properties.Appearance.Options.UseForeColor = True
+        Me.CheckEdit_ex_colum.Properties.Caption = "ขยายคอลัมน์"
+        Me.CheckEdit_ex_colum.Size = New System.Drawing.Size(136, 20)
+        Me.CheckEdit_ex_colum.TabIndex = 1
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Info
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.Color.LightSkyBlue
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.Black
+        Me.DataGridView1.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.Snow
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.LightSteelBlue
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.DataGridView1.ColumnHeadersHeight = 40
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column6, Me.Column10, Me.Column11, Me.Column7, Me.Column21, Me.Column8, Me.Column9, Me.Column4, Me.Column5, Me.Column18, Me.Column19, Me.Column13, Me.Column14, Me.Column16, Me.Column17, Me.Column15, Me.Column12, Me.Column20, Me.Column3, Me.Column22})
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.Color.LightSkyBlue
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DataGridView1.DefaultCellStyle = DataGridViewCellStyle3
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.EnableHeadersVisualStyles = False
+        Me.DataGridView1.Location = New System.Drawing.Point(2, 23)
+        Me.DataGridView1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.Color.LightSkyBlue
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView1.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.DataGridView1.RowHeadersVisible = False
+        DataGridViewCellStyle5.SelectionForeColor = System.Drawing.Color.Black
+        Me.DataGridView1.RowsDefaultCellStyle = DataGridViewCellStyle5
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.CellSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(1205, 444)
+        Me.DataGridView1.TabIndex = 0
+        '
+        'Column1
+        '
+        Me.Column1.FillWeight = 50.0!
+        Me.Column1.HeaderText = "..."
+        Me.Column1.Name = "Column1"
+        Me.Column1.ReadOnly = True
+        Me.Column1.Text = "..."
+        Me.Column1.UseColumnTextForButtonValue = True
+        '
+        'Column2
+        '
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column2.DefaultCellStyle = DataGridViewCellStyle6
+        Me.Column2.FillWeight = 50.0!
+        Me.Column2.HeaderText = "*"
+        Me.Column2.Name = "Column2"
+        Me.Column2.ReadOnly = True
+        '
+        'Column6
+        '
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column6.DefaultCellStyle = DataGridViewCellStyle7
+        Me.Column6.HeaderText = "วันที่สั่งซื้อ"
+        Me.Column6.Name = "Column6"
+        Me.Column6.ReadOnly = True
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "ชื่อโครงการ"
+        Me.Column10.Name = "Column10"
+        Me.Column10.ReadOnly = True
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "ชื่อบ้าน"
+        Me.Column11.Name = "Column11"
+        Me.Column11.ReadOnly = True
+        '
+        'Column7
+        '
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column7.DefaultCellStyle = DataGridViewCellStyle8
+        Me.Column7.HeaderText = "เลขที่ใบสั่งซื้อ"
+        Me.Column7.Name = "Column7"
+        Me.Column7.ReadOnly = True
+        '
+        'Column21
+        '
+        Me.Column21.HeaderText = "ชื่อผู้จำหน่าย"
+        Me.Column21.Name = "Column21"
+        Me.Column21.ReadOnly = True
+        '
+        'Column8
+        '
+        DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column8.DefaultCellStyle = DataGridViewCellStyle9
+        Me.Column8.HeaderText = "รวมจำนวน"
+        Me.Column8.Name = "Column8"
+        Me.Column8.ReadOnly = True
+        '
+        'Column9
+        '
+        DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column9.DefaultCellStyle = DataGridViewCellStyle10
+        Me.Column9.HeaderText = "รวมราคาวัสดุ"
+        Me.Column9.Name = "Column9"
+        Me.Column9.ReadOnly = True
+        '
+        'Column4
+        '
+        DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column4.DefaultCellStyle = DataGridViewCellStyle11
+        Me.Column4.HeaderText = "รวมค่าช่าง"
+        Me.Column4.Name = "Column4"
+        Me.Column4.ReadOnly = True
+        '
+        'Column5
+        '
+        DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.Column5.DefaultCellStyle = DataGridViewCellStyle12
+        Me.Column5.HeaderText = "รวมราคา"
+        Me.Column5.Name = "Column5"
+        Me.Column5.ReadOnly = True
+        '
+        'Column18
+        '
+        DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column18.DefaultCellStyle = DataGridViewCellStyle13
+        Me.Column18.HeaderText = "ส่วนลดรายการ"
+        Me.Column18.Name = "Column18"
+        Me.Column18.ReadOnly = True
+        '
+        'Column19
+        '
+        DataGridViewCellStyle14.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column19.DefaultCellStyle = DataGridViewCellStyle14
+        Me.Column19.HeaderText = "ส่วนลดท้ายบิล"
+        Me.Column19.Name = "Column19"
+        Me.Column19.ReadOnly = True
+        '
+        'Column13
+        '
+        DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.Column13.DefaultCellStyle = DataGridViewCellStyle15
+        Me.Column13.HeaderText = "รวมส่วนลด"
+        Me.Column13.Name = "Column13"
+        Me.Column13.ReadOnly = True
+        '
+        'Column14
+        '
+        DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.Column14.DefaultCellStyle = DataGridViewCellStyle16
+        Me.Column14.HeaderText = "รวมราคาก่อนภาษี"
+        Me.Column14.Name = "Column14"
+        Me.Column14.ReadOnly = True
+        '
+        'Column16
+        '
+        DataGridViewCellStyle17.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.Column16.DefaultCellStyle = DataGridViewCellStyle17
+        Me.Column16.HeaderText = "ภาษีมูลค่าเพิ่ม"
+        Me.Column16.Name = "Column16"
+        Me.Column16.ReadOnly = True
+        '
+        'Column17
+        '
+        DataGridViewCellStyle18.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.Column17.DefaultCellStyle = DataGridViewCellStyle18
+        Me.Column17.HeaderText = "ราคารวมภาษี"
+        Me.Column17.Name = "Column17"
+        Me.Column17.ReadOnly = True
+        '
+        'Column15
+        '
+        DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.Column15.DefaultCellStyle = DataGridViewCellStyle19
+        Me.Column15.HeaderText = "สถานะใบสั่งซื้อ(PO)"
+        Me.Column15.Name = "Column15"
+        Me.Column15.ReadOnly = True
+        '
+        'Column12
+        '
+        Me.Column12.HeaderText = "หมายเหตุท้ายบิล"
+        Me.Column12.Name = "Column12"
+        Me.Column12.ReadOnly = True
+        '
+        'Column20
+        '
+        Me.Column20.HeaderText = "อ้างอิงใบเสนอราคา(ผู้จำหน่าย)"
+        Me.Column20.Name = "Column20"
+        Me.Column20.ReadOnly = True
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "อ้างอิงใบแจ้งหนี้(API)"
+        Me.Column3.Name = "Column3"
+        Me.Column3.ReadOnly = True
+        '
+        'Column22
+        '
+        Me.Column22.HeaderText = "การชำระ"
+        Me.Column22.Name = "Column22"
+        Me.Column22.ReadOnly = True
+        '
+        'frm_PO_bill_list
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1209, 573)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Lbl_Title)
+        Me.Name = "frm_PO_bill_list"
+        Me.Text = "ใบสั่งซื้อวัสดุ"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ContextMenuStrip1.ResumeLayout(False)
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.CheckEdit_ex_colum.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Combo_payment As ComboBox
+    Friend WithEvents combo_H_Home As ComboBox
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents combo_PJ_Name As ComboBox
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Btn_Open_OR As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents Btn_Search As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents combo_dealer_Name As ComboBox
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents Btn_po_Print As ToolStripMenuItem
+    Friend WithEvents Btn_po_Edit As ToolStripMenuItem
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents btn_po_cancle As ToolStripMenuItem
+    Friend WithEvents CheckEdit_ex_colum As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btn_print_pr As ToolStripMenuItem
+    Friend WithEvents btn_print_po As ToolStripMenuItem
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As DataGridViewTextBoxColumn
+    Friend WithEvents Column10 As DataGridViewTextBoxColumn
+    Friend WithEvents Column11 As DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As DataGridViewTextBoxColumn
+    Friend WithEvents Column21 As DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As DataGridViewTextBoxColumn
+    Friend WithEvents Column19 As DataGridViewTextBoxColumn
+    Friend WithEvents Column13 As DataGridViewTextBoxColumn
+    Friend WithEvents Column14 As DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As DataGridViewTextBoxColumn
+    Friend WithEvents Column12 As DataGridViewTextBoxColumn
+    Friend WithEvents Column20 As DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As DataGridViewTextBoxColumn
+    Friend WithEvents Column22 As DataGridViewTextBoxColumn
+End Class

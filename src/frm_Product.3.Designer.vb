@@ -1,0 +1,4 @@
+Partial Class frm_Product
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_Sale
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

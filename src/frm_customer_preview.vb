@@ -1,0 +1,14 @@
+Partial Public Class frm_customer_preview
+
+    Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
+
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        ' Cancel writes nothing.
+        If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' Saves in the image's own format, whatever extension the chosen name has.
+            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            Call M_cd.msg_ok("OK", "สำเร็จ")
+        End If
+
+    End Sub
+End Class

@@ -1,0 +1,42 @@
+Public Class frm_inatal_Driver_Smart_Card
+    Private Sub frm_inatal_Driver_Smart_Card_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.Home_icon
+    End Sub
+
+    Private Sub Btn_install_Driver_Click(sender As Object, e As EventArgs) Handles Btn_install_Driver.Click
+        Try
+            ' A failure to open Device Manager is ignored so the installer below still runs.
+            Dim Devmgmt As System.Diagnostics.Process = System.Diagnostics.Process.Start("devmgmt.msc")
+        Catch ex As Exception
+        End Try
+
+        Try
+            ' The installer path is relative to the program folder. If it cannot start, the
+            ' exception message is shown.
+            Dim Install_Driver As System.Diagnostics.Process = System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath() & "\Smart Card Driver\autorun.exe")
+            ' ประกาศตัวแปรอ็อบเจกต์ Process เก็บสิ่งที่โปรแกรมต้องการให้ทำงาน
+        Catch v As Exception
+            msg_confirm("ไม่พบไฟล์ " & v.Message(), "แจ้งเตือน")
+        End Try
+    End Sub
+
+    Private Sub Btn_Open_Lazada_Click(sender As Object, e As EventArgs) Handles Btn_Open_Lazada.Click
+
+        System.Diagnostics.Process.Start("https://www.lazada.co.th/products/smart-card-reader-smart-id-40-i222474369-s339582155.html")
+    End Sub
+
+    Private Sub frm_inatal_Driver_Smart_Card_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+
+        Try
+            ' Loops until no process named "devmgmt" remains, so the form does not finish closing
+            ' until then. CloseMainWindow only asks each window to close.
+            While Process.GetProcessesByName("devmgmt").Count >= 1
+                For Each DevmgmtP As Process In Process.GetProcessesByName("devmgmt")
+                    DevmgmtP.CloseMainWindow() ' ปิด Process ตาม มีบางโปรแกรมใช้คำสั่งนี้ไม่ได้ หากไม่ปิดให้ใช้ Kill() ยิงทิ้งไปเลย
+                Next
+
+            End While
+        Catch a As Exception
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_insert_Mouney
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

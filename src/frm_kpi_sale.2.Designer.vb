@@ -1,0 +1,60 @@
+Partial Class frm_kpi_sale
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Lbl_Title As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Combo_EM_Name As ComboBox
+    Friend WithEvents Btn_Search As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents GroupControl1_Interested As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2_Reservation As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents PanelControl1_Interested As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents DataGridView1_Interested As DataGridView
+    Friend WithEvents DataGridView2_Interested As DataGridView
+    Friend WithEvents PanelControl3_Size As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents btn_Shows_detail As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As ContextMenuStrip
+    Friend WithEvents btn_Shows_detail2 As ToolStripMenuItem
+    Friend WithEvents GroupBox_Reservation As GroupBox
+    Friend WithEvents DataGridView3_Reservation As DataGridView
+    Friend WithEvents ContextMenuStrip3 As ContextMenuStrip
+    Friend WithEvents btn_Shows_Reservation_detail As ToolStripMenuItem
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents CheckEdit1_Interested_Month As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupBox4_Agreement As GroupBox
+    Friend WithEvents DataGridView4_Agreement As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents ContextMenuStrip4 As ContextMenuStrip
+    Friend WithEvents btn_Shows_Agreement_detail As ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip5_Print_report As ContextMenuStrip
+    Friend WithEvents btn_Print_report_Interested As ToolStripMenuItem
+    Friend WithEvents btn_Print_Report_Reservation As ToolStripMenuItem
+    Friend WithEvents btn_Print_Report_Agreement As ToolStripMenuItem
+    Friend WithEvents Btn_Print As DevExpress.XtraEditors.CheckButton
+
+End Class
