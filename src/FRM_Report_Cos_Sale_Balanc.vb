@@ -353,7 +353,7 @@ Public Class frm_Report_Cos_Sale_Balanc
         Dim StartDate As String = GetdateStart_year(DateTimePicker1.Value)
         Dim EndDate As String = GetdateStart_year(DateTimePicker2.Value)
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             If Radio_Date.Checked = True Then
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
@@ -413,8 +413,8 @@ Public Class frm_Report_Cos_Sale_Balanc
 
             Rpt.DataSource = Sqlsrc
 
-            .ReportViewer1.ReportSource = Rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

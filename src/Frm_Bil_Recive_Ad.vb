@@ -1018,9 +1018,9 @@ Public Class frm_Bil_Recive_Ad
         Dim DT = M_Print_Serial.ReadSerialPrintData(sqlText, "BilS_Qty_in", "BilS_PriceC", "@bill", Txt_Bil_ID.Text.Trim(), "@actor", Frm_main.StatusLbl_Username.Text)
         report.DataSource = DT
 
-        frm_Print_Preview.ReportViewer1.ReportSource = report
-        frm_Print_Preview.ReportViewer1.RefreshReport()
-        frm_Print_Preview.ShowDialog()
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = report
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
+        frm_Repot_Print_Preview.ShowDialog()
     End Sub
 
 

@@ -422,9 +422,9 @@ INNER JOIN dbo.tb_Shop AS TSH ON TTF.Bil_Shop_ID1 = TSH.Shop_ID INNER JOIN dbo.t
 
         Try
             Using Rpt As Print_Preview_TRF = BuildTransferReport(bill, receipt)
-                Using ndm As New frm_Print_Preview
-                    ndm.ReportViewer1.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Rpt}
-                    ndm.ReportViewer1.RefreshReport()
+                Using ndm As New frm_Repot_Print_Preview
+                    ndm.ReportViewer_PrintPreview.ReportSource = New Telerik.Reporting.InstanceReportSource With {.ReportDocument = Rpt}
+                    ndm.ReportViewer_PrintPreview.RefreshReport()
 
                     ' The cursor is reset before the modal dialog blocks.
                     Cursor.Current = Cursors.Default

@@ -265,7 +265,7 @@ Partial Public Class Frm_Gu_Ad
 
     Private Sub Print_Preview_Guarantee_Ful()
 
-        Dim frm As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Dim report As New Print_Preview_Gu_M
@@ -358,8 +358,8 @@ Partial Public Class Frm_Gu_Ad
             objDataSource.SelectCommand = M_cd.Sql
         End If
         report.DataSource = objDataSource
-        frm.ReportViewer1.ReportSource = report
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = report
+        frm.ReportViewer_PrintPreview.RefreshReport()
         ' ShowDialog blocks until the preview is closed.
         frm.ShowDialog()
         frm = Nothing

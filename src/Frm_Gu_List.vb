@@ -276,7 +276,7 @@ Public Class Frm_Gu_List
             Dim Select_Row As Integer = ListView1.FocusedItem.Index
             GF_ID = ListView1.Items(Select_Row).SubItems(2).Text
 
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
                 Dim item0 As New Print_Preview_Gu_M
 
@@ -343,8 +343,8 @@ Public Class Frm_Gu_List
                     dbSourceA5.SelectCommand = Sql
                 End If
                 item0.DataSource = dbSourceA5
-                .ReportViewer1.ReportSource = item0
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = item0
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
         End If
@@ -553,7 +553,7 @@ Public Class Frm_Gu_List
             Dim Select_Row As Integer = ListView2.FocusedItem.Index
             Dim Bil_ID As String = ListView2.Items(Select_Row).SubItems(11).Text
 
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
                 ' One row per paid installment under this pay bill, joined to the shop, contract
                 ' and customer. The report runs this same query again through its own data source.
@@ -592,8 +592,8 @@ Public Class Frm_Gu_List
                     End If
 
                     item0.DataSource = dbSourceA5
-                    .ReportViewer1.ReportSource = item0
-                    .ReportViewer1.RefreshReport()
+                    .ReportViewer_PrintPreview.ReportSource = item0
+                    .ReportViewer_PrintPreview.RefreshReport()
                     .ShowDialog()
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
@@ -611,8 +611,8 @@ Public Class Frm_Gu_List
                         End If
 
                         item0.DataSource = dbSourceA5
-                        .ReportViewer1.ReportSource = item0
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = item0
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     Else
                         '--------ใบเสร็จปกติ
@@ -636,8 +636,8 @@ Public Class Frm_Gu_List
                         End If
 
                         item0.DataSource = dbSourceA5
-                        .ReportViewer1.ReportSource = item0
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = item0
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     End If
                 End If

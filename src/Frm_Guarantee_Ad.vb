@@ -322,7 +322,7 @@ Public Class Frm_Guarantee_Ad
 
 
     Private Sub Print_Preview_Guarantee()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim rpt As New Print_Preview_Guarantee
 
@@ -357,8 +357,8 @@ Public Class Frm_Guarantee_Ad
             rpt.T17.Value = " ( " & dt2.Rows(0)("EM_Name").ToString & " )"
             rpt.T18.Value = " ( " & dt2.Rows(0)("EM_Name2").ToString & " )"
 
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

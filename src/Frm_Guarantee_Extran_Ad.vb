@@ -566,7 +566,7 @@ Public Class Frm_Guarantee_Extran_Ad
     End Sub
 
     Private Sub Print_Preview_Guarantee_EX()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim r As New Print_Preview_Guarantee_EX
 
@@ -670,8 +670,8 @@ Public Class Frm_Guarantee_Extran_Ad
 
             r.DataSource = report
 
-            .ReportViewer1.ReportSource = r
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = r
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
         End With

@@ -225,7 +225,7 @@ Public Class Frm_Guarantee_Extran_list
             Dim EX_ID As String
             EX_ID = ListView1.Items(selected_pos).SubItems(2).Text
             '-------------------------------------------
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Dim Report_EX As New Print_Preview_Guarantee_EX
                 With Report_EX
                     sql = String.Format("select * , Format(EX_Date,'dd MMMM yyyy','TH')as EX_DateTH, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "'")
@@ -305,8 +305,8 @@ Public Class Frm_Guarantee_Extran_list
                     .DataSource = S
                 End With
                 '-------------
-                .ReportViewer1.ReportSource = Report_EX
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = Report_EX
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
             '-------------------------------------------------------

@@ -403,7 +403,7 @@ Public Class Frm_Guarantee_Ful_list
             Dim selectedIndex As Integer = ListView2.FocusedItem.Index
             Dim Bil_Pay_ID As String = ListView2.Items.Item(selectedIndex).SubItems(11).Text
 
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
                 Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_Ful_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Guarantee_Ful TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Bil_Pay_ID & "' ORDER BY TGURS.GFS_CycleDate ASC")
                 Dim DataRePort As New Telerik.Reporting.SqlDataSource
@@ -436,8 +436,8 @@ Public Class Frm_Guarantee_Ful_list
                     End If
 
                     r.DataSource = DataRePort
-                    .ReportViewer1.ReportSource = r
-                    .ReportViewer1.RefreshReport()
+                    .ReportViewer_PrintPreview.ReportSource = r
+                    .ReportViewer_PrintPreview.RefreshReport()
                     .ShowDialog()
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
@@ -457,8 +457,8 @@ Public Class Frm_Guarantee_Ful_list
                         End If
 
                         r.DataSource = DataRePort
-                        .ReportViewer1.ReportSource = r
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = r
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     Else
                         Dim r As New Print_Preview_RECEIPT
@@ -478,8 +478,8 @@ Public Class Frm_Guarantee_Ful_list
                         End If
 
                         r.DataSource = DataRePort
-                        .ReportViewer1.ReportSource = r
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = r
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     End If
                 End If

@@ -202,7 +202,7 @@ Public Class Frm_ListRCV_Pay
     End Sub
 
     Private Sub Print_Preview_RCV_Pay()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             If Type1 = "รายรับ" Then
                 Sql = String.Format("select Format(Date1,'dd MMMM yyyy','TH')as Date1TH, (RCV)as Total_M , * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID left join TB_Customer TBC ON TBS.Cus_ID=TBC.CS_ID inner join tb_Shop TS ON TBS.Shop_ID=TS.Shop_ID Where Bil_ID='" & Replace(Bil_ID, "'", "''") & "'")
@@ -241,8 +241,8 @@ Public Class Frm_ListRCV_Pay
 
 
             stdReport.DataSource = sqlDs
-            .ReportViewer1.ReportSource = stdReport
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = stdReport
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -256,7 +256,7 @@ Public Class Frm_NewRCV_Pay
     End Sub
 
     Private Sub Print_Preview_RCV_Pay()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
@@ -298,8 +298,8 @@ Public Class Frm_NewRCV_Pay
 
 
             Report1.DataSource = SqlDataSource_Report
-            .ReportViewer1.ReportSource = Report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Report1
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 

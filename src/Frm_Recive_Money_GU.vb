@@ -547,7 +547,7 @@ Public Class Frm_Recive_Money_GU
     End Sub
     Private Sub Print_Preview_RECEIPT()
 
-        Dim frm_Print_Preview_4 = frm_Print_Preview
+        Dim frm_Print_Preview_4 = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID=@Pay_ShopID AND TPY.Pay_Bil_ID=@Pay_Bil_ID And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
@@ -593,8 +593,8 @@ Public Class Frm_Recive_Money_GU
                 Print.Txt_EM_Name_Money.Value = dt.Rows(0).Item("UserName").ToString
             End If
             Print.DataSource = sqlDataSource_1
-            frm_Print_Preview_4.ReportViewer1.ReportSource = Print
-            frm_Print_Preview_4.ReportViewer1.RefreshReport()
+            frm_Print_Preview_4.ReportViewer_PrintPreview.ReportSource = Print
+            frm_Print_Preview_4.ReportViewer_PrintPreview.RefreshReport()
             frm_Print_Preview_4.ShowDialog()
 
         Else
@@ -616,8 +616,8 @@ Public Class Frm_Recive_Money_GU
                     Print.Txt_EM_Name_Money.Value = dt.Rows(0).Item("UserName").ToString
                 End If
                 Print.DataSource = sqlDataSource_1
-                frm_Print_Preview_4.ReportViewer1.ReportSource = Print
-                frm_Print_Preview_4.ReportViewer1.RefreshReport()
+                frm_Print_Preview_4.ReportViewer_PrintPreview.ReportSource = Print
+                frm_Print_Preview_4.ReportViewer_PrintPreview.RefreshReport()
                 frm_Print_Preview_4.ShowDialog()
 
             Else
@@ -638,8 +638,8 @@ Public Class Frm_Recive_Money_GU
                     Print.Txt_EM_Name_Money2.Value = dt.Rows(0).Item("UserName").ToString
                 End If
                 Print.DataSource = sqlDataSource_1
-                frm_Print_Preview_4.ReportViewer1.ReportSource = Print
-                frm_Print_Preview_4.ReportViewer1.RefreshReport()
+                frm_Print_Preview_4.ReportViewer_PrintPreview.ReportSource = Print
+                frm_Print_Preview_4.ReportViewer_PrintPreview.RefreshReport()
                 frm_Print_Preview_4.ShowDialog()
             End If
 

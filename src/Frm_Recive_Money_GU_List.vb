@@ -457,7 +457,7 @@ Public Class Frm_Recive_Money_GU_List
             Dim Position As Integer = ListView1.FocusedItem.Index
             Dim Pay_Bill_ID = ListView1.Items(Position).SubItems(15).Text
 
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
 
                 M_cd.Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TPY.Pay_Bil_ID='" & SqlText(Pay_Bill_ID) & "' And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
@@ -507,8 +507,8 @@ Public Class Frm_Recive_Money_GU_List
                     End If
 
                     rp.DataSource = gg
-                    .ReportViewer1.ReportSource = rp
-                    .ReportViewer1.RefreshReport()
+                    .ReportViewer_PrintPreview.ReportSource = rp
+                    .ReportViewer_PrintPreview.RefreshReport()
                     .ShowDialog()
                 Else
 
@@ -531,8 +531,8 @@ Public Class Frm_Recive_Money_GU_List
                         End If
 
                         rp.DataSource = gg
-                        .ReportViewer1.ReportSource = rp
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = rp
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     Else
 
@@ -552,8 +552,8 @@ Public Class Frm_Recive_Money_GU_List
                             rp.Txt_EM_Name_Money2.Value = dt.Rows(0).Item("UserName").ToString
                         End If
                         rp.DataSource = gg
-                        .ReportViewer1.ReportSource = rp
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = rp
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
 
                     End If

@@ -366,7 +366,7 @@ Public Class Frm_Recive_Money_List_EX
             Dim i As Integer = ListView1.FocusedItem.Index
             Dim Pay_Bil_ID As String = ListView1.Items(i).SubItems(11).Text
 
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
 
                 Sql = String.Format("select (TGUR.EX_ID)AS GF_ID, Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, (TGURS.EXS_Cycle)as GFS_Cycle, Format(TGURS.EXS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH, (TGURS.EXS_PriceS)as GFS_PriceS, (TGURS.EXS_PriceCycle)as GFS_PriceCycle , (TGURS.EXS_PriceS_Net)as GFS_PriceS_Net , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_EX_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.EXS_BilPay_ID inner join TB_Guarantee_EX TGUR ON TGURS.EXS_ID=TGUR.EX_ID inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Sql_Text(Pay_Bil_ID) & "' ORDER BY TGURS.EXS_CycleDate ASC")
@@ -410,8 +410,8 @@ Public Class Frm_Recive_Money_List_EX
                     End If
 
                     rpt.DataSource = sqlF
-                    .ReportViewer1.ReportSource = rpt
-                    .ReportViewer1.RefreshReport()
+                    .ReportViewer_PrintPreview.ReportSource = rpt
+                    .ReportViewer_PrintPreview.RefreshReport()
                     .ShowDialog()
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
@@ -431,8 +431,8 @@ Public Class Frm_Recive_Money_List_EX
                         End If
 
                         rpt.DataSource = sqlF
-                        .ReportViewer1.ReportSource = rpt
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = rpt
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     Else
                         ' This layout has a second copy on the page, so every value is written to
@@ -455,8 +455,8 @@ Public Class Frm_Recive_Money_List_EX
                         End If
 
                         rpt.DataSource = sqlF
-                        .ReportViewer1.ReportSource = rpt
-                        .ReportViewer1.RefreshReport()
+                        .ReportViewer_PrintPreview.ReportSource = rpt
+                        .ReportViewer_PrintPreview.RefreshReport()
                         .ShowDialog()
                     End If
                 End If

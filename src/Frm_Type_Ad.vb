@@ -325,7 +325,7 @@ Public Class Frm_Type_Ad
     ''' are joined into one block, each line with a five-space indent and a trailing newline.
     ''' </summary>
     Private Sub Print_Preview_Type()
-        With My.Forms.frm_Print_Preview
+        With My.Forms.frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim detail As String = ""
             Dim report As New Print_Preview_Type
@@ -347,8 +347,8 @@ Public Class Frm_Type_Ad
             report.T2.Value = T2
             report.T3.Value = T3
             report.T_detail.Value = detail
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

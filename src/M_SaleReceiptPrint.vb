@@ -1006,9 +1006,9 @@ Public Module M_SaleReceiptPrint
         Dim reportSource As New InstanceReportSource With {
             .ReportDocument = report
         }
-        frm_Print_Preview.ReportViewer_PrintPreview.ReportSource = reportSource
-        frm_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
-        frm_Print_Preview.ShowDialog()
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = reportSource
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
+        frm_Repot_Print_Preview.ShowDialog()
     End Sub
 
     Public Sub PreviewLaoReceipt(data As SaleReceiptData)

@@ -73,7 +73,7 @@ Module M_bil
         Return Home_ID
     End Function
     Friend Function Fuc_Print_CL_Bil(CL_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             Sql = $"SELECT    T1.RowsID, T1.CL_ID, Format(T1.CL_date,'dd MMMM yyyy','TH')as CL_DateTH , T1.Re_ID, T1.CL_Detail, T1.CL_Price, T1.CL_Remark,T1.CL_Status , T1.Cus_ID, T1.H_ID, T3.PJ_ID, T3.H_Name, T3.H_ad1, T3.H_ad2, T3.H_ad3, T3.H_ad4, T3.H_ad5, T3.H_ad6, T3.H_ad7, T3.H_Post_ID, T4.PJ_Name , T4.PJ_FM_Name, T5.CS_Name,T5.CS_Phone, T5.CS_Search, T3.H_Detail, T5.* FROM     dbo.TB_Cancle_Bil AS T1 LEFT OUTER JOIN dbo.TB_Reservation AS T2 ON T1.Re_ID = T2.Re_ID LEFT OUTER JOIN dbo.TB_Home AS T3 ON T1.H_ID = T3.H_ID LEFT OUTER JOIN dbo.TB_Project AS T4 ON T3.PJ_ID = T4.PJ_ID LEFT OUTER JOIN dbo.TB_Customer AS T5 ON T1.Cus_ID = T5.CS_ID Where T1.CL_ID='{Replace(CL_ID, "'", "''")}'"
@@ -101,8 +101,8 @@ Module M_bil
 
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 
@@ -112,7 +112,7 @@ Module M_bil
 
     End Function
     Friend Function Fuc_Prin_Pu(Pu_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' The INNER JOINs mean an agreement without a matching customer or home returns no
@@ -141,8 +141,8 @@ Module M_bil
 
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 
@@ -152,7 +152,7 @@ Module M_bil
 
     End Function
     Friend Function Fuc_Print_Re(Re_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' The extra-free join can return several rows per reservation. Re_Price is the
@@ -180,8 +180,8 @@ Module M_bil
 
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 
@@ -342,7 +342,7 @@ Module M_bil
     ''' an empty report rather than an exception.
     ''' </summary>
     Friend Function Fuc_Print_IF(IF_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -363,15 +363,15 @@ Module M_bil
             End If
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
         End With
         Return IF_ID
     End Function
     Friend Function Fuc_Print_CL(CL_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -390,8 +390,8 @@ Module M_bil
             End If
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
         End With
@@ -404,7 +404,7 @@ Module M_bil
     ''' separately.
     ''' </summary>
     Public Function Fuc_Print_job_apication_from_EM(EM_ID As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             Sql = $"SELECT em.* , 
@@ -547,8 +547,8 @@ Module M_bil
             ' the picture do not change what the report's data source runs.
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
         End With
@@ -564,7 +564,7 @@ Module M_bil
     ''' only those branches set Sql, and it is also printed as the report title.
     ''' </summary>
     Friend Function Fuc_Print_information(Head As String, Division As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             Dim sql_division As String = ""
@@ -614,8 +614,8 @@ Module M_bil
 
             rp.DataSource = sqldata
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return Head
@@ -624,7 +624,7 @@ Module M_bil
     Friend Function Fuc_Print_salary_slip(bil_id As String, Em_id As String) As String
         ' The payslip for one bill. Em_id must be the bill's employee, because the
         ' year-to-date sums are filtered by it.
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -760,8 +760,8 @@ Module M_bil
 
 
 
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return bil_id
@@ -1009,7 +1009,7 @@ LEFT JOIN Loan_Payment
     ''' ex.Message, and inspection_id is still returned.
     ''' </summary>
     Friend Function Fuc_Print_inspection(inspection_id As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Try
                 System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                 ' The LEFT JOIN to images gives one row per image, ordered by upload time.
@@ -1037,8 +1037,8 @@ LEFT JOIN Loan_Payment
                 End If
 
                 Rp.DataSource = sqldata
-                .ReportViewer1.ReportSource = Rp
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = Rp
+                .ReportViewer_PrintPreview.RefreshReport()
 
                 .ShowDialog()
             Catch ex As Exception
@@ -1055,7 +1055,7 @@ LEFT JOIN Loan_Payment
     ''' </summary>
     Friend Function Fuc_Print_Report_Kpi_follo_day(searchText As String, status As String, employeeName As String, dateStart As Date, dateEnd As Date) As String
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -1308,8 +1308,8 @@ LEFT JOIN Loan_Payment
             Rp.Txt_From_Day.Value = FormatDateTH(dateStart) & " ถึง " & FormatDateTH(dateEnd)
 
             Rp.DataSource = sqldata
-            .ReportViewer1.ReportSource = Rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Rp
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 

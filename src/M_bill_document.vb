@@ -2,7 +2,7 @@ Imports ElvoVio._0._0.M_cd
 
 ''' <summary>
 ''' Builds the printable documents. Each one runs a report query, fills the company header from
-''' tb_Shop and opens frm_Print_Preview as a modal dialog.
+''' tb_Shop and opens frm_Repot_Print_Preview as a modal dialog.
 ''' </summary>
 Module M_bill_document
 
@@ -11,7 +11,7 @@ Module M_bill_document
     ''' unchanged.
     ''' </summary>
     Function Fuc_Print_Preview_bill_MR(mr_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             ' Cursor.Current lasts only until the application next processes messages, so the wait
             ' cursor shows while the query is built and runs.
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -99,8 +99,8 @@ Module M_bill_document
             ' The data source is bound last, after the header and panel visibility are set, and
             ' ShowDialog blocks until the user closes the preview.
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return mr_id
@@ -111,7 +111,7 @@ Module M_bill_document
     ''' with a different report layout, and returns po_id unchanged.
     ''' </summary>
     Function Fuc_Print_Preview_bill_PR(po_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' For one PO the ItemDetail rows are summed into SummaryBill, which returns at most
             ' one row because WHERE fixes po_id. CROSS APPLY then repeats those totals on every
@@ -263,8 +263,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return po_id
@@ -274,7 +274,7 @@ Module M_bill_document
     ''' Previews a purchase order and returns po_id unchanged after the dialog closes.
     ''' </summary>
     Function Fuc_Print_Preview_bill_PO(po_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' The query matches the PR one, so any change to the totals here must also be made
             ' there or the two printouts will disagree. A missing vat_percent falls back to 7. A
@@ -424,8 +424,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return po_id
@@ -436,7 +436,7 @@ Module M_bill_document
     ''' </summary>
     Function Fuc_Print_Preview_bill_invoice_AP(invoice_id As String)
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
             ' BillItemTotal sums total_price_grand from tbl_invoice_item_ap per invoice, so its
@@ -552,8 +552,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return invoice_id
@@ -564,7 +564,7 @@ Module M_bill_document
     ''' unchanged.
     ''' </summary>
     Function Fuc_Print_Preview_bill_payment(payment_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' Dates here use a four-digit year ('dd MMM yyyy'), while the other documents print
             ' two digits. The LEFT JOINs keep the payment even without a supplier or item lines.
@@ -627,8 +627,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return payment_id
@@ -639,7 +639,7 @@ Module M_bill_document
     ''' unchanged.
     ''' </summary>
     Function Fuc_Print_Preview_cash_income(income_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             Sql = $"
             SELECT 
@@ -683,8 +683,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return income_id
@@ -695,7 +695,7 @@ Module M_bill_document
     ''' line.
     ''' </summary>
     Function Fuc_Print_Preview_cash_expense(expense_id As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
             Sql = $"
@@ -757,8 +757,8 @@ Module M_bill_document
             Catch ex As Exception
             End Try
             report.DataSource = sqlData
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
         Return expense_id

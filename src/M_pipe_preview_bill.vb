@@ -6,7 +6,7 @@ Module M_pipe_preview_bill
 
         ' Uses the default form instance. Returns the id as text after the preview closes, or ""
         ' when the id is not positive.
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' Returns one row for the receive header. Text and amount columns are coalesced to '' and
@@ -271,8 +271,8 @@ ORDER BY
         Report1.DataSource = XSqlDataSource4
         Report1.Table1.DataSource = XSqlDataSource5
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         ' ShowDialog is modal, so the cursor reset below runs only after the preview closes. An
         ' exception before this point leaves the wait cursor on.
         _frm.ShowDialog()
@@ -290,7 +290,7 @@ ORDER BY
 
         ' Same flow as the receive preview: header and items bound through SqlDataSource, and the
         ' letterhead filled from the first tbl_shop row.
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' Order header joined to the customer. Customer code and name are '' when the customer row
@@ -408,8 +408,8 @@ ORDER BY
         Report1.DataSource = XSqlDataSource4
         Report1.Table1.DataSource = XSqlDataSource5
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -426,7 +426,7 @@ ORDER BY
     Public Function Fuc_Print_preview_Delivery(_id As Integer) As String
         If _id <= 0 Then Return ""
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' delivery_date is returned only in its formatted form.
@@ -548,8 +548,8 @@ ORDER BY
         SetReportTableDataSource(Report1, "Table1", _ItemDt)
         SetReportTableDataSource(Report1, "Table2", _ItemDt)
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -824,9 +824,9 @@ ORDER BY
 
             ' This preview uses the default form instance directly. The cursor is reset in
             ' Finally, so an error also restores it.
-            With frm_Print_Preview
-                .ReportViewer1.ReportSource = New InstanceReportSource() With {.ReportDocument = reportBook}
-                .ReportViewer1.RefreshReport()
+            With frm_Repot_Print_Preview
+                .ReportViewer_PrintPreview.ReportSource = New InstanceReportSource() With {.ReportDocument = reportBook}
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
 
@@ -848,7 +848,7 @@ ORDER BY
     Public Function Fuc_Print_preview_Invoice(_id As Integer) As String
         If _id <= 0 Then Return ""
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' payment_type_display adds the credit days when payment_type equals the credit label, and
@@ -992,8 +992,8 @@ ORDER BY
         ' Layout runs last, so stored positions and sizes override the designed ones.
         ApplyPipePrintLayout(Report1, "Print_preview_Invoice")
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -1033,7 +1033,7 @@ ORDER BY
             Return ""
         End If
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' customer_display is "name (short name)" when both exist, otherwise whichever exists.
@@ -1205,8 +1205,8 @@ ORDER BY
         ' prints.
         ApplyShopHeaderToReport(Report1)
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -1225,7 +1225,7 @@ ORDER BY
 
         If originalCopyText.Trim = "" Then originalCopyText = "Original"
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Dim _Sql = $"
@@ -1307,8 +1307,8 @@ ORDER BY
         ApplyShopHeaderToReport(Report1)
         SetReportTextBoxValue(Report1, "txt_original_copy", originalCopyText.Trim)
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -1320,7 +1320,7 @@ ORDER BY
     Public Function Fuc_Print_preview_Receipet(_id As Integer) As String
         If _id <= 0 Then Return ""
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' grand_total_amount is the sum over items of paid_amount (or iv_amount when paid_amount
@@ -1437,8 +1437,8 @@ ORDER BY
         SetReportTextBoxValue(Report1, "txt_grand_total_text_thai", GetThaiMoneyText(grandTotalAmount))
         ApplyPipePrintLayout(Report1, "Print_preview_Receipet")
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -1671,7 +1671,7 @@ ORDER BY
                                       ByVal itemSql_input As String, ByVal itemSql_output As String) As String
         If _id <= 0 Then Return ""
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Dim sqlHeaderDataSource As New SqlDataSource
@@ -1715,8 +1715,8 @@ ORDER BY
         Report1.Table_input.DataSource = sqlItemInputDataSource
         Report1.Table_output.DataSource = sqlItemOutputDataSource
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default
@@ -1983,7 +1983,7 @@ ORDER BY
                                        ByVal itemSql_product As String, ByVal itemSql_spec As String, ByVal itemSql_step As String) As String
         If _id <= 0 Then Return ""
 
-        Dim _frm As frm_Print_Preview = frm_Print_Preview
+        Dim _frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Dim sqlHeaderDataSource As New SqlDataSource
@@ -2038,8 +2038,8 @@ ORDER BY
         ' Table3 is looked up by name; the other tables are set through typed members.
         SetReportTableDataSource(Report1, "Table3", sqlStepDataSource)
 
-        _frm.ReportViewer1.ReportSource = Report1
-        _frm.ReportViewer1.RefreshReport()
+        _frm.ReportViewer_PrintPreview.ReportSource = Report1
+        _frm.ReportViewer_PrintPreview.RefreshReport()
         _frm.ShowDialog()
 
         Cursor.Current = Cursors.Default

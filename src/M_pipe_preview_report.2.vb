@@ -110,7 +110,7 @@ Partial Module M_pipe_preview_report
     ''' month and a grand total row. Always returns "".
     ''' </summary>
     Function Fuc_Print_ReportPipeReceive() As String
-        Dim frm As frm_Print_Preview = frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim dateFrom As Date
         Dim dateTo As Date
         Dim keyword As String
@@ -351,8 +351,8 @@ Partial Module M_pipe_preview_report
         cr.DataSource = Nothing
         cr.Table1.DataSource = db
 
-        frm.ReportViewer1.ReportSource = cr
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = cr
+        frm.ReportViewer_PrintPreview.RefreshReport()
         ' ShowDialog blocks until the preview closes, so the lines after it run only then.
         frm.ShowDialog()
 
@@ -405,7 +405,7 @@ Partial Module M_pipe_preview_report
     ''' Always returns "".
     ''' </summary>
     Function Fuc_Print_ReportPipeCus_order_list() As String
-        Dim frm As frm_Print_Preview = frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim dateFrom As Date
         Dim dateTo As Date
         Dim keyword As String
@@ -628,8 +628,8 @@ Partial Module M_pipe_preview_report
         cr.DataSource = Nothing
         cr.Table1.DataSource = db
 
-        frm.ReportViewer1.ReportSource = cr
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = cr
+        frm.ReportViewer_PrintPreview.RefreshReport()
         frm.ShowDialog()
 
         Cursor.Current = Cursors.Default

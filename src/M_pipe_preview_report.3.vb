@@ -6,11 +6,11 @@ Partial Module M_pipe_preview_report
 
     ''' <summary>
     ''' Builds the customer order item report from the filters on frmPipeCustomerOrder_Item and
-    ''' shows it modally in frm_Print_Preview.
+    ''' shows it modally in frm_Repot_Print_Preview.
     ''' </summary>
     Public Function Fuc_Print_ReportPipeCus_order_item() As String
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             ' .Date drops the time part of both pickers before they go into the BETWEEN condition.
@@ -227,8 +227,8 @@ Partial Module M_pipe_preview_report
             ' The report itself has no data source; rows reach it only through Table1.
             cr.DataSource = Nothing
             cr.Table1.DataSource = db
-            .ReportViewer1.ReportSource = cr
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = cr
+            .ReportViewer_PrintPreview.RefreshReport()
             ' ShowDialog blocks until the preview closes, so the wait cursor is reset only after
             ' that.
             .ShowDialog()
@@ -243,11 +243,11 @@ Partial Module M_pipe_preview_report
 
     ''' <summary>
     ''' Builds the pipe-cutting run report from the filters on frmPipeCutList, filtered by
-    ''' production_date, and shows it modally in frm_Print_Preview.
+    ''' production_date, and shows it modally in frm_Repot_Print_Preview.
     ''' </summary>
     Public Function Fuc_Print_ReportPipeCutList() As String
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Cursor.Current = Cursors.WaitCursor
 
@@ -733,8 +733,8 @@ FROM ReportData
             cr.DataSource = Nothing
             cr.Table1.DataSource = db
 
-            .ReportViewer1.ReportSource = cr
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = cr
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
             Cursor.Current = Cursors.Default

@@ -1,7 +1,7 @@
 Partial Module M_pipe_preview_report
     Public Function Fuc_Print_ReportPipeRollList() As String
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Cursor.Current = Cursors.WaitCursor
 
@@ -490,8 +490,8 @@ FROM ReportData
 
             objRpt.Table1.DataSource = SourceDataSource
 
-            .ReportViewer1.ReportSource = objRpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = objRpt
+            .ReportViewer_PrintPreview.RefreshReport()
             ' ShowDialog blocks until the preview closes, so the wait cursor is reset only after
             ' that.
             .ShowDialog()

@@ -9,7 +9,7 @@ Partial Module M_pipe_preview_report
     ''' </summary>
     Public Function Fuc_Print_ReportPipeCut_item() As String
         ' This uses the form's default instance, so each call reuses the same preview window.
-        Dim f As frm_Print_Preview = frm_Print_Preview
+        Dim f As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim source As New SqlDataSource
         Dim report As New ReportPipeCut_item
         Dim ds As DataTable
@@ -346,8 +346,8 @@ ORDER BY
         ' The table binds to its own SqlDataSource, so the report itself carries no data source.
         report.DataSource = Nothing
         report.Table1.DataSource = source
-        f.ReportViewer1.ReportSource = report
-        f.ReportViewer1.RefreshReport()
+        f.ReportViewer_PrintPreview.ReportSource = report
+        f.ReportViewer_PrintPreview.RefreshReport()
         ' ShowDialog blocks until the preview closes, so the cursor is reset only after that.
         f.ShowDialog()
 

@@ -2,7 +2,7 @@ Imports Telerik.Reporting
 
 Partial Module M_pipe_preview_report
     Public Function Fuc_Print_ReportPipeRoll_item() As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             ' .Date drops the time of day from the pickers.
@@ -329,8 +329,8 @@ ORDER BY
             ' The report itself gets no data; only Table1 is bound to the query.
             Report1.DataSource = Nothing
             Report1.Table1.DataSource = sqlDts_report
-            .ReportViewer1.ReportSource = Report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Report1
+            .ReportViewer_PrintPreview.RefreshReport()
             ' ShowDialog blocks until the preview closes, so the cursor is reset only afterwards.
             .ShowDialog()
 
@@ -424,7 +424,7 @@ ORDER BY
     ''' The Finally block restores the cursor even if building or showing the report throws.
     ''' </summary>
     Private Sub ShowPipeTableReport(reportObj As Object, selectCommand As String, filterText As String)
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             Try
@@ -445,8 +445,8 @@ ORDER BY
 
                 Dim instanceSource As New Telerik.Reporting.InstanceReportSource
                 instanceSource.ReportDocument = DirectCast(report, Telerik.Reporting.IReportDocument)
-                .ReportViewer1.ReportSource = instanceSource
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = instanceSource
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             Finally
                 Cursor.Current = Cursors.Default

@@ -4,7 +4,7 @@ Imports cm = ElvoVio._0._0.M_cd
 Partial Module M_pipe_preview_report
 
     Public Function Fuc_Print_ReportPipeStockBalamce(ByVal txt_search As String, ByVal pipe_type As String, ByVal category As String, Optional ByVal view_mode As String = "", Optional ByVal stock_end_date As DateTime = Nothing) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             ' An omitted DateTime arrives as DateTime.MinValue at midnight, which this comparison
@@ -209,8 +209,8 @@ Partial Module M_pipe_preview_report
             ' The report-level source is cleared and only the table is bound, so the query runs
             ' when the viewer refreshes.
             rpt.Table1.DataSource = cs
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             ' ShowDialog blocks until the preview closes, and only then is the cursor restored.
             .ShowDialog()
             Cursor.Current = Cursors.Default
@@ -439,7 +439,7 @@ Partial Module M_pipe_preview_report
             Return ""
         End If
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             ' Offset 0 with Integer.MaxValue disables paging, so the printed ledger holds every
@@ -472,8 +472,8 @@ Partial Module M_pipe_preview_report
             rpt.txt_between.Value = BuildPipeStockMovementPeriodText(dateFrom, dateTo)
             rpt.DataSource = Nothing
             rpt.Table1.DataSource = cs
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
             Cursor.Current = Cursors.Default
 

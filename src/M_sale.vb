@@ -188,10 +188,10 @@ Module M_sale
         '' set datasource ให้ report
         report.DataSource = ds
 
-        frm_Print_Preview.ReportViewer_PrintPreview.ReportSource = report
-        frm_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = report
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
         ' Modal; the wait cursor is restored only after the preview is closed.
-        frm_Print_Preview.ShowDialog()
+        frm_Repot_Print_Preview.ShowDialog()
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Sub
 

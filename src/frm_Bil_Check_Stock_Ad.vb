@@ -857,9 +857,9 @@ Public Class frm_Bil_Check_Stock_Ad
         Dim report = ReadCountReport(bill, shop)
         If report.Rows.Count = 0 Then Throw New InvalidOperationException("ไม่พบข้อมูลใบตรวจนับสำหรับพิมพ์")
         Dim document As New Print_Preview_Check_Stock() With {.DataSource = report}
-        With frm_Print_Preview
-            .ReportViewer1.ReportSource = New InstanceReportSource() With {.ReportDocument = document}
-            .ReportViewer1.RefreshReport()
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = New InstanceReportSource() With {.ReportDocument = document}
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

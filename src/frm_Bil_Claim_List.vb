@@ -449,7 +449,7 @@ Public Class frm_Bil_Claim_List
     ''' gives one report row per claim line.
     ''' </summary>
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
@@ -505,8 +505,8 @@ Public Class frm_Bil_Claim_List
             Report1.DataSource = source
 
             'เเสดงผลข้อมูลใน ReportViewer
-            .ReportViewer1.ReportSource = Report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Report1
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 

@@ -290,11 +290,11 @@ Public Class frm_Bil_Recive_List
     ''' </summary>
     Friend Shared Sub PrintReceiptPreview(bill As String, owner As Form, Optional requireCostPermission As Boolean = False)
         Using report As Report_Print_Preview_RCV = BuildReceiptReport(bill, requireCostPermission)
-            Using frm As New frm_Print_Preview()
-                frm.ReportViewer1.ReportSource = New Telerik.Reporting.InstanceReportSource() With {
+            Using frm As New frm_Repot_Print_Preview()
+                frm.ReportViewer_PrintPreview.ReportSource = New Telerik.Reporting.InstanceReportSource() With {
                     .ReportDocument = report
                 }
-                frm.ReportViewer1.RefreshReport()
+                frm.ReportViewer_PrintPreview.RefreshReport()
                 frm.ShowDialog(owner)
             End Using
         End Using
@@ -309,7 +309,7 @@ Public Class frm_Bil_Recive_List
         If ListView1.SelectedItems.Count > 0 Then
             Dim activeListItems1 As Integer = ListView1.FocusedItem.Index
             Dim Bil_ID As String = ListView1.Items(activeListItems1).SubItems(2).Text
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
                 Dim query As String =
                     "SELECT FORMAT(h.Bil_Date,'dd MMMM yyyy','TH') AS Bil_dateTH," &
@@ -325,10 +325,10 @@ Public Class frm_Bil_Recive_List
                 Dim report As New Report_Print_Preview_RCV
                 Dim dte = M_Print_Serial.ReadSerialPrintData(query, "BilS_Qty_in", "BilS_PriceC", "@bill", Bil_ID, "@actor", Frm_main.StatusLbl_Username.Text)
                 report.DataSource = dte
-                .ReportViewer1.ReportSource = report
+                .ReportViewer_PrintPreview.ReportSource = report
 
                 'Refresh the viewer
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.RefreshReport()
 
                 'Display the form
                 .ShowDialog()

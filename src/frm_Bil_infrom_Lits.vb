@@ -441,7 +441,7 @@ Public Class frm_Bil_infrom_Lits
         End With
     End Sub
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             ' Keep these conditions in step with Get_Data_To_GridView1 so the report covers the
             ' same requests as the list. The report query left-joins the details and returns one
@@ -480,8 +480,8 @@ Public Class frm_Bil_infrom_Lits
                 sqlDataSource.SelectCommand = Sql
             End If
             report.DataSource = sqlDataSource
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

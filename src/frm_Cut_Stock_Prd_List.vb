@@ -139,7 +139,7 @@ Public Class frm_Cut_Stock_Prd_List
             ' This is the bill number. The report pulls every line of that bill, not only the
             ' clicked row.
             Dim Receipt = ListView1.Items.Item(index).SubItems.Item(2).Text
-            Dim Print_Preview As frm_Print_Preview = My.Forms.frm_Print_Preview
+            Dim Print_Preview As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim chk_7 As Double
             M_cd.Sql = String.Format("SELECT Format(TB_out.Bil_date, 'dd MMMM yyyy', 'TH') AS Bil_DateTH,TB_out.Line_ID, TB_out.Bil_ID, TB_out.Bil_date, TB_out.Bil_EM_Name, TB_out.Bil_Qty, TB_out.Bil_Price, TB_out.Bil_Remark, TB_out.Bil_Status, TB_In_Out_Sub.P_ID, TB_In_Out_Sub.P_Lotid, TB_In_Out_Sub.P_Lotdate, TB_In_Out_Sub.P_dateEnd, TB_In_Out_Sub.P_Qtyout, TB_In_Out_Sub.P_Price,TB_In_Out_Sub.P_Storage, TB_In_Out_Sub.P_T_Price, TB_Product.P_Name, TB_Product.P_GrName, TB_Product.P_Unit, TB_In_Out_Sub.P_Location, TB_Product.P_Bran, TB_Product.P_Qty, TB_Product.P_Qty_Min, tb_Shop.Shop_Name, tb_Shop.Shop_Detail, tb_Shop.Shop_Address, tb_Shop.Shop_Address2, tb_Shop.Shop_Phone, tb_Shop.Shop_Email, tb_Shop.Pic, tb_Shop.Shop_Taxid, TB_Product.P_Price AS Expr5, TB_out.Bil_DL_ID, TB_out.Shop_ID, TB_Dealer.DL_Name, TB_Dealer.DL_Phone, TB_Dealer.DL_Email, TB_Dealer.DL_ad1, TB_Dealer.DL_ad2, TB_Dealer.DL_ad3, TB_Dealer.DL_ad4, TB_Dealer.DL_ad5, TB_Dealer.DL_ad6, TB_Dealer.DL_ad7, TB_Dealer.DL_Taxid, TB_Dealer.DL_Post_ID FROM TB_Out INNER JOIN TB_In_Out_Sub ON TB_out.Bil_ID = TB_In_Out_Sub.Bil_ID INNER JOIN TB_Product ON TB_In_Out_Sub.P_ID = TB_Product.P_ID INNER JOIN tb_Shop ON TB_out.Shop_ID = tb_Shop.Shop_ID INNER JOIN TB_Dealer ON TB_out.Bil_DL_ID = TB_Dealer.DL_ID Where TB_out.Bil_ID='" & Receipt.Replace("'", "''") & "'")
@@ -187,8 +187,8 @@ Public Class frm_Cut_Stock_Prd_List
             ' = = = = = = = = = = = = = = = = = = = = =
             rpt.DataSource = db
 
-            Print_Preview.ReportViewer1.ReportSource = rpt
-            Print_Preview.ReportViewer1.RefreshReport()
+            Print_Preview.ReportViewer_PrintPreview.ReportSource = rpt
+            Print_Preview.ReportViewer_PrintPreview.RefreshReport()
             Print_Preview.ShowDialog()
             Print_Preview = Nothing
             ' ===============================================================

@@ -327,7 +327,7 @@ Public Class frm_Dealer_List
 
     Private Sub Btn_Print_Report_Click(sender As Object, e As EventArgs) Handles Btn_Print_Report.Click
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim search As String
 
             Cursor.Current = Cursors.WaitCursor
@@ -409,8 +409,8 @@ Public Class frm_Dealer_List
             End If
 
             rpt.DataSource = source
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

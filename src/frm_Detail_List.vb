@@ -320,7 +320,7 @@ Public Class frm_Detail_List
     End Sub
     Private Sub Print_Preview1()
         Cursor.Current = Cursors.WaitCursor
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             If TypeM = "รายรับ" Then
                 Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, " &
                 "Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH,TB.Detail,TB.EM_Pay,TB.EM_RCV, " &
@@ -398,14 +398,14 @@ Public Class frm_Detail_List
 
 
             Reason.DataSource = Datasource
-            .ReportViewer1.ReportSource = Reason
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Reason
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
     Private Sub Print_Preview2()
         Cursor.Current = Cursors.WaitCursor
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, " &
                 "Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH,TB.Detail,TB.EM_Pay,TB.EM_RCV, " &
                 "Format( TB.FT_Date,'dd MMMM yyyy','TH')as FT_DateTH, TB.Pay_BY ,TB.M_BankName,TB.M_BookNumber," &
@@ -436,8 +436,8 @@ Public Class frm_Detail_List
             Reason.Txt_Total_TH.Value = " ( " & moneyExt.NumberToThaiWord(Dt.Rows(0)("Total_Money")) & " )"
 
             Reason.DataSource = Datasource
-            .ReportViewer1.ReportSource = Reason
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Reason
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
@@ -446,7 +446,7 @@ Public Class frm_Detail_List
         ' Bil_Remark is a field that is appended to below, so it must be emptied before each
         ' print.
         Bil_Remark = ""
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             If TypeM = "รายรับ" Then
                 Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, " &
                 "Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH, Format( TB.Date_MOln,'dd MMMM yyyy','EN')as Date_MOlnEN,TB.Detail,TB.EM_Pay,TB.EM_RCV, " &
@@ -575,8 +575,8 @@ Public Class frm_Detail_List
             End If
 
             Lable80mm.DataSource = Datasource
-            .ReportViewer1.ReportSource = Lable80mm
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Lable80mm
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -198,7 +198,7 @@ Public Class frm_Home_Sale_List
             Bil_Tax_ID = TB.Rows(0)("Bil_Tax_ID").ToString
             If Not Bil_Tax_ID = "" Then
                 Cursor.Current = Cursors.WaitCursor
-                With frm_Print_Preview
+                With frm_Repot_Print_Preview
                     Cursor.Current = Cursors.WaitCursor
                     Sql = String.Format("Select FORMAT(TIV.Bil_Tax_Date,'dd MMMM yyyy','TH')as Bil_DateTH,FORMAT(TIV.Bil_Tax_DateCheck,'dd MMMM yyyy','TH')as DateCheckTH,* from tbl_receipt TIV inner join tb_Shop TSH ON TIV.Bil_Tax_Shop_ID=TSH.Shop_ID inner join tb_Customer TC ON TIV.Bil_Tax_CusID=TC.CS_ID inner join tbl_receipt_detail TIVS ON TIV.Bil_Tax_ID=TIVS.BilS_Tax_ID Where TIV.Bil_Tax_ID='" & Replace(Bil_Tax_ID, "'", "''") & "'")
                     Dim TB2 As DataTable = cmd_excuteTeDataTable()
@@ -226,8 +226,8 @@ Public Class frm_Home_Sale_List
                     rpt.Txt_Mater_Coppy.Value = "สำเนา"
                     rpt.DataSource = sqlDataSource1
 
-                    .ReportViewer1.ReportSource = rpt
-                    .ReportViewer1.RefreshReport()
+                    .ReportViewer_PrintPreview.ReportSource = rpt
+                    .ReportViewer_PrintPreview.RefreshReport()
                     .ShowDialog()
                 End With
             Else

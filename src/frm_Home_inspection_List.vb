@@ -581,9 +581,9 @@ Public Class frm_Home_inspection_List
         report2.Txt_From_Day.Value = FormatDateTH(DateTimePicker1.Value) & " ถึง " & FormatDateTH(DateTimePicker2.Value)
         report2.DataSource = bsSource
 
-        With frm_Print_Preview
-            .ReportViewer1.ReportSource = report2
-            .ReportViewer1.RefreshReport()
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = report2
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -338,7 +338,7 @@ FROM  dbo.tbl_loan_creditor WHERE {SqlWhere}"
         Return value.Replace("'", "''")
     End Function
     Private Sub print_report_loan_creditor_list()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             ' The text is not quoted here because it is bound as @search, not pasted into the SQL.
@@ -429,8 +429,8 @@ FROM  dbo.tbl_loan_creditor WHERE {SqlWhere}"
 
             ' The report runs sqlDb's query when it renders, not at this point.
             rp.DataSource = sqlDb
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -446,7 +446,7 @@ Public Class frm_Loan_list
         Call print_preview_loan_bill(contract_id)
     End Sub
     Friend Function print_preview_loan_bill(contract_id As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim sWhere As String = $"lc.contract_id = '{Replace(contract_id, "'", "''")}'"
 
@@ -532,8 +532,8 @@ Public Class frm_Loan_list
             End Try
             report.DataSource = sqlSource
 
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
         End With
@@ -545,7 +545,7 @@ Public Class frm_Loan_list
     ''' This uses the same filters as the grid, so the printed list matches what is on screen.
     ''' </summary>
     Private Sub print_report_loan_bill_list()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim Search = Replace(CleanTextinput(Txt_Search.Text), "'", "''")
             Dim dateBetween = "contract_date BETWEEN '" & GetdateStart(DateTimePicker1.Value) &
@@ -636,8 +636,8 @@ Public Class frm_Loan_list
             End Try
             report.DataSource = sqlSource
 
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -395,7 +395,7 @@ Public Class frm_Loan_paid_list
         print_preview_paid_bill(payment_id)
     End Sub
     Friend Function print_preview_paid_bill(payment_id As String) As String
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             Dim Val_1 = "lp.payment_id = '" & payment_id & "'"
@@ -448,8 +448,8 @@ Public Class frm_Loan_paid_list
             End Try
 
             rpt.DataSource = DataSql ' * ส่ง Sql เข้า
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Function
@@ -459,7 +459,7 @@ Public Class frm_Loan_paid_list
     End Sub
 
     Private Sub print_report_loan_paid_list()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             ' --- ตัวแปรสำหรับตัวหนังสือที่จะค้นหา ---
             Dim Search_Text As String = Replace(CleanTextinput(Txt_Search.Text), "'", "''")
@@ -527,8 +527,8 @@ Public Class frm_Loan_paid_list
             End Try
 
             rpt.DataSource = DataSql ' * ส่ง Sql เข้า
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -297,7 +297,7 @@ FROM  dbo.tbl_loan_type WHERE {0}", word)
         print_report_loan_type_list()
     End Sub
     Private Sub print_report_loan_type_list()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             Dim inputText = Txt_Search.Text
@@ -384,8 +384,8 @@ ORDER BY lt.loan_type_id;
             End Try
 
             rpt.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

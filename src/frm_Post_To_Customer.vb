@@ -151,10 +151,10 @@ Public Class frm_Post_To_Customer
 
         'ดึง Report มาแสดง 
         Report1.DataSource = reportSource
-        frm_Print_Preview.ReportViewer_PrintPreview.ReportSource = Report1
-        frm_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = Report1
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
         ' ShowDialog blocks until the preview closes, and only then is the cursor reset.
-        frm_Print_Preview.ShowDialog()
+        frm_Repot_Print_Preview.ShowDialog()
         Cursor.Current = Cursors.Default
 
     End Sub

@@ -29,7 +29,7 @@ Public Class frm_Print_Pu_to_Bank
             Exit Sub
         End If
 
-        Dim frm As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' Doubling single quotes keeps the contract number inside the SQL literal. FORMAT with the
@@ -66,8 +66,8 @@ Public Class frm_Print_Pu_to_Bank
         report.TextBox_M7.Visible = False
         report.Txt_instalment_priceTH.Visible = False
         report.DataSource = oSQLsource
-        frm.ReportViewer1.ReportSource = report
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = report
+        frm.ReportViewer_PrintPreview.RefreshReport()
 
         frm.ShowDialog()
         frm = Nothing

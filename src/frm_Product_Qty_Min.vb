@@ -136,7 +136,7 @@ Public Class frm_Product_Qty_Min
 
     Private Sub CheckButton1_Click(sender As Object, e As EventArgs) Handles CheckButton1.Click
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             Dim Search_Name As String = txt_Search.Text.Replace("'", "''")
@@ -188,9 +188,9 @@ Public Class frm_Product_Qty_Min
 
             Report.DataSource = sqlDataSource
 
-            .ReportViewer1.ReportSource = Report
+            .ReportViewer_PrintPreview.ReportSource = Report
             'Call New Report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

@@ -767,9 +767,9 @@ Public Class frm_Product_Stock
         Report.Txt_Total_Qty.Value = txt_Total_Qty_Main.Text
 
         Report.DataSource = source
-        frm_Print_Preview.ReportViewer_PrintPreview.ReportSource = Report
-        frm_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
-        frm_Print_Preview.ShowDialog()
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = Report
+        frm_Repot_Print_Preview.ReportViewer_PrintPreview.RefreshReport()
+        frm_Repot_Print_Preview.ShowDialog()
 
         Cursor.Current = Cursors.Default
     End Sub

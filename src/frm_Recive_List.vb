@@ -542,7 +542,7 @@ Public Class frm_Recive_List
     Private Sub Print_Preview()
         Dim MyReportSource As Telerik.Reporting.SqlDataSource
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             M_cd.Sql = String.Format("SELECT TOP (100) Format(TB_In.Bil_date, 'dd MMMM yyyy', 'TH') AS Bil_DateTH, TB_In.Line_ID, TB_In.Bil_ID, TB_In.Bil_date, TB_In.Bil_EM_Name, TB_In.Bil_Qty, TB_In.Bil_Price, TB_In.Bil_Remark, TB_In.Bil_Status, TB_In.Bil_NumRef, TB_In_Out_Sub.P_ID, TB_In_Out_Sub.P_Lotid, TB_In_Out_Sub.P_Lotdate, TB_In_Out_Sub.P_dateEnd, TB_In_Out_Sub.P_Qtyin, TB_In_Out_Sub.P_Price, TB_In_Out_Sub.P_T_Price, TB_Product.P_Name, TB_Product.P_GrName, TB_Product.P_Unit, TB_In_Out_Sub.P_Location, TB_Product.P_Bran, TB_Product.P_Qty, TB_Product.P_Qty_Min, tb_Shop.Shop_Name, tb_Shop.Shop_Detail, tb_Shop.Shop_Address, tb_Shop.Shop_Address2, tb_Shop.Shop_Phone, tb_Shop.Shop_Email, tb_Shop.Pic, tb_Shop.Shop_Taxid, TB_Product.P_Price AS Expr5, TB_In.Bil_DL_ID, TB_In.Shop_ID, TB_Dealer.DL_Name, TB_Dealer.DL_Phone, TB_Dealer.DL_Email, TB_Dealer.DL_ad1, TB_Dealer.DL_ad2, TB_Dealer.DL_ad3, TB_Dealer.DL_ad4, TB_Dealer.DL_ad5, TB_Dealer.DL_ad6, TB_Dealer.DL_ad7, TB_Dealer.DL_Taxid, TB_Dealer.DL_Post_ID, TB_In_Out_Sub.P_Storage FROM     TB_In INNER JOIN TB_In_Out_Sub ON TB_In.Bil_ID = TB_In_Out_Sub.Bil_ID INNER JOIN TB_Product ON TB_In_Out_Sub.P_ID = TB_Product.P_ID INNER JOIN tb_Shop ON TB_In.Shop_ID = tb_Shop.Shop_ID INNER JOIN TB_Dealer ON TB_In.Bil_DL_ID = TB_Dealer.DL_ID Where TB_in.Bil_ID=@Bil_ID")
 
@@ -584,8 +584,8 @@ Public Class frm_Recive_List
             End If
 
             Report.DataSource = MyReportSource
-            .ReportViewer1.ReportSource = Report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

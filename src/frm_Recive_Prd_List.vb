@@ -153,7 +153,7 @@ Public Class frm_Recive_Prd_List
             ' bill is printed.
             Dim i As Integer = ListView1.FocusedItem.Index
             _Id = ListView1.Items(i).SubItems(2).Text
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
 
                 Cursor.Current = Cursors.WaitCursor
                 ' The preview lists at most 100 lines of the bill.
@@ -202,8 +202,8 @@ Public Class frm_Recive_Prd_List
                 End If
 
                 vReport.DataSource = dt
-                .ReportViewer1.ReportSource = vReport
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = vReport
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
         End If

@@ -850,7 +850,7 @@ Public Class frm_Recive_ad
     End Sub
 
     Private Sub Print_Preview_Report_Bill()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
@@ -900,8 +900,8 @@ Public Class frm_Recive_ad
                 report.Txt_T_Price3.Value = "-"
             End If
             report.DataSource = sqlDS
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
         End With

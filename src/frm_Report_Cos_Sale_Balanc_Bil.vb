@@ -335,7 +335,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
         Dim FromDay As String = GetdateStart_year(DateTimePicker1.Value)
         Dim Today As String = GetdateStart_year(DateTimePicker2.Value)
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             If Radio_Date.Checked Then
                 If Txt_DL_Name.Text = "ทั้งหมด" Then
                     ' Unlike the grid query, FORMAT is not in GROUP BY. This is allowed because
@@ -403,9 +403,9 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
             'เพื่อส่ง ตัว report  ตัวที่ set ค่าให้ sql_Report แล้ว มีตัวแปล Sql สำหรับ select ข้อมูล Data แล้ว ให้ telerik แสดงผล
             report.DataSource = sql_Report
             'เพื่อ set ให้ แสดง report ให้ตัว telerik เรียกใช้
-            .ReportViewer1.ReportSource = report
+            .ReportViewer_PrintPreview.ReportSource = report
             'เพื่อ Refresh เพื่อ set ให้ telerik แสดง
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.RefreshReport()
             'แสดงหน้า ฺ Form .ReportViewer 
             .ShowDialog()
         End With

@@ -297,7 +297,7 @@ Partial Public Class frm_Save_Money
     ''' </summary>
     Private Sub Print_Preview1()
         Cursor.Current = Cursors.WaitCursor
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             If Txt_Type_M.Text = "บันทึกรายรับ" Then
                 ' FORMAT with the 'TH' culture gives Thai month names. The amount column is
                 ' aliased Total_Money in both queries, so the report binds one field name for
@@ -362,8 +362,8 @@ Partial Public Class frm_Save_Money
             ' the result is DBNull and the conversion throws.
             rpt.Txt_Total_TH.Value = " ( " & objCls.NumberToThaiWord(CDbl(dt_R.Rows(0).Item("Total_Money"))) & " )"
             rpt.DataSource = sqlDS
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

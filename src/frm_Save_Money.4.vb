@@ -10,7 +10,7 @@ Partial Public Class frm_Save_Money
 
     Private Sub Print_Preview2()
         Cursor.Current = Cursors.WaitCursor
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             ' Doubling single quotes keeps the entry number inside the quoted SQL literal. Every
             ' line sharing this Number becomes one row of the receipt.
             M_cd.Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH,TB.Detail,TB.EM_Pay,TB.EM_RCV, Format( TB.FT_Date,'dd MMMM yyyy','TH')as FT_DateTH, TB.Pay_BY ,TB.M_BankName,TB.M_BookNumber,TB.M_BookName,TB.Qty, TB.Unit,TB.Money_RCV,(TB.Total_Money_RCV)as Total_Money ,TB.Unit,TBC.Cus_Address,TBC.Cus_Address2,TBC.Cus_Name_Last,TBC.Cus_Phone,TBC.Cus_Tax_ID,TBS.Shop_Name,TBS.Shop_Address,TBS.Shop_Address2,TBS.Shop_Phone,TBS.Shop_Tax_ID,TBS.Shop_Pic FROM TB_Book_ACC TB Left Join Tb_Customer TBC ON TB.Cus_id=TBC.Cus_ID Left join tb_Shop TBS ON TBS.Shop_ID=TB.Shop_ID Where Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'")
@@ -47,8 +47,8 @@ Partial Public Class frm_Save_Money
             Reports.Txt_Total_TH.Value = " ( " & Mn.NumberToThaiWord(CDbl(Dt_Total.Rows(0)("Total_Money"))) & " )"
 
             Reports.DataSource = ds
-            .ReportViewer1.ReportSource = Reports
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Reports
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
 
@@ -59,7 +59,7 @@ Partial Public Class frm_Save_Money
         ' Bil_Remark is a field that is only appended to below. Without this reset, a second print
         ' would repeat the first print's terms.
         Bil_Remark = ""
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
 
             ' Only the income label takes the income branch; every other type prints as a payment
             ' voucher. The expense query aliases Money_Pay and Total_Money_Pay to Money_RCV and
@@ -192,8 +192,8 @@ Partial Public Class frm_Save_Money
                 Reports.Txt_Remark_Bil.Visible = False
             End If
             Reports.DataSource = ds
-            .ReportViewer1.ReportSource = Reports
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Reports
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
 

@@ -642,7 +642,7 @@ Public Class frm_Save_Money_List
     Private Sub Print_Preview1()
         Cursor.Current = Cursors.WaitCursor
 
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
 
             If TypeM = "รายรับ" Then
                 Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH,TB.Detail,TB.EM_Pay,TB.EM_RCV, Format( TB.FT_Date,'dd MMMM yyyy','TH')as FT_DateTH, TB.Pay_BY ,TB.M_BankName,TB.M_BookNumber,TB.M_BookName,TB.Qty, TB.Unit,TB.Money_RCV,(TB.Total_Money_RCV)as Total_Money ,TB.Unit,TBC.Cus_Address,TBC.Cus_Address2,TBC.Cus_Name_Last,TBC.Cus_Phone,TBC.Cus_Tax_ID,TBS.Shop_Name,TBS.Shop_Address,TBS.Shop_Address2,TBS.Shop_Phone,TBS.Shop_Tax_ID,TBS.Shop_Pic FROM TB_Book_ACC TB Left Join Tb_Customer TBC ON TB.Cus_id=TBC.Cus_ID Left join tb_Shop TBS ON TBS.Shop_ID=TB.Shop_ID Where Number='" & SqlText(Number) & "'")
@@ -696,8 +696,8 @@ Public Class frm_Save_Money_List
 
             report1.Txt_Total_TH.Value = " ( " & MoneyExt.NumberToThaiWord(dt2.Rows(0).Item("Total_Money")) & " )"
             report1.DataSource = sql2
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 
@@ -705,7 +705,7 @@ Public Class frm_Save_Money_List
     Private Sub Print_Preview2()
         Cursor.Current = Cursors.WaitCursor
 
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH,TB.Detail,TB.EM_Pay,TB.EM_RCV, Format( TB.FT_Date,'dd MMMM yyyy','TH')as FT_DateTH, TB.Pay_BY ,TB.M_BankName,TB.M_BookNumber,TB.M_BookName,TB.Qty, TB.Unit,TB.Money_RCV,(TB.Total_Money_RCV)as Total_Money ,TB.Unit,TBC.Cus_Address,TBC.Cus_Address2,TBC.Cus_Name_Last,TBC.Cus_Phone,TBC.Cus_Tax_ID,TBS.Shop_Name,TBS.Shop_Address,TBS.Shop_Address2,TBS.Shop_Phone,TBS.Shop_Tax_ID,TBS.Shop_Pic FROM TB_Book_ACC TB Left Join Tb_Customer TBC ON TB.Cus_id=TBC.Cus_ID Left join tb_Shop TBS ON TBS.Shop_ID=TB.Shop_ID Where Number='" & SqlText(Number) & "'")
             Dim dt1 As DataTable = cmd_excuteTeDataTable()
             Dim report1 As New Receipt()
@@ -735,8 +735,8 @@ Public Class frm_Save_Money_List
             End If
 
             report1.DataSource = sql2
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 
@@ -746,7 +746,7 @@ Public Class frm_Save_Money_List
         Cursor.Current = Cursors.WaitCursor
 
         Bil_Remark = ""
-        With frm_PrintPreview
+        With frm_Repot_Print_Preview
             If TypeM = "รายรับ" Then
                 Sql = String.Format("SELECT TB.Number,TB.Number_Print, TB.Username, TB.Approve,TB.Bill_NO,TB.Book_Acc,TB.Book_Number,TB.Remark_Bil, Format( TB.Date_MOln,'dd MMMM yyyy','TH')as Date_MOlnTH, Format( TB.Date_MOln,'dd MMMM yyyy','EN')as Date_MOlnEN,TB.Detail,TB.EM_Pay,TB.EM_RCV, Format( TB.FT_Date,'dd MMMM yyyy','TH')as FT_DateTH, TB.Pay_BY ,TB.M_BankName,TB.M_BookNumber,TB.M_BookName,TB.Qty, TB.Unit,TB.Money_RCV,(TB.Total_Money_RCV)as Total_Money ,TB.Unit,TBC.Cus_Address,TBC.Cus_Address2,TBC.Cus_Name_Last,TBC.Cus_Phone,TBC.Cus_Tax_ID,TBS.Shop_Name,TBS.Shop_Address,TBS.Shop_Address2,TBS.Shop_Phone,TBS.Shop_Tax_ID,TBS.Shop_Pic,TBC.Cus_Print_TH_EN,TBS.Shop_NameEN,TBS.Shop_AddressEN,TBS.Shop_Address2EN FROM TB_Book_ACC TB Left Join Tb_Customer TBC ON TB.Cus_id=TBC.Cus_ID Left join tb_Shop TBS ON TBS.Shop_ID=TB.Shop_ID Where Number='" & SqlText(Number) & "'")
             Else
@@ -857,8 +857,8 @@ Public Class frm_Save_Money_List
             End If
 
             report1.DataSource = sql2
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

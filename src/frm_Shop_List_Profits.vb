@@ -435,7 +435,7 @@ Public Class frm_Shop_List_Profits
                     ", Select_Date)
         ' The form's default instance is reused. Setting frm to Nothing clears only this local
         ' reference.
-        Dim frm As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Dim rpt = New Report_commision_shop()
 
         Dim cs = New Telerik.Reporting.SqlDataSource()
@@ -462,8 +462,8 @@ Public Class frm_Shop_List_Profits
         rpt.txt_formdate.Value = "จาก " & formDate_save & " ถึง " & endDate_save
 
         rpt.DataSource = cs
-        frm.ReportViewer1.ReportSource = rpt
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = rpt
+        frm.ReportViewer_PrintPreview.RefreshReport()
         frm.ShowDialog()
         Cursor.Current = Cursors.Default
         frm = Nothing

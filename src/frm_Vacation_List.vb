@@ -374,7 +374,7 @@ Public Class frm_Vacation_List
 
     Private Sub Print_Preview()
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -452,8 +452,8 @@ Public Class frm_Vacation_List
             Reports.Txt_To_Day.Value = Format(CDate(DateTimePicker2.Value), "dd MMMM yyyy").ToString
             Reports.DataSource = sqlDataSource
 
-            .ReportViewer1.ReportSource = Reports
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Reports
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
         End With

@@ -416,7 +416,7 @@ Public Class frm_Work_Plan_List
 
 
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
-        Dim fv As frm_Print_Preview = frm_Print_Preview
+        Dim fv As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' Each of the eight combinations of the three "ทั้งหมด" filters has its own branch, and a
@@ -572,8 +572,8 @@ Public Class frm_Work_Plan_List
 
         Report.DataSource = SqlDataSource
 
-        fv.ReportViewer1.ReportSource = Report
-        fv.ReportViewer1.RefreshReport()
+        fv.ReportViewer_PrintPreview.ReportSource = Report
+        fv.ReportViewer_PrintPreview.RefreshReport()
         fv.ShowDialog()
 
     End Sub

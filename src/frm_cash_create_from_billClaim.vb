@@ -369,7 +369,7 @@ Public Class frm_cash_create_from_billClaim
     End Sub
 
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             Dim conditions As New List(Of String)()
@@ -437,8 +437,8 @@ Public Class frm_cash_create_from_billClaim
                 sqlDataSource1.SelectCommand = Sql
             End If
             report.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -374,7 +374,7 @@ Public Class frm_compensa_emproyee_list
         Dim condition As String = "em.Em_ID='" & SqlText(em_id) & "'"
         Dim sqlCommand As String = Generate_ReportSql(condition)
 
-        Dim frmPrintPreview = frm_Print_Preview
+        Dim frmPrintPreview = frm_Repot_Print_Preview
         Dim report = New print_compensation_em()
         Dim sqlDataSource = New Telerik.Reporting.SqlDataSource()
         ' An empty setting selects Cn_Report and anything else selects Cn_Report2. The grid
@@ -407,8 +407,8 @@ Public Class frm_compensa_emproyee_list
         ' ส่งออกรายงาน
         report.DataSource = sqlDataSource
 
-        frmPrintPreview.ReportViewer1.ReportSource = report
-        frmPrintPreview.ReportViewer1.RefreshReport()
+        frmPrintPreview.ReportViewer_PrintPreview.ReportSource = report
+        frmPrintPreview.ReportViewer_PrintPreview.RefreshReport()
         frmPrintPreview.ShowDialog()
     End Sub
 
@@ -423,7 +423,7 @@ Public Class frm_compensa_emproyee_list
         Dim sqlCommand As String = Generate_ReportSql(condition)
 
         ' สร้าง SQL และข้อมูลรายงาน
-        Dim frmPrintPreview = frm_Print_Preview
+        Dim frmPrintPreview = frm_Repot_Print_Preview
         Dim report = New Report_compensation_em_detail()
         Dim sqlDataSource = New Telerik.Reporting.SqlDataSource()
 
@@ -454,8 +454,8 @@ Public Class frm_compensa_emproyee_list
         ' ส่งออกรายงาน
         report.DataSource = sqlDataSource
 
-        frmPrintPreview.ReportViewer1.ReportSource = report
-        frmPrintPreview.ReportViewer1.RefreshReport()
+        frmPrintPreview.ReportViewer_PrintPreview.ReportSource = report
+        frmPrintPreview.ReportViewer_PrintPreview.RefreshReport()
         frmPrintPreview.ShowDialog()
     End Sub
 

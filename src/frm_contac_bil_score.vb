@@ -825,7 +825,7 @@ Public Class frm_contac_bil_score
         Dim cows As String = "bil.QR_ID = '" & Replace(QR_id, "'", "''") & "'"
         Dim sql As String = GenerateScoreReportSql(cows)
 
-        Dim frm2 As frm_Print_Preview = frm_Print_Preview
+        Dim frm2 As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim Report_bill_score_detail As New Report_bill_score_detail()
         Dim datasource As New Telerik.Reporting.SqlDataSource
 
@@ -855,8 +855,8 @@ Public Class frm_contac_bil_score
         End Try
 
         Report_bill_score_detail.DataSource = datasource
-        frm2.ReportViewer1.ReportSource = Report_bill_score_detail
-        frm2.ReportViewer1.RefreshReport()
+        frm2.ReportViewer_PrintPreview.ReportSource = Report_bill_score_detail
+        frm2.ReportViewer_PrintPreview.RefreshReport()
         frm2.ShowDialog()
 
     End Sub
@@ -875,7 +875,7 @@ Public Class frm_contac_bil_score
         End If
         Dim sql As String = GenerateScoreReportSql(DatePeriod)
 
-        Dim frm2 As frm_Print_Preview = frm_Print_Preview
+        Dim frm2 As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim Report_bill_score_detail As New Report_bill_score_detail()
         Dim datasource As New Telerik.Reporting.SqlDataSource
 
@@ -902,8 +902,8 @@ Public Class frm_contac_bil_score
         End Try
 
         Report_bill_score_detail.DataSource = datasource
-        frm2.ReportViewer1.ReportSource = Report_bill_score_detail
-        frm2.ReportViewer1.RefreshReport()
+        frm2.ReportViewer_PrintPreview.ReportSource = Report_bill_score_detail
+        frm2.ReportViewer_PrintPreview.RefreshReport()
         frm2.ShowDialog()
     End Sub
 End Class

@@ -542,7 +542,7 @@ Public Class frm_contac_list
     End Sub
 
     Private Sub btn_print_contac_list_Click(sender As Object, e As EventArgs) Handles btn_print_contac_list.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim ConditionStr1 As String = "tus.Username = '" & SqlText(Frm_main.Lbl_Username.Text) & "'"
             Dim ConditionStr2 As String = "AND (tc.ct_name LIKE '%" & real_escape_string(Txt_Search.Text) & "%' OR tc.ct_conect LIKE '%" & real_escape_string(Txt_Search.Text) & "%')"
@@ -627,8 +627,8 @@ Public Class frm_contac_list
 
             End Try
             rpst.DataSource = source
-            .ReportViewer1.ReportSource = rpst
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpst
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
@@ -727,7 +727,7 @@ Public Class frm_contac_list
         Dim ConditionStr1 As String = "bil.ct_id = '" & SqlText(Rowsid) & "'"
         Dim reportSql As String = GenerateScoreReportSql(ConditionStr1)
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim rpst As New Report_contac_score_detail
 
             Dim source As New Telerik.Reporting.SqlDataSource
@@ -752,8 +752,8 @@ Public Class frm_contac_list
             End Try
 
             rpst.DataSource = source
-            .ReportViewer1.ReportSource = rpst
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpst
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 
@@ -776,7 +776,7 @@ Public Class frm_contac_list
 
         Dim reportSql As String = GenerateScoreReportSql(ConditionStr1)
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim rpst As New Report_contac_score_detail
 
             Dim source As New Telerik.Reporting.SqlDataSource
@@ -801,8 +801,8 @@ Public Class frm_contac_list
             End Try
 
             rpst.DataSource = source
-            .ReportViewer1.ReportSource = rpst
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpst
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

@@ -298,7 +298,7 @@ Public Class frm_em_Responsibility
     End Sub
     Private Sub btn_print_respn_Click(sender As Object, e As EventArgs) Handles btn_print_respn.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             ' The LEFT JOIN to the CTE keeps employees with no responsibilities, giving one row
             ' with null Responsi_id and Detail.
             sql = String.Format("with cte as ( 
@@ -347,8 +347,8 @@ Public Class frm_em_Responsibility
             ' The report query runs when the viewer refreshes, using SelectCommand, and not
             ' through cmd_excuteTeDataTable.
             report1.DataSource = instanceReportSource1
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
@@ -359,7 +359,7 @@ Public Class frm_em_Responsibility
     ''' </summary>
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim searchText As String = M_gn.CleanTextinput(Txt_Search.Text)
             Dim whereClauses As New List(Of String)
             ' เงื่อนไข search (LIKE)
@@ -414,8 +414,8 @@ Public Class frm_em_Responsibility
 
             End Try
             report1.DataSource = instanceReportSource1
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -835,7 +835,7 @@ Public Class frm_em_list
     ''' unreadable logo is swallowed, and the report prints without it.
     ''' </summary>
     Private Sub print_from_EM1()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim report = New Preview_Emproyee
             report.CheckBox1.Value = "0"
@@ -859,8 +859,8 @@ Public Class frm_em_list
             Catch ex As Exception
             End Try
 
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
@@ -962,7 +962,7 @@ Public Class frm_em_list
     'Print Main
     Private Sub Btn_print1_Click(sender As Object, e As EventArgs) Handles Btn_print1.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             '--คำสั่งค้นหา--
             ' ตัดเครื่องหมายออก
             Dim keyword As String = SqlQuote(CleanTextinput(Txt_Search.Text))
@@ -1079,8 +1079,8 @@ Public Class frm_em_list
             End Try
 
             ReportEMs.DataSource = sdsEMs
-            .ReportViewer1.ReportSource = ReportEMs
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = ReportEMs
+            .ReportViewer_PrintPreview.RefreshReport()
 
 
             .ShowDialog()
@@ -1093,7 +1093,7 @@ Public Class frm_em_list
         ' the detail grid but without the รวมทั้งหมด row, so the report has no rows when the
         ' employee has no responses.
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Sql = String.Format("WITH cte_score AS (  
             SELECT 
@@ -1187,8 +1187,8 @@ Public Class frm_em_list
             End Try
 
             ReportEMs.DataSource = sdsEMs
-            .ReportViewer1.ReportSource = ReportEMs
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = ReportEMs
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
         End With

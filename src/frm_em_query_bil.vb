@@ -844,7 +844,7 @@ INNER JOIN TB_Emproyee em ON bil.QR_em_id=em.Em_ID where QR_bill='" & Replace(QR
             Dim sql As String = GenerateScoreReportSql(whereClause)
 
             ' --- เปิด Report
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 ' --- สำหรับพิมพ์ทั่วไป
                 Dim R As New Report_bill_em_score_detail
                 Dim sqlDataS As New Telerik.Reporting.SqlDataSource()
@@ -872,8 +872,8 @@ INNER JOIN TB_Emproyee em ON bil.QR_em_id=em.Em_ID where QR_bill='" & Replace(QR
                 End Try
                 R.Txt_From_Day.Value = Format(DateTimePicker1.Value, "dd MMM yy") & "  ถึง  " & Format(DateTimePicker2.Value, "dd MMM yy")
                 R.DataSource = sqlDataS
-                .ReportViewer1.ReportSource = R
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = R
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
 
@@ -893,7 +893,7 @@ INNER JOIN TB_Emproyee em ON bil.QR_em_id=em.Em_ID where QR_bill='" & Replace(QR
             Dim sql As String = GenerateScoreReportSql(conditions)
 
             ' --- เปิด Report
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 ' --- สำหรับพิมพ์ทั่วไป
                 Dim R As New Report_bill_em_score_detail
                 Dim sqlDataS As New Telerik.Reporting.SqlDataSource()
@@ -921,8 +921,8 @@ INNER JOIN TB_Emproyee em ON bil.QR_em_id=em.Em_ID where QR_bill='" & Replace(QR
                 R.Panel_total_score.Visible = False
 
                 R.DataSource = sqlDataS
-                .ReportViewer1.ReportSource = R
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = R
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
 

@@ -527,10 +527,10 @@ Public Class frm_em_salary_bil
 
         End Try
 
-        With My.Forms.frm_Print_Preview
+        With My.Forms.frm_Repot_Print_Preview
             report_slip.DataSource = datasource
-            .ReportViewer1.ReportSource = report_slip
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report_slip
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -229,7 +229,7 @@ Public Class frm_em_salary_detail
         ' its error is shown and printing still goes ahead.
         Get_Data_To_GridView1()
 
-        Dim F = frm_Print_Preview
+        Dim F = frm_Repot_Print_Preview
         ' สร้างเงื่อนไข WHERE
         Dim whereClause As String =
             "bil.sr_date BETWEEN '" & M_gn.GetdateStart(DateTimePicker1.Value) &
@@ -313,8 +313,8 @@ Public Class frm_em_salary_detail
         ' The report runs its own query through Sdata. It does not read the grid rows or the
         ' grid's totals row.
         rpts.DataSource = Sdata
-        F.ReportViewer1.ReportSource = rpts
-        F.ReportViewer1.RefreshReport()
+        F.ReportViewer_PrintPreview.ReportSource = rpts
+        F.ReportViewer_PrintPreview.RefreshReport()
         F.ShowDialog()
 
     End Sub

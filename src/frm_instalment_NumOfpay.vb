@@ -227,7 +227,7 @@ Public Class frm_instalment_NumOfpay
 
     Private Sub Btn_Print_Preview_Click(sender As Object, e As EventArgs) Handles Btn_Print_Preview.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             ' The report and the amount lookup below both use this one query for the chosen
             ' receipt, with single quotes doubled.
@@ -256,8 +256,8 @@ Public Class frm_instalment_NumOfpay
                 printreport.Txt_Mater_Coppy.Value = "สำเนา"
             End With
             printreport.DataSource = SqlDataSource
-            .ReportViewer1.ReportSource = printreport
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = printreport
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -489,7 +489,7 @@ Public Class frm_interested_in_Home_List_ALL
         End With
     End Sub
     Private Sub Print_Preview()
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
             Dim conditions As New List(Of String)
             conditions.Add("Follo_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "'")
@@ -598,8 +598,8 @@ Public Class frm_interested_in_Home_List_ALL
             End If
             report.Txt_From_Day.Value = Format(DateTimePicker1.Value, "dd-MM-yy").ToString + " ถึงวันที่ " + Format(DateTimePicker2.Value, "dd-MM-yy").ToString
             report.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class frm_invoice_ad
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub Print_Preview_invoice()
-        Dim F As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim F As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         ' Single quotes in the bill ID are doubled so the typed text stays inside the SQL string

@@ -477,9 +477,9 @@ Partial Public Class frm_kpi_sale
         reportKpi_Interested.Txt_name.Value = Combo_EM_Name.Text
         reportKpi_Interested.Txt_From_Day.Value = M_gn.FormatDateTH(DateTimePicker1.Value) & " ถึง " & M_gn.FormatDateTH(DateTimePicker2.Value)
         reportKpi_Interested.DataSource = sdsKpi_Interested
-        With frm_Print_Preview
-            .ReportViewer1.ReportSource = reportKpi_Interested
-            .ReportViewer1.RefreshReport()
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = reportKpi_Interested
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
@@ -579,9 +579,9 @@ Partial Public Class frm_kpi_sale
 
         reportKpi_Reservation.Txt_From_Day.Value = M_gn.FormatDateTH(DateTimePicker1.Value) & " ถึง " & M_gn.FormatDateTH(DateTimePicker2.Value)
         reportKpi_Reservation.DataSource = sdsKpi_Reservation
-        With frm_Print_Preview
-            .ReportViewer1.ReportSource = reportKpi_Reservation
-            .ReportViewer1.RefreshReport()
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = reportKpi_Reservation
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -108,9 +108,9 @@ Partial Public Class frm_kpi_sale
 
         rptx.Txt_From_Day.Value = M_gn.FormatDateTH(DateTimePicker1.Value) & " ถึง " & M_gn.FormatDateTH(DateTimePicker2.Value)
         rptx.DataSource = sqlDataSourcex
-        With frm_Print_Preview
-            CType(.ReportViewer1, Telerik.ReportViewer.WinForms.ReportViewerBase).ReportSource = rptx
-            .ReportViewer1.RefreshReport()
+        With frm_Repot_Print_Preview
+            CType(.ReportViewer_PrintPreview, Telerik.ReportViewer.WinForms.ReportViewerBase).ReportSource = rptx
+            .ReportViewer_PrintPreview.RefreshReport()
             ' Blocks until the preview window is closed.
             .ShowDialog()
         End With

@@ -330,7 +330,7 @@ Public Class frm_making_goasl
     '-------------------------------หน้ารีพอต
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = Cursors.WaitCursor
-        Dim frm As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Sql = String.Format($"select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_division Like '%" & Txt_Search.Text.Replace("'", "''") & "%' OR T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
 
         'Declare Report and DataSource objects
@@ -364,14 +364,14 @@ Public Class frm_making_goasl
         R.DataSource = ds
         'Assign report source
 
-        frm.ReportViewer1.ReportSource = R
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = R
+        frm.ReportViewer_PrintPreview.RefreshReport()
         frm.ShowDialog()
     End Sub
 
     Private Sub Print_priview()
         Cursor.Current = Cursors.WaitCursor
-        Dim frm As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Sql = String.Format($"select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_id ='" & Meet_id & "'")
 
         'Declare Report and DataSource objects
@@ -405,8 +405,8 @@ Public Class frm_making_goasl
         R.DataSource = ds
         'Assign report source
 
-        frm.ReportViewer1.ReportSource = R
-        frm.ReportViewer1.RefreshReport()
+        frm.ReportViewer_PrintPreview.ReportSource = R
+        frm.ReportViewer_PrintPreview.RefreshReport()
         frm.ShowDialog()
     End Sub
 End Class

@@ -371,7 +371,7 @@ Public Class frm_material_raw_processed_stock_balance
     End Sub
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
         ' This is the shared default instance of the preview form, reused on every print.
-        Dim f As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim f As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Dim T_text As String
         Dim tb As DataTable
         Dim where As String
@@ -446,13 +446,13 @@ Public Class frm_material_raw_processed_stock_balance
         Catch ex As Exception
         End Try
         report1.DataSource = sqlDataSource
-        f.ReportViewer1.ReportSource = report1
-        f.ReportViewer1.RefreshReport()
+        f.ReportViewer_PrintPreview.ReportSource = report1
+        f.ReportViewer_PrintPreview.RefreshReport()
         f.ShowDialog()
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub btn_print_stock_strory_Click(sender As Object, e As EventArgs) Handles btn_print_stock_strory.Click
-        Dim f As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim f As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Dim T_text As String
         Dim tb As DataTable
         Dim where As String
@@ -511,8 +511,8 @@ Public Class frm_material_raw_processed_stock_balance
         Catch ex As Exception
         End Try
         report1.DataSource = sqlDataSource
-        f.ReportViewer1.ReportSource = report1
-        f.ReportViewer1.RefreshReport()
+        f.ReportViewer_PrintPreview.ReportSource = report1
+        f.ReportViewer_PrintPreview.RefreshReport()
         f.ShowDialog()
         Cursor.Current = Cursors.Default
     End Sub

@@ -408,7 +408,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
     End Sub
 
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim Search_text As String = real_escape_string(Txt_Search.Text)
             ' The query is rebuilt from the current search box and location rather than taken from
             ' the grid, so text typed without searching changes the report but not the grid. Keep
@@ -484,8 +484,8 @@ Public Class frm_material_raw_processed_stock_balance_coil
 
             End Try
             report.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
 
             ' Blocks until the preview is closed, and the cursor is reset only afterwards.
             .ShowDialog()
@@ -494,7 +494,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
         End With
     End Sub
     Private Sub btn_print_stock_strory_Click(sender As Object, e As EventArgs) Handles btn_print_stock_strory.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             ' Uses the fields from the last clicked row. These match the history grid, because the
             ' menu item is disabled while that grid is empty.
             Dim ConWhere As String = "MSP.processed_id= '" & Replace(processed_id, "'", "''") & "' 
@@ -553,8 +553,8 @@ Public Class frm_material_raw_processed_stock_balance_coil
 
             End Try
             report.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
 

@@ -367,7 +367,7 @@ Public Class frm_material_raw_stock_balance
     ''' screen. Text typed but not yet searched is printed too.
     ''' </summary>
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim Str As String
             Dim search = real_escape_string(Txt_Search.Text)
             Str = "(material_code Like '%" & search & "%'
@@ -441,8 +441,8 @@ Public Class frm_material_raw_stock_balance
             Catch ex As Exception
             End Try
             rpt.DataSource = DbSource
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             ' ShowDialog blocks until the preview closes, and the cursor is reset only after that.
             .ShowDialog()
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -453,7 +453,7 @@ Public Class frm_material_raw_stock_balance
     ''' time, not necessarily what DataGridView2 shows.
     ''' </summary>
     Private Sub btn_print_stock_strory_Click(sender As Object, e As EventArgs) Handles btn_print_stock_strory.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim date_start As String = GetdateStart(DateTimePicker1.Value)
             Dim date_end As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
             Dim Str As String
@@ -506,8 +506,8 @@ Public Class frm_material_raw_stock_balance
             Catch ex As Exception
             End Try
             rpt.DataSource = DbSource
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End With

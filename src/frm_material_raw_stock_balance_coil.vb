@@ -328,7 +328,7 @@ Public Class frm_material_raw_stock_balance_coil
 
     End Sub
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
-        Dim pm As frm_Print_Preview = frm_Print_Preview
+        Dim pm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim txt_search As String = real_escape_string(Me.Txt_Search.Text)
         ' The print search matches spec, size and coil number but not material_source, so the
         ' printed list can hold fewer rows than the grid for the same search text.
@@ -402,8 +402,8 @@ Public Class frm_material_raw_stock_balance_coil
         Catch ex As Exception
         End Try
         newReport.DataSource = sqlDataSource
-        pm.ReportViewer1.ReportSource = newReport
-        pm.ReportViewer1.RefreshReport()
+        pm.ReportViewer_PrintPreview.ReportSource = newReport
+        pm.ReportViewer_PrintPreview.RefreshReport()
 
         ' The preview is modal, so the cursor reset and release run after it closes.
         pm.ShowDialog()
@@ -412,7 +412,7 @@ Public Class frm_material_raw_stock_balance_coil
         pm = Nothing
     End Sub
     Private Sub btn_print_stock_strory_Click(sender As Object, e As EventArgs) Handles btn_print_stock_strory.Click
-        Dim pm As frm_Print_Preview = frm_Print_Preview
+        Dim pm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         ' This uses the same three keys as the on-screen history. The LEFT JOIN keeps stock rows
         ' that have no matching raw-material record.
         Dim where As String = "MR.material_id= '" & Replace(material_id, "'", "''") & "' AND MST.location= '" & Replace(material_location, "'", "''") & "' AND MST.coil_number= '" & Replace(coil_number, "'", "''") & "'"
@@ -459,8 +459,8 @@ Public Class frm_material_raw_stock_balance_coil
         End Try
 
         newReport.DataSource = sqlDataSource
-        pm.ReportViewer1.ReportSource = newReport
-        pm.ReportViewer1.RefreshReport()
+        pm.ReportViewer_PrintPreview.ReportSource = newReport
+        pm.ReportViewer_PrintPreview.RefreshReport()
 
         pm.ShowDialog()
 

@@ -520,7 +520,7 @@ Public Class frm_meeting_lis
 #Region "Print"
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-        Dim rp As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim rp As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         M_cd.Sql = String.Format("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* " &
                                          "from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id " &
                                          "Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' " &
@@ -557,13 +557,13 @@ Public Class frm_meeting_lis
         End Try
 
         Roport.DataSource = ReportDS
-        rp.ReportViewer1.ReportSource = Roport
-        rp.ReportViewer1.RefreshReport()
+        rp.ReportViewer_PrintPreview.ReportSource = Roport
+        rp.ReportViewer_PrintPreview.RefreshReport()
         rp.ShowDialog()
     End Sub
     Private Sub Print_priview()
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
-        Dim rp As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim rp As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         M_cd.Sql = String.Format("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, " &
                                  "format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* " &
                                  "from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id " &
@@ -598,8 +598,8 @@ Public Class frm_meeting_lis
         End Try
 
         Roport.DataSource = ReportDS
-        rp.ReportViewer1.ReportSource = Roport
-        rp.ReportViewer1.RefreshReport()
+        rp.ReportViewer_PrintPreview.ReportSource = Roport
+        rp.ReportViewer_PrintPreview.RefreshReport()
         rp.ShowDialog()
     End Sub
 #End Region

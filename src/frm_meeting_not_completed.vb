@@ -188,7 +188,7 @@ Public Class frm_meeting_not_completed
 
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             If ComboBox_status.Text = "ทั้งหมด" Then
                 Sql = String.Format("Select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
@@ -229,15 +229,15 @@ Public Class frm_meeting_not_completed
             End Try
 
             report1.DataSource = source
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub
 
     Private Sub Btn_Print_detail_Click(sender As Object, e As EventArgs) Handles Btn_Print_detail.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             Sql = String.Format("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_id ='" & Replace(Meet_id, "'", "''") & "'")
 
@@ -270,8 +270,8 @@ Public Class frm_meeting_not_completed
             End Try
 
             report1.DataSource = source
-            .ReportViewer1.ReportSource = report1
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report1
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

@@ -255,7 +255,7 @@ line2:
     End Sub
 
     Private Sub btn_prin_report_Click(sender As Object, e As EventArgs) Handles btn_prin_report.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim date_start As String = GetdateStart(DateTimePicker1.Value)
             Dim date_end As String = GetdateStart(DateTimePicker2.Value)
 
@@ -382,8 +382,8 @@ line2:
 
 
             Wb.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = Wb
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Wb
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
 
         End With

@@ -1214,7 +1214,7 @@ Public Class frm_plan_home_gantt_chart
     'พิมพ์รายงาน
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
 
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             '''เเบ่งสิทธิ์ในการมอได้ข้อมูลของตัวเอง
@@ -1399,8 +1399,8 @@ Public Class frm_plan_home_gantt_chart
             End Try
 
             report.DataSource = sqlds
-            .ReportViewer1.ReportSource = report
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = report
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

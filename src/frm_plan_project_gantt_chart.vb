@@ -1270,7 +1270,7 @@ Public Class frm_plan_project_gantt_chart
         End If
     End Sub
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
             ' wait 
             Cursor.Current = Cursors.WaitCursor
@@ -1451,8 +1451,8 @@ Public Class frm_plan_project_gantt_chart
 
             End Try
             rp.DataSource = ds
-            .ReportViewer1.ReportSource = rp
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
 

@@ -364,7 +364,7 @@ Public Class frm_product_stock_balance
     End Sub
 
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Dim search As String = real_escape_string(Txt_Search.Text)
             Dim Str As String = String.Format("(product_code Like '%{0}%' 
                     OR product_name Like '%{0}%' 
@@ -442,8 +442,8 @@ Public Class frm_product_stock_balance
             End Try
 
             rpt.DataSource = sqldb
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
 
             ' The preview is modal, so the cursor is reset only after it closes.
             .ShowDialog()
@@ -452,7 +452,7 @@ Public Class frm_product_stock_balance
     End Sub
 
     Private Sub btn_print_stock_strory_Click(sender As Object, e As EventArgs) Handles btn_print_stock_strory.Click
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
 
 
             ' Unlike get_date_story, no date range is applied here. The printed history lists
@@ -500,8 +500,8 @@ Public Class frm_product_stock_balance
             End Try
 
             rpt.DataSource = sqldb
-            .ReportViewer1.ReportSource = rpt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = rpt
+            .ReportViewer_PrintPreview.RefreshReport()
 
             .ShowDialog()
             Cursor.Current = Cursors.Default

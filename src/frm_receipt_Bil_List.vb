@@ -437,7 +437,7 @@ Order by Book_Name ASC"
     End Sub
     Private Sub Btn_Print_Preview_Click(sender As Object, e As EventArgs) Handles Btn_Print_Preview.Click
         Cursor.Current = Cursors.WaitCursor
-        With frm_Print_Preview
+        With frm_Repot_Print_Preview
             Cursor.Current = Cursors.WaitCursor
 
             'คิวรี่ข้อมูล
@@ -478,8 +478,8 @@ Order by Book_Name ASC"
 
             'เปิดรายงาน
             Print_Preview_Bil_receipt.DataSource = sqlDataSource1
-            .ReportViewer1.ReportSource = Print_Preview_Bil_receipt
-            .ReportViewer1.RefreshReport()
+            .ReportViewer_PrintPreview.ReportSource = Print_Preview_Bil_receipt
+            .ReportViewer_PrintPreview.RefreshReport()
             .ShowDialog()
         End With
     End Sub

@@ -534,7 +534,7 @@ Public Class frm_receipt_create
         ' The loop prints the original when i is 0 and, if the copy box is ticked, a copy when i
         ' is 1. ShowDialog blocks until each preview is closed.
         For i As Integer = 0 To Count_Print
-            With frm_Print_Preview
+            With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
                 ' The query inner-joins the detail lines, so a bill with no lines returns no rows,
                 ' and Rows(0) below throws.
@@ -563,8 +563,8 @@ Public Class frm_receipt_create
                     Report_bill.Txt_Mater_Coppy.Value = "สำเนา"
                 End If
                 Report_bill.DataSource = _source
-                .ReportViewer1.ReportSource = Report_bill
-                .ReportViewer1.RefreshReport()
+                .ReportViewer_PrintPreview.ReportSource = Report_bill
+                .ReportViewer_PrintPreview.RefreshReport()
                 .ShowDialog()
             End With
         Next

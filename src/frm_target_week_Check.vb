@@ -1624,7 +1624,7 @@ Public Class frm_target_week_Check
         ' Rebuilds the goal query of getdata_GridControl1 for the report. Here goals not completed
         ' get an empty success column instead of their status. The report's SqlDataSource runs the
         ' query text itself.
-        Dim frm_preview As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm_preview As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
 
         Dim date_start As Date = DateTimePicker1.Value
@@ -1691,8 +1691,8 @@ Public Class frm_target_week_Check
 
         ' ผูกข้อมูลรายงาน
         Report1.DataSource = sqlDataSource1
-        frm_preview.ReportViewer1.ReportSource = Report1
-        frm_preview.ReportViewer1.RefreshReport()
+        frm_preview.ReportViewer_PrintPreview.ReportSource = Report1
+        frm_preview.ReportViewer_PrintPreview.RefreshReport()
 
         ' เปิดฟอร์มแสดงรายงาน
         frm_preview.ShowDialog()
@@ -1704,7 +1704,7 @@ Public Class frm_target_week_Check
         ' Prints tasks of every goal in the date range the user may see, not only the selected
         ' goal. It reuses SearchControl1's text, matched against detail, goal name and group, and
         ' the task status filter. Tasks are picked by date_start.
-        Dim frm_preview As frm_Print_Preview = My.Forms.frm_Print_Preview
+        Dim frm_preview As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
         Cursor.Current = Cursors.WaitCursor
         Dim date_start As Date = DateTimePicker1.Value
         Dim date_end As Date = DateTimePicker2.Value
@@ -1802,8 +1802,8 @@ Public Class frm_target_week_Check
 
         ' ผูกข้อมูลรายงาน
         Report1.DataSource = sqlDataSource1
-        frm_preview.ReportViewer1.ReportSource = Report1
-        frm_preview.ReportViewer1.RefreshReport()
+        frm_preview.ReportViewer_PrintPreview.ReportSource = Report1
+        frm_preview.ReportViewer_PrintPreview.RefreshReport()
 
         ' เปิดฟอร์มแสดงรายงาน
         frm_preview.ShowDialog()

@@ -1,0 +1,62 @@
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the SQL Server stand-in (stubs/SqlServer) on a fresh catalog, points the program's
+''' *_Control settings at it, and runs the program's forms on one UI thread with a message loop.
+''' </summary>
+Public Class AppFixture
+    Implements IDisposable
+
+    Public Const Port As Integer = 14339
+    Private ReadOnly server As Process
+
+    Public Sub New()
+        Dim root = RepoRoot()
+        Dim data = Path.Combine(Path.GetTempPath(), "elvovio-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(data)
+        Dim dll = Environment.GetEnvironmentVariable("ELVO_SQLSERVER")
+        If String.IsNullOrEmpty(dll) Then dll = Path.Combine(root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")
+        Dim psi As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --data ""{2}"" --schema ""{3}""", dll, Port, data, Path.Combine(root, "src", "Database", "Schema.sql")))
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        server = Process.Start(psi)
+        Dim line As String
+        Do
+            line = server.StandardOutput.ReadLine()
+            If line Is Nothing Then Throw New InvalidOperationException("SQL Server stand-in did not start")
+        Loop Until line.StartsWith("listening")
+        server.StandardOutput.BaseStream.CopyToAsync(Stream.Null)
+
+        With ElvoVio._0._0.My.MySettings.Default
+            .Swicht_ConnectionString_Control = "Server"
+            .ServerName_Cn_Control = "127.0.0.1," & Port
+            .Databass_Cn_Control = "ElvoVio"
+            .UserName_Cn_Control = "sa"
+            .Password_Cn_Control = "test"
+        End With
+        Ui.Start()
+    End Sub
+
+    Private Shared Function RepoRoot() As String
+        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until d Is Nothing OrElse Directory.Exists(Path.Combine(d.FullName, "stubs"))
+            d = d.Parent
+        Loop
+        Return d.FullName
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            server.Kill()
+        Catch
+        End Try
+    End Sub
+End Class
+
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class

@@ -1,0 +1,26 @@
+<Collection("App")>
+Public Class LoginTests
+    Public Sub New(app As AppFixture)
+    End Sub
+
+    <Fact>
+    Public Sub Login_with_empty_password_shows_the_programs_error()
+        Dim login = Ui.Run(Function()
+                               Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
+                               f.Show()
+                               Return f
+                           End Function)
+        Ui.WaitFor(Function(f) f Is login AndAlso f.Visible)
+        ' frm_Login's Load checks the vendor's server and LocalDB; answer what it asks.
+        Dim until = DateTime.Now.AddSeconds(30)
+        Do Until Ui.Run(Function() login.Btn_login.Enabled) OrElse DateTime.Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Ui.Run(Sub()
+                   login.Txt_username1.Text = ""
+                   login.Txt_password1.Text = ""
+               End Sub)
+        Ui.Post(Sub() login.Btn_login.PerformClick())
+        Assert.Equal("กรุณากรอก Password !", Ui.AnswerMessage())
+    End Sub
+End Class
