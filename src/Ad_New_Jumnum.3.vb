@@ -28,7 +28,7 @@ Partial Public Class Ad_New_Jumnum
         End If
         ' An empty setting selects Cn, and any other value selects Cn2. Every save here makes the
         ' same choice.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -110,7 +110,7 @@ Partial Public Class Ad_New_Jumnum
         connect()
 
         Dim sqlConnection1 As SqlConnection
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlConnection1 = Cn
         Else
             sqlConnection1 = Cn2
@@ -307,7 +307,7 @@ Partial Public Class Ad_New_Jumnum
             connect()
             Sql = "insert into tb_Jumnum_Sub (Bil_ID, Level_ID,Date_Service,Date_Start,Date_END,Qty_Day,Alert_Day,EM_Money,Prd_Price,Persen_Price,Prd_Price_Next,Bath_Day,Status,Remark,Over_Day,Total_Price,Qty_Line_Post,Shop_ID,Over_day_Bath,Dok_Bath,Qty_Gmail_Post) values(@Bil_ID, @Level_ID,@Date_Service,@Date_Start,@Date_END,@Qty_Day,@Alert_Day,@EM_Money,@Prd_Price,@Persen_Price,@Prd_Price_Next,@Bath_Day,@Status,@Remark,@Over_Day,@Total_Price,@Qty_Line_Post,@Shop_ID,@Over_day_Bath,@Dok_Bath,@Qty_Gmail_Post)"
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -173,7 +173,7 @@ Partial Public Class Ad_New_Jumnum
                 Sql = "Update tb_Jumnum SET Date_Bil=@Date_Bil,Cus_ID=@Cus_ID,Prd_ID=@Prd_ID,Prd_IMEI=@Prd_IMEI,Prd_Name=@Prd_Name,Prd_Bran=@Prd_Bran,Prd_Type=@Prd_Type,Prd_Wieth=@Prd_Wieth,Prd_Stock=@Prd_Stock,Prd_Remark=@Prd_Remark, Prd_image=@Prd_image ,EM_Name=@EM_Name,EM_Name2=@EM_Name2,Bil_type_Dok=@Bil_type_Dok,Bil_type_pay=@Bil_type_pay,Bil_type_pay_bath=@Bil_type_pay_bath Where Bil_ID=@Bil_ID AND Shop_ID=@Shop_ID"
             End If
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -235,7 +235,7 @@ Partial Public Class Ad_New_Jumnum
             Else
                 connect()
                 Sql = "Update Tb_Jumnum_Sub Set Qty_Day=@Qty_Day,Persen_Price=@Persen_Price,Bath_Day=@Bath_Day,Alert_Day=@Alert_Day Where Bil_ID=@Bil_ID AND Shop_ID=@Shop_ID AND Status='ขายฝาก'"
-                If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -271,7 +271,7 @@ Partial Public Class Ad_New_Jumnum
         End If
         connect()
         Sql = "Update Tb_Jumnum_Sub Set Status=@Status Where Bil_ID=@Bil_ID AND Shop_ID=@Shop_ID AND Status='ขายฝาก'"
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -314,7 +314,7 @@ Partial Public Class Ad_New_Jumnum
         If String.IsNullOrEmpty(Password) Then Exit Sub
         If connect() = False Then Exit Sub
 
-        Dim Conn_Use As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Jumnum = "", Cn, Cn2)
+        Dim Conn_Use As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
         Dim Tran As SqlClient.SqlTransaction = Conn_Use.BeginTransaction()
 
         Try

@@ -18,7 +18,7 @@ Partial Public Class Ad_New_Jumnum
     Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ColumnHeader20 As ColumnHeader
     Friend WithEvents ColumnHeader21 As ColumnHeader
-    Friend WithEvents Txt_Prd_Remark As TextBox
+    Friend WithEvents Txt_Prd_Remark As System.Windows.Forms.TextBox
 
 #Region "Declare"
 

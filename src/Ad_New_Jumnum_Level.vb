@@ -322,7 +322,7 @@ Public Class Ad_New_Jumnum_Level
                         M_cd.Sql = "Update Tb_Jumnum_Sub Set Date_Service=@Date_Service,Remark=@Remark,EM_Money=@EM_Money,Status=@Status, Over_Day=@Over_Day, Total_Price=@Total_Price,Over_day_Bath=@Over_day_Bath,Dok_Bath=@Dok_Bath,DateTime_at=@DateTime_at,Orther_detail=@Orther_detail,Orther_bath=@Orther_bath Where Bil_ID =@Bil_ID AND Shop_ID =@Shop_ID AND Level_ID =@Level_ID"
                         ' An empty Swicht_ConnectionString_Jumnum setting selects Cn; any other
                         ' value selects Cn2. Bil_Command applies the same rule.
-                        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -383,7 +383,7 @@ Public Class Ad_New_Jumnum_Level
                     ' Edit rewrites the current level's dates, rates and amounts. It uses
                     ' txt_Count_Level_ID as is, with no minus one.
                     M_cd.Sql = "Update Tb_Jumnum_Sub Set Date_Service=@Date_Service,Date_Start=@Date_Start,Date_END=@Date_END,Qty_Day=@Qty_Day,Alert_Day=@Alert_Day,Prd_Price=@Prd_Price,Persen_Price=@Persen_Price,Prd_Price_Next=@Prd_Price_Next,Remark=@Remark,EM_Money=@EM_Money,Status=@Status,Over_Day=@Over_Day,Over_day_Bath=@Over_day_Bath, Total_Price=@Total_Price, Dok_Bath=@Dok_Bath,DateTime_at=@DateTime_at,Orther_detail=@Orther_detail,Orther_bath=@Orther_bath Where Bil_ID =@Bil_ID AND Level_ID =@Level_ID AND Shop_ID =@Shop_ID"
-                    If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -447,7 +447,7 @@ Public Class Ad_New_Jumnum_Level
                     If Bil_Scalar(.txt_Bil_ID.Text) > 0 Then
                         M_cd.connect()
                         M_cd.Sql = "Update Tb_Jumnum_Sub Set Date_Service=@Date_Service,Remark=@Remark,EM_Money=@EM_Money,Status=@Status,Over_Day=@Over_Day,Over_day_Bath=@Over_day_Bath, Total_Price=@Total_Price, Dok_Bath=@Dok_Bath,DateTime_at=@DateTime_at,Orther_detail=@Orther_detail,Orther_bath=@Orther_bath Where Bil_ID =@Bil_ID AND Level_ID =@Level_ID AND Shop_ID =@Shop_ID"
-                        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -930,7 +930,7 @@ Public Class Ad_New_Jumnum_Level
     Private Function Bil_Command(ByVal bilID As String) As SqlClient.SqlCommand
         M_cd.connect()
         Dim cmd As SqlClient.SqlCommand
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -135,7 +135,7 @@ Public Class Ad_New_Jumnum_Price
 
         ' An empty Swicht_ConnectionString_Jumnum writes through Cn, otherwise through Cn2. The
         ' other writes here use the same choice.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -340,7 +340,7 @@ Public Class Ad_New_Jumnum_Price
             ' an error is shown and the form stays open.
             M_cd.Sql = "update tb_Jumnum_Prd_List set Code_ID=@Code_ID Where Prd_Group=@Prd_Group"
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -399,7 +399,7 @@ Public Class Ad_New_Jumnum_Price
         M_cd.connect()
         M_cd.Sql = "update tb_Jumnum_Price set Name=@Name,Qty_Day=@Qty_Day,Persen_Price=@Persen_Price,Bath_Day=@Bath_Day,Type_Dok=@Type_Dok,Type_pay=@Type_pay where Code_ID=@Code_ID"
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -140,7 +140,7 @@ Public Class Ad_New_Jumnum_Product
         Try
             M_cd.connect()
             M_cd.Sql = "INSERT INTO tb_Jumnum_Prd_List (Prd_Type, Prd_Bran, Prd_Name, Prd_Group, Code_ID) VALUES (@Prd_Type, @Prd_Bran, @Prd_Name, @Prd_Group, @Code_ID)"
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -185,7 +185,7 @@ Public Class Ad_New_Jumnum_Product
             M_cd.connect()
             ' Uses the same connection rule as the insert: an empty Swicht_ConnectionString_Jumnum
             ' means Cn, otherwise Cn2. All three places must agree.
-            Dim connection As System.Data.SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Jumnum = "", M_cd.Cn, M_cd.Cn2)
+            Dim connection As System.Data.SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             Using countCmd As New SqlCommand(
                 "SELECT COUNT(*) FROM tb_Jumnum_Prd_List " &
                 "WHERE LTRIM(RTRIM(Prd_Group))=@Prd_Group " &
@@ -207,7 +207,7 @@ Public Class Ad_New_Jumnum_Product
 
     Private Function GetGroupCodeId(groupName As String) As String
         Try
-            Dim connection As System.Data.SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Jumnum = "", M_cd.Cn, M_cd.Cn2)
+            Dim connection As System.Data.SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             Using codeCmd As New SqlCommand(
                 "SELECT TOP 1 ISNULL(Code_ID, '') FROM tb_Jumnum_Prd_List " &
                 "WHERE LTRIM(RTRIM(Prd_Group))=@Prd_Group AND ISNULL(LTRIM(RTRIM(Code_ID)), '')<>''",

@@ -60,7 +60,7 @@ Public Class Ad_New_Service_Product
         Cursor.Current = Cursors.WaitCursor
         M_cd.Sql = "insert into tb_Myservice_Prd_List (Prd_Type,Prd_Bran,Prd_Name) values(@Prd_Type,@Prd_Bran,@Prd_Name)"
         ' An empty connection-string setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -128,7 +128,7 @@ Public Class CamCapture
 
                     originalImage = System.Drawing.Image.FromStream(msg)
                     Dim resizedImage As Image = originalImage
-                    .PictureBox1.Image = M_gn.ResizeImage(originalImage, 500, 500)
+                    .PictureBox1.Image = M_upload_image_videos.ResizeImage(originalImage, 500, 500)
                 Catch ex As Exception
                 End Try
                 .Check_Open_Btn_Pic()
@@ -145,7 +145,7 @@ Public Class CamCapture
 
                     originalImage = System.Drawing.Image.FromStream(msg)
                     Dim resizedImage As Image = originalImage
-                    .PictureBox1.Image = M_gn.ResizeImage(originalImage, 500, 500)
+                    .PictureBox1.Image = M_upload_image_videos.ResizeImage(originalImage, 500, 500)
                 Catch ex As Exception
                 End Try
                 .Check_Open_Btn_Pic()
@@ -162,7 +162,7 @@ Public Class CamCapture
 
                     originalImage = System.Drawing.Image.FromStream(msg)
                     Dim resizedImage As Image = originalImage
-                    .PictureBox1.Image = M_gn.ResizeImage(originalImage, 500, 500)
+                    .PictureBox1.Image = M_upload_image_videos.ResizeImage(originalImage, 500, 500)
                 Catch ex As Exception
                 End Try
                 .Check_Open_Btn_Pic()

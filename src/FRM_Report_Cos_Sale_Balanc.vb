@@ -391,7 +391,7 @@ Public Class frm_Report_Cos_Sale_Balanc
 
             ' An empty Swicht_ConnectionString_Stock setting selects Cn_Report; any other value
             ' selects Cn_Report2.
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Sqlsrc.ConnectionString = Cn_Report
                 Sqlsrc.SelectCommand = Sql
             Else

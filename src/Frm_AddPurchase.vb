@@ -8,7 +8,7 @@ Public Class Frm_AddPurchase
         Icon = My.Resources.Resources.Home_icon
         Get_Data()
         'เช็ค หรือ ยกเลิก  ของ ContextMenuStrip1
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
 
         Dim dsUseraccount As DataTable = cmd_excuteTeDataTable()
 
@@ -154,7 +154,7 @@ Public Class Frm_AddPurchase
         Sql = "insert into TB_AddPurchase (RowsID,AD_ID,AD_ad1,AD_ad2,AD_ad3,AD_ad4,AD_ad5,AD_ad6,AD_ad7,AD_Post_ID) values(@RowsID,@AD_ID,@AD_ad1,@AD_ad2,@AD_ad3,@AD_ad4,@AD_ad5,@AD_ad6,@AD_ad7,@AD_Post_ID)"
 
         ' An empty Swicht_ConnectionString_Agreement selects Cn, and any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
 
@@ -196,7 +196,7 @@ Public Class Frm_AddPurchase
         ' RowsID and AD_ID are never changed here. The row is found by AD_ID, and txt_ID is
         ' disabled while editing so that key stays fixed.
         Sql = "Update TB_AddPurchase Set AD_ad1=@AD_ad1,AD_ad2=@AD_ad2,AD_ad3=@AD_ad3,AD_ad4=@AD_ad4,AD_ad5=@AD_ad5,AD_ad6=@AD_ad6,AD_ad7=@AD_ad7,AD_Post_ID=@AD_Post_ID Where AD_ID=@AD_ID"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
 
@@ -429,7 +429,7 @@ Public Class Frm_AddPurchase
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         If ListView1.SelectedItems.Count > 0 Then
             'เช็ค หรือ ยกเลิก  ของ ContextMenuStrip1
-            Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+            Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
 
             Dim dsUseraccount As DataTable = cmd_excuteTeDataTable()
 

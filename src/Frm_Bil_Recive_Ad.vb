@@ -51,8 +51,8 @@ Public Class frm_Bil_Recive_Ad
         ' An empty switch setting means the shared Cn connection string is used. Otherwise the
         ' connection is built from the smartphone settings. Each edit step opens its own
         ' connection.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then Return Cn.ConnectionString
-        Dim builder As New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Smartphone, .InitialCatalog = My.Settings.Databass_Cn_Smartphone, .UserID = My.Settings.UserName_Cn_Smartphone, .Password = My.Settings.Password_Cn_Smartphone}
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return Cn.ConnectionString
+        Dim builder As New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Control, .InitialCatalog = My.Settings.Databass_Cn_Control, .UserID = My.Settings.UserName_Cn_Control, .Password = My.Settings.Password_Cn_Control}
         Return builder.ConnectionString
     End Function
 
@@ -472,7 +472,7 @@ Public Class frm_Bil_Recive_Ad
     Private Sub frm_Bil_Recive_Ad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
 
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dtt As DataTable = cmd_excuteTeDataTable()
         ' Chk_12 = "1" lets the user choose the shop. Any other value locks the shop box.
         If dtt.Rows(0)("Chk_12") = "1" Then
@@ -826,7 +826,7 @@ Public Class frm_Bil_Recive_Ad
         ' RowsID comes from the last number generated. Amounts are parsed from the formatted
         ' display textboxes.
         Sql = "insert into TB_Bil_RCV (RowsID,Bil_Shop_ID,Bil_Date,Bil_ID,Bil_DL_ID,Bil_EM1,Bil_EM2,Bil_Remark,Bil_Status,Bil_Vat_Type,Bil_T_Qty,Bil_T_PriceC,Bil_Discount,Bil_T_PriceCNext,Bil_T_PriceCExvat,Bil_Vat,Bil_T_PriceCNext_Vat) values(@RowsID,@Bil_Shop_ID,@Bil_Date,@Bil_ID,@Bil_DL_ID,@Bil_EM1,@Bil_EM2,@Bil_Remark,@Bil_Status,@Bil_Vat_Type,@Bil_T_Qty,@Bil_T_PriceC,@Bil_Discount,@Bil_T_PriceCNext,@Bil_T_PriceCExvat,@Bil_Vat, @Bil_T_PriceCNext_Vat)"
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -891,7 +891,7 @@ Public Class frm_Bil_Recive_Ad
                     Dim BilS_PriceC = CDbl(ListView1.Items(v).SubItems(5).Text)
                     connect()
                     Sql = "insert into TB_BilS_in_Out (BilS_Shop_ID,BilS_ID,BilS_Prd_ID,BilS_SN,BilS_PriceC,BilS_Qty_in) values(@BilS_Shop_ID,@BilS_ID,@BilS_Prd_ID,@BilS_SN,@BilS_PriceC,@BilS_Qty_in)"
-                    If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -928,7 +928,7 @@ Public Class frm_Bil_Recive_Ad
 
                     connect()
                     Sql = "insert into TB_BilS_in_Out (BilS_Shop_ID,BilS_ID,BilS_Prd_ID,BilS_SN,BilS_PriceC,BilS_Qty_in) values(@BilS_Shop_ID,@BilS_ID,@BilS_Prd_ID,@BilS_SN,@BilS_PriceC,@BilS_Qty_in)"
-                    If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -961,7 +961,7 @@ Public Class frm_Bil_Recive_Ad
 
                     connect()
                     Sql = "insert into TB_Product_SN (PSN_Shop_ID,PSN_P_ID,PSN_SN,PSN_Status) values(@PSN_Shop_ID,@PSN_P_ID,@PSN_SN,@PSN_Status)"
-                    If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -1015,7 +1015,7 @@ Public Class frm_Bil_Recive_Ad
 
         Dim report As New Report_Print_Preview_RCV
 
-        Dim DT = M_Print_Serial.ReadSerialPrintData(sqlText, "BilS_Qty_in", "BilS_PriceC", "@bill", Txt_Bil_ID.Text.Trim(), "@actor", Frm_main.StatusLbl_Username.Text)
+        Dim DT = M_Print_Serial.ReadSerialPrintData(sqlText, "BilS_Qty_in", "BilS_PriceC", "@bill", Txt_Bil_ID.Text.Trim(), "@actor", Frm_main.Lbl_Username.Text)
         report.DataSource = DT
 
         frm_Repot_Print_Preview.ReportViewer_PrintPreview.ReportSource = report

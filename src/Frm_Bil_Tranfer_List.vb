@@ -5,7 +5,7 @@ Public Class frm_Bil_Tranfer_List
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
         '--------------------- SHOP-----------------
-        Dim dtm As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.StatusLbl_Username.Text)
+        Dim dtm As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.Lbl_Username.Text)
         ' The user row must exist. Rows(0) on an empty table throws.
         Chk_12 = dtm.Rows(0)("Chk_12").ToString
         Chk_15 = dtm.Rows(0)("Chk_15").ToString
@@ -56,14 +56,14 @@ Public Class frm_Bil_Tranfer_List
             ' The helper takes no query argument, so Sql must be set right before each call.
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_1)
-            .Txt_EM_1.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_1.Text = Frm_main.Lbl_User_Ful_Name.Text
             .Txt_EM_2.Items.Clear()
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_2)
-            .Txt_EM_2.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_2.Text = Frm_main.Lbl_User_Ful_Name.Text
             '------------------------- EM---------------------------
 
-            Dim dt4 As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.StatusLbl_Username.Text)
+            Dim dt4 As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.Lbl_Username.Text)
             If dt4.Rows(0)("Chk_12") = "1" Then
                 .Txt_Shop_ID1.Enabled = True
             Else
@@ -325,7 +325,7 @@ INNER JOIN dbo.tb_Shop AS TSH ON TTF.Bil_Shop_ID1 = TSH.Shop_ID INNER JOIN dbo.t
                     End Try
 
                     '------------------------ Chk ----------------------------
-                    Dim dt As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.StatusLbl_Username.Text)
+                    Dim dt As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.Lbl_Username.Text)
                     ' The edit right is read afresh on each opening, so a change to it applies
                     ' without reopening the form.
                     If dt.Rows(0)("Chk_11") = "1" Then
@@ -376,7 +376,7 @@ INNER JOIN dbo.tb_Shop AS TSH ON TTF.Bil_Shop_ID1 = TSH.Shop_ID INNER JOIN dbo.t
     Friend Shared Function BuildTransferReport(ByVal bill As String, Optional ByVal receipt As Boolean = False) As Print_Preview_TRF
         If String.IsNullOrWhiteSpace(bill) Then Throw New InvalidOperationException("กรุณาระบุเลขใบโอน")
 
-        Dim actor As String = Frm_main.StatusLbl_Username.Text
+        Dim actor As String = Frm_main.Lbl_Username.Text
         Dim head As DataTable = ClaimQuery("SELECT Bil_Shop_ID1,Bil_Shop_ID2 FROM TB_Bil_Tranfer WHERE Bil_ID=@bill", "@bill", bill.Trim())
         ' A count other than 1 covers both a missing bill and a duplicate bill ID.
         If head.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบใบโอน หรือเลขใบโอนซ้ำ กรุณาตรวจสอบ")

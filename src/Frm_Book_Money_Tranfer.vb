@@ -126,7 +126,7 @@ Public Class frm_Book_Money_Tranfer
         M_cd.Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Unit,Username,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Unit,@Username,@Bill_Status)"
         ' An empty CN_Type uses Cn, anything else uses Cn2. Both inserts make the same choice, so
         ' they go to the same connection.
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -181,7 +181,7 @@ Public Class frm_Book_Money_Tranfer
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         M_cd.connect()
         M_cd.Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Unit,Username,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Unit,@Username,@Bill_Status)"
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -21,7 +21,7 @@ Public Class Frm_Book_Name
     ''' </summary>
     Private Sub Prepare_Command()
         connect()
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then  ' แบบ  ใช้ ConnectionString กลาง
+        If My.Settings.Swicht_ConnectionString_Control = "" Then  ' แบบ  ใช้ ConnectionString กลาง
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else      'แบบอิสระ
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -74,14 +74,14 @@ Public Class Frm_Book_Name
             connect()
             Sql = "insert into TB_Book_Bank(Shop_ID,Book_ID,Book_Name,Book_Bank,Book_Control,Book_Remark) values(@Shop_ID,@Book_ID,@Book_Name,@Book_Bank,@Book_Control,@Book_Remark)"
 
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then  ' แบบ  ใช้ ConnectionString กลาง
+            If My.Settings.Swicht_ConnectionString_Control = "" Then  ' แบบ  ใช้ ConnectionString กลาง
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else      'แบบอิสระ
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Book_ID", Txt_BookID.Text)
             cmd.Parameters.AddWithValue("Book_Name", Txt_BookName.Text)
             cmd.Parameters.AddWithValue("Book_Bank", Combo_BookBank.Text)
@@ -114,14 +114,14 @@ Public Class Frm_Book_Name
             ' duplicates only when adding.
             Sql = "Update TB_Book_Bank Set Book_Name=@Book_Name, Book_Bank=@Book_Bank,Book_Control=@Book_Control,Book_Remark=@Book_Remark Where Shop_ID=@Shop_ID AND Book_ID=@Book_ID "
 
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then  ' แบบ  ใช้ ConnectionString กลาง
+            If My.Settings.Swicht_ConnectionString_Control = "" Then  ' แบบ  ใช้ ConnectionString กลาง
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else      'แบบอิสระ
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Book_ID", Txt_BookID.Text)
             cmd.Parameters.AddWithValue("Book_Name", Txt_BookName.Text)
             cmd.Parameters.AddWithValue("Book_Bank", Combo_BookBank.Text)
@@ -169,7 +169,7 @@ Public Class Frm_Book_Name
                 "select TB.Book_ID, TB.Book_Name,TB.Book_Bank,TB.Book_Control,TB.Book_Remark, SUM(isnull(TBS.RCV,0))as RCV , SUM(isnull(TBS.Pay,0))as PAY, SUM(isnull(TBS.Balanc,0))as Balanc from TB_Book_Bank TB left join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TB.Shop_ID=@Shop_ID" &
                 " GROUP BY TB.Book_ID, TB.Book_Name,TB.Book_Bank ,TB.Book_Control,TB.Book_Remark Order By TB.Book_Name ASC")
             Prepare_Command()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
             Dim dt As New DataTable
             Dim da As New SqlClient.SqlDataAdapter(cmd)
@@ -290,7 +290,7 @@ Public Class Frm_Book_Name
         Try
             Sql = "delete from TB_Book_Bank Where Shop_ID=@Shop_ID And Book_ID=@Book_ID"
             Prepare_Command()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Book_ID", If(Book_ID, ""))
 
 
@@ -324,7 +324,7 @@ Public Class Frm_Book_Name
 
         Sql = "select count (Book_ID) from TB_Book_Bank_Sub where Shop_ID=@Shop_ID And Book_ID=@Book_ID"
         Prepare_Command()
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         cmd.Parameters.AddWithValue("Book_ID", If(Book_ID, ""))
         If cmd.ExecuteScalar() > 0 Then
             Btn_Del1.Enabled = False

@@ -441,7 +441,7 @@ Public Class frm_Calendar
             .DateTimePicker2.Value = Date_Onclick
             ' The list is filled for the chosen day before the main form opens it.
             .Search_Data_Datagridview1()
-            Frm_main.Openfrm_Save_MoneyList()
+            Frm_main.showform(frm_Save_Money_List)
         End With
     End Sub
 

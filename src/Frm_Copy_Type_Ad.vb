@@ -84,7 +84,7 @@ Public Class Frm_Copy_Type_Ad
         connect()
         sql = "insert into TB_Type (RowsID,TY_ID,TY_Name,TY_Title) values(@RowsID,@TY_ID,@TY_Name,@TY_Title)"
         ' An empty setting sends the command through cn; any other value sends it through cn2.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, cn2)
@@ -107,7 +107,7 @@ Public Class Frm_Copy_Type_Ad
                 Try
                     connect()
                     sql = "insert into TB_Type_Sub (TY_ID,TYS_ID,TYS_Detail) values(@TY_ID,@TYS_ID,@TYS_Detail)"
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, cn2)

@@ -178,7 +178,7 @@ Public Class Frm_EM_Sale_Ad
         End If
         ' The connection is Cn when the setting is empty and Cn2 otherwise. Update_Table uses the
         ' same rule.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
 
         Else
@@ -228,7 +228,7 @@ Public Class Frm_EM_Sale_Ad
         M_cd.cmd.Parameters.AddWithValue("EM_Birthday", M_gn.GetdateStart(DateTime1_Brithday.Value))
         ' Shop_ID comes from the main window's status label. Update_Table also filters on it, so
         ' an edit only touches a row of the current shop.
-        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         ' ExecuteNonQuery returns the number of rows affected. On 0 the fields are kept so the
         ' user can retry.
         If M_cd.cmd.ExecuteNonQuery = 0 Then
@@ -241,7 +241,7 @@ Public Class Frm_EM_Sale_Ad
 
             ' The list is reloaded only while it is open.
             If frm_Customer_List.Visible = True Then
-                frm_Customer_List.Search_Data()
+                frm_Customer_List.Get_Data_To_GridView1()
             End If
         End If
     End Sub
@@ -257,7 +257,7 @@ Public Class Frm_EM_Sale_Ad
         Else
             M_cd.Sql = "Update TB_Emproyee Set EM_Name=@EM_Name, EM_Phone=@EM_Phone, EM_Email=@EM_Email, EM_Pic=@EM_Pic, EM_Smart_ID=@EM_Smart_ID,EM_ad1=@EM_ad1,EM_ad2=@EM_ad2,EM_ad3=@EM_ad3,EM_ad4=@EM_ad4,EM_ad5=@EM_ad5,EM_ad6=@EM_ad6,EM_ad7=@EM_ad7,EM_Post_ID=@EM_Post_ID,EM_Birthday=@EM_Birthday Where EM_ID=@EM_ID And Shop_ID=@Shop_ID"
         End If
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
 
         Else
@@ -296,7 +296,7 @@ Public Class Frm_EM_Sale_Ad
         M_cd.cmd.Parameters.AddWithValue("EM_ad7", Txt_Add7.Text)
         M_cd.cmd.Parameters.AddWithValue("EM_Post_ID", Txt_Post_ID.Text)
         M_cd.cmd.Parameters.AddWithValue("EM_Birthday", M_gn.GetdateStart(DateTime1_Brithday.Value))
-        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         ' Zero rows means no row has this code in the current shop.
         If M_cd.cmd.ExecuteNonQuery = 0 Then
             M_cd.msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -306,7 +306,7 @@ Public Class Frm_EM_Sale_Ad
             Clear_TextBox()
 
             If frm_Customer_List.Visible = True Then
-                frm_Customer_List.Search_Data()
+                frm_Customer_List.Get_Data_To_GridView1()
             End If
         End If
     End Sub

@@ -41,7 +41,7 @@ Public Class Frm_EM_Sale_List
         ' AND binds tighter than OR, so this matches rows of the current shop whose EM_ID or
         ' EM_Name contains the search text. That is why the shop filter is repeated in both
         ' branches. An empty box gives '%%' and lists up to 100 rows of the shop.
-        Sql = String.Format("select TOP(100) EM_ID,EM_Name,EM_ad1,EM_ad2,EM_ad3,EM_ad4,EM_ad5,EM_ad6,EM_ad7,EM_Phone" & " from TB_Emproyee " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EM_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EM_Name like '%" & Sql_Text(txt_Search.Text) & "%'")
+        Sql = String.Format("select TOP(100) EM_ID,EM_Name,EM_ad1,EM_ad2,EM_ad3,EM_ad4,EM_ad5,EM_ad6,EM_ad7,EM_Phone" & " from TB_Emproyee " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EM_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EM_Name like '%" & Sql_Text(txt_Search.Text) & "%'")
         Dim dt As DataTable = cmd_excuteTeDataTable()
 
         ListView1.Items.Clear()
@@ -80,7 +80,7 @@ Public Class Frm_EM_Sale_List
             Dim abc As Integer = ListView1.FocusedItem.Index
             Dim Code As [String] = ListView1.Items(abc).SubItems(1).Text
             With Frm_EM_Sale_Ad
-                Sql = "select * from TB_Emproyee " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EM_ID='" & Sql_Text(Code) & "'"
+                Sql = "select * from TB_Emproyee " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EM_ID='" & Sql_Text(Code) & "'"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
                 .txt_ID.Text = dt.Rows(0).Item("EM_ID").ToString : .txt_Name_Last.Text = dt.Rows(0).Item("EM_Name").ToString : .Txt_SmartCard_ID.Text = dt.Rows(0).Item("EM_Smart_ID").ToString : .Txt_Add1.Text = dt.Rows(0).Item("EM_ad1").ToString : .Txt_Add2.Text = dt.Rows(0).Item("EM_ad2").ToString : .Txt_Add3.Text = dt.Rows(0).Item("EM_ad3").ToString : .Txt_Add4.Text = dt.Rows(0).Item("EM_ad4").ToString : .Txt_Add5.Text = dt.Rows(0).Item("EM_ad5").ToString : .Txt_Add6.Text = dt.Rows(0).Item("EM_ad6").ToString : .Txt_Add7.Text = dt.Rows(0).Item("EM_ad7").ToString : .txt_Phone.Text = dt.Rows(0).Item("EM_Phone").ToString : .txt_Email.Text = dt.Rows(0).Item("EM_Email").ToString : .Txt_Post_ID.Text = dt.Rows(0).Item("EM_Post_ID").ToString : .DateTime1_Brithday.Value = CDate(dt.Rows(0).Item("EM_Birthday").ToString)
                 ' Cleared first so a photo from a previously opened record is not left showing
@@ -100,7 +100,7 @@ Public Class Frm_EM_Sale_List
                 .Btn_Select_Open.Enabled = False
 
                 .btn_Save.Text = "แก้ใขข้อมูล" : .btn_Save.ForeColor = Color.Red
-                Sql = "select * from tb_User_Account " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim dt_ As DataTable = cmd_excuteTeDataTable()
                 ' Chk_12 = "1" on the current user's account is the same flag that enables Delete
                 ' in the context menu.
@@ -121,7 +121,7 @@ Public Class Frm_EM_Sale_List
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         If ListView1.SelectedItems.Count > 0 Then
-            Sql = "select * from tb_User_Account " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+            Sql = "select * from tb_User_Account " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
             Dim dt_ As DataTable = cmd_excuteTeDataTable()
             If dt_.Rows(0).Item("Chk_12") = "1" Then : Btn_Delete.Enabled = True
             Else : Btn_Delete.Enabled = False
@@ -145,22 +145,22 @@ Public Class Frm_EM_Sale_List
             ' The four checks run before the confirmation so the user is not asked to confirm a
             ' delete that would be refused. Any reference as first or second sale ID in either
             ' guarantee table blocks it.
-            Sql = "select count (*) from TB_Guarantee " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Gur_SaleID='" & Sql_Text(Code) & "'"
+            Sql = "select count (*) from TB_Guarantee " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Gur_SaleID='" & Sql_Text(Code) & "'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ข้อมูลนี้ถูกนำเอาไปใช้ ทำสัญญาค้ำประกันแล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
                 Return
             End If
-            Sql = "select count (*) from TB_Guarantee_Ful " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GF_SaleID='" & Sql_Text(Code) & "'"
+            Sql = "select count (*) from TB_Guarantee_Ful " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GF_SaleID='" & Sql_Text(Code) & "'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ข้อมูลนี้ถูกนำเอาไปใช้ ทำสัญญาชื้อขายแล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
                 Return
             End If
-            Sql = "select count (*) from TB_Guarantee " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Gur_SaleID2='" & Sql_Text(Code) & "'"
+            Sql = "select count (*) from TB_Guarantee " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Gur_SaleID2='" & Sql_Text(Code) & "'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ข้อมูลนี้ถูกนำเอาไปใช้ พยานสัญญาค้ำประกันแล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
                 Return
             End If
-            Sql = "select count (*) from TB_Guarantee_Ful " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GF_SaleID2='" & Sql_Text(Code) & "'"
+            Sql = "select count (*) from TB_Guarantee_Ful " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GF_SaleID2='" & Sql_Text(Code) & "'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ข้อมูลนี้ถูกนำเอาไปใช้ พยานสัญญาชื้อขายแล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
                 Return
@@ -170,7 +170,7 @@ Public Class Frm_EM_Sale_List
                 Return
             End If
 
-            Sql = "delete from TB_Emproyee " & "Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EM_ID = '" & Sql_Text(Code) & "'"
+            Sql = "delete from TB_Emproyee " & "Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EM_ID = '" & Sql_Text(Code) & "'"
 
             ' Zero rows affected means nothing matched this shop and ID. The list is then not
             ' refreshed.

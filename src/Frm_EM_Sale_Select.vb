@@ -34,7 +34,7 @@ Public Class Frm_Em_Sale_Select
 
     Friend Sub Search_Data()
         ' Single quotes are doubled because both values go inside quoted SQL literals.
-        Dim Shop_ID As String = Frm_main.StatusLbl_ShopID.Text.Replace("'", "''")
+        Dim Shop_ID As String = Frm_main.Lbl_ShopID.Text.Replace("'", "''")
         Dim Search_Text As String = txt_Search.Text.Replace("'", "''")
         ' Each OR branch repeats the Shop_ID test because AND binds tighter than OR; dropping
         ' either would list other shops' staff. An empty search gives like '%%', which matches

@@ -8,18 +8,18 @@ Partial Public Class Frm_Gu_Ad
 
         ' Single quotes in the shop ID are doubled so the value stays inside its SQL literal. Each
         ' list shows the distinct values this shop has already used, in ascending order.
-        M_cd.Sql = "select Distinct GF_DokPersen from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_DokPersen ASC"
+        M_cd.Sql = "select Distinct GF_DokPersen from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_DokPersen ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_Dok_Persen)
-        M_cd.Sql = "select Distinct GF_Cycle from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Cycle ASC"
+        M_cd.Sql = "select Distinct GF_Cycle from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Cycle ASC"
         M_cd.cmd_excuteComboBoxAndListBox(ComboBox2_Cycle)
-        M_cd.Sql = "select Distinct GF_Amount_Day from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Amount_Day ASC"
+        M_cd.Sql = "select Distinct GF_Amount_Day from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Amount_Day ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo3_Amout_Day)
 
-        M_cd.Sql = "select Distinct GF_Channel from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Channel ASC"
+        M_cd.Sql = "select Distinct GF_Channel from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY GF_Channel ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_Channel)
 
         ' Only account books whose control is set for loan contracts are offered.
-        M_cd.Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
+        M_cd.Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_BookNameControl)
 
         ' Any non-empty setting value maximizes the window. An empty value leaves the designer
@@ -50,13 +50,13 @@ Partial Public Class Frm_Gu_Ad
         M_cd.Sql = "select * from tb_Setting"
         Dim dt1 As DataTable = M_cd.cmd_excuteTeDataTable
         Try
-            M_cd.Sql = "select count(RowsID) from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+            M_cd.Sql = "select count(RowsID) from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
             ' MAX over zero rows returns NULL, and adding 1 to it would fail. A shop with no
             ' contracts therefore takes this count check and starts at 000001 in the Else branch.
             If M_cd.cmd_excuteScalar > 0 Then
                 ' MAX(RowsID) is per shop, so numbering restarts for each shop. The date part
                 ' comes from the database server's clock, formatted with the 'TH' culture.
-                M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+                M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
                 Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
                 Dim YYMMDD As String = dt.Rows(0).Item("YYMMdd")
 
@@ -65,14 +65,14 @@ Partial Public Class Frm_Gu_Ad
                 RowsID = dt.Rows(0).Item("Maxid") + 1
                 ' The contract number takes the form ShopID/<Bil5><yyMMdd>/<six-digit sequence>,
                 ' with Bil5 read from the first row of tb_Setting.
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt1.Rows(0).Item("Bil5").ToString & YYMMDD & "/" & RowsID.ToString.PadLeft(6, "0"c)
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt1.Rows(0).Item("Bil5").ToString & YYMMDD & "/" & RowsID.ToString.PadLeft(6, "0"c)
 
             Else
                 RowsID = 1
                 M_cd.Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                 Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
                 Dim YYMMDD As String = dt.Rows(0).Item("YYMMdd")
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt1.Rows(0).Item("Bil5").ToString & YYMMDD & "/" & "000001"
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt1.Rows(0).Item("Bil5").ToString & YYMMDD & "/" & "000001"
             End If
         Catch ex As Exception
             M_cd.msg_error(" รันหมายเลขผิดพลาด !" & ex.Message, "ผิดพลาด")
@@ -165,7 +165,7 @@ Partial Public Class Frm_Gu_Ad
 
         ' Once any installment of this contract is marked paid, the schedule must not be rebuilt.
         ' The count is limited to this shop and this contract number.
-        M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว'"
+        M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว'"
         If M_cd.cmd_excuteScalar > 0 Then
             M_cd.msg_confirm("ไม่สามารถคำนวน งวดในการผ่อนชำระใหม่ได้ ! " & vbNewLine & vbNewLine & "เนื่องจากมีการ รับชำระค่างวดไปแล้ว", "แจ้งเตือน")
             Exit Sub

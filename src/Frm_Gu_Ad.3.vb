@@ -223,9 +223,9 @@ Partial Public Class Frm_Gu_Ad
 
             ' Caculator View Sum Data Row
 
-            Dim Sum_cycle_r As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 5))
-            Dim Sum_PPmt_All As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 6))
-            Dim Sum_Pmt_Total As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 7))
+            Dim Sum_cycle_r As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 5))
+            Dim Sum_PPmt_All As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 6))
+            Dim Sum_Pmt_Total As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 7))
 
             With DataGridView1
 
@@ -448,7 +448,7 @@ Partial Public Class Frm_Gu_Ad
         If btn_Save.Text = "บันทึกข้อมูล" Then
 
             ' #Insert
-            M_cd.Sql = "select count (*) from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+            M_cd.Sql = "select count (*) from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
 
             If M_cd.cmd_excuteScalar > 0 Then
                 M_cd.msg_confirm("รหัสซ้ำ คุณไม่สามารถเพิ่ม ID ซ้ำกันได้ !", "แจ้งเตือน")
@@ -461,11 +461,11 @@ Partial Public Class Frm_Gu_Ad
             If M_cd.confirm("คุณต้องการเพิ่มข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
             ' check ID Fast
-            M_cd.Sql = "select count (*) from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
+            M_cd.Sql = "select count (*) from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
 
             If M_cd.cmd_excuteScalar > 0 Then
 
-                M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt1 As DataTable = CType(M_cd.cmd_excuteTeDataTable, DataTable)
                 RowsID = dt1.Rows(0).Item("Maxid") + 1
             End If
@@ -480,7 +480,7 @@ Partial Public Class Frm_Gu_Ad
         ElseIf btn_Save.Text = "แก้ใขข้อมูล" Then
 
             ' Edit
-            M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' AND GFS_Status='ชำระแล้ว'"
+            M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' AND GFS_Status='ชำระแล้ว'"
 
             If M_cd.cmd_excuteScalar > 0 Then
                 M_cd.msg_confirm("ไม่สามารถแก้ใขข้อมูล ! " & vbCrLf & vbCrLf & "เนื่องจากมีการ รับชำระค่างวดไปแล้ว", "แจ้งเตือน")

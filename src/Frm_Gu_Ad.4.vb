@@ -15,7 +15,7 @@ Partial Public Class Frm_Gu_Ad
 
         ' An empty setting selects Cn, and anything else selects Cn2. The schedule inserts and the
         ' report's Cn_Report/Cn_Report2 branch on the same setting, so keep all of them in step.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -52,10 +52,10 @@ Partial Public Class Frm_Gu_Ad
         M_cd.cmd.Parameters.AddWithValue("GF_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
         ' The user name and shop ID come from the main form's status labels, so the record belongs
         ' to whichever shop that form shows.
-        M_cd.cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        M_cd.cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_TypeDok", Combo_Type_Dok.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_DokPersen", Combo_Dok_Persen.Text)
-        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_Channel", Combo_Channel.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_SlipID", Txt_Slip_Bilid.Text)
 
@@ -85,7 +85,7 @@ Partial Public Class Frm_Gu_Ad
         ' bill ID changes. GF_ID itself is never updated.
         M_cd.Sql = "Update TB_Gumoney SET GF_AddID=@GF_AddID,GF_Date=@GF_Date,GF_Date2=@GF_Date2,GF_Bath_Day=@GF_Bath_Day,GF_CusID=@GF_CusID,GF_SaleID=@GF_SaleID,GF_SaleID2=@GF_SaleID2,GF_SaleID3=@GF_SaleID3,GF_Product=@GF_Product,GF_Prd_Detail=@GF_Prd_Detail,GF_Type_Pay=@GF_Type_Pay,GF_PriceS_Net=@GF_PriceS_Net,GF_Type_Cycle=@GF_Type_Cycle,GF_Amount_Day=@GF_Amount_Day,GF_Cycle=@GF_Cycle,GF_Price_Cycle=@GF_Price_Cycle,UserName=@UserName,GF_TypeDok=@GF_TypeDok,GF_DokPersen=@GF_DokPersen,GF_Channel=@GF_Channel,GF_SlipID=@GF_SlipID Where GF_ID=@GF_ID And Shop_ID=@Shop_ID"
 
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -118,10 +118,10 @@ Partial Public Class Frm_Gu_Ad
         M_cd.cmd.Parameters.AddWithValue("GF_PriceS_Net", CDbl(Txt_PriceS_Net.Text))
         M_cd.cmd.Parameters.AddWithValue("GF_Cycle", CDbl(ComboBox2_Cycle.Text))
         M_cd.cmd.Parameters.AddWithValue("GF_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
-        M_cd.cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        M_cd.cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_TypeDok", Combo_Type_Dok.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_DokPersen", Combo_Dok_Persen.Text)
-        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_Channel", Combo_Channel.Text)
         M_cd.cmd.Parameters.AddWithValue("GF_SlipID", Txt_Slip_Bilid.Text)
 
@@ -184,14 +184,14 @@ Partial Public Class Frm_Gu_Ad
 
         ' Single quotes are doubled so a shop or bill ID containing an apostrophe stays inside the
         ' SQL literal.
-        M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+        M_cd.Sql = "select count (*) from TB_Gumoney_Sub Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
         ' Existing schedule rows for this bill are deleted first, so saving replaces the whole
         ' schedule instead of appending a second copy. This is what lets the update path reuse
         ' this method.
         If M_cd.cmd_excuteScalar > 0 Then
             ' Errors from the delete are swallowed, and the inserts below still run.
             Try
-                M_cd.Sql = "delete from TB_Gumoney_Sub Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+                M_cd.Sql = "delete from TB_Gumoney_Sub Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
                 Dim dr As Integer = M_cd.cmd_excuteNonquery
                 If dr = 0 Then
                 Else
@@ -216,7 +216,7 @@ Partial Public Class Frm_Gu_Ad
                     Dim itF2 As String = DataGridView1.Rows(i).Cells(9).Value
 
                     M_cd.Sql = "Insert into TB_Gumoney_Sub(GFS_ID,GFS_Cycle,GFS_CycleDate,GFS_PriceS,GFS_PriceCycle,GFS_PriceS_Net,GFS_Status,GFS_DokPersen,GFS_Dok,GFS_CutTon,Shop_ID) Values (@GFS_ID,@GFS_Cycle,@GFS_CycleDate,@GFS_PriceS,@GFS_PriceCycle,@GFS_PriceS_Net,@GFS_Status,@GFS_DokPersen,@GFS_Dok,@GFS_CutTon,@Shop_ID)"
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -238,7 +238,7 @@ Partial Public Class Frm_Gu_Ad
                     M_cd.cmd.Parameters.AddWithValue("GFS_DokPersen", CDbl(Combo_Dok_Persen.Text))
                     M_cd.cmd.Parameters.AddWithValue("GFS_Dok", CDbl(DataGridView1.Rows(i).Cells(5).Value))
                     M_cd.cmd.Parameters.AddWithValue("GFS_CutTon", CDbl(DataGridView1.Rows(i).Cells(6).Value))
-                    M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                    M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
                     Dim id As Integer = M_cd.cmd.ExecuteNonQuery
                     If id = 0 Then
@@ -281,7 +281,7 @@ Partial Public Class Frm_Gu_Ad
                                  "inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID " &
                                  "inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID " &
                                  "inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID " &
-                                 "Where TGUR.Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND TGUR.GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'")
+                                 "Where TGUR.Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND TGUR.GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'")
         ' All joins are inner. If the customer, any of the three salespeople or the address row is
         ' missing, dt is empty and dt.Rows(0) below throws.
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
@@ -317,7 +317,7 @@ Partial Public Class Frm_Gu_Ad
 
         M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMMM yyyy','TH')as GFS_CycleDateTH, GFS_PriceCycle " &
                                  "From TB_Gumoney_Sub " &
-                                 "Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' " &
+                                 "Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' " &
                                  "Order By GFS_CycleDate DESC ")
         Dim dts As DataTable = M_cd.cmd_excuteTeDataTable
 
@@ -346,11 +346,11 @@ Partial Public Class Frm_Gu_Ad
         M_cd.Sql = String.Format("select * , Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH " &
                                  "from TB_Gumoney TGUR " &
                                  "inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID " &
-                                 "Where TGUR.Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND TGUR.GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' ORDER BY TGURS.GFS_CycleDate ASC")
+                                 "Where TGUR.Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND TGUR.GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' ORDER BY TGURS.GFS_CycleDate ASC")
         ' The report runs this SQL itself through its own connection string, so it shows what is
         ' already saved in the database, not what is in the grid.
         Dim objDataSource As New Telerik.Reporting.SqlDataSource()
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             objDataSource.ConnectionString = M_cd.Cn_Report
             objDataSource.SelectCommand = M_cd.Sql
         Else

@@ -8,7 +8,7 @@ Partial Public Class Frm_Gu_Ad
     Friend Sub Reset_Datgridview1()
         ' Single quotes in the shop and contract IDs are doubled because both values are joined
         ' straight into the SQL text.
-        sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
+        sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
         Dim dt As DataTable = cmd_excuteTeDataTable()
         With DataGridView1
             .Rows.Clear()
@@ -100,7 +100,7 @@ Partial Public Class Frm_Gu_Ad
     ''' staff or its address returns no row and Rows(0) throws.
     ''' </summary>
     Private Sub Line_Message_Post()
-        sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3,Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3,Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         ' Total repayment is the per-cycle payment times the number of cycles plus the net loan,
         ' e.g. 1,000 × 10 + 5,000 = 15,000.
@@ -123,24 +123,24 @@ Partial Public Class Frm_Gu_Ad
     Private Sub Sen_insert_to_TB_BOOK_Sub()
         Dim Bil_ID As String
         Dim Book_ID As String
-        sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
+        sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         ' Throws if no contract-type book in this shop has the selected name.
         Book_ID = dt.Rows(0)("Book_ID").ToString
 
-        sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         If cmd_excuteScalar() > 0 Then      'Update
             connect()
             sql = "Update TB_Book_Bank_Sub Set Date1=@Date1, Book_ID=@Book_ID,Cus_ID=@Cus_ID,PAY=@PAY Where Shop_ID=@Shop_ID AND Bil_Number=@Bil_Number"
             ' An empty setting selects Cn, anything else Cn2; the insert branch makes the same
             ' choice.
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(sql, Cn2)
             End If
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)      'BOOK_ID
             cmd.Parameters.AddWithValue("Cus_ID", Txt_Cus_ID.Text)
@@ -156,21 +156,21 @@ Partial Public Class Frm_Gu_Ad
             Try
                 ' The new entry number is the highest RowsID in this shop plus one, or 1 for the
                 ' shop's first entry.
-                sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+                sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
                 If cmd_excuteScalar() > 0 Then
-                    sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+                    sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
                     Dim dt1 As DataTable = cmd_excuteTeDataTable()
                     Dim YYMMdd1 As String = dt1.Rows(0)("YYMMdd")
                     RowsID = dt1.Rows(0)("Maxid") + 1
                     ' Number format is shop ID, "/MP", the server date as yyMMdd, "/", and the
                     ' number padded to six digits; a highest RowsID of 41 ends in "/000042".
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/" & "MP" & YYMMdd1 & "/" & RowsID.ToString.PadLeft(6, "0")
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/" & "MP" & YYMMdd1 & "/" & RowsID.ToString.PadLeft(6, "0")
                 Else
                     RowsID = 1
                     sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                     Dim dt2 As DataTable = cmd_excuteTeDataTable()
                     Dim yymmdd2 As String = dt2.Rows(0)("YYMMdd")
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/" & "MP" & yymmdd2 & "/" & "000001"
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/" & "MP" & yymmdd2 & "/" & "000001"
                 End If
             Catch ex As Exception
                 ' A failure while working out the number stops before anything is written.
@@ -179,13 +179,13 @@ Partial Public Class Frm_Gu_Ad
             End Try
             connect()
             sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Type1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,PAY) values(@Shop_ID,@Date1,@Type1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@PAY)"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(sql, Cn2)
             End If
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Type1", "รายจ่าย")
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)      'BOOK_ID

@@ -85,7 +85,7 @@ Public Class Frm_Gu_IF_Dok
         connect() '--- Save 
 
         Sql = "insert into TB_Gumoney_IF (GU_PriceS_Net,GU_Type_Pay,GU_Type_Cycle,GU_Cycle,GU_Amont_Day,GU_Type_Dok,GU_Dok_Persen,GU_Bath_Day) values(@GU_PriceS_Net,@GU_Type_Pay,@GU_Type_Cycle,@GU_Cycle,@GU_Amont_Day,@GU_Type_Dok,@GU_Dok_Persen, @GU_Bath_Day)"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

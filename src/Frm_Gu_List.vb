@@ -22,7 +22,7 @@ Public Class Frm_Gu_List
             .Txt_Bil_ID.Enabled = True
             .DateTimePicker1.Value = Today
             .DateTimePicker2.Value = Today
-            Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
+            Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
             Dim dt1 As DataTable = cmd_excuteTeDataTable()
             ' With no bank book configured for loan contracts, the box keeps whatever text it had.
             If dt1.Rows.Count >= 1 Then
@@ -62,7 +62,7 @@ Public Class Frm_Gu_List
         ' branches match the search text against the contract ID, the product and the customer
         ' name. An empty search text gives like '%%', which keeps every row whose field is not
         ' NULL.
-        Sql = String.Format("select Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH, * from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY GF_ID ASC")
+        Sql = String.Format("select Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH, * from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY GF_ID ASC")
         Dim dt As DataTable = cmd_excuteTeDataTable()
 
         ListView1.Items.Clear()
@@ -84,7 +84,7 @@ Public Class Frm_Gu_List
 
             ' Grouping by status gives at most one row per contract. No unpaid installments means
             ' no row, shown as 0.00.
-            Sql = "select Shop_ID,GFS_ID,GFS_Status, SUM(GFS_PriceCycle)as GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "' Group by Shop_ID,GFS_ID,GFS_Status"
+            Sql = "select Shop_ID,GFS_ID,GFS_Status, SUM(GFS_PriceCycle)as GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "' Group by Shop_ID,GFS_ID,GFS_Status"
             Dim dt2 As DataTable = cmd_excuteTeDataTable()
             If dt2.Rows.Count >= 1 Then
                 arr(10) = CDbl(dt2.Rows(0)("GFS_PriceCycle")).ToString("#,##0.00")
@@ -92,7 +92,7 @@ Public Class Frm_Gu_List
                 arr(10) = "0.00"
             End If
 
-            Sql = "select Shop_ID,GFS_ID,GFS_Status, SUM(GFS_Dok)as GFS_Dok, SUM(GFS_Bath_Chage)as GFS_Bath_Chage, SUM(GFS_Bath_Flo1)as GFS_Bath_Flo1, SUM(GFS_TPriceCycle)as GFS_TPriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "' Group by Shop_ID,GFS_ID,GFS_Status"
+            Sql = "select Shop_ID,GFS_ID,GFS_Status, SUM(GFS_Dok)as GFS_Dok, SUM(GFS_Bath_Chage)as GFS_Bath_Chage, SUM(GFS_Bath_Flo1)as GFS_Bath_Flo1, SUM(GFS_TPriceCycle)as GFS_TPriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "' Group by Shop_ID,GFS_ID,GFS_Status"
             Dim dt3 As DataTable = cmd_excuteTeDataTable()
             If dt3.Rows.Count >= 1 Then
                 arr(11) = CDbl(dt3.Rows(0)("GFS_Dok")).ToString("#,##0.00")
@@ -119,7 +119,7 @@ Public Class Frm_Gu_List
 
             ' Any unpaid installment colours the amount blue and the outstanding sum red. Zero
             ' unpaid, including a contract with no installments, turns the whole row green.
-            Sql = "select Count (GFS_Status) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "'"
+            Sql = "select Count (GFS_Status) from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & dt.Rows(n)("GF_ID").ToString.Replace("'", "''") & "'"
             If cmd_excuteScalar() > 0 Then
                 ListView1.Items(n).SubItems(6).ForeColor = Color.Blue
                 ListView1.Items(n).SubItems(10).ForeColor = Color.Red
@@ -184,7 +184,7 @@ Public Class Frm_Gu_List
                     ' Inner joins need the customer, three employee rows, the address and a
                     ' bank-book row. If any is missing, no row comes back and Rows(0) throws into
                     ' the Catch below.
-                    Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Book_Bank_Sub TBS ON TGUR.GF_ID=TBS.Bil_Number Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Invoice_ID.Replace("'", "''") & "'"
+                    Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Book_Bank_Sub TBS ON TGUR.GF_ID=TBS.Bil_Number Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Invoice_ID.Replace("'", "''") & "'"
                     Dim dt As DataTable = cmd_excuteTeDataTable()
                     .Txt_Bil_ID.Text = dt.Rows(0)("GF_ID").ToString
                     .Txt_Bil_ID.Enabled = False
@@ -219,7 +219,7 @@ Public Class Frm_Gu_List
                     .btn_Save.Text = "แก้ใขข้อมูล"
                     .btn_Save.ForeColor = Color.Red
 
-                    Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                    Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                     Dim dt_2 As DataTable = cmd_excuteTeDataTable()
                     ' The user's Chk_12 flag decides whether the contract can be saved here. The
                     ' same flag gates deletion in the list menu.
@@ -229,7 +229,7 @@ Public Class Frm_Gu_List
                         .btn_Save.Enabled = False
                     End If
 
-                    Sql = "select Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Book_ID='" & dt.Rows(0)("Book_ID").ToString.Replace("'", "''") & "'"
+                    Sql = "select Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Book_ID='" & dt.Rows(0)("Book_ID").ToString.Replace("'", "''") & "'"
                     Dim dt_1 As DataTable = cmd_excuteTeDataTable()
                     .Combo_BookNameControl.Text = dt_1.Rows(0)("Book_Name").ToString
 
@@ -255,7 +255,7 @@ Public Class Frm_Gu_List
                 Btn_Reprint.Enabled = True
                 Btn_Delete.Enabled = True
 
-                Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim dt_2 As DataTable = cmd_excuteTeDataTable()
                 ' Delete is first enabled with the others, then this permission check overrides
                 ' it.
@@ -280,7 +280,7 @@ Public Class Frm_Gu_List
                 Cursor.Current = Cursors.WaitCursor
                 Dim item0 As New Print_Preview_Gu_M
 
-                Sql = String.Format("select * , Format(GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) AS CS_Ege, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "'")
+                Sql = String.Format("select * , Format(GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) AS CS_Ege, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "'")
                 Dim dt As DataTable = cmd_excuteTeDataTable()
                 item0.T1_ID.Value = " " & dt.Rows(0)("GF_ID").ToString
                 item0.T2_Add.Value = " " & dt.Rows(0)("AD_ad1").ToString & " หมู่ที่ " & dt.Rows(0)("AD_ad2").ToString & " ซอย " & dt.Rows(0)("AD_ad3").ToString & " ถนน " & dt.Rows(0)("AD_ad4").ToString & " ตำบล " & dt.Rows(0)("AD_ad5").ToString & " อำเภอ " & dt.Rows(0)("AD_ad6").ToString & " จังหวัด " & dt.Rows(0)("AD_ad7").ToString & " " & dt.Rows(0)("AD_Post_ID").ToString
@@ -330,12 +330,12 @@ Public Class Frm_Gu_List
 
                 ' The report binds to its own query of all installments in due-date order, not to
                 ' the DataTables above.
-                Sql = String.Format("select * , Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH from TB_Gumoney TGUR inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select * , Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH from TB_Gumoney TGUR inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGURS.GFS_CycleDate ASC")
 
                 Dim dbSourceA5 As New SqlDataSource()
                 ' An empty Swicht_ConnectionString_Agreement setting selects Cn_Report; any other
                 ' value selects Cn_Report2.
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     dbSourceA5.ConnectionString = Cn_Report
                     dbSourceA5.SelectCommand = Sql
                 Else
@@ -387,10 +387,10 @@ Public Class Frm_Gu_List
 
             ' "ทั้งหมด" means every status. Any other text is compared directly to GFS_Status.
             If Combo_Status.Text = "ทั้งหมด" Then
-                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
 
             Else
-                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGURS.GFS_Status='" & Combo_Status.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGURS.GFS_Status='" & Combo_Status.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & GF_ID.Replace("'", "''") & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
 
             End If
 
@@ -465,7 +465,7 @@ Public Class Frm_Gu_List
             Dim Invoice_ID As String = ListView2.Items(Select_Row).SubItems(2).Text
             Dim Bil_ID As String = ListView2.Items(Select_Row).SubItems(11).Text
             With Frm_Recive_Money_GU
-                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Invoice_ID.Replace("'", "''") & "'"
+                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Invoice_ID.Replace("'", "''") & "'"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
                 .Txt_GF_Ful_ID.Text = dt.Rows(0)("GF_ID").ToString
                 .DateTimePicker1.Value = Today
@@ -475,7 +475,7 @@ Public Class Frm_Gu_List
                 .Txt_Cus_Name.Text = dt.Rows(0)("CS_Name").ToString
                 .Txt_Product_Name.Text = dt.Rows(0)("GF_Product").ToString
                 ' Only unpaid installments go into the payment grid, earliest due date first.
-                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & .Txt_GF_Ful_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
+                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & .Txt_GF_Ful_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
                 Dim dt_sub As DataTable = cmd_excuteTeDataTable()
                 '--เคลียGirdviewเดิมออก
                 With .DataGridView1
@@ -515,9 +515,9 @@ Public Class Frm_Gu_List
                 End With
 
                 .Combo1_EM_Money.Items.Clear()
-                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
+                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
                 cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
-                .Combo1_EM_Money.Text = Frm_main.StatusLbl_Fullname.Text
+                .Combo1_EM_Money.Text = Frm_main.Lbl_User_Ful_Name.Text
 
                 .Lbl_Title.Text = "ออกใบรับชำระค่างวด-สัญญาเงินกู้"
                 ' "-" marks an installment with no receipt yet, which gets a new receipt ID.
@@ -534,7 +534,7 @@ Public Class Frm_Gu_List
 
 
                 ' ----------ค้นหาธนาคาร
-                Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TBS.Bil_Number='" & dt.Rows(0)("GF_ID").ToString.Replace("'", "''") & "'"
+                Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TBS.Bil_Number='" & dt.Rows(0)("GF_ID").ToString.Replace("'", "''") & "'"
                 Dim dt_1 As DataTable = cmd_excuteTeDataTable()
                 .Combo_BookNameControl.Text = dt_1.Rows(0)("Book_Name").ToString
                 .ShowDialog()
@@ -557,9 +557,9 @@ Public Class Frm_Gu_List
                 Cursor.Current = Cursors.WaitCursor
                 ' One row per paid installment under this pay bill, joined to the shop, contract
                 ' and customer. The report runs this same query again through its own data source.
-                Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TPY.Pay_Bil_ID='" & Bil_ID.Replace("'", "''") & "' And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TPY.Pay_Bil_ID='" & Bil_ID.Replace("'", "''") & "' And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
                 Dim dbSourceA5 As New SqlDataSource()
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     dbSourceA5.ConnectionString = Cn_Report
                     dbSourceA5.SelectCommand = Sql
                 Else
@@ -576,13 +576,13 @@ Public Class Frm_Gu_List
                 If dt.Rows.Count > 1 Then
                     '--จ่ายทุกงวดรวมมีมากกว่า1
                     Dim item0 As New Print_Preview_Gu_RECEIPT_A5
-                    Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'")
+                    Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'")
                     Dim dt_T_Thai_Bath As DataTable = cmd_excuteTeDataTable()
                     Dim BahtTx As String = "( " + obj.NumberToThaiWord(dt_T_Thai_Bath.Rows(0)("T_GFS_PriceCycle").ToString) + " )"
                     item0.T_Thai_Bath.Value = BahtTx
                     ' isnull turns a contract with nothing outstanding into 0 instead of DBNull,
                     ' so the CDbl below does not fail.
-                    Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
+                    Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
                     Dim dt_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
                     item0.Txt_T_GFS_PriceCycle.Value = CDbl(dt_GFS_PriceCycle.Rows(0)("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -598,11 +598,11 @@ Public Class Frm_Gu_List
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
                         Dim item0 As New Print_Preview_Gu_RECEIPT_A5
-                        Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'")
+                        Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'")
                         Dim dt_T_Thai_Bath As DataTable = cmd_excuteTeDataTable()
                         Dim BahtTx As String = "( " + obj.NumberToThaiWord(dt_T_Thai_Bath.Rows(0)("T_GFS_PriceCycle").ToString) + " )"
                         item0.T_Thai_Bath.Value = BahtTx
-                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
+                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
                         Dim dt_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
                         item0.Txt_T_GFS_PriceCycle.Value = CDbl(dt_GFS_PriceCycle.Rows(0)("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -625,7 +625,7 @@ Public Class Frm_Gu_List
                         item0.T_Thai_Bath.Value = BahtTx
                         item0.T_Thai_Bath2.Value = BahtTx
 
-                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
+                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & dt.Rows(0)("GFS_ID").ToString.Replace("'", "''") & "'")
                         Dim dt_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
                         item0.Txt_T_GFS_PriceCycle.Value = CDbl(dt_GFS_PriceCycle.Rows(0)("T_GFS_PriceCycle")).ToString("#,##0.00")
                         item0.Txt_T_GFS_PriceCycle2.Value = CDbl(dt_GFS_PriceCycle.Rows(0)("T_GFS_PriceCycle")).ToString("#,##0.00")
@@ -698,12 +698,12 @@ Public Class Frm_Gu_List
 
             ' The installment rows must be read before they are deleted below, because the pay
             ' bill IDs come from them.
-            Sql = String.Format("Select GFS_ID, GFS_BilPay_ID from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & GF_ID.Replace("'", "''") & "'")
+            Sql = String.Format("Select GFS_ID, GFS_BilPay_ID from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & GF_ID.Replace("'", "''") & "'")
             Dim dt As DataTable = cmd_excuteTeDataTable()
             '----ลบข้อมูล
             For n As Integer = 0 To dt.Rows.Count - 1
                 Try
-                    Sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Pay_Bil_ID='" & dt.Rows(n)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
+                    Sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Pay_Bil_ID='" & dt.Rows(n)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
 
                     If cmd_excuteNonquery() = 0 Then
 
@@ -713,7 +713,7 @@ Public Class Frm_Gu_List
             Next
 
             Try
-                Sql = "delete from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & GF_ID.Replace("'", "''") & "'"
+                Sql = "delete from TB_Gumoney_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & GF_ID.Replace("'", "''") & "'"
 
                 If cmd_excuteNonquery() = 0 Then
 
@@ -723,7 +723,7 @@ Public Class Frm_Gu_List
 
             '-----------------------TB_Book_Bank_Sub
             Try
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & GF_ID.Replace("'", "''") & "'"
+                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & GF_ID.Replace("'", "''") & "'"
 
                 If cmd_excuteNonquery() = 0 Then
 
@@ -734,7 +734,7 @@ Public Class Frm_Gu_List
             Try
                 ' Only the first installment's pay bill ID is used here. With no installment rows,
                 ' Rows(0) throws and the empty Catch moves on to the header delete.
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
+                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
 
                 If cmd_excuteNonquery() = 0 Then
 
@@ -744,7 +744,7 @@ Public Class Frm_Gu_List
             '-------------------------TB_Gumoney
 
             Try
-                Sql = "delete from TB_Gumoney Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GF_ID='" & GF_ID.Replace("'", "''") & "'"
+                Sql = "delete from TB_Gumoney Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GF_ID='" & GF_ID.Replace("'", "''") & "'"
                 If cmd_excuteNonquery() = 0 Then
 
                 Else

@@ -10,7 +10,7 @@ Public Class Frm_Guarantee_Ad
 
         ' The Book_Control value here must stay equal to the one in Sen_insert_to_TB_BOOK_Sub, or
         ' picked names will not resolve there.
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
         cmd_excuteComboBoxAndListBox(Combo_BookNameControl)
     End Sub
     Private Sub Frm_Type_Ad_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -32,7 +32,7 @@ Public Class Frm_Guarantee_Ad
         Dim dt2 As DataTable = cmd_excuteTeDataTable()
         Try
 
-            Sql = "select count(RowsID) from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
             ' The count check guards the Max query: with no rows for this shop, Max(RowsID) is
             ' NULL. The number restarts only per shop, never per day; the yyMMdd part is just text
             ' inside the ID.
@@ -40,7 +40,7 @@ Public Class Frm_Guarantee_Ad
                 Dim dt As DataTable
 
 
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 dt = cmd_excuteTeDataTable()
                 Dim YYMMdd As String = dt.Rows(0)("YYMMdd")
                 ' MaxID is known to be non-null here because the count above was positive; NULL +
@@ -49,7 +49,7 @@ Public Class Frm_Guarantee_Ad
                 RowsID = dt.Rows(0)("Maxid") + 1
                 ' ID layout is ShopID "/" Bil1 yyMMdd "/" six-digit RowsID. PadLeft only pads, so
                 ' past 999999 the suffix grows longer rather than being cut.
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt2.Rows(0)("Bil1").ToString & YYMMdd & "/" & RowsID.ToString().PadLeft(6, "0")
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt2.Rows(0)("Bil1").ToString & YYMMdd & "/" & RowsID.ToString().PadLeft(6, "0")
 
             Else
                 RowsID = 1
@@ -57,7 +57,7 @@ Public Class Frm_Guarantee_Ad
                 Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                 Todate = cmd_excuteTeDataTable()
                 Dim YYMMdd As String = Todate.Rows(0)("YYMMdd")
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt2.Rows(0)("Bil1").ToString & YYMMdd & "/000001"
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt2.Rows(0)("Bil1").ToString & YYMMdd & "/000001"
             End If
 
         Catch ex As Exception
@@ -158,7 +158,7 @@ Public Class Frm_Guarantee_Ad
 
         If btn_Save.Text = "บันทึกข้อมูล" Then
             ' Gur_ID must be unique within a shop. The same text may exist under another shop.
-            Sql = "select count (*) from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Gur_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+            Sql = "select count (*) from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Gur_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("รหัสซ้ำ คุณไม่สามารถเพิ่ม ID ซ้ำกันได้ !", "แจ้งเตือน")
                 Txt_Bil_ID.Select()
@@ -170,10 +170,10 @@ Public Class Frm_Guarantee_Ad
             ' RowsID was fixed when the ID was generated. If another row now holds it, it is
             ' recomputed as Max + 1. Txt_Bil_ID is not rebuilt, so its numeric suffix can then
             ' differ from RowsID.
-            Sql = "select count (*) from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
+            Sql = "select count (*) from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
             If cmd_excuteScalar() > 0 Then
                 Dim dt11 As DataTable
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 dt11 = cmd_excuteTeDataTable()
                 RowsID = dt11.Rows(0)("Maxid") + 1
             End If
@@ -206,7 +206,7 @@ Public Class Frm_Guarantee_Ad
         Sql = "insert into TB_Guarantee (RowsID,Gur_ID,Gur_AddID,Gur_Date,Gur_CusID,Gur_SaleID,Gur_SaleID2,Gur_Full_ID,Gur_Money,Gur_ProductGeev,Gur_GF_CusName,Gur_GF_PrdName,UserName,Shop_ID) values(@RowsID,@Gur_ID,@Gur_AddID,@Gur_Date,@Gur_CusID, @Gur_SaleID,@Gur_SaleID2,@Gur_Full_ID,@Gur_Money,@Gur_ProductGeev,@Gur_GF_CusName,@Gur_GF_PrdName,@UserName,@Shop_ID)"
         ' Every write on this form picks Cn or Cn2 by this setting. Keep the choice the same in
         ' all of them, or the guarantee and its ledger row can land in different databases.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -225,8 +225,8 @@ Public Class Frm_Guarantee_Ad
         cmd.Parameters.AddWithValue("Gur_ProductGeev", Txt_Product_Geev.Text)
         cmd.Parameters.AddWithValue("Gur_GF_CusName", Txt_GF_Cus_Name.Text)
         cmd.Parameters.AddWithValue("Gur_GF_PrdName", Txt_Gur_Prd_Name.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         ' The ledger entry, message and print follow only when a row was actually inserted.
         Dim x As Integer = cmd.ExecuteNonQuery
         If x = 0 Then
@@ -255,7 +255,7 @@ Public Class Frm_Guarantee_Ad
         ' Edits are matched on Gur_ID and Shop_ID. RowsID and Gur_ID themselves are never changed
         ' by an edit.
         Sql = "Update TB_Guarantee SET Gur_AddID=@Gur_AddID,Gur_Date=@Gur_Date,Gur_CusID=@Gur_CusID,Gur_SaleID=@Gur_SaleID,Gur_SaleID2=@Gur_SaleID2,Gur_Full_ID=@Gur_Full_ID,Gur_Money=@Gur_Money,Gur_ProductGeev=@Gur_ProductGeev,Gur_GF_CusName=@Gur_GF_CusName,Gur_GF_PrdName=@Gur_GF_PrdName,UserName=@UserName Where Gur_ID=@Gur_ID And Shop_ID=@Shop_ID"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -272,8 +272,8 @@ Public Class Frm_Guarantee_Ad
         cmd.Parameters.AddWithValue("Gur_ProductGeev", Txt_Product_Geev.Text)
         cmd.Parameters.AddWithValue("Gur_GF_CusName", Txt_GF_Cus_Name.Text)
         cmd.Parameters.AddWithValue("Gur_GF_PrdName", Txt_Gur_Prd_Name.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
 
         Dim x As Integer = cmd.ExecuteNonQuery
@@ -329,7 +329,7 @@ Public Class Frm_Guarantee_Ad
             ' All four joins are inner joins, so place, guarantor, seller and witness must all
             ' exist. If any is missing, dt2 has no rows and Rows(0) below throws. DATEDIFF(YEAR)
             ' counts year boundaries crossed, so an age can be one higher before the birthday.
-            Sql = String.Format("select Format(Gur_Date,'dd MMMM yyyy','TH')as Gur_DateTH, DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) AS CS_Ege, *  , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2 from TB_Guarantee TGUR inner join TB_Customer TCS ON TGUR.Gur_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.Gur_SaleID=TEM.EM_ID inner join TB_AddPurchase TAdd ON TGUR.Gur_AddID=TAdd.AD_ID inner join TB_Emproyee TEM2 ON TGUR.Gur_SaleID2=TEM2.EM_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.Gur_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'")
+            Sql = String.Format("select Format(Gur_Date,'dd MMMM yyyy','TH')as Gur_DateTH, DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) AS CS_Ege, *  , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2 from TB_Guarantee TGUR inner join TB_Customer TCS ON TGUR.Gur_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.Gur_SaleID=TEM.EM_ID inner join TB_AddPurchase TAdd ON TGUR.Gur_AddID=TAdd.AD_ID inner join TB_Emproyee TEM2 ON TGUR.Gur_SaleID2=TEM2.EM_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.Gur_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'")
             Dim dt2 As DataTable = cmd_excuteTeDataTable()
             rpt.T1.Value = " " & dt2.Rows(0)("Gur_ID").ToString
             rpt.T2.Value = " " & dt2.Rows(0)("AD_ad1").ToString & " หมู่ที่ " & dt2.Rows(0)("AD_ad2").ToString & " ซอย " & dt2.Rows(0)("AD_ad3").ToString & " ถนน " & dt2.Rows(0)("AD_ad4").ToString & " ตำบล " & dt2.Rows(0)("AD_ad5").ToString & " อำเภอ " & dt2.Rows(0)("AD_ad6").ToString & " จังหวัด " & dt2.Rows(0)("AD_ad7").ToString & " " & dt2.Rows(0)("AD_Post_ID").ToString
@@ -375,7 +375,7 @@ Public Class Frm_Guarantee_Ad
 
         ' Book names come from the same Shop_ID and Book_Control filter used to fill the combo at
         ' load, so a picked name resolves. Rows(0) throws if the name has no match.
-        Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
+        Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
         Dim st2 As DataTable
 
         st2 = cmd_excuteTeDataTable()
@@ -384,18 +384,18 @@ Public Class Frm_Guarantee_Ad
 
         ' One ledger row per shop and bill number. If it exists, its date, book, customer and
         ' amount are replaced.
-        Sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        Sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         If cmd_excuteScalar() > 0 Then
             connect()
             Sql = "Update TB_Book_Bank_Sub Set Date1=@Date1, Book_ID=@Book_ID,Cus_ID=@Cus_ID,RCV=@RCV Where Shop_ID=@Shop_ID AND Bil_Number=@Bil_Number"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Book_ID", Book_ID_Control_Cus)
             cmd.Parameters.AddWithValue("Cus_ID", Txt_Cus_ID.Text)
@@ -412,17 +412,17 @@ Public Class Frm_Guarantee_Ad
             Dim Bil_ID_Book_Bank_Sub As String
 
             Try
-                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 If cmd_excuteScalar() > 0 Then
                     Dim dt As DataTable
-                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                     dt = cmd_excuteTeDataTable()
                     Dim YYMMdd As String = dt.Rows(0)("YYMMdd")
                     ' RowsID is the form-level field. After this line it holds the ledger sequence
                     ' instead of the guarantee's. The ledger bill number uses the same layout as
                     ' the guarantee ID, with a fixed "MP" prefix.
                     RowsID = dt.Rows(0)("Maxid") + 1
-                    Bil_ID_Book_Bank_Sub = Frm_main.StatusLbl_ShopID.Text & "/" & "MP" & YYMMdd & "/" & RowsID.ToString().PadLeft(6, "0")
+                    Bil_ID_Book_Bank_Sub = Frm_main.Lbl_ShopID.Text & "/" & "MP" & YYMMdd & "/" & RowsID.ToString().PadLeft(6, "0")
 
                 Else
                     RowsID = 1
@@ -430,7 +430,7 @@ Public Class Frm_Guarantee_Ad
                     Dim Todate As DataTable
                     Todate = cmd_excuteTeDataTable()
                     Dim YYMMdd As String = Todate.Rows(0)("YYMMdd")
-                    Bil_ID_Book_Bank_Sub = Frm_main.StatusLbl_ShopID.Text & "/" & "MP" & YYMMdd & "/000001"
+                    Bil_ID_Book_Bank_Sub = Frm_main.Lbl_ShopID.Text & "/" & "MP" & YYMMdd & "/000001"
                 End If
 
             Catch ex As Exception
@@ -441,14 +441,14 @@ Public Class Frm_Guarantee_Ad
 
             connect()
             Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Type1,Book_ID,Bil_ID,Cus_ID,Bil_Number,Bil_Detail,RCV) values(@Shop_ID,@Date1,@Type1,@Book_ID,@Bil_ID,@Cus_ID,@Bil_Number,@Bil_Detail,@RCV)"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Type1", "รายรับ")
             cmd.Parameters.AddWithValue("Book_ID", Book_ID_Control_Cus)

@@ -22,11 +22,11 @@ Public Class Frm_Guarantee_Extran_Ad
 
         ' The cycle and day-step lists offer the distinct values this shop has already used. Other
         ' values can still be typed.
-        Sql = "select Distinct EX_Cycle from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY EX_Cycle ASC"
+        Sql = "select Distinct EX_Cycle from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY EX_Cycle ASC"
         Call cmd_excuteComboBoxAndListBox(ComboBo2_Cycle)
 
 
-        Sql = "select Distinct EX_Amount_Day from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY EX_Amount_Day ASC"
+        Sql = "select Distinct EX_Amount_Day from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY EX_Amount_Day ASC"
         Call cmd_excuteComboBoxAndListBox(Combo3_Amout_Day)
 
 
@@ -69,11 +69,11 @@ Public Class Frm_Guarantee_Extran_Ad
         Dim dt As DataTable = cmd_excuteTeDataTable()
 
         Try
-            Sql = "select count(RowsID) from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
             If cmd_excuteScalar() > 0 Then
                 ' The date part comes from the SQL Server clock formatted with the TH culture, not
                 ' from DateTimePicker1.
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt1 As DataTable = cmd_excuteTeDataTable()
                 Dim P_yy_MM_dd As String = dt1.Rows(0)("YYMMdd").ToString
 
@@ -81,7 +81,7 @@ Public Class Frm_Guarantee_Extran_Ad
                 ' case-insensitive match. Max is not NULL here because the count above was greater
                 ' than 0.
                 RowsID = dt1.Rows(0)("Maxid") + 1
-                Txt_Bil_EX_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt.Rows(0)("Bil3").ToString & P_yy_MM_dd & "/" & RowsID.ToString.PadLeft(6, "0")
+                Txt_Bil_EX_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt.Rows(0)("Bil3").ToString & P_yy_MM_dd & "/" & RowsID.ToString.PadLeft(6, "0")
             Else
                 ' This is the first document of the shop, so RowsID 1 matches the literal 000001
                 ' below.
@@ -90,7 +90,7 @@ Public Class Frm_Guarantee_Extran_Ad
                 Dim dt1 As DataTable = cmd_excuteTeDataTable()
                 Dim P_yy_MM_dd As String = dt1.Rows(0)("YYMMdd").ToString
 
-                Txt_Bil_EX_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt.Rows(0)("Bil3").ToString & P_yy_MM_dd & "/" & "000001"
+                Txt_Bil_EX_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt.Rows(0)("Bil3").ToString & P_yy_MM_dd & "/" & "000001"
             End If
         Catch ex As Exception
             msg_error(" รันหมายเลขผิดพลาด !" & ex.Message, "ผิดพลาด")
@@ -293,7 +293,7 @@ Public Class Frm_Guarantee_Extran_Ad
 
         ' Column 4 is the per-instalment amount, so this total is Price_Cycle × count. It can
         ' differ from Txt_PriceS_Net by the rounding of the division.
-        Dim T_PriceS_Net As Double = M_listv.Sum_Column_Currency(ListView1, 4)
+        Dim T_PriceS_Net As Double = M_listview.Sum_Column_Currency(ListView1, 4)
         Txt_T_Price_Cycle_Net.Text = T_PriceS_Net.ToString("#,##0.00")
     End Sub
 
@@ -309,7 +309,7 @@ Public Class Frm_Guarantee_Extran_Ad
             ' A duplicate EX_ID within the shop is rejected before the confirm prompt is shown.
             Sql = "select count (*) from TB_Guarantee_EX Where Shop_ID=@Shop_ID AND EX_ID=@EX_ID"
             cmd = Agreement_Command(Sql)
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("EX_ID", Txt_Bil_EX_ID.Text)
             If CInt(cmd.ExecuteScalar()) > 0 Then
                 msg_confirm("รหัสซ้ำ คุณไม่สามารถเพิ่ม ID ซ้ำกันได้ !", "แจ้งเตือน")
@@ -323,9 +323,9 @@ Public Class Frm_Guarantee_Extran_Ad
 
             ' If another save took this RowsID after the number was generated, RowsID moves to Max
             ' + 1. The EX_ID text already shown is kept unchanged.
-            Sql = "select count (*) from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
+            Sql = "select count (*) from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
             If cmd_excuteScalar() > 0 Then
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
 
                 RowsID = dt.Rows(0)("Maxid") + 1
@@ -353,14 +353,14 @@ Public Class Frm_Guarantee_Extran_Ad
 
         ' EX_PriceS is the sum of ListView2 column 4, the outstanding amount of each listed
         ' contract.
-        Dim Sum_PriceS_Net As Double = M_listv.Sum_Column_Currency(ListView2, 4)
+        Dim Sum_PriceS_Net As Double = M_listview.Sum_Column_Currency(ListView2, 4)
 
         connect()
         Sql = "insert into TB_Guarantee_EX (RowsID,EX_ID,EX_AddID,EX_Date,EX_CusID,EX_SaleID,EX_SaleID2,EX_SaleID3,EX_PriceS,EX_PriceS_Net,EX_Type_Cycle,EX_Amount_Day,EX_Cycle,EX_Price_Cycle,EX_ChageM,UserName,Shop_ID) values(@RowsID,@EX_ID,@EX_AddID,@EX_Date,@EX_CusID, @EX_SaleID,@EX_SaleID2,@EX_SaleID3,@EX_PriceS,@EX_PriceS_Net,@EX_Type_Cycle,@EX_Amount_Day,@EX_Cycle,@EX_Price_Cycle,@EX_ChageM,@UserName,@Shop_ID)"
 
         ' cn2 is used whenever Swicht_ConnectionString_Agreement holds any text. Every command in
         ' this form follows the same rule.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, cn2)
@@ -383,8 +383,8 @@ Public Class Frm_Guarantee_Extran_Ad
         cmd.Parameters.AddWithValue("EX_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
         cmd.Parameters.AddWithValue("EX_ChageM", CDbl(Txt_ChageM.Text))
 
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         ' Schedule rows and contract status are written only after the header row is in.
         If cmd.ExecuteNonQuery = 0 Then
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -399,14 +399,14 @@ Public Class Frm_Guarantee_Extran_Ad
     Private Sub Update_Table()
         Cursor.Current = Cursors.WaitCursor
 
-        Dim Sum_PriceS_Net As Double = M_listv.Sum_Column_Currency(ListView2, 3)
+        Dim Sum_PriceS_Net As Double = M_listview.Sum_Column_Currency(ListView2, 3)
 
         connect()
         ' Rows are matched by EX_ID and Shop_ID. RowsID and EX_ID themselves are never changed by
         ' an edit.
         Sql = "Update TB_Guarantee_EX SET EX_AddID=@EX_AddID,EX_Date=@EX_Date,EX_CusID=@EX_CusID,EX_SaleID=@EX_SaleID,EX_SaleID2=@EX_SaleID2,EX_SaleID3=@EX_SaleID3,EX_PriceS=@EX_PriceS,EX_PriceS_Net=@EX_PriceS_Net,EX_Type_Cycle=@EX_Type_Cycle,EX_Amount_Day=@EX_Amount_Day,EX_Cycle=@EX_Cycle,EX_Price_Cycle=@EX_Price_Cycle,EX_ChageM=@EX_ChageM,UserName=@UserName Where EX_ID=@EX_ID And Shop_ID=@Shop_ID"
 
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, cn2)
@@ -428,8 +428,8 @@ Public Class Frm_Guarantee_Extran_Ad
         cmd.Parameters.AddWithValue("EX_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
         cmd.Parameters.AddWithValue("EX_ChageM", CDbl(Txt_ChageM.Text))
 
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
         If cmd.ExecuteNonQuery = 0 Then
             msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -490,7 +490,7 @@ Public Class Frm_Guarantee_Extran_Ad
 
         Sql = "select count (*) from TB_Guarantee_EX_Sub Where Shop_ID=@Shop_ID AND EXS_ID=@EXS_ID"
         cmd = Agreement_Command(Sql)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         cmd.Parameters.AddWithValue("EXS_ID", Txt_Bil_EX_ID.Text)
         If CInt(cmd.ExecuteScalar()) > 0 Then
             Try
@@ -498,7 +498,7 @@ Public Class Frm_Guarantee_Extran_Ad
                 ' of adding a second copy. Errors from the delete are ignored.
                 Sql = "delete from TB_Guarantee_EX_Sub Where Shop_ID=@Shop_ID AND EXS_ID=@EXS_ID"
                 cmd = Agreement_Command(Sql)
-                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                 cmd.Parameters.AddWithValue("EXS_ID", Txt_Bil_EX_ID.Text)
                 If cmd.ExecuteNonQuery() = 0 Then
                 Else
@@ -512,7 +512,7 @@ Public Class Frm_Guarantee_Extran_Ad
             For i As Integer = 0 To ListView1.Items.Count - 1
                 Sql = "Insert into TB_Guarantee_EX_Sub(EXS_ID,EXS_Cycle,EXS_CycleDate,EXS_PriceS,EXS_PriceCycle,EXS_PriceS_Net,EXS_Status,Shop_ID) Values (@EXS_ID,@EXS_Cycle,@EXS_CycleDate,@EXS_PriceS,@EXS_PriceCycle,@EXS_PriceS_Net,@EXS_Status,@Shop_ID)"
 
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, cn2)
@@ -529,7 +529,7 @@ Public Class Frm_Guarantee_Extran_Ad
                 cmd.Parameters.AddWithValue("EXS_PriceCycle", CDbl(ListView1.Items(i).SubItems(4).Text))
                 cmd.Parameters.AddWithValue("EXS_PriceS_Net", CDbl(ListView1.Items(i).SubItems(5).Text))
                 cmd.Parameters.AddWithValue("EXS_Status", ListView1.Items(i).SubItems(6).Text)
-                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
                 If cmd.ExecuteNonQuery = 0 Then
                 End If
@@ -540,7 +540,7 @@ Public Class Frm_Guarantee_Extran_Ad
                 ' One update per contract covers all of its instalments still outstanding. Rows
                 ' with any other status are left alone.
                 Sql = "Update TB_Guarantee_Ful_Sub SET GFS_Status=@GFS_Status, EX_ID=@EX_ID Where Shop_ID=@Shop_ID AND GFS_ID=@GFS_ID AND GFS_Status='ค้างชำระ'"
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, cn2)
@@ -549,7 +549,7 @@ Public Class Frm_Guarantee_Extran_Ad
 
                 cmd.Parameters.AddWithValue("GFS_Status", "รับสภาพหนี้")
                 cmd.Parameters.AddWithValue("EX_ID", Txt_Bil_EX_ID.Text)
-                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                 ' Column 1 of ListView2 is the contract number.
                 cmd.Parameters.AddWithValue("GFS_ID", ListView2.Items(i).SubItems(1).Text)
                 ' A contract with no outstanding instalment left affects no rows. The loop stops
@@ -574,7 +574,7 @@ Public Class Frm_Guarantee_Extran_Ad
             ' employee IDs and the place resolve. Otherwise Rows(0) below throws.
             Sql = "select * , Format(EX_Date,'dd MMMM yyyy','TH')as EX_DateTH, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID=@Shop_ID AND TGUR.EX_ID=@EX_ID"
             cmd = Agreement_Command(Sql)
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("EX_ID", Txt_Bil_EX_ID.Text)
             Dim dt As DataTable = Agreement_Table(cmd)
 
@@ -592,7 +592,7 @@ Public Class Frm_Guarantee_Extran_Ad
             ' amount appears once per amount, and its number repeats in S_GF_ID.
             Sql = "Select Format(TGUR.GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.EX_ID from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID=@Shop_ID AND TGURS.EX_ID=@EX_ID AND TGURS.GFS_Status='รับสภาพหนี้' GROUP BY Format(TGUR.GF_Date,'dd MMMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGURS.EX_ID, TGURS.GFS_PriceCycle"
             cmd = Agreement_Command(Sql)
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("EX_ID", dt.Rows(0)("EX_ID").ToString)
             Dim dt1 As DataTable = Agreement_Table(cmd)
 
@@ -610,7 +610,7 @@ Public Class Frm_Guarantee_Extran_Ad
 
             Sql = "Select * from TB_Guarantee_EX Where Shop_ID=@Shop_ID AND EX_ID=@EX_ID"
             cmd = Agreement_Command(Sql)
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("EX_ID", Txt_Bil_EX_ID.Text)
             Dim dt3 As DataTable = Agreement_Table(cmd)
 
@@ -628,7 +628,7 @@ Public Class Frm_Guarantee_Extran_Ad
             ' needs at least one schedule row.
             Sql = "Select TOP(1) Format(EXS_CycleDate,'dd MMMM yyyy','TH')as Max_CycleDateTH from TB_Guarantee_EX_Sub Where Shop_ID=@Shop_ID AND EXS_ID=@EXS_ID ORDER BY EXS_CycleDate DESC"
             cmd = Agreement_Command(Sql)
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("EXS_ID", Txt_Bil_EX_ID.Text)
             Dim dt4 As DataTable = Agreement_Table(cmd)
 
@@ -656,7 +656,7 @@ Public Class Frm_Guarantee_Extran_Ad
             Sql = "select * , Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH from TB_Guarantee_EX TGUR inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Where TGUR.Shop_ID=@Shop_ID AND TGUR.EX_ID=@EX_ID ORDER BY TGURS.EXS_CycleDate ASC"
 
             Dim report = New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 report.ConnectionString = Cn_Report
                 report.SelectCommand = Sql
             Else
@@ -665,7 +665,7 @@ Public Class Frm_Guarantee_Extran_Ad
             End If
             ' The report runs its own query through SqlDataSource, so these parameters feed the
             ' attached schedule table.
-            report.Parameters.Add("@Shop_ID", System.Data.DbType.String, Frm_main.StatusLbl_ShopID.Text)
+            report.Parameters.Add("@Shop_ID", System.Data.DbType.String, Frm_main.Lbl_ShopID.Text)
             report.Parameters.Add("@EX_ID", System.Data.DbType.String, Txt_Bil_EX_ID.Text)
 
             r.DataSource = report
@@ -740,7 +740,7 @@ Public Class Frm_Guarantee_Extran_Ad
     Friend Sub Reset_Listviw1()
         Sql = "select Format(EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, * from TB_Guarantee_EX_Sub Where Shop_ID=@Shop_ID AND EXS_ID=@EXS_ID Order By EXS_CycleDate ASC"
         cmd = Agreement_Command(Sql)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         cmd.Parameters.AddWithValue("EXS_ID", Txt_Bil_EX_ID.Text)
         Dim dt As DataTable = Agreement_Table(cmd)
 
@@ -799,7 +799,7 @@ Public Class Frm_Guarantee_Extran_Ad
     ''' </summary>
     Private Function Agreement_Command(ByVal query As String) As SqlClient.SqlCommand
         connect()
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(query, cn)
         Else
             cmd = New SqlClient.SqlCommand(query, cn2)

@@ -25,7 +25,7 @@ Public Class Frm_Guarantee_Extran_Select_CS
         Cursor.Current = Cursors.WaitCursor
 
         Dim Search_Text As String = Replace(Me.txt_Search.Text, "'", "''")
-        Sql = String.Format("Select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH,TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, TGUR.GF_PriceS, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.GFS_Status from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.GFS_Status='ค้างชำระ' AND TCS.CS_Name like '%" & Search_Text & "%' OR TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.GFS_Status='ค้างชำระ' AND TGUR.GF_Product like '%" & Search_Text & "%' GROUP BY Format(TGUR.GF_Date,'dd MMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, TGUR.GF_PriceS, TGURS.GFS_Status, TGURS.GFS_PriceCycle ORDER BY TGUR.GF_ID ASC")
+        Sql = String.Format("Select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH,TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, TGUR.GF_PriceS, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.GFS_Status from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.GFS_Status='ค้างชำระ' AND TCS.CS_Name like '%" & Search_Text & "%' OR TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.GFS_Status='ค้างชำระ' AND TGUR.GF_Product like '%" & Search_Text & "%' GROUP BY Format(TGUR.GF_Date,'dd MMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, TGUR.GF_PriceS, TGURS.GFS_Status, TGURS.GFS_PriceCycle ORDER BY TGUR.GF_ID ASC")
         Dim sqlReport As DataTable = cmd_excuteTeDataTable()
         ListView1.Items.Clear()
         For ii As Integer = 0 To sqlReport.Rows.Count - 1
@@ -105,7 +105,7 @@ Public Class Frm_Guarantee_Extran_Select_CS
 
                     If .Txt_Cus_Name.Text = ListView1.Items(ii).SubItems(3).Text Then
 
-                        Sql = String.Format("Select * from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_ID='" & Replace(Code_ID, "'", "''") & "'")
+                        Sql = String.Format("Select * from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_ID='" & Replace(Code_ID, "'", "''") & "'")
                         Dim SQLREPORT As DataTable = cmd_excuteTeDataTable()
                         .Txt_Cus_ID.Text = SQLREPORT.Rows(0).Item("CS_ID").ToString
                         .Txt_Cus_Name.Text = SQLREPORT.Rows(0).Item("CS_Name").ToString

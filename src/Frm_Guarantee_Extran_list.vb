@@ -45,7 +45,7 @@ Public Class Frm_Guarantee_Extran_list
     Friend Sub Search_Data()
         Cursor.Current = Cursors.WaitCursor
         '----------------------------------------------
-        Sql = String.Format("select TOP(100) Format(EX_Date,'dd MMM yyyy','TH')as EX_DateTH, * from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY EX_ID ASC")
+        Sql = String.Format("select TOP(100) Format(EX_Date,'dd MMM yyyy','TH')as EX_DateTH, * from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY EX_ID ASC")
         Dim dt As DataTable = cmd_excuteTeDataTable()
 
         ListView1.Items.Clear()
@@ -77,9 +77,9 @@ Public Class Frm_Guarantee_Extran_list
         Next
 
         '----------- รวมยอด ที่แสดงในหน้าจอ
-        Dim T_Price As Double = M_listv.Sum_Column_Currency(ListView1, 5)
-        Dim T_ChageM As Double = M_listv.Sum_Column_Currency(ListView1, 6)
-        Dim T_NetPrice As Double = M_listv.Sum_Column_Currency(ListView1, 7)
+        Dim T_Price As Double = M_listview.Sum_Column_Currency(ListView1, 5)
+        Dim T_ChageM As Double = M_listview.Sum_Column_Currency(ListView1, 6)
+        Dim T_NetPrice As Double = M_listview.Sum_Column_Currency(ListView1, 7)
 
         Dim row2(11) As String
         row2(4) = "ยอดรวม "
@@ -114,7 +114,7 @@ Public Class Frm_Guarantee_Extran_list
             '-------------------------------------------
             With Frm_Guarantee_Extran_Ad
                 '----------------------------------------------
-                sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "'"
+                sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "'"
 
                 Dim dt As DataTable = cmd_excuteTeDataTable()
                 .Txt_Bil_EX_ID.Text = dt.Rows(0).Item("EX_ID").ToString
@@ -141,7 +141,7 @@ Public Class Frm_Guarantee_Extran_list
                 '-----------------------------------------------
                 '------------- รายการบิลขาย เพื่อลงใน Listview 2
                 Cursor.Current = Cursors.WaitCursor
-                Sql = String.Format("Select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH,TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGUR.GF_PriceS, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.GFS_Status, TGURS.EX_ID from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EX_ID='" & EX_ID & "' AND TGURS.GFS_Status='" & "รับสภาพหนี้" & "' GROUP BY Format(TGUR.GF_Date,'dd MMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGUR.GF_PriceS, TGURS.GFS_Status,TGURS.EX_ID, TGURS.GFS_PriceCycle")
+                Sql = String.Format("Select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH,TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGUR.GF_PriceS, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.GFS_Status, TGURS.EX_ID from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EX_ID='" & EX_ID & "' AND TGURS.GFS_Status='" & "รับสภาพหนี้" & "' GROUP BY Format(TGUR.GF_Date,'dd MMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGUR.GF_PriceS, TGURS.GFS_Status,TGURS.EX_ID, TGURS.GFS_PriceCycle")
                 Dim dt_Guar_Ful As DataTable = cmd_excuteTeDataTable()
                 '-------------------------------------------------------
                 .ListView2.Items.Clear()
@@ -165,7 +165,7 @@ Public Class Frm_Guarantee_Extran_list
                 Next
 
                 '----------------------------------------------------
-                sql = String.Format("Select (EX_PriceS_Net-EX_ChageM)as Lbl_T_Price_Cycle, * from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'")
+                sql = String.Format("Select (EX_PriceS_Net-EX_ChageM)as Lbl_T_Price_Cycle, * from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'")
                 Dim dt_Gua_ExTran As DataTable = cmd_excuteTeDataTable()
                 .ComboBo2_Cycle.Text = CDbl(dt_Gua_ExTran.Rows(0).Item("EX_Cycle")).ToString("#,##0")
                 .Txt_T_Price_Cycle.Text = CDbl(dt_Gua_ExTran.Rows(0).Item("Lbl_T_Price_Cycle")).ToString("#,##0.00")
@@ -174,16 +174,16 @@ Public Class Frm_Guarantee_Extran_list
 
                 '-------------- Cal Totoal Price in ListView1
                 '-------------------------------------------------------
-                Dim T_Frmoard_Price As Double = M_listv.Sum_Column_Currency(.ListView1, 4) '_____ ยอดรวม ราคาก่อน VAT (ทั้งลิส.)
+                Dim T_Frmoard_Price As Double = M_listview.Sum_Column_Currency(.ListView1, 4) '_____ ยอดรวม ราคาก่อน VAT (ทั้งลิส.)
                 .Txt_T_Price_Cycle_Net.Text = T_Frmoard_Price.ToString("#,##0.00")
 
                 '================================================================================================
                 '========== Update Extran Status in TB_Guarantee_Ful_Sub
                 connect()
                 For i = 0 To .ListView2.Items.Count - 1
-                    sql = "Update TB_Guarantee_Ful_Sub SET GFS_Status=@GFS_Status, EX_ID=@EX_ID Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_ID='" & .ListView2.Items(i).SubItems(1).Text & "' AND GFS_Status='" & "รับสภาพหนี้" & "'"
+                    sql = "Update TB_Guarantee_Ful_Sub SET GFS_Status=@GFS_Status, EX_ID=@EX_ID Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_ID='" & .ListView2.Items(i).SubItems(1).Text & "' AND GFS_Status='" & "รับสภาพหนี้" & "'"
 
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(sql, cn)
                     Else
                         cmd = New SqlCommand(sql, cn2)
@@ -201,7 +201,7 @@ Public Class Frm_Guarantee_Extran_list
                 .btn_Save.Text = "แก้ใขข้อมูล"
                 .btn_Save.ForeColor = Color.Red
                 '--------------------------------------
-                sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim dt2 As DataTable = cmd_excuteTeDataTable()
                 If dt2.Rows(0).Item("Chk_12") = "1" Then
                     .btn_Save.Enabled = True
@@ -228,7 +228,7 @@ Public Class Frm_Guarantee_Extran_list
             With frm_Repot_Print_Preview
                 Dim Report_EX As New Print_Preview_Guarantee_EX
                 With Report_EX
-                    sql = String.Format("select * , Format(EX_Date,'dd MMMM yyyy','TH')as EX_DateTH, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "'")
+                    sql = String.Format("select * , Format(EX_Date,'dd MMMM yyyy','TH')as EX_DateTH, (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "'")
                     Dim dt_header As DataTable = cmd_excuteTeDataTable()
                     .T1_ID.Value = " " & dt_header.Rows(0).Item("EX_ID").ToString
                     .T2_Add.Value = " " & dt_header.Rows(0).Item("AD_ad1").ToString & " หมู่ที่ " & dt_header.Rows(0).Item("AD_ad2").ToString & " ซอย " & dt_header.Rows(0).Item("AD_ad3").ToString & " ถนน " & dt_header.Rows(0).Item("AD_ad4").ToString & " ตำบล " & dt_header.Rows(0).Item("AD_ad5").ToString & " อำเภอ " & dt_header.Rows(0).Item("AD_ad6").ToString & " จังหวัด " & dt_header.Rows(0).Item("AD_ad7").ToString & " " & dt_header.Rows(0).Item("AD_Post_ID").ToString
@@ -239,7 +239,7 @@ Public Class Frm_Guarantee_Extran_list
                     .Txt_Cus_Add.Value = "  อยู่บ้านเลขที่ " & dt_header.Rows(0).Item("CS_ad1").ToString & " หมู่ที่ " & dt_header.Rows(0).Item("CS_ad2").ToString & " ซอย " & dt_header.Rows(0).Item("CS_ad3").ToString & " ถนน " & dt_header.Rows(0).Item("CS_ad4").ToString & " ตำบล " & dt_header.Rows(0).Item("CS_ad5").ToString & " อำเภอ " & dt_header.Rows(0).Item("CS_ad6").ToString & " จังหวัด " & dt_header.Rows(0).Item("CS_ad7").ToString & " รหัสไปรษณีย์ " & dt_header.Rows(0).Item("CS_Post_ID").ToString
 
                     '------------------- Sale agreements linked to this debt acknowledgement
-                    sql = String.Format("Select Format(TGUR.GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.EX_ID from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EX_ID='" & dt_header.Rows(0).Item("EX_ID").ToString & "' AND TGURS.GFS_Status='" & "รับสภาพหนี้" & "' GROUP BY Format(TGUR.GF_Date,'dd MMMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGURS.EX_ID, TGURS.GFS_PriceCycle")
+                    sql = String.Format("Select Format(TGUR.GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product, COUNT(TGURS.GFS_Status)as COUNT_Status, TGURS.GFS_PriceCycle , SUM(TGURS.GFS_PriceCycle)as Total_PriceCycle, TGURS.EX_ID from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EX_ID='" & dt_header.Rows(0).Item("EX_ID").ToString & "' AND TGURS.GFS_Status='" & "รับสภาพหนี้" & "' GROUP BY Format(TGUR.GF_Date,'dd MMMM yyyy','TH'),TGUR.GF_ID, TCS.CS_Name, TGUR.GF_Product,TGURS.EX_ID, TGURS.GFS_PriceCycle")
                     Dim dt_Guar_ful2 As DataTable = cmd_excuteTeDataTable()
                     '-----------------------
                     Dim GET_GF_ID As String = ""
@@ -252,7 +252,7 @@ Public Class Frm_Guarantee_Extran_list
                     .T4.Value = "          " & "ซึ่งต่อไปในสัญญานี้เรียกวา ลูกหนี้ อีกฝ่ายหนึ่ง ทั้งสองฝ่ายได้ตกลงยินยอมทำหนังสือรับสภาพความรับผิดตามหนังสือสัญญาซื้อขาย " & " เลขที่ " & GET_GF_ID & "  ดังต่อไปนี้  คือ "
 
                     '------------------------------------------------------
-                    sql = String.Format("Select * from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'")
+                    sql = String.Format("Select * from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'")
                     Dim dt_PriceS As DataTable = cmd_excuteTeDataTable()
 
                     '---------------------------------------------------------
@@ -265,7 +265,7 @@ Public Class Frm_Guarantee_Extran_list
                     .T6.Value = "          " & "บัดนี้ ทั้งสองฝ่ายรับรองว่า หนี้ตามสัญญาซื้อขาย และหลักฐานแห่งหนี้เดิมนั้นคงค้างชำระอยู่เป็นเงิน " & CDbl(dt_PriceS.Rows(0).Item("EX_PriceS_Net")).ToString("#,##0.00") & AmountPrice_MoneyThai_Net & "  และยังมีค่าปรับอันเนื่องมาจากการผิดสัญญาคงค้างชำระอยู่เป็นเงิน  " & CDbl(dt_PriceS.Rows(0).Item("EX_ChageM")).ToString("#,##0.00") & AmountPrice_MoneyThai_ChaegMoney & "   เป็นการถูกต้องแล้ว"
 
                     '------------------ Select Cycle Date
-                    sql = String.Format("Select TOP(1) Format(EXS_CycleDate,'dd MMMM yyyy','TH')as Max_CycleDateTH from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "' ORDER BY EXS_CycleDate DESC")
+                    sql = String.Format("Select TOP(1) Format(EXS_CycleDate,'dd MMMM yyyy','TH')as Max_CycleDateTH from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "' ORDER BY EXS_CycleDate DESC")
                     Dim dt_cycleDateMax As DataTable = cmd_excuteTeDataTable()
                     .T7.Value = "          " & "ข้อ 2. ลูกหนี้ยินยอมและรับรองที่ชำระหนี้สินค้าเงินเชื่อทั้งต้นเงินหรือค่าปรับที่ค้างชำระอยู่ตามข้อ 1. ให้แก่เจ้าหนี้ให้เป็นการเสร็จสิ้นไปภายในวันที่ " & dt_cycleDateMax.Rows(0).Item("Max_CycleDateTH").ToString & " ตามตารางการผ่อนชำระหนี้และรายละเอียดแนบท้าย"
                     .T8.Value = "          " & "ข้อ 3. ลูกหนี้ยินยอมและรับรองที่จะจัดหาหลักประกันอันพอเพียงแก่หนี้จำนวนนี้ให้แก่เจ้าหนี้ ตามที่เจ้าหนี้ต้องการ แต่อย่างช้าไม่เกิน 90 วัน นับแต่วันที่ทำสัญญานี้   ทั้งสองฝ่ายจึงลงลายมือชื่อไว้เป็นหลักฐานต่อหน้าพยาน "
@@ -291,11 +291,11 @@ Public Class Frm_Guarantee_Extran_list
                     .T31.Value = " ( " & dt_header.Rows(0).Item("EM_Name2").ToString & " )"
                     .T32.Value = " ( " & dt_header.Rows(0).Item("EM_Name3").ToString & " )"
                     '----------------------------------------------------------------------------------------------------
-                    sql = String.Format("select * , Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH from TB_Guarantee_EX TGUR inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "' ORDER BY TGURS.EXS_CycleDate ASC")
+                    sql = String.Format("select * , Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH from TB_Guarantee_EX TGUR inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_ID='" & EX_ID & "' ORDER BY TGURS.EXS_CycleDate ASC")
 
                     Dim S As New SqlDataSource
                     '--------------------------------------
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         S.ConnectionString = Cn_Report
                         S.SelectCommand = sql
                     Else
@@ -332,11 +332,11 @@ Public Class Frm_Guarantee_Extran_list
             Else
                 '------ Check permission to open bill edit
                 '---------- ตรวจสอบ บิลที่จะ Return กลับ
-                sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim dt2 As DataTable = cmd_excuteTeDataTable()
                 If dt2.Rows(0).Item("Chk_12") = "1" Then
                     '--------------------- Check Valid for Update Open Bill
-                    sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'"
+                    sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'"
                     Dim chk_count_id As Object = cmd_excuteScalar()
                     If chk_count_id > 0 Then
                         Btn_Return_Edit.Enabled = True
@@ -369,21 +369,21 @@ Public Class Frm_Guarantee_Extran_list
                 Exit Sub
             End If
             '----------------------------------------------
-            sql = String.Format("Select EXS_ID, EXS_BilPay_ID from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "'")
+            sql = String.Format("Select EXS_ID, EXS_BilPay_ID from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "'")
             Dim dt_ID As DataTable = cmd_excuteTeDataTable()
             '-----------
             For i = 0 To dt_ID.Rows.Count - 1
 
                 '------------- Delete Bill Pay
                 Try
-                    sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Pay_Bil_ID='" & dt_ID.Rows(i)("EXS_BilPay_ID").ToString & "'"
+                    sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND Pay_Bil_ID='" & dt_ID.Rows(i)("EXS_BilPay_ID").ToString & "'"
                     cmd_excuteNonquery()
                 Catch ex As Exception
                 End Try
 
                 '------------- Delete Book Bank Sub
                 Try
-                    sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_Number='" & dt_ID.Rows(i)("EXS_BilPay_ID").ToString & "'"
+                    sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & dt_ID.Rows(i)("EXS_BilPay_ID").ToString & "'"
                     cmd_excuteNonquery()
                 Catch ex As Exception
                 End Try
@@ -392,13 +392,13 @@ Public Class Frm_Guarantee_Extran_list
             '---------------------------------------------------------------------
             '------------- Delete Bill Sub
             Try
-                sql = "delete from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "'"
+                sql = "delete from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_ID='" & EX_ID & "'"
                 cmd_excuteNonquery()
             Catch ex As Exception
             End Try
             '------------- Delete Bill
             Try
-                sql = "delete from TB_Guarantee_EX Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'"
+                sql = "delete from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'"
                 Dim res As Integer = cmd_excuteNonquery()
                 If res <> 0 Then
                     Search_Data()

@@ -7,20 +7,20 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
 
-        Sql = "select Distinct GF_Persen from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY GF_Persen ASC"
+        Sql = "select Distinct GF_Persen from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY GF_Persen ASC"
         cmd_excuteComboBoxAndListBox(ComboBox1_Persen)
 
-        Sql = "select Distinct GF_DokPersen from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY GF_DokPersen ASC"
+        Sql = "select Distinct GF_DokPersen from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY GF_DokPersen ASC"
         cmd_excuteComboBoxAndListBox(Combo_Dok_Persen)
 
-        Sql = "select Distinct GF_Cycle from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY GF_Cycle ASC"
+        Sql = "select Distinct GF_Cycle from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY GF_Cycle ASC"
         cmd_excuteComboBoxAndListBox(ComboBox2_Cycle)
 
-        Sql = "select Distinct GF_Amount_Day from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY GF_Amount_Day ASC"
+        Sql = "select Distinct GF_Amount_Day from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY GF_Amount_Day ASC"
         cmd_excuteComboBoxAndListBox(Combo3_Amout_Day)
 
 
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
         cmd_excuteComboBoxAndListBox(Combo_BookNameControl)
 
 
@@ -57,11 +57,11 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         Dim dt2 As DataTable = cmd_excuteTeDataTable()
         Try
 
-            Sql = "select count(RowsID) from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
 
             If cmd_excuteScalar() > 0 Then
 
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
 
                 Dim YYMMdd As String = dt.Rows(0)!YYMMdd
@@ -69,7 +69,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                 'Runs
                 RowsID = dt.Rows(0)!Maxid + 1
 
-                Me.Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt2.Rows(0)!Bil2.ToString & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
+                Me.Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt2.Rows(0)!Bil2.ToString & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
             Else
                 RowsID = 1
                 Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
@@ -78,7 +78,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                 Dim YYMMdd As String = dt.Rows(0)!YYMMdd
 
                 'Runs
-                Me.Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt2.Rows(0)!Bil2.ToString & YYMMdd & "/" & "000001"
+                Me.Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt2.Rows(0)!Bil2.ToString & YYMMdd & "/" & "000001"
             End If
 
         Catch e1 As Exception
@@ -188,7 +188,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
 
         Else
             'Check ว่า มีการ รับชำระเงินแล้วหรือยัง
-            Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_ID='" & Me.Txt_Bil_ID.Text & "' AND GFS_Status='ชำระแล้ว'"
+            Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_ID='" & Me.Txt_Bil_ID.Text & "' AND GFS_Status='ชำระแล้ว'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ไม่สามารถคำนวน งวดในการผ่อนชำระใหม่ได้ ! " & vbNewLine & vbNewLine & "เนื่องจากมีการ รับชำระค่างวดไปแล้ว", "แจ้งเตือน")
             Else

@@ -80,9 +80,9 @@ Partial Public Class Frm_Guarantee_Ful_Ad
 
             ' These sums run before the total row is added, so the total row is not counted.
             ' Columns 5, 6 and 7 hold interest, principal and payment.
-            Dim sum_profix_rate As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 5)
-            Dim sum_payment As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 6)
-            Dim sum_balance As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 7)
+            Dim sum_profix_rate As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 5)
+            Dim sum_payment As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 6)
+            Dim sum_balance As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 7)
             Dim NewRowIndexs As Integer = .Rows.Count
             .Rows.Add()
             .Rows(NewRowIndexs).Height = 25
@@ -219,7 +219,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         '////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         If btn_Save.Text = "บันทึกข้อมูล" Then
 
-            Sql = "select count (*) from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+            Sql = "select count (*) from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GF_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
             ' The duplicate-ID check runs before the confirmation prompt, so the user is not asked
             ' to confirm a save that cannot succeed.
             If cmd_excuteScalar() > 0 Then
@@ -232,9 +232,9 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             End If
             ' The row number is only replaced by the shop's highest RowsID + 1 when the current
             ' one is already used in this shop.
-            Sql = "select count (*) from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND RowsID='" & RowsID & "'"
+            Sql = "select count (*) from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND RowsID='" & RowsID & "'"
             If cmd_excuteScalar() > 0 Then
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Guarantee_Ful Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "'"
                 Dim dt As DataTable
                 dt = cmd_excuteTeDataTable()
                 RowsID = dt.Rows(0).Item("Maxid") + 1
@@ -246,7 +246,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             '////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         ElseIf btn_Save.Text = "แก้ใขข้อมูล" Then
             ' Editing is refused once any installment of this contract is marked as paid.
-            Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Replace(Frm_main.StatusLbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' AND GFS_Status='ชำระแล้ว'"
+            Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "' AND GFS_Status='ชำระแล้ว'"
             If cmd_excuteScalar() > 0 Then
                 msg_confirm("ไม่สามารถแก้ใขข้อมูล ! " & vbCrLf & vbCrLf & "เนื่องจากมีการ รับชำระค่างวดไปแล้ว", "แจ้งเตือน")
                 Exit Sub
@@ -267,7 +267,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
 
         ' An empty setting selects Cn, and anything else selects Cn2. Insert and update must
         ' choose the same way.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -297,10 +297,10 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         cmd.Parameters.AddWithValue("GF_Amount_Day", Combo3_Amout_Day.Text)
         cmd.Parameters.AddWithValue("GF_Cycle", CDbl(ComboBox2_Cycle.Text))
         cmd.Parameters.AddWithValue("GF_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         cmd.Parameters.AddWithValue("GF_TypeDok", Combo_Type_Dok.Text)
         cmd.Parameters.AddWithValue("GF_DokPersen", Combo_Dok_Persen.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         Dim ret As Integer = cmd.ExecuteNonQuery
         If ret = 0 Then
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -322,7 +322,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         ' The row is matched on contract ID and shop. RowsID is not changed by an edit.
         Sql = "Update TB_Guarantee_Ful SET GF_AddID=@GF_AddID,GF_Date=@GF_Date,GF_Date2=@GF_Date2,GF_TypeID=@GF_TypeID,GF_CusID=@GF_CusID,GF_SaleID=@GF_SaleID,GF_SaleID2=@GF_SaleID2,GF_SaleID3=@GF_SaleID3,GF_Product=@GF_Product,GF_Prd_Detail=@GF_Prd_Detail,GF_PriceC=@GF_PriceC,GF_Persen=@GF_Persen,GF_PriceS=@GF_PriceS,GF_Money_Dow=@GF_Money_Dow,GF_PriceS_Net=@GF_PriceS_Net,GF_Type_Cycle=@GF_Type_Cycle,GF_Amount_Day=@GF_Amount_Day,GF_Cycle=@GF_Cycle,GF_Price_Cycle=@GF_Price_Cycle,UserName=@UserName,GF_TypeDok=@GF_TypeDok,GF_DokPersen=@GF_DokPersen Where GF_ID=@GF_ID And Shop_ID=@Shop_ID"
 
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -349,10 +349,10 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         cmd.Parameters.AddWithValue("GF_PriceS_Net", CDbl(Txt_PriceS_Net.Text))
         cmd.Parameters.AddWithValue("GF_Cycle", CDbl(ComboBox2_Cycle.Text))
         cmd.Parameters.AddWithValue("GF_Price_Cycle", CDbl(Txt_Price_Cycle.Text))
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         cmd.Parameters.AddWithValue("GF_TypeDok", Combo_Type_Dok.Text)
         cmd.Parameters.AddWithValue("GF_DokPersen", Combo_Dok_Persen.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
         Dim ret As Integer = cmd.ExecuteNonQuery
         If ret = 0 Then

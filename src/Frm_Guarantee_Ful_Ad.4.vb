@@ -13,13 +13,13 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         Cursor.Current = Cursors.WaitCursor
 
         'TB_Guarantee_Ful_Sub
-        M_cd.Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select count (*) from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         If M_cd.cmd_excuteScalar > 0 Then
             Try
 
                 ' A failed delete is silently ignored. The inserts below then add to whatever rows
                 ' remain.
-                M_cd.Sql = "delete from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+                M_cd.Sql = "delete from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
                 If M_cd.cmd_excuteNonquery = 0 Then
 
                 Else
@@ -49,7 +49,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                     ' An empty setting writes to Cn and anything else writes to Cn2. Every write
                     ' on this form uses the same test, so the schedule and the book entry go to
                     ' the same connection.
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -71,7 +71,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                     M_cd.cmd.Parameters.AddWithValue("GFS_DokPersen", CDbl(Combo_Dok_Persen.Text))
                     M_cd.cmd.Parameters.AddWithValue("GFS_Dok", CDbl(DataGridView1.Rows(i).Cells(5).Value))
                     M_cd.cmd.Parameters.AddWithValue("GFS_CutTon", CDbl(DataGridView1.Rows(i).Cells(6).Value))
-                    M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                    M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
                     If M_cd.cmd.ExecuteNonQuery = 0 Then
 
@@ -232,7 +232,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
     Friend Sub Reset_Datgridview1()
         ' The Thai-culture date string is only for display. Rows are sorted by the real date
         ' column.
-        M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
+        M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' Order By GFS_CycleDate ASC")
         Dim tb As DataTable = M_cd.cmd_excuteTeDataTable
         With DataGridView1
 
@@ -288,9 +288,9 @@ Partial Public Class Frm_Guarantee_Ful_Ad
 
         ' The sums are taken before the totals row is added, so the totals do not count
         ' themselves. For example, rows of 100.00 and 250.50 give 350.50.
-        Dim Sum5 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 5))
-        Dim Sum6 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 6))
-        Dim Sum7 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 7))
+        Dim Sum5 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 5))
+        Dim Sum6 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 6))
+        Dim Sum7 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 7))
         With DataGridView1
             ' The row count before Add is the index of the row about to be added.
             Dim i1 As Integer = .Rows.Count
@@ -329,7 +329,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
     End Sub
 #Region "LineMessage Post"
     Private Sub Line_Message_Post()
-        M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3, Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3, Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.GF_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         Dim tb As DataTable = M_cd.cmd_excuteTeDataTable
         ' The total payable is the instalment amount times the number of cycles, e.g. 1,500 × 12 =
         ' 18,000. Every join is inner, so a missing customer, employee, purchase or type row
@@ -358,12 +358,12 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         ' Rows(0) throws when the shop has no cash book with this name under the control
         ' "สัญญาซื้อขาย". The combo only accepts picks from its list, so the name typed here
         ' always comes from that list.
-        M_cd.Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาซื้อขาย' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Book_Control='สัญญาซื้อขาย' AND Book_Name='" & Combo_BookNameControl.Text.Replace("'", "''") & "'"
         Dim TB_Book_Bank As DataTable = M_cd.cmd_excuteTeDataTable
         Dim BookCode As String
         BookCode = TB_Book_Bank.Rows(0)("Book_ID").ToString()
 
-        M_cd.Sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select count(Bil_Number) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
         ' Each contract number has one expense entry per shop. A second save overwrites that
         ' entry's date, book, customer and amount, and leaves its Bil_ID and Type1 unchanged.
         If M_cd.cmd_excuteScalar > 0 Then
@@ -371,13 +371,13 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             M_cd.connect()
             'update-------------
             M_cd.Sql = "Update TB_Book_Bank_Sub Set Date1=@Date1, Book_ID=@Book_ID,Cus_ID=@Cus_ID,PAY=@PAY Where Shop_ID=@Shop_ID AND Bil_Number=@Bil_Number"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
             M_cd.cmd.Parameters.Clear()
-            M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             M_cd.cmd.Parameters.AddWithValue("Date1", M_gn.GetdateStart(DateTimePicker1.Value))
             M_cd.cmd.Parameters.AddWithValue("Book_ID", BookCode)
             M_cd.cmd.Parameters.AddWithValue("Cus_ID", Txt_Cus_ID.Text)
@@ -397,14 +397,14 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                 ' yyMMdd in Thai culture, then "/" and the next RowsID padded to six digits. For
                 ' example, shop "S01" with a highest RowsID of 41 gives "S01/MP<yyMMdd>/000042".
                 ' The counter is the highest across the whole shop, not per day.
-                M_cd.Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+                M_cd.Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
                 If M_cd.cmd_excuteScalar > 0 Then
                     'SSS RowsID---------------------
-                    M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "'"
+                    M_cd.Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "'"
                     Dim tb As DataTable = M_cd.cmd_excuteTeDataTable
                     Dim YYMMdd As String = tb.Rows(0)("YYMMdd")
                     RowsID = tb.Rows(0)("Maxid") + 1
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/MP" & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/MP" & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
                     'EEE RowsID---------------------
                 Else
                     ' This is the first book entry for the shop, so the counter starts at 1 and
@@ -413,7 +413,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                     M_cd.Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                     Dim tb As DataTable = M_cd.cmd_excuteTeDataTable
                     Dim YYMMdd As String = tb.Rows(0)("YYMMdd")
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/MP" & YYMMdd & "/" & "000001"
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/MP" & YYMMdd & "/" & "000001"
                 End If
             Catch ex As Exception
                 ' If numbering fails, nothing is booked. The schedule rows were already saved by
@@ -424,13 +424,13 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             M_cd.connect()
 
             M_cd.Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Type1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,PAY) values(@Shop_ID,@Date1,@Type1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@PAY)"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
             M_cd.cmd.Parameters.Clear()
-            M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            M_cd.cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             M_cd.cmd.Parameters.AddWithValue("Date1", M_gn.GetdateStart(DateTimePicker1.Value))
             M_cd.cmd.Parameters.AddWithValue("Type1", "รายจ่าย")
             M_cd.cmd.Parameters.AddWithValue("Book_ID", BookCode)

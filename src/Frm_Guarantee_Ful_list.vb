@@ -23,7 +23,7 @@ Public Class Frm_Guarantee_Ful_list
             .DateTimePicker2.Value = Today
 
 
-            Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
+            Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
             Dim DT As DataTable = cmd_excuteTeDataTable()
             If DT.Rows.Count >= 1 Then
                 .Combo_BookNameControl.Text = DT.Rows(0).Item("Book_Name").ToString
@@ -54,7 +54,7 @@ Public Class Frm_Guarantee_Ful_list
     Friend Sub Search_Data()
         Cursor.Current = Cursors.WaitCursor
         Dim Search_Text As String = txt_Search.Text.Replace("'", "''")
-        Sql = String.Format("select Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH, * from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & Search_Text & "%' OR TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & Search_Text & "%' OR TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Search_Text & "%' ORDER BY GF_ID ASC")
+        Sql = String.Format("select Format(GF_Date,'dd MMM yyyy','TH')as GF_DateTH, * from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & Search_Text & "%' OR TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & Search_Text & "%' OR TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Search_Text & "%' ORDER BY GF_ID ASC")
         Dim DT As DataTable = cmd_excuteTeDataTable()
         ListView1.Items.Clear()
         For i As Integer = 0 To DT.Rows.Count - 1
@@ -122,7 +122,7 @@ Public Class Frm_Guarantee_Ful_list
 
 
             With Frm_Guarantee_Ful_Ad
-                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID inner join TB_Book_Bank_Sub TBS ON TGUR.GF_ID=TBS.Bil_Number Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_ID='" & Bil_ID & "'"
+                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID inner join TB_Book_Bank_Sub TBS ON TGUR.GF_ID=TBS.Bil_Number Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_ID='" & Bil_ID & "'"
                 Dim DT As DataTable = cmd_excuteTeDataTable()
 
                 .Txt_Bil_ID.Text = DT.Rows(0).Item("GF_ID").ToString
@@ -169,7 +169,7 @@ Public Class Frm_Guarantee_Ful_list
                 .btn_Save.ForeColor = Color.Red
 
                 '------------- สิทธิ์ในการ แก้ใขรายการ ------------
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim DT_ As DataTable = cmd_excuteTeDataTable()
                 If DT_.Rows(0).Item("Chk_12") = "1" Then
                     .btn_Save.Enabled = True
@@ -197,7 +197,7 @@ Public Class Frm_Guarantee_Ful_list
             GF_ID = ListView1.Items.Item(selectedIndex).SubItems(2).Text
             If GF_ID <> "" Then
                 '------------- สิทธิ์ในการ แก้ใขรายการ ------------
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' And Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' And Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim DT As DataTable = cmd_excuteTeDataTable()
                 If DT.Rows(0).Item("Chk_12") = "1" Then
                     Btn_Delete.Enabled = True
@@ -256,9 +256,9 @@ Public Class Frm_Guarantee_Ful_list
             GF_ID = ListView1.Items.Item(selectedIndex).SubItems(2).Text
 
             If Combo_Status.Text = "ทั้งหมด" Then
-                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_ID='" & GF_ID & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_ID='" & GF_ID & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
             Else
-                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.GFS_Status='" & Combo_Status.Text & "' AND TGUR.GF_ID='" & GF_ID & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select TOP(1000) Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Status,TGURS.GFS_BilPay_ID from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.GFS_Status='" & Combo_Status.Text & "' AND TGUR.GF_ID='" & GF_ID & "' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
             End If
 
 
@@ -335,7 +335,7 @@ Public Class Frm_Guarantee_Ful_list
 
 
             With Frm_Recive_Money
-                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.GF_ID='" & Bil_ID & "'"
+                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.GF_ID='" & Bil_ID & "'"
                 Dim DT As DataTable = cmd_excuteTeDataTable()
                 .Txt_GF_Ful_ID.Text = DT.Rows(0).Item("GF_ID").ToString
                 .DateTimePicker1.Value = Today
@@ -345,7 +345,7 @@ Public Class Frm_Guarantee_Ful_list
                 .Txt_Cus_Name.Text = DT.Rows(0).Item("CS_Name").ToString
                 .Txt_Product_Name.Text = DT.Rows(0).Item("GF_Product").ToString
 
-                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & .Txt_GF_Ful_ID.Text & "' Order By GFS_CycleDate ASC")
+                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & .Txt_GF_Ful_ID.Text & "' Order By GFS_CycleDate ASC")
                 Dim DT_ As DataTable = cmd_excuteTeDataTable()
                 .ListView1.Items.Clear()
                 For i As Integer = 0 To DT_.Rows.Count - 1
@@ -370,9 +370,9 @@ Public Class Frm_Guarantee_Ful_list
 
                 '-----------------------------------------------------------
                 .Combo1_EM_Money.Items.Clear()
-                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
+                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
                 Call cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
-                .Combo1_EM_Money.Text = Frm_main.StatusLbl_Fullname.Text
+                .Combo1_EM_Money.Text = Frm_main.Lbl_User_Ful_Name.Text
                 .Lbl_Title.Text = "ออกใบรับชำระค่างวด-สัญญาซื้อขาย"
 
                 If Bil_Pay_ID = "-" Then
@@ -405,9 +405,9 @@ Public Class Frm_Guarantee_Ful_list
 
             With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
-                Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_Ful_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Guarantee_Ful TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Bil_Pay_ID & "' ORDER BY TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_Ful_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Guarantee_Ful TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Bil_Pay_ID & "' ORDER BY TGURS.GFS_CycleDate ASC")
                 Dim DataRePort As New Telerik.Reporting.SqlDataSource
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     DataRePort.ConnectionString = Cn_Report
                     DataRePort.SelectCommand = Sql
                 Else
@@ -422,12 +422,12 @@ Public Class Frm_Guarantee_Ful_list
                 If DT.Rows.Count > 1 Then
                     Dim r As New Print_Preview_RECEIPT_A5
                     'แสดงยอดรวม
-                    Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
+                    Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
                     Dim DT_T_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
                     r.T_Thai_Bath.Value = "( " & ext.NumberToThaiWord(CDbl(DT_T_GFS_PriceCycle.Rows(0).Item("T_GFS_PriceCycle").ToString)) & " )"
 
                     '------------ ค้างชำระ ---------------
-                    Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
+                    Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
                     Dim DT_T_GFS_PriceCycle2 As DataTable = cmd_excuteTeDataTable()
                     r.Txt_T_GFS_PriceCycle.Value = CDbl(DT_T_GFS_PriceCycle2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -443,12 +443,12 @@ Public Class Frm_Guarantee_Ful_list
                     If My.Settings.Print_RECEIPT = "" Then
                         Dim r As New Print_Preview_RECEIPT_A5
                         'แสดงยอดรวม
-                        Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
+                        Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
                         Dim DT_T_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
                         r.T_Thai_Bath.Value = "( " & ext.NumberToThaiWord(CDbl(DT_T_GFS_PriceCycle.Rows(0).Item("T_GFS_PriceCycle").ToString)) & " )"
 
                         '------------ ค้างชำระ ---------------
-                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
+                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
                         Dim DT_T_GFS_PriceCycle2 As DataTable = cmd_excuteTeDataTable()
                         r.Txt_T_GFS_PriceCycle.Value = CDbl(DT_T_GFS_PriceCycle2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -467,7 +467,7 @@ Public Class Frm_Guarantee_Ful_list
                         r.T_Thai_Bath2.Value = Thai_Bath_Text
 
                         '------------ ค้างชำระ ---------------
-                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
+                        Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & DT.Rows(0).Item("GFS_ID").ToString & "'")
                         Dim DT_T_GFS_PriceCycle2 As DataTable = cmd_excuteTeDataTable()
                         r.Txt_T_GFS_PriceCycle.Value = CDbl(DT_T_GFS_PriceCycle2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
                         r.Txt_T_GFS_PriceCycle2.Value = CDbl(DT_T_GFS_PriceCycle2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
@@ -519,14 +519,14 @@ Public Class Frm_Guarantee_Ful_list
             Dim Ful_ID As String = (ListView1.Items.Item(selectedIndex).SubItems(2).Text)
 
             If confirm("คุณต้องการลบ สัญญาเลขที่ ( " & Ful_ID & " ) ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then Exit Sub
-            Sql = String.Format("Select GFS_ID, GFS_BilPay_ID from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_ID='" & Ful_ID & "'")
+            Sql = String.Format("Select GFS_ID, GFS_BilPay_ID from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_ID='" & Ful_ID & "'")
             Dim DT As DataTable = cmd_excuteTeDataTable()
             For ii As Integer = 0 To DT.Rows.Count - 1
                 '---------------------------------------------------------------------------------------------------
                 ' 1.ลบบิลที่บิลชำระ
                 '---------------------------------------------------------------------------------------------------
                 Try
-                    Sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Pay_Bil_ID='" & DT.Rows(ii).Item("GFS_BilPay_ID").ToString & "'"
+                    Sql = "delete from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND Pay_Bil_ID='" & DT.Rows(ii).Item("GFS_BilPay_ID").ToString & "'"
                     Dim NumChk As Integer = cmd_excuteNonquery()
                     If NumChk = 0 Then
                     End If
@@ -540,7 +540,7 @@ Public Class Frm_Guarantee_Ful_list
             ' 2. ลบบิลชำระสัญญาซื้อขาย
             '---------------------------------------------------------------------------------------------------
             Try
-                Sql = "delete from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GFS_ID='" & Ful_ID & "'"
+                Sql = "delete from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_ID='" & Ful_ID & "'"
                 Dim NumChk As Integer = cmd_excuteNonquery()
                 If NumChk = 0 Then
                 End If
@@ -551,7 +551,7 @@ Public Class Frm_Guarantee_Ful_list
             ' 3. ลบเปิดบิลในทะเบียนเลขที่บิล
             '---------------------------------------------------------------------------------------------------
             Try
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_Number='" & Ful_ID & "'"
+                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & Ful_ID & "'"
                 Dim NumChk As Integer = cmd_excuteNonquery()
                 If NumChk = 0 Then
                 End If
@@ -562,7 +562,7 @@ Public Class Frm_Guarantee_Ful_list
             ' 4.ลบเปิดบิลในทะเบียนเลขที่บิล ตัวชำระ
             '---------------------------------------------------------------------------------------------------
             Try
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_Number='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'"
+                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'"
                 Dim NumChk2 As Integer = cmd_excuteNonquery()
                 If NumChk2 = 0 Then
                 End If
@@ -573,7 +573,7 @@ Public Class Frm_Guarantee_Ful_list
             ' 5. ลบบิลสัญญาซื้อขาย
             '---------------------------------------------------------------------------------------------------
             Try
-                Sql = "delete from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND GF_ID='" & Ful_ID & "'"
+                Sql = "delete from TB_Guarantee_Ful Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GF_ID='" & Ful_ID & "'"
                 Dim NumChk As Integer = cmd_excuteNonquery()
                 If NumChk = 0 Then
                 Else

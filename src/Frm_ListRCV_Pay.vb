@@ -7,7 +7,7 @@ Public Class Frm_ListRCV_Pay
         Me.Icon = My.Resources.Home_icon
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
         DateTimePicker2.Value = GetLastDayOfMonth(Today)
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Book_Name ASC"
         cmd_excuteComboBoxAndListBox(Combo_BookName)
         Combo_BookName.Items.Add("ทั้งหมด")
         Call Search_Data_ToDatagrirdview()
@@ -45,9 +45,9 @@ Public Class Frm_ListRCV_Pay
         With DataGridView1
             .Rows.Clear()
             If Combo_BookName.Text = "ทั้งหมด" Then
-                Sql = String.Format("select Format(Date1,'dd MMM yyyy','TH')as Date1TH, * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TB.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Date1 Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Bil_Detail Like '%" & Replace(txt_Search.Text, "'", "''") & "%' Order By Date1,Bil_ID ASC")
+                Sql = String.Format("select Format(Date1,'dd MMM yyyy','TH')as Date1TH, * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TB.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Date1 Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Bil_Detail Like '%" & Replace(txt_Search.Text, "'", "''") & "%' Order By Date1,Bil_ID ASC")
             Else
-                Sql = String.Format("select Format(Date1,'dd MMM yyyy','TH')as Date1TH, * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TB.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Date1 Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Replace(Combo_BookName.Text, "'", "''") & "'  AND Bil_Detail Like '%" & Replace(txt_Search.Text, "'", "''") & "%' Order By Date1,Bil_ID ASC")
+                Sql = String.Format("select Format(Date1,'dd MMM yyyy','TH')as Date1TH, * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TB.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Date1 Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Replace(Combo_BookName.Text, "'", "''") & "'  AND Bil_Detail Like '%" & Replace(txt_Search.Text, "'", "''") & "%' Order By Date1,Bil_ID ASC")
             End If
             Dim dt As DataTable = cmd_excuteTeDataTable()
             For a = 0 To dt.Rows.Count - 1
@@ -114,7 +114,7 @@ Public Class Frm_ListRCV_Pay
 
     Private Sub Btn_Select_OK_Click(sender As Object, e As EventArgs) Handles Btn_Select_OK.Click
         With Frm_NewRCV_Pay
-            Sql = String.Format("select * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID left join TB_Customer TBC ON TBS.Cus_ID=TBC.CS_ID Where TBS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' And TBS.Bil_ID='" & Replace(Bil_ID, "'", "''") & "'")
+            Sql = String.Format("select * from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID left join TB_Customer TBC ON TBS.Cus_ID=TBC.CS_ID Where TBS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' And TBS.Bil_ID='" & Replace(Bil_ID, "'", "''") & "'")
             Dim dt As DataTable = cmd_excuteTeDataTable()
 
             .DateTimePicker1.Value = CDate(dt.Rows(0)("Date1").ToString)
@@ -159,7 +159,7 @@ Public Class Frm_ListRCV_Pay
             Exit Sub
         End If
         Try
-            Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' And Bil_ID='" & Replace(Bil_ID, "'", "''") & "'"
+            Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' And Bil_ID='" & Replace(Bil_ID, "'", "''") & "'"
             If cmd_excuteNonquery() = 0 Then
                 msg_confirm("ลบข้อมูล ไม่สำเร็จ", "แจ้งเตือน")
             Else
@@ -176,7 +176,7 @@ Public Class Frm_ListRCV_Pay
             Btn_Print.Enabled = False
             Btn_Del1.Enabled = False
 
-            Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text & "'"
+            Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text & "'"
             Dim dt As DataTable = cmd_excuteTeDataTable()
             If dt.Rows(0)("Chk_12") = "1" Then
                 Btn_Select_OK.Enabled = True
@@ -185,7 +185,7 @@ Public Class Frm_ListRCV_Pay
             End If
         Else
             Btn_Print.Enabled = True
-            Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text & "'"
+            Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text & "'"
             Dim dt As DataTable = cmd_excuteTeDataTable()
             If dt.Rows(0)("Chk_12") = "1" Then
                 Btn_Select_OK.Enabled = True
@@ -211,7 +211,7 @@ Public Class Frm_ListRCV_Pay
             End If
             Dim stdReport As New Print_Preview_RCV_Pay
             Dim sqlDs As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDs.ConnectionString = Cn_Report
                 sqlDs.SelectCommand = Sql
             Else

@@ -5,7 +5,7 @@ Public Class Frm_NewRCV_Pay
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
 
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Book_Name ASC"
         cmd_excuteComboBoxAndListBox(Combo_BookName)
 
         Sql = "select Distinct CS_Name from TB_Customer ORDER BY CS_Name ASC"
@@ -15,19 +15,19 @@ Public Class Frm_NewRCV_Pay
 
     Friend Sub Gen_Bil_ID()
         Try
-            Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
             If cmd_excuteScalar() > 0 Then
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt1 As DataTable = cmd_excuteTeDataTable()
                 Dim yymmdd As String = dt1.Rows(0).Item("YYMMdd")
                 RowsID = dt1.Rows(0).Item("Maxid") + 1
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/MP" & yymmdd & "/" & RowsID.ToString.PadLeft(6, "0")
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/MP" & yymmdd & "/" & RowsID.ToString.PadLeft(6, "0")
             Else
                 RowsID = 1
                 Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                 Dim dt1 As DataTable = cmd_excuteTeDataTable()
                 Dim yymmdd As String = dt1.Rows(0).Item("YYMMdd")
-                Txt_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/MP" & yymmdd & "/000001"
+                Txt_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/MP" & yymmdd & "/000001"
 
             End If
         Catch ex As Exception
@@ -165,7 +165,7 @@ Public Class Frm_NewRCV_Pay
             Exit Sub
         End If
 
-        Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Name='" & Combo_BookName.Text.Replace("'", "''") & "'"
+        Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Name='" & Combo_BookName.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         Dim Book_ID As String
         If dt.Rows.Count > 0 Then
@@ -189,10 +189,10 @@ Public Class Frm_NewRCV_Pay
             Exit Sub
         End If
 
-        Sql = "select count (*) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
+        Sql = "select count (*) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
         If cmd_excuteScalar() > 0 Then
             Try
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
+                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
                 If cmd_excuteNonquery() = 0 Then
                 End If
             Catch ex As Exception
@@ -204,14 +204,14 @@ Public Class Frm_NewRCV_Pay
             connect()
             For i As Integer = 0 To .Rows.Count - 1
                 Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,Type1,RCV,PAY) values(@Shop_ID,@Date1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@Type1,@RCV,@PAY)"
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn2)
                 End If
 
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                 cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
                 cmd.Parameters.AddWithValue("Book_ID", Book_ID)
                 cmd.Parameters.AddWithValue("Cus_ID", CS_ID)
@@ -237,7 +237,7 @@ Public Class Frm_NewRCV_Pay
 
         End With
 
-        Sql = "select count (*) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
+        Sql = "select count (*) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
         If cmd_excuteScalar() > 0 Then
             Frm_ListRCV_Pay.Search_Data_ToDatagrirdview()
             msg_ok("บันทึกรายการสำเร็จ", "สำเร็จ")
@@ -269,7 +269,7 @@ Public Class Frm_NewRCV_Pay
             Dim Report1 As New Print_Preview_RCV_Pay
             Dim SqlDataSource_Report As New Telerik.Reporting.SqlDataSource
 
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 SqlDataSource_Report.ConnectionString = Cn_Report
                 SqlDataSource_Report.SelectCommand = Sql
             Else

@@ -83,7 +83,7 @@ Public Class frm_New_Recive_Prd_SN
 
     Private Function Create_Barcode_Command(ByVal query As String, ByVal BarCode As String) As SqlClient.SqlCommand
         Dim command As SqlClient.SqlCommand
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New SqlClient.SqlCommand(query, Cn)
         Else
             command = New SqlClient.SqlCommand(query, Cn2)
@@ -184,7 +184,7 @@ Public Class frm_New_Recive_Prd_SN
             Dim shop_ID As String = Frm_main.StatusLbl_Shop_ID.Text
 
             Sql = "insert into tb_Recive_Prd_SN (Rcv_ID,Prd_ID,prd_Name,Prd_SN,Shop_ID) values (@Rcv_ID,@Prd_ID,@prd_Name,@Prd_SN,@Shop_ID)"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

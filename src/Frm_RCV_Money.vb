@@ -18,7 +18,7 @@ Public Class frm_RCV_Money
         '===== SALE cbb =========
         Sql = "select Distinct Bil_EM_Money from TB_Out Order by Bil_EM_Money ASC"
         cmd_excuteComboBoxAndListBox(Txt_EM_M_RCV)
-        Txt_EM_M_RCV.Text = Frm_main.StatusLbl_Fullname.Text
+        Txt_EM_M_RCV.Text = Frm_main.Lbl_User_Ful_Name.Text
         '===============================
 
         ' Load ข้อมูลร้าน 
@@ -31,7 +31,7 @@ Public Class frm_RCV_Money
         Txt_EM_M_RCV.Focus()
 
         ' ========== เช็ค User Login สิทธิ์ Enable Combobox EM_M_RCV
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dt_Check As DataTable = cmd_excuteTeDataTable()
         ' The logged-in username must have a row in tb_User_Account, or this throws.
         Chk_5 = dt_Check.Rows(0).Item("Chk_5").ToString
@@ -149,7 +149,7 @@ Public Class frm_RCV_Money
         Sql = "update TB_In_Out_Sub set P_Status='ใบเสร็จรับเงิน' Where Bil_ID=@Bil_ID"
         ' Every write in this form picks Cn or Cn2 by this same setting, so all three reach the
         ' same database.
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -169,7 +169,7 @@ Public Class frm_RCV_Money
 
         ' อัพเดท ขายสินค้า สถานะ ใบเสร็จรับเงิน
         Sql = "update TB_Out set Bil_Status=@Bil_Status, Bil_M_Pay=@Bil_M_Pay,Bil_EM_Money=@Bil_EM_Money, Bil_Slip_Nub=@Bil_Slip_Nub,Bil_Rcv_M=@Bil_Rcv_M,Bil_Thon_M=@Bil_Thon_M, Bil_Datetime_at=getdate() Where Bil_ID=@Bil_ID"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -233,7 +233,7 @@ Public Class frm_RCV_Money
         M_cd.connect()
         '========= Save Receipt Database ==========
         Sql = "insert into TB_Receipt (Re_id,Re_date,Bil_ID) values(@Re_id,@Re_date,@Bil_ID)"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

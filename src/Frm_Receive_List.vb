@@ -190,9 +190,9 @@ Public Class Frm_Receive_List
 
                 ' The sums are taken before the totals row is added, so that row is never counted
                 ' in itself.
-                Dim Sum17 As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 16)
-                Dim Sum18 As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 17)
-                Dim MySumProfit As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 18)
+                Dim Sum17 As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 16)
+                Dim Sum18 As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 17)
+                Dim MySumProfit As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 18)
 
 
                 Dim Format_Num As String = "###,###,##0.00"

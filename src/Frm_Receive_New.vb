@@ -546,7 +546,7 @@ Public Class Frm_Receive_New
         End If
         ' A blank Swicht_ConnectionString_Jumnum setting sends the insert through Cn. Any other
         ' value uses Cn2.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -5,7 +5,7 @@ Public Class Frm_Recive_Money
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Resources.Home_icon
         ' Loads only the current shop's ledger books controlled as "สัญญาซื้อขาย".
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาซื้อขาย' ORDER BY Book_Name ASC"
         cmd_excuteComboBoxAndListBox(Combo_BookNameControl)
     End Sub
     ''' <summary>
@@ -52,23 +52,23 @@ Public Class Frm_Recive_Money
         Dim ObjectDT As DataTable = cmd_excuteTeDataTable()
         Try
 
-            Sql = "select count(RowsID) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
             ' Max(RowsID) over no rows returns NULL, so a shop's first receipt takes the branch
             ' that starts at 1.
             If cmd_excuteScalar() > 0 Then
 
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
 
                 Dim By_Dt As DataTable = cmd_excuteTeDataTable()
                 Dim s As String = By_Dt.Rows(0).Item("YYMMdd")
                 RowsID = By_Dt.Rows(0).Item("Maxid") + 1
-                Txt_Pay_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & ObjectDT.Rows(0).Item("Bil4").ToString() & s & "-" & RowsID.ToString.PadLeft(7, "0")
+                Txt_Pay_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & ObjectDT.Rows(0).Item("Bil4").ToString() & s & "-" & RowsID.ToString.PadLeft(7, "0")
             Else
                 RowsID = 1
                 Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                 Dim By_Dt As DataTable = cmd_excuteTeDataTable()
                 Dim s As String = By_Dt.Rows(0).Item("YYMMdd")
-                Txt_Pay_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & ObjectDT.Rows(0).Item("Bil4").ToString() & s & "-0000001"
+                Txt_Pay_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & ObjectDT.Rows(0).Item("Bil4").ToString() & s & "-0000001"
             End If
         Catch ex As Exception
             msg_error(" รันหมายเลขผิดพลาด !" & ex.Message, "ผิดพลาด")
@@ -149,7 +149,7 @@ Public Class Frm_Recive_Money
         ' Txt_Bil_ID_ButtonClick and in Update_Status_TB_Guarantee_Ful_Sub.
         If btn_Save.Text = "บันทึกข้อมูล" Then
             Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID=@p0 AND Pay_Bil_ID=@p1"
-            If Query_Count(Frm_main.StatusLbl_ShopID.Text, Txt_Pay_Bil_ID.Text) > 0 Then
+            If Query_Count(Frm_main.Lbl_ShopID.Text, Txt_Pay_Bil_ID.Text) > 0 Then
                 msg_confirm("รหัสซ้ำ คุณไม่สามารถเพิ่ม ID ซ้ำกันได้ !", "แจ้งเตือน")
                 Txt_Pay_Bil_ID.Select()
                 Exit Sub
@@ -161,7 +161,7 @@ Public Class Frm_Recive_Money
                         Dim Cycle As Integer = ListView1.Items(i).SubItems(1).Text
                         Sql = "SELECT COUNT (*) FROM TB_Guarantee_Ful_Sub Where Shop_ID=@p0 AND GFS_Status='ชำระแล้ว' AND GFS_ID=@p1 AND GFS_Cycle=@p2"
 
-                        If Query_Count(Frm_main.StatusLbl_ShopID.Text, Txt_GF_Ful_ID.Text, Cycle.ToString()) > 0 Then
+                        If Query_Count(Frm_main.Lbl_ShopID.Text, Txt_GF_Ful_ID.Text, Cycle.ToString()) > 0 Then
                             msg_confirm("งวดที่ " & Cycle & " ได้มีการชำระไปแล้วก่อนหน้านี้ !", "แจ้งเตือน")
                             Exit Sub
                         End If
@@ -176,9 +176,9 @@ Public Class Frm_Recive_Money
                 ' If another receipt took this RowsID after the number was generated, only RowsID
                 ' moves to Max+1. Txt_Pay_Bil_ID keeps the text shown, and the duplicate check
                 ' above was made on that text.
-                Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
+                Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
                 If cmd_excuteScalar() > 0 Then
-                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
 
                     Dim By_Dt As DataTable = cmd_excuteTeDataTable()
                     RowsID = By_Dt.Rows(0).Item("Maxid") + 1
@@ -203,7 +203,7 @@ Public Class Frm_Recive_Money
 
         ' An empty setting selects Cn, anything else Cn2. Every command in this form follows the
         ' same rule.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -214,8 +214,8 @@ Public Class Frm_Recive_Money
         cmd.Parameters.AddWithValue("Pay_Bil_ID", Txt_Pay_Bil_ID.Text)
         cmd.Parameters.AddWithValue("Pay_Date", GetdateStart(DateTimePicker1.Value))
         cmd.Parameters.AddWithValue("Pay_EM_Money", Combo1_EM_Money.Text)
-        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.StatusLbl_ShopID.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.Lbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         Dim i As Integer = cmd.ExecuteNonQuery
         If i = 0 Then
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -237,7 +237,7 @@ Public Class Frm_Recive_Money
         ' Rows are matched by receipt number and shop. RowsID is left unchanged when editing.
         Sql = "Update TB_Bil_Pay Set Pay_Date=@Pay_Date,Pay_EM_Money=@Pay_EM_Money,UserName=@UserName Where Pay_Bil_ID=@Pay_Bil_ID AND Pay_ShopID=@Pay_ShopID"
 
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -247,8 +247,8 @@ Public Class Frm_Recive_Money
         cmd.Parameters.AddWithValue("Pay_Bil_ID", Txt_Pay_Bil_ID.Text)
         cmd.Parameters.AddWithValue("Pay_Date", GetdateStart(DateTimePicker1.Value))
         cmd.Parameters.AddWithValue("Pay_EM_Money", Combo1_EM_Money.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
-        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
+        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.Lbl_ShopID.Text)
 
         Dim i As Integer = cmd.ExecuteNonQuery
         If i = 0 Then
@@ -275,7 +275,7 @@ Public Class Frm_Recive_Money
                 Dim Select_Status As String = ListView1.Items(i).SubItems(6).Text
                 Dim Sel_Cycle As String = ListView1.Items(i).SubItems(1).Text
                 Sql = "Update TB_Guarantee_Ful_Sub SET GFS_Status=@GFS_Status,GFS_BilPay_ID=@GFS_BilPay_ID Where Shop_ID=@Shop_ID AND GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -288,7 +288,7 @@ Public Class Frm_Recive_Money
                     cmd.Parameters.AddWithValue("GFS_Status", Select_Status)
                 End If
                 cmd.Parameters.AddWithValue("GFS_BilPay_ID", Txt_Pay_Bil_ID.Text)
-                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                 cmd.Parameters.AddWithValue("GFS_ID", Txt_GF_Ful_ID.Text)
                 cmd.Parameters.AddWithValue("GFS_Cycle", Sel_Cycle)
 
@@ -305,7 +305,7 @@ Public Class Frm_Recive_Money
         Sql = "select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID=@p0 AND GFS_ID=@p1 AND GFS_BilPay_ID=@p2 Order By GFS_CycleDate ASC"
         ' After the reload the list shows only instalments linked to this receipt, all unchecked.
         ' The total below sums all of them, not just a checked subset.
-        Dim By_Dt As DataTable = Query_Table(Frm_main.StatusLbl_ShopID.Text, Txt_GF_Ful_ID.Text, Txt_Pay_Bil_ID.Text)
+        Dim By_Dt As DataTable = Query_Table(Frm_main.Lbl_ShopID.Text, Txt_GF_Ful_ID.Text, Txt_Pay_Bil_ID.Text)
         ListView1.Items.Clear()
         For r As Integer = 0 To By_Dt.Rows.Count - 1
             ' Seven entries, index 0 to 6, one per list column.
@@ -320,7 +320,7 @@ Public Class Frm_Recive_Money
             Dim lv_1 As New ListViewItem(MyListview)
             ListView1.Items.Add(lv_1)
         Next
-        Dim AsumMaxPrice As Double = M_listv.Sum_Column_Currency(ListView1, 4)
+        Dim AsumMaxPrice As Double = M_listview.Sum_Column_Currency(ListView1, 4)
 
         Txt_T_Price_Cycle.Text = AsumMaxPrice.ToString("#,##0.00")
         Call Color_Listview()
@@ -412,13 +412,13 @@ Public Class Frm_Recive_Money
     End Sub
     Private Sub Line_Message_Post()
         Sql = String.Format("select Format(TPY.Pay_Date,'dd MMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_Ful_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Guarantee_Ful TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID=@p0 AND TPY.Pay_Bil_ID=@p1 ORDER BY TGURS.GFS_CycleDate ASC")
-        Dim By_Dt As DataTable = Query_Table(Frm_main.StatusLbl_ShopID.Text, Txt_Pay_Bil_ID.Text)
+        Dim By_Dt As DataTable = Query_Table(Frm_main.Lbl_ShopID.Text, Txt_Pay_Bil_ID.Text)
         ' The outstanding debt is the sum of unpaid instalments of the contract. ISNULL makes it 0
         ' once every instalment is paid.
         Sql = "select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID=@p0 AND GFS_Status='ค้างชำระ' And GFS_ID=@p1"
         ' By_Dt must have at least one row. The inner joins return none unless instalments carry
         ' this receipt number, and Rows(0) throws on an empty table.
-        Dim By_Dt_Sum As DataTable = Query_Table(Frm_main.StatusLbl_ShopID.Text, By_Dt.Rows(0).Item("GFS_ID").ToString())
+        Dim By_Dt_Sum As DataTable = Query_Table(Frm_main.Lbl_ShopID.Text, By_Dt.Rows(0).Item("GFS_ID").ToString())
         Dim T_GFS_PriceCycle As Double = CDbl(By_Dt_Sum.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
         Dim MyCycle As String
         Dim T_PayCycle As Double
@@ -442,7 +442,7 @@ Public Class Frm_Recive_Money
         Dim Book_ID As String
 
         Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID=@p0 AND Book_Control='สัญญาซื้อขาย' AND Book_Name=@p1"
-        Dim By_Dt As DataTable = Query_Table(Frm_main.StatusLbl_ShopID.Text, Combo_BookNameControl.Text)
+        Dim By_Dt As DataTable = Query_Table(Frm_main.Lbl_ShopID.Text, Combo_BookNameControl.Text)
 
         ' Rows(0) needs a book whose name matches the combo text. Combo_BookNameControl blocks
         ' typing, so the text comes from the loaded list.
@@ -450,17 +450,17 @@ Public Class Frm_Recive_Money
 
 
         Sql = "select count(Bil_ID) from TB_Book_Bank_Sub Where Shop_ID=@p0 AND Bil_ID=@p1"
-        If Query_Count(Frm_main.StatusLbl_ShopID.Text, RcId) > 0 Then
+        If Query_Count(Frm_main.Lbl_ShopID.Text, RcId) > 0 Then
             connect()
             Sql = "Update TB_Book_Bank_Sub Set Date1=@Date1,Book_ID=@Book_ID,Cus_ID=@Cus_ID,RCV=@RCV Where Shop_ID=@Shop_ID AND Bil_ID=@Bil_ID"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)
             cmd.Parameters.AddWithValue("Cus_ID", Txt_Cus_ID.Text)
@@ -475,23 +475,23 @@ Public Class Frm_Recive_Money
 
         Else
             Try
-                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 If cmd_excuteScalar() > 0 Then
 
-                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                     Dim By_Dt_RcSub As DataTable = cmd_excuteTeDataTable()
                     Dim s As String = By_Dt_RcSub.Rows(0).Item("YYMMdd")
                     RowsID = By_Dt_RcSub.Rows(0).Item("Maxid") + 1
                     ' Ledger ID is shop ID, "/MP", yyMMdd, "/" and a 6-digit counter. RowsID 15
                     ' gives ".../000015". This reuses the form's RowsID field after the bill
                     ' header has already been inserted.
-                    RcId = Frm_main.StatusLbl_ShopID.Text & "/MP" & s & "/" & RowsID.ToString.PadLeft(6, "0")
+                    RcId = Frm_main.Lbl_ShopID.Text & "/MP" & s & "/" & RowsID.ToString.PadLeft(6, "0")
                 Else
                     RowsID = 1
                     Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                     Dim By_Dt_RcSub As DataTable = cmd_excuteTeDataTable()
                     Dim s As String = By_Dt_RcSub.Rows(0).Item("YYMMdd")
-                    RcId = Frm_main.StatusLbl_ShopID.Text & "/MP" & s & "/000001"
+                    RcId = Frm_main.Lbl_ShopID.Text & "/MP" & s & "/000001"
                 End If
             Catch ex As Exception
                 msg_error(" รันหมายเลข TB_Book_Bank_Sub ผิดพลาด !" & ex.Message, "ผิดพลาด")
@@ -500,14 +500,14 @@ Public Class Frm_Recive_Money
 
             connect()
             Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Type1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,RCV) values(@Shop_ID,@Date1,@Type1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@RCV)"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
 
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Type1", "รายรับ")
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)
@@ -529,7 +529,7 @@ Public Class Frm_Recive_Money
 
     Private Function Query_Command(ByVal Values() As Object) As SqlClient.SqlCommand
         connect()
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

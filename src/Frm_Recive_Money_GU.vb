@@ -17,7 +17,7 @@ Public Class Frm_Recive_Money_GU
     Private Sub Frm_Recive_Money_GU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon '<<<ใส่ Icon ที่ตัว Form Load
-        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
+        Sql = "select Distinct Book_Name from TB_Book_Bank Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Book_Control='สัญญาเงินกู้' ORDER BY Book_Name ASC"
         ' This fills the combo with the shop's cash books whose Book_Control marks them for loan
         ' contracts. Sen_insert_to_TB_BOOK_Sub looks up Book_ID with the same filter.
         cmd_excuteComboBoxAndListBox(Combo_BookNameControl)
@@ -55,23 +55,23 @@ Public Class Frm_Recive_Money_GU
         Sql = "select * from tb_Setting"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         Try
-            Sql = "select count(RowsID) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+            Sql = "select count(RowsID) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
             If cmd_excuteScalar() > 0 Then
-                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
                 Dim dt2 As DataTable = cmd_excuteTeDataTable()
                 Dim YYMMdd As String = dt2.Rows(0).Item("YYMMdd")
                 RowsID = dt2.Rows(0).Item("Maxid") + 1
                 ' Receipt number is shop ID + "/" + the Bil4 setting + yyMMdd + "-" + RowsID
                 ' padded to 7 digits, e.g. a max RowsID of 41 gives "...-0000042". RowsID is max +
                 ' 1 per shop and does not restart each day.
-                Txt_Pay_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt.Rows(0).Item("Bil4").ToString & YYMMdd & "-" & RowsID.ToString.PadLeft(7, "0")
+                Txt_Pay_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt.Rows(0).Item("Bil4").ToString & YYMMdd & "-" & RowsID.ToString.PadLeft(7, "0")
 
             Else
                 RowsID = 1
                 Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                 Dim dt3 As DataTable = cmd_excuteTeDataTable()
                 Dim YYMMdd As String = dt3.Rows(0).Item("YYMMdd")
-                Txt_Pay_Bil_ID.Text = Frm_main.StatusLbl_ShopID.Text & "/" & dt.Rows(0).Item("Bil4").ToString & YYMMdd & "-" & "0000001"
+                Txt_Pay_Bil_ID.Text = Frm_main.Lbl_ShopID.Text & "/" & dt.Rows(0).Item("Bil4").ToString & YYMMdd & "-" & "0000001"
 
             End If
         Catch ex As Exception
@@ -131,7 +131,7 @@ Public Class Frm_Recive_Money_GU
         Sql = "select GF_Amount_Day,GF_Bath_Day,GF_PriceS_Net from TB_Gumoney Where Shop_ID=@Shop_ID AND GF_ID=@GF_ID"
         ' Once any row is in the grid, this table must have a row, so Txt_GF_Ful_ID must name a
         ' contract of this shop.
-        Dim dtGumoNey As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GF_ID", Txt_GF_Ful_ID.Text))
+        Dim dtGumoNey As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GF_ID", Txt_GF_Ful_ID.Text))
         For rows As Integer = 0 To DataGridView1.Rows.Count - 1 Step +1
             If DataGridView1.Rows(rows).Cells(0).Value = True Then '<<<<<เช็ก checkBox
 
@@ -241,7 +241,7 @@ Public Class Frm_Recive_Money_GU
             Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID=@Pay_ShopID AND Pay_Bil_ID=@Pay_Bil_ID"
             ' A receipt with the same bill number for this shop blocks the insert before any
             ' confirmation is asked.
-            If Query_Scalar(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text)) > 0 Then '<<<<<<<<< นับตัวเลข = 1 จะเป็นการเพิ่ม Accunt ซ้ำ
+            If Query_Scalar(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text)) > 0 Then '<<<<<<<<< นับตัวเลข = 1 จะเป็นการเพิ่ม Accunt ซ้ำ
                 msg_confirm("รหัสซ้ำ คุณไม่สามารถเพิ่ม ID ซ้ำกันได้ !", "แจ้งเตือน")
                 Txt_Pay_Bil_ID.Select()
             Else
@@ -252,9 +252,9 @@ Public Class Frm_Recive_Money_GU
 
                 ' Only RowsID is refreshed when another receipt has taken it since the number was
                 ' generated. The bill number already in Txt_Pay_Bil_ID is kept.
-                Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
+                Sql = "select count (*) from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND RowsID='" & RowsID & "'"
                 If cmd_excuteScalar() > 0 Then '<<<<<<<<< นับตัวเลข = 1 จะเป็นการเพิ่ม Accunt ซ้ำ
-                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Bil_Pay Where Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "'"
                     Dim dt As DataTable = cmd_excuteTeDataTable()
                     RowsID = dt.Rows(0).Item("Maxid") + 1
                 End If
@@ -274,7 +274,7 @@ Public Class Frm_Recive_Money_GU
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "insert into TB_Bil_Pay (RowsID,Pay_Bil_ID,Pay_Date,Pay_EM_Money,Pay_ShopID,UserName,Pay_SlipID) values(@RowsID,@Pay_Bil_ID,@Pay_Date,@Pay_EM_Money,@Pay_ShopID,@UserName,@Pay_SlipID)"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -284,8 +284,8 @@ Public Class Frm_Recive_Money_GU
         cmd.Parameters.AddWithValue("Pay_Bil_ID", Txt_Pay_Bil_ID.Text)
         cmd.Parameters.AddWithValue("Pay_Date", GetdateStart(DateTimePicker1.Value))
         cmd.Parameters.AddWithValue("Pay_EM_Money", Combo1_EM_Money.Text)
-        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.StatusLbl_ShopID.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.Lbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         cmd.Parameters.AddWithValue("Pay_SlipID", Txt_Slip_Bilid.Text)
         If cmd.ExecuteNonQuery = 0 Then
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -321,7 +321,7 @@ Public Class Frm_Recive_Money_GU
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update TB_Bil_Pay Set Pay_Date=@Pay_Date,Pay_EM_Money=@Pay_EM_Money,UserName=@UserName,Pay_SlipID=@Pay_SlipID Where Pay_Bil_ID=@Pay_Bil_ID AND Pay_ShopID=@Pay_ShopID"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -330,8 +330,8 @@ Public Class Frm_Recive_Money_GU
         cmd.Parameters.AddWithValue("Pay_Bil_ID", Txt_Pay_Bil_ID.Text)
         cmd.Parameters.AddWithValue("Pay_Date", GetdateStart(DateTimePicker1.Value))
         cmd.Parameters.AddWithValue("Pay_EM_Money", Combo1_EM_Money.Text)
-        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.StatusLbl_ShopID.Text)
-        cmd.Parameters.AddWithValue("UserName", Frm_main.StatusLbl_Fullname.Text)
+        cmd.Parameters.AddWithValue("Pay_ShopID", Frm_main.Lbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("UserName", Frm_main.Lbl_User_Ful_Name.Text)
         cmd.Parameters.AddWithValue("Pay_SlipID", Txt_Slip_Bilid.Text)
 
         If cmd.ExecuteNonQuery = 0 Then
@@ -369,7 +369,7 @@ Public Class Frm_Recive_Money_GU
                     Dim GFCycle As String = .Rows(i).Cells(2).Value '<<<<<<<<<<<<รับค่างวด
 
                     Sql = "Update TB_Gumoney_Sub SET GFS_Date_Over=@GFS_Date_Over,GFS_Bath_Chage=@GFS_Bath_Chage,GFS_Bath_Flo1=@GFS_Bath_Flo1,GFS_Bath_Flo2=@GFS_Bath_Flo2,GFS_TPriceCycle=@GFS_TPriceCycle,GFS_Remark=@GFS_Remark, GFS_Status=@GFS_Status,GFS_BilPay_ID=@GFS_BilPay_ID Where Shop_ID=@Shop_ID AND GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
-                    If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -383,7 +383,7 @@ Public Class Frm_Recive_Money_GU
                     cmd.Parameters.AddWithValue("GFS_Remark", .Rows(i).Cells(13).Value)
                     cmd.Parameters.AddWithValue("GFS_Status", Status)
                     cmd.Parameters.AddWithValue("GFS_BilPay_ID", Txt_Pay_Bil_ID.Text)
-                    cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                    cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                     cmd.Parameters.AddWithValue("GFS_ID", Txt_GF_Ful_ID.Text)
                     cmd.Parameters.AddWithValue("GFS_Cycle", GFCycle)
                     ' A zero row count stops here, after the caller has already stored the
@@ -397,7 +397,7 @@ Public Class Frm_Recive_Money_GU
 
             '<<<<<<<<<<<<<<<<<<<<เช็กถ้าชำระเต็มเงื่อนไข งวดถัดไป ไม่ต้องส่งมาชำระ ให้ใส่สถานะ" ปิดงวด"
             Sql = "select GF_PriceS_Net from TB_Gumoney Where Shop_ID=@Shop_ID AND GF_ID=@GF_ID"
-            Dim dtGumoney As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GF_ID", Txt_GF_Ful_ID.Text))
+            Dim dtGumoney As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GF_ID", Txt_GF_Ful_ID.Text))
             ' Txt_T_Price_Cycle still holds the Calcurator total here, formatted "#,##0.00". CDbl
             ' reads the grouped text back, e.g. "1,350.00" gives 1350.
             If CDbl(Txt_T_Price_Cycle.Text) >= CDbl(dtGumoney.Rows(0).Item("GF_PriceS_Net")) Then '<<<<<<<<<<ถ้ายอดจ่าย ครบตามงวดค่าเงินต้น
@@ -411,7 +411,7 @@ Public Class Frm_Recive_Money_GU
                         Dim GFCycle As String = DataGridView1.Rows(rows2).Cells(2).Value
                         Sql = "Update TB_Gumoney_Sub SET GFS_BilPay_ID=@GFS_BilPay_ID, GFS_Status=@GFS_Status Where Shop_ID=@Shop_ID AND GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
 
-                        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlClient.SqlCommand(Sql, Cn)
                         Else
                             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -419,7 +419,7 @@ Public Class Frm_Recive_Money_GU
                         cmd.Parameters.Clear()
                         cmd.Parameters.AddWithValue("GFS_Status", Status)
                         cmd.Parameters.AddWithValue("GFS_BilPay_ID", Txt_Pay_Bil_ID.Text)
-                        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+                        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                         cmd.Parameters.AddWithValue("GFS_ID", Txt_GF_Ful_ID.Text)
                         cmd.Parameters.AddWithValue("GFS_Cycle", GFCycle)
                         If cmd.ExecuteNonQuery = 0 Then
@@ -436,7 +436,7 @@ Public Class Frm_Recive_Money_GU
             Sen_insert_to_TB_BOOK_Sub()
 
             Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_ID=@GFS_ID AND GFS_BilPay_ID=@GFS_BilPay_ID Order By GFS_CycleDate ASC")
-            GF_Dt = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", Txt_GF_Ful_ID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", Txt_Pay_Bil_ID.Text))
+            GF_Dt = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", Txt_GF_Ful_ID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", Txt_Pay_Bil_ID.Text))
 
             '<<<<<<<<<<<<<<<<<<< ค้นตัวเเลขมาใส่ DataGripView
             .Rows.Clear()
@@ -553,18 +553,18 @@ Public Class Frm_Recive_Money_GU
         Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID=@Pay_ShopID AND TPY.Pay_Bil_ID=@Pay_Bil_ID And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
 
         Dim sqlDataSource_1 As New Telerik.Reporting.SqlDataSource()
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource_1.ConnectionString = Cn_Report
             sqlDataSource_1.SelectCommand = Sql
         Else
             sqlDataSource_1.ConnectionString = Cn_Report2
             sqlDataSource_1.SelectCommand = Sql
         End If
-        sqlDataSource_1.Parameters.Add("@Pay_ShopID", System.Data.DbType.String, Frm_main.StatusLbl_ShopID.Text)
+        sqlDataSource_1.Parameters.Add("@Pay_ShopID", System.Data.DbType.String, Frm_main.Lbl_ShopID.Text)
         sqlDataSource_1.Parameters.Add("@Pay_Bil_ID", System.Data.DbType.String, Txt_Pay_Bil_ID.Text)
         ' This runs the same Sql and parameters as the report source, to choose the layout and
         ' read header values. At least one paid row must exist, or Rows(0) throws below.
-        Dim dt As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text))
+        Dim dt As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text))
 
         Dim MoneyExt As New MoneyExt
 
@@ -576,7 +576,7 @@ Public Class Frm_Recive_Money_GU
             Dim Print = New Print_Preview_Gu_RECEIPT_A5
 
             Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID=@GFS_BilPay_ID")
-            Dim dt5 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", dt.Rows(0).Item("GFS_BilPay_ID").ToString))
+            Dim dt5 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", dt.Rows(0).Item("GFS_BilPay_ID").ToString))
             ' The amount in words is the sum of GFS_TPriceCycle over the paid rows on this bill.
             Dim T_Thai_Bath As String = "( " & MoneyExt.NumberToThaiWord(dt5.Rows(0).Item("T_GFS_PriceCycle").ToString()) & " )"
 
@@ -585,7 +585,7 @@ Public Class Frm_Recive_Money_GU
             ' Remaining debt is the sum of GFS_PriceCycle over the contract's overdue rows; isnull
             ' gives 0 when none remain.
             Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ค้างชำระ' And GFS_ID=@GFS_ID")
-            Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
+            Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
             Print.Txt_T_GFS_PriceCycle.Value = CDbl(dt2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
             ' The receiver name is printed only when the Sinager_Name setting is not empty. It is
             ' the user stored on the receipt.
@@ -605,12 +605,12 @@ Public Class Frm_Recive_Money_GU
                 Dim Print = New Print_Preview_Gu_RECEIPT_A5
 
                 Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID=@GFS_BilPay_ID")
-                Dim dt5 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", dt.Rows(0).Item("GFS_BilPay_ID").ToString))
+                Dim dt5 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_BilPay_ID", dt.Rows(0).Item("GFS_BilPay_ID").ToString))
                 Dim T_Thai_Bath As String = "( " & MoneyExt.NumberToThaiWord(dt5.Rows(0).Item("T_GFS_PriceCycle").ToString()) & " )"
                 Print.T_Thai_Bath.Value = T_Thai_Bath
 
                 Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ค้างชำระ' And GFS_ID=@GFS_ID")
-                Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
+                Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
                 Print.Txt_T_GFS_PriceCycle.Value = CDbl(dt2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
                 If My.Settings.Sinager_Name <> "" Then
                     Print.Txt_EM_Name_Money.Value = dt.Rows(0).Item("UserName").ToString
@@ -630,7 +630,7 @@ Public Class Frm_Recive_Money_GU
                 Print.T_Thai_Bath2.Value = T_Thai_Bath
 
                 Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ค้างชำระ' And GFS_ID=@GFS_ID")
-                Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
+                Dim dt2 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt.Rows(0).Item("GFS_ID").ToString))
                 Print.Txt_T_GFS_PriceCycle.Value = CDbl(dt2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
                 Print.Txt_T_GFS_PriceCycle2.Value = CDbl(dt2.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
                 If My.Settings.Sinager_Name <> "" Then
@@ -648,11 +648,11 @@ Public Class Frm_Recive_Money_GU
     End Sub
     Private Sub Line_Message_Post()
         Sql = String.Format("select Format(TPY.Pay_Date,'dd MMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID=@Pay_ShopID AND TPY.Pay_Bil_ID=@Pay_Bil_ID And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
-        Dim dt3 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text))
+        Dim dt3 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Pay_ShopID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@Pay_Bil_ID", Txt_Pay_Bil_ID.Text))
         Dim Sum_Rest_Bath As Double
 
         Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID=@Shop_ID AND GFS_Status='ค้างชำระ' And GFS_ID=@GFS_ID")
-        Dim dt4 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt3.Rows(0).Item("GFS_ID").ToString))
+        Dim dt4 As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@GFS_ID", dt3.Rows(0).Item("GFS_ID").ToString))
         ' Formatting to "#,##0.00" and assigning back to a Double rounds the remaining debt to two
         ' decimals.
         Dim Sum_Rest As Double = CDbl(dt4.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
@@ -688,22 +688,22 @@ Public Class Frm_Recive_Money_GU
         Sql = "select Distinct Book_ID from TB_Book_Bank Where Shop_ID=@Shop_ID AND Book_Control='สัญญาเงินกู้' AND Book_Name=@Book_Name"
         ' A book name must be chosen. With no matching TB_Book_Bank row, Rows(0) throws. Typing
         ' into the combo is blocked, so the name comes from the list loaded in Load.
-        Dim dt As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@Book_Name", Combo_BookNameControl.Text))
+        Dim dt As DataTable = Query_DataTable(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@Book_Name", Combo_BookNameControl.Text))
         Dim Book_ID As String = dt.Rows(0).Item("Book_ID").ToString
 
         Sql = "select count(Bil_ID) from TB_Book_Bank_Sub Where Shop_ID=@Shop_ID AND Bil_ID=@Bil_ID"
-        If Query_Scalar(New SqlClient.SqlParameter("@Shop_ID", Frm_main.StatusLbl_ShopID.Text), New SqlClient.SqlParameter("@Bil_ID", Bil_ID)) > 0 Then
+        If Query_Scalar(New SqlClient.SqlParameter("@Shop_ID", Frm_main.Lbl_ShopID.Text), New SqlClient.SqlParameter("@Bil_ID", Bil_ID)) > 0 Then
 
             connect()
 
             Sql = "Update TB_Book_Bank_Sub Set Date1=@Date1, Book_ID=@Book_ID,Cus_ID=@Cus_ID,RCV=@RCV Where Shop_ID=@Shop_ID AND Bil_ID=@Bil_ID"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)
             cmd.Parameters.AddWithValue("Cus_ID", Txt_Cus_ID.Text)
@@ -719,9 +719,9 @@ Public Class Frm_Recive_Money_GU
         Else
 
             Try
-                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                Sql = "select count(RowsID) from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                 If cmd_excuteScalar() > 0 Then
-                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+                    Sql = "select Max(RowsID)as MaxID,getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
                     Dim dt2 As DataTable = cmd_excuteTeDataTable()
                     Dim YYMMdd As String = dt2.Rows(0).Item("YYMMdd")
                     ' This overwrites the form's RowsID field, which is shared with the receipt
@@ -730,13 +730,13 @@ Public Class Frm_Recive_Money_GU
                     RowsID = dt2.Rows(0).Item("Maxid") + 1
                     ' Cash book number is shop ID + "/MP" + yyMMdd + "/" + RowsID padded to 6
                     ' digits, e.g. a max of 41 gives ".../000042".
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/MP" & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/MP" & YYMMdd & "/" & RowsID.ToString.PadLeft(6, "0")
                 Else
                     RowsID = 1
                     Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd"
                     Dim dt3 As DataTable = cmd_excuteTeDataTable()
                     Dim YYMMdd As String = dt3.Rows(0).Item("YYMMdd")
-                    Bil_ID = Frm_main.StatusLbl_ShopID.Text & "/MP" & YYMMdd & "/" & "000001"
+                    Bil_ID = Frm_main.Lbl_ShopID.Text & "/MP" & YYMMdd & "/" & "000001"
                 End If
             Catch ex As Exception
                 msg_error(" รันหมายเลข TB_Book_Bank_Sub ผิดพลาด !" & ex.Message, "ผิดพลาด")
@@ -745,13 +745,13 @@ Public Class Frm_Recive_Money_GU
 
             connect()
             Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Type1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,RCV) values(@Shop_ID,@Date1,@Type1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@RCV)"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
             End If
             cmd.Parameters.Clear()
-            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd.Parameters.AddWithValue("Date1", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Type1", "รายรับ")
             cmd.Parameters.AddWithValue("Book_ID", Book_ID)
@@ -781,7 +781,7 @@ Public Class Frm_Recive_Money_GU
         ' Every query reads the shared Sql field, so Sql must be set right before the call. An
         ' empty Swicht_ConnectionString_Agreement selects Cn, otherwise Cn2. The insert and update
         ' commands and the report connection follow the same rule, so all steps hit one database.
-        Using cmdQuery As New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Agreement = "", Cn, Cn2))
+        Using cmdQuery As New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
             cmdQuery.Parameters.AddRange(prms)
             Using da As New SqlClient.SqlDataAdapter(cmdQuery)
                 da.Fill(dtQuery)
@@ -792,7 +792,7 @@ Public Class Frm_Recive_Money_GU
 
     Private Function Query_Scalar(ParamArray prms() As SqlClient.SqlParameter) As Integer
         connect()
-        Using cmdQuery As New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Agreement = "", Cn, Cn2))
+        Using cmdQuery As New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
             cmdQuery.Parameters.AddRange(prms)
             Return CInt(cmdQuery.ExecuteScalar())
         End Using

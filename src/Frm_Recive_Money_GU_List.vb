@@ -57,12 +57,12 @@ Public Class Frm_Recive_Money_GU_List
             ' the shop and date conditions. Without the repeat, a match on product or customer
             ' name would pull rows from other shops and dates. An empty search box gives like
             ' '%%', which keeps every row in range.
-            M_cd.Sql = String.Format("select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Date_Over,TGURS.GFS_Bath_Chage,TGURS.GFS_Bath_Flo1,TGURS.GFS_TPriceCycle,TGURS.GFS_Status,TGURS.GFS_BilPay_ID,TPY.Pay_SlipID,TGURS.GFS_Remark,ISNULL(TPY.UserName, '-')as UserName from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+            M_cd.Sql = String.Format("select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Date_Over,TGURS.GFS_Bath_Chage,TGURS.GFS_Bath_Flo1,TGURS.GFS_TPriceCycle,TGURS.GFS_Status,TGURS.GFS_BilPay_ID,TPY.Pay_SlipID,TGURS.GFS_Remark,ISNULL(TPY.UserName, '-')as UserName from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
         Else
             ' The same three-branch query with a status filter added to each branch. The combo
             ' text is sent as the status value, so the list items must match the stored GFS_Status
             ' text exactly.
-            M_cd.Sql = String.Format("select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Date_Over,TGURS.GFS_Bath_Chage,TGURS.GFS_Bath_Flo1,TGURS.GFS_TPriceCycle,TGURS.GFS_Status,TGURS.GFS_BilPay_ID,TPY.Pay_SlipID,TGURS.GFS_Remark,ISNULL(TPY.UserName, '-')as UserName from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID where TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
+            M_cd.Sql = String.Format("select Format(TGUR.GF_Date,'dd MMM yyyy','TH')as GF_DateTH, Format(TGURS.GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, TGUR.GF_ID,TGUR.GF_Product,TCS.CS_Name,TGURS.GFS_Cycle,TGURS.GFS_CycleDate,TGURS.GFS_PriceS,TGURS.GFS_PriceCycle,TGURS.GFS_PriceS_Net,TGURS.GFS_Date_Over,TGURS.GFS_Bath_Chage,TGURS.GFS_Bath_Flo1,TGURS.GFS_TPriceCycle,TGURS.GFS_Status,TGURS.GFS_BilPay_ID,TPY.Pay_SlipID,TGURS.GFS_Remark,ISNULL(TPY.UserName, '-')as UserName from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Gumoney_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID where TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TGUR.GF_Product like '%" & txt_Search.Text.Replace("'", "''") & "%' OR TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_Status='" & SqlText(Combo_Status.Text) & "' AND TGURS.GFS_CycleDate Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' ORDER BY TGUR.GF_ID,TGURS.GFS_CycleDate ASC")
         End If
 
         Dim Dt As DataTable = M_cd.cmd_excuteTeDataTable()
@@ -144,10 +144,10 @@ Public Class Frm_Recive_Money_GU_List
         ' The sums are taken from the formatted cell text, before the totals row exists, so the
         ' totals never count themselves. The variable suffixes do not match the columns: 10 reads
         ' column 11, 11 reads column 12, and 9 reads column 13.
-        Sum_Column_Currency8 = M_listv.Sum_Column_Currency(ListView1, 8)
-        Sum_Column_Currency10 = M_listv.Sum_Column_Currency(ListView1, 11)
-        Sum_Column_Currency11 = M_listv.Sum_Column_Currency(ListView1, 12)
-        Sum_Column_Currency9 = M_listv.Sum_Column_Currency(ListView1, 13)
+        Sum_Column_Currency8 = M_listview.Sum_Column_Currency(ListView1, 8)
+        Sum_Column_Currency10 = M_listview.Sum_Column_Currency(ListView1, 11)
+        Sum_Column_Currency11 = M_listview.Sum_Column_Currency(ListView1, 12)
+        Sum_Column_Currency9 = M_listview.Sum_Column_Currency(ListView1, 13)
 
         ' The totals row leaves columns 14 and 15 empty. When it is selected, the context menu
         ' finds no bill ID and disables every action.
@@ -199,7 +199,7 @@ Public Class Frm_Recive_Money_GU_List
 
                     ' Edit rights are re-read from the database on every opening. Rows(0) throws
                     ' if the logged-in user has no account row for this shop.
-                    M_cd.Sql = "select * from tb_User_Account Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND Username='" & SqlText(Frm_main.StatusLbl_Username.Text) & "'"
+                    M_cd.Sql = "select * from tb_User_Account Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND Username='" & SqlText(Frm_main.Lbl_Username.Text) & "'"
                     Dim Dtb As DataTable = M_cd.cmd_excuteTeDataTable
 
                     ' Only a Chk_12 value of "1" allows editing a paid instalment.
@@ -220,7 +220,7 @@ Public Class Frm_Recive_Money_GU_List
                     Btn_Open_Bill.Enabled = False 'เปิดบิล
                     Btn_Print_Preview.Enabled = False 'reprint พิมพ์บิล
 
-                    M_cd.Sql = "select * from tb_User_Account Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND Username='" & SqlText(Frm_main.StatusLbl_Username.Text) & "'"
+                    M_cd.Sql = "select * from tb_User_Account Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND Username='" & SqlText(Frm_main.Lbl_Username.Text) & "'"
                     Dim Dtb As DataTable = M_cd.cmd_excuteTeDataTable
 
                     If Dtb.Rows(0).Item("Chk_12") = "1" Then
@@ -258,7 +258,7 @@ Public Class Frm_Recive_Money_GU_List
             With Frm_Recive_Money_GU
                 ' Inner joins to three employee rows and to TB_AddPurchase mean a contract missing
                 ' any of them returns no row, and Rows(0) then throws.
-                M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlText(GF_ID) & "'"
+                M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlText(GF_ID) & "'"
                 Dim dt3 As DataTable = M_cd.cmd_excuteTeDataTable
 
                 .Txt_GF_Ful_ID.Text = dt3.Rows(0).Item("GF_ID").ToString
@@ -270,7 +270,7 @@ Public Class Frm_Recive_Money_GU_List
                 .Txt_Product_Name.Text = dt3.Rows(0).Item("GF_Product").ToString
 
                 ' Only the contract's unpaid instalments are loaded, oldest due date first.
-                M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & SqlText(.Txt_GF_Ful_ID.Text) & "' Order By GFS_CycleDate ASC")
+                M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & SqlText(.Txt_GF_Ful_ID.Text) & "' Order By GFS_CycleDate ASC")
                 Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable
                 'แสดงข้อมูลสัญญา
                 With .DataGridView1
@@ -315,11 +315,11 @@ Public Class Frm_Recive_Money_GU_List
 
                 'แสดง ชื่อพนักงาน
                 .Combo1_EM_Money.Items.Clear()
-                M_cd.Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
+                M_cd.Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
                 M_cd.cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
                 ' The current user's full name is set after the list is filled, so it can match
                 ' one of the loaded names.
-                .Combo1_EM_Money.Text = Frm_main.StatusLbl_Fullname.Text
+                .Combo1_EM_Money.Text = Frm_main.Lbl_User_Ful_Name.Text
 
                 .Lbl_Title.Text = "ออกใบรับชำระค่างวด-สัญญาเงินกู้"
                 .genarate_ID_Auto()
@@ -327,7 +327,7 @@ Public Class Frm_Recive_Money_GU_List
                 .btn_Save.Text = "บันทึกข้อมูล"
                 .btn_Save.ForeColor = Color.Blue
 
-                M_cd.Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlText(dt3.Rows(0).Item("GF_ID").ToString) & "'"
+                M_cd.Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlText(dt3.Rows(0).Item("GF_ID").ToString) & "'"
                 Dim dt4 As DataTable = M_cd.cmd_excuteTeDataTable
                 ' The bank book is found by the contract ID here, whereas the edit path looks it
                 ' up by the bill ID. Rows(0) throws if no book row matches.
@@ -353,7 +353,7 @@ Public Class Frm_Recive_Money_GU_List
 
             With Frm_Recive_Money_GU
 
-                M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlText(GF_ID) & "'"
+                M_cd.Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Gumoney TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlText(GF_ID) & "'"
                 Dim dt3 As DataTable = M_cd.cmd_excuteTeDataTable
 
                 .Txt_GF_Ful_ID.Text = dt3.Rows(0).Item("GF_ID").ToString
@@ -365,7 +365,7 @@ Public Class Frm_Recive_Money_GU_List
 
                 ' Edit loads only the instalments paid on this bill, whatever their status. The
                 ' left join brings in the bill's own columns.
-                M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_ID='" & SqlText(GF_ID) & "' AND TGURS.GFS_BilPay_ID='" & SqlText(Pay_Bill_ID) & "' Order By TGURS.GFS_CycleDate ASC")
+                M_cd.Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Gumoney_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_ID='" & SqlText(GF_ID) & "' AND TGURS.GFS_BilPay_ID='" & SqlText(Pay_Bill_ID) & "' Order By TGURS.GFS_CycleDate ASC")
                 Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable
 
                 ' Edit keeps the existing bill number, so no new ID is generated as in the payment
@@ -418,7 +418,7 @@ Public Class Frm_Recive_Money_GU_List
 
                 'แสดง ชื่อพนักงาน
                 .Combo1_EM_Money.Items.Clear()
-                M_cd.Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
+                M_cd.Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
                 M_cd.cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
 
 
@@ -429,7 +429,7 @@ Public Class Frm_Recive_Money_GU_List
                 .btn_Save.Text = "แก้ใขข้อมูล"
                 .btn_Save.ForeColor = Color.Red
 
-                M_cd.Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlText(dt2.Rows(0).Item("GFS_BilPay_ID").ToString) & "'"
+                M_cd.Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlText(dt2.Rows(0).Item("GFS_BilPay_ID").ToString) & "'"
                 Dim dt4 As DataTable = M_cd.cmd_excuteTeDataTable
                 .Combo_BookNameControl.Text = dt4.Rows(0).Item("Book_Name").ToString
                 ' Bil_ID is kept on the payment form alongside the book name; the new-payment path
@@ -460,12 +460,12 @@ Public Class Frm_Recive_Money_GU_List
             With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
 
-                M_cd.Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND TPY.Pay_Bil_ID='" & SqlText(Pay_Bill_ID) & "' And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
+                M_cd.Sql = String.Format("select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Gumoney_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Gumoney TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND TPY.Pay_Bil_ID='" & SqlText(Pay_Bill_ID) & "' And GFS_Status='ชำระแล้ว' ORDER BY TGURS.GFS_CycleDate ASC")
                 ' The report reads its rows itself through this data source using the same SQL.
                 ' The setting chooses which report connection string it uses.
                 Dim gg As New SqlDataSource
 
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     gg.ConnectionString = M_cd.Cn_Report
                     gg.SelectCommand = M_cd.Sql
                 Else
@@ -489,14 +489,14 @@ Public Class Frm_Recive_Money_GU_List
                     ' The grand total of all instalments on this bill, written out in Thai words.
                     ' No ISNULL is needed because dt already holds at least one paid row for this
                     ' bill.
-                    M_cd.Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & SqlText(dt.Rows(0).Item("GFS_BilPay_ID").ToString) & "'")
+                    M_cd.Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & SqlText(dt.Rows(0).Item("GFS_BilPay_ID").ToString) & "'")
                     Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable()
                     Dim Gf_Thai_Bath = "( " & clsEN.NumberToThaiWord(dt2.Rows(0).Item("T_GFS_PriceCycle").ToString) & " )"
                     rp.T_Thai_Bath.Value = Gf_Thai_Bath
 
                     ' The sum of the instalment amounts still unpaid on the contract. ISNULL gives
                     ' 0 when nothing is left, so the CDbl below does not fail.
-                    M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
+                    M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
                     Dim dt3 As DataTable = M_cd.cmd_excuteTeDataTable()
                     rp.Txt_T_GFS_PriceCycle.Value = CDbl(dt3.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -516,13 +516,13 @@ Public Class Frm_Recive_Money_GU_List
                         Dim rp As New Print_Preview_Gu_RECEIPT_A5
 
 
-                        M_cd.Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & SqlText(dt.Rows(0).Item("GFS_BilPay_ID").ToString) & "'")
+                        M_cd.Sql = String.Format("select SUM(GFS_TPriceCycle)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & SqlText(dt.Rows(0).Item("GFS_BilPay_ID").ToString) & "'")
                         Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable()
                         Dim Gf_Thai_Bath = "( " & clsEN.NumberToThaiWord(dt2.Rows(0).Item("T_GFS_PriceCycle").ToString) & " )"
                         rp.T_Thai_Bath.Value = Gf_Thai_Bath
 
 
-                        M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
+                        M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
                         Dim dt3 As DataTable = M_cd.cmd_excuteTeDataTable()
                         rp.Txt_T_GFS_PriceCycle.Value = CDbl(dt3.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
 
@@ -543,7 +543,7 @@ Public Class Frm_Recive_Money_GU_List
                         Dim Gf_Thai_Bath = "( " & clsEN.NumberToThaiWord(dt.Rows(0).Item("GFS_TPriceCycle").ToString) & " )"
                         rp.T_Thai_Bath.Value = Gf_Thai_Bath
                         rp.T_Thai_Bath2.Value = Gf_Thai_Bath
-                        M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
+                        M_cd.Sql = String.Format("select isnull(SUM(GFS_PriceCycle),0)as T_GFS_PriceCycle from TB_Gumoney_Sub Where Shop_ID='" & SqlText(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' And GFS_ID='" & SqlText(dt.Rows(0).Item("GFS_ID").ToString) & "'")
                         Dim dt3 As DataTable = M_cd.cmd_excuteTeDataTable()
                         rp.Txt_T_GFS_PriceCycle.Value = CDbl(dt3.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")
                         rp.Txt_T_GFS_PriceCycle2.Value = CDbl(dt3.Rows(0).Item("T_GFS_PriceCycle")).ToString("#,##0.00")

@@ -41,7 +41,7 @@ Public Class Frm_Recive_Money_List
 
     Friend Sub Search_Data()
         Cursor.Current = Cursors.WaitCursor
-        Dim txt_date As String = "TGURS.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND " & "TGURS.GFS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "'"
+        Dim txt_date As String = "TGURS.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND " & "TGURS.GFS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "'"
         Dim txt_Search As String = SqlLiteral(CleanTextinput(Me.txt_Search.Text))
         Dim Sql_3 As String = "AND (TGUR.GF_ID like '%" & txt_Search & "%' OR TCS.CS_Name like '%" & txt_Search & "%' OR TGUR.GF_ID like '%" & txt_Search & "%')"
         Dim Sql_Status As String = If(String.IsNullOrEmpty(Combo_Status.Text) OrElse Combo_Status.Text = "ทั้งหมด", "", "AND TGURS.GFS_Status='" & Combo_Status.Text.Replace("'", "''") & "'")
@@ -161,7 +161,7 @@ Public Class Frm_Recive_Money_List
                 Btn_Print_Preview.Enabled = False
             ElseIf Status = "ชำระแล้ว" And GFS_BilPay_ID <> "-" Then
                 Btn_Open_Bill.Enabled = False
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim dtt As DataTable = cmd_excuteTeDataTable()
                 If dtt.Rows(0)("Chk_12") = "1" Then
                     Btn_Edit.Enabled = True
@@ -172,7 +172,7 @@ Public Class Frm_Recive_Money_List
             ElseIf Status = "ค้างชำระ" And GFS_BilPay_ID <> "-" Then
                 Btn_Open_Bill.Enabled = False
                 Btn_Print_Preview.Enabled = False
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim dtt As DataTable = cmd_excuteTeDataTable()
                 If dtt.Rows(0)("Chk_12") = "1" Then
                     Btn_Edit.Enabled = True
@@ -201,7 +201,7 @@ Public Class Frm_Recive_Money_List
         Cursor.Current = Cursors.WaitCursor
         If ListView1.SelectedItems.Count > 0 Then
             Dim frm As Frm_Recive_Money = My.Forms.Frm_Recive_Money
-            Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlLiteral(GF_ID) & "'"
+            Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlLiteral(GF_ID) & "'"
             Dim dtMain As DataTable = cmd_excuteTeDataTable()
             frm.Txt_GF_Ful_ID.Text = dtMain.Rows(0)("GF_ID").ToString
             frm.DateTimePicker1.Value = Today
@@ -210,7 +210,7 @@ Public Class Frm_Recive_Money_List
             frm.Txt_EM_Name.Text = dtMain.Rows(0)("EM_Name").ToString
             frm.Txt_Cus_Name.Text = dtMain.Rows(0)("CS_Name").ToString
             frm.Txt_Product_Name.Text = dtMain.Rows(0)("GF_Product").ToString
-            Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & SqlLiteral(frm.Txt_GF_Ful_ID.Text) & "' Order By GFS_CycleDate ASC")
+            Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub Where Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND GFS_Status='ค้างชำระ' AND GFS_ID='" & SqlLiteral(frm.Txt_GF_Ful_ID.Text) & "' Order By GFS_CycleDate ASC")
             Dim dt3 As DataTable = cmd_excuteTeDataTable()
             frm.ListView1.Items.Clear()
             For i As Integer = 0 To dt3.Rows.Count - 1 Step 1
@@ -229,9 +229,9 @@ Public Class Frm_Recive_Money_List
                 frm.ListView1.Items(index + 1).BackColor = Color.LightYellow
             Next
             frm.Combo1_EM_Money.Items.Clear()
-            Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
+            Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(frm.Combo1_EM_Money)
-            frm.Combo1_EM_Money.Text = Frm_main.StatusLbl_Fullname.Text
+            frm.Combo1_EM_Money.Text = Frm_main.Lbl_User_Ful_Name.Text
             frm.Lbl_Title.Text = "ออกใบรับชำระค่างวด-สัญญาซื้อขาย"
             If GFS_BilPay_ID = "-" Then
                 frm.genarate_ID_Auto()
@@ -242,7 +242,7 @@ Public Class Frm_Recive_Money_List
                 frm.btn_Save.Text = "แก้ใขข้อมูล"
                 frm.btn_Save.ForeColor = Color.Red
             End If
-            Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlLiteral(dtMain.Rows(0)("GF_ID").ToString) & "'"
+            Sql = "select TB.Book_Name from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlLiteral(dtMain.Rows(0)("GF_ID").ToString) & "'"
             Dim dt9 As DataTable = cmd_excuteTeDataTable()
             frm.Combo_BookNameControl.Text = dt9.Rows(0)("Book_Name").ToString
             frm.ShowDialog()
@@ -257,7 +257,7 @@ Public Class Frm_Recive_Money_List
         If ListView1.SelectedItems.Count > 0 Then
             Dim frm As Frm_Recive_Money = My.Forms.Frm_Recive_Money
             Try
-                Dim str1 As String = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlLiteral(GF_ID) & "'"
+                Dim str1 As String = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_Ful TGUR inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.GF_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.GF_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.GF_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.GF_AddID=TAdd.AD_ID inner join TB_Type TY ON TGUR.GF_TypeID=TY.TY_ID Where TGUR.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND TGUR.GF_ID='" & SqlLiteral(GF_ID) & "'"
                 Sql = str1
                 Dim dtMain As DataTable = cmd_excuteTeDataTable()
                 frm.Txt_GF_Ful_ID.Text = dtMain.Rows(0)("GF_ID").ToString
@@ -270,7 +270,7 @@ Public Class Frm_Recive_Money_List
                 msg_confirm("ข้อมูลหัวบิลผิดพลาด !" & ex2.Message, "แจ้งเตือน")
             End Try
             Try
-                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND TGURS.GFS_ID='" & SqlLiteral(GF_ID) & "' AND TGURS.GFS_BilPay_ID='" & SqlLiteral(GFS_BilPay_ID) & "' Order By TGURS.GFS_CycleDate ASC")
+                Sql = String.Format("select Format(GFS_CycleDate,'dd MMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.GFS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND TGURS.GFS_ID='" & SqlLiteral(GF_ID) & "' AND TGURS.GFS_BilPay_ID='" & SqlLiteral(GFS_BilPay_ID) & "' Order By TGURS.GFS_CycleDate ASC")
                 Dim dt3 As DataTable = cmd_excuteTeDataTable()
                 frm.Txt_Pay_Bil_ID.Text = dt3.Rows(0)("GFS_BilPay_ID").ToString
                 frm.DateTimePicker1.Value = CDate(dt3.Rows(0)("Pay_Date").ToString)
@@ -312,12 +312,12 @@ Public Class Frm_Recive_Money_List
                     Next
                 End With
                 frm.Combo1_EM_Money.Items.Clear()
-                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
+                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Firt_Last ASC"
                 cmd_excuteComboBoxAndListBox(frm.Combo1_EM_Money)
                 frm.Lbl_Title.Text = "ออกใบรับชำระค่างวด-สัญญาเงินกู้"
                 frm.btn_Save.Text = "แก้ใขข้อมูล"
                 frm.btn_Save.ForeColor = Color.Red
-                Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlLiteral(Frm_main.StatusLbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlLiteral(dt3.Rows(0)("GFS_BilPay_ID").ToString) & "'"
+                Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & SqlLiteral(Frm_main.Lbl_ShopID.Text) & "' AND TBS.Bil_Number='" & SqlLiteral(dt3.Rows(0)("GFS_BilPay_ID").ToString) & "'"
                 Dim dt9 As DataTable = cmd_excuteTeDataTable()
                 frm.Combo_BookNameControl.Text = dt9.Rows(0)("Book_Name").ToString
                 frm.Lbl_Bil_ID.Text = dt9.Rows(0)("Bil_ID").ToString

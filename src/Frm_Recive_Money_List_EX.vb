@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports ElvoVio._0._0.M_gn
 Imports ElvoVio._0._0.M_cd
-Imports ElvoVio._0._0.M_listv
+Imports ElvoVio._0._0.M_listview
 Imports DevExpress.XtraEditors
 
 ''' <summary>
@@ -64,11 +64,11 @@ Public Class Frm_Recive_Money_List_EX
             ' AND binds tighter than OR, so the shop and due-date conditions are repeated in both
             ' OR branches. One branch matches the search text in the agreement id, the other in
             ' the customer name. Rows are capped at 1000 and ordered by agreement, then due date.
-            Sql = String.Format("select TOP(1000) Format(TGUR.EX_Date,'dd MMM yyyy','TH')as EX_DateTH, Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, TGUR.EX_ID,TCS.CS_Name,TGURS.EXS_Cycle,TGURS.EXS_CycleDate,TGURS.EXS_PriceS,TGURS.EXS_PriceCycle,TGURS.EXS_PriceS_Net,TGURS.EXS_Status,TGURS.EXS_BilPay_ID,ISNULL(TPY.UserName, '-')as UserName from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Sql_Text(txt_Search.Text) & "%' ORDER BY TGUR.EX_ID,TGURS.EXS_CycleDate ASC")
+            Sql = String.Format("select TOP(1000) Format(TGUR.EX_Date,'dd MMM yyyy','TH')as EX_DateTH, Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, TGUR.EX_ID,TCS.CS_Name,TGURS.EXS_Cycle,TGURS.EXS_CycleDate,TGURS.EXS_PriceS,TGURS.EXS_PriceCycle,TGURS.EXS_PriceS_Net,TGURS.EXS_Status,TGURS.EXS_BilPay_ID,ISNULL(TPY.UserName, '-')as UserName from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Sql_Text(txt_Search.Text) & "%' ORDER BY TGUR.EX_ID,TGURS.EXS_CycleDate ASC")
         Else
             ' The status text is compared literally with EXS_Status. The combo items must
             ' therefore stay spelled exactly as the stored status values.
-            Sql = String.Format("select TOP(1000) Format(TGUR.EX_Date,'dd MMM yyyy','TH')as EX_DateTH, Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, TGUR.EX_ID,TCS.CS_Name,TGURS.EXS_Cycle,TGURS.EXS_CycleDate,TGURS.EXS_PriceS,TGURS.EXS_PriceCycle,TGURS.EXS_PriceS_Net,TGURS.EXS_Status,TGURS.EXS_BilPay_ID,ISNULL(TPY.UserName, '-')as UserName from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EXS_Status='" & Sql_Text(Combo_Status.Text) & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EXS_Status='" & Sql_Text(Combo_Status.Text) & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Sql_Text(txt_Search.Text) & "%' ORDER BY TGUR.EX_ID,TGURS.EXS_CycleDate ASC")
+            Sql = String.Format("select TOP(1000) Format(TGUR.EX_Date,'dd MMM yyyy','TH')as EX_DateTH, Format(TGURS.EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, TGUR.EX_ID,TCS.CS_Name,TGURS.EXS_Cycle,TGURS.EXS_CycleDate,TGURS.EXS_PriceS,TGURS.EXS_PriceCycle,TGURS.EXS_PriceS_Net,TGURS.EXS_Status,TGURS.EXS_BilPay_ID,ISNULL(TPY.UserName, '-')as UserName from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Guarantee_EX_Sub TGURS ON TGUR.EX_ID=TGURS.EXS_ID Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EXS_Status='" & Sql_Text(Combo_Status.Text) & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.EX_ID like '%" & Sql_Text(txt_Search.Text) & "%' OR TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EXS_Status='" & Sql_Text(Combo_Status.Text) & "' AND TGURS.EXS_CycleDate Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & Sql_Text(txt_Search.Text) & "%' ORDER BY TGUR.EX_ID,TGURS.EXS_CycleDate ASC")
         End If
         ' cmd_excuteTeDataTable takes no query argument, so Sql must be assigned immediately
         ' before each call.
@@ -162,7 +162,7 @@ Public Class Frm_Recive_Money_List_EX
             ElseIf G = "ชำระแล้ว" And A <> "-" Then
                 Btn_Open_Bill.Enabled = False
                 Btn_Print_Preview.Enabled = True
-                Sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim Dt_1 As DataTable = cmd_excuteTeDataTable()
 
                 ' Assumes the logged-in user has an account row in this shop; Rows(0) is read
@@ -175,7 +175,7 @@ Public Class Frm_Recive_Money_List_EX
             ElseIf G = "ค้างชำระ" And A <> "-" Then
                 Btn_Open_Bill.Enabled = False
                 Btn_Print_Preview.Enabled = False
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND Username='" & Frm_main.StatusLbl_Username.Text & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Username='" & Frm_main.Lbl_Username.Text & "'"
                 Dim Dt_1 As DataTable = cmd_excuteTeDataTable()
 
                 If Dt_1.Rows(0).Item("Chk_12") = "1" Then
@@ -201,7 +201,7 @@ Public Class Frm_Recive_Money_List_EX
             ' Uses the default form instance. Every field is filled before ShowDialog, so the
             ' dialog opens with this agreement already loaded.
             With Frm_Recive_Money_EX
-                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & Sql_Text(EX_ID) & "'"
+                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_ID='" & Sql_Text(EX_ID) & "'"
                 Dim Dt_G As DataTable = cmd_excuteTeDataTable()
                 .Txt_EX_ID.Text = Dt_G.Rows(0).Item("EX_ID").ToString
                 ' A new payment is dated today.
@@ -212,7 +212,7 @@ Public Class Frm_Recive_Money_List_EX
                 .Txt_Cus_Name.Text = Dt_G.Rows(0).Item("CS_Name").ToString
 
                 ' Only the unpaid instalments of this agreement are offered, earliest due first.
-                Sql = String.Format("select Format(EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, * from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' AND EXS_ID='" & Sql_Text(EX_ID) & "' Order By EXS_CycleDate ASC")
+                Sql = String.Format("select Format(EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, * from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' AND EXS_ID='" & Sql_Text(EX_ID) & "' Order By EXS_CycleDate ASC")
                 Dim Dt_2 As DataTable = cmd_excuteTeDataTable()
                 .ListView1.Items.Clear()
                 For i2 As Integer = 0 To Dt_2.Rows.Count - 1
@@ -236,11 +236,11 @@ Public Class Frm_Recive_Money_List_EX
 
                 'โหลดพนักงานเก็บเงินลง Combo1_EM_Money
                 .Combo1_EM_Money.Items.Clear()
-                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Firt_Last ASC"  'เฉพาะสาขาตัวเอง เรียงจากA-Z
+                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Firt_Last ASC"  'เฉพาะสาขาตัวเอง เรียงจากA-Z
                 cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
                 ' The default collector is the logged-in user. This must come after the list is
                 ' refilled, which clears the combo items.
-                .Combo1_EM_Money.Text = Frm_main.StatusLbl_Fullname.Text
+                .Combo1_EM_Money.Text = Frm_main.Lbl_User_Ful_Name.Text
 
                 .Lbl_Title.Text = "ออกใบรับชำระค่างวด-หนังสือรับสภาพหนี้"
 
@@ -270,7 +270,7 @@ Public Class Frm_Recive_Money_List_EX
             Dim Pay_Bil_ID As String = ListView1.Items(i).SubItems(11).Text
 
             With Frm_Recive_Money_EX
-                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGUR.EX_ID='" & Sql_Text(EX_ID) & "'"
+                Sql = "select * , (TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 from TB_Guarantee_EX TGUR inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID inner join TB_Emproyee TEM ON TGUR.EX_SaleID=TEM.EM_ID inner join TB_Emproyee TEM2 ON TGUR.EX_SaleID2=TEM2.EM_ID inner join TB_Emproyee TEM3 ON TGUR.EX_SaleID3=TEM3.EM_ID inner join TB_AddPurchase TAdd ON TGUR.EX_AddID=TAdd.AD_ID Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGUR.EX_ID='" & Sql_Text(EX_ID) & "'"
                 Dim Dt_G As DataTable = cmd_excuteTeDataTable()
                 .Txt_EX_ID.Text = Dt_G.Rows(0).Item("EX_ID").ToString
                 .Txt_Cus_ID.Text = Dt_G.Rows(0).Item("EX_CusID").ToString
@@ -280,7 +280,7 @@ Public Class Frm_Recive_Money_List_EX
 
                 ' Loads only the instalments tied to this bill. The first row's joined bill data
                 ' supplies the pay date and collector.
-                Sql = String.Format("select Format(EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, * from TB_Guarantee_EX_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TGURS.EXS_ID='" & Sql_Text(EX_ID) & "' AND TGURS.EXS_BilPay_ID='" & Sql_Text(Pay_Bil_ID) & "' Order By TGURS.EXS_CycleDate ASC")
+                Sql = String.Format("select Format(EXS_CycleDate,'dd MMM yyyy','TH')as EXS_CycleDateTH, * from TB_Guarantee_EX_Sub TGURS Left join TB_Bil_Pay TPY ON TGURS.EXS_BilPay_ID=TPY.Pay_Bil_ID Where TGURS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TGURS.EXS_ID='" & Sql_Text(EX_ID) & "' AND TGURS.EXS_BilPay_ID='" & Sql_Text(Pay_Bil_ID) & "' Order By TGURS.EXS_CycleDate ASC")
                 Dim Dt_2 As DataTable = cmd_excuteTeDataTable()
                 .Txt_Pay_Bil_ID.Text = Dt_2.Rows(0).Item("EXS_BilPay_ID").ToString
                 ' The date goes through its text form, so parsing follows the current culture.
@@ -335,7 +335,7 @@ Public Class Frm_Recive_Money_List_EX
 
                 'โหลดพนักงานเก็บเงินลง Combo1_EM_Money
                 .Combo1_EM_Money.Items.Clear()
-                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' ORDER BY Firt_Last ASC"  'เฉพาะสาขาตัวเอง เรียงจากA-Z
+                Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' ORDER BY Firt_Last ASC"  'เฉพาะสาขาตัวเอง เรียงจากA-Z
                 cmd_excuteComboBoxAndListBox(.Combo1_EM_Money)
 
                 .Lbl_Title.Text = "ออกใบรับชำระค่างวด-หนังสือรับสภาพหนี้"
@@ -344,7 +344,7 @@ Public Class Frm_Recive_Money_List_EX
 
                 ' The bank book entry is found by the bill number. Its first row gives the book
                 ' name and the book bill id shown on the form.
-                Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TBS.Bil_Number='" & Sql_Text(Dt_2.Rows(0).Item("EXS_BilPay_ID").ToString) & "'" 'ธนาคาร
+                Sql = "select TB.Book_Name, TBS.Bil_ID from TB_Book_Bank TB inner join TB_Book_Bank_Sub TBS ON TB.Book_ID=TBS.Book_ID Where TBS.Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND TBS.Bil_Number='" & Sql_Text(Dt_2.Rows(0).Item("EXS_BilPay_ID").ToString) & "'" 'ธนาคาร
                 Dim Dt_Book_Bank As DataTable = cmd_excuteTeDataTable()
                 .Combo_BookNameControl.Text = Dt_Book_Bank.Rows(0).Item("Book_Name").ToString 'ธนาคาร / เงินสด
                 .Lbl_Bil_ID.Text = Dt_Book_Bank.Rows(0).Item("Bil_ID").ToString
@@ -369,9 +369,9 @@ Public Class Frm_Recive_Money_List_EX
             With frm_Repot_Print_Preview
                 Cursor.Current = Cursors.WaitCursor
 
-                Sql = String.Format("select (TGUR.EX_ID)AS GF_ID, Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, (TGURS.EXS_Cycle)as GFS_Cycle, Format(TGURS.EXS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH, (TGURS.EXS_PriceS)as GFS_PriceS, (TGURS.EXS_PriceCycle)as GFS_PriceCycle , (TGURS.EXS_PriceS_Net)as GFS_PriceS_Net , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_EX_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.EXS_BilPay_ID inner join TB_Guarantee_EX TGUR ON TGURS.EXS_ID=TGUR.EX_ID inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.StatusLbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Sql_Text(Pay_Bil_ID) & "' ORDER BY TGURS.EXS_CycleDate ASC")
+                Sql = String.Format("select (TGUR.EX_ID)AS GF_ID, Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, (TGURS.EXS_Cycle)as GFS_Cycle, Format(TGURS.EXS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH, (TGURS.EXS_PriceS)as GFS_PriceS, (TGURS.EXS_PriceCycle)as GFS_PriceCycle , (TGURS.EXS_PriceS_Net)as GFS_PriceS_Net , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_EX_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.EXS_BilPay_ID inner join TB_Guarantee_EX TGUR ON TGURS.EXS_ID=TGUR.EX_ID inner join TB_Customer TCS ON TGUR.EX_CusID=TCS.CS_ID Where TPY.Pay_ShopID='" & Frm_main.Lbl_ShopID.Text & "' AND TPY.Pay_Bil_ID='" & Sql_Text(Pay_Bil_ID) & "' ORDER BY TGURS.EXS_CycleDate ASC")
                 Dim sqlF As New Telerik.Reporting.SqlDataSource
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     sqlF.ConnectionString = Cn_Report
                     sqlF.SelectCommand = Sql
                 Else
@@ -392,14 +392,14 @@ Public Class Frm_Recive_Money_List_EX
 
                     ' Sums the instalment amounts of this bill so the amount in words covers the
                     ' whole payment. For example, two instalments of 1,500.00 give 3,000.
-                    Sql = String.Format("select SUM(EXS_PriceCycle)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ชำระแล้ว' And EXS_BilPay_ID='" & Sql_Text(Dt.Rows(0).Item("EXS_BilPay_ID").ToString) & "'") 'ยอดเงิน คืนละ X งวด ตัวเงิน
+                    Sql = String.Format("select SUM(EXS_PriceCycle)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ชำระแล้ว' And EXS_BilPay_ID='" & Sql_Text(Dt.Rows(0).Item("EXS_BilPay_ID").ToString) & "'") 'ยอดเงิน คืนละ X งวด ตัวเงิน
                     Dim Dt_EXS As DataTable = cmd_excuteTeDataTable()
                     Dim T_price_Thai As String = "( " & baht.NumberToThaiWord(CDbl(Dt_EXS.Rows(0).Item("T_EXS_PriceCycle").ToString)) & " )"
                     rpt.T_Thai_Bath.Value = T_price_Thai
 
                     ' Amount still outstanding on the whole agreement after this payment. ISNULL
                     ' turns "nothing left unpaid" into 0 instead of a null.
-                    Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
+                    Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
                     Dim Dt_EXS2 As DataTable = cmd_excuteTeDataTable()
                     rpt.Txt_T_GFS_PriceCycle.Value = CDbl(Dt_EXS2.Rows(0).Item("T_EXS_PriceCycle")).ToString("#,##0.00")
 
@@ -417,12 +417,12 @@ Public Class Frm_Recive_Money_List_EX
                     If My.Settings.Print_RECEIPT = "" Then
                         Dim rpt As New Print_Preview_RECEIPT_A5
 
-                        Sql = String.Format("select SUM(EXS_PriceCycle)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ชำระแล้ว' And EXS_BilPay_ID='" & Sql_Text(Dt.Rows(0).Item("EXS_BilPay_ID").ToString) & "'") 'ยอดเงิน คืนละ X งวด ตัวเงิน
+                        Sql = String.Format("select SUM(EXS_PriceCycle)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ชำระแล้ว' And EXS_BilPay_ID='" & Sql_Text(Dt.Rows(0).Item("EXS_BilPay_ID").ToString) & "'") 'ยอดเงิน คืนละ X งวด ตัวเงิน
                         Dim Dt_EXS As DataTable = cmd_excuteTeDataTable()
                         Dim T_price_Thai As String = "( " & baht.NumberToThaiWord(CDbl(Dt_EXS.Rows(0).Item("T_EXS_PriceCycle").ToString)) & " )"
                         rpt.T_Thai_Bath.Value = T_price_Thai
 
-                        Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
+                        Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
                         Dim Dt_EXS2 As DataTable = cmd_excuteTeDataTable()
                         rpt.Txt_T_GFS_PriceCycle.Value = CDbl(Dt_EXS2.Rows(0).Item("T_EXS_PriceCycle")).ToString("#,##0.00")
 
@@ -444,7 +444,7 @@ Public Class Frm_Recive_Money_List_EX
                         rpt.T_Thai_Bath.Value = T_price_Thai
                         rpt.T_Thai_Bath2.Value = T_price_Thai
 
-                        Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
+                        Sql = String.Format("select isnull(SUM(EXS_PriceCycle),0)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ค้างชำระ' And EXS_ID='" & Sql_Text(Dt.Rows(0).Item("EX_ID").ToString) & "'") 'ยอดเงิน 
                         Dim Dt_EXS2 As DataTable = cmd_excuteTeDataTable()
                         rpt.Txt_T_GFS_PriceCycle.Value = CDbl(Dt_EXS2.Rows(0).Item("T_EXS_PriceCycle")).ToString("#,##0.00")
                         rpt.Txt_T_GFS_PriceCycle2.Value = CDbl(Dt_EXS2.Rows(0).Item("T_EXS_PriceCycle")).ToString("#,##0.00")

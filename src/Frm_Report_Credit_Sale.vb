@@ -82,7 +82,7 @@ ORDER BY TSD.SA_ID")
 
         ' An empty setting selects Cn_Report and any other value selects Cn_Report2. The same rule
         ' is repeated in every report handler.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             ' The report runs this SQL itself when the viewer refreshes; this form only builds the
             ' text.
@@ -159,7 +159,7 @@ AND TS.Receipet_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' 
         Dim cookbookReport As New Report_Sale_Bill()
         Dim sqlDataSource1 As New Telerik.Reporting.SqlDataSource()
 
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -233,7 +233,7 @@ AND TS.Receipet_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' 
         Dim cookbookReport As New Report_payment()
         Dim sqlDataSource1 As New Telerik.Reporting.SqlDataSource()
 
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else

@@ -26,7 +26,7 @@ Public Class frm_Report_Make_an_appointment
 
         ' An empty setting selects Cn_Report and any other value selects Cn_Report2. The query is
         ' the same either way.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             dataSource.ConnectionString = Cn_Report
             dataSource.SelectCommand = Sql
         Else

@@ -309,7 +309,7 @@ FROM tb_Myservice
 
     Private Function CreateReportDataSource(query As String) As Telerik.Reporting.SqlDataSource
         Return New Telerik.Reporting.SqlDataSource() With {
-            .ConnectionString = If(My.Settings.Swicht_ConnectionString_Myservice = "", M_cdreport.Cn_Report, M_cdreport.Cn_Report2),
+            .ConnectionString = If(My.Settings.Swicht_ConnectionString_Control = "", M_cdreport.Cn_Report, M_cdreport.Cn_Report2),
             .SelectCommand = query
         }
     End Function

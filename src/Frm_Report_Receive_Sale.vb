@@ -68,7 +68,7 @@ Public Class Frm_Report_Receive_Sale
 
         Dim newSqlDataSource As New Telerik.Reporting.SqlDataSource()
         ' An empty setting uses Cn_Report. Any other value uses Cn_Report2.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             newSqlDataSource.ConnectionString = Cn_Report
             newSqlDataSource.SelectCommand = Sql
 
@@ -110,7 +110,7 @@ Public Class Frm_Report_Receive_Sale
         Dim Rpt As New Report_Sale_Day()
 
         Dim newSqlDataSource As New Telerik.Reporting.SqlDataSource()
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             newSqlDataSource.ConnectionString = Cn_Report
             newSqlDataSource.SelectCommand = Sql
         Else

@@ -62,7 +62,7 @@ Public Class Frm_Sale_List
         M_cd.connect()
         ' The same setting picks Cn or Cn2 here, in the delete update and, through Cn_Report or
         ' Cn_Report2, in printing.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -183,9 +183,9 @@ Public Class Frm_Sale_List
                     .Rows(i).Cells(14).Style.ForeColor = Color.Blue
                 Next
                 '== Sum  Column===
-                Dim Sum3 = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 13))
-                Dim Sum4 = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 14))
-                Dim Sum5 = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 15))
+                Dim Sum3 = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 13))
+                Dim Sum4 = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 14))
+                Dim Sum5 = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 15))
                 Dim F = "###,###,##0.00"
                 Dim n = .Rows.Count
                 ' This row has no bill number in cell 3, so clicking its button does not open the
@@ -337,7 +337,7 @@ Public Class Frm_Sale_List
         If My.Settings.Print_Titon = "" Then
             Dim Print As New Print_Preview_Bil_SaleA5
             Dim datasource As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 datasource.ConnectionString = M_cd.Cn_Report
                 datasource.SelectCommand = M_cd.Sql
             Else
@@ -355,7 +355,7 @@ Public Class Frm_Sale_List
         ElseIf My.Settings.Print_Titon = "1" Then
             Dim Print As New Print_Preview_Bil_Sale
             Dim datasource As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 datasource.ConnectionString = M_cd.Cn_Report
                 datasource.SelectCommand = M_cd.Sql
             Else
@@ -372,7 +372,7 @@ Public Class Frm_Sale_List
         ElseIf My.Settings.Print_Titon = "2" Then
             Dim Print As New Print_Preview_Bil_SaleLable80
             Dim datasource As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 datasource.ConnectionString = M_cd.Cn_Report
                 datasource.SelectCommand = M_cd.Sql
             Else
@@ -413,7 +413,7 @@ Public Class Frm_Sale_List
         ' The update returns the purchase referenced in grid cell 17 to the status that
         ' Btn_Open_New_Click sets for new bills.
         M_cd.Sql = "Update tb_Receive set Bil_Status=@Bil_Status Where Shop_ID=@Shop_ID AND Bil_R_ID=@Bil_R_ID"
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -155,7 +155,7 @@ Public Class Frm_Sale_New
 
                     M_cd.Sql = "select * from tb_Customer where Cus_ID=@Cus_ID"
                     M_cd.connect()
-                    If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -499,7 +499,7 @@ Public Class Frm_Sale_New
                 M_cd.Sql = "insert into tb_Sale (Bil_S_ID,Date_Bil,Bil_S_ID2,Cus_ID,Prd_ID,Prd_IMEI,Prd_Name,Prd_Bran,Prd_Type,Prd_Wieth,Prd_Stock,Prd_Remark,Prd_image,EM_Name,EM_Name2,Shop_ID,Prd_Price_sale,Bil_R_ID,Bil_Status,Prd_Price_cost) values(@Bil_S_ID,@Date_Bil,@Bil_S_ID2,@Cus_ID,@Prd_ID,@Prd_IMEI,@Prd_Name,@Prd_Bran,@Prd_Type,@Prd_Wieth,@Prd_Stock,@Prd_Remark,@Prd_image,@EM_Name,@EM_Name2,@Shop_ID,@Prd_Price_sale,@Bil_R_ID,@Bil_Status,@Prd_Price_cost)"
             End If
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -567,7 +567,7 @@ Public Class Frm_Sale_New
                     If M_cd.cmd_excuteScalar > 0 Then
                         M_cd.connect()
                         M_cd.Sql = "Update tb_Receive set Bil_Status=@Bil_Status Where Bil_R_ID=@Bil_R_ID"
-                        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -611,7 +611,7 @@ Public Class Frm_Sale_New
         If My.Settings.Print_Titon = "" Then
             Dim R As New Print_Preview_Bil_SaleA5
             Dim Rsc As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Rsc.ConnectionString = M_cd.Cn_Report
                 Rsc.SelectCommand = M_cd.Sql
             Else
@@ -627,7 +627,7 @@ Public Class Frm_Sale_New
         ElseIf My.Settings.Print_Titon = "1" Then
             Dim R As New Print_Preview_Bil_Sale
             Dim Rsc As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Rsc.ConnectionString = M_cd.Cn_Report
                 Rsc.SelectCommand = M_cd.Sql
             Else
@@ -643,7 +643,7 @@ Public Class Frm_Sale_New
         ElseIf My.Settings.Print_Titon = "2" Then
             Dim R As New Print_Preview_Bil_SaleLable80
             Dim Rsc As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Rsc.ConnectionString = M_cd.Cn_Report
                 Rsc.SelectCommand = M_cd.Sql
             Else

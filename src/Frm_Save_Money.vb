@@ -68,7 +68,7 @@ Partial Public Class frm_Save_Money
         M_cd.cmd_excuteComboBoxAndListBox(Combo_EmRCV)
         ' The receiver defaults to the logged-in user's full name. Only users whose Chk_10 is
         ' "1" may change it.
-        Combo_EmRCV.Text = Frm_main.Lbl_Full_Name.Text
+        Combo_EmRCV.Text = Frm_main.Lbl_User_Ful_Name.Text
 
         If Chk_10 = "1" Then
             Combo_EmRCV.Enabled = True

@@ -16,7 +16,7 @@ Public Class frm_Serial_Claim_list
 
             Dim actor As DataTable = ClaimQuery(
                 "SELECT Shop_ID,Chk_12,Chk_15 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'",
-                "@actor", Frm_main.StatusLbl_Username.Text)
+                "@actor", Frm_main.Lbl_Username.Text)
             ' Exactly one active account row is required. Otherwise the filters are disabled by
             ' the Catch below.
             If actor.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน")
@@ -77,7 +77,7 @@ Public Class frm_Serial_Claim_list
             ORDER BY c.CreatedAt DESC,c.Claim_ID DESC"
         ' The search text is wrapped in %, so typed % or _ act as wildcards. An empty search
         ' becomes "%%", which matches any row where at least one searched column is not NULL.
-        Dim input As DataTable = ClaimQuery(sql, "@actor", Frm_main.StatusLbl_Username.Text, "@from", dateFrom.Date, "@to", dateTo.Date, "@shop", shop, "@state", state, "@search", "%" & search.Trim & "%")
+        Dim input As DataTable = ClaimQuery(sql, "@actor", Frm_main.Lbl_Username.Text, "@from", dateFrom.Date, "@to", dateTo.Date, "@shop", shop, "@state", state, "@search", "%" & search.Trim & "%")
         Return input
     End Function
 

@@ -130,7 +130,7 @@ Public Class Frm_Type_Ad
         connect()
         Sql = "insert into TB_Type (RowsID,TY_ID,TY_Name,TY_Title,TY_Remark) values(@RowsID,@TY_ID,@TY_Name,@TY_Title,@TY_Remark)"
         ' An empty setting sends the command through Cn; any other value uses Cn2.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -155,7 +155,7 @@ Public Class Frm_Type_Ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update TB_Type Set TY_Name=@TY_Name,TY_Title=@TY_Title,TY_Remark=@TY_Remark Where TY_ID=@TY_ID"
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -193,7 +193,7 @@ Public Class Frm_Type_Ad
             For I As Integer = 0 To Count
                 Dim Detail As String = GetCellValue(DataGridView1, I, 2)
                 Sql = "insert into TB_Type_Sub (TY_ID,TYS_ID,TYS_Detail) values(@TY_ID,@TYS_ID,@TYS_Detail)"
-                If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)

@@ -98,7 +98,7 @@ Public Class Frm_Type_List
                 .btn_Save.Text = "แก้ใขข้อมูล"
                 .btn_Save.ForeColor = Color.Red
 
-                M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable
                 ' Chk_12 = "1" is the right that allows both saving here and deleting from the
                 ' menu. Rows(0) requires that the logged-in username has an account row.
@@ -125,7 +125,7 @@ Public Class Frm_Type_List
         If ListView1.SelectedItems.Count > 0 Then
             Btn_Open_Bill.Enabled = True
             Btn_Coppy_Type.Enabled = True
-            M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+            M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
             Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable
 
             If dt2.Rows(0)("Chk_12") = "1" Then

@@ -138,7 +138,7 @@ Public Class Frm_Type_Select
 
                 ' Save is enabled only when the Chk_12 flag of the user in the main form's status
                 ' label is "1". Any other value disables it.
-                Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim DT_Use As DataTable = cmd_excuteTeDataTable()
                 If DT_Use.Rows(0).Item("Chk_12") = "1" Then
                     .btn_Save.Enabled = True

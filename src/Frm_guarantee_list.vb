@@ -41,8 +41,8 @@ Public Class Frm_Guarantee_list
         Cursor.Current = Cursors.WaitCursor
 
         Sql = String.Format("select Format(Gur_Date,'dd MMM yyyy','TH')as Gur_DateTH, * from TB_Guarantee TGUR inner join TB_Customer TCS ON TGUR.Gur_CusID=TCS.CS_ID " &
-              "Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.Gur_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR " &
-              "TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%'")
+              "Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TGUR.Gur_ID like '%" & txt_Search.Text.Replace("'", "''") & "%' OR " &
+              "TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND TCS.CS_Name like '%" & txt_Search.Text.Replace("'", "''") & "%'")
 
         Dim dt As DataTable = cmd_excuteTeDataTable()
         ListView1.Items.Clear()
@@ -99,7 +99,7 @@ Public Class Frm_Guarantee_list
                       "inner join TB_Emproyee TEM ON TGUR.Gur_SaleID=TEM.EM_ID " &
                       "inner join TB_Emproyee TEM2 ON TGUR.Gur_SaleID2=TEM2.EM_ID " &
                       "inner join TB_AddPurchase TAdd ON TGUR.Gur_AddID=TAdd.AD_ID " &
-                      "Where TGUR.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_ID='" & Bil_Id.Replace("'", "''") & "'"
+                      "Where TGUR.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND TGUR.Gur_ID='" & Bil_Id.Replace("'", "''") & "'"
 
                 Dim dt As DataTable = cmd_excuteTeDataTable()
                 .Txt_Bil_ID.Text = dt.Rows(0)("Gur_ID").ToString
@@ -122,7 +122,7 @@ Public Class Frm_Guarantee_list
                 .btn_Save.Text = "แก้ใขข้อมูล"
                 .btn_Save.ForeColor = Color.Red
 
-                Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim dt3 As DataTable = cmd_excuteTeDataTable()
                 If dt3.Rows(0)("Chk_12") = "1" Then
                     .btn_Save.Enabled = True
@@ -132,7 +132,7 @@ Public Class Frm_Guarantee_list
 
                 Sql = "select Book_Name, Bil_ID from TB_Guarantee TGUR inner join TB_Book_Bank_Sub TBS ON TGUR.Gur_ID=TBS.Bil_Number " &
                       "inner join TB_Book_Bank TB ON TBS.Book_ID=TB.Book_ID " &
-                      "Where TBS.Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(0)("Gur_ID").ToString.Replace("'", "''") & "'"
+                      "Where TBS.Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(0)("Gur_ID").ToString.Replace("'", "''") & "'"
                 Dim dt2 As DataTable = cmd_excuteTeDataTable()
                 .Combo_BookNameControl.Text = dt2.Rows(0)("Book_Name").ToString
                 .Lbl_Bil_ID.Text = dt2.Rows(0)("Bil_ID").ToString
@@ -154,7 +154,7 @@ Public Class Frm_Guarantee_list
                 Btn_Open_Bill.Enabled = False
                 Btn_Delete.Enabled = False
             Else
-                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                Sql = "select * from tb_User_Account Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim dt1 As DataTable = cmd_excuteTeDataTable()
                 If dt1.Rows(0)("Chk_12") = "1" Then
                     Btn_Delete.Enabled = True
@@ -182,13 +182,13 @@ Public Class Frm_Guarantee_list
                 Exit Sub
             End If
 
-            Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Bil_Id.Replace("'", "''") & "'"
+            Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & Bil_Id.Replace("'", "''") & "'"
             If cmd_excuteNonquery() = 0 Then
                 msg_error("ไม่สามารถลบข้อมูล TB_Book_Bank_Sub ได้ !", "ผิดพลาด")
                 Exit Sub
             End If
 
-            Sql = "delete from TB_Guarantee Where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text.Replace("'", "''") & "' AND Gur_ID = '" & Bil_Id.Replace("'", "''") & "'"
+            Sql = "delete from TB_Guarantee Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Gur_ID = '" & Bil_Id.Replace("'", "''") & "'"
             If cmd_excuteNonquery() = 0 Then
                 msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
                 Exit Sub

@@ -47,6 +47,18 @@ Partial Public Class Frm_main
         formtoopen.WindowState = FormWindowState.Maximized
         formtoopen.Show()
     End Sub
+    ''' <summary>
+    ''' Long loads of the pipe screens: a wait cursor, and the step in the status bar.
+    ''' </summary>
+    Friend Sub ShowProductWait(caption As String, description As String)
+        UseWaitCursor = True
+        StatusLabel_xxx.Text = caption & " : " & description
+        Application.DoEvents()
+    End Sub
+    Friend Sub CloseProductWait()
+        UseWaitCursor = False
+        StatusLabel_xxx.Text = ""
+    End Sub
     Private Sub Frm_main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         Me.WindowState = FormWindowState.Maximized

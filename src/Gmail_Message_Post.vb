@@ -119,7 +119,7 @@ Public Class Gmail_Message_Post
     Friend Sub Update_Count_Port()
         M_cd.Sql = "Update tb_Myservice Set Gmail_Count_Post=@Gmail_Count_Post Where Bil_ID=@Bil_ID"
         ' An empty setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -76,7 +76,7 @@ Public Class Jumnum_Line_Post
                     If M_cd.cmd_excuteScalar > 0 Then
                         Call M_cd.connect()
                         M_cd.Sql = "Update Tb_Jumnum_Sub Set " & qty_fieid & "=@" & qty_fieid & " Where Bil_ID =@Bil_ID AND Shop_ID =@Shop_ID AND Level_ID =@Level_ID"
-                        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -165,7 +165,7 @@ Public Class Jumnum_Line_Post
             If M_cd.cmd_excuteScalar > 0 Then
                 Call M_cd.connect()
                 M_cd.Sql = "Update Tb_Jumnum_Sub Set " & qty_fieid & "=@" & qty_fieid & " Where Bil_ID =@Bil_ID AND Shop_ID =@Shop_ID AND Level_ID =@Level_ID"
-                If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -222,7 +222,7 @@ Public Class Jumnum_Line_Post
             M_cd.msg_confirm("กรุณาเชื่อมต่ออินเทอร์เน็ต !", "แจ้งเตือน")
             Exit Sub
         Else
-            If Not M_gn.IsValidPhoneNumber(Txt_Phone_number.Text) Then
+            If Not M_gn.ValidPhoneNumber(Txt_Phone_number.Text) Then
                 M_cd.msg_confirm("กรุณาระบุเบอร์โทรให้ถูกต้อง !", "แจ้งเตือน")
                 Exit Sub
             End If
@@ -295,7 +295,7 @@ Public Class Jumnum_Line_Post
         If M_cd.cmd_excuteScalar > 0 Then
             Call M_cd.connect()
             M_cd.Sql = "Update Tb_Jumnum_Sub Set " & qty_fieid & "=@" & qty_fieid & " Where Bil_ID =@Bil_ID AND Shop_ID =@Shop_ID AND Level_ID =@Level_ID"
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

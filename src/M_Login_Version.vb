@@ -60,7 +60,7 @@ Friend Module M_Login_Version
         Dim result = CyvivelUpdateService.ReadText(ProgramVersionUrl, Nothing)
         ' A failed fetch gives an empty string rather than an exception. A fetched body that does
         ' not parse still throws below.
-        If result.State <> CyvivelUpdateResultState.Success Then Return String.Empty
+        If result.State <> CyvivelUpdateState.Ready Then Return String.Empty
         Return ParseServerReleaseVersion(result.Body)
     End Function
 

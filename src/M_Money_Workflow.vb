@@ -12,7 +12,7 @@ Friend Module M_Money_Workflow
             CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS AllShops,CASE WHEN Chk_18='1' THEN 1 ELSE 0 END AS CanSend,
             CASE WHEN Chk_19='1' THEN 1 ELSE 0 END AS CanReceive,CASE WHEN Chk_24='1' THEN 1 ELSE 0 END AS NotifyClosing
             FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน' AND dbo.fn_SC_Record_Current('USER',Shop_ID,Username)=1",
-            "@actor", Frm_main.StatusLbl_Username.Text.Trim())
+            "@actor", Frm_main.Lbl_Username.Text.Trim())
         If t.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน กรุณาเข้าสู่ระบบใหม่")
         Return t.Rows(0)
     End Function
@@ -32,7 +32,7 @@ Friend Module M_Money_Workflow
         Using cn = New SqlConnection(M_Serial_Claim.ClaimConnectionText()), cmd = New SqlCommand("dbo.sp_AW_Money_Read", cn)
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandTimeout = 120
-            cmd.Parameters.Add("@actor", SqlDbType.NVarChar, 100).Value = Frm_main.StatusLbl_Username.Text.Trim()
+            cmd.Parameters.Add("@actor", SqlDbType.NVarChar, 100).Value = Frm_main.Lbl_Username.Text.Trim()
             cmd.Parameters.Add("@shop", SqlDbType.NVarChar, 50).Value = If(String.IsNullOrWhiteSpace(shop), CObj(DBNull.Value), shop.Trim())
             cmd.Parameters.Add("@from", SqlDbType.Date).Value = fromDate.Date
             cmd.Parameters.Add("@until", SqlDbType.Date).Value = toDate.Date
@@ -60,7 +60,7 @@ Friend Module M_Money_Workflow
         Using cn = New SqlConnection(M_Serial_Claim.ClaimConnectionText()), cmd = New SqlCommand("dbo.sp_AW_Money_Post", cn)
             cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandTimeout = 120
-            cmd.Parameters.Add("@actor", SqlDbType.NVarChar, 100).Value = Frm_main.StatusLbl_Username.Text.Trim()
+            cmd.Parameters.Add("@actor", SqlDbType.NVarChar, 100).Value = Frm_main.Lbl_Username.Text.Trim()
             cmd.Parameters.Add("@shop", SqlDbType.NVarChar, 50).Value = shop.Trim()
             cmd.Parameters.Add("@action", SqlDbType.VarChar, 12).Value = action
             cmd.Parameters.Add("@items", SqlDbType.Xml).Value = items.ToString(SaveOptions.DisableFormatting)

@@ -83,7 +83,7 @@ Module M_Print_Claim
             JOIN TB_Product p ON p.P_ID=l.BilS_Prd_ID " & serialJoin & " WHERE h.Bil_ID=@bill
             AND EXISTS(SELECT 1 FROM tb_User_Account a WHERE a.Username=@actor AND a.Status=N'ทำงาน'
                 AND (a.Shop_ID=h.Bil_Shop_ID OR a.Shop_ID=h.Bil_Shop_ID2 OR a.Chk_12=N'1'))
-            ORDER BY l.BilS_Prd_ID,l.BilS_SN,l.BilS_Record_ID", "@bill", bill.Trim(), "@actor", Frm_main.StatusLbl_Username.Text)
+            ORDER BY l.BilS_Prd_ID,l.BilS_SN,l.BilS_Record_ID", "@bill", bill.Trim(), "@actor", Frm_main.Lbl_Username.Text)
         ' An unknown claim and a refused one both return zero rows, so they share one message.
         If data.Rows.Count = 0 Then Throw New InvalidOperationException("ไม่พบใบเคลม หรือไม่มีสิทธิ์ดูเอกสารนี้")
         Return PrepareClaimPrintData(data)

@@ -865,7 +865,7 @@ Public Module M_SaleReceiptPrint
             Dim sqlDataSource As New SqlDataSource
             ' An empty connection-switch setting selects Cn_Report; any other value selects
             ' Cn_Report2.
-            sqlDataSource.ConnectionString = If(My.Settings.Swicht_ConnectionString_POS = "",
+            sqlDataSource.ConnectionString = If(My.Settings.Swicht_ConnectionString_Control = "",
                                                 Cn_Report, Cn_Report2)
             sqlDataSource.SelectCommand =
                 "SELECT * FROM tb_Customer " _
@@ -1031,7 +1031,7 @@ Public Module M_SaleReceiptPrint
 
             Dim report As New Print_RECIEPET_LAO()
             Dim sqlDataSource1 As New SqlDataSource
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = sqlCm
             Else
@@ -1065,7 +1065,7 @@ Public Module M_SaleReceiptPrint
           & "Inner join tb_Shop TSH ON tb_Sale_Prd_serieal.Shop_ID=TSH.Shop_ID Where tb_Sale.Shop_ID='" & data.ShopId.Replace("'", "''") & "' AND tb_Sale.SA_ID ='" & data.BillId.Replace("'", "''") & "'"
             Dim report As New Print_RECIEPET_RIALNUMBER()
             Dim sqlDataSource1 As New SqlDataSource
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = Cmd
             Else

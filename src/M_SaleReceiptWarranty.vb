@@ -12,7 +12,7 @@ Public Module M_SaleReceiptWarranty
     Private Function OpenWarrantyConnection() As SqlConnection
         ' Cn is used when the POS connection switch setting is empty, otherwise Cn2. The
         ' connection is shared and left open for later callers, so it is never disposed here.
-        Dim connection As SqlConnection = If(My.Settings.Swicht_ConnectionString_POS = "", Cn, Cn2)
+        Dim connection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
         ' A Broken connection cannot be reopened directly, so it is closed first and then opened
         ' by the next check.
         If connection.State = ConnectionState.Broken Then connection.Close()

@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 Module M_Serial_Claim
     Friend Function ClaimConnectionText() As String
         ' An empty switch setting means claims use the main connection.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then Return Cn.ConnectionString
-        Dim csb As New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Smartphone, .InitialCatalog = My.Settings.Databass_Cn_Smartphone, .UserID = My.Settings.UserName_Cn_Smartphone, .Password = My.Settings.Password_Cn_Smartphone}
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return Cn.ConnectionString
+        Dim csb As New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Control, .InitialCatalog = My.Settings.Databass_Cn_Control, .UserID = My.Settings.UserName_Cn_Control, .Password = My.Settings.Password_Cn_Control}
         Return csb.ConnectionString
     End Function
 

@@ -10,7 +10,7 @@ Module M_Shop_Cycle
     Friend Function ResolveCycleActor(db As SqlConnection) As String
         ' A cached session actor is returned without checking tb_User_Account again.
         If Not String.IsNullOrWhiteSpace(SessionCycleActor) Then Return SessionCycleActor
-        Dim code = Frm_main.StatusLbl_Username.Text.Trim
+        Dim code = Frm_main.Lbl_Username.Text.Trim
         If code = "" Then Return ""
         Using ucmd As New SqlCommand("SELECT COUNT(*) FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", db)
             ucmd.Parameters.Add("@actor", SqlDbType.NVarChar, 100).Value = code
@@ -116,7 +116,7 @@ Module M_Shop_Cycle
         Try
             Using frm As New frm_Shop_Close
                 ' Passes the status-bar user, not SessionCycleActor.
-                frm.LoadPreview(shop, Frm_main.StatusLbl_Username.Text)
+                frm.LoadPreview(shop, Frm_main.Lbl_Username.Text)
                 frm.ShowDialog(owner)
             End Using
         Catch ex As Exception

@@ -5,8 +5,8 @@ Friend Module M_Stock_Read
     Friend Function StockConnectionText() As String
         ' An empty switch setting means the shared Cn connection is used, and the Smartphone
         ' settings are ignored.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then Return Cn.ConnectionString
-        Return New SqlConnectionStringBuilder() With {.DataSource = My.Settings.ServerName_Cn_Smartphone, .InitialCatalog = My.Settings.Databass_Cn_Smartphone, .UserID = My.Settings.UserName_Cn_Smartphone, .Password = My.Settings.Password_Cn_Smartphone}.ConnectionString
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return Cn.ConnectionString
+        Return New SqlConnectionStringBuilder() With {.DataSource = My.Settings.ServerName_Cn_Control, .InitialCatalog = My.Settings.Databass_Cn_Control, .UserID = My.Settings.UserName_Cn_Control, .Password = My.Settings.Password_Cn_Control}.ConnectionString
     End Function
 
     Friend Function WarrantyFeaturesEnabled(Optional databaseName As String = Nothing) As Boolean

@@ -24,6 +24,10 @@ Module M_cd
     Friend DR As SqlDataReader
     Friend Sql As String = String.Empty
     Friend password_login As String
+    ' The same connection under the names the report screens read (Cn_Report/Cn_Report2, and
+    ' Cn_R/Cn_R2): the LocalDB string, then the server string.
+    Friend Cn_Report As String = Cn.ConnectionString, Cn_Report2 As String = Cn2.ConnectionString
+    Friend Cn_R As String = Cn_Report, Cn_R2 As String = Cn_Report2
     Friend Function connect() As Boolean
         ' An empty Swicht_ConnectionString_Control selects the LocalDB file (Cn), and any other
         ' value selects the server (Cn2). Every helper below tests the same setting, so opening,
@@ -207,6 +211,27 @@ Module M_cd
             ' ทำให้แน่ใจว่า connection ได้รับการปิดเสมอ
         End Try
     End Function
+    ''' <summary>
+    ''' The report query on its own connection (M_cdreport's), so the shared Cn, Sql, DA and DS are
+    ''' left alone. Errors are thrown to the caller.
+    ''' </summary>
+    Friend Function executeSql(Sql As String) As DataTable
+        Return M_cdreport.executeSql(Sql)
+    End Function
+    ''' <summary>
+    ''' Fills the TextBox's suggestion list with the first column of Sql's rows.
+    ''' </summary>
+    Friend Sub cmd_excuteTextboxAutocomplete(your_TextBox As TextBox)
+        Dim table As DataTable = QueryAsDataTable(Sql)
+        If table Is Nothing Then Exit Sub
+        Dim items As New AutoCompleteStringCollection
+        For Each row As DataRow In table.Rows
+            items.Add(row(0).ToString())
+        Next
+        your_TextBox.AutoCompleteCustomSource = items
+        your_TextBox.AutoCompleteSource = AutoCompleteSource.CustomSource
+        your_TextBox.AutoCompleteMode = AutoCompleteMode.SuggestAppend
+    End Sub
     Friend Function cmd_excutedatatable()
         Try
             If Not connect() Then

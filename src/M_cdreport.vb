@@ -1,12 +1,13 @@
+Namespace M_cdreport ' Its own namespace: unqualified names go to M_cd, and M_cdreport.X still reaches this module.
 Module M_cdreport
     ''' <summary>
     ''' Built once from settings when the module is first used, so later changes to these settings
     ''' are not picked up.
     ''' </summary>
-    Public Cn_Report2 As String = "Data Source=" & My.Settings.ServerName_Cn_Stock &
-                           ";Initial Catalog=" & My.Settings.Databass_Cn_Stock &
-                           ";user id=" & My.Settings.UserName_Cn_Stock &
-                           ";password=" & My.Settings.Password_Cn_Stock
+    Public Cn_Report2 As String = "Data Source=" & My.Settings.ServerName_Cn_Control &
+                           ";Initial Catalog=" & My.Settings.Databass_Cn_Control &
+                           ";user id=" & My.Settings.UserName_Cn_Control &
+                           ";password=" & My.Settings.Password_Cn_Control
     ''' <summary>
     ''' Attaches the file named in CN_Parth to LocalDB using Windows authentication.
     ''' </summary>
@@ -16,7 +17,7 @@ Module M_cdreport
     ''' server. The DataTable keeps its rows after the connection closes.
     ''' </summary>
     Public Function executeSql(ByVal Sql As String) As DataTable
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Dim Cn_Ads As New SqlClient.SqlConnection
             Dim da As SqlClient.SqlDataAdapter
             Dim Rs_Report As New DataTable
@@ -41,3 +42,4 @@ Module M_cdreport
         End If
     End Function
 End Module
+End Namespace

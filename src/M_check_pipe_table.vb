@@ -239,10 +239,10 @@ Module M_check_pipe_table
             );
             SET IDENTITY_INSERT dbo.tbl_account_permiss OFF;
         "
-        ' The connection follows My.Settings.Swicht_ConnectionString_Steel: an empty value uses
+        ' The connection follows My.Settings.Swicht_ConnectionString_Control: an empty value uses
         ' Cn, anything else uses Cn2. Every direct command in this module repeats the same choice,
         ' and they must stay in step.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -1906,7 +1906,7 @@ Module M_check_pipe_table
             );
             SELECT CAST(SCOPE_IDENTITY() AS INT);
         "
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -2186,7 +2186,7 @@ Module M_check_pipe_table
                     @is_active
                 )
             "
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -2430,7 +2430,7 @@ https://video.example/pipefactory-phase1
                 GETDATE()
             )
         "
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

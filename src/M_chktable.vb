@@ -37,7 +37,7 @@ Module M_chktable
                             ' An empty Swicht_ConnectionString_Steel selects Cn and any other
                             ' value selects Cn2. The ALTER and the version UPDATE use the same
                             ' rule, so all of them run on one connection.
-                            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                            If My.Settings.Swicht_ConnectionString_Control = "" Then
                                 cmd = New SqlClient.SqlCommand(Sql, Cn)
                             Else
                                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -55,7 +55,7 @@ Module M_chktable
                                 Sql = $"ALTER TABLE {colDef.TableName} ALTER COLUMN {colDef.ColumnName} FLOAT NULL"
                                 Dim cmd4 As SqlClient.SqlCommand
 
-                                If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                                If My.Settings.Swicht_ConnectionString_Control = "" Then
                                     cmd4 = New SqlClient.SqlCommand(Sql, Cn)
                                 Else
                                     cmd4 = New SqlClient.SqlCommand(Sql, Cn2)
@@ -79,7 +79,7 @@ Module M_chktable
 
                     ' --- อัพเดต DB_Version ---
                     Sql = "UPDATE tbl_setting SET DB_Version=@DB_Version"
-                    If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)

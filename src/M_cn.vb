@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
 
+Namespace M_cn ' Its own namespace: unqualified names go to M_cd, and M_cn.X still reaches this module.
 Module M_cn
 
 
@@ -16,8 +17,8 @@ Module M_cn
         LANG_THAI = &H1E
     End Enum
 
-    Friend Cn As New SqlConnection("Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth_Car & ";Integrated Security=True;Connect Timeout=30")
-    Friend Cn2 As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_Car & ";Initial Catalog=" & My.Settings.Databass_Cn_Car & ";user id=" & My.Settings.UserName_Cn_Car & ";password=" & My.Settings.Password_Cn_Car & "")
+    Friend Cn As New SqlConnection("Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth & ";Integrated Security=True;Connect Timeout=30")
+    Friend Cn2 As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_Control & ";Initial Catalog=" & My.Settings.Databass_Cn_Control & ";user id=" & My.Settings.UserName_Cn_Control & ";password=" & My.Settings.Password_Cn_Control & "")
     Friend cmd As New SqlCommand
     Friend DA As New SqlDataAdapter
     Friend DR As SqlDataReader
@@ -27,7 +28,7 @@ Module M_cn
     Friend password_login As String
 
     Public Sub connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Try
                 If Cn.State = ConnectionState.Closed Then Cn.Open()
             Catch ex As Exception
@@ -41,7 +42,7 @@ Module M_cn
     End Sub
 
     Public Sub CloseConnect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Try
                 If Cn.State = ConnectionState.Open Then Cn.Close()
             Catch ex As Exception
@@ -58,7 +59,7 @@ Module M_cn
 
     Friend Function cmd_excuteNonquery()
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             Return cmd.ExecuteNonQuery()
         Else
@@ -69,7 +70,7 @@ Module M_cn
 
     Friend Function cmd_excuteScalar()
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             Return cmd.ExecuteScalar()
         Else
@@ -80,7 +81,7 @@ Module M_cn
 
     Friend Sub cmd_excuteToDataGridView(your_datagridView As DataGridView)
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -96,7 +97,7 @@ Module M_cn
 
     Friend Function QueryAsDataTable(sql As String) As DataTable
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Dim da = New SqlDataAdapter(sql, Cn)
             Dim ds = New DataSet()
             da.Fill(ds, "result")
@@ -112,7 +113,7 @@ Module M_cn
 
     Friend Function cmd_excuteTeDataTable()
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -127,7 +128,7 @@ Module M_cn
 
     Friend Function cmd_excutedatatable()
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -142,7 +143,7 @@ Module M_cn
 
     Friend Function cmd_excuteToDataSet()
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -157,7 +158,7 @@ Module M_cn
 
     Friend Sub cmd_excuteComboBoxAndListBox(your_comboBox_or_ListBox)
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             DR = cmd.ExecuteReader
             your_comboBox_or_ListBox.Items.Clear()
@@ -178,7 +179,7 @@ Module M_cn
 
     Friend Sub cmd_excuteImageToPictureBox(Your_PictureBox As PictureBox)
         connect()
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             Dim data As Byte() = CType(cmd.ExecuteScalar(), Byte())
             Your_PictureBox.Image = Image.FromStream(New MemoryStream(data))
@@ -308,3 +309,4 @@ Module M_cn
     '-----------------คำสั่งปรับขนาด รูปภาพ-------------------
 
 End Module
+End Namespace

@@ -925,6 +925,73 @@ NextIteration:
         Return total
     End Function
 
+    ' วันที่แบบ ค.ศ. สำหรับ SQL ไม่ขึ้นกับภาษาของเครื่อง
+    Public Function GetdateStart_EN(ByVal datetime As Date) As String
+        Return datetime.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function GetdateStart_datetime(ByVal datetime As Date) As String
+        Return datetime.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function GetdateStart_year(ByVal datetime As Date) As String
+        Return datetime.ToString("yyyy", CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function Getdate_Normal(ByVal datetime As Date) As String
+        Return Format(datetime, "dd/MM/yyyy")
+    End Function
+
+    Public Function GetFirstDayOfYear(ByVal CurrentDate As Date) As Date
+        Return New Date(CurrentDate.Year, 1, 1)
+    End Function
+
+    ' ข้อความจางในช่องค้นหา ; GetSearchText คืนค่าว่างเมื่อยังเป็นข้อความนั้น
+    Public Sub SetSearchPlaceholder(ByVal box As Control, ByVal placeholder As String)
+        box.Text = placeholder
+        box.ForeColor = Color.Gray
+    End Sub
+
+    Public Function GetSearchText(ByVal box As Control, ByVal placeholder As String) As String
+        Return If(box.Text = placeholder, "", box.Text)
+    End Function
+
+    Public Function GetCellValue(ByVal dgv As DataGridView, ByVal rowIndex As Integer, ByVal columnIndex As Integer) As String
+        Dim value As Object = dgv.Rows(rowIndex).Cells(columnIndex).Value
+        Return If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())
+    End Function
+
+    ' สิทธิ์ตามเลขช่อง (chk_1, chk_2 ...) คืน "1" เมื่อมีสิทธิ์
+    Public Function Chk(ByVal index As Integer) As String
+        Return If(M_permiss.HasPermission("chk_" & index), "1", "0")
+    End Function
+
+    Public Function Send_SMS(ByVal umode As String, ByVal utype As String, ByVal ucmb As String, ByVal ucomname As String, ByVal uphone As String, ByVal umessage As String) As String
+        If (InternetConnecttion() = True) Then
+            Dim postData As String = $"umode={Uri.EscapeDataString(umode)}&utype={Uri.EscapeDataString(utype)}&ucmb={Uri.EscapeDataString(ucmb)}&ucomname={Uri.EscapeDataString(ucomname)}&uphone={Uri.EscapeDataString(uphone)}&umessage={Uri.EscapeDataString(umessage)}"
+            Return PostToWeb("https://registration.example/reg/send_sms.php", postData)
+        Else
+            Return "Error: ไม่สามารถเชื่อมต่ออินเทอร์เน็ตได้"
+        End If
+    End Function
+
+    ' ส่งไลน์ด้วย Token ของสาขาที่เข้าใช้งาน เมื่อสาขาเปิดการส่งไลน์ไว้
+    Public Sub Line_Message_Post_ShopToken(ByVal msg As String)
+        If Not M_cd.connect() Then Exit Sub
+        Try
+            Dim dt As New DataTable
+            Using cmd As New SqlClient.SqlCommand("select Shop_Line_Post, Shop_Token_Line, Shop_Userid_Line from tb_Shop where Shop_ID=@Shop_ID", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                cmd.Parameters.AddWithValue("@Shop_ID", Frm_main.Lbl_ShopID.Text)
+                dt.Load(cmd.ExecuteReader())
+            End Using
+            If dt.Rows.Count > 0 AndAlso dt.Rows(0)("Shop_Line_Post").ToString = "1" AndAlso dt.Rows(0)("Shop_Token_Line").ToString <> "" Then
+                line_messaging_api(dt.Rows(0)("Shop_Userid_Line").ToString, msg, dt.Rows(0)("Shop_Token_Line").ToString)
+            End If
+        Finally
+            M_cd.CloseConnect()
+        End Try
+    End Sub
+
     Public Function CleanTextinput(ByVal inputText As String) As String
         If String.IsNullOrWhiteSpace(inputText) Then Return String.Empty
 

@@ -82,4 +82,30 @@ Module M_permiss
         Next
         Return False
     End Function
+
+    ' PipeFactory: สิทธิ์ตามรหัสที่ M_check_pipe_table บันทึกไว้ (permiss_detail -> permiss_code)
+    Private ReadOnly PipePermissCodes As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase) From {
+        {"pipe_factory_edit", 122}, {"pipe_factory_delete", 123}, {"pipe_phase2_post_iv", 135},
+        {"pipe_phase2_cancel_iv", 136}, {"pipe_phase2_post_receipt", 137}, {"pipe_phase2_cancel_document", 138}}
+
+    Private Function HasPipePermission(permissDetail As String) As Boolean
+        Return PipePermissCodes.ContainsKey(permissDetail) AndAlso HasPermission("chk_" & PipePermissCodes(permissDetail))
+    End Function
+
+    Sub ApplyPipeFactoryEditPermission(editItem As ToolStripItem, caption As String)
+        editItem.Text = caption
+        editItem.Enabled = HasPipePermission("pipe_factory_edit")
+    End Sub
+
+    Sub ApplyPipeFactoryEditDeletePermission(editItem As ToolStripItem, deleteItem As ToolStripItem)
+        editItem.Enabled = HasPipePermission("pipe_factory_edit")
+        deleteItem.Enabled = HasPipePermission("pipe_factory_delete")
+    End Sub
+
+    ' คืน False และแจ้งเตือนเมื่อผู้ใช้ไม่มีสิทธิ์ทำรายการนั้น
+    Function RequirePipePhase2Permission(permissDetail As String, actionName As String) As Boolean
+        If HasPipePermission(permissDetail) Then Return True
+        MessageBox.Show("ไม่มีสิทธิ์ : " & actionName, "แจ้งเตือน", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Return False
+    End Function
 End Module

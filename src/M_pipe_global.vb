@@ -188,7 +188,7 @@ Module M_pipe_global
                 Throw New InvalidOperationException("ไม่สามารถเชื่อมต่อฐานข้อมูลเพื่อบันทึกหมายเหตุ")
             End If
 
-            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "",
+            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "",
                                       Cn, Cn2)
             ' All links of one cell are written in a single transaction, so a merged cell is saved
             ' for every item or for none. Leaving the Using block without Commit rolls the
@@ -326,7 +326,7 @@ Module M_pipe_global
             WHERE {codeColumn} LIKE @prefixLike
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -372,7 +372,7 @@ Module M_pipe_global
 
             connect()
 
-            Dim connection = If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+            Dim connection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
 
             ' ดึงวันที่จาก SQL
             Select Case resetType.Trim().ToUpper()
@@ -479,7 +479,7 @@ Module M_pipe_global
 
         Try
             connect()
-            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "",
+            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "",
                                       Cn, Cn2)
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
 
@@ -933,7 +933,7 @@ Module M_pipe_global
     Friend Function GetNextPipeBillingNumber(documentDate As Date) As String
         Try
             connect()
-            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "",
+            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "",
                                       Cn, Cn2)
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
             ' The table is created on first preview, so a fresh database can preview before any
@@ -1203,7 +1203,7 @@ Module M_pipe_global
     Friend Function GetNextPipeReceiptNumber(documentDate As Date) As String
         Try
             connect()
-            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "",
+            Dim activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "",
                                       Cn, Cn2)
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
             EnsurePipeReceiptNumberControlTable(activeConnection)

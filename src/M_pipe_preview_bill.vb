@@ -228,7 +228,7 @@ ORDER BY
 
         ' Both data sources use Cn_Report while the setting is empty and Cn_Report2 otherwise.
         ' Header and items always share one connection.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             XSqlDataSource4.ConnectionString = Cn_Report
             XSqlDataSource4.SelectCommand = _Sql
 
@@ -374,7 +374,7 @@ ORDER BY
         Dim XSqlDataSource4 As New SqlDataSource
         Dim XSqlDataSource5 As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             XSqlDataSource4.ConnectionString = Cn_Report
             XSqlDataSource4.SelectCommand = _Sql
 
@@ -518,7 +518,7 @@ ORDER BY
         Sql = _item_Sql
         Dim _ItemDt As DataTable = cmd_excuteTeDataTable()
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             SqlDS.ConnectionString = Cn_Report
             SqlDS.SelectCommand = _Sql
         Else
@@ -972,7 +972,7 @@ ORDER BY
         Dim SqlDS As New SqlDataSource
         Dim SqlDS1 As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             SqlDS.ConnectionString = Cn_Report
             SqlDS.SelectCommand = _Sql
             SqlDS1.ConnectionString = Cn_Report
@@ -1184,7 +1184,7 @@ ORDER BY
         Dim SqlDS As New SqlDataSource
         Dim SqlDS1 As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             SqlDS.ConnectionString = Cn_Report
             SqlDS.SelectCommand = _Sql
 
@@ -1290,7 +1290,7 @@ ORDER BY
         Dim SqlDS As New SqlDataSource
         Dim SqlDS1 As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             SqlDS.ConnectionString = Cn_Report
             SqlDS.SelectCommand = _Sql
             SqlDS1.ConnectionString = Cn_Report
@@ -1414,7 +1414,7 @@ ORDER BY
         Dim SqlDS As New SqlDataSource
         Dim SqlDS1 As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             SqlDS.ConnectionString = Cn_Report
             SqlDS.SelectCommand = _Sql
             SqlDS1.ConnectionString = Cn_Report
@@ -1678,7 +1678,7 @@ ORDER BY
         Dim sqlItemInputDataSource As New SqlDataSource
         Dim sqlItemOutputDataSource As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlHeaderDataSource.ConnectionString = Cn_Report
             sqlHeaderDataSource.SelectCommand = headerSql
 
@@ -1991,7 +1991,7 @@ ORDER BY
         Dim sqlSpecDataSource As New SqlDataSource
         Dim sqlStepDataSource As New SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlHeaderDataSource.ConnectionString = Cn_Report
             sqlHeaderDataSource.SelectCommand = headerSql
 

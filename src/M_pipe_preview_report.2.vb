@@ -307,7 +307,7 @@ Partial Module M_pipe_preview_report
         Dim db As New SqlDataSource
 
         ' แยก Connection String ตาม Settings
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             ' An empty Swicht_ConnectionString_Steel setting selects Cn_Report and any other value
             ' selects Cn_Report2. The query is the same either way.
             db.ConnectionString = Cn_Report
@@ -585,7 +585,7 @@ Partial Module M_pipe_preview_report
         Dim db As New SqlDataSource
 
         ' แยก Connection String ตาม Settings
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             ' An empty Swicht_ConnectionString_Steel setting selects Cn_Report and any other value
             ' selects Cn_Report2. The query is the same either way.
             db.ConnectionString = Cn_Report

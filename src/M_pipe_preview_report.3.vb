@@ -178,7 +178,7 @@ Partial Module M_pipe_preview_report
             Dim db As New Telerik.Reporting.SqlDataSource
 
             Dim connectionStringTmp As String =
-            My.Settings.Swicht_ConnectionString_Steel
+            My.Settings.Swicht_ConnectionString_Control
 
             ' SelectCommand takes the report query now, because Sql is the same variable that is
             ' reassigned to the shop query just below.
@@ -682,7 +682,7 @@ FROM ReportData
             Dim db As New Telerik.Reporting.SqlDataSource
 
             Dim connectionStringTmp As String =
-        My.Settings.Swicht_ConnectionString_Steel
+        My.Settings.Swicht_ConnectionString_Control
 
             ' SelectCommand must be copied from Sql here, before Sql is reused for the shop query.
             If connectionStringTmp = "" Then

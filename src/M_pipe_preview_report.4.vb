@@ -434,7 +434,7 @@ FROM ReportData
 
             ' Either branch sets the same SelectCommand, and this setting only picks the
             ' connection string.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 SourceDataSource.ConnectionString = Cn_Report
                 SourceDataSource.SelectCommand = Sql
             Else

@@ -309,7 +309,7 @@ ORDER BY
 
         ' The SelectCommand must be set before Sql is overwritten below. An empty setting selects
         ' Cn_Report, anything else selects Cn_Report2, and both branches get the same query.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             source.ConnectionString = Cn_Report
             source.SelectCommand = Sql
         Else

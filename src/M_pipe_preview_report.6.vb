@@ -296,7 +296,7 @@ ORDER BY
             Dim sqlDts_report As New Telerik.Reporting.SqlDataSource
             ' An empty setting selects Cn_Report; any other value selects Cn_Report2.
             ' CreatePipeReportDataSource makes the same choice.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDts_report.ConnectionString = Cn_Report
                 sqlDts_report.SelectCommand = Sql
             Else
@@ -342,7 +342,7 @@ ORDER BY
 
     Private Function CreatePipeReportDataSource(selectCommand As String) As Telerik.Reporting.SqlDataSource
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource.ConnectionString = Cn_Report
         Else
             sqlDataSource.ConnectionString = Cn_Report2

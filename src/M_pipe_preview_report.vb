@@ -181,7 +181,7 @@ Partial Module M_pipe_preview_report
             Dim rpt As New ReportPipeStockBalamce
 
             Dim cs As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cs.ConnectionString = cm.Cn_Report
                 cs.SelectCommand = cm.Sql
             Else
@@ -448,7 +448,7 @@ Partial Module M_pipe_preview_report
 
             Dim rpt As New ReportPipeStockMovement
             Dim cs As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cs.ConnectionString = cm.Cn_Report
                 cs.SelectCommand = cm.Sql
             Else

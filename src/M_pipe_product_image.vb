@@ -8,7 +8,7 @@ Module M_pipe_product_image
         If customPath <> "" Then
             Return customPath.TrimEnd("\"c)
         End If
-        Dim serverName As String = If(My.Settings.ServerName_Cn_Steel, "").Trim()
+        Dim serverName As String = If(My.Settings.ServerName_Cn_Control, "").Trim()
         ' Only the text before the first backslash is used as host: "srv\x" gives
         ' "\\srv\ImagesPipeFactory\ProductImages".
         If serverName.Contains("\") Then serverName = serverName.Split("\"c)(0)

@@ -90,7 +90,7 @@ Module M_pipe_production_process
         If If(M_permiss.Login_Fullname, "").Trim <> "" Then Return M_permiss.Login_Fullname.Trim
         ' Any exception while reading the label is ignored and the next fallback is used.
         Try
-            If Frm_main IsNot Nothing AndAlso Frm_main.Lbl_Fullname.Text.Trim <> "" Then Return Frm_main.Lbl_Fullname.Text.Trim
+            If Frm_main IsNot Nothing AndAlso Frm_main.Lbl_User_Ful_Name.Text.Trim <> "" Then Return Frm_main.Lbl_User_Ful_Name.Text.Trim
         Catch
         End Try
         If userName <> "" Then Return userName

@@ -17,7 +17,7 @@ Module M_sale
         ' The same empty/non-empty test on Swicht_ConnectionString_Car picks the report connection
         ' string in PrintReceiptReportA4. Keep the two choices in step so the totals and the
         ' deposit come from the same database.
-        Dim connection = If(My.Settings.Swicht_ConnectionString_Car = "", M_cn.Cn, M_cn.Cn2)
+        Dim connection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cn.Cn, M_cn.Cn2)
         ' ISNULL(SUM(...), 0) turns "no matching deposits" into 0, so the conversion below never
         ' sees a NULL result. Only rows whose Deposit_Status equals the status literal in the
         ' query are counted.
@@ -152,7 +152,7 @@ Module M_sale
         Dim ds As New Telerik.Reporting.SqlDataSource()
         ' The report data source runs the same SQL text built above. Its connection string is
         ' chosen by the same setting GetActiveSaleDepositAmount uses.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             ds.ConnectionString = Cn_Report
             ds.SelectCommand = Sql
         Else

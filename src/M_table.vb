@@ -72,7 +72,7 @@ Module M_table
                           WHERE TABLE_NAME = 'tb_Product' 
                           AND COLUMN_NAME = 'Prd_Detail'"
             Dim detailLength = 0
-            Dim detailCommand = New SqlClient.SqlCommand(detailSql, If(My.Settings.Swicht_ConnectionString_POS = "", Cn, Cn2))
+            Dim detailCommand = New SqlClient.SqlCommand(detailSql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
             Dim detailLengthObject = detailCommand.ExecuteScalar()
             If detailLengthObject IsNot Nothing Then detailLength = Convert.ToInt32(detailLengthObject)
             ' Only a shorter column is widened, so a rerun leaves a 500-length column alone.
@@ -86,7 +86,7 @@ Module M_table
             Try
                 ' อัปเดตเวอร์ชันในฐานข้อมูล
                 Sql = "UPDATE tb_Program_Setting SET DB_Version = @DB_Version"
-                cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_POS = "", Cn, Cn2))
+                cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@DB_Version", frm_Login.LBL_V_Date.Text)
                 cmd.ExecuteNonQuery()
@@ -108,7 +108,7 @@ Module M_table
             Sql = $"SELECT COUNT(*) FROM INFORMATION_SCHEMA.COLUMNS 
                WHERE TABLE_NAME = @TableName AND COLUMN_NAME = @ColumnName"
             Dim cmd_check As SqlClient.SqlCommand
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd_check = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd_check = New SqlClient.SqlCommand(Sql, Cn2)
@@ -142,7 +142,7 @@ Module M_table
         Try
             Sql = $"UPDATE {QuoteIdentifier(tableName)} SET {QuoteIdentifier(columnName)} = @DefaultValue WHERE {QuoteIdentifier(columnName)} IS NULL"
             Dim cmd_update As SqlClient.SqlCommand
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd_update = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd_update = New SqlClient.SqlCommand(Sql, Cn2)

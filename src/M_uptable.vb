@@ -132,7 +132,7 @@ Module M_uptable
                 M_cn.Sql = "Update tb_Program_Setting Set DB_Version=@DB_Version"
                 ' The command is built directly here so a parameter can be passed. The
                 ' connection is picked with the same setting test used in tb_Product_Prd_Type.
-                If My.Settings.Swicht_ConnectionString_Car = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
                 Else
                     M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -201,7 +201,7 @@ Module M_uptable
             If M_cn.cmd_excuteNonquery = 0 Then
             Else
                 M_cn.Sql = "Update tb_Product Set Prd_Type=@Prd_Type"
-                If My.Settings.Swicht_ConnectionString_Car = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
                 Else
                     M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)

@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports DevExpress.XtraEditors
 
+Namespace Module_database ' Its own namespace: unqualified names go to M_cd, and Module_database.X still reaches this module.
 Module Module_database
 
     ''' <summary>
@@ -9,14 +10,14 @@ Module Module_database
     ''' later do not reach Cn or Cn2.
     ''' </summary>
     Friend Cn As New SqlConnection("Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth & ";Integrated Security=True;Connect Timeout=30")
-    Friend Cn2 As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_POS & ";Initial Catalog=" & My.Settings.Databass_Cn_POS & ";user id=" & My.Settings.UserName_Cn_POS & ";password=" & My.Settings.Password_Cn_POS)
+    Friend Cn2 As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_Control & ";Initial Catalog=" & My.Settings.Databass_Cn_Control & ";user id=" & My.Settings.UserName_Cn_Control & ";password=" & My.Settings.Password_Cn_Control)
 
     Public Function executeSql(Sql As String) As DataTable
         connect()
         ' An empty switch setting means the LocalDB connection Cn, and any other value means the
         ' server connection Cn2. Every helper tests the same setting, so connect and the query
         ' always use the same connection.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Dim da As SqlDataAdapter = New SqlDataAdapter(Sql, Cn)
             Dim ds As DataSet = New DataSet
             da.Fill(ds, "result")
@@ -34,7 +35,7 @@ Module Module_database
     ''' the later Fill or Execute call.
     ''' </summary>
     Friend Sub connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then ''เรียกค่าจาก swicth
+        If My.Settings.Swicht_ConnectionString_Control = "" Then ''เรียกค่าจาก swicth
             Try
                 If Cn.State = ConnectionState.Closed Then Cn.Open()
             Catch ex As Exception
@@ -51,7 +52,7 @@ Module Module_database
     End Sub
 
     Friend Sub CloseConnect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Try
                 If Cn.State = ConnectionState.Open Then Cn.Close()
             Catch ex As Exception
@@ -78,7 +79,7 @@ Module Module_database
     ''' </summary>
     Friend Function cmd_excuteNonquery()
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             Return cmd.ExecuteNonQuery
         Else
@@ -93,7 +94,7 @@ Module Module_database
     Friend Function cmd_excuteScalar()
 
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             Return cmd.ExecuteScalar
         Else
@@ -110,7 +111,7 @@ Module Module_database
     Friend Sub cmd_excuteToDataGridView(ByVal your_datagridView As DataGridView)
 
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -127,7 +128,7 @@ Module Module_database
 
     Friend Function cmd_excuteTeDataTable()
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -143,7 +144,7 @@ Module Module_database
 
     Friend Function QueryAsDataTable(ByVal sql As String) As DataTable
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Dim da As SqlDataAdapter = New SqlDataAdapter(sql, Cn)
             Dim ds As DataSet = New DataSet
             da.Fill(ds, "result")
@@ -159,7 +160,7 @@ Module Module_database
 
     Friend Function cmd_excutedatatable()
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -175,7 +176,7 @@ Module Module_database
 
     Friend Function cmd_excuteToDataSet()
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             DA = New SqlDataAdapter(Sql, Cn)
             DS = New DataSet
             DA.Fill(DS, "table")
@@ -195,7 +196,7 @@ Module Module_database
 
     Friend Sub cmd_excuteComboBoxAndListBox(ByVal your_comboBox_or_ListBox As Object)
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             DR = cmd.ExecuteReader
             ' The list is cleared first, so only the first column of the query's rows remains.
@@ -222,7 +223,7 @@ Module Module_database
 
     Friend Sub cmd_excuteImageToPictureBox(ByVal Your_PictureBox As PictureBox)
         connect()
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             ' ExecuteScalar returns the first column of the first row, and it must hold image
             ' bytes. The MemoryStream is left open because Image.FromStream needs its stream for
@@ -384,3 +385,4 @@ Module Module_database
     Friend Cn_Report2 As String = Cn2.ConnectionString
 
 End Module
+End Namespace

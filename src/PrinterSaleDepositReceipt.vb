@@ -29,7 +29,7 @@ Public Class PrinterSaleDepositReceipt
     Private Function ActiveConnection() As SqlConnection
         M_cn.connect()
         ' An empty setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cn.Cn
         End If
         Return M_cn.Cn2

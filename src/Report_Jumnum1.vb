@@ -62,7 +62,7 @@ Public Class Report_Jumnum1
         ' An empty Swicht_ConnectionString_Jumnum setting selects Cn_Report, and any other value
         ' selects Cn_Report2. The shop lookup below goes through executeSql and does not follow
         ' this switch.
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -114,7 +114,7 @@ Public Class Report_Jumnum1
         End If
         Dim rpt As New Report6_Dok_Mouth
         Dim src As New Telerik.Reporting.SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -158,7 +158,7 @@ Public Class Report_Jumnum1
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -234,7 +234,7 @@ Public Class Report_Jumnum1
         Dim rpt As New Report5_Money
         Dim src As New Telerik.Reporting.SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -335,7 +335,7 @@ Public Class Report_Jumnum1
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -408,7 +408,7 @@ Public Class Report_Jumnum1
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -506,7 +506,7 @@ Public Class Report_Jumnum1
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -555,7 +555,7 @@ Public Class Report_Jumnum1
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -591,7 +591,7 @@ from tb_Jumnum TBJ inner join tb_Jumnum_Sub TBJS ON TBJ.Bil_ID=TBJS.Bil_ID inner
         Dim rpt As New Report8_Bil_type_pay
         Dim src As New Telerik.Reporting.SqlDataSource
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -646,7 +646,7 @@ from tb_Jumnum TBJ inner join tb_Jumnum_Sub TBJS ON TBJ.Bil_ID=TBJS.Bil_ID inner
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else
@@ -800,7 +800,7 @@ from tb_Jumnum TBJ inner join tb_Jumnum_Sub TBJS ON TBJ.Bil_ID=TBJS.Bil_ID inner
         Dim src As New Telerik.Reporting.SqlDataSource
 
 
-        If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             src.ConnectionString = Cn_Report
             src.SelectCommand = Sql
         Else

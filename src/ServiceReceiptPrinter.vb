@@ -85,7 +85,7 @@ Public Module ServiceReceiptPrinter
         ' An empty Swicht_ConnectionString_Myservice setting selects M_cd.Cn, and any other value
         ' selects M_cd.Cn2. The connection is not opened here. SqlDataAdapter.Fill opens a closed
         ' connection and closes it again, and leaves an already open one open.
-        Dim cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Myservice = "", M_cd.Cn, M_cd.Cn2)
+        Dim cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
 
         Using cmd As New SqlCommand(query, cn)
             ' AddWithValue infers the parameter types from the String arguments.

@@ -91,7 +91,7 @@ Partial Public Class Service_Ad_New
             ' An empty setting selects Cn_Report and anything else selects Cn_Report2. Save_Update
             ' picks Cn or Cn2 by the same setting, so the report reads from the database the save
             ' wrote to.
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 SqlDataSour.ConnectionString = Cn_Report
                 SqlDataSour.SelectCommand = Sql
             Else
@@ -126,7 +126,7 @@ Partial Public Class Service_Ad_New
         Else
             Dim Report_1 As New Preview_Job_Service80mm
             Dim SqlDataSour As New SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 SqlDataSour.ConnectionString = Cn_Report
                 SqlDataSour.SelectCommand = Sql
             Else
@@ -309,7 +309,7 @@ Partial Public Class Service_Ad_New
         ' the caller still goes on to print the existing row.
         If Btn_Save.Text = "บันทึกข้อมูล-พิมพ์" Then
             Sql = "select count(Bil_ID) from tb_Myservice Where Bil_ID=@Bil_ID AND Shop_ID =@Shop_ID"
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -344,7 +344,7 @@ Partial Public Class Service_Ad_New
             Sql = "insert into tb_Myservice (Bil_ID,Date_Bil,Date_Rcv,Cus_ID,Prd_ID,Prd_IMEI,Prd_Name,Prd_Bran,Prd_Type,Prd_Color,Prd_Stock,Prd_Remark,Prd_image,EM_Name,Shop_ID,Reaction,Unlong_Phone,Status_Waranty,Qty_Waranty,Date_End_Waranty,Bil_Remark,Type_Vat,Total_Cost,Total_Price,Total_Discount,Total_Price_Next,Total_Vat,Total_Price_Vat_Next,Status_Bil) values(@Bil_ID,@Date_Bil,@Date_Rcv,@Cus_ID,@Prd_ID,@Prd_IMEI,@Prd_Name,@Prd_Bran,@Prd_Type,@Prd_Color,@Prd_Stock,@Prd_Remark,@Prd_image,@EM_Name,@Shop_ID,@Reaction,@Unlong_Phone,@Status_Waranty,@Qty_Waranty,@Date_End_Waranty,@Bil_Remark,@Type_Vat,@Total_Cost,@Total_Price,@Total_Discount,@Total_Price_Next,@Total_Vat,@Total_Price_Vat_Next,@Status_Bil)"
         End If
 
-        If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

@@ -28,7 +28,7 @@ Partial Public Class Service_Ad_New
             ' total.
             Sql = "insert into tb_Myservice_Sub values(@Bil_ID,@Type_List,@Prd_ID,@Detail_List, @Qty_List, @Price_Cost, @Price_Cost_Next,@Price_Sale,@Price_Sale_Next,@Shop_ID)"
 
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -65,7 +65,7 @@ Partial Public Class Service_Ad_New
             Sql = "Update tb_Myservice Set Date_Bil=@Date_Bil,Date_Rcv=CASE WHEN Status_Bil=N'รับสินค้ากลับแล้ว' THEN Date_Rcv ELSE @Date_Rcv END, Cus_ID=@Cus_ID, Prd_ID=@Prd_ID, Prd_IMEI=@Prd_IMEI,Prd_Name=@Prd_Name,Prd_Bran=@Prd_Bran,Prd_Type=@Prd_Type,Prd_Color=@Prd_Color,Prd_Stock=@Prd_Stock,Prd_Remark=@Prd_Remark,Prd_image=@Prd_image ,EM_Name=@EM_Name,Reaction=@Reaction,Unlong_Phone=@Unlong_Phone,Status_Waranty=@Status_Waranty,Qty_Waranty=@Qty_Waranty,Date_End_Waranty=@Date_End_Waranty,Bil_Remark=@Bil_Remark,Type_Vat=@Type_Vat,Total_Cost=@Total_Cost,Total_Price=@Total_Price,Total_Discount=@Total_Discount,Total_Price_Next=@Total_Price_Next,Total_Vat=@Total_Vat,Total_Price_Vat_Next=@Total_Price_Vat_Next,Status_Bil=@Status_Bil Where Bil_ID=@Where_Bil_ID AND Shop_ID =@Where_Shop_ID"
         End If
 
-        If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

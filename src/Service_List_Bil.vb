@@ -629,7 +629,7 @@ AND TBS.Shop_ID = @Shop_ID
 "
                 ' Every parameterised query in this class picks Cn when this setting is empty and
                 ' Cn2 otherwise. A new query must choose the same way.
-                If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -709,7 +709,7 @@ AND TBS.Shop_ID = @Shop_ID
 
                 ' ================= ตรวจสอบรายการย่อย =================
                 Sql = "SELECT COUNT(Bil_ID) FROM tb_Myservice_Sub WHERE Bil_ID = @Bil_ID"
-                If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -734,7 +734,7 @@ FROM tb_User_Account
 WHERE Username = @Username
 AND Chk_3 = '1'
 "
-                If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -852,7 +852,7 @@ DELETE FROM tb_Myservice_Sub
 WHERE Bil_ID = @Bil_ID
 AND Shop_ID = @Shop_ID
 "
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -869,7 +869,7 @@ DELETE FROM tb_Myservice
 WHERE Bil_ID = @Bil_ID
 AND Shop_ID = @Shop_ID
 "
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -908,7 +908,7 @@ AND Shop_ID = @Shop_ID
                 WHERE TBS.Bil_ID = @Bil_ID
                 AND TBS.Shop_ID = @Shop_ID
                 "
-            If My.Settings.Swicht_ConnectionString_Myservice = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -1012,7 +1012,7 @@ Public Class frmPipeAdjust
             ' insert. The saved number can differ from the one the user saw.
             txt_adjust_number.Text = PreviewPipeDocNo("tbl_pipe_stock_adjust_header", "adjust_number", "ADJ", "MONTH")
             connect()
-            Dim conn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+            Dim conn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
             ' The header, items and stock sync share one transaction. Any exception rolls back all
             ' three, so no item or movement is left without its header.
             tx = conn.BeginTransaction()
@@ -1047,7 +1047,7 @@ Public Class frmPipeAdjust
         Dim tx As SqlClient.SqlTransaction = Nothing
         Try
             connect()
-            Dim conn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+            Dim conn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
             tx = conn.BeginTransaction()
 
             UpdateHeader(conn, tx)

@@ -624,7 +624,7 @@ Public Class frmPipeBilling
             M_cd.connect()
 
             ' An empty setting selects M_cd.Cn; any other value selects M_cd.Cn2.
-            activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If activeConnection.State <> ConnectionState.Open Then
                 activeConnection.Open()
             End If

@@ -33,7 +33,7 @@ Partial Public Class frmPipeBilling_createNumber
     ''' </summary>
     Private Function GetActiveConnection() As SqlConnection
         connect()
-        Dim active_cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+        Dim active_cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
 
         If active_cn.State <> ConnectionState.Open Then
             active_cn.Open()

@@ -106,7 +106,7 @@ Public Class frmPipeCategory_create_update
 
             ' An empty setting means the Cn connection is used, otherwise Cn2. Update_Table
             ' chooses the same way, so both writes go to the same database.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -162,7 +162,7 @@ Public Class frmPipeCategory_create_update
             WHERE category_id = @category_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -513,7 +513,7 @@ Partial Public Class frmPipeCustomerOrder
 
     Private Function GetActiveConnection() As SqlClient.SqlConnection
         ' An empty setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cd.Cn
         End If
 

@@ -161,7 +161,7 @@ Public Class frmPipeCustomer_create_update
         "
 
             ' check connect ไฟล์เซ็ตติ้ง
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ' An empty setting selects Cn and any other value selects Cn2. Update_Table uses
                 ' the same rule, so keep both in step.
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
@@ -245,7 +245,7 @@ Public Class frmPipeCustomer_create_update
         "
 
             ' check connect ไฟล์เซ็ตติ้ง
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -432,7 +432,7 @@ Partial Public Class frmPipeCut
         ' An empty setting selects Cn, any other value selects Cn2. Every command of the save must
         ' use this connection and transaction.
         Dim activeConnection As SqlClient.SqlConnection =
-            If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+            If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
         Dim transaction As SqlClient.SqlTransaction = activeConnection.BeginTransaction()
         Dim productionID As Integer = 0
 
@@ -466,7 +466,7 @@ Partial Public Class frmPipeCut
     Private Sub UpdateProductionCut()
         connect()
         Dim activeConnection As SqlClient.SqlConnection =
-            If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2)
+            If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
         Dim transaction As SqlClient.SqlTransaction = activeConnection.BeginTransaction()
 
         Try

@@ -522,7 +522,7 @@ Partial Public Class frmPipeInvoice
         Try
             M_cd.connect()
             ' An empty connection setting selects Cn; any other value selects Cn2.
-            Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If activeConnection.State <> ConnectionState.Open Then
                 activeConnection.Open()
             End If

@@ -67,7 +67,7 @@ Public Class frmPipeInvoice_createNumber
 
     Private Function GetActiveConnection() As SqlConnection
         M_cd.connect()
-        Dim connection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim connection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If connection.State <> ConnectionState.Open Then connection.Open()
         Return connection
     End Function

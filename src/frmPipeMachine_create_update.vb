@@ -131,7 +131,7 @@ Public Class frmPipeMachine_create_update
 
             ' An empty setting uses Cn and any other value uses Cn2; Update_Table uses the same
             ' rule, so keep both in step.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -181,7 +181,7 @@ Public Class frmPipeMachine_create_update
             WHERE machine_id = @machine_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -129,7 +129,7 @@ Public Class frmPipeMold_create_update
             )
         "
             ' An empty setting selects Cn; any other value selects Cn2.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -181,7 +181,7 @@ Public Class frmPipeMold_create_update
             WHERE mold_id = @mold_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -1044,7 +1044,7 @@ Public Class frmPipeProduct
     ''' An empty setting selects Cn, and any other value selects Cn2.
     ''' </summary>
     Private Function GetActiveConnection() As System.Data.SqlClient.SqlConnection
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cd.Cn
         End If
         Return M_cd.Cn2

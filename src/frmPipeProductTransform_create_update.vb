@@ -1069,7 +1069,7 @@ Public Class frmPipeProductTransform_create_update
 
     ' เลือกให้เชื่อม DB Server 1 หรือ 2 ตาม Swicht_ConnectionString_Steel
     Private Function GetActiveConnection() As SqlConnection
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cd.Cn
         Else
             Return M_cd.Cn2

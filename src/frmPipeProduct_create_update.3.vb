@@ -249,7 +249,7 @@ Partial Public Class frmPipeProduct_create_update
     Private Function GetActiveConnection() As SqlConnection
         ' An empty setting selects Cn, anything else Cn2; the transaction must run on whichever
         ' connection is returned here.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cd.Cn
         Else
             Return M_cd.Cn2

@@ -520,7 +520,7 @@ Partial Public Class frmPipeQuotation
             M_cd.connect()
             ' An empty connection-string setting selects M_cd.Cn; any other value selects
             ' M_cd.Cn2.
-            cn = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            cn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If cn.State <> ConnectionState.Open Then cn.Open()
             ' The header and its items are written in one transaction, so either both are saved or
             ' neither is.

@@ -46,7 +46,7 @@ Partial Public Class frmPipeQuotation
             M_cd.connect()
 
             ' ========================= Quotation DB Save =========================
-            activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
 
             ' BeginTransaction needs an open connection, so it is opened only when it is not
             ' already open.

@@ -628,7 +628,7 @@ Public Class frmPipeReceipet
             ' Every command in this save must use this same connection and the transaction.
             ' SqlClient rejects a command on a connection that has a pending transaction unless
             ' the command is enlisted in it.
-            activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
             ' This runs before BeginTransaction, so a rollback below does not undo it.
             M_pipe_global.EnsurePipeReceiptNumberControlTable(activeConnection)

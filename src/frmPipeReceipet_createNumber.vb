@@ -33,7 +33,7 @@ Public Class frmPipeReceipet_createNumber
     Private Function GetActiveConnection() As SqlConnection
         M_cd.connect()
         ' An empty setting selects M_cd.Cn, and any other value selects M_cd.Cn2.
-        Dim cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim cn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If cn.State <> ConnectionState.Open Then cn.Open()
         EnsurePipeReceiptNumberControlTable(cn)
         Return cn

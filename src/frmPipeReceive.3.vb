@@ -390,8 +390,8 @@ Partial Public Class frmPipeReceive
 
                     .Rows(i).Cells(15).Value = M_gn.SafeToDoubleString(lineTotal, "#,##0.00")
                 Next
-                quantity = M_gn.Sum_Column_DataGridView(DataGridView1, 13)
-                total = M_gn.Sum_Column_DataGridView(DataGridView1, 15)
+                quantity = M_listview.Sum_Column_DataGridView(DataGridView1, 13)
+                total = M_listview.Sum_Column_DataGridView(DataGridView1, 15)
                 txt_total_price.Text = M_gn.SafeToDoubleString(total, "#,##0.00")
 
                 'เงื่อนไข VAT

@@ -566,7 +566,7 @@ Partial Public Class frmPipeReceive
     ''' use this same connection.
     ''' </summary>
     Private Function GetActiveConnection() As SqlConnection
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cd.Cn
         Else
             Return M_cd.Cn2

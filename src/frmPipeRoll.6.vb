@@ -457,7 +457,7 @@ Partial Public Class frmPipeRoll
 
         ' An empty connection-string setting selects Cn, any other value selects Cn2. connect()
         ' runs first so the chosen connection is open before BeginTransaction.
-        Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         Dim transaction As SqlTransaction = activeConnection.BeginTransaction()
         Dim productionID As Integer = 0
 
@@ -498,7 +498,7 @@ Partial Public Class frmPipeRoll
 
         M_cd.connect()
 
-        Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim activeConnection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         Dim transaction As SqlTransaction = activeConnection.BeginTransaction()
 
         Try

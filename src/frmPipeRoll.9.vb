@@ -122,7 +122,7 @@ Partial Public Class frmPipeRoll
         Dim activeConnection As SqlClient.SqlConnection
         ' An empty setting selects Cn; any other value selects Cn2. The transaction must run on
         ' the same connection the commands use.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             activeConnection = M_cd.Cn
         Else
             activeConnection = M_cd.Cn2

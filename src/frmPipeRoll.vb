@@ -30,7 +30,7 @@ Partial Public Class frmPipeRoll
     Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents GroupBox3 As GroupBox
     Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox6 As GroupBox
     Friend WithEvents GroupBox7 As GroupBox
     Friend WithEvents SplitterControl2 As DevExpress.XtraEditors.SplitterControl

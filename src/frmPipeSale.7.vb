@@ -98,7 +98,7 @@ Partial Public Class frmPipeSale
         Try
             M_cd.connect()
             ' An empty setting selects Cn, and any other value selects Cn2.
-            activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             ' The connection may already be open, so it is opened only when needed.
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
             transaction = activeConnection.BeginTransaction()
@@ -145,7 +145,7 @@ Partial Public Class frmPipeSale
 
         Try
             M_cd.connect()
-            activeConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
             transaction = activeConnection.BeginTransaction()
 

@@ -140,7 +140,7 @@ Public Class frmPipeSuppiler_create_update
         "
 
             ' เลือกตัวเชื่อมต่อ
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ' An empty Swicht_ConnectionString_Steel selects Cn. Any other value selects Cn2.
                 ' Update_Table uses the same rule.
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
@@ -216,7 +216,7 @@ Public Class frmPipeSuppiler_create_update
             WHERE supplier_id = @supplier_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

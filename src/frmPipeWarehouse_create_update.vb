@@ -105,7 +105,7 @@ Public Class frmPipeWarehouse_create_update
 
             ' An empty setting selects Cn, any other value Cn2; Update_Table uses the same rule,
             ' so both statements go to the same database.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -156,7 +156,7 @@ Public Class frmPipeWarehouse_create_update
             WHERE warehouse_id = @warehouse_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

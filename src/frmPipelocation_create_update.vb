@@ -110,7 +110,7 @@ Public Class frmPipelocation_create_update
 
             ' Insert and update must choose the same connection. An empty setting uses Cn,
             ' anything else uses Cn2.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -166,7 +166,7 @@ Public Class frmPipelocation_create_update
             WHERE location_id = @location_id
         "
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -147,7 +147,7 @@ Partial Public Class frm_Ad_New_Car
 
         ' An empty setting selects Cn and anything else selects Cn2. Update_tb_Car uses the same
         ' rule, so both must read the same database.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -270,7 +270,7 @@ Partial Public Class frm_Ad_New_Car
                 "Weight=@Weight,TWeight=@TWeight,Car_Type=@Car_Type,Date_Car=@Date_Car, Car_Status=@Car_Status, Car_Date_Status=@Car_Date_Status, Car_Price_Status=@Car_Price_Status" &
                 " Where Car_Vin=@Car_Vin"
 
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

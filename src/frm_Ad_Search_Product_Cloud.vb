@@ -65,7 +65,7 @@ Public Class frm_Ad_Search_Product_Cloud
                 Me.Text = "สร้างรายการสินค้าใหม่จากหน้าขาย"
                 Sql = "insert into tb_Product (Prd_Date,Prd_ID,prd_Name,Prd_Detail,Prd_Qty,Prd_Unit,Prd_Cos,Prd_Sale,Prd_Grp_ID,Prd_Grp_Name,Prd_Srv,Prd_Low,Prd_Discount,Prd_Point,Prd_Link,Prd_Chk_Stock,Prd_SN,Prd_Open_Price_Sale_IF,Shop_ID,Prd_QtyInbox,Prd_CosAVG,Price_Unit) values(@Prd_Date,@Prd_ID,@prd_Name,@Prd_Detail,@Prd_Qty,@Prd_Unit,@Prd_Cos,@Prd_Sale,@Prd_Grp_ID,@Prd_Grp_Name,@Prd_Srv,@Prd_Low,@Prd_Discount,@Prd_Point,@Prd_Link,@Prd_Chk_Stock,@Prd_SN,@Prd_Open_Price_Sale_IF,@Shop_ID,@Prd_QtyInbox,@Prd_CosAVG,@Price_Unit)"
                 ' An empty setting uses Cn; any other value uses Cn2.
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -36,7 +36,7 @@ Public Class frm_Bil_Check_Stock_Ad
     Private Sub CountLoaded(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Icon = My.Resources.Home_icon
-            Dim actor As DataTable = ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12,CASE WHEN Chk_11='1' THEN 1 ELSE 0 END AS Chk_11 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.StatusLbl_Username.Text.Trim())
+            Dim actor As DataTable = ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12,CASE WHEN Chk_11='1' THEN 1 ELSE 0 END AS Chk_11 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.Lbl_Username.Text.Trim())
             If actor.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน กรุณาเข้าสู่ระบบใหม่")
             ' Only a user of branch "S01" with Chk_12 set may pick another branch.
             ' CheckCountAccess applies the same rule before each count read or write.
@@ -160,7 +160,7 @@ Public Class frm_Bil_Check_Stock_Ad
     ''' returned cycle id is compared again at save.
     ''' </summary>
     Private Function CheckCountAccess(db As SqlConnection, tx As SqlTransaction, shop As String, forWrite As Boolean) As Long
-        Dim actor = CountTable(db, tx, "SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.StatusLbl_Username.Text.Trim())
+        Dim actor = CountTable(db, tx, "SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.Lbl_Username.Text.Trim())
         If actor.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน")
         Dim ownShop = CStr(actor.Rows(0)("Shop_ID"))
         If ownShop <> shop AndAlso (ownShop <> "S01" OrElse CStr(actor.Rows(0)("Chk_12")) <> "1") Then

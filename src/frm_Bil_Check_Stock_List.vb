@@ -9,7 +9,7 @@ Public Class frm_Bil_Check_Stock_List
         loading = True
         Try
             Me.Icon = My.Resources.Home_icon
-            Dim account = M_Serial_Claim.ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.StatusLbl_Username.Text.Trim)
+            Dim account = M_Serial_Claim.ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.Lbl_Username.Text.Trim)
             If account.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน")
             accountShop = CStr(account.Rows(0)("Shop_ID"))
             ' Only shop S01 with Chk_12 set may see every branch; every other user is held to
@@ -69,7 +69,7 @@ Public Class frm_Bil_Check_Stock_List
         If fromDate.Date > toDate.Date Then Throw New InvalidOperationException("วันที่เริ่มต้องไม่มากกว่าวันที่สิ้นสุด")
         ' The account is read again here rather than reusing the fields set at load, so the filter
         ' follows the database at query time.
-        Dim account = M_Serial_Claim.ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.StatusLbl_Username.Text.Trim)
+        Dim account = M_Serial_Claim.ClaimQuery("SELECT Shop_ID,CASE WHEN Chk_12='1' THEN 1 ELSE 0 END AS Chk_12 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.Lbl_Username.Text.Trim)
         If account.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน")
         Dim ownShop = CStr(account.Rows(0)("Shop_ID"))
         Dim all = ownShop = "S01" AndAlso CStr(account.Rows(0)("Chk_12")) = "1"
@@ -122,8 +122,8 @@ Public Class frm_Bil_Check_Stock_List
                     frm.Txt_EM_1.Items.Add(CStr(staff(0)))
                     frm.Txt_EM_2.Items.Add(CStr(staff(0)))
                 Next
-                frm.Txt_EM_1.Text = Frm_main.Lbl_Fullname.Text
-                frm.Txt_EM_2.Text = Frm_main.Lbl_Fullname.Text
+                frm.Txt_EM_1.Text = Frm_main.Lbl_User_Ful_Name.Text
+                frm.Txt_EM_2.Text = Frm_main.Lbl_User_Ful_Name.Text
                 frm.ShowDialog(Me)
                 If frm.HasSavedCount Then
                     ' The range is widened to take in the saved count's date, with searching held

@@ -25,7 +25,7 @@ Partial Public Class frm_Bil_Claim_List_head
         ' Rows(0) throws if the logged-in shop ID is not in tb_Shop.
         Txt_Shop_Name.Text = dt_shop.Rows(0)("shop_Name").ToString
 
-        Dim dt_chk As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.StatusLbl_Username.Text)
+        Dim dt_chk As DataTable = ClaimQuery("select * from tb_User_Account where Username=@user", "@user", Frm_main.Lbl_Username.Text)
         Chk_11 = dt_chk.Rows(0)("Chk_11").ToString
         Chk_12 = dt_chk.Rows(0)("Chk_12").ToString
         Chk_22 = dt_chk.Rows(0)("Chk_22").ToString
@@ -93,7 +93,7 @@ Partial Public Class frm_Bil_Claim_List_head
             For Each em As DataRow In ClaimQuery("select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID=@shop ORDER BY Firt_Last ASC", "@shop", Frm_main.Lbl_ShopID.Text).Rows
                 .Txt_EM_1.Items.Add(em("Firt_Last").ToString)
             Next
-            .Txt_EM_1.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_1.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             .DateTimePicker1.Value = Today
 
@@ -456,7 +456,7 @@ Partial Public Class frm_Bil_Claim_List_head
         If Not connect() Then Exit Sub
 
         Dim claimConn As SqlConnection
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             claimConn = Cn
         Else
             claimConn = Cn2

@@ -181,7 +181,7 @@ Public Class frm_Bil_Claim_ad_head
                     Dim cmd As SqlCommand
                     ' This pattern recurs throughout: an empty Swicht_ConnectionString_Smartphone
                     ' setting uses Cn, any other value uses Cn2.
-                    If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(updateSQL, Cn)
                     Else
                         cmd = New SqlCommand(updateSQL, Cn2)
@@ -549,7 +549,7 @@ Public Class frm_Bil_Claim_ad_head
         Dim CombinedDateTime As DateTime = DateTimePicker1.Value.Add(currentTime.TimeOfDay())
         connect()
         Sql = "insert into TB_Bil_Claim_head (Bil_Shop_ID,Bil_Shop_ID2,Bil_DateTime,Bil_ID,Bil_EM1,Bil_Remark) values(@Bil_Shop_ID,@Bil_Shop_ID2,@Bil_DateTime,@Bil_ID,@Bil_EM1,@Bil_Remark)"
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -581,7 +581,7 @@ Public Class frm_Bil_Claim_ad_head
         ' Only date, employee and remark change on the head. The lines are rewritten by
         ' insert_TB_Bil_Claim_head_sub.
         Sql = "Update TB_Bil_Claim_head Set Bil_DateTime=@Bil_DateTime,Bil_EM1=@Bil_EM1,Bil_Remark=@Bil_Remark Where Bil_ID=@Bil_ID"
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -623,7 +623,7 @@ Public Class frm_Bil_Claim_ad_head
                 Dim Prd_remark_from = GetCellValue(DataGridView1, i, 6)
 
                 Sql = "insert into TB_Bil_Claim_head_sub (BilS_Shop_ID,BilS_ID,BilS_Prd_ID,BilS_SN,BilS_Qty,BilS_remark_from) values(@BilS_Shop_ID,@BilS_ID,@BilS_Prd_ID,@BilS_SN,@BilS_Qty,@BilS_remark_from)"
-                If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -655,7 +655,7 @@ Public Class frm_Bil_Claim_ad_head
                     Dim PSN_SN As String = GetCellValue(DataGridView1, A, 4)
                     If PSN_SN <> "" Then
                         Sql = "Update TB_Product_SN Set PSN_Shop_ID=@PSN_Shop_ID,PSN_Status=@PSN_Status Where PSN_SN='" & Replace(PSN_SN, "'", "''") & "' AND PSN_P_ID='" & Replace(Prd_ID, "'", "''") & "'"
-                        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlCommand(Sql, Cn)
                         Else
                             cmd = New SqlCommand(Sql, Cn2)

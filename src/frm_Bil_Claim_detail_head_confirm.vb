@@ -17,7 +17,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
 
         M_cd.connect()
         M_cd.Sql = sql
-        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Smartphone = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         Return M_cd.cmd
     End Function
 
@@ -110,7 +110,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
         DateTimePicker2.Value = M_gn.GetLastDayOfMonth(Today)
 
         Dim userCmd As SqlCommand = CreateClaimCommand("select * from tb_User_Account where Username=@Username")
-        userCmd.Parameters.AddWithValue("Username", Frm_main.StatusLbl_Username.Text)
+        userCmd.Parameters.AddWithValue("Username", Frm_main.Lbl_Username.Text)
         Dim dt As DataTable = FillClaimTable(userCmd)
 
         Chk_12 = dt.Rows(0).Item("Chk_12").ToString
@@ -291,7 +291,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
             End If
 
             With DataGridView1
-                Dim Sum_ As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 9)
+                Dim Sum_ As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 9)
                 Dim Format_ As String = "###,###,##0"
 
                 Dim i As Integer = .Rows.Count
@@ -387,7 +387,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
                         M_cd.connect()
                         M_cd.Sql = "insert into TB_BilS_in_Out (BilS_Shop_ID,BilS_ID,BilS_Prd_ID,BilS_SN,BilS_Qty_Out) " &
                                "values(@BilS_Shop_ID,@BilS_ID,@BilS_Prd_ID,@BilS_SN,@BilS_Qty_Out)"
-                        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Smartphone = "", M_cd.Cn, M_cd.Cn2))
+                        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
                         M_cd.cmd.Parameters.Clear()
                         M_cd.cmd.Parameters.AddWithValue("BilS_Shop_ID", Store_ID)
                         M_cd.cmd.Parameters.AddWithValue("BilS_ID", bilID)
@@ -398,7 +398,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
                         If M_cd.cmd.ExecuteNonQuery > 0 Then
 
                             M_cd.Sql = "Update TB_Bil_Claim_head_sub Set BilS_remark_to=@BilS_remark_to, BilS_Status=@BilS_Status Where BilS_Record_ID='" & id & "'"
-                            M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Smartphone = "", M_cd.Cn, M_cd.Cn2))
+                            M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
                             M_cd.cmd.Parameters.Clear()
                             M_cd.cmd.Parameters.AddWithValue("BilS_remark_to", sRemark_to)
                             M_cd.cmd.Parameters.AddWithValue("BilS_Status", "รับเคลม")
@@ -446,7 +446,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
 
                         M_cd.connect()
                         M_cd.Sql = "Update TB_Bil_Claim_head_sub Set BilS_remark_to=@BilS_remark_to, BilS_Status=@BilS_Status Where BilS_Record_ID='" & id & "'"
-                        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Smartphone = "", M_cd.Cn, M_cd.Cn2))
+                        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
                         M_cd.cmd.Parameters.Clear()
                         M_cd.cmd.Parameters.AddWithValue("BilS_remark_to", sRemark_to)
                         M_cd.cmd.Parameters.AddWithValue("BilS_Status", "ส่งเคลม")

@@ -13,7 +13,7 @@ Public Class frm_Bil_Claim_detail_head_from
         DateTimePicker2.Value = M_gn.GetLastDayOfMonth(Today)
 
         Dim dt_User As DataTable = M_Serial_Claim.ClaimQuery("select * from tb_User_Account where Username=@username",
-            "@username", Frm_main.StatusLbl_Username.Text)
+            "@username", Frm_main.Lbl_Username.Text)
         Chk_12 = dt_User.Rows(0)("Chk_12").ToString
 
         Chk_15 = dt_User.Rows(0)("Chk_15").ToString

@@ -26,7 +26,7 @@ Public Class frm_Bil_Recive_List
         ' Setting Text on a DropDownList combo selects the matching item and raises
         ' SelectedIndexChanged, so a search already runs during Load.
         Txt_Shop_Name.Text = dtShop.Rows(0).Item("shop_Name").ToString
-        Sql = "select * from tb_User_Account where Username='" & Quote_Sql(Frm_main.StatusLbl_Username.Text) & "'"
+        Sql = "select * from tb_User_Account where Username='" & Quote_Sql(Frm_main.Lbl_Username.Text) & "'"
         Dim dtpermiss As DataTable = cmd_excuteTeDataTable()
 
         ' Chk_12 also lets an account print other branches' bills in the report query, so only
@@ -58,12 +58,12 @@ Public Class frm_Bil_Recive_List
             .Txt_EM_1.Items.Clear()
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Quote_Sql(Frm_main.Lbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_1)
-            .Txt_EM_1.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_1.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             .Txt_EM_2.Items.Clear()
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & Quote_Sql(Frm_main.Lbl_ShopID.Text) & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_2)
-            .Txt_EM_2.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_2.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             .DateTimePicker1.Value = Today
             .genarate_ID_Auto()
@@ -251,7 +251,7 @@ Public Class frm_Bil_Recive_List
     ''' returned report and must dispose it.
     ''' </summary>
     Friend Shared Function BuildReceiptReport(bill As String, Optional requireCostPermission As Boolean = False) As Report_Print_Preview_RCV
-        Dim actor As String = Frm_main.StatusLbl_Username.Text
+        Dim actor As String = Frm_main.Lbl_Username.Text
         If requireCostPermission AndAlso Convert.ToString(ClaimQuery("SELECT Chk_15 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", actor).Rows(0)(0)) <> "1" Then
             Throw New InvalidOperationException("ต้องมีสิทธิ์ดูต้นทุนจึงเปิดพิมพ์บิลรับเข้าย้อนหลังได้")
         End If
@@ -323,7 +323,7 @@ Public Class frm_Bil_Recive_List
                     "AND EXISTS(SELECT 1 FROM tb_User_Account a WHERE a.Username=@actor AND a.Status=N'ทำงาน' AND (a.Shop_ID=h.Bil_Shop_ID OR a.Chk_12=N'1')) " &
                     "ORDER BY l.BilS_Prd_ID,l.BilS_PriceC,l.BilS_SN"
                 Dim report As New Report_Print_Preview_RCV
-                Dim dte = M_Print_Serial.ReadSerialPrintData(query, "BilS_Qty_in", "BilS_PriceC", "@bill", Bil_ID, "@actor", Frm_main.StatusLbl_Username.Text)
+                Dim dte = M_Print_Serial.ReadSerialPrintData(query, "BilS_Qty_in", "BilS_PriceC", "@bill", Bil_ID, "@actor", Frm_main.Lbl_Username.Text)
                 report.DataSource = dte
                 .ReportViewer_PrintPreview.ReportSource = report
 
@@ -353,7 +353,7 @@ Public Class frm_Bil_Recive_List
             If ListView1.Items(activeListItems1).SubItems(2).Text <> "" Then
                 Btn_Print_Preview.Enabled = True
 
-                Sql = "select * from tb_User_Account where Username='" & Quote_Sql(Frm_main.StatusLbl_Username.Text) & "'"
+                Sql = "select * from tb_User_Account where Username='" & Quote_Sql(Frm_main.Lbl_Username.Text) & "'"
                 Dim dtpermiss As DataTable = cmd_excuteTeDataTable()
                 ' Chk_11 decides whether a bill may be reopened for editing; printing needs only a
                 ' bill ID in the row.

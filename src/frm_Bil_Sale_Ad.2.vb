@@ -95,12 +95,12 @@ Partial Public Class frm_Bil_Sale_Ad
     Private Function SaleConnectionText() As String
         ' An empty switch setting means the shared connection is reused; otherwise the connection
         ' is built from the stored settings.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then Return M_cd.Cn.ConnectionString
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return M_cd.Cn.ConnectionString
         Return New SqlConnectionStringBuilder With
-            {.DataSource = My.Settings.ServerName_Cn_Smartphone,
-             .InitialCatalog = My.Settings.Databass_Cn_Smartphone,
-             .UserID = My.Settings.UserName_Cn_Smartphone,
-             .Password = My.Settings.Password_Cn_Smartphone}.ConnectionString
+            {.DataSource = My.Settings.ServerName_Cn_Control,
+             .InitialCatalog = My.Settings.Databass_Cn_Control,
+             .UserID = My.Settings.UserName_Cn_Control,
+             .Password = My.Settings.Password_Cn_Control}.ConnectionString
     End Function
 
     Private Sub LoadSaleAudience(sender As Object, e As EventArgs) Handles Me.Shown

@@ -8,7 +8,7 @@ Partial Public Class frm_Bil_Sale_Ad
         ' message.
         If saleSaving OrElse Not ValidateSaleAudience() Then Return False
         saleSaving = True
-        Dim sw = Stopwatch.StartNew(), audience = If(saleConsumer.Checked, "CONSUMER", "RESELLER"), shopId = Txt_Shop_ID.Text.Trim(), billId = Txt_Bil_ID.Text.Trim(), billDate = DateTimePicker1.Value.Date, user = Frm_main.StatusLbl_Username.Text : Cursor.Current = Cursors.WaitCursor
+        Dim sw = Stopwatch.StartNew(), audience = If(saleConsumer.Checked, "CONSUMER", "RESELLER"), shopId = Txt_Shop_ID.Text.Trim(), billId = Txt_Bil_ID.Text.Trim(), billDate = DateTimePicker1.Value.Date, user = Frm_main.Lbl_Username.Text : Cursor.Current = Cursors.WaitCursor
         Try
             ' Shop cycle scope is applied on the connection before the Serializable transaction
             ' begins.
@@ -135,7 +135,7 @@ Partial Public Class frm_Bil_Sale_Ad
         Me.Icon = My.Resources.Home_icon
         'ตรวจสอบ auth Shop ID'
         'Check_Auth//
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim Data_ As DataTable = M_cd.cmd_excuteTeDataTable
         Chk_11 = Data_.Rows(0)("Chk_11").ToString
         Chk_12 = Data_.Rows(0)("Chk_12").ToString

@@ -20,7 +20,7 @@ Public Class frm_Bil_Sale_List
         ' Rows(0) needs the login shop id to match a row. Setting Text on this DropDownList
         ' selects that item, which raises SelectedIndexChanged and runs a search.
         Txt_Shop_Name.Text = Shop.Rows(0)("shop_Name").ToString
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim Tb_user_list As DataTable = cmd_excuteTeDataTable()
         ' Only users with Chk_12 = "1" may switch branch. Everyone else stays on the login shop.
         If Tb_user_list.Rows(0)("Chk_12") = "1" Then
@@ -54,12 +54,12 @@ Public Class frm_Bil_Sale_List
             ' Only employees in working status from the given shop are listed.
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & shop.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_1)
-            .Txt_EM_1.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_1.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             .Txt_EM_2.Items.Clear()
             Sql = "select (FirstName+' '+LastName)as Firt_Last from tb_User_Account Where Status='ทำงาน' AND Shop_ID='" & shop.Replace("'", "''") & "' ORDER BY Firt_Last ASC"
             cmd_excuteComboBoxAndListBox(.Txt_EM_2)
-            .Txt_EM_2.Text = Frm_main.Lbl_Fullname.Text
+            .Txt_EM_2.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             ' Lines, discount and totals are reset so nothing from an earlier sale carries into
             ' the new one.
@@ -448,7 +448,7 @@ Public Class frm_Bil_Sale_List
         End If
 
         Try
-            Dim actor As DataTable = ClaimQuery("SELECT Chk_11,Chk_12,Chk_23,Shop_ID FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.StatusLbl_Username.Text.Trim)
+            Dim actor As DataTable = ClaimQuery("SELECT Chk_11,Chk_12,Chk_23,Shop_ID FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", Frm_main.Lbl_Username.Text.Trim)
             Dim head As DataTable = ClaimQuery("SELECT Bil_Shop_ID,Bil_Date,Bil_Status FROM TB_Bil_Sale WHERE Bil_ID=@bill", "@bill", bill)
             ' A user who is not in working status, or a bill that is missing or duplicated, leaves
             ' cancel disabled.

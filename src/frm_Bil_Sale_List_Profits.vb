@@ -10,7 +10,7 @@ Public Class frm_Bil_Sale_List_Profits
         'Label menu Start
         Dim userGroup As DataTable
         ' Expects exactly one account row for the logged-in name; Rows(0) throws if there is none.
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Quote_Text(Frm_main.StatusLbl_Username.Text) & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Quote_Text(Frm_main.Lbl_Username.Text) & "'"
         userGroup = M_cd.cmd_excuteTeDataTable
         Chk_12 = userGroup.Rows(0)("Chk_12").ToString
         Chk_15 = userGroup.Rows(0)("Chk_15").ToString

@@ -98,8 +98,8 @@ Public Class frm_Bil_Tranfer_Ad
     Private Function TransferConnectionText() As String
         ' An empty switch setting means the shared Cn connection is used. Otherwise a
         ' SQL-authenticated string is built from the four settings.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then Return Cn.ConnectionString
-        Return New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Smartphone, .InitialCatalog = My.Settings.Databass_Cn_Smartphone, .UserID = My.Settings.UserName_Cn_Smartphone, .Password = My.Settings.Password_Cn_Smartphone}.ConnectionString
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return Cn.ConnectionString
+        Return New SqlConnectionStringBuilder With {.DataSource = My.Settings.ServerName_Cn_Control, .InitialCatalog = My.Settings.Databass_Cn_Control, .UserID = My.Settings.UserName_Cn_Control, .Password = My.Settings.Password_Cn_Control}.ConnectionString
     End Function
     ''' <summary>
     ''' args are name/value pairs (name at even index, value at odd), so their count must be even. A
@@ -309,7 +309,7 @@ Public Class frm_Bil_Tranfer_Ad
                                 ' is committed here; nothing below runs. The fingerprint is
                                 ' checked only while the bill is not yet received.
                                 If oldStatus <> "รับสินค้า" AndAlso TransferFingerprint(db, tx, source, bill) <> transferSnapshot Then Throw New InvalidOperationException("ใบโอนถูกเปลี่ยนหลังเปิดหน้าจอ กรุณาเปิดใหม่")
-                                Dim result = TransferTable(db, tx, "EXEC dbo.sp_AW_Claim_Receive_Transfer @shop,@bill,@actor,@date", "@shop", source, "@bill", bill, "@actor", Frm_main.StatusLbl_Username.Text, "@date", DateTimePicker2_RCV.Value.Date)
+                                Dim result = TransferTable(db, tx, "EXEC dbo.sp_AW_Claim_Receive_Transfer @shop,@bill,@actor,@date", "@shop", source, "@bill", bill, "@actor", Frm_main.Lbl_Username.Text, "@date", DateTimePicker2_RCV.Value.Date)
                                 tx.Commit() : Return If(Convert.ToBoolean(result.Rows(0)("Already_Saved")), "ALREADY_RECEIVED", "SAVED")
                             ElseIf oldStatus = "รับสินค้า" Then
                                 ' A repeated receipt only verifies the earlier postings and
@@ -385,7 +385,7 @@ Public Class frm_Bil_Tranfer_Ad
     Private Sub frm_Bil_Tranfer_Ad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         ' Rows(0) throws if the user has no account row.
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim TB_Permission As DataTable = cmd_excuteTeDataTable()
         Chk_11 = TB_Permission.Rows(0)("Chk_11").ToString
         Chk_15 = TB_Permission.Rows(0)("Chk_15").ToString

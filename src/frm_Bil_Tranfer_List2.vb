@@ -12,7 +12,7 @@ Public Class frm_Bil_Tranfer_List2
         Sql = "select * from tb_User_Account where Username=@Username"
         ' Requires a tb_User_Account row for the logged-in username. Chk_12 "1" enables the branch
         ' combo, Chk_15 "1" shows cost, and Chk_17 "1" allows returning status.
-        Dim dt As DataTable = QueryTable(Sql, "@Username", Frm_main.StatusLbl_Username.Text)
+        Dim dt As DataTable = QueryTable(Sql, "@Username", Frm_main.Lbl_Username.Text)
         Chk_12 = dt.Rows(0)("Chk_12").ToString
         Chk_17 = dt.Rows(0)("Chk_17").ToString
         Chk_15 = dt.Rows(0)("Chk_15").ToString
@@ -180,7 +180,7 @@ Public Class frm_Bil_Tranfer_List2
         Dim command As SqlCommand
         ' An empty setting selects Cn, otherwise Cn2. The same switch is repeated before every
         ' command in this form.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New SqlCommand(query, Cn)
         Else
             command = New SqlCommand(query, Cn2)
@@ -289,7 +289,7 @@ Public Class frm_Bil_Tranfer_List2
                     For Each rowEm As DataRow In dtEm.Rows
                         .Txt_EM_3.Items.Add(rowEm(0).ToString)
                     Next
-                    .Txt_EM_3.Text = Frm_main.Lbl_Fullname.Text
+                    .Txt_EM_3.Text = Frm_main.Lbl_User_Ful_Name.Text
                     ' Locks the bill fields so only the receiver and receive date remain editable.
                     .Btn_Ad_Prd.Enabled = False
                     .Txt_Shop_ID1.Enabled = False
@@ -407,7 +407,7 @@ Public Class frm_Bil_Tranfer_List2
                     ' The serial updates, the delete and the status update run as separate
                     ' commands. If a later step returns 0 and exits, the serial updates already
                     ' made stay applied.
-                    If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlCommand(Sql, Cn2)
@@ -425,7 +425,7 @@ Public Class frm_Bil_Tranfer_List2
                 ' This delete matches on BilS_ID only, so it removes this bill's rows for every
                 ' shop, not just the destination-shop rows read above.
                 Sql = "delete TB_BilS_in_Out Where BilS_ID=@BilS_ID"
-                If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -440,7 +440,7 @@ Public Class frm_Bil_Tranfer_List2
                 ' Also matches Bil_Shop_ID2, so a bill whose destination differs updates 0 rows
                 ' and reports failure.
                 Sql = "Update TB_Bil_Tranfer Set Bil_Status=@Bil_Status Where Bil_ID=@Bil_ID AND Bil_Shop_ID2=@Bil_Shop_ID2"
-                If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)

@@ -145,7 +145,7 @@ Public Class frm_BookAdnew
         Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Bill_Status)"
         ' An empty CN_Type selects Cn, and anything else selects Cn2. Every command in this form
         ' chooses its connection the same way.
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -184,7 +184,7 @@ Public Class frm_BookAdnew
             'insert tb_Token_Line
             connect()
             Sql = "insert into tb_Token_Line (Book_Number,Token_Line,ON_OFF,Alert_sen,Userid_Line,Groupid_Line) values(@Book_Number,@Token_Line,@ON_OFF,@Alert_sen,@Userid_Line,@Groupid_Line)"
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -229,7 +229,7 @@ Public Class frm_BookAdnew
         ' This updates every tb_Book_ACC row with this Book_Number, so a rename or shop change
         ' applies to all entries of the book. Book_Number itself is not changed here.
         Sql = "Update tb_Book_ACC Set Book_Acc=@Book_Acc,Shop_ID=@Shop_ID Where Book_Number=@Book_Number"
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -247,7 +247,7 @@ Public Class frm_BookAdnew
             'update TokenLine
             connect()
             Sql = "Update tb_Token_Line Set Token_Line=@Token_Line,ON_OFF=@ON_OFF,Alert_sen=@Alert_sen,Userid_Line=@Userid_Line,Groupid_Line=@Groupid_Line Where Book_Number=@Book_Number"
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -283,7 +283,7 @@ Public Class frm_BookAdnew
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update Tb_Permission_Book Set Book_name=@Book_name,Shop_ID=@Shop_ID Where Book_Number=@Book_Number"
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -332,7 +332,7 @@ Public Class frm_BookAdnew
             Else
                 Sql = "insert into Tb_Pic_Book(Shop_ID,Book_Number,Book_Name,Pic_Book) values(@Shop_ID,@Book_Number,@Book_Name,@Pic_Book)"
             End If
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -376,7 +376,7 @@ Public Class frm_BookAdnew
             Else
                 Sql = "update Tb_Pic_Book set Shop_ID=@Shop_ID,Book_Name=@Book_Name,Pic_Book=@Pic_Book Where Book_Number=@Book_Number"
             End If
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -412,14 +412,14 @@ Public Class frm_BookAdnew
     Private Sub insert_Tb_Permission()
         Dim Book_name As String = Txt_Book_name.Text
         Dim Book_Number As String = Txt_Book_ID.Text
-        Dim Shop_ID As String = Frm_main.Lbl_Shop_ID.Text
+        Dim Shop_ID As String = Frm_main.Lbl_ShopID.Text
         ' Checking first stops repeated saves from adding duplicate permission rows for the same
         ' user, book and shop.
         Sql = "select count (*) from Tb_Permission_Book where Username='" & Replace(Frm_main.Lbl_Username.Text, "'", "''") & "' AND Book_Number='" & Replace(Book_Number, "'", "''") & "' AND Shop_ID='" & Replace(Shop_ID, "'", "''") & "'"
         If cmd_excuteScalar() = 0 Then
             connect()
             Sql = "insert into Tb_Permission_Book (Book_name,Username,Book_Number,Shop_ID) values (@Book_name,@Username,@Book_Number,@Shop_ID)"
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -134,9 +134,9 @@ Public Class frm_Book_List
 
         ' These totals are taken before the summary row is added. Summing after it would count
         ' every amount twice.
-        Dim Rcv_Money = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 5))
-        Dim Pay_Money = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 6))
-        Dim B_Balance = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 7))
+        Dim Rcv_Money = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 5))
+        Dim Pay_Money = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 6))
+        Dim B_Balance = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 7))
         Dim fomat As String = "###,###,##0.00"
 
         '--- เพิ่มแถวใหม่

@@ -448,7 +448,7 @@ Public Class frm_Car
 
             ' An empty setting selects Cn_Report, otherwise Cn_Report2. The query is the same
             ' either way.
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = doc
             Else
@@ -492,7 +492,7 @@ Public Class frm_Car
 
             Dim dataSource As New Telerik.Reporting.SqlDataSource
 
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = doc
             Else

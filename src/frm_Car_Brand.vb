@@ -49,7 +49,7 @@ Public Class frm_Car_Brand
         M_cn.connect()
         M_cn.Sql = "insert into tb_car_Bran values(@Car_Bran)"
         ' An empty setting uses Cn, otherwise Cn2. The same choice is repeated for every command.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -115,7 +115,7 @@ Public Class frm_Car_Brand
 
         M_cn.connect()
         M_cn.Sql = "Update tb_Car_Bran Set Car_Bran=@Car_Bran where LineID=@ID"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -130,7 +130,7 @@ Public Class frm_Car_Brand
             ' Models refer to the brand by name, not by LineID, so the rename is copied to them.
             ' This runs only when the brand row itself was updated.
             M_cn.Sql = "Update tb_Car_Model Set Car_Bran=@Car_Bran where Car_Bran=@Old_Car_Bran"
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
             Else
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)

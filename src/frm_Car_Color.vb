@@ -57,7 +57,7 @@ Public Class frm_Car_Color
         ' order.
         M_cn.Sql = "insert into tb_Car_Color values(@Car_Bran,@Car_Color)"
         ' An empty setting selects Cn, anything else selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -126,7 +126,7 @@ Public Class frm_Car_Color
         Try
 
             M_cn.Sql = "Update tb_Car_Color Set Car_Color=@Car_Color where LineID=@LineID"
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
             Else
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)

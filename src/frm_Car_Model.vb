@@ -51,7 +51,7 @@ Public Class frm_Car_Model
                     M_cn.Sql = "insert into tb_Car_Model values(@Car_Bran,@Car_Model)"
                     ' An empty setting selects Cn, and any other value selects Cn2. The edit
                     ' handler uses the same switch, so both write to the same connection.
-                    If My.Settings.Swicht_ConnectionString_Car = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn)
                     Else
                         M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -114,7 +114,7 @@ Public Class frm_Car_Model
             M_cn.connect()
             ' Only the model name changes. The brand of the row is kept.
             M_cn.Sql = "Update tb_Car_Model Set Car_Model=@Car_Model where LineID=@ID"
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn)
             Else
                 M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn2)

@@ -243,7 +243,7 @@ Public Class frm_Clear_data_newStart
         connect()
 
         ' An empty setting selects Cn, anything else Cn2.
-        Dim myCn As SqlConnection = If(My.Settings.Swicht_ConnectionString_POS = "", Cn, Cn2)
+        Dim myCn As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
         ' The password check, every delete and reseed, and the stock reset all share this
         ' transaction and commit together.
         Dim transaction As SqlTransaction = myCn.BeginTransaction()

@@ -20,7 +20,7 @@ Public Class frm_Confrim_Retun
 
             Sql = "Update tb_Recive Set Rcv_Status=@Rcv_Status where Rcv_ID=@Rcv_ID"
 
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -21,7 +21,7 @@ Public Class frm_Confrim_Retun_Sale
     End Sub
     Private Sub Return_Status_tb_Sale()
         Sql = $"Update tb_Sale Set SA_Status=@SA_Status where Shop_ID=@Shop_ID AND SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

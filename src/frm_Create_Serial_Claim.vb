@@ -7,7 +7,7 @@ Public Class frm_Create_Serial_Claim
     Dim canChooseShop As Boolean
     Private Sub ClaimLoaded(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = My.Resources.Home_icon
-        actor = Frm_main.StatusLbl_Username.Text
+        actor = Frm_main.Lbl_Username.Text
         With PendingGrid
             .RowsDefaultCellStyle.Font = New Font("Tahoma", 10, FontStyle.Regular)
             .AlternatingRowsDefaultCellStyle.Font = New Font("Tahoma", 10, FontStyle.Regular)

@@ -149,7 +149,7 @@ Public Class frm_Customer_Ad
             Sql = "insert into tb_Customer (Cus_Date,Cus_ID,Cus_Name_Last,Cus_Address,Cus_Address2,Cus_Phone,Cus_Email,Cus_Tax_ID,Cus_BookName,Cus_BookNumber,Cus_BankName,Cus_Pic,Cus_Print_TH_EN) values(@Cus_Date,@Cus_ID,@Cus_Name_Last,@Cus_Address,@Cus_Address2,@Cus_Phone,@Cus_Email,@Cus_Tax_ID,@Cus_BookName,@Cus_BookNumber,@Cus_BankName,@Cus_Pic,@Cus_Print_TH_EN)"
         End If
         ' An empty CN_Type selects Cn. Any other value selects Cn2.
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -223,7 +223,7 @@ Public Class frm_Customer_Ad
         Else
             Sql = "Update tb_Customer Set Cus_Name_Last=@Cus_Name_Last, Cus_Address=@Cus_Address, Cus_Address2=@Cus_Address2, Cus_Phone=@Cus_Phone, Cus_Email=@Cus_Email, Cus_Tax_ID=@Cus_Tax_ID, Cus_BookName=@Cus_BookName,Cus_BookNumber=@Cus_BookNumber,Cus_BankName=@Cus_BankName, Cus_Pic=@Cus_Pic,Cus_Print_TH_EN=@Cus_Print_TH_EN Where Cus_ID=@Cus_ID"
         End If
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

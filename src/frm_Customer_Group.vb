@@ -67,7 +67,7 @@ Public Class frm_Customer_Group
                 Sql = "insert into tb_Customer_Group values(@Grp_Cus_Name,@Grp_Cus_Persen)"
 
                 ' An empty setting selects Cn, otherwise Cn2.
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -140,7 +140,7 @@ Public Class frm_Customer_Group
         Else
             connect()
             Sql = "Update tb_Customer_Group Set Grp_Cus_Name=@Grp_Cus_Name,Grp_Cus_Persen=@Grp_Cus_Persen where LineID=@ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -175,7 +175,7 @@ Public Class frm_Customer_Group
         connect()
         Try
             Sql = "Update tb_Customer Set Grp_Cus_Name=@Grp_Cus_Name"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

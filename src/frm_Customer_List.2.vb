@@ -112,7 +112,7 @@ Public Class frm_Customer_List
                 .btn_Save.ForeColor = Color.Red
                 ' Save is enabled only when the user's Chk_12 flag is "1". Otherwise the dialog is
                 ' view only.
-                Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim DtUser = cmd_excuteTeDataTable()
                 If DtUser.Rows(0).Item("Chk_12") = "1" Then
                     .btn_Save.Enabled = True
@@ -133,7 +133,7 @@ Public Class frm_Customer_List
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As CancelEventArgs) Handles ContextMenuStrip1.Opening
         If ListView1.SelectedItems.Count > 0 Then
-            Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+            Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
             Dim Dt = cmd_excuteTeDataTable()
             If Dt.Rows(0).Item("Chk_12") = "1" Then
                 Btn_Delete.Enabled = True

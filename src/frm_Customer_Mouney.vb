@@ -33,7 +33,7 @@ Public Class frm_Customer_Mouney
         'บันทึกข้อมูล
         connect()
         Sql = "update tb_Customer Set Cus_Mouney=@Cus_Mouney where Cus_ID=@Cus_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -188,7 +188,7 @@ Public Class frm_Customer_Point
                 sql = "update tb_customer set Cus_Point=@Cus_Point where Cus_id=@Cus_id"
                 ' An empty Swicht_ConnectionString_POS setting selects Cn; any other value selects
                 ' Cn2. The same rule is repeated in every branch.
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(sql, Cn)
                 Else
                     cmd = New SqlCommand(sql, Cn2)
@@ -216,7 +216,7 @@ Public Class frm_Customer_Point
                 DataGridView1.CurrentCell = DataGridView1.Item(0, i)
                 DataGridView1.Refresh()
                 sql = "update tb_customer set Cus_Point_Value=@Cus_Point_Value where Cus_id=@Cus_id"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(sql, Cn)
                 Else
                     cmd = New SqlCommand(sql, Cn2)
@@ -257,7 +257,7 @@ Public Class frm_Customer_Point
                     sql = "update tb_customer set Cus_Open_Post=0 where Cus_id=@Cus_id"
                 End If
 
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(sql, Cn)
                 Else
                     cmd = New SqlCommand(sql, Cn2)
@@ -283,7 +283,7 @@ Public Class frm_Customer_Point
                 DataGridView1.CurrentCell = DataGridView1.Item(0, i)
                 DataGridView1.Refresh()
                 sql = "Update tb_customer Set Cus_Messages=@Cus_Messages where Cus_id=@Cus_id"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(sql, Cn)
                 Else
                     cmd = New SqlCommand(sql, Cn2)

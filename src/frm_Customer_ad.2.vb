@@ -189,7 +189,7 @@ Public Class frm_Customer_ad
         End If
         ' An empty Swicht_ConnectionString_Agreement setting selects Cn; anything else selects
         ' Cn2.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -270,7 +270,7 @@ Public Class frm_Customer_ad
         Else
             Sql = "Update TB_Customer Set CS_Name=@CS_Name, CS_Phone=@CS_Phone, CS_Email=@CS_Email, CS_Pic=@CS_Pic, CS_Smart_ID=@CS_Smart_ID,CS_ad1=@CS_ad1,CS_ad2=@CS_ad2,CS_ad3=@CS_ad3,CS_ad4=@CS_ad4,CS_ad5=@CS_ad5,CS_ad6=@CS_ad6,CS_ad7=@CS_ad7,CS_Post_ID=@CS_Post_ID,CS_Taxid=@CS_Taxid,CS_Birthday=@CS_Birthday,CS_Book_ID=@CS_Book_ID,CS_Book_Name=@CS_Book_Name,CS_Book_Bank=@CS_Book_Bank Where CS_ID=@CS_ID"
         End If
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -35,7 +35,7 @@ Public Class frm_Cut_Stock_List
             .Columns(0).Width = 40
             .Columns(1).Width = 40
         End With
-        M_Cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_Cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim Dt_Chk As DataTable = M_Cd.cmd_excuteTeDataTable()
         ' A Chk_5 value of "1" is what allows bill editing from the context menu.
         Chk_5 = Dt_Chk.Rows(0)("Chk_5").ToString
@@ -60,7 +60,7 @@ Public Class frm_Cut_Stock_List
             .Lbl_Title.Text = "บิลตัดเบิกจำนวนสินค้า"
             .DateTimePicker1.Value = Today
             .genarate_ID_Auto()
-            .Txt_EM_Name.Text = Frm_main.StatusLabel_Full_Name.Text
+            .Txt_EM_Name.Text = Frm_main.Lbl_User_Ful_Name.Text
 
             .btn_Save.Text = "บันทึกข้อมูล"
             .btn_Save.ForeColor = Color.Blue

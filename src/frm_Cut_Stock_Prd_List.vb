@@ -147,7 +147,7 @@ Public Class frm_Cut_Stock_Prd_List
             Dim db As New Telerik.Reporting.SqlDataSource()
             ' An empty setting selects Cn_Report, and any other value selects Cn_Report2. Both use
             ' the same SQL.
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
 
                 db.ConnectionString = M_cdreport.Cn_Report
                 db.SelectCommand = M_cd.Sql
@@ -167,7 +167,7 @@ Public Class frm_Cut_Stock_Prd_List
             '=-====================================-
             '= = = = = = = ซ่อนราคา = = = = = = = =
             '=----------------------------------------------
-            M_cd.Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+            M_cd.Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
             ' From here on M_cd.Sql holds the rights query. The report SQL survives only because
             ' it was copied into db.SelectCommand above, so that copy must stay before the rights
             ' query is assigned.

@@ -21,7 +21,7 @@ Public Class frm_Cut_Stock_ad
 
         Sql = "select Distinct Bil_EM_Name from TB_Out Order by Bil_EM_Name ASC"
         cmd_excuteComboBoxAndListBox(Txt_EM_Name)
-        Txt_EM_Name.Text = Frm_main.StatusLbl_Fullname.Text
+        Txt_EM_Name.Text = Frm_main.Lbl_User_Ful_Name.Text
 
         Sql = "select Distinct Bil_Remark from TB_Out Order by Bil_Remark ASC"
         cmd_excuteComboBoxAndListBox(Txt_Remark)
@@ -805,7 +805,7 @@ Public Class frm_Cut_Stock_ad
                 Sql = "insert into TB_In_Out_Sub (Line_ID,Bil_ID,P_ID,P_Lotdate,P_dateEnd,P_Lotid,P_Location,P_Storage,P_Qtyin,P_Qtyout,P_Price,P_T_Price,P_Status,P_PriceS,P_T_PriceS) values(@Line_ID,@Bil_ID,@P_ID,@P_Lotdate,@P_dateEnd,@P_Lotid,@P_Location,@P_Storage,@P_Qtyin,@P_Qtyout,@P_Price,@P_T_Price,@P_Status,@P_PriceS,@P_T_PriceS)"
                 ' An empty Swicht_ConnectionString_Stock selects Cn, and any other value selects
                 ' Cn2. Every insert and update in this form follows the same rule.
-                If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -858,7 +858,7 @@ Public Class frm_Cut_Stock_ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "insert into TB_Out (Line_ID,Bil_ID,Bil_date,Bil_DL_ID,Bil_EM_Name,Bil_Qty,Bil_Price,Bil_Remark,Bil_Status,Shop_ID,Bil_EM_Delivery,Bil_EM_Delivery_Phone) values(@Line_ID,@Bil_ID,@Bil_date,@Bil_DL_ID,@Bil_EM_Name,@Bil_Qty,@Bil_Price,@Bil_Remark,@Bil_Status,@Shop_ID,@Bil_EM_Delivery,@Bil_EM_Delivery_Phone)"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -875,7 +875,7 @@ Public Class frm_Cut_Stock_ad
         cmd.Parameters.AddWithValue("Bil_Price", CDbl(Txt_Total_Price.Text))
         cmd.Parameters.AddWithValue("Bil_Remark", Txt_Remark.Text)
         cmd.Parameters.AddWithValue("Bil_Status", Status_Bill)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
         cmd.Parameters.AddWithValue("Bil_EM_Delivery", Txt_EM_Delivery.Text)
         cmd.Parameters.AddWithValue("Bil_EM_Delivery_Phone", Txt_EM_Delivery_Phone.Text)
         If cmd.ExecuteNonQuery = 0 Then
@@ -894,7 +894,7 @@ Public Class frm_Cut_Stock_ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update TB_Out Set Bil_date=@Bil_date,Bil_DL_ID=@Bil_DL_ID,Bil_EM_Name=@Bil_EM_Name,Bil_Qty=@Bil_Qty,Bil_Price=@Bil_Price,Bil_Remark=@Bil_Remark,Bil_Status=@Bil_Status,Bil_EM_Delivery=@Bil_EM_Delivery,Bil_EM_Delivery_Phone=@Bil_EM_Delivery_Phone Where Bil_ID=@Bil_ID"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -956,7 +956,7 @@ Public Class frm_Cut_Stock_ad
         connect()
         ' Changes the phone on every TB_Out row with this delivery name, including earlier bills.
         Sql = "Update TB_Out Set Bil_EM_Delivery_Phone=@Bil_EM_Delivery_Phone Where Bil_EM_Delivery=@Bil_EM_Delivery"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

@@ -275,7 +275,7 @@ Public Class frm_Detail_List
             Sql = "Update tb_Book_ACC Set Group_Detail=@Group_Detail, Detail=@Detail, Remark=@Remark Where LineID=@LineID"
             ' An empty CN_Type selects Cn here and Cn_R for the reports. Any other value selects
             ' Cn2 and Cn_R2. Both choices must point at the same database.
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -352,7 +352,7 @@ Public Class frm_Detail_List
             ' take Sql here, before Sql is reused for the total at 931 or 937.
             Dim Datasource As New Telerik.Reporting.SqlDataSource
 
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Datasource.ConnectionString = Cn_R
                 Datasource.SelectCommand = Sql
             Else
@@ -421,7 +421,7 @@ Public Class frm_Detail_List
             Dim Reason As New Receipt
             Dim Datasource As New Telerik.Reporting.SqlDataSource
 
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Datasource.ConnectionString = Cn_R
                 Datasource.SelectCommand = Sql
             Else
@@ -478,7 +478,7 @@ Public Class frm_Detail_List
 
             Dim Lable80mm As New ReceiptLabel80mm
             Dim Datasource As New Telerik.Reporting.SqlDataSource
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 Datasource.ConnectionString = Cn_R
                 Datasource.SelectCommand = Sql
             Else

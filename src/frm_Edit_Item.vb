@@ -39,7 +39,7 @@ Public Class frm_Edit_Item
         ' needed to find the row.
         Sql = "Update tb_Book_Bank Set Book_Name=@Book_Name,Qty=@Qty,Detail=@Detail,M_RCV=@M_RCV,M_Pay=@M_Pay,T_M_RCV=@T_M_RCV,T_M_Pay=@T_M_Pay,M_Total_Next=@M_Total_Next,Remark=@Remark where Bills=@Bills AND Detail=@Old_Detail"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

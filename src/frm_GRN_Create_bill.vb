@@ -78,7 +78,7 @@ Public Class frm_GRN_Create_bill
         M_cd.connect()
         ' An empty Swicht_ConnectionString_Steel setting uses Cn, otherwise Cn2. Every query on
         ' this form makes the same choice.
-        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         ' A null supplier_id is sent as an empty string.
         M_cd.cmd.Parameters.AddWithValue("@supplier_id", If(supplier_id, ""))
@@ -152,8 +152,8 @@ Public Class frm_GRN_Create_bill
                 End If
                 ' Summing must come after the removal, or the previous totals would be counted
                 ' into the new ones.
-                Dim Sum_Qty As Double = M_gn.Sum_Column_DataGridView(DataGridView1_insertGRN, 5)
-                Dim Sum_Toatal As Double = M_gn.Sum_Column_DataGridView(DataGridView1_insertGRN, 6)
+                Dim Sum_Qty As Double = M_listview.Sum_Column_DataGridView(DataGridView1_insertGRN, 5)
+                Dim Sum_Toatal As Double = M_listview.Sum_Column_DataGridView(DataGridView1_insertGRN, 6)
 
 
                 ' The count taken before Rows.Add is the index of the row being added.
@@ -212,7 +212,7 @@ Public Class frm_GRN_Create_bill
     Private Function IsDuplicateBillNumber(billNumber As String) As Boolean
         M_cd.Sql = "SELECT COUNT(*) FROM tbl_GRN_Header WHERE grn_number=@grn_number"
         M_cd.connect()
-        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@grn_number", If(billNumber, ""))
         Return M_cd.cmd.ExecuteScalar() > 0
@@ -266,7 +266,7 @@ Public Class frm_GRN_Create_bill
             @grn_remark    
         );
         SELECT SCOPE_IDENTITY();"
-        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@grn_number", Txt_bill_Number.Text)
         M_cd.cmd.Parameters.AddWithValue("@grn_date", M_gn.GetdateStart(DateTimePicker1.Value))
@@ -312,7 +312,7 @@ Public Class frm_GRN_Create_bill
             grn_remark=@grn_remark,
             updated_at=CURRENT_TIMESTAMP
         WHERE grn_id = @grn_id"
-        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@grn_id", header_id)
         M_cd.cmd.Parameters.AddWithValue("@grn_date", M_gn.GetdateStart(DateTimePicker1.Value))
@@ -390,7 +390,7 @@ Public Class frm_GRN_Create_bill
                             @unit_service_cost,
                             @discount_amount
                         )"
-                    M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
                     M_cd.cmd.Parameters.Clear()
                     M_cd.cmd.Parameters.AddWithValue("@grn_id", grn_id)
                     M_cd.cmd.Parameters.AddWithValue("@item_id", item_id)

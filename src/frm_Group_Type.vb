@@ -143,11 +143,11 @@ Public Class frm_Group_Type
                         ' A NULL GroupPic comes back as DBNull, which makes DirectCast throw, so
                         ' rows without a picture fall through to the placeholder icon.
                         Dim img As Byte() = DirectCast(dt.Rows(z).Item("GroupPic"), Byte())
-                        Dim pic As Image = M_gn.ResizeImage(Image.FromStream(New MemoryStream(img)), 60, 40)
+                        Dim pic As Image = M_upload_image_videos.ResizeImage(Image.FromStream(New MemoryStream(img)), 60, 40)
                         .Rows(i).Cells(1).Value = pic
                     Catch ex As Exception
                         Dim pic As Image = My.Resources.icon_nopicture
-                        Dim img As Image = M_gn.ResizeImage(pic, 60, 40)
+                        Dim img As Image = M_upload_image_videos.ResizeImage(pic, 60, 40)
                         .Rows(i).Cells(1).Value = img
                     End Try
 
@@ -268,7 +268,7 @@ Public Class frm_Group_Type
 
         End If
 
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -327,7 +327,7 @@ Public Class frm_Group_Type
         M_cd.connect()
         ' An empty CN_Type selects Cn, and any other value selects Cn2. The insert and update code
         ' repeat this same choice.
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return New SqlCommand(sql, M_cd.Cn)
         Else
             Return New SqlCommand(sql, M_cd.Cn2)
@@ -359,7 +359,7 @@ Public Class frm_Group_Type
 
         End If
 
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -404,7 +404,7 @@ Public Class frm_Group_Type
             ' any error here is swallowed, so the category can end up renamed while the ledger
             ' entries keep the old name.
             M_cd.Sql = "Update tb_Book_ACC Set Group_Detail=@Group_Detail Where Group_Detail=@Group_Detail_Old"
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -188,7 +188,7 @@ Public Class frm_Login
 
                         If jsonRegistration("On_Update").ToString = "ON" Then
                             Dim lastversion As String = Await Task.Run(Function() GetLatestVersion())
-                            If updateAvailability IsNot Nothing AndAlso updateAvailability.State <> CyvivelUpdateState.Available Then
+                            If updateAvailability IsNot Nothing AndAlso updateAvailability.State <> CyvivelUpdateState.Ready Then
                                 lblVersion.Text = updateAvailability.Message
                                 lblVersion.Enabled = False
                                 lblVersion.Visible = True
@@ -255,7 +255,7 @@ Public Class frm_Login
     Private Function GetLatestVersion() As String
 
         updateAvailability = CyvivelUpdateService.ReadText(CheckUrl, Nothing)
-        If updateAvailability.State <> CyvivelUpdateState.Available Then
+        If updateAvailability.State <> CyvivelUpdateState.Ready Then
             Return String.Empty
         End If
 

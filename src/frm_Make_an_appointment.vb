@@ -104,7 +104,7 @@ Public Class frm_Make_an_appointment
         ' There is no column list, so these seven values must follow the table's column order
         ' exactly.
         M_cn.Sql = "insert into tb_Make_an_appointment values(@SA_ID,@Car_Vin,@EN_Date,@FT_Date,@Detail,@Remark,@Shop_ID)"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -132,7 +132,7 @@ Public Class frm_Make_an_appointment
         End Using
         If Call_Count = 0 Then
             M_cn.Sql = "insert into tb_Make_Detail_Call values(@SA_ID,@Call_Date,@Detail)"
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
             Else
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -278,7 +278,7 @@ Public Class frm_Make_an_appointment
         ' filtered.
         frm_Car.txt_Search.Text = txt_Car_Vin.Text
         frm_Car.Search_Data()
-        Frm_main.Open_frm_Car()
+        Frm_main.showform(frm_Car)
     End Sub
 
     Private Sub Btn_Save_Call_Click(sender As Object, e As EventArgs) Handles Btn_Save_Call.Click
@@ -292,7 +292,7 @@ Public Class frm_Make_an_appointment
             Txt_Detail_Call.SelectAll()
         End If
         M_cn.Sql = "insert into tb_Make_Detail_Call values(@SA_ID,@Call_Date,@Detail)"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -375,7 +375,7 @@ Public Class frm_Make_an_appointment
 
             Dim message = String.Format("message=" & Shop_Name & Environment.NewLine & Msg_date_end)
             Dim request = DirectCast(WebRequest.Create("https://notify-api.line.me/api/notify"), HttpWebRequest)
-            Dim postData As Byte() = Edit_2022.Byte_Unicode_TH(message)
+            Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes(message)
             request.Method = "POST"
             request.ContentType = "application/x-www-form-urlencoded"
             ' ContentLength must be the byte length of the encoded body, not the character count
@@ -393,7 +393,7 @@ Public Class frm_Make_an_appointment
             Dim response = DirectCast(request.GetResponse(), HttpWebResponse)
             Dim responseString = (New StreamReader(response.GetResponseStream())).ReadToEnd()
             M_cn.Sql = "insert into tb_Make_Detail_Call values(@SA_ID,@Call_Date,@Detail)"
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
             Else
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -444,7 +444,7 @@ Public Class frm_Make_an_appointment
         Catch ex As Exception
         End Try
         M_cn.Sql = "insert into tb_Make_an_appointment values(@SA_ID,@Car_Vin,@EN_Date,@FT_Date,@Detail,@Remark,@Shop_ID)"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -498,7 +498,7 @@ Public Class frm_Make_an_appointment
         Dim cmd As SqlClient.SqlCommand
         ' This connection choice must match the one in the inline inserts, so every command in a
         ' save goes through the same connection.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(sql, M_cn.Cn)
         Else
             cmd = New SqlClient.SqlCommand(sql, M_cn.Cn2)

@@ -74,7 +74,7 @@ Public Class frm_Make_an_appointment_Day
                 ' The pickers must be set before Search_Data, so the appointment form loads the
                 ' clicked day.
                 .Search_Data()
-                Frm_main.Open_frm_Make_an_appointment()
+                Frm_main.showform(frm_Make_an_appointment)
             End With
         End If
     End Sub

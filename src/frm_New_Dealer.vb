@@ -8,7 +8,7 @@ Public Class frm_New_Dealer
         ' column order.
         Sql = "insert into tb_Dealer values(@DL_Date,@DL_ID,@DL_Name,@DL_Address,@DL_Address2,@DL_Phone,@DL_Email,@DL_Tax_ID,@DL_Vat)"
         ' The connection is chosen the same way in all three queries; change them together.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -89,7 +89,7 @@ Public Class frm_New_Dealer
 
         connect()
         Sql = "select count (*) from tb_Dealer where DL_ID=@DL_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -181,7 +181,7 @@ Public Class frm_New_Dealer
     Private Sub Update_Dealer()
         connect()
         Sql = "update tb_Dealer Set DL_Name=@Name, DL_Address=@Address,DL_Address2=@Address2, DL_Phone=@Phone, DL_Email=@Email, DL_Tax_ID=@Tax_ID,DL_Vat=@DL_Vat where DL_ID=@DL_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

@@ -74,7 +74,7 @@ Public Class frm_New_Grp_Prd
         Sql = "insert into tb_Gruop_Product values(@Grp_prd_Date,@Grp_prd_ID,@Grp_prd_Name,@Grp_prd_Remark)"
         ' An empty setting selects Cn, any other value Cn2. Every command here repeats this
         ' choice.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -170,7 +170,7 @@ Public Class frm_New_Grp_Prd
 
         connect()
         Sql = "Update tb_Gruop_Product Set Grp_prd_Name=@Grp_prd_Name, Grp_Prd_Remark=@Grp_prd_Remark where Grp_prd_ID=@Grp_prd_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -205,7 +205,7 @@ Public Class frm_New_Grp_Prd
         If cmd_excuteScalar() > 0 Then
 
             Sql = "Update tb_Product Set Prd_Grp_Name=@Prd_Grp_Name where Prd_Grp_ID=@Prd_Grp_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -189,7 +189,7 @@ Public Class frm_New_Prd_Cal_Cos
         ' Shop_ID last. The parts are sent as the formatted text from the fields.
         Sql = "insert into tb_Price_Cos values(@prd_ID,@Price_Cos_1,@Price_Cos_2,@Price_Cos_3,@Price_Cos_4,@Price_Cos_5,@Price_Cos_6,@Price_Cos_Total,@Shop_ID)"
         ' An empty switch setting selects Cn, otherwise Cn2. The update below uses the same rule.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -250,7 +250,7 @@ Public Class frm_New_Prd_Cal_Cos
             Dim Result_Value As Double = txt_Total_Cos.Text
             ''' แก้ไข Price_Cos +++++++++++++++++++++++++++++++++++++++++++++++++++++++
             Sql = "Update tb_Product Set Prd_Cos=@Prd_Cos where Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -138,7 +138,7 @@ Partial Public Class frm_New_Product
         End If
         ' An empty Swicht_ConnectionString_POS setting selects Cn, anything else Cn2. Every
         ' command in this form follows the same rule.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -277,7 +277,7 @@ Partial Public Class frm_New_Product
 
                 Sql = "insert into tb_Product_Link" & " (Prd_ID,prd_ID_link,prd_Name_link,prd_Unit_link,prd_Amount_link,prd_Status_Link,Shop_ID)" & " values " & "(@Prd_ID,@prd_ID_link,@prd_Name_link,@prd_Unit_link,@prd_Amount_link,@prd_Status_Link,@Shop_ID)"
 
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -298,7 +298,7 @@ Partial Public Class frm_New_Product
             Next
 
             Sql = "Update tb_Product" & " Set Prd_Link=@Prd_Link" & " where Shop_ID=N'" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_ID=@prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

@@ -36,7 +36,7 @@ Partial Public Class frm_New_Product
 
         ' This uses the same connection choice as Shop_Prd_Command: an empty switch setting uses
         ' Cn, and anything else uses Cn2.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(sql, Cn)
         Else
             cmd = New SqlCommand(sql, Cn2)
@@ -155,7 +155,7 @@ Partial Public Class frm_New_Product
         sql = "select count (*) from tb_Package_Detail where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
         If CInt(Shop_Prd_Command(sql, txt_Prd_ID.Text).ExecuteScalar()) >= 1 Then
             sql = "Update tb_Package_Detail Set Prd_Sale=@Prd_Sale where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(sql, Cn)
             Else
                 cmd = New SqlCommand(sql, Cn2)
@@ -184,7 +184,7 @@ Partial Public Class frm_New_Product
         sql = "select count (*) from tb_Package_Detail where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
         If CInt(Shop_Prd_Command(sql, txt_Prd_ID.Text).ExecuteScalar()) >= 1 Then
             sql = "Update tb_Package_Detail Set Prd_Discount=@Prd_Discount where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(sql, Cn)
             Else
                 cmd = New SqlCommand(sql, Cn2)
@@ -212,7 +212,7 @@ Partial Public Class frm_New_Product
         sql = "select count (*) from tb_Package_Detail where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
         If CInt(Shop_Prd_Command(sql, txt_Prd_ID.Text).ExecuteScalar()) >= 1 Then
             sql = "Update tb_Package_Detail Set Prd_Point=@Prd_Point where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(sql, Cn)
             Else
                 cmd = New SqlCommand(sql, Cn2)
@@ -239,7 +239,7 @@ Partial Public Class frm_New_Product
         sql = "select count (*) from tb_Quotation_Detail where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
         If CInt(Shop_Prd_Command(sql, txt_Prd_ID.Text).ExecuteScalar()) >= 1 Then
             sql = "Update tb_Quotation_Detail Set Prd_Point=@Prd_Point where Shop_ID=@Shop_ID AND prd_ID=@prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(sql, Cn)
             Else
                 cmd = New SqlCommand(sql, Cn2)
@@ -444,7 +444,7 @@ Partial Public Class frm_New_Product
     Private Function Shop_Prd_Command(query As String, prdId As String) As SqlCommand
         connect()
         Dim c As SqlCommand
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             c = New SqlCommand(query, Cn)
         Else
             c = New SqlCommand(query, Cn2)

@@ -30,11 +30,11 @@ Partial Public Class frm_New_Quotation_prd
                 Cursor.Current = Cursors.WaitCursor
                 ' A connection is opened here only to check that the database can be reached. If
                 ' it fails, the handler exits before any stock changes.
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     Dim db0 As New SqlConnection("Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth & ";Integrated Security=True;Connect Timeout=30")
                     If db0.State = ConnectionState.Closed Then db0.Open()
                 Else
-                    Dim db As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_POS & ";Initial Catalog=" & My.Settings.Databass_Cn_POS & ";user id=" & My.Settings.UserName_Cn_POS & ";password=" & My.Settings.Password_Cn_POS)
+                    Dim db As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_Control & ";Initial Catalog=" & My.Settings.Databass_Cn_Control & ";user id=" & My.Settings.UserName_Cn_Control & ";password=" & My.Settings.Password_Cn_Control)
                     If db.State = ConnectionState.Closed Then db.Open()
                 End If
 
@@ -108,7 +108,7 @@ Partial Public Class frm_New_Quotation_prd
                 '=== กรณีเป็นสินค้าบริการ 
                 Sql = "update tb_product set Prd_Qty=1 where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
             End If
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -158,7 +158,7 @@ Partial Public Class frm_New_Quotation_prd
                         ' 2 per bundle with 3 bundles issued deducts 6.
                         Dim sumall As Double = Prd_Qty * PK_Qty
                         Sql = "update tb_product set Prd_Qty-=@Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-                        If My.Settings.Swicht_ConnectionString_POS = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlCommand(Sql, Cn)
                         Else
                             cmd = New SqlCommand(Sql, Cn2)
@@ -201,7 +201,7 @@ Partial Public Class frm_New_Quotation_prd
                 End If
             Else
                 Sql = "insert into tb_Quotation_Prd_Serieal (QT_ID,Prd_ID,prd_Name,Prd_SN,FT_Date,Shop_ID) values (@QT_ID,@Prd_ID,@prd_Name,@Prd_SN,@FT_Date,@Shop_ID)"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
@@ -222,7 +222,7 @@ Partial Public Class frm_New_Quotation_prd
         '=== update ข้อมูล เบิกสินค้า
         For u = 0 To ListView5_SN.Items.Count - 1
             Sql = "Update tb_Product_Serieal Set Prd_SN_Status=@Prd_SN_Status where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -257,7 +257,7 @@ Partial Public Class frm_New_Quotation_prd
         ' There is no column list, so the eleven values must follow the column order of
         ' tb_Quotation exactly.
         Sql = "insert into tb_Quotation values(@Qt_Date,@Qt_ID,@Cus_ID,@Cus_Name,@Qt_Qty,@Qt_Total_Sale,@Qt_Discount,@Qt_Status,@Cus_Credit,@Qt_Detail,@Shop_ID)"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -332,7 +332,7 @@ Partial Public Class frm_New_Quotation_prd
             ' The match is on issue and product only, so repeated rows of one product in the list
             ' all get the same value.
             Sql = "update tb_Quotation_Detail set Prd_Qty_After=@Prd_Qty_After where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -352,7 +352,7 @@ Partial Public Class frm_New_Quotation_prd
     Private Sub Update_tb_Quotation()
         ' Qt_ID is only in the WHERE clause, so the key never changes.
         Sql = "Update tb_Quotation Set Qt_Date=@Qt_Date, Cus_ID=@Cus_ID, Cus_Name=@Cus_Name, Qt_Qty=@Qty, Qt_Total_Sale=@Total_Sale, Qt_Discount=@Qt_Discount, Cus_Credit=@Cus_Credit,Qt_Detail=@Qt_Detail,Qt_Status=@Qt_Status where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -464,7 +464,7 @@ Partial Public Class frm_New_Quotation_prd
     ''' connection Cn2. Commands built directly with New SqlCommand repeat this rule.
     ''' </summary>
     Private Function CreateCommand(ByVal commandText As String) As SqlCommand
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return New SqlCommand(commandText, Cn)
         Else
             Return New SqlCommand(commandText, Cn2)

@@ -34,7 +34,7 @@ Partial Public Class frm_New_Quotation_prd
             End If
 
             ' Update สต็อกกลับคืน
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)     ' Command SQL
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -81,7 +81,7 @@ Partial Public Class frm_New_Quotation_prd
                         Dim Qty_All As Double = Qty_Pack * Qty
                         ' Update คืนสต็อก
                         Sql = "update tb_product set Prd_Qty+=@Prd_Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-                        If My.Settings.Swicht_ConnectionString_POS = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlClient.SqlCommand(Sql, Cn)
                         Else
                             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -101,7 +101,7 @@ Partial Public Class frm_New_Quotation_prd
 
         ' เปลี่ยน สถานะ เพื่อไม่ให้ Return รอบ 2
         Sql = "Update tb_Quotation Set Qt_Status=@Qt_Status where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)     ' Command SQL
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -119,7 +119,7 @@ Partial Public Class frm_New_Quotation_prd
         ' อัพเดตกลับเป็น RECIVE
         For i = 0 To ListView5_SN.Items.Count - 1
             Sql = "Update tb_Product_Serieal Set Prd_SN_Status=@Prd_SN_Status where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)     ' Command SQL
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -138,7 +138,7 @@ Partial Public Class frm_New_Quotation_prd
         ' SN สินค้า cut SN ถ้ามี
         Try
             Sql = "delete from tb_Quotation_Prd_Serieal where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)     ' Command SQL
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -83,7 +83,7 @@ Public Class frm_New_Quotation_prd_SN
                 Dim Prd_SN_New As String = ListView1.Items(No).SubItems(3).Text
                 Try
                     Sql = "delete from tb_Sale_Prd_SN where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
-                    If My.Settings.Swicht_ConnectionString_POS = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlCommand(Sql, Cn2)
@@ -136,7 +136,7 @@ Public Class frm_New_Quotation_prd_SN
             Dim Shop_ID As String = Frm_main.StatusLbl_Shop_ID.Text
 
             Sql = "insert into tb_Quotation_Prd_SN (QT_ID,Prd_ID,prd_Name,Prd_SN,Shop_ID) values (@QT_ID,@Prd_ID,@prd_Name,@Prd_SN,@Shop_ID)"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)

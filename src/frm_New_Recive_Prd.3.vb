@@ -29,7 +29,7 @@ Partial Public Class frm_New_Recive_Prd
 
             Try
                 Sql = "select * from tb_Recive_Prd_SN where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID AND Prd_ID=@Prd_ID"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -188,7 +188,7 @@ Partial Public Class frm_New_Recive_Prd
         Dim C_Total_Cos As Double = Sum_Column_Currency(ListView1, 7)
         Sql = "insert into tb_Recive values(@Rcv_Date,@FT_Date,@Rcv_ID,@DL_ID,@DL_Name,@Rcv_Qty,@Rcv_Total_Cos,@Rcv_Status,@Rcv_OrderID,@Rcv_DL_inv_ID,@Shop_ID,@Discount,@Ex_Vat,@C_Vat,@RCV_Remark)"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -226,7 +226,7 @@ Partial Public Class frm_New_Recive_Prd
         Dim C_Total_Cos As Double = Sum_Column_Currency(ListView1, 7)
         Sql = "Update tb_Recive Set Rcv_Date=@Rcv_Date,FT_Date=@FT_Date,DL_ID=@DL_ID,DL_Name=@DL_Name,Rcv_Qty=@Rcv_Qty,Rcv_Total_Cos=@Rcv_Total_Cos,Rcv_Status=@Rcv_Status,Rcv_OrderID=@Rcv_OrderID,Rcv_DL_inv_ID=@Rcv_DL_inv_ID,Discount=@Discount,Ex_Vat=@Ex_Vat,C_Vat=@C_Vat,RCV_Remark=@RCV_Remark where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -261,7 +261,7 @@ Partial Public Class frm_New_Recive_Prd
 
 
         Sql = "Update tb_Recive Set Rcv_Status=@Rcv_Status where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -285,7 +285,7 @@ Partial Public Class frm_New_Recive_Prd
 
 
         Sql = "Update tb_Order Set Order_Status=@Order_Status where Shop_ID=@Shop_ID AND Order_ID=@Order_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -311,7 +311,7 @@ Partial Public Class frm_New_Recive_Prd
 
             For i As Integer = 0 To ListView1.Items.Count - 1
                 Sql = "Insert into tb_Recive_Detail(FT_Date,Rcv_ID,Prd_ID,Prd_Name,Prd_Unit,Prd_Qty,Prd_Cos,Prd_Sale,Total_Prd_Cos,Prd_AVG_Cos,Shop_ID) Values (@FT_Date,@Rcv_ID,@Prd_ID,@Prd_Name,@Prd_Unit,@Prd_Qty,@Prd_Cos,@Prd_Sale,@Total_Prd_Cos,@Prd_AVG_Cos,@Shop_ID)"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -353,7 +353,7 @@ Partial Public Class frm_New_Recive_Prd
             Sql = "select Prd_Qty from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_id='" & Prd_ID & "'"
             Dim Prd_Qty As Double = cmd_excuteScalar()
             Sql = "update tb_Recive_Detail set Prd_Qty_After=@Prd_Qty_After where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -377,7 +377,7 @@ Partial Public Class frm_New_Recive_Prd
 
         Try
             Sql = "delete from tb_Recive_Detail where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -398,7 +398,7 @@ Partial Public Class frm_New_Recive_Prd
         Cursor.Current = Cursors.WaitCursor
         Try
             Sql = "delete from tb_Recive where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

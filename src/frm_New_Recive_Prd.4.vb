@@ -16,7 +16,7 @@ Partial Public Class frm_New_Recive_Prd
             ' The update adds to the current stock rather than replacing it, so running this twice
             ' for one receipt counts the goods twice.
             Sql = "update tb_product set Prd_Qty+=@Prd_Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, cn)
             Else
                 cmd = New SqlCommand(Sql, cn2)
@@ -58,7 +58,7 @@ Partial Public Class frm_New_Recive_Prd
                     ' of 12 and 3 received, 36 is added to the linked product.
                     Dim total_link As Double = Unit * prdQtyNew ' รวม
                     Sql = "update tb_product set Prd_Qty+=@Prd_Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-                    If My.Settings.Swicht_ConnectionString_POS = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, cn)
                     Else
                         cmd = New SqlCommand(Sql, cn2)
@@ -97,7 +97,7 @@ Partial Public Class frm_New_Recive_Prd
                     ' The first pass puts each serial into the product serial list with status
                     ' 'RECIVE'.
                     Sql = "insert into tb_Product_Serieal (Prd_ID,prd_Name,Prd_SN,Prd_SN_Status,Shop_ID) values (@Prd_ID,@prd_Name,@Prd_SN,'RECIVE',@Shop_ID)"
-                    If My.Settings.Swicht_ConnectionString_POS = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, cn)
                     Else
                         cmd = New SqlCommand(Sql, cn2)
@@ -133,7 +133,7 @@ Partial Public Class frm_New_Recive_Prd
                     Dim FT_Date As String = M_gn.GetdateStart(DateTimePicker1.Value)
                     Dim ShopID As String = Frm_main.StatusLbl_Shop_ID.Text
                     Sql = "insert into tb_Recive_Prd_Serieal (Rcv_ID,Prd_ID,prd_Name,Prd_SN,FT_Date,Shop_ID) values (@Rcv_ID,@Prd_ID,@prd_Name,@Prd_SN,@FT_Date,@Shop_ID)"
-                    If My.Settings.Swicht_ConnectionString_POS = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, cn)
                     Else
                         cmd = New SqlCommand(Sql, cn2)
@@ -157,7 +157,7 @@ Partial Public Class frm_New_Recive_Prd
             ' This must run after both serial passes, because both of them read the staging rows
             ' it removes.
             Sql = "delete from tb_Recive_Prd_SN where Shop_ID=@Shop_ID AND Rcv_ID=@Rcv_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, cn)
             Else
                 cmd = New SqlCommand(Sql, cn2)
@@ -175,7 +175,7 @@ Partial Public Class frm_New_Recive_Prd
         Dim c As SqlCommand
         ' As everywhere in this form, the connection is cn when the setting is empty and cn2
         ' otherwise.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             c = New SqlCommand(sqlText, cn)
         Else
             c = New SqlCommand(sqlText, cn2)
@@ -197,7 +197,7 @@ Partial Public Class frm_New_Recive_Prd
         For i = 0 To (ListView1.Items.Count - 1)
             connect()
             Sql = "update tb_product set Prd_Cos=@Prd_Cos where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, cn)
             Else
                 cmd = New SqlCommand(Sql, cn2)
@@ -216,7 +216,7 @@ Partial Public Class frm_New_Recive_Prd
         For i2 = 0 To (ListView1.Items.Count - 1)
             connect()
             Sql = "update tb_product set Prd_CosAVG=@Prd_CosAVG where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, cn)
             Else
                 cmd = New SqlCommand(Sql, cn2)
@@ -240,7 +240,7 @@ Partial Public Class frm_New_Recive_Prd
         For i = 0 To (ListView1.Items.Count - 1)
             connect()
             Sql = "update tb_product set Prd_Sale=@Prd_Sale where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, cn)
             Else
                 cmd = New SqlCommand(Sql, cn2)

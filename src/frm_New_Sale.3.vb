@@ -13,7 +13,7 @@ Partial Public Class frm_New_Sale
         ' This creates an empty placeholder bill: status NEW, customer "0" and "-", zero quantity
         ' and money, and "NO" in the unset date fields.
         Sql = "insert into tb_Sale values(@SA_Date,@FT_Date,@SA_ID,@Cus_ID,@Cus_Name,@SA_Qty,@SA_Total_Sale,@SA_Discount,@SA_Total_SaleNex,@SA_Total_Cos,@SA_Status,@SA_Recive_Money,@SA_Rv_Credit_Money,@SA_Ton_Money,@Vat_Persen,@Cus_Credit,@Cus_Tax_ID,@PO_Number,@Delivery_Date,@Taxinvoice_Date,@Receipet_Date,@SA_Discou_Bill,@PO_Date_RV,@User_Name,@PC_name,@SA_Remark,@Shop_ID,@SA_Pay_Date,@E_Point,@U_Point,@Time_Date,@S_Ex_vat,@S_vat,@persen_profit)"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -84,7 +84,7 @@ Partial Public Class frm_New_Sale
         End Try
         ' Positional VALUES again, so the parameters must match tb_Delivery_Note's column order.
         Sql = "insert into tb_Delivery_Note values(@SA_Date,@FT_Date,@SA_ID,@Cus_ID,@Cus_Name,@SA_Qty,@SA_Total_Sale,@SA_Discount,@SA_Total_SaleNex,@SA_Total_Cos,@SA_Status,@Cus_Credit,@Cus_Tax_ID,@SA_Discou_Bill,@SA_Recive_Money,@SA_Rv_Credit_Money,@SA_Ton_Money,@Vat_Persen,@SA_Remark,@Shop_ID)"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -249,7 +249,7 @@ Partial Public Class frm_New_Sale
             For cou As Integer = 0 To ListView5_SN.Items.Count - 1
                 '// Update Tb_Product_serial
                 Sql = "Update tb_Product_Serieal Set Prd_SN_Status=@Prd_SN_Status where Prd_SN=@Prd_SN"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -357,7 +357,7 @@ Partial Public Class frm_New_Sale
     ''' </summary>
     Private Function New_Param_Command(query As String, args() As SqlParameter) As SqlCommand
         Dim c As SqlCommand
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             c = New SqlCommand(query, Cn)
         Else
             c = New SqlCommand(query, Cn2)

@@ -319,7 +319,7 @@ Partial Public Class frm_New_Sale
         Sql = "Update tb_Sale Set FT_Date=@FT_Date,Receipet_Date=@Receipet_Date,SA_Status=@SA_Status,Time_Date=@Time_Date,User_Name=@User_Name where Shop_ID=@Shop_ID AND SA_ID=@SA_ID"
         ' An empty switch setting selects Cn, and anything else selects Cn2. The chosen connection
         ' must already be open, because ExecuteNonQuery does not open it.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
 
         Else
@@ -354,7 +354,7 @@ Partial Public Class frm_New_Sale
     Friend Sub Update_tb_Sale_Status_TAXINVOICE_RECEIPET()
 
         Sql = "Update tb_Sale Set Taxinvoice_Date=@Taxinvoice_Date, SA_Status=@SA_Status,Time_Date=@Time_Date,User_Name=@User_Name where Shop_ID=@Shop_ID AND SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
 
         Else
@@ -383,7 +383,7 @@ Partial Public Class frm_New_Sale
     Friend Sub Update_tb_Sale_Status_TAXINVOICE_DELIVERY()
 
         Sql = "Update tb_Sale Set Taxinvoice_Date=@Taxinvoice_Date, SA_Status=@SA_Status,Time_Date=@Time_Date,User_Name=@User_Name where Shop_ID=@Shop_ID AND SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
 
         Else
@@ -412,7 +412,7 @@ Partial Public Class frm_New_Sale
     Friend Sub Update_tb_Sale_Status_DELIVERY()
 
         Sql = "Update tb_Sale Set Delivery_Date=@Delivery_Date,SA_Status=@SA_Status,PO_Number=@PO_Number,PO_Date_RV=@PO_Date_RV,Time_Date=@Time_Date,SA_Pay_Date=@SA_Pay_Date,User_Name=@User_Name where Shop_ID=@Shop_ID AND SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
 
         Else

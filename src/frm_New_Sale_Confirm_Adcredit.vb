@@ -57,7 +57,7 @@ Public Class frm_New_Sale_Confirm_Adcredit
         connect()
         Sql = "update tb_Customer Set Cus_Mouney=@Cus_Mouney where Cus_ID=@Cus_ID"
         ' An empty setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -92,7 +92,7 @@ Public Class frm_New_Sale_Confirm_Adcredit
         Dim Mouney_New As Double = Mouney_ol + Mouney_add
         '--------------5.เอาบวกแล้ว--->Update_Cus_Credit
         Sql = "update tb_Customer set Cus_Mouney=@Cus_Mouney where Cus_ID=@Cus_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -91,7 +91,7 @@ Public Class frm_New_Sale_Payment
         Dim DueDay As Integer = Combo_Due_Day.Text
 
         M_cn.Sql = "Update tb_Sale Set SA_Pay_Date=@SA_Pay_Date where SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -112,7 +112,7 @@ Public Class frm_New_Sale_Payment
 
             ' The transaction must use the same connection as the update above, chosen by the same
             ' setting.
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 tran = M_cn.Cn.BeginTransaction()
                 M_cn.cmd = New SqlCommand()
                 M_cn.cmd.Connection = M_cn.Cn

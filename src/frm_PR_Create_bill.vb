@@ -337,7 +337,7 @@ Public Class frm_PR_Create_bill
     Private Function IsDuplicateBillNumber(billNumber As String) As Boolean
         Call connect()
         Sql = "SELECT COUNT(*) FROM tbl_PR_Header WHERE pr_number=@pr_number"
-        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("@pr_number", billNumber)
         Return cmd.ExecuteScalar() > 0
@@ -470,7 +470,7 @@ Public Class frm_PR_Create_bill
         SELECT SCOPE_IDENTITY();"
         ' An empty connection-string setting selects Cn; any other value selects Cn2. The same
         ' choice is repeated for every command in this form.
-        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
 
         cmd.Parameters.Clear()
 
@@ -538,7 +538,7 @@ Public Class frm_PR_Create_bill
             pr_updated_at=CURRENT_TIMESTAMP
             WHERE pr_id=@pr_id"
 
-        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+        cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
         cmd.Parameters.Clear()
 
         cmd.Parameters.AddWithValue("@pr_id", header_id)
@@ -629,7 +629,7 @@ Public Class frm_PR_Create_bill
                         @unit_service_cost,
                         @remark
                     )"
-                    cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+                    cmd = New SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@category_id", category_id)
                     cmd.Parameters.AddWithValue("@pr_id", pr_id)

@@ -109,7 +109,7 @@ Public Class frm_Post_To_Customer
         Dim reportSource As New Telerik.Reporting.SqlDataSource
 
         'ดืง Data ใส่ ใบเสร็จ
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             reportSource.ConnectionString = Cn_Report
             reportSource.SelectCommand = pCmd_P_ImageShop_A4
         Else

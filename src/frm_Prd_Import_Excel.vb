@@ -112,7 +112,7 @@ Public Class frm_Prd_Import_Excel
 
                         M_cd.connect()
                         M_cd.Sql = "insert into TB_Product (Line_ID,P_ID,P_Name,P_Detail,P_GrName,P_Unit,P_Bran,P_ON_OFF,P_Qty,P_Qty_Min,P_PriceC,P_Type,P_PriceS,P_PriceS2,P_W_Day) values(@Line_ID,@P_ID,@P_Name,@P_Detail,@P_GrName,@P_Unit,@P_Bran,@P_ON_OFF,@P_Qty,@P_Qty_Min,@P_PriceC,@P_Type,@P_PriceS,@P_PriceS2,@P_W_Day)"
-                        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

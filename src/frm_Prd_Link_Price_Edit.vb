@@ -123,7 +123,7 @@ Public Class frm_Prd_Link_Price_Edit
     ''' </summary>
     Private Function Select_Table(ByVal ParamArray params() As System.Data.SqlClient.SqlParameter) As DataTable
         Dim command As System.Data.SqlClient.SqlCommand
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New System.Data.SqlClient.SqlCommand(Sql, Cn)
         Else
             command = New System.Data.SqlClient.SqlCommand(Sql, Cn2)
@@ -191,7 +191,7 @@ Public Class frm_Prd_Link_Price_Edit
             Dim Use_Cos As Double = CDbl(ListView1.Items(i).SubItems(10).Text)
             '' update Prd_Cos
             Sql = "update tb_product set Prd_Cos=@Prd_Cos where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn2)
@@ -222,7 +222,7 @@ Public Class frm_Prd_Link_Price_Edit
 
             '' update Prd_CosAVG
             Sql = "update tb_product set Prd_CosAVG=@Prd_CosAVG where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn2)
@@ -248,7 +248,7 @@ Public Class frm_Prd_Link_Price_Edit
 
             '' update Prd_Sale
             Sql = "update tb_product set Prd_Sale=@Prd_Sale where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn2)

@@ -43,7 +43,7 @@ Public Class frm_Prd_Unit
             ' No column list is given, so tb_Unit must take a whole row from this one value.
             Sql = "insert into tb_Unit values(@Unit)"
             ' An empty setting uses Cn; any other value uses Cn2.
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, module_database.Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, module_database.Cn2)
@@ -100,7 +100,7 @@ Public Class frm_Prd_Unit
         End If
         module_database.connect()
         Sql = ("Update tb_Unit Set Unit=@Unit where LineID=@ID")
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, module_database.Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, module_database.Cn2)

@@ -107,7 +107,7 @@ Partial Public Class frm_Product
         Sql = "Update tb_Product_Serieal Set Prd_SN_Status=@Prd_SN_Status where Prd_SN=@Prd_SN"
 
         ' An empty setting selects Cn, and any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -137,7 +137,7 @@ Partial Public Class frm_Product
 
         Sql = "Update tb_Product_Serieal Set Prd_SN_Status=@Prd_SN_Status where Prd_SN=@Prd_SN"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

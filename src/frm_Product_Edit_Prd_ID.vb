@@ -164,7 +164,7 @@ Public Class frm_Product_Edit_Prd_ID
     End Sub
 
     Private Function GetActiveConnection() As SqlConnection
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return Cn
         End If
 

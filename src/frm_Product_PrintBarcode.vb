@@ -44,7 +44,7 @@ Public Class frm_Product_PrintBarcode
             dataSource.Parameters.Add("@Prd_ID", DbType.String, Txt_Prd_ID.Text)
             ' An empty setting selects Cn_Report, and any other value selects Cn_Report2. The SQL
             ' text is the same either way.
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -86,7 +86,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@Prd_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -125,7 +125,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@Prd_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -167,7 +167,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@Prd_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -261,7 +261,7 @@ Public Class frm_Product_PrintBarcode
             Dim report As New Report_Barcode_Code128_A4_Cus()
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Cus_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -287,7 +287,7 @@ Public Class frm_Product_PrintBarcode
             Dim report As New Report_Barcode_Code128_A4_3Cus()
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Cus_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -314,7 +314,7 @@ Public Class frm_Product_PrintBarcode
             Dim report As New Report_Barcode_Code128_A4_Cus()
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Cus_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -344,7 +344,7 @@ Public Class frm_Product_PrintBarcode
             Dim report As New Report_Barcode_Code128_A4_Cus()
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Cus_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -389,7 +389,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@PK_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -428,7 +428,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@PK_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -466,7 +466,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@PK_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else
@@ -507,7 +507,7 @@ Public Class frm_Product_PrintBarcode
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
             dataSource.Parameters.Add("@PK_ID", DbType.String, Txt_Prd_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 dataSource.ConnectionString = Cn_Report
                 dataSource.SelectCommand = sql
             Else

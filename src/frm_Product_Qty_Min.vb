@@ -178,7 +178,7 @@ Public Class frm_Product_Qty_Min
             ' DataSource ของ Report
             Dim sqlDataSource = New Telerik.Reporting.SqlDataSource()
 
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource.ConnectionString = Cn_Report
                 sqlDataSource.SelectCommand = Sql
             Else

@@ -21,7 +21,7 @@ Public Class frm_Product_Qty_Min_Cange
     Dim Qty As Double
     Private Sub frm_Storage_Tranfer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
-        Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.StatusLbl_Username.Text, "'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.Lbl_Username.Text, "'", "''") & "'"
         Dim tb_Swicht As DataTable = cmd_excuteTeDataTable()
         ' Assumes the logged-in username has a row in tb_User_Account; only the first matching row
         ' is read.
@@ -130,9 +130,9 @@ Public Class frm_Product_Qty_Min_Cange
                 Next
                 ' Sums are taken before the summary row is appended, so the totals never include
                 ' themselves.
-                Sum_Column0 = M_gn.Sum_Column_DataGridView(DataGridView1, 3)
-                Sum_Column1 = M_gn.Sum_Column_DataGridView(DataGridView1, 4)
-                Sum_Column2 = M_gn.Sum_Column_DataGridView(DataGridView1, 5)
+                Sum_Column0 = M_listview.Sum_Column_DataGridView(DataGridView1, 3)
+                Sum_Column1 = M_listview.Sum_Column_DataGridView(DataGridView1, 4)
+                Sum_Column2 = M_listview.Sum_Column_DataGridView(DataGridView1, 5)
                 fmt = "###,###,##0.00"	'กำหนดรูปแบบสำหรับจัดรูปแบบตัวเลข
                 'ส่วนสรุปยอดหมวกหมู่
                 i2 = .Rows.Count
@@ -193,7 +193,7 @@ Public Class frm_Product_Qty_Min_Cange
                 End If
             Next
             ' The summary row is added after the sum, so it is not counted.
-            Dim Sum_Column0 As Double = M_gn.Sum_Column_DataGridView(DataGridView2, 6)
+            Dim Sum_Column0 As Double = M_listview.Sum_Column_DataGridView(DataGridView2, 6)
             Dim fmt As String = "###,###,##0.00"	'กำหนดรูปแบบสำหรับจัดรูปแบบตัวเลข
             'ส่วนสรุปยอดหมวกหมู่
             Dim i2 As Integer = .Rows.Count
@@ -233,7 +233,7 @@ Public Class frm_Product_Qty_Min_Cange
                     End If
                 End If
             Next
-            Dim Sum_Column0 As Double = M_gn.Sum_Column_DataGridView(DataGridView3, 6)
+            Dim Sum_Column0 As Double = M_listview.Sum_Column_DataGridView(DataGridView3, 6)
             Dim fmt As String = "###,###,##0.00"	'กำหนดรูปแบบสำหรับจัดรูปแบบตัวเลข
             'ส่วนสรุปยอดหมวกหมู่
             Dim i2 As Integer = .Rows.Count
@@ -295,7 +295,7 @@ Public Class frm_Product_Qty_Min_Cange
             Sql = "Update TB_In_Out_Sub Set P_Location=@P_Location Where RowsID='" & Replace(Rows_ID, "'", "''") & "'"
             ' An empty Swicht_ConnectionString_Stock setting selects Cn; any other value selects
             ' Cn2. The same rule is used in every update here.
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2) 'CONFIG แบบ ip & ping
@@ -325,7 +325,7 @@ Public Class frm_Product_Qty_Min_Cange
         ' Writes the receipt quantity of one line, which changes the product's received total and
         ' its balance.
         Sql = "Update TB_In_Out_Sub Set P_Qtyin=@P_Qtyin Where RowsID='" & Replace(Rows_ID, "'", "''") & "'"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2) 'CONFIG แบบ ip & ping
@@ -351,7 +351,7 @@ Public Class frm_Product_Qty_Min_Cange
         connect()
         ' Writes the issue quantity of one line, which changes the product's issued total.
         Sql = "Update TB_In_Out_Sub Set P_Qtyout=@P_Qtyout Where RowsID='" & Replace(Rows_ID, "'", "''") & "'"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2) 'CONFIG แบบ ip & ping
@@ -391,7 +391,7 @@ Public Class frm_Product_Qty_Min_Cange
         If tb.Rows.Count > 0 Then   'มีรหัสใหม่ในระบบ ให้ทำการบันทึก
             connect()
             Sql = "Update TB_In_Out_Sub Set P_Location=@P_Location Where RowsID='" & Replace(Rows_ID, "'", "''") & "'"
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2) 'CONFIG แบบ ip & ping

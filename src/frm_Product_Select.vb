@@ -34,7 +34,7 @@ Public Class frm_Product_Select
 
         ' Single quotes in the username are doubled to keep it inside the SQL literal. Only the
         ' first matching account row is read.
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim d As DataTable = M_cd.cmd_excuteTeDataTable()
         Chk_2 = d.Rows(0)("Chk_2").ToString
         Chk_15 = d.Rows(0)("Chk_15").ToString()
@@ -92,11 +92,8 @@ Public Class frm_Product_Select
     Private Sub Btn_Open_Click(sender As Object, e As EventArgs) Handles Btn_Open_adnew_Prd.Click
         With frm_Product_ad
             .Txt_Prd_ON_OFF.Text = "เปิดใช้งาน"
-            .Txt_Prd_Qty.Text = "0"
-            .Txt_Prd_Qty_Min.Text = "0"
             .Txt_Prd_Price_Cos.Text = "0.00"
             .Txt_Prd_Price_Cos.Enabled = True
-            .Txt_Prd_Qty.Enabled = False
             .Txt_Prd_ID.Enabled = True
             .genarate_ID_Auto()
             .Reset_Combobox()

@@ -31,7 +31,7 @@ Public Class frm_Product_Select_AdNew_Qty
 
         ' Chk_1 = "1" lets this user open the new-product form. Rows(0) expects a tb_User_Account
         ' row for the logged-in username.
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim DtPermission As DataTable = M_cd.cmd_excuteTeDataTable()
         If DtPermission.Rows(0).Item("Chk_1") = "1" Then
             Btn_Open_adnew_Prd.Enabled = True
@@ -116,13 +116,9 @@ Public Class frm_Product_Select_AdNew_Qty
         With frm_Product_ad
 
             .Txt_Prd_ON_OFF.Text = "เปิดใช้งาน"
-            .Txt_Stock_Type.Text = "สต็อกทั่วไป"
-            .Txt_Prd_Qty.Text = "0"
-            .Txt_Prd_Qty_Min.Text = "0"
             .Txt_Prd_Price_Cos.Text = "0.00"
 
             .Txt_Prd_Price_Cos.Enabled = True
-            .Txt_Prd_Qty.Enabled = False
             .Txt_Prd_ID.Enabled = True
 
             .genarate_ID_Auto()

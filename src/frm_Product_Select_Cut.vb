@@ -8,7 +8,7 @@ Public Class frm_Product_Select_Cut
 
         Me.Icon = My.Resources.Home_icon 'ตรงนี้ใส่โลโก้แทนได้ครับ ColorFBH5_modified
 
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
         ' Expects at least one account row for the logged-in username; with none, Rows(0) throws
         ' before the form shows. The grid stays empty until a search runs, since Load does not
@@ -180,11 +180,11 @@ Public Class frm_Product_Select_Cut
                     ' image, so one bad row does not stop the list.
                     Try
                         Dim Pic_Data As Byte() = Tb.Rows(j).Item("P_Pic")
-                        Dim PIC2 As Image = M_gn.ResizeImage(Image.FromStream(New MemoryStream(Pic_Data)), 50, 40)
+                        Dim PIC2 As Image = M_upload_image_videos.ResizeImage(Image.FromStream(New MemoryStream(Pic_Data)), 50, 40)
                         .Rows(j).Cells(3).Value = PIC2
                     Catch ex As Exception
                         Dim Pic_Default As Image = My.Resources.icon_nopicture
-                        Dim Pic_re As Image = M_gn.ResizeImage(Pic_Default, 50, 40)
+                        Dim Pic_re As Image = M_upload_image_videos.ResizeImage(Pic_Default, 50, 40)
                         .Rows(j).Cells(3).Value = Pic_re
                     End Try
 

@@ -9,7 +9,7 @@ Public Class frm_Product_Select_ad
         ' boxes then keep their text, so they still pass the numeric checks.
         Sql = "select Chk_7 from tb_User_Account where Username=@Username"
         cmd = CreateCommand()
-        cmd.Parameters.AddWithValue("@Username", Frm_main.StatusLbl_Username.Text)
+        cmd.Parameters.AddWithValue("@Username", Frm_main.Lbl_Username.Text)
         Dim Result As Object = cmd.ExecuteScalar()
         Dim CH As Double = If(Result Is Nothing OrElse IsDBNull(Result), 0, CDbl(Result))
         If CH = 0 Then
@@ -23,7 +23,7 @@ Public Class frm_Product_Select_ad
         ' Sql is a shared field, so it must be set before each call. An empty setting selects Cn
         ' and anything else selects Cn2.
         connect()
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return New SqlClient.SqlCommand(Sql, Cn)
         Else
             Return New SqlClient.SqlCommand(Sql, Cn2)
@@ -225,7 +225,7 @@ Public Class frm_Product_Select_ad
             ' The selling price is written after the list change in both modes. A zero-row result
             ' only shows an error, and the form still closes.
             Sql = "update tb_product set P_PriceS='" & CDbl(Txt_PriceS.Text) & "' Where P_id=@P_ID"
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -4,7 +4,7 @@ Public Class frm_Product_Select_ad_Cut
         Me.Size = New System.Drawing.Size(460, 550)
         Txt_Qty.Focus() : Txt_Qty.SelectAll()
 
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim DT2 As DataTable = M_cd.cmd_excuteTeDataTable()
         ' The price can be edited only when the account's Chk_10 is "1". Otherwise the price stays
         ' as it was filled in before the dialog opened.

@@ -49,7 +49,7 @@ Public Class frm_Product_Serial_Check
     ''' deactivated user is refused on the next query.
     ''' </summary>
     Private Function ReadAccess() As DataRow
-        Dim actor = Frm_main.StatusLbl_Username.Text.Trim
+        Dim actor = Frm_main.Lbl_Username.Text.Trim
         Dim access = M_Serial_Claim.ClaimQuery(
             "SELECT Shop_ID,Chk_12,Chk_15 FROM tb_User_Account WHERE Username=@actor AND Status=N'ทำงาน'", "@actor", actor)
         If access.Rows.Count <> 1 Then Throw New InvalidOperationException("ไม่พบสิทธิ์ผู้ใช้งาน กรุณาเข้าสู่ระบบใหม่")

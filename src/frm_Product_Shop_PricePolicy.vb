@@ -126,7 +126,7 @@ Public Class frm_Product_Shop_PricePolicy
         connect()
         Dim command As SqlCommand
         'เช็ค server เพื่อเลือก Connection
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New SqlCommand(Sql, Cn)
         Else
             command = New SqlCommand(Sql, Cn2)
@@ -385,7 +385,7 @@ Public Class frm_Product_Shop_PricePolicy
                    WHERE Shop_ID=@Shop_ID AND P_ID=@P_ID"
 
             'เช็ค server เพื่อเลือก Connection
-            If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -341,7 +341,7 @@ Public Class frm_Product_Stock
     Private Function New_Command(ByVal query As String) As SqlCommand
         ' An empty setting selects Cn, any other value selects Cn2. The rebalance update and the
         ' report source follow the same rule.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return New SqlCommand(query, Cn)
         Else
             Return New SqlCommand(query, Cn2)
@@ -693,7 +693,7 @@ Public Class frm_Product_Stock
                 ' Check_rows_SN_Link
                 If Is_Unlinked_Product(ID_STOCK_Current_NeedToChk) Then
                     sql = "update tb_product set Prd_Qty=@Prd_Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
-                    If My.Settings.Swicht_ConnectionString_POS = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(sql, Cn2)
@@ -751,7 +751,7 @@ Public Class frm_Product_Stock
 
         Dim Report As New Report_Stock_Qty
         Dim source As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             source.ConnectionString = Cn_Report
             source.SelectCommand = Report_Sql
         Else

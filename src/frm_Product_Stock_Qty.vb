@@ -26,7 +26,7 @@ Public Class frm_Product_Stock_Qty
 
         Me.Icon = My.Resources.Home_icon
         '               *** กำหนดสิทธิ์ในการใช้งาน Menu ***
-        M_cd.Sql = "select * from tb_User_Account where Username='" & SqlText(Frm_main.StatusLbl_Username.Text) & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & SqlText(Frm_main.Lbl_Username.Text) & "'"
         Dim dt_data As DataTable = M_cd.cmd_excuteTeDataTable ' Calling loading data
         ' The logged-in user must have a row in tb_User_Account, otherwise Rows(0) throws and the
         ' form does not load.
@@ -560,33 +560,10 @@ Public Class frm_Product_Stock_Qty
                 .Txt_Prd_Unit.Text = dt_detail.Rows(0).Item("P_Unit").ToString
                 .Txt_Prd_Bran.Text = dt_detail.Rows(0).Item("P_Bran").ToString
                 .Txt_Prd_ON_OFF.Text = dt_detail.Rows(0).Item("P_ON_OFF").ToString
-                .Txt_Prd_Qty.Text = CDbl(dt_detail.Rows(0).Item("P_Qty")).ToString("#,##0.00")
-                .Txt_Prd_Qty_Min.Text = dt_detail.Rows(0).Item("P_Qty_Min").ToString
 
-                ' The cost-hiding overlay is hidden only for users with Chk_15 set to "1".
-                If Chk_15 = "1" Then
-                    .Txt_Cost_Not_permiss.Visible = False
-                Else
-                    .Txt_Cost_Not_permiss.Visible = True
-                End If
                 .Txt_Prd_Price_Cos.Text = CDbl(dt_detail.Rows(0).Item("P_PriceC")).ToString("#,##0.00")
                 .Txt_Prd_Price_Sale.Text = CDbl(dt_detail.Rows(0).Item("P_PriceS")).ToString("#,##0.00")
-                .Txt_Prd_Price_Sale2.Text = CDbl(dt_detail.Rows(0).Item("P_PriceS2")).ToString("#,##0.00")
-                .Txt_Prd_Price_Sale_Low.Text = CDbl(dt_detail.Rows(0).Item("P_PriceSLow")).ToString("#,##0.00")
-                .Txt_Stock_Type.Text = dt_detail.Rows(0).Item("P_Type").ToString
-                .Txt_Waranty_Day.Text = CDbl(dt_detail.Rows(0).Item("P_W_Day")).ToString("#,##0")
 
-                ' The picture is cleared first so a product without a stored image does not show
-                ' the previous one. A null or unreadable image is swallowed below.
-                .PictureBox1.Image = Nothing
-                Try
-                    Dim Pic_byte As Byte() = CType(dt_detail.Rows(0).Item("P_Pic"), Byte())
-                    Dim pic_stream As New IO.MemoryStream(Pic_byte)
-                    .PictureBox1.Image = System.Drawing.Image.FromStream(pic_stream)
-                Catch ex As Exception
-
-                End Try
-                .Check_Open_Btn_Pic()
                 ' The product ID is locked because the dialog opens in edit mode for this ID.
                 .Txt_Prd_ID.Enabled = False
                 .btn_Save.Text = "แก้ไขข้อมูล"

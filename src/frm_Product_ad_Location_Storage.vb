@@ -95,7 +95,7 @@ Public Class frm_Product_ad_Location_Storage
     Private Function Location_Command(sql As String) As SqlClient.SqlCommand
         M_cd.connect()
         M_cd.Sql = sql
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -256,7 +256,7 @@ Public Class frm_Product_ad_Location_Storage
                 For Se As Double = 1 To ToInsert_Count_Boxnumber
                     M_cd.Sql = "insert into TB_Location_Store (PST1,PST2,PST3,PST4,PST5,PST6,PST7,PSTLimit,PrdN) values(@PST1,@PST2,@PST3,@PST4,@PST5,@PST6,@PST7,@PSTLimit,@PrdN)"
 
-                    If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -305,7 +305,7 @@ Public Class frm_Product_ad_Location_Storage
                 For Se As Integer = Old_number + 1 To ToInsert_Count_Boxnumber
                     M_cd.Sql = "insert into TB_Location_Store (PST1,PST2,PST3,PST4,PST5,PST6,PST7,PSTLimit,PrdN) values(@PST1,@PST2,@PST3,@PST4,@PST5,@PST6,@PST7,@PSTLimit,@PrdN)"
 
-                    If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -426,7 +426,7 @@ Public Class frm_Product_ad_Location_Storage
             ' PrdN is not part of this update, so an edit keeps the slot's existing PrdN.
             M_cd.Sql = "UPDATE TB_Location_Store SET PST1=@PST1,PST2=@PST2,PST3=@PST3,PST4=@PST4,PST5=@PST5,PST6=@PST6,PST7=@PST7,PSTLimit=@PSTLimit Where P_LT_ID=@P_LT_ID"
 
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

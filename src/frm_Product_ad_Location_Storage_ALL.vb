@@ -170,7 +170,7 @@ Public Class frm_Product_ad_Location_Storage_ALL
                         For j As Integer = 1 To Add_Count
                             Sql = "insert into TB_Location_Store (PST1,PST2,PST3,PST4,PST5,PST6,PST7,PSTLimit,PrdN) values(@PST1,@PST2,@PST3,@PST4,@PST5,@PST6,@PST7,@PSTLimit,@PrdN)"
                             ' An empty stock connection setting uses Cn, any other value uses Cn2.
-                            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                            If My.Settings.Swicht_ConnectionString_Control = "" Then
                                 cmd = New SqlClient.SqlCommand(Sql, Cn)
                             Else
                                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -209,7 +209,7 @@ Public Class frm_Product_ad_Location_Storage_ALL
                         For j As Integer = CountShelf + 1 To ForLoop
 
                             Sql = "insert into TB_Location_Store (PST1,PST2,PST3,PST4,PST5,PST6,PST7,PSTLimit,PrdN) values(@PST1,@PST2,@PST3,@PST4,@PST5,@PST6,@PST7,@PSTLimit,@PrdN)"
-                            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                            If My.Settings.Swicht_ConnectionString_Control = "" Then
                                 cmd = New SqlClient.SqlCommand(Sql, Cn)
                             Else
                                 cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -210,7 +210,7 @@ Public Class frm_ProgramSetting
                     M_cd.Sql = "insert into TB_Print_Bil_Remark (Type_Bil,Detail_Print) values(@Type_Bil,@Detail_Print)"
                     ' Cn is used when CN_Type is empty, otherwise Cn2. The same choice is repeated
                     ' for every direct command in this form.
-                    If My.Settings.CN_Type = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -240,7 +240,7 @@ Public Class frm_ProgramSetting
             For d As Integer = 0 To .Rows.Count - 1
                 If .Rows(d).Cells(2).Value <> "" Then
                     M_cd.Sql = "insert into TB_Print_Bil_Remark (Type_Bil,Detail_Print) values(@Type_Bil,@Detail_Print)"
-                    If My.Settings.CN_Type = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -268,7 +268,7 @@ Public Class frm_ProgramSetting
             For d As Integer = 0 To .Rows.Count - 1
                 If .Rows(d).Cells(2).Value <> "" Then
                     M_cd.Sql = "insert into TB_Print_Bil_RemarkEN (Type_Bil,Detail_Print) values(@Type_Bil,@Detail_Print)"
-                    If My.Settings.CN_Type = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -296,7 +296,7 @@ Public Class frm_ProgramSetting
             For d As Integer = 0 To .Rows.Count - 1
                 If .Rows(d).Cells(2).Value <> "" Then
                     M_cd.Sql = "insert into TB_Print_Bil_RemarkEN (Type_Bil,Detail_Print) values(@Type_Bil,@Detail_Print)"
-                    If My.Settings.CN_Type = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -315,7 +315,7 @@ Public Class frm_ProgramSetting
         ' table as a single settings row, and zero rows affected only happens when the table is
         ' empty.
         M_cd.Sql = "Update tb_Setting Set Pring_Bil_Remark=@Pring_Bil_Remark,InvoiceID=@InvoiceID"
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -358,7 +358,7 @@ Public Class frm_ProgramSetting
         End If
         M_cd.connect()
         M_cd.Sql = "select * from tb_User_Account where Username=@Username"
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

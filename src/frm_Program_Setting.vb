@@ -322,7 +322,7 @@ Public Class frm_Program_Setting
 
         connect()
         Sql = "update Tb_Program_Setting Set OD=@OD, RV=@RV, BL=@BL, IV=@IV, Vat_Ount=@Vat_Ount, Vat_Per=@Vat_Per, Non_T=@Non_T, Token=@Token, InvoiceID=@InvoiceID,Userid_line=@Userid_line Where Shop_ID=@Shop_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

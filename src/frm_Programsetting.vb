@@ -57,7 +57,7 @@ Public Class frm_Programsetting
                 default_vat_percent=@default_vat_percent,
                 pipe_allow_negative_stock=@pipe_allow_negative_stock,
                 pipe_allow_process_mismatch=@pipe_allow_process_mismatch"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -119,7 +119,7 @@ Public Class frm_Programsetting
 
         ' --- 1. Password Validation Logic ---
         M_cd.connect()
-        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If pwdCn.State <> ConnectionState.Open Then pwdCn.Open()
         Dim pwd As String
         Using pwdCmd As New SqlClient.SqlCommand("SELECT password FROM tbl_account WHERE Username=@Username", pwdCn)
@@ -277,7 +277,7 @@ Public Class frm_Programsetting
 
         ' --- 1. Password Validation Logic ---
         M_cd.connect()
-        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If pwdCn.State <> ConnectionState.Open Then pwdCn.Open()
         Dim pwd As String
         Using pwdCmd As New SqlClient.SqlCommand("SELECT password FROM tbl_account WHERE Username=@Username", pwdCn)
@@ -341,7 +341,7 @@ Public Class frm_Programsetting
 
         ' --- 1. Password Validation Logic ---
         M_cd.connect()
-        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If pwdCn.State <> ConnectionState.Open Then pwdCn.Open()
         Dim pwd As String
         Using pwdCmd As New SqlClient.SqlCommand("SELECT password FROM tbl_account WHERE Username=@Username", pwdCn)
@@ -428,7 +428,7 @@ Public Class frm_Programsetting
 
         Try
             M_cd.connect()
-            sqlCn = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            sqlCn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If sqlCn.State <> ConnectionState.Open Then sqlCn.Open()
             trans = sqlCn.BeginTransaction()
 
@@ -493,7 +493,7 @@ Public Class frm_Programsetting
 
         Try
             M_cd.connect()
-            sqlCn = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            sqlCn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If sqlCn.State <> ConnectionState.Open Then sqlCn.Open()
             trans = sqlCn.BeginTransaction()
 
@@ -567,7 +567,7 @@ Public Class frm_Programsetting
 
         Try
             M_cd.connect()
-            sqlCn = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+            sqlCn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
             If sqlCn.State <> ConnectionState.Open Then sqlCn.Open()
             trans = sqlCn.BeginTransaction()
 
@@ -620,7 +620,7 @@ Public Class frm_Programsetting
 
     Private Function ConfirmCurrentUserPassword() As Boolean
         M_cd.connect()
-        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2)
+        Dim pwdCn As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         If pwdCn.State <> ConnectionState.Open Then pwdCn.Open()
         Dim pwd As Object
         Using pwdCmd As New SqlClient.SqlCommand("SELECT password FROM tbl_account WHERE Username=@Username", pwdCn)

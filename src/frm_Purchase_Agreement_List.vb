@@ -33,9 +33,9 @@ Public Class frm_Purchase_Agreement_List
         ' Unlocked when the division is กรรมการบริหาร or the classification is หัวหน้าควบคุมงาน,
         ' or for ผู้จัดการ. Everyone else stays locked to their own name, so they only see their
         ' own agreements.
-        If Not (permiss.Division <> "กรรมการบริหาร" AndAlso permiss.Classified <> "หัวหน้าควบคุมงาน") Then
+        If Not (M_permiss.Division <> "กรรมการบริหาร" AndAlso M_permiss.Classified <> "หัวหน้าควบคุมงาน") Then
             Combo_EM_Name.Enabled = True
-        ElseIf permiss.Classified = "ผู้จัดการ" Then
+        ElseIf M_permiss.Classified = "ผู้จัดการ" Then
             Combo_EM_Name.Enabled = True
         Else
             Combo_EM_Name.Enabled = False
@@ -228,11 +228,11 @@ Public Class frm_Purchase_Agreement_List
         Left join TB_Home_Sale THS ON TP.Pu_ID=THS.S_Pu_ID
         where TP.Pu_ID='" & Replace(Pu_ID, "'", "''") & "'"
         Dim FS_Data As DataTable = cmd_excuteTeDataTable()
-        If permiss.HasPermission("chk_64") Then
+        If M_permiss.HasPermission("chk_64") Then
             Btn_Open_Edit.Enabled = True
             Btn_Open_Edit.Text = "2. แก้ไขใบสัญญา"
         End If
-        If permiss.HasPermission("chk_65") Then
+        If M_permiss.HasPermission("chk_65") Then
             Btn_Delete.Enabled = True
             Btn_Delete.Text = "3. ลบ/ยกเลิกใบสัญญา"
         End If

@@ -49,7 +49,7 @@ Public Class frm_Receipt_List
         '=Query ข้อมูลจากฐานข้อมูล=
         Dim dt As DataTable
         sql = "select * from tb_User_Account where Username=@Username"
-        dt = GetDataTable(sql, New SqlClient.SqlParameter("@Username", Frm_main.StatusLbl_Username.Text))
+        dt = GetDataTable(sql, New SqlClient.SqlParameter("@Username", Frm_main.Lbl_Username.Text))
         ' The logged-in username must exist in tb_User_Account, otherwise Rows(0) throws during
         ' Load. Chk_5 = "1" is what enables receipt deletion.
         Chk_5 = dt.Rows(0)("Chk_5").ToString()
@@ -217,7 +217,7 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         Dim command As SqlClient.SqlCommand
         ' An empty setting selects cn, anything else selects cn2. The delete handler makes the
         ' same choice.
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New SqlClient.SqlCommand(query, cn)
         Else
             command = New SqlClient.SqlCommand(query, cn2)
@@ -380,7 +380,7 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
 
         '=อัพเดต TB_Out กลับเป็นใบแจ้งหนี้=
         sql = "update TB_Out set Bil_Status=@Bil_Status Where Bil_ID=@Bil_ID"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(sql, cn)
         Else
             cmd = New SqlClient.SqlCommand(sql, cn2)
@@ -393,7 +393,7 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         Else
             '=เขียน SQL ลบข้อมูล ใบเสร็จ  Table TB_Receipt ตาม Receipt_id=
             sql = "delete from TB_Receipt where Re_id = @Re_id"
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(sql, cn)
             Else
                 cmd = New SqlClient.SqlCommand(sql, cn2)

@@ -17,7 +17,7 @@ Public Class frm_Recive_Detail
         Txt_Shop_Name.Text = dt_shop.Rows(0)("shop_Name").ToString
         Search_Data() '--- ค้นหาข้อมูล
 
-        Sql = "select * from tb_User_Account where Username='" & Sql_Text(Frm_main.StatusLbl_Username.Text) & "'"
+        Sql = "select * from tb_User_Account where Username='" & Sql_Text(Frm_main.Lbl_Username.Text) & "'"
         Dim dt99 As DataTable = cmd_excuteTeDataTable()
         ' Rows(0) expects the logged-in username to exist. Only Chk_12 = "1" lets the user pick
         ' another shop.

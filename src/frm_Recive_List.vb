@@ -55,7 +55,7 @@ Public Class frm_Recive_List
             ' from the main form's status bar.
             .DateTimePicker1.Value = Today
             .genarate_ID_Auto()
-            .Txt_EM_Name.Text = Frm_main.StatusLabel_Full_Name.Text
+            .Txt_EM_Name.Text = Frm_main.Lbl_User_Ful_Name.Text
             .btn_Save.Text = "บันทึกข้อมูล"
             .btn_Save.ForeColor = Color.Blue
             'แสดงฟอร์ม
@@ -207,7 +207,7 @@ Public Class frm_Recive_List
         Dim cmd As SqlClient.SqlCommand
         ' An empty Swicht_ConnectionString_Stock selects Cn, and any other value selects Cn2. The
         ' revert and print code use the same rule.
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(sql, M_cd.Cn)
         Else
             cmd = New SqlClient.SqlCommand(sql, M_cd.Cn2)
@@ -448,7 +448,7 @@ Public Class frm_Recive_List
             Btn_Print.Enabled = True
             'เช็คสิทธ์ว่าให้ return บิลได้ไหม
             M_cd.Sql = "select Chk_5 from tb_User_Account where Username=@Username"
-            Dim chack As Double = Query_Scalar(M_cd.Sql, New SqlClient.SqlParameter("@Username", SqlDbType.NVarChar) With {.Value = Frm_main.StatusLbl_Username.Text})
+            Dim chack As Double = Query_Scalar(M_cd.Sql, New SqlClient.SqlParameter("@Username", SqlDbType.NVarChar) With {.Value = Frm_main.Lbl_Username.Text})
             ' Reverting requires Chk_5 = 1. Query_Scalar returns 0 for an unknown user or a NULL
             ' value, which disables the item.
             If chack = 1 Then
@@ -486,7 +486,7 @@ Public Class frm_Recive_List
             ' stay in place, and neither status is changed.
             For Row = 0 To Dt.Rows.Count - 1
                 M_cd.Sql = "update tb_product set P_Qty-=@P_Qtyin Where P_id=@P_ID"
-                If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -503,7 +503,7 @@ Public Class frm_Recive_List
             ' The header becomes NEW only after the first two steps have succeeded.
             M_cd.connect()
             M_cd.Sql = "update TB_In_Out_Sub set P_Status='NEW' Where Bil_ID=@Bil_ID"
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -518,7 +518,7 @@ Public Class frm_Recive_List
 
             M_cd.connect()
             M_cd.Sql = "update TB_In set Bil_Status='NEW' Where Bil_ID=@Bil_ID"
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -550,7 +550,7 @@ Public Class frm_Recive_List
             MyReportSource = New Telerik.Reporting.SqlDataSource
 
             ' เชื่อมข้อมูลจาก View
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 MyReportSource.ConnectionString = M_cdreport.Cn_Report
                 MyReportSource.SelectCommand = M_cd.Sql
             Else
@@ -571,7 +571,7 @@ Public Class frm_Recive_List
             Report.Txt_T_Price3.Visible = False
 
             M_cd.Sql = "select Chk_7 from tb_User_Account where Username=@Username"
-            Dim chack As Double = Query_Scalar(M_cd.Sql, New SqlClient.SqlParameter("@Username", SqlDbType.NVarChar) With {.Value = Frm_main.StatusLbl_Username.Text})
+            Dim chack As Double = Query_Scalar(M_cd.Sql, New SqlClient.SqlParameter("@Username", SqlDbType.NVarChar) With {.Value = Frm_main.Lbl_Username.Text})
             ' When Chk_7 is 0, which includes an unknown user or NULL, all price fields on the
             ' report show "-".
             If chack = 0 Then

@@ -165,7 +165,7 @@ Public Class frm_Recive_Prd_List
 
                 ' An empty setting selects Cn_Report, anything else Cn_Report2. The SQL is the
                 ' same either way.
-                If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     dt.ConnectionString = M_cdreport.Cn_Report
                     dt.SelectCommand = M_cd.Sql
                 Else
@@ -187,7 +187,7 @@ Public Class frm_Recive_Prd_List
 
                 ' M_cd.Sql is reused here. The report already holds the bill query in
                 ' SelectCommand, so this must stay after that assignment.
-                M_cd.Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+                M_cd.Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
                 Dim _Chk_7 As Double = M_cd.cmd_excuteScalar
                 ' A Chk_7 of zero means the user may not see prices. Every price field on the
                 ' report is replaced with "-".

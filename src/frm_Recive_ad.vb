@@ -27,7 +27,7 @@ Public Class frm_Recive_ad
         Sql = "select Distinct Bil_EM_Name from TB_In Order by Bil_EM_Name ASC"
         cmd_excuteComboBoxAndListBox(Txt_EM_Name)
         ' The issuer defaults to the logged-in user's full name shown on the main form.
-        Txt_EM_Name.Text = Frm_main.StatusLbl_Fullname.Text
+        Txt_EM_Name.Text = Frm_main.Lbl_User_Ful_Name.Text
         Sql = "select Distinct Bil_Remark from TB_In Order by Bil_Remark ASC"
         cmd_excuteComboBoxAndListBox(Txt_Remark)
 
@@ -528,7 +528,7 @@ Public Class frm_Recive_ad
         ' Reapplies slot highlighting whenever totals change. Also hides the price total and price
         ' columns 9 and 10 when the user's Chk_7 is 0.
         Check_Qty_Balanch()
-        Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim c7 As Double = cmd_excuteScalar
         If c7 = 0 Then
             Lbl_Total_Price.Visible = False
@@ -710,7 +710,7 @@ Public Class frm_Recive_ad
                 ' Every command and the report pick the connection the same way: an empty
                 ' Swicht_ConnectionString_Stock uses Cn, anything else uses Cn2. Keep all branches
                 ' in step.
-                If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+                If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -738,7 +738,7 @@ Public Class frm_Recive_ad
                 ' Adds the received quantity to the product's stock and overwrites the product's
                 ' price with this row's unit price.
                 Sql = "update tb_product set P_Qty+=@P_Qty , P_Price=@P_Price Where P_id=@P_id"
-                If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+                If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -756,7 +756,7 @@ Public Class frm_Recive_ad
                 Try
                     connect()
                     Sql = "update TB_Location_Store set PrdN=@PrdN Where P_LT_ID=@P_LT_ID"
-                    If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+                    If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -782,7 +782,7 @@ Public Class frm_Recive_ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "insert into TB_In (Line_ID,Bil_ID,Bil_date,Bil_DL_ID,Bil_EM_Name,Bil_Qty,Bil_Price,Bil_Remark,Bil_Status,Bil_NumRef,Shop_ID) values(@Line_ID,@Bil_ID,@Bil_date,@Bil_DL_ID,@Bil_EM_Name,@Bil_Qty,@Bil_Price,@Bil_Remark,@Bil_Status,@Bil_NumRef,@Shop_ID)"
-        If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+        If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -798,7 +798,7 @@ Public Class frm_Recive_ad
         cmd.Parameters.AddWithValue("Bil_Remark", Txt_Remark.Text)
         cmd.Parameters.AddWithValue("Bil_Status", "รับเข้า")
         cmd.Parameters.AddWithValue("Bil_NumRef", Txt_Number_Reference.Text)
-        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_ShopID.Text)
+        cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
 
         ' Print and reset happen only when the header row was inserted. On failure the form keeps
         ' its data so the user can retry.
@@ -819,7 +819,7 @@ Public Class frm_Recive_ad
         connect()
         ' Rows are matched by Line_ID. Shop_ID and Line_ID are not changed by an edit.
         Sql = "Update TB_In Set Bil_ID=@Bil_ID,Bil_date=@Bil_date,Bil_DL_ID=@Bil_DL_ID,Bil_EM_Name=@Bil_EM_Name,Bil_Qty=@Bil_Qty,Bil_Price=@Bil_Price,Bil_Remark=@Bil_Remark,Bil_Status=@Bil_Status,Bil_NumRef=@Bil_NumRef Where Line_ID=@Line_ID"
-        If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+        If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -870,7 +870,7 @@ Public Class frm_Recive_ad
             Dim report As New Report_Print_Preview_Bil
 
             Dim sqlDS As New Telerik.Reporting.SqlDataSource
-            If My.MySettings.Default.Swicht_ConnectionString_Stock = "" Then
+            If My.MySettings.Default.Swicht_ConnectionString_Control = "" Then
                 sqlDS.ConnectionString = Cn_Report
                 sqlDS.SelectCommand = Sql
             Else
@@ -887,7 +887,7 @@ Public Class frm_Recive_ad
             report.Txt_T1.Visible = False
             report.Txt_T_Price3.Visible = False
 
-            Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+            Sql = "select Chk_7 from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
             Dim c7 As Double = cmd_excuteScalar()
             ' Users with Chk_7 = 0 get "-" in every price field of the printout, matching the
             ' hidden price columns on screen.

@@ -68,7 +68,7 @@ Public Class frm_Reduction
             M_cd.connect()
             M_cd.Sql = "insert into tb_Reduction (Shop_ID,Bil_ID,Bil_ID_Re,Re_Date,Re_Level_id,Re_Price_befor,Re_Price_after,Re_Remark,Re_EM_Name,Re_Price_after_ad) values(@Shop_ID,@Bil_ID,@Bil_ID_Re,@Re_Date,@Re_Level_id,@Re_Price_befor,@Re_Price_after,@Re_Remark,@Re_EM_Name,@Re_Price_after_ad)"
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -105,7 +105,7 @@ Public Class frm_Reduction
 
             M_cd.Sql = "Update tb_Reduction Set Re_Date=@Re_Date,Re_Price_befor=@Re_Price_befor,Re_Price_after=@Re_Price_after,Re_Remark=@Re_Remark,Re_EM_Name=@Re_EM_Name,Re_Price_after_ad=@Re_Price_after_ad Where Shop_ID=@Shop_ID AND Bil_ID_Re=@Bil_ID_Re"
 
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -143,7 +143,7 @@ Public Class frm_Reduction
                 M_cd.connect()
                 M_cd.Sql = "Update tb_Jumnum_Sub SET Prd_Price=@Prd_Price Where Shop_ID=@Shop_ID AND Bil_ID=@Bil_ID AND Status=@Status"
 
-                If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -195,7 +195,7 @@ Public Class frm_Reduction
                 M_cd.connect()
                 M_cd.Sql = "Update tb_Jumnum_Sub SET Prd_Price=@Prd_Price Where Shop_ID=@Shop_ID AND Bil_ID=@Bil_ID AND Level_ID=@Level_ID"
 
-                If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

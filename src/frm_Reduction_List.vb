@@ -170,7 +170,7 @@ WHERE T2.Bil_ID_Re = '" & Bil_ID & "'
 
             ' ===== DB =====
             Dim sqlDS As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDS.ConnectionString = M_cd.Cn_Report
             Else
                 sqlDS.ConnectionString = M_cd.Cn_Report2
@@ -273,7 +273,7 @@ WHERE T2.Bil_ID_Re = '" & Bil_ID & "'
                 M_cd.Sql = "Update tb_Jumnum_Sub Set Prd_Price=@Prd_Price Where Shop_ID=@Shop_ID And Bil_ID=@Bil_ID And Level_ID=@Level_ID"
                 ' This uses the same connection switch as the report data source, so the update
                 ' goes to the database the list was read from.
-                If My.Settings.Swicht_ConnectionString_Jumnum = "" Then M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn) Else M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
+                If My.Settings.Swicht_ConnectionString_Control = "" Then M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn) Else M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                 With M_cd.cmd
                     .Parameters.Clear()
                     .Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
@@ -301,7 +301,7 @@ WHERE T2.Bil_ID_Re = '" & Bil_ID & "'
 
             ' The contract list screen is refreshed only while it is visible, so that its balances
             ' reflect the restored principal.
-            If Frm_main.Ad_New_Jumnum.Visible = True Then Frm_main.Ad_New_Jumnum.Reset_Listview()
+            If Ad_New_Jumnum.Visible = True Then Ad_New_Jumnum.Reset_Listview()
             M_cd.msg_ok(" ลบข้อมูล สำเร็จ", "สำเร็จ")
         End If
     End Sub

@@ -54,7 +54,7 @@ Public Class frm_Register2
                 zform.Txt_Detail.Text = rdata(0)("PJ_detail")
             End If
             zform.ListView1.Items.Clear()
-            For Each data In rdata
+            For Each data As Dictionary(Of String, String) In rdata
                 ' The first column is a 1-based running number, which works because the list was
                 ' cleared just above. A missing Detail or Remark becomes an empty string.
                 Dim newItem As New ListViewItem({zform.ListView1.Items.Count + 1, If(data.ContainsKey("Detail"), data("Detail"), ""), If(data.ContainsKey("Remark"), data("Remark"), "")})
@@ -131,7 +131,7 @@ Public Class frm_Register2
         End If
 
         ' Txt_LineID is sent without any check and may be empty.
-        If IsValidPhoneNumber(Me.Txt_Phone.Text) = False Then
+        If ValidPhoneNumber(Me.Txt_Phone.Text) = False Then
             msg_confirm("กรุณาระบุเบอร์โทรให้ถูกต้อง !", "แจ้งเตือน")
             Exit Sub
         End If
@@ -186,7 +186,7 @@ Public Class frm_Register2
             msg_confirm("กรุณาระบุชื่อผู้ใช้งาน !", "แจ้งเตือน")
             Exit Sub
         End If
-        If IsValidPhoneNumber(Me.Txt_Phone.Text) = False Then
+        If ValidPhoneNumber(Me.Txt_Phone.Text) = False Then
             msg_confirm("กรุณาระบุเบอร์โทรให้ถูกต้อง !", "แจ้งเตือน")
             Exit Sub
         End If

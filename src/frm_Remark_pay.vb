@@ -10,7 +10,7 @@ Public Class frm_Remark_pay
             sql = "Update tb_Jumnum_Sub Set Remark_pay=@Remark_pay, DateTime_at=getdate() Where Bil_ID=@Bil_ID AND Level_ID=@Level_ID"
 
             ' An empty setting sends the update through cn; any other value uses cn2.
-            If My.Settings.Swicht_ConnectionString_Jumnum = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(sql, cn)
             Else
                 cmd = New SqlCommand(sql, cn2)

@@ -14,7 +14,7 @@ Public Class frm_Report_BilLing
             Dim sqlDataSource1 As SqlDataSource = New SqlDataSource()
             ' An empty setting selects Cn_Report and any other value selects Cn_Report2. Only the
             ' detail rows follow this setting; the sum below goes through executeSql.
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = SqlQuery_BilLing
             Else
@@ -52,7 +52,7 @@ Public Class frm_Report_BilLing
             Dim rpt_BilLing As Report_BilLing = New Report_BilLing
 
             Dim sqlDataSource1 As SqlDataSource = New SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = SqlQuery_BilLing
             Else
@@ -83,7 +83,7 @@ Public Class frm_Report_BilLing
             Dim rpt_BilLing As Report_BilLing = New Report_BilLing
 
             Dim sqlDataSource1 As SqlDataSource = New SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_POS = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = SqlQuery_BilLing
             Else

@@ -367,7 +367,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
             Dim sql_Report As New Telerik.Reporting.SqlDataSource
 
             'เพื่อใส่ Connestion String สำหรับเรียกใช้
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ' An empty Swicht_ConnectionString_Stock setting selects Cn_Report; any other
                 ' value selects Cn_Report2. The query is the same either way.
                 sql_Report.ConnectionString = Cn_Report

@@ -24,7 +24,7 @@ Public Class frm_Report_Recive_Prd
 
             Dim reports As New Report_Recive_Prd()
             Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource.ConnectionString = M_cnreport.Cn_Report
                 sqlDataSource.SelectCommand = M_cn.Sql
             Else
@@ -74,7 +74,7 @@ Public Class frm_Report_Recive_Prd
 
             Dim reports As New Report_Recive_Prd_Date()
             Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Car = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource.ConnectionString = M_cnreport.Cn_Report
                 sqlDataSource.SelectCommand = M_cn.Sql
             Else

@@ -13,7 +13,7 @@ Public Class frm_Report_Select_show
 
         '-------------------------------------------------------
         'เรียกใช้ Chk_12 , สิทธิ์การเปลี่ยน ร้าน-สาขา 1=เปลี่ยนได้ , 0=เปลี่ยนไม่ได้
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.StatusLbl_Username.Text, "'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.Lbl_Username.Text, "'", "''") & "'"
         Dim dt_Chk As DataTable = M_cd.cmd_excuteTeDataTable
         ' Only "1" unlocks the shop box.
         If dt_Chk.Rows(0).Item("Chk_12") = "1" Then

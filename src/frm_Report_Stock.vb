@@ -67,7 +67,7 @@ Public Class frm_Report_Stock
             sqlRD.Parameters.Add("@DL_Name", DbType.String, .Txt_DL_Name.Text)
             ' An empty setting selects Cn_Report and any other value selects Cn_Report2. The
             ' select command is the same either way.
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -122,7 +122,7 @@ Public Class frm_Report_Stock
             Dim Report_Cut_Lis As New Report_Print_Preview_Cut_Lis
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@DL_Name", DbType.String, .Txt_DL_Name.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -203,7 +203,7 @@ Public Class frm_Report_Stock
             Dim Report_Prd_Stock As New Report_Print_Preview_Stock
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_Prd_GroupName.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -228,7 +228,7 @@ Public Class frm_Report_Stock
             Dim Report_Prd_Stock As New Report_Print_Preview_Stock
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_Prd_GroupName.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -277,7 +277,7 @@ Public Class frm_Report_Stock
             Dim Report_Prd_Stock_Lot As New Report_Print_Preview_Stock_Lot
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@Lotid", DbType.String, .Txt_Lot_ID.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -296,7 +296,7 @@ Public Class frm_Report_Stock
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         ' Single quotes in the username are doubled to keep the literal intact. The N prefix keeps
         ' Thai characters.
-        Sql = "select * from tb_User_Account where Username=N'" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username=N'" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim Dt As DataTable = cmd_excuteTeDataTable()
         ' Flags are compared as the text "1"; any other value disables the item.
         If Dt.Rows(0).Item("CHK_3").ToString = "1" Then
@@ -359,7 +359,7 @@ Public Class frm_Report_Stock
             Dim Report_Prd_Stock_Storage As New Report_Print_Preview_Stock_Storage
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@Zone", DbType.String, .Txt_P_Zone.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else
@@ -404,7 +404,7 @@ Public Class frm_Report_Stock
             Dim Report_Print_List As New Report_Print_Preview_Bil_List
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
             sqlRD.Parameters.Add("@DL_Name", DbType.String, .Txt_DL_Name.Text)
-            If My.Settings.Swicht_ConnectionString_Stock = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
             Else

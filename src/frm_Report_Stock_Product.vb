@@ -74,7 +74,7 @@ Public Class frm_Report_Stock_Product
         Dim sqlDataSource1 As New SqlDataSource
         ' An empty Swicht_ConnectionString_Car selects Cn_Report. Any other value selects
         ' Cn_Report2. Both paths use the same SQL.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -120,7 +120,7 @@ Public Class frm_Report_Stock_Product
         Dim report1 As New Report_Product_Lot
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -158,7 +158,7 @@ Public Class frm_Report_Stock_Product
         Dim report1 As New Report_Product_Lot_2
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -211,7 +211,7 @@ Public Class frm_Report_Stock_Product
         Dim report1 As New Report_Product_Lot_3
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -265,7 +265,7 @@ Public Class frm_Report_Stock_Product
         Dim report1 As New Report_Produck_Stock_Check
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else
@@ -304,7 +304,7 @@ Public Class frm_Report_Stock_Product
         Dim report1 As New Report_Produck_Stock_Check
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource1.ConnectionString = M_cnreport.Cn_Report
             sqlDataSource1.SelectCommand = M_cn.Sql
         Else

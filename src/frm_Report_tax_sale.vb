@@ -26,7 +26,7 @@ Public Class frm_Report_tax_sale
         ' The report runs this query itself when it renders, not here.
         Dim Pass_sql As New Telerik.Reporting.SqlDataSource
         '--------------
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             ' An empty setting uses Cn_Report and anything else uses Cn_Report2, with the same
             ' query.
             Pass_sql.ConnectionString = M_cd.Cn_Report
@@ -36,7 +36,7 @@ Public Class frm_Report_tax_sale
             Pass_sql.SelectCommand = M_cd.Sql
         End If
         '----------
-        M_cd.Sql = "select * from tb_Shop where Shop_ID='" & Frm_main.StatusLbl_ShopID.Text & "'"
+        M_cd.Sql = "select * from tb_Shop where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "'"
         Dim Dt_Shop As DataTable = M_cd.cmd_excuteTeDataTable
         ' Rows(0) throws if no shop row matches the ID.
         rp.Txt_Shop_Name.Value = Dt_Shop.Rows(0)("Shop_Name").ToString

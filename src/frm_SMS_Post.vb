@@ -21,7 +21,7 @@ Public Class frm_SMS_Post
     Private Sub Messege_defaul()
         Txt_Messeg_Ad.Text = ""
         ' This expects a tb_Shop row for the current shop ID; with none, Rows(0) throws.
-        Dim dt As DataTable = M_cd.executeSql("select * from tb_Shop where Shop_ID='" & Sql_text(Frm_main.StatusLbl_ShopID.Text) & "'")
+        Dim dt As DataTable = M_cd.executeSql("select * from tb_Shop where Shop_ID='" & Sql_text(Frm_main.Lbl_ShopID.Text) & "'")
         Dim shop_name As String = dt.Rows(0).Item("Shop_Name").ToString
         Txt_shop_name.Text = "จาก(" & shop_name & ")"
         ' The short form leaves out the instalment number.
@@ -90,7 +90,7 @@ Public Class frm_SMS_Post
         'Confirm Internet Connection
         If M_gn.InternetConnecttion() = True Then
             'Confirm phone numbers
-            If M_gn.IsValidPhoneNumber(Txt_Phone_number.Text) = False Then
+            If M_gn.ValidPhoneNumber(Txt_Phone_number.Text) = False Then
                 M_cd.msg_confirm("กรุณาระบุเบอร์โทรให้ถูกต้อง !", "แจ้งเตือน")
                 Exit Sub
             End If
@@ -169,7 +169,7 @@ where T1.Cpu_Mb= '" & Sql_text(M_gn.cmb) & "' and T1.Project_Name='" & Sql_text(
         M_cd.connect()
         M_cd.Sql = "select count (*) from TB_Guarantee_Ful_Sub Where GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
         ' A non-empty setting sends the query through Cn2 instead of Cn.
-        If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -183,7 +183,7 @@ where T1.Cpu_Mb= '" & Sql_text(M_gn.cmb) & "' and T1.Project_Name='" & Sql_text(
         If cn > 0 Then
             M_cd.connect()
             M_cd.Sql = "Update TB_Guarantee_Ful_Sub Set GFS_SMS_post=@GFS_SMS_post Where GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -204,7 +204,7 @@ where T1.Cpu_Mb= '" & Sql_text(M_gn.cmb) & "' and T1.Project_Name='" & Sql_text(
         Try
             M_cd.connect()
             M_cd.Sql = "select * from TB_Guarantee_Ful_Sub Where GFS_ID=@GFS_ID AND GFS_Cycle=@GFS_Cycle"
-            If My.Settings.Swicht_ConnectionString_Agreement = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -70,7 +70,7 @@ Partial Public Class frm_Sale
             If My.Settings.Ful_Sc_frm_New_Sale = "1" Then
                 frm_New_Sale.ShowDialog()
             Else
-                Frm_main.Open_Frm_New_Sale()
+                Frm_main.showform(frm_New_Sale)
             End If
         Catch ex As Exception
             msg_confirm("Chk ค่าการแก้ไขวันที่ " & ex.Message, "แจ้งเตือน")

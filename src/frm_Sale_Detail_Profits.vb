@@ -19,7 +19,7 @@ Public Class frm_Sale_Detail_Profits
         Cursor.Current = Cursors.WaitCursor
 
         Me.Icon = My.Resources.Home_icon
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
         ' Needs the user row to exist; an empty result throws here before the form finishes
         ' loading.

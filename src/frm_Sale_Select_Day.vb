@@ -408,7 +408,7 @@ Public Class frm_Sale_Select_Day
         ' This menu always opens the bill for today, whatever month is on screen.
         frm_New_Sale.DateTimePicker1_Sale.Value = Today
         frm_New_Sale.DateTimePicker2_Receipet.Value = Today
-        Frm_main.Open_Frm_New_Sale()
+        Frm_main.showform(frm_New_Sale)
 
     End Sub
 
@@ -417,7 +417,7 @@ Public Class frm_Sale_Select_Day
         frm_Sale.DateTimePicker1.Value = Today
         frm_Sale.DateTimePicker2.Value = Today
         frm_Sale.Search_data_bill()
-        Frm_main.Open_Frm_Sale()
+        Frm_main.showform(frm_Sale)
 
     End Sub
     ''' <summary>
@@ -527,7 +527,7 @@ Public Class frm_Sale_Select_Day
         ' The date is built from the displayed month and the day of the last clicked cell.
         frm_New_Sale.DateTimePicker1_Sale.Value = New Date(currentDate.Year, currentDate.Month, day)
         frm_New_Sale.DateTimePicker2_Receipet.Value = New Date(currentDate.Year, currentDate.Month, day)
-        Frm_main.Open_Frm_New_Sale()
+        Frm_main.showform(frm_New_Sale)
 
     End Sub
 
@@ -539,7 +539,7 @@ Public Class frm_Sale_Select_Day
         frm_Sale.DateTimePicker2.Value = New Date(currentDate.Year, currentDate.Month, day)
         frm_Sale.Search_data_bill()
 
-        Frm_main.Open_Frm_Sale()
+        Frm_main.showform(frm_Sale)
     End Sub
 
 

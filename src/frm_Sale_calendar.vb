@@ -283,7 +283,7 @@ Public Class frm_Sale_calendar
         If My.Settings.Frm_Sale_FullScreen = "ON" Then
             frm_New_Sale.ShowDialog()
         Else
-            Frm_main.Open_Frm_New_Sale() ' open frame ใบรับซ่อมหรือบริการ
+            Frm_main.showform(frm_New_Sale) ' open frame ใบรับซ่อมหรือบริการ
         End If
     End Sub
 
@@ -294,7 +294,7 @@ Public Class frm_Sale_calendar
     Private Sub BtnHolidayToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BtnHolidayToolStripMenuItem.Click
         frm_Sale.DateTimePicker1.Value = Today
         frm_Sale.DateTimePicker2.Value = Today
-        Frm_main.Open_Frm_Sale() ' open frame ซ่อมบำรุง
+        Frm_main.showform(frm_Sale) ' open frame ซ่อมบำรุง
     End Sub
 
     Private Sub CheckButton1_Click(sender As Object, e As EventArgs) Handles CheckButton1.Click
@@ -349,7 +349,7 @@ Public Class frm_Sale_calendar
         If My.Settings.Frm_Sale_FullScreen = "ON" Then
             frm_New_Sale.ShowDialog()
         Else
-            Frm_main.Open_Frm_New_Sale() ' open frame ใบรับซ่อมหรือบริการ
+            Frm_main.showform(frm_New_Sale) ' open frame ใบรับซ่อมหรือบริการ
         End If
     End Sub
 
@@ -358,6 +358,6 @@ Public Class frm_Sale_calendar
         frm_Sale.DateTimePicker2.Value = New Date(currentDate.Year, currentDate.Month, day)
         frm_Sale.Filter_Date()
 
-        Frm_main.Open_Frm_Sale()
+        Frm_main.showform(frm_Sale)
     End Sub
 End Class

@@ -16,7 +16,7 @@ Partial Public Class frm_Save_Money
                 M_cd.Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Bill_NO,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Unit,Username,Approve,Pay_BY,M_BookName,M_BankName,M_BookNumber,Date_MOln,Number_Print,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Bill_NO,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Unit,@Username,@Approve,@Pay_BY,@M_BookName,@M_BankName,@M_BookNumber,@Date_MOln,@Number_Print,@Bill_Status)"
                 ' An empty CN_Type uses Cn, and any other value uses Cn2. Print_Preview1 makes the
                 ' same choice between Cn_R and Cn_R2, so both places must stay in step.
-                If My.Settings.CN_Type = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -107,7 +107,7 @@ Partial Public Class frm_Save_Money
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Dim Remark As String = DataGridView1.Rows(i).Cells(10).Value
                 M_cd.Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Bill_NO,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Unit,Username,Approve,Pay_BY,M_BookName,M_BankName,M_BookNumber,Date_MOln,Number_Print,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Bill_NO,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Unit,@Username,@Approve,@Pay_BY,@M_BookName,@M_BankName,@M_BookNumber,@Date_MOln,@Number_Print,@Bill_Status)"
-                If My.Settings.CN_Type = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -312,7 +312,7 @@ Partial Public Class frm_Save_Money
             ' The report runs M_cd.Sql again through its own connection string. dt is used only
             ' for the payment checkboxes and the customer name.
             Dim sqlDS = New Telerik.Reporting.SqlDataSource()
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDS.ConnectionString = M_cd.Cn_R
                 ' SelectCommand must be copied before the branch below, because that branch
                 ' overwrites M_cd.Sql with the total query.

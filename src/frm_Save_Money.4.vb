@@ -20,7 +20,7 @@ Partial Public Class frm_Save_Money
             ' An empty CN_Type selects Cn_R, and any other value selects Cn_R2. The report runs
             ' SelectCommand itself, so it must be copied here before M_cd.Sql is reused for the
             ' total below.
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ds.ConnectionString = M_cd.Cn_R
                 ds.SelectCommand = M_cd.Sql
             Else
@@ -77,7 +77,7 @@ Partial Public Class frm_Save_Money
             Dim ds As New SqlDataSource()
             ' The data source is bound before M_cd.Sql is overwritten by the settings and terms
             ' queries.
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ds.ConnectionString = M_cd.Cn_R
                 ds.SelectCommand = M_cd.Sql
             Else
@@ -227,7 +227,7 @@ Partial Public Class frm_Save_Money
                 Dim msg As String = $"{Txt_Type_M.Text}{Environment.NewLine}" &
                    $"วันที่ : {Format(DateTimePicker1.Value, "dd MMM yy")}{Environment.NewLine}" &
                    $"ยอดเงิน : {Txt_Total_Price.Text}{Environment.NewLine}" &
-                   $"ผู้ส่ง : {Frm_main.Lbl_Full_Name.Text}{Environment.NewLine}" &
+                   $"ผู้ส่ง : {Frm_main.Lbl_User_Ful_Name.Text}{Environment.NewLine}" &
                    $"ผู้ตรวจสอบ : {Combo_EmCheck.Text}{Environment.NewLine}" &
                    $"ผู้อนุมัติ : {Combo_Approve.Text}{Environment.NewLine}" &
                    $"ชื่อบัญชี : {Combo_BookName.Text}{Environment.NewLine}" &
@@ -241,7 +241,7 @@ Partial Public Class frm_Save_Money
                     End If
                 End If
 
-                Dim ret As String = M_gn.line_messaging_api(uid, msg, token, GroupID) ' ส่งข้อความ
+                Dim ret As String = M_gn.line_messaging_api(uid, msg, token) ' ส่งข้อความ
 
             Catch ex As Exception
                 Cursor.Current = Cursors.Default

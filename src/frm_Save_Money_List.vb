@@ -654,7 +654,7 @@ Public Class frm_Save_Money_List
 
             Dim report1 As New ReceiptVoucher()
             Dim sql2 As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sql2.ConnectionString = Cn_R
                 sql2.SelectCommand = Sql
             Else
@@ -711,7 +711,7 @@ Public Class frm_Save_Money_List
             Dim report1 As New Receipt()
 
             Dim sql2 As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sql2.ConnectionString = Cn_R
                 sql2.SelectCommand = Sql
             Else
@@ -758,7 +758,7 @@ Public Class frm_Save_Money_List
             Dim report1 As New ReceiptLabel80mm()
 
             Dim sql2 As New Telerik.Reporting.SqlDataSource()
-            If My.Settings.CN_Type = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sql2.ConnectionString = Cn_R
                 sql2.SelectCommand = Sql
             Else

@@ -82,11 +82,11 @@ Public Class frm_Select_Book
                     kpi = New System.IO.MemoryStream(hhj)
                     Dim get_Pic As Image = Image.FromStream(kpi)
                     ' A height of 55 fits inside the row height of 60.
-                    Dim setfitpic As Image = M_gn.ResizeImage(get_Pic, 100, 55)
+                    Dim setfitpic As Image = M_upload_image_videos.ResizeImage(get_Pic, 100, 55)
                     .Rows(c).Cells(1).Value = setfitpic
                 Catch ex As Exception
                     Dim kk3 As Image = My.Resources.icon_nopicture
-                    Dim setfitpic2 As Image = M_gn.ResizeImage(kk3, 100, 55)
+                    Dim setfitpic2 As Image = M_upload_image_videos.ResizeImage(kk3, 100, 55)
                     .Rows(c).Cells(1).Value = setfitpic2
                 End Try
 

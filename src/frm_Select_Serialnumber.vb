@@ -6,7 +6,7 @@ Public Class frm_Select_Serialnumber
         Txt_Search_Serial.Text = ""
         Txt_Search_Serial.Focus()
 
-        M_gn.Change_LANG_English()
+        M_cd.Change_LANG_English()
     End Sub
     Private Sub Txt_Search_Serial_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Search_Serial.KeyPress
         If e.KeyChar = Chr(13) Then

@@ -162,7 +162,7 @@ Public Class frm_Sen_to_Monney
 
         Sql = "insert into tb_Book_Bank values(@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_s,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)"
         ' An empty setting selects Cn, otherwise Cn2. Both inserts make the same choice.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -213,7 +213,7 @@ Public Class frm_Sen_to_Monney
             Txt_Bills.Text = Date.Now.Year + 543 & "-" & H4.ToString.PadLeft(7, "0")
         End If
         Sql = "insert into tb_Book_Bank values(@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_s,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -325,7 +325,7 @@ Public Class frm_Sen_to_Monney
             Dim total_money2 As Double = RCV2 - Pay2
 
             Dim request As HttpWebRequest = HttpWebRequest.Create("https://notify-api.line.me/api/notify")
-            Dim str As String = String.Format("message=ผู้ส่ง> " & Frm_main.StatusLabel_Full_Name.Text & " มีการโอนยอดเงินระหว่างบัญชี จากสมุดบัญชี> " & Comb_Book_Name1.Text & " ไปยังสมุดบัญชี> " & Comb_Book_Name2.Text & " ยอดเงินโอน> " & Txt_Money.Text & " บาท   ยอดเงิน" & Comb_Book_Name1.Text & "คงเหลือ> " & total_money.ToString("#,##0.00") & " บาท  ยอดเงิน" & Comb_Book_Name2.Text & "คงเหลือ> " & total_money2.ToString("#,##0.00") & " บาท")
+            Dim str As String = String.Format("message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการโอนยอดเงินระหว่างบัญชี จากสมุดบัญชี> " & Comb_Book_Name1.Text & " ไปยังสมุดบัญชี> " & Comb_Book_Name2.Text & " ยอดเงินโอน> " & Txt_Money.Text & " บาท   ยอดเงิน" & Comb_Book_Name1.Text & "คงเหลือ> " & total_money.ToString("#,##0.00") & " บาท  ยอดเงิน" & Comb_Book_Name2.Text & "คงเหลือ> " & total_money2.ToString("#,##0.00") & " บาท")
             ' ContentLength must be the UTF-8 byte count, not the character count, because each
             ' Thai character takes 3 bytes.
             Dim byte1 As Byte() = System.Text.Encoding.UTF8.GetBytes(str)

@@ -9,7 +9,7 @@ Public Class frm_Serial_Claim
     Private claimRow As DataRow, actor, userShop As String, canChooseShop, canApprove, busy As Boolean
 
     Private Sub ClaimLoaded(sender As Object, e As EventArgs) Handles Me.Load
-        actor = Frm_main.StatusLbl_Username.Text
+        actor = Frm_main.Lbl_Username.Text
         Try
             LoadClaim()
         Catch ex As Exception

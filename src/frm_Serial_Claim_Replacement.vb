@@ -22,7 +22,7 @@ Partial Public Class frm_Serial_Claim_Replacement
     Private busy As Boolean
 
     Private Sub ReplacementLoaded(sender As Object, e As EventArgs) Handles MyBase.Load
-        actor = Frm_main.StatusLbl_Username.Text
+        actor = Frm_main.Lbl_Username.Text
         Try
             LoadReplacement()
         Catch ex As Exception

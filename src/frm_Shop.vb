@@ -160,7 +160,7 @@ Public Class frm_Shop
         cmd.Parameters.Clear()
         ' Day and month are not zero-padded, so day 5 of month 3 gives "5/3/" followed by the
         ' four-digit year.
-        cmd.Parameters.AddWithValue("Shop_Date", Day(Date.Now) & "/" & Month(Date.Now) & "/" & Year(Date.Now))
+        cmd.Parameters.AddWithValue("Shop_Date", DateAndTime.Day(Date.Now) & "/" & Month(Date.Now) & "/" & Year(Date.Now))
         cmd.Parameters.AddWithValue("Shop_ID", txt_Shop_ID.Text)
         cmd.Parameters.AddWithValue("Shop_Name", txt_Shop_Name.Text)
         cmd.Parameters.AddWithValue("Shop_Detail", txt_Shop_Detail.Text)

@@ -107,7 +107,7 @@ Public Class frm_ShopAdnew
             Sql = "insert into tb_Shop(Shop_Name,Shop_Address,Shop_Address2,Shop_Phone,Shop_Pic, Shop_ID, Shop_Date, Shop_Tax_ID,Shop_Email,Shop_Email_Pass,Shop_NameEN,Shop_AddressEN,Shop_Address2EN) values(@Shop_Name,@Shop_Address,@Shop_Address2,@Shop_Phone,@Shop_Pic,@Shop_ID,@Shop_Date,@Shop_Tax_ID,@Shop_Email,@Shop_Email_Pass,@Shop_NameEN,@Shop_AddressEN,@Shop_Address2EN)"
         End If
 
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -184,7 +184,7 @@ Public Class frm_ShopAdnew
             Sql = "update tb_Shop set Shop_Name=@Shop_Name,Shop_Address=@Shop_Address,Shop_Address2=@Shop_Address2,Shop_Phone=@Shop_Phone, Shop_Pic=@Shop_Pic, Shop_Tax_ID=@Shop_Tax_ID,Shop_Email=@Shop_Email,Shop_Email_Pass=@Shop_Email_Pass,Shop_NameEN=@Shop_NameEN,Shop_AddressEN=@Shop_AddressEN,Shop_Address2EN=@Shop_Address2EN Where Shop_ID=@Shop_ID"
         End If
 
-        If My.Settings.CN_Type = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

@@ -9,7 +9,7 @@ Public Class frm_Shop_List_Profits
         Me.Icon = My.Resources.Home_icon
 
         '----------Check_User_Acount
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim SelectUser As DataTable = M_cd.cmd_excuteTeDataTable()
         ' The username must match a tb_User_Account row, or Rows(0) throws.
         Chk_12 = SelectUser.Rows(0)("Chk_12").ToString()
@@ -442,7 +442,7 @@ Public Class frm_Shop_List_Profits
 
         ' An empty setting selects Cn_Report, anything else Cn_Report2. The SQL is the same either
         ' way.
-        If My.Settings.Swicht_ConnectionString_Smartphone = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cs.ConnectionString = M_cd.Cn_Report
             cs.SelectCommand = M_cd.Sql
 

@@ -729,7 +729,7 @@ Public Class frm_Storage_Panal_Ad_Cut
     ''' value disables it. The button-size item is always enabled.
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
-        Sql = "select Chk_5 from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select Chk_5 from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dtP As Double = cmd_excuteScalar()
         If dtP = 1 Then
             Btn_Open_Adstore.Enabled = True

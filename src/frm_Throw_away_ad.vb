@@ -101,7 +101,7 @@ Public Class frm_Throw_away_ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "insert into TB_Throw_away (Throw_id,Throw_date,Throw_remark) values(@Throw_id,@Throw_date,@Throw_remark)"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -147,7 +147,7 @@ Public Class frm_Throw_away_ad
                 Dim P_Quantity_Price As Double = ListView1.Items(i).SubItems(9).Text
                 connect()
                 Sql = "insert into TB_In_Out_Sub (Bil_ID,P_ID,P_Lotdate,P_dateEnd,P_Lotid,P_Location,P_Storage,P_Qtyin,P_Qtyout,P_Price,P_T_Price,P_Status,P_PriceS,P_T_PriceS) values(@Bil_ID,@P_ID,@P_Lotdate,@P_dateEnd,@P_Lotid,@P_Location,@P_Storage,@P_Qtyin,@P_Qtyout,@P_Price,@P_T_Price,@P_Status,@P_PriceS,@P_T_PriceS)"
-                If My.Settings.Swicht_ConnectionString_Stock = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -193,7 +193,7 @@ Public Class frm_Throw_away_ad
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update TB_Throw_away Set Throw_date=@Throw_date,Throw_remark=@Throw_remark Where Throw_id=@Throw_id"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -19,7 +19,7 @@ Public Class frm_Throw_away_lis
             .Columns(0).Width = 50
             .Columns(1).Width = 50
         End With
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim Dt_5 As DataTable = cmd_excuteTeDataTable()
         ' Expects the logged-in username to match a row in tb_User_Account. Only the first row is
         ' read.

@@ -9,7 +9,7 @@ Public Class frm_Tranfer_Detail
         Cursor.Current = Cursors.WaitCursor
         Icon = My.Resources.Home_icon
 
-        M_cd.Sql = "select * from tb_User_Account where Username='" + Frm_main.StatusLbl_Username.Text.Replace("'", "''") + "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" + Frm_main.Lbl_Username.Text.Replace("'", "''") + "'"
         Dim Dt_UserAccount As DataTable = M_cd.cmd_excuteTeDataTable
         ' The logged-in user must have a row in tb_User_Account, because Rows(0) throws when the
         ' table is empty.

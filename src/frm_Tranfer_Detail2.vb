@@ -6,7 +6,7 @@ Public Class frm_Tranfer_Detail2
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
 
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.StatusLbl_Username.Text, "'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Replace(Frm_main.Lbl_Username.Text, "'", "''") & "'"
         Dim tb As DataTable = M_cd.cmd_excuteTeDataTable
         Me.Chk_12 = tb.Rows(0)("Chk_12").ToString
         Me.Chk_15 = tb.Rows(0)("Chk_15").ToString

@@ -52,7 +52,7 @@ Public Class frm_User_Account_Ad
                 '// เช็คว่าเพิ่ม Username ซ้ำหรือไม่ //
                 connect()
                 Sql = "select count (*) from tbl_account where username=@username"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
+                If My.Settings.Swicht_ConnectionString_Control = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("username", txt_Username.Text)
                 If cmd.ExecuteScalar() > 0 Then Call msg_error("username นี้มีอยู่แล้ว คุณไม่สามารถเพิ่ม username ซ้ำกันได้ !", "ผิดพลาด") : txt_Username.Select() : Exit Sub
@@ -69,7 +69,7 @@ Public Class frm_User_Account_Ad
     Private Sub Insert_into_tbl_account()
         connect()
         Sql = "insert into tbl_account values(@Date_Uac,@username,@Password,@Shop_ID,@FirstName,@LastName,@Status,@Remark)"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
+        If My.Settings.Swicht_ConnectionString_Control = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Date_Uac", GetdateStart(Today))
         cmd.Parameters.AddWithValue("username", txt_Username.Text)
@@ -95,7 +95,7 @@ Public Class frm_User_Account_Ad
     Private Sub Update_username_Account()
         connect()
         Sql = "update tbl_account set username=@username, Password=@Password, Firstname=@FirstName, Lastname=@LastName,Status=@Status, remark=@Remark where username=@username"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
+        If My.Settings.Swicht_ConnectionString_Control = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("username", txt_Username.Text)
         cmd.Parameters.AddWithValue("Password", txt_password.Text)
@@ -277,7 +277,7 @@ Public Class frm_User_Account_Ad
                     If .Rows(r).Cells(3).Value = True Then
                         connect()
                         Sql = "insert into tbl_account_permiss_access (user_id,permiss_code,permiss_value) values(@user_id,@permiss_code,@permiss_value)"
-                        If My.Settings.Swicht_ConnectionString_Steel = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then cmd = New SqlCommand(Sql, Cn) Else cmd = New SqlCommand(Sql, Cn2)
                         cmd.Parameters.Clear()
                         cmd.Parameters.AddWithValue("@user_id", user_id)
                         cmd.Parameters.AddWithValue("@permiss_code", permissCode)
@@ -290,7 +290,7 @@ Public Class frm_User_Account_Ad
                     End If
                 End If
             Next
-            Call LoadUserPermissions(frm_main.Lbl_ShopID.Text, frm_main.StatusLbl_Username.Text)
+            Call LoadUserPermissions(frm_main.Lbl_ShopID.Text, frm_main.Lbl_Username.Text)
             If d > 0 Then
                 msg_ok("บันทึกการตั้งค่าสิทธิ์การใช้งานสำเร็จ", "สำเร็จ")
             Else

@@ -5,7 +5,7 @@ Public Class frm_best_selling
     Private Sub frm_best_selling_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '=== ตรวจสอบสิทธิ์การใช้งาน
-        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        M_cd.Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
         ' Rows(0) throws if the logged-in username has no account row.
         Chk_12 = dt.Rows(0)("Chk_12").ToString

@@ -718,7 +718,7 @@ Public Class frm_cash_create
             @total_after_withholding
         );
         SELECT SCOPE_IDENTITY();"
-            cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+            cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
 
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@cash_number", .Txt_bill_Number.Text)
@@ -809,7 +809,7 @@ Public Class frm_cash_create
             withholding_amount=@withholding_amount,
             total_after_withholding=@total_after_withholding
             WHERE cash_id = @cash_id"
-        cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+        cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
 
 
         cmd.Parameters.Clear()
@@ -924,7 +924,7 @@ Public Class frm_cash_create
                         @remark
                     )"
 
-                    cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", Cn, Cn2))
+                    cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@cash_id", cash_id)
                     cmd.Parameters.AddWithValue("@category_id", categoryID)

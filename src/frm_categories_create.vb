@@ -57,7 +57,7 @@ Public Class frm_categories_create
         SELECT SCOPE_IDENTITY();"
 
         ' An empty setting uses Cn, otherwise Cn2; the update must choose the same way.
-        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@category_name", M_gn.CleanTextinput(txt_category_name.Text))
         M_cd.cmd.Parameters.AddWithValue("@description", M_gn.CleanTextinput(txt_categorie_description.Text))
@@ -100,7 +100,7 @@ Public Class frm_categories_create
             category_name = @category_name,
             description = @description
             WHERE category_id = @category_id"
-        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@category_name", M_gn.CleanTextinput(txt_category_name.Text))
         M_cd.cmd.Parameters.AddWithValue("@description", M_gn.CleanTextinput(txt_categorie_description.Text))

@@ -7,17 +7,17 @@ Public Class frm_connect_db
     Dim arert_error As String
     Private Sub frm_connect_db_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Car1_icon
-        Txt_CNPath.Text = My.Settings.CN_Parth_Car
+        Txt_CNPath.Text = My.Settings.CN_Parth
 
-        Combo_Server_name.Text = My.Settings.ServerName_Cn_Car
-        Combo_Database_Name.Text = My.Settings.Databass_Cn_Car
-        Txt_Username.Text = My.Settings.UserName_Cn_Car
-        Txt_Password.Text = My.Settings.Password_Cn_Car
+        Combo_Server_name.Text = My.Settings.ServerName_Cn_Control
+        Combo_Database_Name.Text = My.Settings.Databass_Cn_Control
+        Txt_Username.Text = My.Settings.UserName_Cn_Control
+        Txt_Password.Text = My.Settings.Password_Cn_Control
 
         Load_SQL_ServerNames(Combo_Server_name)
         Select_Database_Names(Combo_Server_name.Text, Combo_Database_Name)
 
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             RadioButton1.Checked = True
             RadioButton2.Checked = False
             Me.NavigationFrame1.SelectedPage = Me.NavigationPage1
@@ -70,8 +70,8 @@ Public Class frm_connect_db
             Cursor.Current = Cursors.WaitCursor
             combo.Items.Clear()
             combo.Items.Add(Environment.MachineName & "\SQLEXPRESS")
-            combo.Items.Add(My.Settings.ServerName_Cn_Car)
-            combo.Text = My.Settings.ServerName_Cn_Car
+            combo.Items.Add(My.Settings.ServerName_Cn_Control)
+            combo.Text = My.Settings.ServerName_Cn_Control
 
         Catch ex As Exception
         Finally
@@ -149,8 +149,8 @@ Public Class frm_connect_db
                 Cursor.Current = Cursors.WaitCursor
                 con.Open()
                 Cursor.Current = Cursors.Default
-                My.Settings.CN_Parth_Car = mdfPath
-                My.Settings.Swicht_ConnectionString_Car = ""
+                My.Settings.CN_Parth = mdfPath
+                My.Settings.Swicht_ConnectionString_Control = ""
                 My.Settings.Save()
                 Return True
             Catch ex As Exception
@@ -168,11 +168,11 @@ Public Class frm_connect_db
                 Cursor.Current = Cursors.WaitCursor
                 con.Open()
                 Cursor.Current = Cursors.Default
-                My.Settings.ServerName_Cn_Car = servername
-                My.Settings.Databass_Cn_Car = databasename
-                My.Settings.UserName_Cn_Car = username
-                My.Settings.Password_Cn_Car = password
-                My.Settings.Swicht_ConnectionString_Car = "Server"
+                My.Settings.ServerName_Cn_Control = servername
+                My.Settings.Databass_Cn_Control = databasename
+                My.Settings.UserName_Cn_Control = username
+                My.Settings.Password_Cn_Control = password
+                My.Settings.Swicht_ConnectionString_Control = "Server"
                 My.Settings.Save()
                 Return True
             Catch ex As Exception

@@ -61,16 +61,15 @@ Public Class frm_contac_Query_default
             Exit Sub
         End If
 
-        With M_cd
             'เพิ่ม
-            .Sql = "insert into TB_contac_Query_default (QR_Detail) values(@QR_Detail)"
+            M_cd.Sql = "insert into TB_contac_Query_default (QR_Detail) values(@QR_Detail)"
             If My.Settings.Swicht_ConnectionString_Control = "" Then
-                .cmd = New System.Data.SqlClient.SqlCommand(.Sql, .Cn)
+                M_cd.cmd = New System.Data.SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
-                .cmd = New System.Data.SqlClient.SqlCommand(.Sql, .Cn2)
+                M_cd.cmd = New System.Data.SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
-            .cmd.Parameters.Clear()
-            .cmd.Parameters.AddWithValue("QR_Detail", Txt_QR_Detail.Text)
+            M_cd.cmd.Parameters.Clear()
+            M_cd.cmd.Parameters.AddWithValue("QR_Detail", Txt_QR_Detail.Text)
             Dim Rs As Integer = M_cd.cmd.ExecuteNonQuery()
             If Rs = 0 Then
                 M_cd.msg_confirm("บันทึกไม่สำเร็จ", "แจ้งเตือน")
@@ -81,7 +80,6 @@ Public Class frm_contac_Query_default
             Clear_TextBox()
             Txt_QR_Detail.Focus()
             Txt_QR_Detail.SelectAll()
-        End With
 
     End Sub
 

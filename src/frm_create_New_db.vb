@@ -59,7 +59,7 @@ Public Class frm_create_New_db
                             ' Refreshes the database list so it includes the new database, then
                             ' selects the configured database again.
                             .Select_Database_Names(.Combo_Server_name.Text, .Combo_Database_Name)
-                            .Combo_Database_Name.Text = My.Settings.Databass_Cn_Car
+                            .Combo_Database_Name.Text = My.Settings.Databass_Cn_Control
                         End With
                         Me.Close()
                     End If

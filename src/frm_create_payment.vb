@@ -124,7 +124,7 @@ Public Class frm_create_payment
         M_cn.Sql = "Update tb_Sale Set SA_Pay_Date=@SA_Pay_Date where SA_ID=@SA_ID"
         ' An empty setting selects Cn, otherwise Cn2. The transaction below must use the same
         ' connection.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -139,7 +139,7 @@ Public Class frm_create_payment
 
         ' --- ใช้ Transaction ---
         Dim trans As SqlClient.SqlTransaction
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             trans = M_cn.Cn.BeginTransaction()
             M_cn.cmd = New SqlClient.SqlCommand
             M_cn.cmd.Connection = M_cn.Cn
@@ -231,7 +231,7 @@ Public Class frm_create_payment
 
         ' --- UPDATE SALE ---
         M_cn.Sql = "Update tb_Sale Set SA_Pay_Date=@SA_Pay_Date where SA_ID=@SA_ID"
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
         Else
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
@@ -246,7 +246,7 @@ Public Class frm_create_payment
 
         ' --- ใช้ Transaction ---
         Dim trans As SqlClient.SqlTransaction
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             trans = M_cn.Cn.BeginTransaction()
             M_cn.cmd = New SqlClient.SqlCommand
             M_cn.cmd.Connection = M_cn.Cn

@@ -95,7 +95,7 @@ Public Class frm_customer
         'server value insert
         Sql = "insert into tbl_customer (customer_code,customer_name,customer_add,customer_phone,customer_taxid,customer_remark) values(@customer_code,@customer_name,@customer_add,@customer_phone,@customer_taxid,@customer_remark)"
         ' An empty setting uses Cn and anything else uses Cn2. Update_Table makes the same choice.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -127,7 +127,7 @@ Public Class frm_customer
         Call connect()
         'server value update
         Sql = "Update tbl_customer set customer_code=@customer_code,customer_name=@customer_name,customer_add=@customer_add,customer_phone=@customer_phone,customer_taxid=@customer_taxid,customer_remark=@customer_remark Where customer_id=@customer_id"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

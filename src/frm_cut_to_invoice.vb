@@ -9,13 +9,13 @@ Public Class frm_cut_to_invoice
         connect()
         Sql = "select * from tb_User_Account" &
                " where Username=@Username"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
         cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("Username", Frm_main.StatusLbl_Username.Text)
+        cmd.Parameters.AddWithValue("Username", Frm_main.Lbl_Username.Text)
         Dim Rs_us As New DataTable
         Dim da_us As New SqlClient.SqlDataAdapter(cmd)
         da_us.Fill(Rs_us)
@@ -74,7 +74,7 @@ Public Class frm_cut_to_invoice
         ' Runs before the confirm dialog so a taken number is rejected first.
         Sql = "select count (*) from TB_invoice" &
          " where iv_id=@iv_id"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -104,7 +104,7 @@ Public Class frm_cut_to_invoice
 
         connect()
         Sql = "update TB_Out set Bil_Status=@Bil_Status Where Bil_ID=@Bil_ID"
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -122,7 +122,7 @@ Public Class frm_cut_to_invoice
         Sql = "insert into TB_invoice (iv_id,iv_date,Bil_ID)" &
                   " values(@iv_id,@iv_date,@Bil_ID)"
 
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -57,7 +57,7 @@ Public Class frm_division_create
         SELECT SCOPE_IDENTITY();"
 
         ' An empty setting selects Cn and any other value Cn2; Update_table makes the same choice.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -99,7 +99,7 @@ Public Class frm_division_create
             description = @description
             WHERE division_id = @division_id"
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -134,7 +134,7 @@ Partial Public Class frm_insert_Mouney
 
         Sql = "select count (Bills) from tb_Book_Bank where Bills=@Bills"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -168,7 +168,7 @@ Partial Public Class frm_insert_Mouney
 
         Sql = "delete from tb_Book_Bank where Bills=@Bills"
 
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -205,7 +205,7 @@ Partial Public Class frm_insert_Mouney
                                     "(Date,FT_Date,Bills,Book_ID,Book_Name,Book_S,Type,Detail,Qty,M_RCV,M_Pay,T_M_RCV,T_M_Pay,M_Total_Next,Shop_ID,Remark,EM_RCV,EM_Pay,Cus_id) " &
                                     "values (@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_S,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)")
 
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -264,7 +264,7 @@ Partial Public Class frm_insert_Mouney
                 Sql = String.Format("insert into tb_Book_Bank (Date,FT_Date,Bills,Book_ID,Book_Name,Book_S,Type,Detail,Qty,M_RCV,M_Pay,T_M_RCV,T_M_Pay,M_Total_Next,Shop_ID,Remark,EM_RCV,EM_Pay,Cus_id) " &
                             "values (@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_S,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)")
 
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlClient.SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -195,7 +195,7 @@ Partial Public Class frm_invoice_ad
                                         ")"
         ' An empty Swicht_ConnectionString_POS selects Cn, and any other value selects Cn2. The
         ' same choice is repeated for every command in this form.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -287,7 +287,7 @@ Partial Public Class frm_invoice_ad
                                 ",Bil_Tax_NumberCheck=@Bil_Tax_NumberCheck" &
                                 ",Bil_Tax_DateCheck=@Bil_Tax_DateCheck" &
                                 " Where Bil_Tax_ID=@Bil_Tax_ID"
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -361,7 +361,7 @@ Partial Public Class frm_invoice_ad
         Try
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Sql = "insert into TB_Bil_Taxinvoice_Sub (BilS_Tax_Shop_ID,BilS_Tax_ID,BilS_Prd_ID,BilS_Prd_Name,BilS_Prd_Unit,BilS_Qty,BilS_Price,BilS_Discount,BilS_PriceNet) values(@BilS_Tax_Shop_ID,@BilS_Tax_ID,@BilS_Prd_ID,@BilS_Prd_Name,@BilS_Prd_Unit,@BilS_Qty,@BilS_Price,@BilS_Discount,@BilS_PriceNet)"
-                If My.Settings.Swicht_ConnectionString_POS = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
                 Else
                     cmd = New SqlCommand(Sql, Cn2)

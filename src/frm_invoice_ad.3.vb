@@ -17,7 +17,7 @@ Partial Public Class frm_invoice_ad
         Dim Rp As New Print_Preview_Bil_invoice()
         Dim source As New Telerik.Reporting.SqlDataSource()
         ' An empty setting selects Cn_Report; any other value selects Cn_Report2.
-        If My.Settings.Swicht_ConnectionString_POS = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             source.ConnectionString = Cn_Report
         Else
             source.ConnectionString = Cn_Report2

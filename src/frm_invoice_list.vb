@@ -41,7 +41,7 @@ Public Class frm_invoice_list
 
         ' Rows(0) assumes the logged-in user has an account row. Chk_5 = "1" is the only value
         ' that enables delete.
-        Sql = "select * from tb_User_Account where Username='" & Frm_main.StatusLbl_Username.Text.Replace("'", "''") & "'"
+        Sql = "select * from tb_User_Account where Username='" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "'"
         Data_Table = cmd_excuteTeDataTable()
 
         Chk_5 = Data_Table.Rows(0).Item("Chk_5").ToString
@@ -346,7 +346,7 @@ AND inv.IV_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         ' invoice is kept.
         Sql = "update TB_Out set Bil_Status=@Bil_Status Where Bil_ID=@Bil_ID"
         ' An empty setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Stock = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else '**คลังใหม่
             cmd = New SqlCommand(Sql, Cn2)

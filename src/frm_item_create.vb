@@ -53,7 +53,7 @@ Public Class frm_item_create
         ' An empty Swicht_ConnectionString_Steel setting selects Cn, otherwise Cn2. Insert and
         ' update pick their connection the same way.
         M_cd.cmd = New SqlCommand(M_cd.Sql,
-                               If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+                               If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@item_code", checkNumber)
         Return CInt(M_cd.cmd.ExecuteScalar()) > 0
@@ -156,7 +156,7 @@ Public Class frm_item_create
         SELECT SCOPE_IDENTITY();"
 
         M_cd.cmd = New SqlCommand(M_cd.Sql,
-                               If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+                               If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
 
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("@category_id", category_id)
@@ -212,7 +212,7 @@ Public Class frm_item_create
             WHERE item_id = @item_id"
 
         M_cd.cmd = New SqlCommand(M_cd.Sql,
-                               If(My.Settings.Swicht_ConnectionString_Steel = "", M_cd.Cn, M_cd.Cn2))
+                               If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
 
 
         M_cd.cmd.Parameters.Clear()

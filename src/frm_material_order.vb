@@ -155,7 +155,7 @@ Public Class frm_material_order
                 Next i
                 Try
                     ' The net weight is the sum of column 12, the per-row totals.
-                    Dim sum = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 12))
+                    Dim sum = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 12))
                     Dim myFormat = "###,###,##0"
                     txt_total_weight.Text = Format(sum, myFormat)
                 Catch ex As Exception
@@ -236,7 +236,7 @@ Public Class frm_material_order
             M_cd.Sql = "insert into tbl_material_order (bill_number,bill_date,bill_weight_befor,bill_location_befor,bill_remark,bill_user) values(@bill_number,@bill_date,@bill_weight_befor,@bill_location_befor,@bill_remark,@bill_user)"
             ' An empty connection setting selects Cn. Any other value selects Cn2, and every
             ' command in this form follows the same rule.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -248,7 +248,7 @@ Public Class frm_material_order
             M_cd.cmd.Parameters.AddWithValue("bill_weight_befor", CDbl(txt_quantity_balance.Text))
             M_cd.cmd.Parameters.AddWithValue("bill_location_befor", txt_location_befor.Text)
             M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
 
             If M_cd.cmd.ExecuteNonQuery = 0 Then
                 M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -283,7 +283,7 @@ Public Class frm_material_order
             ' An edit changes only date, remark and user. Bill number, coil weight and location
             ' stay as first saved, while both stock tables are rebuilt below.
             M_cd.Sql = "Update tbl_material_order set bill_date=@bill_date,bill_remark=@bill_remark,bill_user=@bill_user Where bill_order_id=@bill_order_id"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -292,7 +292,7 @@ Public Class frm_material_order
             M_cd.cmd.Parameters.AddWithValue("bill_order_id", lbl_bill_order_id.Text)
             M_cd.cmd.Parameters.AddWithValue("bill_date", M_gn.GetdateStart(DateTimePicker1.Value))
             M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
             If M_cd.cmd.ExecuteNonQuery = 0 Then
                 M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
@@ -330,7 +330,7 @@ Public Class frm_material_order
             M_cd.connect()
             ' Each bill gets one coil-out row carrying the whole net weight and a coil count of 1.
             M_cd.Sql = "insert into tbl_material_stock (bill_date,status,bill_receiv_order_number,material_id,coil_number,location,quantity_out,quantity_coil_out) values(@bill_date,@status,@bill_receiv_order_number,@material_id,@coil_number,@location,@quantity_out,@quantity_coil_out)"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -376,7 +376,7 @@ Public Class frm_material_order
                     Dim weight_unit = CDbl(.Rows(i).Cells(11).Value)
                     Dim qty = CDbl(.Rows(i).Cells(12).Value)
                     M_cd.Sql = "insert into tbl_material_stock_processed(bill_number,processed_date,coil_number,material_id,processed_id,processed_location,processed_tap_qty,processed_weight_unit,quantity_in,processed_remark) values(@bill_number,@processed_date,@coil_number,@material_id,@processed_id,@processed_location,@processed_tap_qty,@processed_weight_unit,@quantity_in,@processed_remark)"
-                    If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
                     Else
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)

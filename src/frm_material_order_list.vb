@@ -176,7 +176,7 @@ Public Class frm_material_order_list
                 End If
                 ' The sum is taken before the total row is added, so the total does not count
                 ' itself.
-                Dim Total_ As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 12)
+                Dim Total_ As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 12)
                 Dim num_format As String = "###,###,##0"
                 ' Rows.Count is the index the total row will get. The total row is added even when
                 ' no data rows were found.

@@ -95,7 +95,7 @@ Public Class frm_material_raw
         connect()
         Sql = "insert into tbl_material_raw (material_code,material_name,material_spec,material_size,material_width_mm,material_weight_kg,material_unit,material_source,material_supplier,material_remark) values(@material_code,@material_name,@material_spec,@material_size,@material_width_mm,@material_weight_kg,@material_unit,@material_source,@material_supplier,@material_remark)"
         ' An empty setting uses Cn, and any other value uses Cn2.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -126,7 +126,7 @@ Public Class frm_material_raw
         Cursor.Current = Cursors.WaitCursor
         connect()
         Sql = "Update tbl_material_raw set material_code=@material_code,material_name=@material_name,material_spec=@material_spec,material_size=@material_size,material_width_mm=@material_width_mm,material_weight_kg=@material_weight_kg,material_unit=@material_unit,material_source=@material_source,material_supplier=@material_supplier,material_remark=@material_remark Where material_id=@material_id"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

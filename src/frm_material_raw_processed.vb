@@ -77,7 +77,7 @@ Public Class frm_material_raw_processed
                     connect()
                     ' An empty setting selects Cn and any other value selects Cn2. Insert and
                     ' update use the same test, so they must stay in step.
-                    If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlCommand(Sql, Cn2)
@@ -124,7 +124,7 @@ Public Class frm_material_raw_processed
         connect()
 
         Sql = "insert into tbl_material_raw_processed (processed_code,processed_name,processed_spec,processed_size,processed_width_mm,processed_thickness_mm,processed_weight_kg,processed_unit,processed_store,processed_remark) values(@processed_code,@processed_name,@processed_spec,@processed_size,@processed_width_mm,@processed_thickness_mm,@processed_weight_kg,@processed_unit,@processed_store,@processed_remark)"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -162,7 +162,7 @@ Public Class frm_material_raw_processed
         connect()
 
         Sql = "Update tbl_material_raw_processed set processed_code=@processed_code,processed_name=@processed_name,processed_spec=@processed_spec,processed_size=@processed_size,processed_width_mm=@processed_width_mm,processed_thickness_mm=@processed_thickness_mm,processed_weight_kg=@processed_weight_kg,processed_unit=@processed_unit,processed_store=@processed_store,processed_remark=@processed_remark Where processed_id=@processed_id"
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

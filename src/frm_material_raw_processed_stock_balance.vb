@@ -423,7 +423,7 @@ Public Class frm_material_raw_processed_stock_balance
 
         ' The report runs its own query on the chosen connection. An empty setting selects
         ' Cn_Report; anything else selects Cn_Report2.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource.ConnectionString = Cn_Report
             sqlDataSource.SelectCommand = Sql
         Else
@@ -493,7 +493,7 @@ Public Class frm_material_raw_processed_stock_balance
         Dim report1 As New Report_proces_stock_story
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource.ConnectionString = Cn_Report
             sqlDataSource.SelectCommand = Sql
         Else

@@ -458,7 +458,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
             Dim sqlDataSource1 = New Telerik.Reporting.SqlDataSource()
             ' An empty setting picks Cn_Report and any other value picks Cn_Report2. The query is
             ' the same for both.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = Sql
             Else
@@ -533,7 +533,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
 
             Dim report As New Report_proces_stock_coil_story
             Dim sqlDataSource1 = New Telerik.Reporting.SqlDataSource()
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = Sql
             Else

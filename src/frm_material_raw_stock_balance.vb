@@ -416,7 +416,7 @@ Public Class frm_material_raw_stock_balance
             'ดึงคำสั่ง SQL
             Dim DbSource As New Telerik.Reporting.SqlDataSource
             ' An empty setting selects Cn_Report, and any other value selects Cn_Report2.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 DbSource.ConnectionString = Cn_Report 'ต่อServer
                 DbSource.SelectCommand = Sql
             Else
@@ -437,7 +437,7 @@ Public Class frm_material_raw_stock_balance
             ' instead of stopping the report.
             Try
                 Dim img As Byte() = DT.Rows(0)("Pic")
-                rpt.PictureBox1.Value = Image.FromStream(New System.IO.MemoryStream(img))
+                rpt.PictureBox1.Value = System.Drawing.Image.FromStream(New System.IO.MemoryStream(img))
             Catch ex As Exception
             End Try
             rpt.DataSource = DbSource
@@ -488,7 +488,7 @@ Public Class frm_material_raw_stock_balance
             Dim rpt As New Report_mat_stock_story
             'ดึงคำสั่ง SQL
             Dim DbSource As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 DbSource.ConnectionString = Cn_Report 'ต่อServer
                 DbSource.SelectCommand = Sql
             Else
@@ -502,7 +502,7 @@ Public Class frm_material_raw_stock_balance
             rpt.PictureBox1.Value = Nothing
             Try
                 Dim img As Byte() = DT.Rows(0)("Pic")
-                rpt.PictureBox1.Value = Image.FromStream(New System.IO.MemoryStream(img))
+                rpt.PictureBox1.Value = System.Drawing.Image.FromStream(New System.IO.MemoryStream(img))
             Catch ex As Exception
             End Try
             rpt.DataSource = DbSource

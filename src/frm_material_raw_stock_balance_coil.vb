@@ -377,7 +377,7 @@ Public Class frm_material_raw_stock_balance_coil
         Dim newReport As New Report_mat_stock_coil
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
         ' An empty setting selects Cn_Report; any other value selects Cn_Report2.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource.ConnectionString = Cn_Report
             sqlDataSource.SelectCommand = Sql
         Else
@@ -438,7 +438,7 @@ Public Class frm_material_raw_stock_balance_coil
 
         Dim newReport As New Report_mat_stock_coil_story
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             sqlDataSource.ConnectionString = Cn_Report
             sqlDataSource.SelectCommand = Sql
         Else

@@ -156,7 +156,7 @@ Public Class frm_material_received
     Private Function Create_Param_Command(paramName As String, value As Object) As SqlCommand
         M_cd.connect()
         Dim command As SqlCommand
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             command = New SqlCommand(M_cd.Sql, M_cd.Cn)
         Else
             command = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -275,7 +275,7 @@ Public Class frm_material_received
             M_cd.connect()
             M_cd.Sql = "insert into tbl_material_received (bill_number,supplier_id,bill_date,delivery_number,Invoice_number,bill_remark,bill_user) " &
                         "values(@bill_number,@supplier_id,@bill_date,@delivery_number,@Invoice_number,@bill_remark,@bill_user)"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -288,7 +288,7 @@ Public Class frm_material_received
             M_cd.cmd.Parameters.AddWithValue("delivery_number", txt_delivery_number.Text)
             M_cd.cmd.Parameters.AddWithValue("Invoice_number", txt_Invoice_number.Text)
             M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+            M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
 
             If M_cd.cmd.ExecuteNonQuery = 0 Then
                 M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -333,7 +333,7 @@ Public Class frm_material_received
             If Create_Param_Command("coil_number", txt_coil_number.Text).ExecuteScalar() > 0 Then
                 M_cd.connect()
                 M_cd.Sql = "Update tbl_material_received set bill_remark=@bill_remark Where bill_receiv_id=@bill_receiv_id"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -360,7 +360,7 @@ Public Class frm_material_received
                 ' bill_number is never updated here. Stock and picture rows are keyed by it, so
                 ' changing it would detach them from this bill.
                 M_cd.Sql = "Update tbl_material_received set supplier_id=@supplier_id,bill_date=@bill_date,delivery_number=@delivery_number,Invoice_number=@Invoice_number,bill_remark=@bill_remark,bill_user=@bill_user Where bill_receiv_id=@bill_receiv_id"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -373,7 +373,7 @@ Public Class frm_material_received
                 M_cd.cmd.Parameters.AddWithValue("delivery_number", txt_delivery_number.Text)
                 M_cd.cmd.Parameters.AddWithValue("Invoice_number", txt_Invoice_number.Text)
                 M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-                M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
 
                 If M_cd.cmd.ExecuteNonQuery = 0 Then
                     M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -416,7 +416,7 @@ Public Class frm_material_received
             M_cd.connect()
             M_cd.Sql = "insert into tbl_material_stock (bill_date,bill_receiv_order_number,material_id,coil_number,location,quantity_in,quantity_coil_in) " &
                         "values(@bill_date,@bill_receiv_order_number,@material_id,@coil_number,@location,@quantity_in,@quantity_coil_in)"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
             Else
                 M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -490,7 +490,7 @@ Public Class frm_material_received
                 M_cd.connect()
                 M_cd.Sql = "insert into tbl_material_received_pic (bill_number,picture_name,picture) " &
                             "values(@bill_number,@picture_name,@picture)"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
                     M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)

@@ -174,7 +174,7 @@ Public Class frm_material_received_list
                 End If
 
                 'FUNC ---- รวม
-                Dim Total_M As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 14)
+                Dim Total_M As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 14)
                 Dim Col_M As String = "###,###,##0" 'น้ำหนัก
 
                 Dim position As Integer = .Rows.Count

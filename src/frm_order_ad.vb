@@ -85,7 +85,7 @@ Public Class frm_order_ad
         connect()
         ' An empty setting selects Cn, any other value selects Cn2. The same choice is repeated
         ' wherever a SqlCommand is built directly.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return New SqlCommand(query, Cn)
         Else
             Return New SqlCommand(query, Cn2)
@@ -480,7 +480,7 @@ Public Class frm_order_ad
             connect()
             'order_processing
             Sql = "insert into tbl_order_processing (order_number,order_date,customer_id,order_remark,order_machine,order_user) values(@order_number,@order_date,@customer_id,@order_remark,@order_machine,@order_user)"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -491,7 +491,7 @@ Public Class frm_order_ad
             cmd.Parameters.AddWithValue("customer_id", lbl_customer_id.Text)
             cmd.Parameters.AddWithValue("order_remark", txt_bill_remark.Text)
             cmd.Parameters.AddWithValue("order_machine", Combo_machine.Text)
-            cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_Fullname.Text)
+            cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_User_Ful_Name.Text)
             If cmd.ExecuteNonQuery = 0 Then
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
@@ -536,7 +536,7 @@ Public Class frm_order_ad
             ' created with.
             Sql = "Update tbl_order_processing set order_date=@order_date,customer_id=@customer_id,order_remark=@order_remark,order_machine=@order_machine,order_user=@order_user Where order_id=@order_id"
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlCommand(Sql, Cn2)
@@ -547,7 +547,7 @@ Public Class frm_order_ad
             cmd.Parameters.AddWithValue("customer_id", lbl_customer_id.Text)
             cmd.Parameters.AddWithValue("order_remark", txt_bill_remark.Text)
             cmd.Parameters.AddWithValue("order_machine", Combo_machine.Text)
-            cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_Fullname.Text)
+            cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_User_Ful_Name.Text)
             If cmd.ExecuteNonQuery() = 0 Then
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
@@ -603,7 +603,7 @@ Public Class frm_order_ad
 
                     Sql = "insert into tbl_order_processing_prd (order_id,product_id,order_prd_remark,order_prd_qty) values(@order_id,@product_id,@order_prd_remark,@order_prd_qty)"
 
-                    If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlCommand(Sql, Cn2)
@@ -657,7 +657,7 @@ Public Class frm_order_ad
                     If Not String.IsNullOrEmpty(processed_id) Then
                         Sql = "insert into tbl_order_processing_slit (order_id,order_material_id,order_processed_id,product_id,order_coil_number,order_location,order_quantity_tab,order_weight_tab) values(@order_id,@order_material_id,@order_processed_id,@product_id,@order_coil_number,@order_location,@order_quantity_tab,@order_weight_tab)"
 
-                        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlCommand(Sql, Cn)
                         Else
                             cmd = New SqlCommand(Sql, Cn2)

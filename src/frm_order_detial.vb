@@ -354,7 +354,7 @@ line2:
             Dim Wb As New Report_order_detial
             Dim sqlDataSource1 As New Telerik.Reporting.SqlDataSource()
 
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlDataSource1.ConnectionString = Cn_Report
                 sqlDataSource1.SelectCommand = Sql
             Else

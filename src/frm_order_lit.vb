@@ -134,9 +134,9 @@ Public Class frm_order_lit
                     Next
 
                 End If
-                Dim sum_total As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 7)
-                Dim sum_total_tab As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 8)
-                Dim sum_total_weight As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 9)
+                Dim sum_total As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 7)
+                Dim sum_total_tab As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 8)
+                Dim sum_total_weight As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 9)
                 Dim _f1 As String = "###,###,##0"
                 Dim aa As Integer = .Rows.Count
                 .Rows.Add()

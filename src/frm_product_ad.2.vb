@@ -103,7 +103,7 @@ Public Class frm_product_ad
         Sql = "insert into tbl_product (product_code,product_name,product_group,product_size,product_grade,product_weight_kg,product_unit,product_store,product_remark) values(@product_code,@product_name,@product_group,@product_size,@product_grade,@product_weight_kg,@product_unit,@product_store,@product_remark)"
         ' An empty setting selects Cn and anything else selects Cn2; Update_Table makes the same
         ' choice, so both write to the same database.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
@@ -139,7 +139,7 @@ Public Class frm_product_ad
         connect()
         Sql = "Update tbl_product set product_code=@product_code,product_name=@product_name,product_group=@product_group,product_size=@product_size,product_grade=@product_grade,product_weight_kg=@product_weight_kg,product_unit=@product_unit,product_store=@product_store,product_remark=@product_remark Where product_id=@product_id"
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)

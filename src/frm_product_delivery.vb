@@ -299,7 +299,7 @@ Public Class frm_product_delivery
             Sql = "insert into tbl_product_delivery (bill_number,bill_refereceNo,bill_date,customer_id,bill_remark,bill_user) values(@bill_number,@bill_refereceNo,@bill_date,@customer_id,@bill_remark,@bill_user)"
             ' The same setting picks Cn or Cn2 in all three commands, so the header and the stock
             ' rows go to the same database.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -310,7 +310,7 @@ Public Class frm_product_delivery
             cmd.Parameters.AddWithValue("bill_date", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("customer_id", lbl_customer_id.Text)
             cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-            cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+            cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
             Dim i As Integer = cmd.ExecuteNonQuery()
             If i = 0 Then
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -345,7 +345,7 @@ Public Class frm_product_delivery
             ' bill_number is not updated, because the stock rows below are rewritten under the
             ' bill number shown in the box.
             Sql = "Update tbl_product_delivery set bill_refereceNo=@bill_refereceNo,bill_date=@bill_date,customer_id=@customer_id,bill_remark=@bill_remark,bill_user=@bill_user Where bill_delivery_id=@bill_delivery_id"
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
                 cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -356,7 +356,7 @@ Public Class frm_product_delivery
             cmd.Parameters.AddWithValue("bill_date", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("customer_id", lbl_customer_id.Text)
             cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-            cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
+            cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
             Dim i As Integer = cmd.ExecuteNonQuery()
             If i = 0 Then
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
@@ -402,7 +402,7 @@ Public Class frm_product_delivery
 
                     Sql = "insert into tbl_product_stock (bill_number,product_date,status,coil_number,product_id,product_location,product_weight_unit_out,quantity_out,product_remark) values(@bill_number,@product_date,@status,@coil_number,@product_id,@product_location,@product_weight_unit_out,@quantity_out,@product_remark)"
 
-                    If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlClient.SqlCommand(Sql, Cn)
                     Else
                         cmd = New SqlClient.SqlCommand(Sql, Cn2)

@@ -186,8 +186,8 @@ Public Class frm_product_delivery_detail
                 End If
 
                 '-----------------   รวมน้ำหนัก
-                Dim c11 As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 11)
-                Dim c13 As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 13)
+                Dim c11 As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 11)
+                Dim c13 As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 13)
                 Dim e_for As String = "###,###,##0"
                 ' The count taken before Rows.Add is the index of the row about to be added.
                 Dim LastRow As Integer = .Rows.Count

@@ -71,7 +71,7 @@ Public Class frm_product_processing
     ''' </summary>
     Private Function Create_Command(sql As String, name As String, value As Object) As SqlCommand
         M_cd.connect()
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cd.cmd = New SqlCommand(sql, M_cd.Cn)
         Else
             M_cd.cmd = New SqlCommand(sql, M_cd.Cn2)
@@ -81,20 +81,19 @@ Public Class frm_product_processing
     End Function
     Friend Sub genarate_Auto_number()
         Try
-            With M_cd
                 ' The first tbl_setting row supplies the bill prefix. FORMAT is fixed to the EN
                 ' culture so yyMM does not depend on the session language.
-                .Sql = "Select product_order_bill_number, format(Getdate(),'yyMM','EN') as yyMM, format(Getdate(),'MM','EN') as MM from tbl_setting"
-                Dim da As DataTable = .cmd_excuteTeDataTable
+                M_cd.Sql = "Select product_order_bill_number, format(Getdate(),'yyMM','EN') as yyMM, format(Getdate(),'MM','EN') as MM from tbl_setting"
+                Dim da As DataTable = M_cd.cmd_excuteTeDataTable
                 Dim NowYY As String = da.Rows(0)("yyMM")
                 Dim NowMM As String = da.Rows(0)("MM")
 
-                .Sql = "select count(bill_number) from tbl_product_order where format(bill_date, 'yyMM') = @yyMM"
-                If Create_Command(.Sql, "@yyMM", NowYY).ExecuteScalar > 0 Then
+                M_cd.Sql = "select count(bill_number) from tbl_product_order where format(bill_date, 'yyMM') = @yyMM"
+                If Create_Command(M_cd.Sql, "@yyMM", NowYY).ExecuteScalar > 0 Then
                     ' The ordering is by text, which gives the highest number only while the
                     ' running number keeps its three-digit zero padding.
-                    .Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_order where format(bill_date, 'yyMM') = @yyMM ORDER BY bill_number DESC"
-                    Dim MX_incoming_number As String = Create_Command(.Sql, "@yyMM", NowYY).ExecuteScalar
+                    M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_order where format(bill_date, 'yyMM') = @yyMM ORDER BY bill_number DESC"
+                    Dim MX_incoming_number As String = Create_Command(M_cd.Sql, "@yyMM", NowYY).ExecuteScalar
 
                     ' The last three characters are the running number for the month. A highest
                     ' bill ending "-041" gives a new bill ending "-042".
@@ -103,7 +102,6 @@ Public Class frm_product_processing
                     txt_bill_number.Text = da.Rows(0)("product_order_bill_number").ToString & NowYY & "-" & "001"
                 End If
 
-            End With
         Catch ex As Exception
             M_cd.msg_error("สร้าง Auto number ผิดพลาด! " + ex.Message, "ผิดพลาด")
 
@@ -256,8 +254,8 @@ Public Class frm_product_processing
                 Try
                     ' Column 10 sums piece counts, which fill txt_total_quatity. Column 12 sums
                     ' the kg totals.
-                    Dim Sum_Weight As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 10)
-                    Dim Sum_Weight_bill As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 12)
+                    Dim Sum_Weight As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 10)
+                    Dim Sum_Weight_bill As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 12)
                     txt_total_quatity.Text = Sum_Weight.ToString("#,##0")
                     txt_total_weight.Text = Sum_Weight_bill.ToString("#,##0")
                 Catch
@@ -331,11 +329,10 @@ Public Class frm_product_processing
         ' success.
         success = False
         If btn_confirm.Text = "บันทึกข้อมูล" Then
-            With M_cd
                 ' A bill number that already exists blocks an insert, and the bill number can be
                 ' generated again.
-                .Sql = "select count (*) from tbl_product_order where bill_number=@bill_number"
-                If Create_Command(.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
+                M_cd.Sql = "select count (*) from tbl_product_order where bill_number=@bill_number"
+                If Create_Command(M_cd.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
                     M_cd.msg_confirm("เลขบิลซ้ำ คุณไม่สามารถเพิ่มเลขบิลซ้ำกันได้ !", "แจ้งเตือน")
                     Exit Sub
                 Else
@@ -343,7 +340,6 @@ Public Class frm_product_processing
                     If aw = vbNo Then Exit Sub
                     Insert_into()
                 End If
-            End With
         ElseIf btn_confirm.Text = "แก้ไขข้อมูล" Then
             If lbl_bill_order_id.Text = "" Then
                 M_cd.msg_confirm("ไม่พบข้อมูล lbl_bill_order_id !", "แจ้งเตือน")
@@ -361,28 +357,27 @@ Public Class frm_product_processing
     Private Sub Insert_into()
         Try
             Cursor.Current = Cursors.WaitCursor
-            With M_cd
 
-                .connect()
-                .Sql = "insert into tbl_product_order (bill_number,bill_refereceNo,bill_refereceNo_order,bill_date,bill_weight_befor,bill_location_befor,bill_remark,bill_user) values(@bill_number,@bill_refereceNo,@bill_refereceNo_order,@bill_date,@bill_weight_befor,@bill_location_befor,@bill_remark,@bill_user)"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
-                    .cmd = New SqlCommand(.Sql, .Cn)
+                M_cd.connect()
+                M_cd.Sql = "insert into tbl_product_order (bill_number,bill_refereceNo,bill_refereceNo_order,bill_date,bill_weight_befor,bill_location_befor,bill_remark,bill_user) values(@bill_number,@bill_refereceNo,@bill_refereceNo_order,@bill_date,@bill_weight_befor,@bill_location_befor,@bill_remark,@bill_user)"
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
-                    .cmd = New SqlCommand(.Sql, .Cn2)
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
 
-                .cmd.Parameters.Clear()
-                .cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
-                .cmd.Parameters.AddWithValue("bill_refereceNo", txt_RefereceNO_slit_number.Text)
-                .cmd.Parameters.AddWithValue("bill_refereceNo_order", txt_RefereceNO_order_number.Text)
-                .cmd.Parameters.AddWithValue("bill_date", M_gn.GetdateStart(DateTimePicker1.Value))
+                M_cd.cmd.Parameters.Clear()
+                M_cd.cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_refereceNo", txt_RefereceNO_slit_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_refereceNo_order", txt_RefereceNO_order_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_date", M_gn.GetdateStart(DateTimePicker1.Value))
                 ' The header stores the used weight computed from the strip count.
-                .cmd.Parameters.AddWithValue("bill_weight_befor", CDbl(txt_quantity_balance.Text))
-                .cmd.Parameters.AddWithValue("bill_location_befor", txt_location_befor.Text)
-                .cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-                .cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
-                If .cmd.ExecuteNonQuery = 0 Then
-                    .msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
+                M_cd.cmd.Parameters.AddWithValue("bill_weight_befor", CDbl(txt_quantity_balance.Text))
+                M_cd.cmd.Parameters.AddWithValue("bill_location_befor", txt_location_befor.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
+                If M_cd.cmd.ExecuteNonQuery = 0 Then
+                    M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Else
 
                     Insert_update_stock_slit() 'บันทึก และ อัพเดทจำนวนสต็อก
@@ -391,19 +386,18 @@ Public Class frm_product_processing
                             frm_product_processing_list.Get_Data_To_GridView1()
                         End If
 
-                        .msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
+                        M_cd.msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
                         ' Printing happens only after all three steps succeed. The form is then
                         ' cleared and closed.
                         M_bil.Fuc_Print_product_processing(txt_bill_number.Text)
                         Clear_TextBox()
                         Me.Close()
                     Else
-                        .msg_confirm(" not success บันทึกข้อมูลผิดพลาด ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
+                        M_cd.msg_confirm(" not success บันทึกข้อมูลผิดพลาด ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
                         Exit Sub
                     End If
 
                 End If
-            End With
         Catch ex As Exception
             M_cd.msg_confirm("บันทึกข้อมูลผิดพลาด ! (tbl_product_order)" & ex.Message, "แจ้งเตือน")
         End Try
@@ -411,27 +405,26 @@ Public Class frm_product_processing
     Private Sub Update_Table()
         Try
             Cursor.Current = Cursors.WaitCursor
-            With M_cd
 
-                .connect()
+                M_cd.connect()
                 ' bill_number and bill_weight_befor are not changed on edit. The stock rows are
                 ' rebuilt afterwards from the current form values.
-                .Sql = "Update tbl_product_order set bill_refereceNo=@bill_refereceNo,bill_refereceNo_order=@bill_refereceNo_order,bill_date=@bill_date,bill_remark=@bill_remark,bill_user=@bill_user Where bill_order_id=@bill_order_id"
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
-                    .cmd = New SqlCommand(.Sql, .Cn)
+                M_cd.Sql = "Update tbl_product_order set bill_refereceNo=@bill_refereceNo,bill_refereceNo_order=@bill_refereceNo_order,bill_date=@bill_date,bill_remark=@bill_remark,bill_user=@bill_user Where bill_order_id=@bill_order_id"
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
-                    .cmd = New SqlCommand(.Sql, .Cn2)
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
 
-                .cmd.Parameters.Clear()
-                .cmd.Parameters.AddWithValue("bill_order_id", lbl_bill_order_id.Text)
-                .cmd.Parameters.AddWithValue("bill_refereceNo", txt_RefereceNO_slit_number.Text)
-                .cmd.Parameters.AddWithValue("bill_refereceNo_order", txt_RefereceNO_order_number.Text)
-                .cmd.Parameters.AddWithValue("bill_date", M_gn.GetdateStart(DateTimePicker1.Value))
-                .cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
-                .cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_Fullname.Text)
-                If .cmd.ExecuteNonQuery = 0 Then
-                    .msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
+                M_cd.cmd.Parameters.Clear()
+                M_cd.cmd.Parameters.AddWithValue("bill_order_id", lbl_bill_order_id.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_refereceNo", txt_RefereceNO_slit_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_refereceNo_order", txt_RefereceNO_order_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_date", M_gn.GetdateStart(DateTimePicker1.Value))
+                M_cd.cmd.Parameters.AddWithValue("bill_remark", txt_bill_remark.Text)
+                M_cd.cmd.Parameters.AddWithValue("bill_user", Frm_main.Lbl_User_Ful_Name.Text)
+                If M_cd.cmd.ExecuteNonQuery = 0 Then
+                    M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Else
 
                     Insert_update_stock_slit() 'บันทึก และ อัพเดทจำนวนสต็อก
@@ -440,16 +433,15 @@ Public Class frm_product_processing
                             frm_product_processing_list.Get_Data_To_GridView1()
                         End If
 
-                        .msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
+                        M_cd.msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
                         M_bil.Fuc_Print_product_processing(txt_bill_number.Text)
                         Clear_TextBox()
                         Me.Close()
                     Else
-                        .msg_confirm(" not success แก้ไขข้อมูลผิดพลาด ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
+                        M_cd.msg_confirm(" not success แก้ไขข้อมูลผิดพลาด ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
                         Exit Sub
                     End If
                 End If
-            End With
         Catch ex As Exception
             M_cd.msg_confirm("แก้ไขข้อมูลผิดพลาด ! (tbl_product_order)" & ex.Message, "แจ้งเตือน")
         End Try
@@ -462,44 +454,42 @@ Public Class frm_product_processing
     Private Sub Insert_update_stock_slit()
         Try
             Cursor.Current = Cursors.WaitCursor
-            With M_cd
-                .Sql = "select count (*) from tbl_material_stock_processed where bill_number=@bill_number"
-                If Create_Command(.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
-                    .Sql = "delete from tbl_material_stock_processed where bill_number=@bill_number"
-                    Create_Command(.Sql, "@bill_number", txt_bill_number.Text).ExecuteNonQuery()
+                M_cd.Sql = "select count (*) from tbl_material_stock_processed where bill_number=@bill_number"
+                If Create_Command(M_cd.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
+                    M_cd.Sql = "delete from tbl_material_stock_processed where bill_number=@bill_number"
+                    Create_Command(M_cd.Sql, "@bill_number", txt_bill_number.Text).ExecuteNonQuery()
                 End If
                 M_cd.connect()
-                .Sql = "insert into tbl_material_stock_processed (bill_number,processed_date,status,material_id,coil_number,processed_id,processed_location,processed_tap_qty_out,processed_weight_unit,quantity_out) values(@bill_number,@processed_date,@status,@material_id,@coil_number,@processed_id,@processed_location,@processed_tap_qty_out,@processed_weight_unit,@quantity_out)"
+                M_cd.Sql = "insert into tbl_material_stock_processed (bill_number,processed_date,status,material_id,coil_number,processed_id,processed_location,processed_tap_qty_out,processed_weight_unit,quantity_out) values(@bill_number,@processed_date,@status,@material_id,@coil_number,@processed_id,@processed_location,@processed_tap_qty_out,@processed_weight_unit,@quantity_out)"
 
-                If My.Settings.Swicht_ConnectionString_Steel = "" Then
-                    .cmd = New SqlCommand(.Sql, .Cn)
+                If My.Settings.Swicht_ConnectionString_Control = "" Then
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                 Else
-                    .cmd = New SqlCommand(.Sql, .Cn2)
+                    M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
 
 
-                .cmd.Parameters.Clear()
-                .cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
-                .cmd.Parameters.AddWithValue("processed_date", M_gn.GetdateStart_datetime(DateTimePicker1.Value))
+                M_cd.cmd.Parameters.Clear()
+                M_cd.cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("processed_date", M_gn.GetdateStart_datetime(DateTimePicker1.Value))
                 ' Slit stock movements from this form are always written with status "order".
-                .cmd.Parameters.AddWithValue("status", "order")
-                .cmd.Parameters.AddWithValue("material_id", lbl_material_id.Text)
-                .cmd.Parameters.AddWithValue("coil_number", txt_coil_number.Text)
-                .cmd.Parameters.AddWithValue("processed_id", lbl_processed_id.Text)
-                .cmd.Parameters.AddWithValue("processed_location", txt_location_befor.Text)
-                .cmd.Parameters.AddWithValue("processed_tap_qty_out", CDbl(txt_processed_tap_qty.Text))
-                .cmd.Parameters.AddWithValue("processed_weight_unit", CDbl(txt_processed_weight_unit.Text))
+                M_cd.cmd.Parameters.AddWithValue("status", "order")
+                M_cd.cmd.Parameters.AddWithValue("material_id", lbl_material_id.Text)
+                M_cd.cmd.Parameters.AddWithValue("coil_number", txt_coil_number.Text)
+                M_cd.cmd.Parameters.AddWithValue("processed_id", lbl_processed_id.Text)
+                M_cd.cmd.Parameters.AddWithValue("processed_location", txt_location_befor.Text)
+                M_cd.cmd.Parameters.AddWithValue("processed_tap_qty_out", CDbl(txt_processed_tap_qty.Text))
+                M_cd.cmd.Parameters.AddWithValue("processed_weight_unit", CDbl(txt_processed_weight_unit.Text))
                 ' quantity_out is the used weight in kg, the same value stored as
                 ' bill_weight_befor.
-                .cmd.Parameters.AddWithValue("quantity_out", CDbl(txt_quantity_balance.Text))
+                M_cd.cmd.Parameters.AddWithValue("quantity_out", CDbl(txt_quantity_balance.Text))
 
-                If .cmd.ExecuteNonQuery = 0 Then
-                    .msg_confirm("อัพเดทจำนวนสต็อก ไม่สำเร็จ !", "แจ้งเตือน")
+                If M_cd.cmd.ExecuteNonQuery = 0 Then
+                    M_cd.msg_confirm("อัพเดทจำนวนสต็อก ไม่สำเร็จ !", "แจ้งเตือน")
                 Else
                     Insert_update_stock_product() 'บันทึก และ อัพเดทจำนวนสต็อก
 
                 End If
-            End With
         Catch ex As Exception
             success = False
             M_cd.msg_confirm("อัพเดทจำนวนสต็อกผิดพลาด ! (tbl_material_stock_processed)" & ex.Message, "แจ้งเตือน")
@@ -513,12 +503,11 @@ Public Class frm_product_processing
     Private Sub Insert_update_stock_product()
         Try
             Cursor.Current = Cursors.WaitCursor
-            With M_cd
-                .Sql = "select count (*) from tbl_product_stock where bill_number=@bill_number"
+                M_cd.Sql = "select count (*) from tbl_product_stock where bill_number=@bill_number"
 
-                If Create_Command(.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
-                    .Sql = "delete from tbl_product_stock where bill_number=@bill_number"
-                    Create_Command(.Sql, "@bill_number", txt_bill_number.Text).ExecuteNonQuery()
+                If Create_Command(M_cd.Sql, "@bill_number", txt_bill_number.Text).ExecuteScalar > 0 Then
+                    M_cd.Sql = "delete from tbl_product_stock where bill_number=@bill_number"
+                    Create_Command(M_cd.Sql, "@bill_number", txt_bill_number.Text).ExecuteNonQuery()
                 End If
 
                 With DataGridView1
@@ -534,7 +523,7 @@ Public Class frm_product_processing
                         Dim weight_unit As Double = .Rows(r).Cells(11).Value
                         M_cd.Sql = "insert into tbl_product_stock (bill_number,product_date,coil_number,product_id,product_location,product_weight_unit,quantity_in,product_remark) values(@bill_number,@product_date,@coil_number,@product_id,@product_location,@product_weight_unit,@quantity_in,@product_remark)"
 
-                        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+                        If My.Settings.Swicht_ConnectionString_Control = "" Then
                             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
                         Else
                             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
@@ -554,7 +543,6 @@ Public Class frm_product_processing
                 ' Only reached after every grid row was inserted. This is the only place success
                 ' becomes True.
                 success = True
-            End With
         Catch ex As Exception
             success = False
             M_cd.msg_confirm("อัพเดทจำนวนสต็อกผิดพลาด ! (tbl_product_stock)" & ex.Message, "แจ้งเตือน")

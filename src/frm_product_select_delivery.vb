@@ -136,7 +136,7 @@ Public Class frm_product_select_delivery
 
                     ' The sum is taken before the totals row is added, so the total is never
                     ' counted in itself.
-                    Dim Sum_total As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 9)
+                    Dim Sum_total As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 9)
                     ' Whole numbers only, e.g. 1234.56 shows as "1,235".
                     Dim Formate_currency = "###,###,##0"
                     Dim rc = .Rows.Count

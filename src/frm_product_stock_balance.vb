@@ -414,7 +414,7 @@ Public Class frm_product_stock_balance
 
             Dim sqldb As New Telerik.Reporting.SqlDataSource
             ' An empty setting selects Cn_Report, and any other value selects Cn_Report2.
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 ' The SelectCommand must take Sql before Sql is reused for the shop query below.
                 ' The report reads its data through this connection when it renders, not through
                 ' the shared helper.
@@ -479,7 +479,7 @@ Public Class frm_product_stock_balance
             Dim rpt As New Report_product_stock_story
 
             Dim sqldb As New Telerik.Reporting.SqlDataSource
-            If My.Settings.Swicht_ConnectionString_Steel = "" Then
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqldb.ConnectionString = Cn_Report
                 sqldb.SelectCommand = Sql
             Else

@@ -73,7 +73,7 @@ Public Class frm_sale_deposit
     Private Function ActiveConnection() As SqlConnection
         M_cn.connect()
         ' An empty setting selects Cn. Any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             Return M_cn.Cn
         End If
         Return M_cn.Cn2

@@ -22,7 +22,7 @@ Public Class frm_sale_deposit_list
     Private Function ActiveConnection() As SqlConnection
         M_cn.connect()
         ' An empty connection setting selects Cn; any other value selects Cn2.
-        If My.Settings.Swicht_ConnectionString_Car = "" Then Return Cn
+        If My.Settings.Swicht_ConnectionString_Control = "" Then Return Cn
         Return Cn2
     End Function
 

@@ -300,9 +300,9 @@ Public Class frm_stock_jumnum_list
                 Next
 
                 'Footer row
-                Dim sum_put As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 4)
-                Dim sum_down As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 5)
-                Dim sum_all As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 6)
+                Dim sum_put As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 4)
+                Dim sum_down As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 5)
+                Dim sum_all As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 6)
                 Dim moneyFormat = "###,###,##0"
 
                 ' The sums are taken before this row is added, so the footer is never counted in
@@ -413,7 +413,7 @@ Public Class frm_stock_jumnum_list
                 Next
 
                 'Footer row
-                Dim sum_all As Double = M_gn.Sum_Column_DataGridView(DataGridView2, 6)
+                Dim sum_all As Double = M_listview.Sum_Column_DataGridView(DataGridView2, 6)
                 Dim moneyFormat = "###,###,##0.00" 'กำหนดรูปแบบที่ต้องการ
                 Dim footerRow As Integer = .Rows.Count
                 .Rows.Add()

@@ -276,9 +276,9 @@ Public Class frm_stock_recive_list
                 Next
 
                 ' ============================== Sum Data ==============================================
-                Dim sumTotal1 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 4))
-                Dim sumTotal2 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 5))
-                Dim sumTotal3 As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView1, 6))
+                Dim sumTotal1 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 4))
+                Dim sumTotal2 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 5))
+                Dim sumTotal3 As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 6))
                 Dim numFormat As String = "###,###,##0"
                 ' With AllowUserToAddRows off there is no placeholder row, so Rows.Count before
                 ' Add is the index of the total row. The sums above are taken first, so they cover
@@ -386,7 +386,7 @@ Public Class frm_stock_recive_list
 
                 ' Summed before the total row is added, so the total covers only the listed
                 ' receipts.
-                Dim sumTotal As Double = CDbl(M_gn.Sum_Column_DataGridView(DataGridView2, 6)) ' คำนวณผลรวม
+                Dim sumTotal As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView2, 6)) ' คำนวณผลรวม
                 Dim numFormat As String = "###,###,##0.00"
 
                 Dim newRowIndex As Integer = .Rows.Count

@@ -207,10 +207,10 @@ FETCH NEXT " & pageSize & " ROWS ONLY"
                 Next
 
                 If dt.Rows.Count > 0 Then
-                    Dim repairSum As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 4)
-                    Dim sendCenterSum As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 5)
-                    Dim customerReceivedSum As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 6)
-                    Dim balanceSum As Double = M_gn.Sum_Column_DataGridView(DataGridView1, 7)
+                    Dim repairSum As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 4)
+                    Dim sendCenterSum As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 5)
+                    Dim customerReceivedSum As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 6)
+                    Dim balanceSum As Double = M_listview.Sum_Column_DataGridView(DataGridView1, 7)
                     Dim sumRow As Integer = .Rows.Add()
 
                     With .Rows(sumRow)
@@ -329,7 +329,7 @@ FETCH NEXT " & pageSize & " ROWS ONLY"
 
                 '=========รวมราคาทั้งหมดของคอลัม6 ==================
 
-                Dim sumP_apply As Double = M_gn.Sum_Column_DataGridView(DataGridView2, 6)
+                Dim sumP_apply As Double = M_listview.Sum_Column_DataGridView(DataGridView2, 6)
                 Dim Currency As String = "###,###,##0.00"
                 Dim row_add As Integer = 0
                 row_add = .Rows.Count

@@ -126,7 +126,7 @@ Public Class frm_supplier
 
         ' An empty setting selects Cn and any other value selects Cn2. Update_Table uses the same
         ' rule.
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
@@ -189,7 +189,7 @@ Public Class frm_supplier
             supplier_bank_name=@supplier_bank_name
             Where supplier_id=@supplier_id"
 
-        If My.Settings.Swicht_ConnectionString_Steel = "" Then
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)

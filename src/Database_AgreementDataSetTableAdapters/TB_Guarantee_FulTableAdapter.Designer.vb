@@ -183,7 +183,7 @@ Namespace Database_AgreementDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = My.MySettings.Default.Database_AgreementConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.Database_ControlMConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

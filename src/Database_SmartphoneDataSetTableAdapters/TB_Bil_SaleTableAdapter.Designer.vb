@@ -183,7 +183,7 @@ Namespace Database_SmartphoneDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.ElvoVio._0._0.My.MySettings.Default.Database_SmartphoneConnectionString
+            Me._connection.ConnectionString = Global.ElvoVio._0._0.My.MySettings.Default.Database_ControlMConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -519,6 +519,534 @@ Namespace My
                 Me("imgInspection_Height") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Bill_Heath_Recipe() As String
+            Get
+                Return CType(Me("Bill_Heath_Recipe"),String)
+            End Get
+            Set
+                Me("Bill_Heath_Recipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Bil_Title() As String
+            Get
+                Return CType(Me("Bil_Title"),String)
+            End Get
+            Set
+                Me("Bil_Title") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Button_Color_PST6() As String
+            Get
+                Return CType(Me("Button_Color_PST6"),String)
+            End Get
+            Set
+                Me("Button_Color_PST6") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Chk_Print_Reclipe_PK() As String
+            Get
+                Return CType(Me("Chk_Print_Reclipe_PK"),String)
+            End Get
+            Set
+                Me("Chk_Print_Reclipe_PK") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Close_prd_Detail_Reclipe() As String
+            Get
+                Return CType(Me("Close_prd_Detail_Reclipe"),String)
+            End Get
+            Set
+                Me("Close_prd_Detail_Reclipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Connect_Chk() As String
+            Get
+                Return CType(Me("Connect_Chk"),String)
+            End Get
+            Set
+                Me("Connect_Chk") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Frm_Maximized() As String
+            Get
+                Return CType(Me("Frm_Maximized"),String)
+            End Get
+            Set
+                Me("Frm_Maximized") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Frm_Sale_FullScreen() As String
+            Get
+                Return CType(Me("Frm_Sale_FullScreen"),String)
+            End Get
+            Set
+                Me("Frm_Sale_FullScreen") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Open_Print_NumberBook() As String
+            Get
+                Return CType(Me("Open_Print_NumberBook"),String)
+            End Get
+            Set
+                Me("Open_Print_NumberBook") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Panal1_Kung() As String
+            Get
+                Return CType(Me("Panal1_Kung"),String)
+            End Get
+            Set
+                Me("Panal1_Kung") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Panal1_Room() As String
+            Get
+                Return CType(Me("Panal1_Room"),String)
+            End Get
+            Set
+                Me("Panal1_Room") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Pic_Qrcode_Shop() As String
+            Get
+                Return CType(Me("Pic_Qrcode_Shop"),String)
+            End Get
+            Set
+                Me("Pic_Qrcode_Shop") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property PipeProductImageRootPath() As String
+            Get
+                Return CType(Me("PipeProductImageRootPath"),String)
+            End Get
+            Set
+                Me("PipeProductImageRootPath") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_qty_Receipe() As String
+            Get
+                Return CType(Me("Print_qty_Receipe"),String)
+            End Get
+            Set
+                Me("Print_qty_Receipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_RECEIPT() As String
+            Get
+                Return CType(Me("Print_RECEIPT"),String)
+            End Get
+            Set
+                Me("Print_RECEIPT") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_Remark_to_Receipe() As String
+            Get
+                Return CType(Me("Print_Remark_to_Receipe"),String)
+            End Get
+            Set
+                Me("Print_Remark_to_Receipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_Titon() As String
+            Get
+                Return CType(Me("Print_Titon"),String)
+            End Get
+            Set
+                Me("Print_Titon") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_Type_Receipe() As String
+            Get
+                Return CType(Me("Print_Type_Receipe"),String)
+            End Get
+            Set
+                Me("Print_Type_Receipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Print_Waranty_in_Reciepe() As String
+            Get
+                Return CType(Me("Print_Waranty_in_Reciepe"),String)
+            End Get
+            Set
+                Me("Print_Waranty_in_Reciepe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Remark_Receipe() As String
+            Get
+                Return CType(Me("Remark_Receipe"),String)
+            End Get
+            Set
+                Me("Remark_Receipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Shop_image() As String
+            Get
+                Return CType(Me("Shop_image"),String)
+            End Get
+            Set
+                Me("Shop_image") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Sinager_Name() As String
+            Get
+                Return CType(Me("Sinager_Name"),String)
+            End Get
+            Set
+                Me("Sinager_Name") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Skin_Menu() As String
+            Get
+                Return CType(Me("Skin_Menu"),String)
+            End Get
+            Set
+                Me("Skin_Menu") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Title_Bill_Receipe() As String
+            Get
+                Return CType(Me("Title_Bill_Receipe"),String)
+            End Get
+            Set
+                Me("Title_Bill_Receipe") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("TH")>  _
+        Public Property Formatday_TH_EN() As String
+            Get
+                Return CType(Me("Formatday_TH_EN"),String)
+            End Get
+            Set
+                Me("Formatday_TH_EN") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Ful_Sc_frm_New_Sale() As String
+            Get
+                Return CType(Me("Ful_Sc_frm_New_Sale"),String)
+            End Get
+            Set
+                Me("Ful_Sc_frm_New_Sale") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property FlowDirection() As Integer
+            Get
+                Return CType(Me("FlowDirection"),Integer)
+            End Get
+            Set
+                Me("FlowDirection") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property NameBox() As Integer
+            Get
+                Return CType(Me("NameBox"),Integer)
+            End Get
+            Set
+                Me("NameBox") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100")>  _
+        Public Property Button_Width() As Integer
+            Get
+                Return CType(Me("Button_Width"),Integer)
+            End Get
+            Set
+                Me("Button_Width") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("30")>  _
+        Public Property Button_Heigth() As Integer
+            Get
+                Return CType(Me("Button_Heigth"),Integer)
+            End Get
+            Set
+                Me("Button_Heigth") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("12")>  _
+        Public Property Button_Font_Size() As Integer
+            Get
+                Return CType(Me("Button_Font_Size"),Integer)
+            End Get
+            Set
+                Me("Button_Font_Size") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("100")>  _
+        Public Property Button_Width2() As Integer
+            Get
+                Return CType(Me("Button_Width2"),Integer)
+            End Get
+            Set
+                Me("Button_Width2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("30")>  _
+        Public Property Button_Heigth2() As Integer
+            Get
+                Return CType(Me("Button_Heigth2"),Integer)
+            End Get
+            Set
+                Me("Button_Heigth2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("12")>  _
+        Public Property Button_Font_Size2() As Integer
+            Get
+                Return CType(Me("Button_Font_Size2"),Integer)
+            End Get
+            Set
+                Me("Button_Font_Size2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("557")>  _
+        Public Property frm_Storage_Panal_Pal6_Width() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal6_Width"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal6_Width") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("300")>  _
+        Public Property frm_Storage_Panal_Pal7_Width() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal7_Width"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal7_Width") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("251")>  _
+        Public Property frm_Storage_Panal_GroupZ6_Heigth() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_GroupZ6_Heigth"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_GroupZ6_Heigth") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("268")>  _
+        Public Property frm_Storage_Panal_Pal2_Heigth() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal2_Heigth"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal2_Heigth") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("249")>  _
+        Public Property frm_Storage_Panal_Pal3_Heigth() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal3_Heigth"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal3_Heigth") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("557")>  _
+        Public Property frm_Storage_Panal_Pal6_Width2() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal6_Width2"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal6_Width2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("300")>  _
+        Public Property frm_Storage_Panal_Pal7_Width2() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal7_Width2"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal7_Width2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("268")>  _
+        Public Property frm_Storage_Panal_GroupZ6_Heigth2() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_GroupZ6_Heigth2"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_GroupZ6_Heigth2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("268")>  _
+        Public Property frm_Storage_Panal_Pal2_Heigth2() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal2_Heigth2"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal2_Heigth2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("268")>  _
+        Public Property frm_Storage_Panal_Pal3_Heigth2() As Integer
+            Get
+                Return CType(Me("frm_Storage_Panal_Pal3_Heigth2"),Integer)
+            End Get
+            Set
+                Me("frm_Storage_Panal_Pal3_Heigth2") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
