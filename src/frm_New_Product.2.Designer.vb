@@ -30,7 +30,6 @@ Partial Class frm_New_Product
     Friend WithEvents txt_Prd_Discount As TextBox
     Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txt_Prd_Point As TextBox
-    Friend WithEvents TableAdapterManager1 As DatabassV2DataSetTableAdapters.TableAdapterManager
     Friend WithEvents Chk_Prd_Link As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Group_Prd_Link As DevExpress.XtraEditors.GroupControl
     Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl

@@ -126,7 +126,6 @@ Partial Class frm_New_Product
         Me.btn_Selec_Pic = New DevExpress.XtraEditors.CheckButton()
         Me.PictureBox1 = New DevExpress.XtraEditors.PictureEdit()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.TableAdapterManager1 = New ElvoVio._0._0.DatabassV2DataSetTableAdapters.TableAdapterManager()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.Btn_CreateID = New System.Windows.Forms.ToolStripMenuItem()
@@ -1577,35 +1576,6 @@ Partial Class frm_New_Product
         Me.PictureBox1.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Stretch
         Me.PictureBox1.Size = New System.Drawing.Size(159, 127)
         Me.PictureBox1.TabIndex = 0
-        '
-        'TableAdapterManager1
-        '
-        Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager1.Connection = Nothing
-        Me.TableAdapterManager1.tb_CustomerTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_DealerTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Gruop_ProductTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Order_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_OrderTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Package_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_PackageTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Price_CosTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Price_SaleTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_ProductTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Quotation_Detail_PKTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Quotation_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_QuotationTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Recive_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_ReciveTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Sale_Detail_PKTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Sale_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_SaleTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_ShopTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_Taxinvoice_DetailTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_TaxinvoiceTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_UnitTableAdapter = Nothing
-        Me.TableAdapterManager1.tb_User_AccountTableAdapter = Nothing
-        Me.TableAdapterManager1.UpdateOrder = ElvoVio._0._0.DatabassV2DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ContextMenuStrip1
         '
