@@ -1,5 +1,4 @@
 Imports DevExpress.XtraSplashScreen
-Imports Telerik.Reporting
 Imports Telerik.Reporting.Processing
 
 Public Class frm_Save_Money_List
