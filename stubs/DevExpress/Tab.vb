@@ -97,6 +97,7 @@ Namespace DevExpress.XtraTabbedMdi
         Implements ISupportInitialize
         Private _parent As Form
         Private ReadOnly _tabs As New TabControl With {.Dock = DockStyle.Top, .Height = 26, .Visible = False}
+        Private ReadOnly _watched As New HashSet(Of Form)
         Private _syncing As Boolean
 
         Public Sub New()
@@ -135,6 +136,7 @@ Namespace DevExpress.XtraTabbedMdi
                     Dim f = CType(page.Tag, Form)
                     If f.IsDisposed OrElse Not f.Visible OrElse f.MdiParent IsNot _parent Then
                         _tabs.TabPages.Remove(page)
+                        If f.IsDisposed Then _watched.Remove(f)
                     Else
                         page.Text = f.Text
                     End If
@@ -142,9 +144,11 @@ Namespace DevExpress.XtraTabbedMdi
                 For Each f In _parent.MdiChildren
                     If f.Visible AndAlso Not _tabs.TabPages.Cast(Of TabPage).Any(Function(p) p.Tag Is f) Then
                         _tabs.TabPages.Add(New TabPage(f.Text) With {.Tag = f})
-                        AddHandler f.FormClosed, AddressOf Sync
-                        AddHandler f.VisibleChanged, AddressOf Sync
-                        AddHandler f.Activated, AddressOf Sync
+                        If _watched.Add(f) Then
+                            AddHandler f.FormClosed, AddressOf Sync
+                            AddHandler f.VisibleChanged, AddressOf Sync
+                            AddHandler f.Activated, AddressOf Sync
+                        End If
                     End If
                 Next
                 Dim active = _parent.ActiveMdiChild
