@@ -9,7 +9,7 @@ Public Class frm_Book_Money_Tranfer
     End Sub
     Private Sub Btn_Select_Shop_Click(sender As Object, e As EventArgs) Handles Btn_Select_Shop.Click
         With frm_Select_Shop
-            .Search_Data()
+            .Get_Data_To_GridView1()
             .ShowDialog()
         End With
     End Sub

@@ -420,7 +420,7 @@ Public Class Frm_Guarantee_Ful_list
                 Dim ext = New MoneyExt
 
                 If DT.Rows.Count > 1 Then
-                    Dim r As New Print_Preview_RECEIPT_A5
+                    Dim r As New Print_Preview_Gu_RECEIPT_A5
                     'แสดงยอดรวม
                     Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
                     Dim DT_T_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()
@@ -441,7 +441,7 @@ Public Class Frm_Guarantee_Ful_list
                     .ShowDialog()
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
-                        Dim r As New Print_Preview_RECEIPT_A5
+                        Dim r As New Print_Preview_Gu_RECEIPT_A5
                         'แสดงยอดรวม
                         Sql = String.Format("select SUM(GFS_PriceCycle)as T_GFS_PriceCycle from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND GFS_Status='ชำระแล้ว' And GFS_BilPay_ID='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'")
                         Dim DT_T_GFS_PriceCycle As DataTable = cmd_excuteTeDataTable()

@@ -1,7 +1,7 @@
 Partial Public Class frm_Product
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frm_Product_Load(sender As Object, e As EventArgs)
+    Private Sub frm_Product_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Combo_grp.Items.Clear()
         Sql = "select Grp_prd_Name from tb_Gruop_Product ORDER BY Grp_prd_Name ASC "

@@ -388,7 +388,7 @@ Public Class Frm_Recive_Money_List_EX
 
                 'ถ้าชำระมากกว่า 1 งวด
                 If Dt.Rows.Count > 1 Then
-                    Dim rpt As New Print_Preview_RECEIPT_A5
+                    Dim rpt As New Print_Preview_Gu_RECEIPT_A5
 
                     ' Sums the instalment amounts of this bill so the amount in words covers the
                     ' whole payment. For example, two instalments of 1,500.00 give 3,000.
@@ -415,7 +415,7 @@ Public Class Frm_Recive_Money_List_EX
                     .ShowDialog()
                 Else
                     If My.Settings.Print_RECEIPT = "" Then
-                        Dim rpt As New Print_Preview_RECEIPT_A5
+                        Dim rpt As New Print_Preview_Gu_RECEIPT_A5
 
                         Sql = String.Format("select SUM(EXS_PriceCycle)as T_EXS_PriceCycle from TB_Guarantee_EX_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EXS_Status='ชำระแล้ว' And EXS_BilPay_ID='" & Sql_Text(Dt.Rows(0).Item("EXS_BilPay_ID").ToString) & "'") 'ยอดเงิน คืนละ X งวด ตัวเงิน
                         Dim Dt_EXS As DataTable = cmd_excuteTeDataTable()

@@ -334,6 +334,6 @@ Public Class Jumnum_Line_Post
     End Sub
 
     Private Sub Btn_ad_credit_Click(sender As Object, e As EventArgs) Handles Btn_ad_credit.Click
-        Jumnum_Line_Post_adcredit.ShowDialog()
+        frm_SMS_adcredit.ShowDialog()
     End Sub
 End Class

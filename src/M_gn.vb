@@ -1230,4 +1230,27 @@ NextIteration:
             Return positionWord
         End Function
     End Class
+
+    ''' <summary>
+    ''' Fills a large-icon ListView from Dt: one item per row, its picture read from the PicCol bytes
+    ''' (NoPic when empty or unreadable) and its text the TextCols values joined by " | ".
+    ''' </summary>
+    Friend Sub Load_item(Img As ImageList, Lv As ListView, Dt As DataTable, NoPic As Image, PicCol As String, ParamArray TextCols() As String)
+        Lv.Items.Clear()
+        Img.Images.Clear()
+        Lv.LargeImageList = Img
+        For Each r As DataRow In Dt.Rows
+            Dim Pic As Image = NoPic
+            Try
+                If Not IsDBNull(r(PicCol)) Then Pic = Image.FromStream(New IO.MemoryStream(CType(r(PicCol), Byte())))
+            Catch ex As Exception
+            End Try
+            Img.Images.Add(Pic)
+            Lv.Items.Add(String.Join(" | ", TextCols.Select(Function(c) r(c).ToString)), Img.Images.Count - 1)
+        Next
+    End Sub
+
+    Friend Sub Load_Sale_item_frm_Sale(Img As ImageList, Lv As ListView, Dt As DataTable, NoPic As Image, PicCol As String, ParamArray TextCols() As String)
+        Load_item(Img, Lv, Dt, NoPic, PicCol, TextCols)
+    End Sub
 End Module

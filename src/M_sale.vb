@@ -38,10 +38,9 @@ Module M_sale
         ' balance, while the deposit box still shows 1,200.00.
         Dim balanceAmount As Decimal = Math.Max(0D, grandTotal - depositAmount)
         Dim moneyExt = New MoneyExt
-        ' Both amount-in-words boxes show the balance, not the grand total. With no deposit the
+        ' The amount-in-words box shows the balance, not the grand total. With no deposit the
         ' balance equals the grand total.
-        report.Txt_Total_Thai_Bath1.Value = "( " & moneyExt.NumberToThaiWord(Convert.ToDouble(balanceAmount)) & " )"
-        report.Txt_Total_Thai_Bath2.Value = "( " & moneyExt.NumberToThaiWord(Convert.ToDouble(balanceAmount)) & " )"
+        report.Txt_Total_TEXT.Value = "( " & moneyExt.NumberToThaiWord(Convert.ToDouble(balanceAmount)) & " )"
 
         ' Without an active deposit the report keeps its designed footer, and no deposit or
         ' balance boxes are added.
@@ -161,21 +160,11 @@ Module M_sale
         End If
         With report
 
-            ' แสดงรูปโลโก้ใน Report (ถ้ามี)
-            If My.Settings.Shop_image <> Nothing Then
-                Dim bytimg() As Byte = Convert.FromBase64String(My.Settings.Shop_image)
-                ' Each picture box gets its own stream. Image.FromStream needs its stream open for
-                ' as long as the image is used, and these streams are not disposed here.
-                .PictureBox1.Value = Image.FromStream(New System.IO.MemoryStream(bytimg))
-                .PictureBox2.Value = Image.FromStream(New System.IO.MemoryStream(bytimg))
-            End If
-
             ' ควบคุมการแสดง Tax ID ในเทมเพลต/หน้าจอ
             If My.Settings.Bill_Heath_Recipe = "ใบเสร็จรับเงิน" Then
-                .Txt_SH_Tax_id1.Visible = False
-                .Txt_SH_Tax_id2.Visible = False
-                .Txt_Cus_Tax_id1.Visible = False
-                .Txt_Cus_Tax_id2.Visible = False
+                .Txt_Shop_Tax_id.Visible = False
+                .Txt_Tax_cus.Visible = False
+                .Lbl_Tax_Cus.Visible = False
             End If
             ' The grand total is the ex-VAT amount plus VAT, e.g. 1,000.00 + 70.00 = 1,070.00.
             ' Rows(0) throws when the query returned no row, and Convert.ToDecimal throws on a
@@ -702,7 +691,6 @@ Module M_sale
                     g.DrawString("Invoice/Delivery Note ", fntNormal, Brushes.Black, col(10) + 60, 30)
                 Case Else
                     M_cn.msg_error("กรุณาตั้งค่าหรือ เลือกการตีพิมพ์หัวบิล ให้ถูกต้อง !", "ผิดพลาด")
-                    frm_Program_Setting.Combo_Biil_Heath.SelectAll()
                     frm_Program_Setting.ShowDialog()
                     Return False
             End Select
@@ -1363,7 +1351,6 @@ Module M_sale
                     FormatString_fnt_Normal_bold(g, "ใบวางบิล/ใบส่งสินค้า", centerX, yPos, StringAlignment.Center)
                 Case Else
                     M_cn.msg_error("กรุณาตั้งค่าหรือ เลือกการตีพิมพ์หัวบิล ให้ถูกต้อง !", "ผิดพลาด")
-                    frm_Program_Setting.Combo_Biil_Heath.SelectAll()
                     frm_Program_Setting.ShowDialog()
                     Return False
             End Select

@@ -120,9 +120,9 @@ Partial Public Class Service_Ad_New
             Catch ex As Exception
             End Try
             Report_2.DataSource = SqlDataSour
-            Print_Preview1_Myservice.ReportViewer_PrintPreview.ReportSource = Report_2
-            Print_Preview1_Myservice.ReportViewer_PrintPreview.RefreshReport()
-            Print_Preview1_Myservice.ShowDialog()
+            Print_Preview1_jumnum.ReportViewer_PrintPreview.ReportSource = Report_2
+            Print_Preview1_jumnum.ReportViewer_PrintPreview.RefreshReport()
+            Print_Preview1_jumnum.ShowDialog()
         Else
             Dim Report_1 As New Preview_Job_Service80mm
             Dim SqlDataSour As New SqlDataSource
@@ -137,9 +137,9 @@ Partial Public Class Service_Ad_New
             SqlDataSour.Parameters.Add("@Shop_ID", DbType.String, Frm_main.StatusLbl_Shop_ID.Text)
 
             Report_1.DataSource = SqlDataSour
-            Print_Preview1_Myservice.ReportViewer_PrintPreview.ReportSource = Report_1
-            Print_Preview1_Myservice.ReportViewer_PrintPreview.RefreshReport()
-            Print_Preview1_Myservice.ShowDialog()
+            Print_Preview1_jumnum.ReportViewer_PrintPreview.ReportSource = Report_1
+            Print_Preview1_jumnum.ReportViewer_PrintPreview.RefreshReport()
+            Print_Preview1_jumnum.ShowDialog()
         End If
 
         ' This resets the wait cursor that the photo resize may have set during the save.

@@ -349,6 +349,67 @@ Partial Public Class frmPipeInvoice
     End Sub
 
     ''' <summary>
+    ''' Saves the header and items in one transaction (an edit replaces the stored items), keeps the
+    ''' IV number counter, recalculates the statuses of the sale items involved before and after,
+    ''' then refreshes the list and opens the receipt when asked.
+    ''' </summary>
+    Private Sub SaveInvoice(isUpdate As Boolean)
+        Dim activeConnection As SqlConnection = Nothing
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            M_cd.connect()
+            activeConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
+            If activeConnection.State <> ConnectionState.Open Then activeConnection.Open()
+            transaction = activeConnection.BeginTransaction()
+
+            Dim previousSaleItemIDs As List(Of Integer) = GetExistingSaleItemIDsForInvoice(If(isUpdate, EditID, 0), activeConnection, transaction)
+            ValidateInvoiceQuantitiesForSave(isUpdate, previousSaleItemIDs, activeConnection, transaction)
+            If Not isUpdate Then EnsureIVNumberAvailableForInsert(activeConnection, transaction)
+
+            Dim ivID As Integer
+            Using command As New SqlCommand("", activeConnection, transaction)
+                command.CommandText = BuildHeaderCommand(command, isUpdate)
+                If isUpdate Then
+                    command.ExecuteNonQuery()
+                    ivID = EditID
+                    Using deleteCommand As New SqlCommand("DELETE FROM tbl_pipe_iv_item WHERE iv_id = @iv_id", activeConnection, transaction)
+                        deleteCommand.Parameters.AddWithValue("@iv_id", ivID)
+                        deleteCommand.ExecuteNonQuery()
+                    End Using
+                Else
+                    ivID = CInt(command.ExecuteScalar())
+                End If
+            End Using
+            SaveInvoiceItems(ivID, activeConnection, transaction)
+            UpdateIVNumberHighWater(activeConnection, transaction)
+
+            Dim saleItemIDs As List(Of Integer) = previousSaleItemIDs.Union(GetSaleItemIDsFromGrid()).ToList()
+            UpdateRelatedSaleStatuses(saleItemIDs, activeConnection, transaction)
+            UpdateRelatedCustomerOrderItemStatuses(saleItemIDs, activeConnection, transaction)
+
+            transaction.Commit()
+            transaction = Nothing
+            EditID = ivID
+
+            If frmPipeInvoice_list.Visible Then frmPipeInvoice_list.Search_data_to_dataGridView1()
+            M_cd.msg_ok(If(isUpdate, "แก้ไขใบแจ้งหนี้สำเร็จ", "บันทึกใบแจ้งหนี้สำเร็จ"), "สำเร็จ")
+            OpenReceiptAfterInvoiceSaved(ivID)
+            Me.Close()
+        Catch ex As Exception
+            If transaction IsNot Nothing Then
+                Try
+                    transaction.Rollback()
+                Catch
+                End Try
+            End If
+            M_cd.msg_confirm(If(isUpdate, "แก้ไข", "บันทึก") & "ใบแจ้งหนี้ผิดพลาด: " & ex.Message, "แจ้งเตือน")
+            EnsureBlankRow()
+        Finally
+            If transaction IsNot Nothing Then transaction.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Every item row is inserted. This method deletes or updates no existing lines.
     ''' </summary>
     Private Sub SaveInvoiceItems(ivID As Integer, activeConnection As SqlConnection, transaction As SqlTransaction)

@@ -200,9 +200,9 @@ Partial Public Class frmPipeSale
             Dim incomingSources = AllocateSaleRowSources(incoming)
             Dim mergedSources As New List(Of SaleSourcePart)()
             For Each sourcePart In existingSources.Concat(incomingSources)
-                ' Sources are combined per order item and location. Quantities and amounts add up,
+                ' Sources are combined per order item. Quantities and amounts add up,
                 ' and the larger sale limit is kept.
-                Dim existingSource = mergedSources.FirstOrDefault(Function(part) part.CustomerOrderItemID = sourcePart.CustomerOrderItemID AndAlso part.LocationID = sourcePart.LocationID)
+                Dim existingSource = mergedSources.FirstOrDefault(Function(part) part.CustomerOrderItemID = sourcePart.CustomerOrderItemID)
                 If existingSource Is Nothing Then
                     mergedSources.Add(sourcePart)
                 Else

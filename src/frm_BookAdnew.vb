@@ -463,7 +463,7 @@ Public Class frm_BookAdnew
     Private Sub Btn_Edit_Book_ID_Click(sender As Object, e As EventArgs) Handles Btn_Edit_Book_ID.Click
         ' A book number must already be loaded before the ID-change dialog can open.
         If Txt_Book_ID.Text = "" Then msg_confirm("กรุณาปิดหน้าต่างนี้ แล้วเลือกใหม่ !", "แจ้งเตือน") : Exit Sub
-        With frm_Edit_ID
+        With frm_Edit_Book_ID
             .Txt_Book_ID_Old.Text = Txt_Book_ID.Text
             .Txt_Book_ID_New.Text = ""
             .Txt_Book_ID_Old.Enabled = False

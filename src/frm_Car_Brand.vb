@@ -202,12 +202,6 @@ Public Class frm_Car_Brand
     ''' </summary>
     Private Sub frm_Car_Brand_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
-        If frm_New_Product.Visible = True Then
-
-            M_cn.Sql = "select Car_Bran from tb_Car_Bran"
-            M_cn.cmd_excuteComboBoxAndListBox(frm_New_Product.Comb_Car_Brand)
-        End If
-
         If frm_Ad_New_Car.Visible = True Then
 
             M_cn.Sql = "select Car_Bran from tb_Car_Bran"

@@ -203,10 +203,6 @@ Public Class frm_Car_Model
     Private Sub frm_Car_Model_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Each screen is refreshed only when it is visible, so hidden screens keep their old
         ' lists.
-        If frm_New_Product.Visible = True Then
-            M_cn.Sql = "select Distinct Car_Bran from tb_Car_Bran Order By Car_Bran ASC"
-            M_cn.cmd_excuteComboBoxAndListBox(frm_New_Product.Comb_Car_Brand)
-        End If
         If frm_Ad_New_Car.Visible = True Then
             M_cn.Sql = "select Car_Model from tb_Car_Model"
             M_cn.cmd_excuteComboBoxAndListBox(frm_Ad_New_Car.Comb_Car_New_Model)

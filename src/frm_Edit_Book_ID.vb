@@ -62,8 +62,8 @@ Public Class frm_Edit_Book_ID
             msg_error("แก้ไขข้อมูล ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         Else
-            frm_Book_bank.Search_Data()
-            frm_Book_bank.Txt_Book_ID.Text = Txt_Book_ID_New.Text
+            frm_insert_Mouney.Search_Data()
+            frm_insert_Mouney.Txt_Book_ID.Text = Txt_Book_ID_New.Text
             msg_ok("แก้ไขข้อมูล สำเร็จ", "สำเร็จ")
             Me.Close()
         End If

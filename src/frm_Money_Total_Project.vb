@@ -202,11 +202,11 @@ Public Class frm_Money_Total_Project
 
             ' A zero budget makes the percentages infinite or NaN. CInt cannot convert those, so
             ' control drops into the catch.
-            PintaDegradado(A, e, CInt(Percent), CInt(Percent2), Color.Orange)
+            Bar.PintaDegradado(A, e, CInt(Percent), CInt(Percent2), Color.Orange)
         Catch ex As Exception
             Dim A As Color = Color.OrangeRed
             ' Any failure draws an empty bar (0 of 100) instead of leaving the cell unpainted.
-            PintaDegradado(A, e, 0, 100, Color.Orange)
+            Bar.PintaDegradado(A, e, 0, 100, Color.Orange)
         End Try
 
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class frm_New_Product
     ''' Fills the unit and group lists first; the picture and links load only when the form opens
     ''' with a product code already set.
     ''' </summary>
-    Private Sub frm_New_Product_Load(sender As Object, e As EventArgs)
+    Private Sub frm_New_Product_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set maximum length for Product ID
         txt_Prd_ID.Properties.MaxLength = MaxProductIdLength
         Sql = "select Unit from tb_Unit ORDER BY Unit ASC "

@@ -267,7 +267,7 @@ Partial Public Class frm_New_Product
     ''' Puts the form back into add mode: save shown, edit hidden, ID editable, links cleared and
     ''' the quantity group disabled.
     ''' </summary>
-    Private Sub frm_New_Product_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frm_New_Product_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Call Clear_Texbox()
         btn_Ad_Save.Visible = True
         btn_Edit.Visible = False

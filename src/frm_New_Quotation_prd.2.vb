@@ -332,7 +332,7 @@ Partial Public Class frm_New_Quotation_prd
         objListView = Nothing
     End Sub
 
-    Private Sub ListView1_DragEnter(sender As Object, e As DragEventArgs)
+    Private Sub ListView1_DragEnter(sender As Object, e As DragEventArgs) Handles ListView1.DragEnter
         If e.Data.GetDataPresent(GetType(System.Windows.Forms.ListViewItem)) = True _
        Then
             e.Effect = DragDropEffects.Copy

@@ -412,7 +412,7 @@ Partial Public Class frm_New_Quotation_prd
         genarate_ID()
     End Sub
     '=== เคลียร์ข้อมูลใน textbox และคืนค่า
-    Private Sub frm_New_Quotation_prd_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub frm_New_Quotation_prd_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Call Clear_texbox()
         ListView1.Items.Clear()
         For i = 0 To ListView1.Columns.Count - 1

@@ -7,7 +7,7 @@ Partial Public Class frm_New_Quotation_prd
     ''' Runs the setup in a fixed order: the product-group list, then the shop's details, then the
     ''' totals.
     ''' </summary>
-    Private Sub frm_New_Quotation_prd_Load(sender As Object, e As EventArgs)
+    Private Sub frm_New_Quotation_prd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The query goes into Sql rather than being passed to the fill call, so keep this
         ' assignment directly before the call that fills Comb_grp.
         Sql = "select Grp_prd_Name from tb_Gruop_Product"

@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class frm_New_Recive_Prd
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frm_New_Recive_Prd_Load(sender As Object, e As EventArgs)
+    Private Sub frm_New_Recive_Prd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'ค้นหาสินค้าแบบที่เลือกหาเป็นหมวดๆ กรองด้วยหมวดสินค้า
         Sql = "select Grp_prd_Name from tb_Gruop_Product ORDER BY Grp_prd_Name ASC "

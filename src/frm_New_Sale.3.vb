@@ -392,8 +392,8 @@ Partial Public Class frm_New_Sale
     ''' discount %, 8 discount amount, 9 net, 11 and 12 points, 13 average cost, 14 total cost, 15
     ''' status.
     ''' </summary>
-    Private Sub Adnew_Prd_ID()
-        Dim Tb As DataTable = cmd_excuteTeDataTable()
+    Private Sub Adnew_Prd_ID(Optional Tb As DataTable = Nothing)
+        If Tb Is Nothing Then Tb = cmd_excuteTeDataTable()
         Dim strItem(16) As String
         ' The row number is the count before adding, plus one.
         strItem(0) = ListView1.Items.Count + 1
@@ -434,7 +434,7 @@ Partial Public Class frm_New_Sale
         Color_Listview1()
     End Sub
 
-    Private Sub ListView_Prd_DragEnter(sender As Object, e As DragEventArgs)
+    Private Sub ListView_Prd_DragEnter(sender As Object, e As DragEventArgs) Handles ListView2.DragEnter
         If sender Is Nothing OrElse Not TypeOf sender Is ListView Then Return
         ' Only ListViewItem data is accepted. Anything else leaves Effect at None and the drop is
         ' refused.
@@ -444,7 +444,7 @@ Partial Public Class frm_New_Sale
         End If
     End Sub
 
-    Private Sub ListView_Prd_ItemDrag(sender As Object, e As ItemDragEventArgs)
+    Private Sub ListView_Prd_ItemDrag(sender As Object, e As ItemDragEventArgs) Handles ListView2.ItemDrag
         If sender Is Nothing OrElse Not TypeOf sender Is ListView Then Return
         Dim lv As ListView = CType(sender, ListView)
         ' DoDragDrop does not return until the drag ends.

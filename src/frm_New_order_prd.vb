@@ -11,7 +11,7 @@ Partial Public Class frm_New_order_prd
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub frm_New_order_prd_Load(sender As Object, e As EventArgs)
+    Private Sub frm_New_order_prd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Sql = "select Grp_prd_Name from tb_Gruop_Product"
         cmd_excuteComboBoxAndListBox(Comb_grp)

@@ -324,14 +324,10 @@ Public Class frm_PO_select_prd_fromPR
                                     Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
                                     If dt.Rows.Count > 0 Then
                                         .header_id = Convert.ToInt32(dt.Rows(0)("pr_id"))
-                                        .division_id = dt.Rows(0)("division_id").ToString()
-                                        .txt_division_name.Text = dt.Rows(0)("division_name").ToString()
                                         .supplier_id = dt.Rows(0)("pr_supplier_id").ToString()
-                                        .ref_pr_id = dt.Rows(0)("pr_id").ToString() 'อ้างอิง pr
-                                        .txt_ref_pr_number.Text = dt.Rows(0)("pr_number").ToString()
                                         .DateTimePicker2_delivery.Value = CDate(dt.Rows(0)("required_date").ToString())
 
-                                        .ShowName_suppiler()
+                                        .ShowName_project_home()
 
                                         ' รายการสินค้า
                                         M_cd.Sql = $"

@@ -148,14 +148,14 @@ Public Class frm_PR_suppiler_select
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-เลือกใบสั่งซื้อ" Then
                 With frm_invoice_AP_select_bill_PO
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-เลือกใบสั่งซื้อ" Then
                 With frm_invoice_AP_select_bill_PO
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If
@@ -169,7 +169,7 @@ Public Class frm_PR_suppiler_select
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-เลือกใบแจ้งหนี้" Then
                 With frm_Payment_select_bill_invoice
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If
@@ -190,7 +190,7 @@ Public Class frm_PR_suppiler_select
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-รายการใบสั่งซื้อ" Then
                 With frm_PO_bill_list
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If
@@ -219,7 +219,7 @@ Public Class frm_PR_suppiler_select
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-ใบกำกับจากเจ้าหนี้" Then
                 With frm_invoice_AP_bill_list
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If
@@ -234,7 +234,7 @@ Public Class frm_PR_suppiler_select
 
             If Lbl_Title.Text = "เลือรายชื่อผู้จำหน่าย-ใบชำระเครดิต" Then
                 With frm_Payment_bill_list
-                    .txt_suppiler_Name.Text = supplier_name
+                    .combo_dealer_Name.Text = supplier_name
                     .Search_Data_To_DataGridView1()
                 End With
             End If

@@ -282,9 +282,8 @@ Public Class frm_Product_PrintBarcode
             For i = 1 To Int32.Parse(Numeric_Amount2.Value) - 1
                 sql &= " UNION ALL SELECT Cus_ID, Cus_Name_Last FROM tb_Customer Where Cus_ID=@Cus_ID"
             Next
-            ' This is a different report class from the one used by the three cut-it-yourself
-            ' layouts.
-            Dim report As New Report_Barcode_Code128_A4_3Cus()
+            ' The 19x50 mm sticker sheet prints on the same layout as the cut-it-yourself sheets.
+            Dim report As New Report_Barcode_Code128_A4_Cus()
             Dim dataSource As New Telerik.Reporting.SqlDataSource()
             dataSource.Parameters.Add("@Cus_ID", DbType.String, Txt_Prd_ID.Text)
             If My.Settings.Swicht_ConnectionString_Control = "" Then

@@ -414,11 +414,11 @@ Public Class frm_Product_Stock
     End Sub
 
     Private Sub CheckButton2_Click(sender As Object, e As EventArgs)
-        frm_Import_from_Excel.ShowDialog()
+        frm_Prd_Import_Excel.ShowDialog()
     End Sub
 
     Private Sub ImportExcelToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        frm_Import_from_Excel.ShowDialog()
+        frm_Prd_Import_Excel.ShowDialog()
     End Sub
 
     Private Sub ExportExcelToolStripMenuItem_Click(sender As Object, e As EventArgs)

@@ -459,7 +459,7 @@ Public Class frm_Product_Stock_Qty
             Return
         End If
 
-        Using barcodeForm As New frm_Creat_Barcode()
+        Using barcodeForm As New frm_PrintBarcode_prd()
             barcodeForm.LoadProduct(Prd_ID_Select, Prd_Name)
             barcodeForm.ShowDialog()
         End Using

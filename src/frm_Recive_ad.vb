@@ -167,7 +167,7 @@ Public Class frm_Recive_ad
     '========================================================================================================
     Private Sub Btn_Search_prd_Click(sender As Object, e As EventArgs) Handles Btn_Search_prd.Click
         With frm_Product_Select
-            .Btn_Open.Enabled = True
+            .Btn_Open_adnew_Prd.Enabled = True
             .Lbl_Title.Text = "ค้นหาเลือกรายการสินค้ารับเข้า"
             ' The product grid is loaded only when it holds at most one row, so later opens reuse
             ' the rows from the first load.

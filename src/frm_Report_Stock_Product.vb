@@ -155,7 +155,7 @@ Public Class frm_Report_Stock_Product
             M_cn.Sql = String.Format("SELECT Lot_id,Lot_Prd_id, p.Prd_Name, p.Prd_Detail,P.Prd_Grp_Name,P.Prd_Unit, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID Where P.Shop_ID='" & Sql_Text(Frm_main.StatusLbl_Shop_ID.Text) & "' AND P.Prd_Grp_Name='" & Sql_Text(ComBo_Group_Prd.Text) & "' AND P.Prd_Name like '%" & Sql_Text(Combo_Prd_Name.Text) & "%' group by Lot_id,Lot_Prd_id, p.Prd_Name, p.Prd_Detail,P.Prd_Grp_Name,P.Prd_Unit Order by Lot_id,Prd_Name,Lot_Prd_id ASC")
         End If
 
-        Dim report1 As New Report_Product_Lot_2
+        Dim report1 As New Report_Product_Lot
         ' Create a new report and provide a SQL data source
         Dim sqlDataSource1 As New SqlDataSource
         If My.Settings.Swicht_ConnectionString_Control = "" Then

@@ -180,7 +180,7 @@ Partial Public Class frm_Save_Money
     ''' </summary>
     Private Sub Btn_Select_Shop_Click(sender As Object, e As EventArgs) Handles Btn_Select_Shop.Click
         With frm_Select_Shop
-            .Search_Data()
+            .Get_Data_To_GridView1()
             .ShowDialog()
         End With
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class frm_Save_Money
     End Sub
     Private Sub Btn_Select_Cus_Click(sender As Object, e As EventArgs) Handles Btn_Select_Cus.Click
         With frm_Select_Cus
-            .Search_Data()
+            .Search_Data_Customer()
             .ShowDialog()
         End With
     End Sub

@@ -274,8 +274,8 @@ Public Class frm_Sen_to_Monney
         Txt_Bills.Text = ""
 
         ' Open list forms are refreshed so they show the two new entries.
-        If frm_Book_bank.Visible = True Then
-            frm_Book_bank.Search_Data()
+        If frm_insert_Mouney.Visible = True Then
+            frm_insert_Mouney.Search_Data()
         End If
 
         If frm_insert_Mouney.Visible = True Then

@@ -322,5 +322,43 @@ Partial Public Class frm_Storage_Panal
         End If
     End Sub
 
+    ''' <summary>
+    ''' Rebuilds the slot buttons of zones A to F (panels 1 to 6) for the chosen warehouse and room,
+    ''' narrowed by the zone and PST4-PST6 combos ("ทั้งหมด" = any). A button's Name is the slot id
+    ''' that Getbutton reads; a slot holding stock shows its balance on yellow.
+    ''' </summary>
+    Friend Sub Search_Data_Store()
+        Cursor.Current = Cursors.WaitCursor
+        Dim Panels() As FlowLayoutPanel = {FlowLayoutPanel1, FlowLayoutPanel2, FlowLayoutPanel3, FlowLayoutPanel4, FlowLayoutPanel5, FlowLayoutPanel6}
+        Dim Groups() As Control = {GroupZ1, GroupZ2, GroupZ3, GroupZ4, GroupZ5, GroupZ6}
+        For Each P In Panels
+            P.Controls.Clear()
+            P.FlowDirection = If(RadioButton2_Top_Dow.Checked, FlowDirection.TopDown, If(RadioButton3_BottomUp.Checked, FlowDirection.BottomUp, FlowDirection.LeftToRight))
+        Next
+        Dim Tb As New DataTable
+        connect()
+        Using c As New SqlClient.SqlCommand("select P_LT_ID, SUM(QtyBalanch)as QtyBalanch,PST3,PST7,PrdN FROM View1_TBLS_TBIO_TBP Where PST1=@PST1 AND PST2=@PST2 AND (@PST3=N'ทั้งหมด' OR PST3=@PST3) AND (@PST4=N'ทั้งหมด' OR PST4=@PST4) AND (@PST5=N'ทั้งหมด' OR PST5=@PST5) AND (@PST6=N'ทั้งหมด' OR PST6=@PST6) GROUP BY P_LT_ID,PST3,PST4,PST5,PST6,PST7,PrdN ORDER BY PST3,PST4,PST5,PST6,PST7",
+                                            If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+            For Each Box In {Txt_PST1, Txt_PST2, Txt_PST3_Zone, Txt_PST4, Txt_PST5, Txt_PST6}
+                c.Parameters.AddWithValue("@PST" & (c.Parameters.Count + 1), Box.Text)
+            Next
+            Using da As New SqlClient.SqlDataAdapter(c)
+                da.Fill(Tb)
+            End Using
+        End Using
+        For Each r As DataRow In Tb.Rows
+            Dim Zone As Integer = "ABCDEF".IndexOf(r("PST3").ToString)
+            If Zone < 0 OrElse r("PST3").ToString.Length <> 1 Then Continue For
+            Groups(Zone).Text = "โซน " & r("PST3").ToString
+            Dim Qty As Double = Val(r("QtyBalanch").ToString)
+            Dim B As New DevExpress.XtraEditors.SimpleButton With {.Name = r("P_LT_ID").ToString, .Size = New Size(My.Settings.Button_Width, My.Settings.Button_Heigth)}
+            B.Appearance.Font = New Font("Tahoma", My.Settings.Button_Font_Size, FontStyle.Regular)
+            B.Text = If(Radio1_BoxCodeName.Checked OrElse r("PrdN").ToString = "", r("PST7").ToString, r("PrdN").ToString) & If(Qty > 0, " " & Qty.ToString("#,##0"), "")
+            B.Appearance.BackColor = If(Qty > 0, Color.Yellow, Color.White)
+            AddHandler B.Click, AddressOf Getbutton
+            Panels(Zone).Controls.Add(B)
+        Next
+        Cursor.Current = Cursors.Default
+    End Sub
 
 End Class

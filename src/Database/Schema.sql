@@ -1,5 +1,6 @@
 -- Schema of the program's database: every table and view the program uses and does not create itself.
 -- Columns come from the program's queries; a table used by several product lines carries all their columns.
+-- Columns the queries only read as derived values (totals, balances) are computed columns: [c] AS (expr).
 -- Run once on a new, empty catalog. It inserts no rows.
 -- Left out (the program creates them itself): the tbl_pipe_* tables (M_check_pipe_table, M_pipe_global),
 -- TB_Print_Check_Waranty, TB_Bil_Taxinvoice(_Sub), tb_Sale_Installment(_Payment), tb_Sale_Deposit(_item) (M_uptable),
@@ -163,10 +164,7 @@ CREATE TABLE [dbo].[tb_Product] (
     [Prd_Lot] nvarchar(255) NULL,
     [Prd_Type] nvarchar(20) NULL,
     [PrintOEM] nvarchar(255) NULL,
-    [Prd_Remark] nvarchar(255) NULL,
-    [PST1] nvarchar(255) NULL,
-    [PST2] nvarchar(255) NULL,
-    [PST7] nvarchar(255) NULL
+    [Prd_Remark] nvarchar(255) NULL
 );
 GO
 
@@ -285,7 +283,9 @@ CREATE TABLE [dbo].[tb_Book_Bank] (
     [Book_Status] nvarchar(255) NULL,
     [Book_Type] nvarchar(255) NULL,
     [bookid] nvarchar(255) NULL,
-    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BK_Name] nvarchar(255) NULL,
+    [BK_Number] nvarchar(255) NULL
 );
 GO
 
@@ -692,7 +692,6 @@ CREATE TABLE [dbo].[TB_Location_Store] (
 GO
 
 CREATE TABLE [dbo].[TB_Home_Interested] (
-    [FirstName] nvarchar(255) NULL,
     [IR_Age] nvarchar(255) NULL,
     [IR_Contact] nvarchar(255) NULL,
     [IR_Date] datetime NULL,
@@ -709,7 +708,6 @@ CREATE TABLE [dbo].[TB_Home_Interested] (
     [IR_Status] nvarchar(255) NULL DEFAULT (N'-'),
     [IR_user_id] nvarchar(255) NULL,
     [IR_Username] nvarchar(255) NULL,
-    [LastName] nvarchar(255) NULL,
     [Rows_ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [ThemeID] nvarchar(255) NULL
 );
@@ -951,12 +949,13 @@ CREATE TABLE [dbo].[tbl_material_stock] (
     [coil_number] nvarchar(255) NULL,
     [location] nvarchar(255) NULL,
     [material_id] nvarchar(255) NULL,
-    [quantity_balance] decimal(18,2) NULL,
+    [quantity_balance] AS (ISNULL([quantity_in],0)-ISNULL([quantity_out],0)),
     [quantity_coil_in] int NULL,
     [quantity_coil_out] int NULL,
     [quantity_in] decimal(18,2) NULL,
     [quantity_out] decimal(18,2) NULL,
-    [status] nvarchar(255) NULL
+    [status] nvarchar(255) NULL,
+    [quantity_balance_coil] AS (ISNULL([quantity_coil_in],0)-ISNULL([quantity_coil_out],0))
 );
 GO
 
@@ -1036,6 +1035,7 @@ CREATE TABLE [dbo].[TB_Home_Interested_Detail] (
     [Follo_LinePost] nvarchar(255) NULL DEFAULT (N'0'),
     [follo_Status] nvarchar(255) NULL,
     [Follo_Summary] nvarchar(255) NULL,
+    [Follo_Type] nvarchar(255) NULL,
     [IR_ID] nvarchar(255) NULL,
     [RowsID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
@@ -1080,7 +1080,12 @@ CREATE TABLE [dbo].[tb_Setting] (
     [IV_ID] nvarchar(255) NULL,
     [Lot_Type] nvarchar(255) NULL,
     [Prd_Amount_Day] decimal(18,2) NULL,
-    [RE_ID] nvarchar(255) NULL
+    [RE_ID] nvarchar(255) NULL,
+    [Bil1] nvarchar(255) NULL,
+    [Bil2] nvarchar(255) NULL,
+    [Bil3] nvarchar(255) NULL,
+    [Bil4] nvarchar(255) NULL,
+    [Bil5] nvarchar(255) NULL
 );
 GO
 
@@ -1108,7 +1113,9 @@ CREATE TABLE [dbo].[tbl_product_stock] (
     [product_weight_unit_out] decimal(18,2) NULL,
     [quantity_in] decimal(18,2) NULL,
     [quantity_out] decimal(18,2) NULL,
-    [status] nvarchar(255) NULL
+    [status] nvarchar(255) NULL,
+    [quantity_balance] AS (ISNULL([quantity_in],0)-ISNULL([quantity_out],0)),
+    [weight_balance] AS (ISNULL([product_weight_unit],0)-ISNULL([product_weight_unit_out],0))
 );
 GO
 
@@ -1350,7 +1357,8 @@ CREATE TABLE [dbo].[TB_Bil_Tranfer_Sub] (
     [BilS_PriceC] decimal(18,2) NULL,
     [BilS_Qty] decimal(18,2) NULL,
     [BilS_Shop_ID1] nvarchar(255) NULL,
-    [BilS_SN] nvarchar(255) NULL
+    [BilS_SN] nvarchar(255) NULL,
+    [BilS_T_PriceC] AS ([BilS_PriceC]*[BilS_Qty])
 );
 GO
 
@@ -1822,7 +1830,8 @@ CREATE TABLE [dbo].[tb_Recive] (
     [Ex_Vat] decimal(18,2) NULL,
     [C_Vat] decimal(18,2) NULL,
     [RCV_Remark] nvarchar(255) NULL,
-    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [Vat] decimal(18,2) NULL
 );
 GO
 
@@ -1917,7 +1926,7 @@ CREATE TABLE [dbo].[TB_Emproyee_Query_sub] (
     [SF_score3] decimal(18,2) NULL DEFAULT (0),
     [SF_score4] decimal(18,2) NULL DEFAULT (0),
     [SF_score5] decimal(18,2) NULL DEFAULT (0),
-    [SF_Total_score] decimal(18,2) NULL,
+    [SF_Total_score] AS (ISNULL([SF_score1],0)+ISNULL([SF_score2],0)+ISNULL([SF_score3],0)+ISNULL([SF_score4],0)+ISNULL([SF_score5],0)),
     [SF_Detail] nvarchar(255) NULL
 );
 GO
@@ -1985,7 +1994,8 @@ CREATE TABLE [dbo].[TB_contac_Query_sub] (
     [SF_score2] decimal(18,2) NULL DEFAULT (0),
     [SF_score3] decimal(18,2) NULL DEFAULT (0),
     [SF_score4] decimal(18,2) NULL DEFAULT (0),
-    [SF_score5] decimal(18,2) NULL DEFAULT (0)
+    [SF_score5] decimal(18,2) NULL DEFAULT (0),
+    [SF_Total_score] AS (ISNULL([SF_score1],0)+ISNULL([SF_score2],0)+ISNULL([SF_score3],0)+ISNULL([SF_score4],0)+ISNULL([SF_score5],0))
 );
 GO
 
@@ -2183,7 +2193,8 @@ CREATE TABLE [dbo].[tbl_invoice_item_ap] (
     [remark] nvarchar(255) NULL,
     [unit_discount] decimal(18,2) NULL,
     [unit_price] decimal(18,2) NULL,
-    [unit_service_cost] decimal(18,2) NULL
+    [unit_service_cost] decimal(18,2) NULL,
+    [total_price_grand] AS (ISNULL([quantity],0)*ISNULL([unit_price],0)+ISNULL([quantity],0)*ISNULL([unit_service_cost],0)-ISNULL([discount_amount],0))
 );
 GO
 
@@ -2442,7 +2453,8 @@ CREATE TABLE [dbo].[TB_Satisfaction_Query] (
     [SF_score2] decimal(18,2) NULL DEFAULT (0),
     [SF_score3] decimal(18,2) NULL DEFAULT (0),
     [SF_score4] decimal(18,2) NULL DEFAULT (0),
-    [SF_score5] decimal(18,2) NULL DEFAULT (0)
+    [SF_score5] decimal(18,2) NULL DEFAULT (0),
+    [SF_Total_score] AS (ISNULL([SF_score1],0)+ISNULL([SF_score2],0)+ISNULL([SF_score3],0)+ISNULL([SF_score4],0)+ISNULL([SF_score5],0))
 );
 GO
 
@@ -2500,7 +2512,8 @@ CREATE TABLE [dbo].[tb_Make_Detail_Call] (
     [SA_ID] nvarchar(255) NULL,
     [Call_Date] datetime NULL,
     [Detail] nvarchar(255) NULL,
-    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [Shop_ID] nvarchar(255) NULL
 );
 GO
 
@@ -2675,7 +2688,10 @@ CREATE TABLE [dbo].[tb_BilLing] (
     [Bil_FT_Date] datetime NULL,
     [Bil_ID] nvarchar(255) NULL,
     [Bil_Status] nvarchar(255) NULL,
-    [Bil_Total_Monney] decimal(18,2) NULL
+    [Bil_Total_Monney] decimal(18,2) NULL,
+    [Bil_Pay_Date] datetime NULL,
+    [Bil_Remark] nvarchar(255) NULL,
+    [Shop_ID] nvarchar(255) NULL
 );
 GO
 
@@ -2721,7 +2737,8 @@ GO
 CREATE TABLE [dbo].[tb_Register] (
     [ComputerName] nvarchar(255) NULL,
     [Cpu_Mb] nvarchar(255) NULL,
-    [Project_Name] nvarchar(255) NULL
+    [Project_Name] nvarchar(255) NULL,
+    [date_end] datetime NULL
 );
 GO
 
@@ -2776,7 +2793,8 @@ CREATE TABLE [dbo].[tbl_cash_item] (
     [quantity] decimal(18,2) NULL,
     [remark] nvarchar(255) NULL,
     [unit_discount] decimal(18,2) NULL,
-    [unit_price] decimal(18,2) NULL
+    [unit_price] decimal(18,2) NULL,
+    [cash_item_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
 GO
 
@@ -2939,7 +2957,8 @@ CREATE TABLE [dbo].[TB_Transfer_Money] (
     [Trf_Date_Sale] datetime NULL,
     [Trf_Numberid_at] datetime NULL,
     [Trf_Shop_ID] nvarchar(255) NULL,
-    [Trf_Status] nvarchar(255) NULL
+    [Trf_Status] nvarchar(255) NULL,
+    [Trf_Rowsid] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
 GO
 
@@ -3020,7 +3039,12 @@ CREATE TABLE [dbo].[TB_Bil_Check_Stock_Sub_Bakup] (
 GO
 
 CREATE TABLE [dbo].[tb_BilLing_Detail] (
-    [Bil_ID] nvarchar(255) NULL
+    [Bil_ID] nvarchar(255) NULL,
+    [SA_ID] nvarchar(255) NULL,
+    [PO_Number] nvarchar(255) NULL,
+    [PO_Date] datetime NULL,
+    [Bil_Detail] nvarchar(255) NULL,
+    [Bil_Monney] decimal(18,2) NULL
 );
 GO
 
@@ -3092,7 +3116,13 @@ CREATE TABLE [dbo].[tb_Order] (
     [Order_Status] nvarchar(255) NULL,
     [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Order_ID] nvarchar(255) NULL,
-    [Shop_ID] nvarchar(255) NULL
+    [Shop_ID] nvarchar(255) NULL,
+    [Order_Date] datetime NULL,
+    [FT_Date] datetime NULL,
+    [DL_ID] nvarchar(255) NULL,
+    [DL_Name] nvarchar(255) NULL,
+    [Order_Qty] decimal(18,2) NULL,
+    [Order_Total_Cos] decimal(18,2) NULL
 );
 GO
 
@@ -3276,7 +3306,16 @@ CREATE TABLE [dbo].[tb_BillofLanding_Detail] (
 GO
 
 CREATE TABLE [dbo].[tb_Order_Detail] (
-    [Prd_ID] nvarchar(255) NULL
+    [Prd_ID] nvarchar(255) NULL,
+    [FT_Date] datetime NULL,
+    [Order_ID] nvarchar(255) NULL,
+    [Prd_Name] nvarchar(255) NULL,
+    [Prd_Unit] nvarchar(255) NULL,
+    [Prd_Qty] decimal(18,2) NULL,
+    [Prd_Cos] decimal(18,2) NULL,
+    [Prd_Sale] decimal(18,2) NULL,
+    [Total_Prd_Cos] decimal(18,2) NULL,
+    [Shop_ID] nvarchar(255) NULL
 );
 GO
 

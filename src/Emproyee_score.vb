@@ -1,0 +1,12 @@
+''' <summary>
+''' ใบผลการประเมินพนักงาน
+''' </summary>
+Public Class Emproyee_score
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+
+End Class

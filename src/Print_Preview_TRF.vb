@@ -1,0 +1,12 @@
+''' <summary>
+''' ใบโอนสินค้า
+''' </summary>
+Public Class Print_Preview_TRF
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+
+End Class

@@ -1,0 +1,12 @@
+''' <summary>
+''' ใบสั่งตัด
+''' </summary>
+Public Class Print_preview_Cut
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+
+End Class

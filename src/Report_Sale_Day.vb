@@ -1,0 +1,12 @@
+''' <summary>
+''' รายงานขายรายวัน
+''' </summary>
+Public Class Report_Sale_Day
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+
+End Class

@@ -1,0 +1,12 @@
+''' <summary>
+''' รายงานค่าคอมมิชชั่นสาขา
+''' </summary>
+Public Class Report_commision_shop
+    Inherits Telerik.Reporting.Report
+
+    Public Sub New()
+        InitializeComponent()
+
+    End Sub
+
+End Class

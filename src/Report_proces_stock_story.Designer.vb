@@ -1,0 +1,321 @@
+Partial Class Report_proces_stock_story
+
+    'Required by the Telerik Reporting Designer
+    Private Sub InitializeComponent()
+        Dim TextStyle As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
+        Me.pageHeader = New Telerik.Reporting.PageHeaderSection()
+        Me.detail = New Telerik.Reporting.DetailSection()
+        Me.pageFooter = New Telerik.Reporting.PageFooterSection()
+        Me.PictureBox1 = New Telerik.Reporting.PictureBox()
+        Me.titleTextBox = New Telerik.Reporting.TextBox()
+        Me.txt_shop_name = New Telerik.Reporting.TextBox()
+        Me.txt_shop_add = New Telerik.Reporting.TextBox()
+        Me.cap_processed_dateTHTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_bill_numberTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_statusTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_processed_codeTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_processed_specTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_processed_sizeTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_processed_tap_qtyTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_processed_tap_qty_outTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_quantity_inTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_quantity_outTextBox = New Telerik.Reporting.TextBox()
+        Me.cap_total_balanceTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_dateTHDataTextBox = New Telerik.Reporting.TextBox()
+        Me.bill_numberDataTextBox = New Telerik.Reporting.TextBox()
+        Me.statusDataTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_codeDataTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_specDataTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_sizeDataTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_tap_qtyDataTextBox = New Telerik.Reporting.TextBox()
+        Me.processed_tap_qty_outDataTextBox = New Telerik.Reporting.TextBox()
+        Me.quantity_inDataTextBox = New Telerik.Reporting.TextBox()
+        Me.quantity_outDataTextBox = New Telerik.Reporting.TextBox()
+        Me.total_balanceDataTextBox = New Telerik.Reporting.TextBox()
+        Me.pageInfoTextBox = New Telerik.Reporting.TextBox()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'pageHeader
+        '
+        Me.pageHeader.Height = Telerik.Reporting.Drawing.Unit.Cm(3R)
+        Me.pageHeader.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.PictureBox1, Me.titleTextBox, Me.txt_shop_name, Me.txt_shop_add, Me.cap_processed_dateTHTextBox, Me.cap_bill_numberTextBox, Me.cap_statusTextBox, Me.cap_processed_codeTextBox, Me.cap_processed_specTextBox, Me.cap_processed_sizeTextBox, Me.cap_processed_tap_qtyTextBox, Me.cap_processed_tap_qty_outTextBox, Me.cap_quantity_inTextBox, Me.cap_quantity_outTextBox, Me.cap_total_balanceTextBox})
+        Me.pageHeader.Name = "pageHeader"
+        '
+        'detail
+        '
+        Me.detail.Height = Telerik.Reporting.Drawing.Unit.Cm(0.7R)
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.processed_dateTHDataTextBox, Me.bill_numberDataTextBox, Me.statusDataTextBox, Me.processed_codeDataTextBox, Me.processed_specDataTextBox, Me.processed_sizeDataTextBox, Me.processed_tap_qtyDataTextBox, Me.processed_tap_qty_outDataTextBox, Me.quantity_inDataTextBox, Me.quantity_outDataTextBox, Me.total_balanceDataTextBox})
+        Me.detail.Name = "detail"
+        '
+        'pageFooter
+        '
+        Me.pageFooter.Height = Telerik.Reporting.Drawing.Unit.Cm(0.6R)
+        Me.pageFooter.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageInfoTextBox})
+        Me.pageFooter.Name = "pageFooter"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(2R))
+        Me.PictureBox1.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
+        '
+        'titleTextBox
+        '
+        Me.titleTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.7R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.titleTextBox.Name = "titleTextBox"
+        Me.titleTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(25R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.titleTextBox.Style.Font.Bold = True
+        Me.titleTextBox.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(14R)
+        Me.titleTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.titleTextBox.Value = "ความเคลื่อนไหววัตถุดิบแปรรูป"
+        '
+        'txt_shop_name
+        '
+        Me.txt_shop_name.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.7R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.txt_shop_name.Name = "txt_shop_name"
+        Me.txt_shop_name.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.5R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        '
+        'txt_shop_add
+        '
+        Me.txt_shop_add.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.2R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
+        Me.txt_shop_add.Name = "txt_shop_add"
+        Me.txt_shop_add.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(12.5R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        '
+        'cap_processed_dateTHTextBox
+        '
+        Me.cap_processed_dateTHTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_dateTHTextBox.Name = "cap_processed_dateTHTextBox"
+        Me.cap_processed_dateTHTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_dateTHTextBox.Style.Font.Bold = True
+        Me.cap_processed_dateTHTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_dateTHTextBox.Value = "วันที่"
+        '
+        'cap_bill_numberTextBox
+        '
+        Me.cap_bill_numberTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_bill_numberTextBox.Name = "cap_bill_numberTextBox"
+        Me.cap_bill_numberTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_bill_numberTextBox.Style.Font.Bold = True
+        Me.cap_bill_numberTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_bill_numberTextBox.Value = "เอกสาร"
+        '
+        'cap_statusTextBox
+        '
+        Me.cap_statusTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.036R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_statusTextBox.Name = "cap_statusTextBox"
+        Me.cap_statusTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_statusTextBox.Style.Font.Bold = True
+        Me.cap_statusTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_statusTextBox.Value = "รายการ"
+        '
+        'cap_processed_codeTextBox
+        '
+        Me.cap_processed_codeTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.554R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_codeTextBox.Name = "cap_processed_codeTextBox"
+        Me.cap_processed_codeTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_codeTextBox.Style.Font.Bold = True
+        Me.cap_processed_codeTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_codeTextBox.Value = "รหัส"
+        '
+        'cap_processed_specTextBox
+        '
+        Me.cap_processed_specTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.072R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_specTextBox.Name = "cap_processed_specTextBox"
+        Me.cap_processed_specTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_specTextBox.Style.Font.Bold = True
+        Me.cap_processed_specTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_specTextBox.Value = "สเปค"
+        '
+        'cap_processed_sizeTextBox
+        '
+        Me.cap_processed_sizeTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.59R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_sizeTextBox.Name = "cap_processed_sizeTextBox"
+        Me.cap_processed_sizeTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_sizeTextBox.Style.Font.Bold = True
+        Me.cap_processed_sizeTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_sizeTextBox.Value = "ขนาด"
+        '
+        'cap_processed_tap_qtyTextBox
+        '
+        Me.cap_processed_tap_qtyTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.108R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_tap_qtyTextBox.Name = "cap_processed_tap_qtyTextBox"
+        Me.cap_processed_tap_qtyTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_tap_qtyTextBox.Style.Font.Bold = True
+        Me.cap_processed_tap_qtyTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_tap_qtyTextBox.Value = "แถบรับ"
+        '
+        'cap_processed_tap_qty_outTextBox
+        '
+        Me.cap_processed_tap_qty_outTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.626R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_processed_tap_qty_outTextBox.Name = "cap_processed_tap_qty_outTextBox"
+        Me.cap_processed_tap_qty_outTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_processed_tap_qty_outTextBox.Style.Font.Bold = True
+        Me.cap_processed_tap_qty_outTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_processed_tap_qty_outTextBox.Value = "แถบจ่าย"
+        '
+        'cap_quantity_inTextBox
+        '
+        Me.cap_quantity_inTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.144R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_quantity_inTextBox.Name = "cap_quantity_inTextBox"
+        Me.cap_quantity_inTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_quantity_inTextBox.Style.Font.Bold = True
+        Me.cap_quantity_inTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_quantity_inTextBox.Value = "รับ"
+        '
+        'cap_quantity_outTextBox
+        '
+        Me.cap_quantity_outTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(22.662R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_quantity_outTextBox.Name = "cap_quantity_outTextBox"
+        Me.cap_quantity_outTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_quantity_outTextBox.Style.Font.Bold = True
+        Me.cap_quantity_outTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_quantity_outTextBox.Value = "จ่าย"
+        '
+        'cap_total_balanceTextBox
+        '
+        Me.cap_total_balanceTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.18R), Telerik.Reporting.Drawing.Unit.Cm(2.2R))
+        Me.cap_total_balanceTextBox.Name = "cap_total_balanceTextBox"
+        Me.cap_total_balanceTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
+        Me.cap_total_balanceTextBox.Style.Font.Bold = True
+        Me.cap_total_balanceTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.cap_total_balanceTextBox.Value = "คงเหลือ"
+        '
+        'processed_dateTHDataTextBox
+        '
+        Me.processed_dateTHDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_dateTHDataTextBox.Name = "processed_dateTHDataTextBox"
+        Me.processed_dateTHDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_dateTHDataTextBox.Value = "= Fields.processed_dateTH"
+        '
+        'bill_numberDataTextBox
+        '
+        Me.bill_numberDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.bill_numberDataTextBox.Name = "bill_numberDataTextBox"
+        Me.bill_numberDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.bill_numberDataTextBox.Value = "= Fields.bill_number"
+        '
+        'statusDataTextBox
+        '
+        Me.statusDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(5.036R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.statusDataTextBox.Name = "statusDataTextBox"
+        Me.statusDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.statusDataTextBox.Value = "= Fields.status"
+        '
+        'processed_codeDataTextBox
+        '
+        Me.processed_codeDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(7.554R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_codeDataTextBox.Name = "processed_codeDataTextBox"
+        Me.processed_codeDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_codeDataTextBox.Value = "= Fields.processed_code"
+        '
+        'processed_specDataTextBox
+        '
+        Me.processed_specDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(10.072R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_specDataTextBox.Name = "processed_specDataTextBox"
+        Me.processed_specDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_specDataTextBox.Value = "= Fields.processed_spec"
+        '
+        'processed_sizeDataTextBox
+        '
+        Me.processed_sizeDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(12.59R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_sizeDataTextBox.Name = "processed_sizeDataTextBox"
+        Me.processed_sizeDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_sizeDataTextBox.Value = "= Fields.processed_size"
+        '
+        'processed_tap_qtyDataTextBox
+        '
+        Me.processed_tap_qtyDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(15.108R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_tap_qtyDataTextBox.Name = "processed_tap_qtyDataTextBox"
+        Me.processed_tap_qtyDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_tap_qtyDataTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.processed_tap_qtyDataTextBox.Format = "{0:N2}"
+        Me.processed_tap_qtyDataTextBox.Value = "= Fields.processed_tap_qty"
+        '
+        'processed_tap_qty_outDataTextBox
+        '
+        Me.processed_tap_qty_outDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(17.626R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.processed_tap_qty_outDataTextBox.Name = "processed_tap_qty_outDataTextBox"
+        Me.processed_tap_qty_outDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.processed_tap_qty_outDataTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.processed_tap_qty_outDataTextBox.Format = "{0:N2}"
+        Me.processed_tap_qty_outDataTextBox.Value = "= Fields.processed_tap_qty_out"
+        '
+        'quantity_inDataTextBox
+        '
+        Me.quantity_inDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(20.144R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.quantity_inDataTextBox.Name = "quantity_inDataTextBox"
+        Me.quantity_inDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.quantity_inDataTextBox.Value = "= Fields.quantity_in"
+        '
+        'quantity_outDataTextBox
+        '
+        Me.quantity_outDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(22.662R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.quantity_outDataTextBox.Name = "quantity_outDataTextBox"
+        Me.quantity_outDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.quantity_outDataTextBox.Value = "= Fields.quantity_out"
+        '
+        'total_balanceDataTextBox
+        '
+        Me.total_balanceDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(25.18R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.total_balanceDataTextBox.Name = "total_balanceDataTextBox"
+        Me.total_balanceDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.518R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
+        Me.total_balanceDataTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.total_balanceDataTextBox.Format = "{0:N2}"
+        Me.total_balanceDataTextBox.Value = "= Fields.total_balance"
+        '
+        'pageInfoTextBox
+        '
+        Me.pageInfoTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(21.7R), Telerik.Reporting.Drawing.Unit.Cm(0R))
+        Me.pageInfoTextBox.Name = "pageInfoTextBox"
+        Me.pageInfoTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(6R), Telerik.Reporting.Drawing.Unit.Cm(0.6R))
+        Me.pageInfoTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.pageInfoTextBox.Value = "= PageNumber"
+        '
+        'Report_proces_stock_story
+        '
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeader, Me.detail, Me.pageFooter})
+        Me.Name = "Report_proces_stock_story"
+        Me.PageSettings.Landscape = True
+        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R))
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        TextStyle.Selectors.AddRange(New Telerik.Reporting.Drawing.ISelector() {New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.TextItemBase))})
+        TextStyle.Style.Font.Name = "Tahoma"
+        TextStyle.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
+        TextStyle.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {TextStyle})
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(27.7R)
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents pageHeader As Telerik.Reporting.PageHeaderSection
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents pageFooter As Telerik.Reporting.PageFooterSection
+    Friend WithEvents PictureBox1 As Telerik.Reporting.PictureBox
+    Friend WithEvents titleTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents txt_shop_name As Telerik.Reporting.TextBox
+    Friend WithEvents txt_shop_add As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_dateTHTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_bill_numberTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_statusTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_codeTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_specTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_sizeTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_tap_qtyTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_processed_tap_qty_outTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_quantity_inTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_quantity_outTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents cap_total_balanceTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_dateTHDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents bill_numberDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents statusDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_codeDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_specDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_sizeDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_tap_qtyDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents processed_tap_qty_outDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents quantity_inDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents quantity_outDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents total_balanceDataTextBox As Telerik.Reporting.TextBox
+    Friend WithEvents pageInfoTextBox As Telerik.Reporting.TextBox
+End Class
