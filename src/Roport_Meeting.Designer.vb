@@ -123,7 +123,7 @@ Partial Class Roport_Meeting
         Me.cap_Meet_1TextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.957R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
         Me.cap_Meet_1TextBox.Style.Font.Bold = True
         Me.cap_Meet_1TextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
-        Me.cap_Meet_1TextBox.Value = "ประเด็น"
+        Me.cap_Meet_1TextBox.Value = "หัวข้อย่อย"
         '
         'cap_Meet_2TextBox
         '
@@ -132,7 +132,7 @@ Partial Class Roport_Meeting
         Me.cap_Meet_2TextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.957R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
         Me.cap_Meet_2TextBox.Style.Font.Bold = True
         Me.cap_Meet_2TextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
-        Me.cap_Meet_2TextBox.Value = "ผู้รับผิดชอบ"
+        Me.cap_Meet_2TextBox.Value = "ความคิดเห็น/ผู้เข้าร่วม"
         '
         'cap_Meet_3TextBox
         '
@@ -141,7 +141,7 @@ Partial Class Roport_Meeting
         Me.cap_Meet_3TextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.957R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
         Me.cap_Meet_3TextBox.Style.Font.Bold = True
         Me.cap_Meet_3TextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
-        Me.cap_Meet_3TextBox.Value = "กำหนดเสร็จ"
+        Me.cap_Meet_3TextBox.Value = "เนื้อหา/รายละเอียด"
         '
         'cap_Meet_4TextBox
         '
@@ -150,7 +150,7 @@ Partial Class Roport_Meeting
         Me.cap_Meet_4TextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.957R), Telerik.Reporting.Drawing.Unit.Cm(0.8R))
         Me.cap_Meet_4TextBox.Style.Font.Bold = True
         Me.cap_Meet_4TextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
-        Me.cap_Meet_4TextBox.Value = "หมายเหตุ"
+        Me.cap_Meet_4TextBox.Value = "สรุปผล"
         '
         'MeetdateTHDataTextBox
         '

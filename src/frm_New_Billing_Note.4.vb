@@ -129,7 +129,7 @@ Partial Class frm_New_Billing_Note
                     "@Bil_Total_Monney", CDbl(txt_Total_SaleNex_Vat.Text), "@Bil_Remark", Txt_Remark.Text, "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text}).ExecuteNonQuery()
         For Each i As ListViewItem In ListView1.Items
             Bn_Command("insert into tb_BilLing_Detail (Bil_ID,SA_ID,PO_Number,PO_Date,Bil_Detail,Bil_Monney) values (@Bil_ID,@SA_ID,@PO_Number,@PO_Date,@Bil_Detail,@Bil_Monney)",
-                       {"@Bil_ID", txt_BIL_ID.Text, "@SA_ID", i.SubItems(6).Text, "@PO_Number", i.SubItems(1).Text, "@PO_Date", i.SubItems(2).Text, "@Bil_Detail", i.SubItems(3).Text, "@Bil_Monney", CDbl(i.SubItems(5).Text)}).ExecuteNonQuery()
+                       {"@Bil_ID", txt_BIL_ID.Text, "@SA_ID", i.SubItems(6).Text, "@PO_Number", i.SubItems(1).Text, "@PO_Date", If(IsDate(i.SubItems(2).Text), CObj(CDate(i.SubItems(2).Text)), DBNull.Value), "@Bil_Detail", i.SubItems(3).Text, "@Bil_Monney", CDbl(i.SubItems(5).Text)}).ExecuteNonQuery()
             Bn_Command("Update tb_Sale Set SA_Status='BILLING',SA_Pay_Date=@SA_Pay_Date where Shop_ID=@Shop_ID AND SA_ID=@SA_ID",
                        {"@SA_Pay_Date", GetdateStart(DateTimePicker2_SA_Pay.Value), "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text, "@SA_ID", i.SubItems(6).Text}).ExecuteNonQuery()
         Next

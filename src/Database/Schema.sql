@@ -1569,7 +1569,8 @@ CREATE TABLE [dbo].[tb_Gruop_Product] (
     [Grp_prd_ID] nvarchar(255) NULL,
     [Grp_prd_Name] nvarchar(255) NULL,
     [Grp_prd_Remark] nvarchar(255) NULL,
-    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+    [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [Grp_prd_Status] nvarchar(255) NULL DEFAULT (N'เปิดใช้งาน')
 );
 GO
 
@@ -1831,7 +1832,8 @@ CREATE TABLE [dbo].[tb_Recive] (
     [C_Vat] decimal(18,2) NULL,
     [RCV_Remark] nvarchar(255) NULL,
     [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [Vat] decimal(18,2) NULL
+    [Vat] decimal(18,2) NULL,
+    [TotalCosEx_Vat] decimal(18,2) NULL DEFAULT (0)
 );
 GO
 
