@@ -37,6 +37,8 @@ Public Class AppFixture
             .UserName_Cn_Control = "sa"
             .Password_Cn_Control = "test"
         End With
+        ' The stand-in serves as the SQL Server LocalDB 2019 that frm_Login looks for at start.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Microsoft SQL Server Local DB\Installed Versions\15.0").Close()
         Ui.Start()
     End Sub
 

@@ -361,6 +361,7 @@ Public Module Functions
                         Dim t = CStr(v).Trim()
                         If target.Kind = TKind.Bit AndAlso t.Equals("true", StringComparison.OrdinalIgnoreCase) Then Return 1L
                         If target.Kind = TKind.Bit AndAlso t.Equals("false", StringComparison.OrdinalIgnoreCase) Then Return 0L
+                        If t = "" Then Return 0L ' an empty string converts to 0
                         Dim l As Long
                         If Long.TryParse(t, NumberStyles.AllowLeadingSign Or NumberStyles.AllowLeadingWhite Or NumberStyles.AllowTrailingWhite, CultureInfo.InvariantCulture, l) Then
                             Return If(target.Kind = TKind.Bit, If(l <> 0, 1L, 0L), l)
@@ -378,6 +379,7 @@ Public Module Functions
                     If target.Kind = TKind.Bit Then Return If(dv <> 0, 1L, 0L)
                     Return CLng(Math.Truncate(dv))
                 Case TKind.Decimal, TKind.Money, TKind.Float, TKind.Real
+                    If TypeOf v Is String AndAlso CStr(v).Trim() = "" AndAlso (target.Kind = TKind.Float OrElse target.Kind = TKind.Real) Then Return 0.0
                     If TypeOf v Is String AndAlso Not IsNumber(CStr(v).Trim()) Then
                         If isTry Then Return Nothing
                         Throw Fail(8114, "Error converting data type nvarchar to " & target.Name & ".")
@@ -392,6 +394,7 @@ Public Module Functions
                         If DateTime.TryParseExact(CStr(v).Trim(), DateStyles(style), CultureInfo.InvariantCulture, DateTimeStyles.None, p) Then d = p
                     End If
                     If Not d.HasValue Then d = TType.ToDate(v)
+                    If Not d.HasValue AndAlso TypeOf v Is String AndAlso CStr(v).Trim() = "" Then d = New DateTime(1900, 1, 1) ' an empty string is 1900-01-01
                     If Not d.HasValue Then
                         If isTry Then Return Nothing
                         Throw Fail(241, "Conversion failed when converting date and/or time from character string.")

@@ -22,6 +22,7 @@ Public Class Session
     Private Vars As New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly Context As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly Cursors As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly Attached As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly ColCache As New Dictionary(Of String, List(Of ResultColumn))(StringComparer.OrdinalIgnoreCase)
     Public TranCount As Integer
     Private TranId As Long
@@ -41,9 +42,10 @@ Public Class Session
     ' ================= connection =================
     Public Sub Open(catalogName As String)
         If String.IsNullOrWhiteSpace(catalogName) Then catalogName = "master"
-        Dim file = Path.Combine(Server.DataDir, String.Concat(catalogName.Split(Path.GetInvalidFileNameChars())) & ".db")
+        Dim file = CatalogFile(catalogName)
         Conn?.Dispose()
         ColCache.Clear()
+        Attached.Clear()
         SyncLock Server
             Dim isNew = Not IO.File.Exists(file)
             Conn = New SqliteConnection("Data Source=" & file & ";Pooling=False")
@@ -59,6 +61,23 @@ Public Class Session
             End If
         End SyncLock
     End Sub
+
+    Public Function CatalogFile(catalogName As String) As String
+        Return Path.Combine(Server.DataDir, String.Concat(catalogName.Split(Path.GetInvalidFileNameChars())) & ".db")
+    End Function
+
+    ''' <summary>The SQLite schema prefix for a database named in a three-part name: none for the current catalog,
+    ''' else the other catalog's file, attached under its own name.</summary>
+    Public Function DbPrefix(db As String) As String
+        If String.IsNullOrEmpty(db) OrElse db.Equals(Catalog, StringComparison.OrdinalIgnoreCase) Then Return ""
+        If db.Equals("tempdb", StringComparison.OrdinalIgnoreCase) Then Return "temp."
+        If Not Attached.Contains(db) Then
+            If Not IO.File.Exists(CatalogFile(db)) Then Throw New TdsError(911, "Database '" & db & "' does not exist. Make sure that the name is entered correctly.")
+            Run("ATTACH DATABASE " & Translator.Lit(CatalogFile(db)) & " AS " & Translator.Q(db))
+            Attached.Add(db)
+        End If
+        Return Translator.Q(db) & "."
+    End Function
 
     ''' <summary>The client has gone: an open transaction is rolled back with the connection.</summary>
     Public Sub Close()
@@ -133,20 +152,18 @@ Public Class Session
         Return TType.Unknown
     End Function
 
-    Public Function TableColumns(table As String) As List(Of ResultColumn)
+    Public Function TableColumns(table As String, Optional db As String = Nothing) As List(Of ResultColumn)
         Dim cols As List(Of ResultColumn) = Nothing
-        If ColCache.TryGetValue(table, cols) Then Return cols
+        Dim prefix = DbPrefix(db)
+        If ColCache.TryGetValue(prefix & table, cols) Then Return cols
         cols = New List(Of ResultColumn)
-        For Each r In Run("SELECT name, type, pk FROM pragma_table_info(" & Translator.Lit(table) & ")").Rows
-            cols.Add(New ResultColumn With {.Name = CStr(r(0)), .Type = TType.Parse(CStr(r(1)))})
+        Dim schema = If(prefix = "", "", If(prefix = "temp.", ", 'temp'", ", " & Translator.Lit(db)))
+        For Each r In Run("SELECT name, type, pk, hidden FROM pragma_table_xinfo(" & Translator.Lit(table) & schema & ")").Rows
+            Dim id = CLng(r(2)) = 1 AndAlso CStr(r(1)) = "INTEGER"
+            cols.Add(New ResultColumn With {.Name = CStr(r(0)), .Type = TType.Parse(CStr(r(1))), .Identity = id, .NotInsertable = id OrElse CLng(r(3)) <> 0})
         Next
-        ColCache(table) = cols
+        ColCache(prefix & table) = cols
         Return cols
-    End Function
-
-    Public Function IsIdentity(table As String, column As String) As Boolean
-        Dim r = Run("SELECT count(*) FROM pragma_table_info(" & Translator.Lit(table) & ") WHERE name = " & Translator.Lit(column) & " COLLATE NOCASE AND pk = 1 AND type = 'INTEGER'")
-        Return CLng(r.Rows(0)(0)) > 0
     End Function
 
     ' ================= requests =================
@@ -323,7 +340,7 @@ Public Class Session
             Case TypeOf st Is DropTableStatement
                 Dim d = CType(st, DropTableStatement)
                 For Each o In d.Objects
-                    Run("DROP TABLE " & If(d.IsIfExists, "IF EXISTS ", "") & Translator.Q(o.BaseIdentifier.Value))
+                    Run("DROP TABLE " & If(d.IsIfExists, "IF EXISTS ", "") & DbPrefix(o.DatabaseIdentifier?.Value) & Translator.Q(o.BaseIdentifier.Value))
                 Next
                 ColCache.Clear()
             Case TypeOf st Is CreateIndexStatement
@@ -435,7 +452,7 @@ Public Class Session
                 Out.EnvChangeText(1, Catalog, old)
             Case TypeOf st Is CreateDatabaseStatement
                 Dim name = CType(st, CreateDatabaseStatement).DatabaseName.Value
-                Dim file = Path.Combine(Server.DataDir, name & ".db")
+                Dim file = CatalogFile(name)
                 If IO.File.Exists(file) Then Throw New TdsError(1801, "Database '" & name & "' already exists. Choose a different database name.")
                 Using c As New SqliteConnection("Data Source=" & file)
                     c.Open()
@@ -508,11 +525,15 @@ Public Class Session
         End If
         Dim cols = tr.QueryColumns(st.QueryExpression)
         If st.Into IsNot Nothing Then
-            Dim name = st.Into.BaseIdentifier.Value
-            Dim defs = cols.Select(Function(c) Translator.Q(c.Name) & " " & Translator.StoredType(TypeSql(c.Type)) & If(c.Type.Kind = TKind.Str, " COLLATE NOCASE", ""))
-            Run("CREATE " & If(name.StartsWith("#"), "TEMP ", "") & "TABLE " & Translator.Q(name) & " (" & String.Join(", ", defs) & ")")
-            ColCache.Remove(name)
-            Dim r = Run("INSERT INTO " & Translator.Q(name) & " " & sql)
+            Dim name = DbPrefix(st.Into.DatabaseIdentifier?.Value) & Translator.Q(st.Into.BaseIdentifier.Value)
+            ' the source table's IDENTITY column stays an identity column (single table, no grouping)
+            Dim src = If(qs IsNot Nothing AndAlso qs.GroupByClause Is Nothing AndAlso qs.FromClause IsNot Nothing AndAlso qs.FromClause.TableReferences.Count = 1, TryCast(qs.FromClause.TableReferences(0), NamedTableReference), Nothing)
+            Dim ids = If(src Is Nothing OrElse Global.SqlServerStandIn.Catalog.IsView(src.SchemaObject), New List(Of String), TableColumns(src.SchemaObject.BaseIdentifier.Value, src.SchemaObject.DatabaseIdentifier?.Value).Where(Function(c) c.Identity).Select(Function(c) c.Name).ToList())
+            Dim defs = cols.Select(Function(c) Translator.Q(c.Name) & " " & If(ids.Contains(c.Name, StringComparer.OrdinalIgnoreCase), "INTEGER PRIMARY KEY AUTOINCREMENT",
+                Translator.StoredType(TypeSql(c.Type)) & If(c.Type.Kind = TKind.Str, " COLLATE NOCASE", "")))
+            Run("CREATE " & If(st.Into.BaseIdentifier.Value.StartsWith("#"), "TEMP ", "") & "TABLE " & name & " (" & String.Join(", ", defs) & ")")
+            ColCache.Clear()
+            Dim r = Run("INSERT INTO " & name & " " & sql)
             RowCount = r.Changes
             Done(&HC3, r.Changes, True)
             Return
@@ -523,7 +544,7 @@ Public Class Session
         Done(&HC1, res.Rows.Count, True)
     End Sub
 
-    Private Shared Function TypeSql(t As TType) As String
+    Public Shared Function TypeSql(t As TType) As String
         Select Case t.Kind
             Case TKind.Str : Return If(t.IsMax, "nvarchar(max)", "nvarchar(" & Math.Max(1, t.Length) & ")")
             Case TKind.Decimal, TKind.Money : Return "decimal(38," & t.Scale & ")"
@@ -553,9 +574,10 @@ Public Class Session
         Dim defs As New List(Of String)
         Dim idCol As String = Nothing, seed As Long = 1
         Dim hasId = ct.Definition.ColumnDefinitions.Any(Function(c) c.IdentityOptions IsNot Nothing)
+        Dim siblings = ct.Definition.ColumnDefinitions.Where(Function(c) c.DataType IsNot Nothing).Select(Function(c) New ResultColumn With {.Name = c.ColumnIdentifier.Value, .Type = TType.Parse(Translator.TypeText(c.DataType))}).ToList()
         For Each c In ct.Definition.ColumnDefinitions
             Dim isId As Boolean, s As Long
-            Dim sql = tr.ColumnDef(c, False, isId, s)
+            Dim sql = tr.ColumnDef(c, False, isId, s, siblings)
             If isId Then idCol = c.ColumnIdentifier.Value : seed = s
             If hasId AndAlso Not isId Then sql = sql.Replace(" PRIMARY KEY", " UNIQUE")
             defs.Add(sql)
@@ -579,14 +601,14 @@ Public Class Session
         If TableColumns(table).Count = 0 Then Throw New TdsError(4902, "Cannot find the object """ & table & """ because it does not exist or you do not have permissions.")
         For Each c In a.Definition.ColumnDefinitions
             Dim isId As Boolean, seed As Long
-            Dim def = tr.ColumnDef(c, True, isId, seed)
+            Dim def = tr.ColumnDef(c, True, isId, seed, TableColumns(table))
             Dim hard = isId OrElse c.Constraints.OfType(Of UniqueConstraintDefinition)().Any() OrElse def.Contains(" DEFAULT (") OrElse
                 (def.Contains(" NOT NULL") AndAlso c.DefaultConstraint Is Nothing)
             If TableColumns(table).Any(Function(x) x.Name.Equals(c.ColumnIdentifier.Value, StringComparison.OrdinalIgnoreCase)) Then
                 Throw New TdsError(2705, "Column names in each table must be unique. Column name '" & c.ColumnIdentifier.Value & "' in table '" & table & "' is specified more than once.")
             End If
             If hard Then
-                Dim full = tr.ColumnDef(c, False, isId, seed)
+                Dim full = tr.ColumnDef(c, False, isId, seed, TableColumns(table))
                 Rebuild(table, Sub(cols) cols.Add(New ColInfo With {.Name = c.ColumnIdentifier.Value, .Raw = full}))
             Else
                 Run("ALTER TABLE " & Translator.Q(table) & " ADD COLUMN " & def)
@@ -618,13 +640,21 @@ Public Class Session
         Public DefaultSql As String
         Public Pk As Integer
         Public Raw As String
+        Public Computed As Boolean
     End Class
 
     ''' <summary>Changes a table SQLite cannot alter in place: builds the new shape, copies the rows, swaps the tables.</summary>
     Private Sub Rebuild(table As String, change As Action(Of List(Of ColInfo)))
         Dim cols As New List(Of ColInfo)
-        For Each r In Run("SELECT name, type, ""notnull"", dflt_value, pk FROM pragma_table_info(" & Translator.Lit(table) & ")").Rows
-            cols.Add(New ColInfo With {.Name = CStr(r(0)), .Type = CStr(r(1)), .NotNull = CLng(r(2)) <> 0, .DefaultSql = If(r(3) Is Nothing, Nothing, CStr(r(3))), .Pk = CInt(CLng(r(4)))})
+        Dim createSql = CStr(If(Run("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = " & Translator.Lit(table) & " COLLATE NOCASE").Rows.FirstOrDefault()?(0), ""))
+        For Each r In Run("SELECT name, type, ""notnull"", dflt_value, pk, hidden FROM pragma_table_xinfo(" & Translator.Lit(table) & ")").Rows
+            Dim c = New ColInfo With {.Name = CStr(r(0)), .Type = CStr(r(1)), .NotNull = CLng(r(2)) <> 0, .DefaultSql = If(r(3) Is Nothing, Nothing, CStr(r(3))), .Pk = CInt(CLng(r(4)))}
+            If CLng(r(5)) <> 0 Then
+                ' a generated (computed) column keeps its definition and is not copied
+                c.Raw = System.Text.RegularExpressions.Regex.Match(createSql, System.Text.RegularExpressions.Regex.Escape(Translator.Q(c.Name)) & " [^""]*? GENERATED ALWAYS AS \(.*?\) (VIRTUAL|STORED)").Value
+                c.Computed = True
+            End If
+            cols.Add(c)
         Next
         If cols.Count = 0 Then Throw New TdsError(4902, "Cannot find the object """ & table & """ because it does not exist or you do not have permissions.")
         Dim before = cols.Select(Function(c) c.Name).ToList()
@@ -650,7 +680,7 @@ Public Class Session
             If parts(0) = "PRIMARY KEY" AndAlso defs.Any(Function(d) d.Contains(" PRIMARY KEY")) Then parts(0) = "UNIQUE"
             defs.Add(parts(0) & " (" & String.Join(", ", ucols.Select(AddressOf Translator.Q)) & ")")
         Next
-        Dim common = cols.Where(Function(c) before.Contains(c.Name, StringComparer.OrdinalIgnoreCase)).Select(Function(c) Translator.Q(c.Name)).ToList()
+        Dim common = cols.Where(Function(c) Not c.Computed AndAlso before.Contains(c.Name, StringComparer.OrdinalIgnoreCase)).Select(Function(c) Translator.Q(c.Name)).ToList()
         Dim tmp = Translator.Q("__rebuild_" & table)
         Run("SAVEPOINT rebuild")
         Try
@@ -762,7 +792,18 @@ Public Class Session
         Select Case Functions.ObjectName(name).ToLowerInvariant()
             Case "sp_executesql"
                 Dim sql = TType.ToText(arg(0, "@stmt"))
-                Nested(sql, ps.Skip(2).Where(Function(p) p.Key <> "").ToList())
+                If sql Is Nothing Then Return 0
+                ' arguments by position take the names and types the parameter list declares
+                Dim decl = System.Text.RegularExpressions.Regex.Matches(If(TType.ToText(arg(1, "@params")), ""), "(@\w+)\s+(\w+(\s*\([^)]*\))?)")
+                Dim given As New List(Of KeyValuePair(Of String, Variable))
+                For i = 2 To ps.Count - 1
+                    Dim d = If(ps(i).Key = "", If(i - 2 < decl.Count, decl(i - 2), Nothing), decl.Cast(Of System.Text.RegularExpressions.Match)().FirstOrDefault(Function(m) m.Groups(1).Value.Equals(ps(i).Key, StringComparison.OrdinalIgnoreCase)))
+                    Dim pname = If(ps(i).Key <> "", ps(i).Key, d?.Groups(1).Value)
+                    If pname Is Nothing Then Continue For
+                    Dim t = If(d Is Nothing, ps(i).Value.Type, TType.Parse(d.Groups(2).Value))
+                    given.Add(New KeyValuePair(Of String, Variable)(pname, New Variable With {.Type = t, .Value = Coerce(t, ps(i).Value.Value)}))
+                Next
+                Nested(sql, given)
             Case "sp_getapplock", "sp_releaseapplock"
                 Return 0
             Case "sp_set_session_context"

@@ -241,6 +241,9 @@ End Class
 Public Class ResultColumn
     Public Name As String
     Public Type As TType
+    ''' <summary>A table's IDENTITY or computed column: an INSERT without a column list skips it.</summary>
+    Public NotInsertable As Boolean
+    Public Identity As Boolean
 End Class
 
 ''' <summary>Reads request payloads: LOGIN7, SQL batch text, RPC calls with typed parameters.</summary>

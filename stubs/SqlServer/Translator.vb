@@ -145,6 +145,13 @@ Public Class Translator
                 Dim v = CType(f, VariableTableReference)
                 Return Q(v.Variable.Name) & If(v.Alias Is Nothing, "", " AS " & Q(v.Alias.Value))
             Case TypeOf f Is UnqualifiedJoin : Return Unqualified(CType(f, UnqualifiedJoin))
+            Case TypeOf f Is QualifiedJoin
+                ' a join nested without parentheses (A JOIN B JOIN C ON .. ON ..) gets them
+                Dim j = CType(f, QualifiedJoin)
+                Dim second = Gen(j.SecondTableReference)
+                If TypeOf j.SecondTableReference Is JoinTableReference Then second = "(" & second & ")"
+                Return Gen(j.FirstTableReference) & " " & JoinWord(j.QualifiedJoinType) & " " & second & " ON " & Gen(j.SearchCondition)
+            Case TypeOf f Is PivotedTableReference : Return Pivot(CType(f, PivotedTableReference))
             Case TypeOf f Is SelectStarExpression
                 Dim st = CType(f, SelectStarExpression)
                 Return If(st.Qualifier Is Nothing, "*", Q(st.Qualifier.Identifiers.Last().Value) & ".*")
@@ -232,7 +239,10 @@ Public Class Translator
                         Case Else : types = " AND 0"
                     End Select
                 End If
-                Return "(SELECT tsql_objid(name) FROM (SELECT name, type FROM sqlite_master UNION ALL SELECT name, type FROM sqlite_temp_master) WHERE type IN ('table','view') AND name = tsql_objname(" & Gen(ps(0)) & ") COLLATE NOCASE" & types & ")"
+                ' a literal three-part name looks in that database's catalog
+                Dim parts = If(TypeOf ps(0) Is StringLiteral, Functions.SplitName(CType(ps(0), StringLiteral).Value), New List(Of String))
+                Dim master = If(parts.Count >= 3 AndAlso S.DbPrefix(parts(0)) <> "", S.DbPrefix(parts(0)) & "sqlite_master", "sqlite_master")
+                Return "(SELECT tsql_objid(name) FROM (SELECT name, type FROM " & master & " UNION ALL SELECT name, type FROM sqlite_temp_master) WHERE type IN ('table','view') AND name = tsql_objname(" & Gen(ps(0)) & ") COLLATE NOCASE" & types & ")"
             Case "OBJECT_NAME"
                 Return "(SELECT name FROM sqlite_master WHERE tsql_objid(name) = " & Gen(ps(0)) & ")"
             Case "COL_LENGTH"
@@ -240,6 +250,8 @@ Public Class Translator
             Case "COLUMNPROPERTY"
                 Dim tbl = If(TypeOf ps(0) Is FunctionCall AndAlso CType(ps(0), FunctionCall).FunctionName.Value.ToUpperInvariant() = "OBJECT_ID", Gen(CType(ps(0), FunctionCall).Parameters(0)), "(SELECT name FROM sqlite_master WHERE tsql_objid(name) = " & Gen(ps(0)) & ")")
                 Return "(SELECT CASE WHEN lower(" & Gen(ps(2)) & ") = 'isidentity' THEN (pk = 1 AND type = 'INTEGER') WHEN lower(" & Gen(ps(2)) & ") = 'allowsnull' THEN 1 - ""notnull"" ELSE NULL END FROM pragma_table_info(tsql_objname(" & tbl & ")) WHERE name = " & Gen(ps(1)) & " COLLATE NOCASE)"
+            Case "OBJECTPROPERTY"
+                Return "(SELECT CASE lower(" & Gen(ps(1)) & ") WHEN 'tablehasidentity' THEN EXISTS (SELECT 1 FROM pragma_table_info(m.name) WHERE pk = 1 AND type = 'INTEGER') WHEN 'isusertable' THEN m.type = 'table' WHEN 'isview' THEN m.type = 'view' END FROM sqlite_master m WHERE tsql_objid(m.name) = " & Gen(ps(0)) & ")"
             Case "IDENT_CURRENT"
                 Return "(SELECT seq FROM sqlite_sequence WHERE name = tsql_objname(" & Gen(ps(0)) & ") COLLATE NOCASE)"
             Case "DB_NAME" : Return Lit(S.Catalog)
@@ -369,7 +381,7 @@ Public Class Translator
                 End If
             Next
             Dim fromSql = If(qs.FromClause Is Nothing, "", " " & Gen(qs.FromClause))
-            Dim order = If(qs.OrderByClause Is Nothing, "", Gen(qs.OrderByClause))
+            Dim order = If(qs.OrderByClause Is Nothing, "", OrderBy(qs))
             Dim raw = xml AndAlso CType(qs.ForClause, XmlForClause).Options.Any(Function(o) o.OptionKind = XmlForClauseOptions.Raw OrElse o.OptionKind = XmlForClauseOptions.Auto)
             If raw Then
                 ' FOR XML RAW/AUTO: one <row col="value"/> element per row
@@ -409,6 +421,25 @@ Public Class Translator
         Finally
             Scopes.Remove(scope)
         End Try
+    End Function
+
+    ''' <summary>ORDER BY of a query: a bare name means the select list's column of that name first (as SQL Server resolves it).</summary>
+    Private Function OrderBy(qs As QuerySpecification) As String
+        Dim items As New List(Of String)
+        For Each o In qs.OrderByClause.OrderByElements
+            Dim e = Gen(o.Expression)
+            Dim c = TryCast(o.Expression, ColumnReferenceExpression)
+            If c IsNot Nothing AndAlso c.MultiPartIdentifier IsNot Nothing AndAlso c.MultiPartIdentifier.Identifiers.Count = 1 Then
+                Dim name = c.MultiPartIdentifier.Identifiers(0).Value
+                Dim aliased = qs.SelectElements.OfType(Of SelectScalarExpression)().Any(Function(x) String.Equals(x.ColumnName?.Value, name, StringComparison.OrdinalIgnoreCase))
+                Dim same = qs.SelectElements.OfType(Of SelectScalarExpression)().Where(Function(x) x.ColumnName Is Nothing AndAlso TypeOf x.Expression Is ColumnReferenceExpression AndAlso
+                    CType(x.Expression, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing AndAlso
+                    String.Equals(CType(x.Expression, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value, name, StringComparison.OrdinalIgnoreCase)).ToList()
+                If Not aliased AndAlso same.Count = 1 Then e = Gen(same(0).Expression)
+            End If
+            items.Add(e & If(o.SortOrder = SortOrder.Descending, " DESC", ""))
+        Next
+        Return "ORDER BY " & String.Join(", ", items)
     End Function
 
     Private Shared Function XmlAttr(name As String, expr As String) As String
@@ -480,7 +511,7 @@ Public Class Translator
             Dim name = n.SchemaObject.BaseIdentifier.Value
             Dim key = If(n.Alias?.Value, name)
             Dim cols As List(Of ResultColumn) = Nothing
-            If Not Ctes.TryGetValue(name, cols) Then cols = If(Catalog.IsView(n.SchemaObject), Catalog.ViewColumns(n.SchemaObject), S.TableColumns(name))
+            If Not Ctes.TryGetValue(name, cols) Then cols = If(Catalog.IsView(n.SchemaObject), Catalog.ViewColumns(n.SchemaObject), S.TableColumns(name, n.SchemaObject.DatabaseIdentifier?.Value))
             sc.Tables(key) = cols : sc.Order.Add(key)
         ElseIf TypeOf t Is VariableTableReference Then
             Dim v = CType(t, VariableTableReference)
@@ -493,6 +524,9 @@ Public Class Translator
                 cols(i).Name = d.Columns(i).Value
             Next
             sc.Tables(d.Alias.Value) = cols : sc.Order.Add(d.Alias.Value)
+        ElseIf TypeOf t Is PivotedTableReference Then
+            Dim p = CType(t, PivotedTableReference)
+            sc.Tables(p.Alias.Value) = PivotColumns(p, Nothing) : sc.Order.Add(p.Alias.Value)
         ElseIf TypeOf t Is InlineDerivedTable Then
             Dim d = CType(t, InlineDerivedTable)
             Dim cols = d.Columns.Select(Function(c, i) New ResultColumn With {.Name = c.Value, .Type = If(d.RowValues.Count > 0 AndAlso i < d.RowValues(0).ColumnValues.Count, TypeOfExpr(d.RowValues(0).ColumnValues(i)), TType.Unknown)}).ToList()
@@ -506,12 +540,41 @@ Public Class Translator
         End If
     End Sub
 
+    ''' <summary>PIVOT's columns: the source's other columns (the grouping), then one per listed value.</summary>
+    Private Function PivotColumns(p As PivotedTableReference, ByRef groupCols As List(Of ResultColumn)) As List(Of ResultColumn)
+        Dim sc As New Scope()
+        Collect(p.TableReference, sc)
+        Dim src = If(sc.Order.Count > 0, sc.Tables(sc.Order(0)), New List(Of ResultColumn))
+        Dim pivotCol = p.PivotColumn.MultiPartIdentifier.Identifiers.Last().Value
+        Dim values = p.ValueColumns.Select(Function(v) v.MultiPartIdentifier.Identifiers.Last().Value).ToList()
+        groupCols = src.Where(Function(c) Not c.Name.Equals(pivotCol, StringComparison.OrdinalIgnoreCase) AndAlso Not values.Contains(c.Name, StringComparer.OrdinalIgnoreCase)).ToList()
+        Dim vt = If(p.AggregateFunctionIdentifier.Identifiers.Last().Value.ToUpperInvariant().StartsWith("COUNT"), TType.Of(TKind.Int),
+                    If(src.FirstOrDefault(Function(c) values.Count > 0 AndAlso c.Name.Equals(values(0), StringComparison.OrdinalIgnoreCase))?.Type, TType.Unknown))
+        Dim r = groupCols.Select(Function(c) New ResultColumn With {.Name = c.Name, .Type = c.Type}).ToList()
+        r.AddRange(p.InColumns.Select(Function(v) New ResultColumn With {.Name = v.Value, .Type = vt}))
+        Return r
+    End Function
+
+    Private Function Pivot(p As PivotedTableReference) As String
+        Dim groupCols As List(Of ResultColumn) = Nothing
+        PivotColumns(p, groupCols)
+        Dim agg = p.AggregateFunctionIdentifier.Identifiers.Last().Value.ToLowerInvariant()
+        Dim valueCol = Q(p.ValueColumns(0).MultiPartIdentifier.Identifiers.Last().Value)
+        Dim pivotCol = Q(p.PivotColumn.MultiPartIdentifier.Identifiers.Last().Value)
+        Dim items = groupCols.Select(Function(c) Q(c.Name)).ToList()
+        Dim groupBy = String.Join(", ", items)
+        For Each v In p.InColumns
+            items.Add(agg & "(CASE WHEN " & pivotCol & " = " & Lit(v.Value) & " THEN " & valueCol & " END) AS " & Q(v.Value))
+        Next
+        Return "(SELECT " & String.Join(", ", items) & " FROM " & Gen(p.TableReference) & If(groupBy = "", "", " GROUP BY " & groupBy) & ") AS " & Q(p.Alias.Value)
+    End Function
+
     Private Function NamedTable(n As NamedTableReference) As String
         Dim alias_ = If(n.Alias Is Nothing, "", " AS " & Q(n.Alias.Value))
         If Catalog.IsView(n.SchemaObject) Then
             Return "(" & Catalog.ViewSql(n.SchemaObject, S) & ")" & If(alias_ = "", " AS " & Q(n.SchemaObject.BaseIdentifier.Value), alias_)
         End If
-        Return Q(n.SchemaObject.BaseIdentifier.Value) & alias_
+        Return S.DbPrefix(n.SchemaObject.DatabaseIdentifier?.Value) & Q(n.SchemaObject.BaseIdentifier.Value) & alias_
     End Function
 
     Private Function InlineTable(d As InlineDerivedTable) As String
@@ -524,6 +587,10 @@ Public Class Translator
     Private Function Unqualified(j As UnqualifiedJoin) As String
         Dim left = Gen(j.FirstTableReference)
         If j.UnqualifiedJoinType = UnqualifiedJoinType.CrossJoin Then Return left & " CROSS JOIN " & Gen(j.SecondTableReference)
+        If TypeOf j.SecondTableReference Is NamedTableReference Then
+            ' APPLY of a table or CTE by name: nothing is correlated, so it is a plain join
+            Return left & If(j.UnqualifiedJoinType = UnqualifiedJoinType.OuterApply, " LEFT JOIN " & Gen(j.SecondTableReference) & " ON 1", " CROSS JOIN " & Gen(j.SecondTableReference))
+        End If
         Dim d = TryCast(j.SecondTableReference, QueryDerivedTable)
         Dim qs = If(d Is Nothing, Nothing, TryCast(d.QueryExpression, QuerySpecification))
         If qs Is Nothing Then Throw New TdsError(102, "APPLY with this table source is not supported by the stand-in.")
@@ -532,7 +599,7 @@ Public Class Translator
         Dim outerScope = Scopes.LastOrDefault()
         Dim cols = QueryColumns(qs)
         Dim names = cols.Select(Function(c) c.Name).ToList()
-        Dim single_ = qs.TopRowFilter IsNot Nothing OrElse qs.GroupByClause Is Nothing AndAlso qs.SelectElements.OfType(Of SelectScalarExpression)().Any(Function(e) IsAggregate(e.Expression))
+        Dim single_ = qs.TopRowFilter IsNot Nothing OrElse qs.FromClause Is Nothing OrElse qs.GroupByClause Is Nothing AndAlso qs.SelectElements.OfType(Of SelectScalarExpression)().Any(Function(e) IsAggregate(e.Expression))
         If Not single_ Then
             ' a multi-row apply: LATERAL is not available; join the derived rows on a key-free match
             Return left & kind & Gen(d) & " ON 1"
@@ -766,16 +833,29 @@ Public Class Translator
         Throw New TdsError(102, "This target table form is not supported by the stand-in.")
     End Function
 
+    ''' <summary>The database a three-part target name names (Nothing: the current one).</summary>
+    Private Shared Function DbOf(t As TableReference) As String
+        Return TryCast(t, NamedTableReference)?.SchemaObject.DatabaseIdentifier?.Value
+    End Function
+
     Public Function InsertSql(ins As InsertSpecification) As String
         Dim table = TableOf(ins.Target)
-        Dim tcols = S.TableColumns(table)
+        Dim tcols = S.TableColumns(table, DbOf(ins.Target))
         Dim cols As List(Of String)
         If ins.Columns.Count > 0 Then
             cols = ins.Columns.Select(Function(c) c.MultiPartIdentifier.Identifiers.Last().Value).ToList()
         Else
-            cols = tcols.Where(Function(c) Not S.IsIdentity(table, c.Name)).Select(Function(c) c.Name).ToList()
+            ' no column list: the values fill the first insertable columns in order, the rest keep their defaults
+            cols = tcols.Where(Function(c) Not c.NotInsertable).Select(Function(c) c.Name).ToList()
+            Dim given = -1
+            If TypeOf ins.InsertSource Is ValuesInsertSource AndAlso CType(ins.InsertSource, ValuesInsertSource).RowValues.Count > 0 Then
+                given = CType(ins.InsertSource, ValuesInsertSource).RowValues(0).ColumnValues.Count
+            ElseIf TypeOf ins.InsertSource Is SelectInsertSource Then
+                given = QueryColumns(CType(ins.InsertSource, SelectInsertSource).Select).Count
+            End If
+            If given > 0 AndAlso given < cols.Count Then cols = cols.Take(given).ToList()
         End If
-        Dim sb As New StringBuilder("INSERT INTO " & Q(table))
+        Dim sb As New StringBuilder("INSERT INTO " & S.DbPrefix(DbOf(ins.Target)) & Q(table))
         Dim src = ins.InsertSource
         If TypeOf src Is ValuesInsertSource AndAlso CType(src, ValuesInsertSource).IsDefaultValues Then
             sb.Append(" DEFAULT VALUES")
@@ -858,7 +938,7 @@ Public Class Translator
             Next
             Dim where = If(u.WhereClause Is Nothing, New List(Of String), New List(Of String) From {"(" & Gen(u.WhereClause.SearchCondition) & ")"})
             where.AddRange(extraWhere)
-            Return "UPDATE " & Q(table) & If(alias_ Is Nothing, "", " AS " & Q(alias_)) & " SET " & String.Join(", ", sets) & fromSql &
+            Return "UPDATE " & S.DbPrefix(DbOf(u.Target)) & Q(table) & If(alias_ Is Nothing, "", " AS " & Q(alias_)) & " SET " & String.Join(", ", sets) & fromSql &
                 If(where.Count > 0, " WHERE " & String.Join(" AND ", where), "") & Returning(u.OutputClause)
         Finally
             Scopes.Remove(scope)
@@ -920,15 +1000,26 @@ Public Class Translator
                 cond = "rowid IN (SELECT " & Q(me_) & ".rowid FROM " & Q(table) & If(alias_ Is Nothing, "", " AS " & Q(alias_)) & ", " & fromSql & If(cond = "", "", " WHERE " & cond) & ")"
                 alias_ = Nothing
             End If
-            Return "DELETE FROM " & Q(table) & If(alias_ Is Nothing, "", " AS " & Q(alias_)) & If(cond = "", "", " WHERE " & cond) & Returning(d.OutputClause)
+            Return "DELETE FROM " & S.DbPrefix(DbOf(d.Target)) & Q(table) & If(alias_ Is Nothing, "", " AS " & Q(alias_)) & If(cond = "", "", " WHERE " & cond) & Returning(d.OutputClause)
         Finally
             Scopes.Remove(scope)
         End Try
     End Function
 
     ''' <summary>A column definition for CREATE TABLE / ALTER TABLE ADD.</summary>
-    Public Function ColumnDef(c As ColumnDefinition, forAlter As Boolean, ByRef isIdentity As Boolean, ByRef seed As Long) As String
+    Public Function ColumnDef(c As ColumnDefinition, forAlter As Boolean, ByRef isIdentity As Boolean, ByRef seed As Long, Optional siblings As List(Of ResultColumn) = Nothing) As String
         Dim name = c.ColumnIdentifier.Value
+        If c.ComputedColumnExpression IsNot Nothing Then
+            ' a computed column: a generated column typed by its expression over the table's other columns
+            Dim sc As New Scope()
+            sc.Tables("") = If(siblings, New List(Of ResultColumn)) : sc.Order.Add("")
+            Scopes.Add(sc)
+            Try
+                Return Q(name) & " " & StoredType(Session.TypeSql(TypeOfExpr(c.ComputedColumnExpression))) & " GENERATED ALWAYS AS (" & Gen(c.ComputedColumnExpression) & ") VIRTUAL"
+            Finally
+                Scopes.Remove(sc)
+            End Try
+        End If
         Dim declared = If(c.DataType Is Nothing, "", TypeText(c.DataType))
         Dim t = TType.Parse(declared)
         isIdentity = c.IdentityOptions IsNot Nothing
