@@ -1323,4 +1323,298 @@ LEFT JOIN Loan_Payment
 #End Region
 
 
+#Region "Bill previews"
+    Private Function Bil_Table(Sql_Text As String, ParamArray args() As Object) As DataTable
+        connect()
+        Dim c As New SqlClient.SqlCommand(Sql_Text, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+        For i = 0 To args.Length - 1 Step 2
+            c.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+        Next
+        Dim Tb As New DataTable
+        Using da As New SqlClient.SqlDataAdapter(c)
+            da.Fill(Tb)
+        End Using
+        Return Tb
+    End Function
+
+    ''' <summary>
+    ''' Shows rp over Sql_Text, run on the report connection with @ID (and @Level when given), in
+    ''' frm_Repot_Print_Preview, after filling the letterhead of the signed-in shop.
+    ''' </summary>
+    Private Function Preview_Bill(rp As Report, Sql_Text As String, ID As String, Optional Level As String = Nothing) As String
+        System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        Dim sqldata As New SqlDataSource With {.ConnectionString = If(My.Settings.Swicht_ConnectionString_Control = "", Cn_Report, Cn_Report2), .SelectCommand = Sql_Text}
+        sqldata.Parameters.Add("@ID", DbType.String, If(ID, ""))
+        If Level IsNot Nothing Then sqldata.Parameters.Add("@Level", DbType.String, Level)
+        Set_Report_Shop(rp)
+        rp.DataSource = sqldata
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
+            .ShowDialog()
+        End With
+        Return ID
+    End Function
+
+    ''' <summary>
+    ''' Sets every text box of rp whose name starts with Name_Start (is Name_Start when Exact); a
+    ''' report without one is left as it is. A Value of Nothing changes only the visibility.
+    ''' </summary>
+    Private Sub Set_Report_Text(rp As Report, Name_Start As String, Value As String, Optional Visible As Boolean = True, Optional Exact As Boolean = False)
+        For Each Item As Telerik.Reporting.TextBox In rp.Items.Find(GetType(Telerik.Reporting.TextBox), True)
+            If If(Exact, Item.Name <> Name_Start, Not Item.Name.StartsWith(Name_Start, StringComparison.OrdinalIgnoreCase)) Then Continue For
+            If Value IsNot Nothing Then Item.Value = Value
+            Item.Visible = Visible
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Letterhead of the signed-in shop in the items named Txt_Shop_Name*, Txt_Shop_Add*,
+    ''' Txt_Shop_Phone*, Txt_Book_Name* and the logo in PictureBox1 and PictureBox2.
+    ''' </summary>
+    Private Sub Set_Report_Shop(rp As Report)
+        Dim Tb As DataTable = Bil_Table("select * from tb_Shop where Shop_ID=@Shop_ID", "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+        If Tb.Rows.Count = 0 Then Return
+        Dim r As DataRow = Tb.Rows(0)
+        Set_Report_Text(rp, "Txt_Shop_Name", r("Shop_Name").ToString)
+        Set_Report_Text(rp, "Txt_Shop_Add", r("Shop_Address").ToString & " " & r("Shop_Address2").ToString)
+        Set_Report_Text(rp, "Txt_Shop_Phone", r("Shop_Phone").ToString & " " & r("Shop_Tax_ID").ToString)
+        Set_Report_Text(rp, "Txt_Book_Name", r("BK_Name").ToString & " " & r("BK_Number").ToString)
+        If IsDBNull(r("Pic")) Then Return
+        For Each Item As Telerik.Reporting.PictureBox In rp.Items.Find(GetType(Telerik.Reporting.PictureBox), True)
+            If Item.Name = "PictureBox1" OrElse Item.Name = "PictureBox2" Then Item.Value = Image.FromStream(New IO.MemoryStream(CType(r("Pic"), Byte())))
+        Next
+    End Sub
+
+    Private Function Thai_Bath(Amount As Object) As String
+        Return "( " & New MoneyExt().NumberToThaiWord(Val(Amount.ToString)) & " )"
+    End Function
+
+    Private Const Jumnum_Sql As String = "select format(S.Date_Start,'dd MMM yy','TH')as Day_Start, format(S.Date_END,'dd MMM yy','TH')as Day_END, format(S.Date_Service,'dd MMMM yyyy','TH')as Day_Service, J.Bil_ID, COALESCE(NULLIF(J.Bil_ID3, N''), J.Bil_ID2) AS Contract_Number, S.Level_ID, S.Status, S.EM_Money, S.Prd_Price, S.Prd_Price_Next, S.Total_Price, S.Dok_Bath, J.Cus_ID, J.Prd_ID, J.Prd_IMEI, J.Prd_Name, J.Prd_Bran, J.Prd_Type, J.Prd_Remark, J.EM_Name, C.Cus_Name_Last, C.Cus_Address, C.Cus_Address2, C.Cus_Phone, T.Shop_Name, T.Shop_Address, T.Shop_Address2 " &
+        "from tb_Jumnum J inner join tb_Jumnum_Sub S ON J.Bil_ID=S.Bil_ID inner join tb_Customer C ON J.Cus_ID=C.Cus_ID left join tb_Shop T ON J.Shop_ID=T.Shop_ID where J.Bil_ID=@ID"
+
+    ''' <summary>
+    ''' One level of a pawn bill: a renewal (Titon False) shows the due date of the next level, a
+    ''' redemption shows the redeemed note instead.
+    ''' </summary>
+    Private Sub Preview_Jumnum(rp As Report, Bil_ID As String, Level_ID As Integer, Titon As Boolean)
+        Dim Tb As DataTable = Bil_Table("select format(Date_END,'dd MMMM yyyy','TH') from tb_Jumnum_Sub where Bil_ID=@ID AND Level_ID=@Level", "@ID", Bil_ID, "@Level", CStr(Level_ID + 1))
+        Set_Report_Text(rp, "Txt_Next_END", If(Tb.Rows.Count > 0, Tb.Rows(0)(0).ToString, ""), Not Titon)
+        Set_Report_Text(rp, "Lbl_Next_END", Nothing, Not Titon)
+        Set_Report_Text(rp, "Txt_Titon", Nothing, Titon)
+        Preview_Bill(rp, Jumnum_Sql & " AND S.Level_ID=@Level", Bil_ID, CStr(Level_ID))
+    End Sub
+
+    Friend Sub Print_Mini_A4(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_Mini, Bil_ID, Level_ID, False)
+    End Sub
+
+    Friend Sub Print_Titon_A4(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_Mini, Bil_ID, Level_ID, True)
+    End Sub
+
+    Friend Sub Print_Mini_A5(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_Mini_A5, Bil_ID, Level_ID, False)
+    End Sub
+
+    Friend Sub Print_Titon_A5(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_2_Titon, Bil_ID, Level_ID, True)
+    End Sub
+
+    Friend Sub Print_Mini_Lable80(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_Mini_Lable80, Bil_ID, Level_ID, False)
+    End Sub
+
+    Friend Sub Print_Titon_Lable80(Bil_ID As String, Level_ID As Integer)
+        Preview_Jumnum(New Report2_2_Titon_Lable80, Bil_ID, Level_ID, True)
+    End Sub
+
+    ''' <summary>The pawn contract of a bill: its first level, the amount in Thai words and the interest of the period.</summary>
+    Friend Function Fuc_Preview_Agreement_Full(Bil_ID As String) As String
+        Dim rp As New Report_print_agreement_A4_full
+        Dim Tb As DataTable = Bil_Table("select Prd_Price, Dok_Bath from tb_Jumnum_Sub where Bil_ID=@ID AND Level_ID='1'", "@ID", Bil_ID)
+        If Tb.Rows.Count > 0 Then
+            Set_Report_Text(rp, "Txt_Prd_Price_Lead_Thai", Thai_Bath(Tb.Rows(0)("Prd_Price")))
+            Set_Report_Text(rp, "Txt_Total_Price_dok", Val(Tb.Rows(0)("Dok_Bath").ToString).ToString("#,##0.00"))
+        End If
+        Return Preview_Bill(rp, Jumnum_Sql & " AND S.Level_ID='1'", Bil_ID)
+    End Function
+
+    ''' <summary>The interest taken up front on a new pawn bill (pay type หักดอก).</summary>
+    Friend Function Fuc_Preview_Bil_type_pay_bath(Bil_ID As String) As String
+        Return Preview_Bill(New Report8_Bil_type_pay, "select format(Date_Service, 'yyyy-MM', 'EN') AS yy_MM,format(Date_Service,'MMMM yyyy','TH')as Mouth_Yeay,format(Date_Service,'dd MMM yy','TH')as date_TH, TBJ.Bil_ID, TBC.Cus_Name_Last,Prd_Type,Prd_Bran,Prd_Name,Prd_Price,TBJ.Bil_type_pay_bath, (Prd_Price-TBJ.Bil_type_pay_bath)as Balanch " &
+            "from tb_Jumnum TBJ inner join tb_Jumnum_Sub TBJS ON TBJ.Bil_ID=TBJS.Bil_ID inner join tb_Customer TBC ON TBJ.Cus_ID=TBC.Cus_ID Where TBJ.Bil_ID=@ID AND TBJS.Level_ID='1'", Bil_ID)
+    End Function
+
+    ''' <summary>The product photo stored with a pawn bill, full size.</summary>
+    Friend Function Fuc_open_show_pic_prd(Bil_ID As String) As String
+        Dim Tb As DataTable = Bil_Table("select Prd_image from tb_Jumnum where Bil_ID=@ID AND Prd_image IS NOT NULL", "@ID", Bil_ID)
+        If Tb.Rows.Count = 0 Then
+            msg_confirm("ไม่พบรูปภาพสินค้า !", "แจ้งเตือน")
+        Else
+            frm_Show_Full_Pic.PictureBox1.Image = Image.FromStream(New IO.MemoryStream(CType(Tb.Rows(0)(0), Byte())))
+            frm_Show_Full_Pic.ShowDialog()
+        End If
+        Return Bil_ID
+    End Function
+
+    ''' <summary>A goods-received (รับซื้อ) bill, in the layout My.Settings.Print_Titon picks ("" = A5).</summary>
+    Friend Function Print_Preview_Bill_Receive(Bil_R_ID As String) As String
+        Return Preview_Bill(If(My.Settings.Print_Titon = "", CType(New Print_Preview_Bil_ReceiveA5, Report), New Print_Preview_Bil_Receive),
+            "select format(A.Date_Bil,'dd MMMM yyyy','TH')as Date_BilTH, A.*, B.Cus_Name_Last, B.Cus_Address, B.Cus_Address2, B.Cus_Phone, C.Shop_Name, C.Shop_Address, C.Shop_Address2, C.Shop_Phone, C.Shop_Tax_ID, C.Pic " &
+            "from tb_Receive A inner join tb_Customer B ON A.Cus_ID=B.Cus_ID inner join tb_Shop C ON A.Shop_ID=C.Shop_ID where A.Bil_R_ID=@ID", Bil_R_ID)
+    End Function
+
+    ''' <summary>The hire-purchase contract (สัญญาซื้อขาย) of a guarantee, with its instalment rows.</summary>
+    Friend Function Guarantee_Ful(GF_ID As String) As String
+        Dim rp As New Print_Preview_Guarantee_Ful
+        Dim Tb As DataTable = Bil_Table("select Format(T.GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, T.*, C.CS_Name, C.CS_Phone, C.CS_ad1, C.CS_ad2, C.CS_ad3, C.CS_ad4, C.CS_ad5, C.CS_ad6, C.CS_ad7, C.CS_Post_ID, isnull(E.EM_Name,'')as EM_Name, isnull(E2.EM_Name,'')as EM_Name2, isnull(E3.EM_Name,'')as EM_Name3, A.AD_ad1, A.AD_ad2, A.AD_ad3, A.AD_ad4, A.AD_ad5, A.AD_ad6, A.AD_ad7, A.AD_Post_ID " &
+            "from TB_Guarantee_Ful T inner join TB_Customer C ON T.GF_CusID=C.CS_ID left join TB_Emproyee E ON T.GF_SaleID=E.EM_ID left join TB_Emproyee E2 ON T.GF_SaleID2=E2.EM_ID left join TB_Emproyee E3 ON T.GF_SaleID3=E3.EM_ID left join TB_AddPurchase A ON T.GF_AddID=A.AD_ID where T.GF_ID=@ID", "@ID", GF_ID)
+        If Tb.Rows.Count > 0 Then
+            Dim r As DataRow = Tb.Rows(0)
+            Dim Add As String = String.Join(" ", {r("AD_ad1"), r("AD_ad2"), r("AD_ad3"), r("AD_ad4"), r("AD_ad5"), r("AD_ad6"), r("AD_ad7"), r("AD_Post_ID")})
+            Dim Texts As New Dictionary(Of String, String) From {{"T1", r("GF_ID").ToString}, {"T1_ID", r("GF_ID").ToString}, {"T2", Add}, {"T2_Add", Add}, {"T3", r("GF_DateTH").ToString}, {"T3_Date", r("GF_DateTH").ToString}, {"Txt_Cus_Name", r("CS_Name").ToString},
+                {"Txt_EM_Name", r("EM_Name").ToString}, {"T4", r("GF_Product").ToString}, {"T5", Val(r("GF_PriceS_Net").ToString).ToString("#,##0.00") & " " & Thai_Bath(r("GF_PriceS_Net"))},
+                {"T6", Val(r("GF_Money_Dow").ToString).ToString("#,##0.00")}, {"T7", r("GF_Cycle").ToString & " " & r("GF_Type_Cycle").ToString},
+                {"T8", Val(r("GF_Price_Cycle").ToString).ToString("#,##0.00") & " " & Thai_Bath(r("GF_Price_Cycle"))}, {"T_Detail1", r("GF_Prd_Detail").ToString}, {"T_Detail2", ""},
+                {"T19_Phone", r("CS_Phone").ToString}, {"T19", "( " & r("CS_Name").ToString & " )"}, {"T20", "( " & r("EM_Name").ToString & " )"},
+                {"T21", "( " & r("EM_Name2").ToString & " )"}, {"T22", "( " & r("EM_Name3").ToString & " )"}}
+            For Each Item In Texts
+                Set_Report_Text(rp, Item.Key, Item.Value, True, True)
+            Next
+            Set_Report_Text(rp, "Txt_Cus_Add", String.Join(" ", {r("CS_ad1"), r("CS_ad2"), r("CS_ad3"), r("CS_ad4"), r("CS_ad5"), r("CS_ad6"), r("CS_ad7"), r("CS_Post_ID")}))
+        End If
+        Return Preview_Bill(rp, "select TOP(100) * , Format(TGURS.GFS_CycleDate,'dd MMMM yyyy','TH')as GFS_CycleDateTH from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID where TGUR.GF_ID=@ID ORDER BY TGURS.GFS_CycleDate", GF_ID)
+    End Function
+
+    ''' <summary>
+    ''' The instalment schedule of a guarantee handed over with the goods. No delivery layout ships
+    ''' with the program, so the schedule report Print_Preview_Gu_M is used.
+    ''' </summary>
+    Friend Function Guarantee_Delivery_Ful(GF_ID As String) As String
+        Return Preview_Bill(New Print_Preview_Gu_M, "select Format(TGURS.GFS_CycleDate,'dd MMMM yyyy','TH')as GFS_CycleDateTH, * from TB_Guarantee_Ful TGUR inner join TB_Guarantee_Ful_Sub TGURS ON TGUR.GF_ID=TGURS.GFS_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID where TGUR.GF_ID=@ID ORDER BY TGURS.GFS_CycleDate", GF_ID)
+    End Function
+
+    ''' <summary>The receipt of one payment of guarantee instalments: the amount paid in words and what is still owed.</summary>
+    Friend Function Print_Preview_ReciveMoney_Cycle(Pay_Bil_ID As String) As String
+        Dim rp As New Print_Preview_Gu_RECEIPT_A5
+        Dim Tb As DataTable = Bil_Table("select isnull(SUM(GFS_PriceCycle),0), isnull(MAX(GFS_ID),'') from TB_Guarantee_Ful_Sub where GFS_Status=N'ชำระแล้ว' AND GFS_BilPay_ID=@ID", "@ID", Pay_Bil_ID)
+        rp.T_Thai_Bath.Value = Thai_Bath(Tb.Rows(0)(0))
+        Dim Owed As DataTable = Bil_Table("select isnull(SUM(GFS_PriceCycle),0) from TB_Guarantee_Ful_Sub where GFS_Status=N'ค้างชำระ' AND GFS_ID=@GF_ID", "@GF_ID", Tb.Rows(0)(1).ToString)
+        rp.Txt_T_GFS_PriceCycle.Value = Val(Owed.Rows(0)(0).ToString).ToString("#,##0.00")
+        Return Preview_Bill(rp, "select Format(TPY.Pay_Date,'dd MMMM yyyy','TH')as Pay_DateTH, Format(TGURS.GFS_CycleDate ,'dd MMMM yyyy','TH')as GFS_CycleDateTH , * from TB_Bil_Pay TPY inner join tb_Shop TSH ON TPY.Pay_ShopID=TSH.Shop_ID inner join TB_Guarantee_Ful_Sub TGURS ON TPY.Pay_Bil_ID=TGURS.GFS_BilPay_ID inner join TB_Guarantee_Ful TGUR ON TGURS.GFS_ID=TGUR.GF_ID inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID Where TPY.Pay_Bil_ID=@ID ORDER BY TGURS.GFS_CycleDate ASC", Pay_Bil_ID)
+    End Function
+
+    Private Const Cut_Stock_Sql As String = "SELECT Format(O.Bil_date, 'dd MMMM yyyy', 'TH') AS Bil_DateTH, O.Line_ID, O.Bil_ID, O.Bil_date, O.Bil_EM_Name, O.Bil_EM_Delivery, O.Bil_EM_Delivery_Phone, O.Bil_DL_ID, O.Bil_Qty, O.Bil_Price, O.Bil_Remark, O.Bil_Status, S.P_ID, S.P_Lotid, S.P_Qtyout, S.P_PriceS, S.P_T_PriceS, S.P_Storage, S.P_Location, P.P_Name, P.P_GrName, P.P_Unit, P.P_Bran, H.Shop_Name, H.Shop_Detail, H.Shop_Address, H.Shop_Address2, H.Shop_Phone, H.Shop_Email, H.Pic, H.Shop_Taxid, D.DL_Name, D.DL_Phone, D.DL_Email, D.DL_ad1, D.DL_ad2, D.DL_ad3, D.DL_ad4, D.DL_ad5, D.DL_ad6, D.DL_ad7, D.DL_Taxid, D.DL_Post_ID"
+    Private Const Cut_Stock_From As String = " FROM TB_Out O INNER JOIN TB_In_Out_Sub S ON O.Bil_ID = S.Bil_ID INNER JOIN TB_Product P ON S.P_ID = P.P_ID INNER JOIN tb_Shop H ON O.Shop_ID = H.Shop_ID INNER JOIN TB_Dealer D ON O.Bil_DL_ID = D.DL_ID"
+
+    ''' <summary>A stock issue (ส่งออก) bill with its lines.</summary>
+    Friend Function Fuc_Print_Cutstock(Bil_ID As String) As String
+        Dim rp As New Report_Print_Preview_Bil_Cut
+        For Each Name In {"Lbl_From_Day", "Lbl_To_Day", "Txt_From_Day", "Txt_To_Day", "Lbl_T1", "Txt_T1", "Txt_Price3", "Txt_T_Price3"}
+            Set_Report_Text(rp, Name, Nothing, False, True)
+        Next
+        Return Preview_Bill(rp, Cut_Stock_Sql & Cut_Stock_From & " WHERE O.Bil_ID=@ID", Bil_ID)
+    End Function
+
+    ''' <summary>The invoice (ใบแจ้งหนี้) raised on a stock issue bill.</summary>
+    Friend Function Fuc_Print_invoice(Bil_ID As String) As String
+        Dim rp As New Report_Print_Preview_Bil_RECEIPT
+        Set_Report_Text(rp, "Txt_Title_Bill_TH", "ใบแจ้งหนี้")
+        Set_Report_Text(rp, "Txt_Title_Bill_EN", "INVOICE")
+        Return Preview_Bill(rp, Cut_Stock_Sql & ", I.iv_id, Format(I.IV_date, 'dd MMMM yyyy', 'TH') AS iv_dateTH" & Cut_Stock_From & " INNER JOIN TB_invoice I ON O.Bil_ID = I.Bil_ID WHERE O.Bil_ID=@ID", Bil_ID)
+    End Function
+
+    ''' <summary>The receipt (ใบเสร็จรับเงิน) of a stock issue bill; Show_EM shows the name of the employee who took the money.</summary>
+    Friend Function Fuc_Print_Receipt(Bil_ID As String, Show_EM As Boolean) As String
+        Dim rp As New Report_Print_Preview_Bil_RECEIPT
+        Set_Report_Text(rp, "Txt_Title_Bill_TH", "ใบเสร็จรับเงิน")
+        Set_Report_Text(rp, "Txt_Title_Bill_EN", "RECEIPT")
+        For Each Item As Telerik.Reporting.TextBox In rp.Items.Find(GetType(Telerik.Reporting.TextBox), True)
+            If Item.Value.Contains("Bil_EM_Name") Then Item.Visible = Show_EM
+        Next
+        Return Preview_Bill(rp, Cut_Stock_Sql & ", R.Re_id AS iv_id, Format(R.Re_date, 'dd MMMM yyyy', 'TH') AS iv_dateTH" & Cut_Stock_From & " INNER JOIN TB_Receipt R ON O.Bil_ID = R.Bil_ID WHERE O.Bil_ID=@ID", Bil_ID)
+    End Function
+
+    ''' <summary>A sale bill (TB_Bil_Sale) on A4 with its serial numbers; Sum_Price is written in Thai words.</summary>
+    Friend Function Print_Preview_IV_A4(Bil_ID As String, Sum_Price As String) As String
+        Dim rp As New Report_Print_Preview_IV
+        rp.Txt_Bath_Thai.Value = Thai_Bath(Replace(Sum_Price, ",", ""))
+        rp.DataSource = M_Print_Serial.ReadSerialPrintData("SELECT FORMAT(h.Bil_Date,'dd MMMM yyyy','TH') AS Bil_DateTH,h.*,l.*,p.*,d.*,s.* FROM TB_Bil_Sale h " &
+            "JOIN TB_BilS_in_Out l ON l.BilS_ID=h.Bil_ID AND l.BilS_Shop_ID=h.Bil_Shop_ID JOIN TB_Product p ON p.P_ID=l.BilS_Prd_ID JOIN TB_Dealer d ON d.DL_ID=h.Bil_DL_ID " &
+            M_Shop_Cycle.DocumentShopJoin("SALE", "h.Bil_Shop_ID", "h.Bil_ID", "s") & " WHERE h.Bil_ID=@bill AND l.BilS_Qty_Out>0 ORDER BY l.BilS_Prd_ID,l.BilS_PriceS,l.BilS_SN", "BilS_Qty_Out", "BilS_PriceS", "@bill", Bil_ID)
+        Return Show_Report(rp, Bil_ID)
+    End Function
+
+    ''' <summary>
+    ''' A claim sent between shops (TB_Bil_Claim_head). No claim layout ships with the program, so
+    ''' the shop-to-shop transfer layout Print_Preview_TRF shows it.
+    ''' </summary>
+    Friend Function Fuc_Print_Preview_Claim_head(Bil_ID As String) As String
+        Dim rp As New Print_Preview_TRF
+        rp.titleTextBox.Value = "ใบเคลมสินค้า"
+        Try
+            rp.DataSource = M_Print_Claim.ReadClaimPrintData(Bil_ID)
+        Catch ex As Exception
+            msg_error(ex.Message, "ผิดพลาด")
+            Return Bil_ID
+        End Try
+        Return Show_Report(rp, Bil_ID)
+    End Function
+
+    Private Function Show_Report(rp As Report, ID As String) As String
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = rp
+            .ReportViewer_PrintPreview.RefreshReport()
+            .ShowDialog()
+        End With
+        Return ID
+    End Function
+
+    ''' <summary>
+    ''' A goods-received note (GRN) with its items. No GRN layout ships with the program, so the
+    ''' purchase-order layout Print_Preview_PO_bill shows it, with the PO's fields filled from the GRN.
+    ''' </summary>
+    Friend Function Fuc_Print_Preview_bill_GRN(grn_id As String) As String
+        Return Preview_Bill(New Print_Preview_PO_bill, "SELECT FORMAT(g.grn_date, 'dd MMM yy', 'TH') AS po_dateTH, g.grn_number AS po_number, g.received_by AS po_emName, g.grn_remark AS po_remark, g.delivery_no AS quotaion_number, po.po_supplier_id, dl.DL_Name, dl.DL_Phone, dl.DL_ad1, dl.DL_ad2, dl.DL_ad3, dl.DL_ad4, dl.DL_ad5, dl.DL_ad6, dl.DL_ad7, dl.DL_Post_ID, i.item_code AS product_id, ei.item_name AS P_Name, ei.item_unit AS P_Unit, " &
+            "ISNULL(i.qty_received, 0) AS quantity, ISNULL(i.unit_price, 0) AS unit_price, ISNULL(i.unit_service_cost, 0) AS unit_service_cost, ISNULL(i.discount_amount, 0) AS discount_amount_item, CAST(ISNULL(i.qty_received, 0) * (ISNULL(i.unit_price, 0) + ISNULL(i.unit_service_cost, 0)) - ISNULL(i.discount_amount, 0) AS DECIMAL(18, 2)) AS total_price_item " &
+            "FROM tbl_GRN_Header g LEFT JOIN tbl_GRN_Item i ON g.grn_id = i.grn_id LEFT JOIN tbl_expense_category_item ei ON i.item_id = ei.item_id LEFT JOIN tbl_PO_Header po ON g.po_id = po.po_id LEFT JOIN TB_Dealer dl ON po.po_supplier_id = dl.DL_ID WHERE g.grn_id = @ID", grn_id)
+    End Function
+
+    ''' <summary>A cash purchase bill with its items and its VAT and withholding totals.</summary>
+    Friend Function Fuc_Print_Preview_bill_cash(cash_id As String) As String
+        Return Preview_Bill(New Print_Preview_cash_bill, "SELECT FORMAT(c.cash_date, 'dd MMM yy', 'TH') AS cash_dateTH, c.*, dl.DL_Name, dl.DL_Phone, dl.DL_ad1, dl.DL_ad2, dl.DL_ad3, dl.DL_ad4, dl.DL_ad5, dl.DL_ad6, dl.DL_ad7, dl.DL_Post_ID, dl.DL_Taxid, ei.item_code, ei.item_name, ei.item_unit, " &
+            "i.quantity, i.unit_price, i.unit_discount, i.remark AS item_remark, CAST(ISNULL(i.quantity, 0) * (ISNULL(i.unit_price, 0) - ISNULL(i.unit_discount, 0)) AS DECIMAL(18, 2)) AS total_price_item " &
+            "FROM tbl_cash_Header c LEFT JOIN tbl_cash_item i ON c.cash_id = i.cash_id LEFT JOIN tbl_expense_category_item ei ON i.item_id = ei.item_id LEFT JOIN TB_Dealer dl ON c.supplier_id = dl.DL_ID WHERE c.cash_id = @ID", cash_id)
+    End Function
+
+    Private Const Material_Stock_Sql As String = "select format(s.bill_date,'dd MMM yy','TH') as bill_dateTH, s.*, m.material_code, m.material_name, m.material_size, m.material_spec, m.material_source, s.quantity_balance AS total_balance from tbl_material_stock s left join tbl_material_raw m ON s.material_id = m.material_id where s.bill_receiv_order_number = @ID order by s.coil_number"
+
+    ''' <summary>The coils taken out of stock by a material order bill.</summary>
+    Friend Function Fuc_Print_material_order(bill_number As String) As String
+        Return Preview_Bill(New Report_mat_stock_story, Material_Stock_Sql, bill_number)
+    End Function
+
+    ''' <summary>The coils taken into stock by a material received bill.</summary>
+    Friend Function Fuc_Print_material_received(bill_number As String) As String
+        Return Preview_Bill(New Report_mat_stock_story, Material_Stock_Sql, bill_number)
+    End Function
+
+    ''' <summary>The processed material used by a product processing bill.</summary>
+    Friend Function Fuc_Print_product_processing(bill_number As String) As String
+        Return Preview_Bill(New Report_proces_stock, "select format(s.processed_date,'dd MMM yy','TH') as processed_dateTH, s.*, p.processed_code, p.processed_name, p.processed_size, p.processed_spec, s.quantity_balance AS total_balance from tbl_material_stock_processed s left join tbl_material_raw_processed p ON s.processed_id = p.processed_id where s.bill_number = @ID order by s.coil_number", bill_number)
+    End Function
+
+    ''' <summary>A customer's processing order with its products.</summary>
+    Friend Function Fuc_Print_order_form_customer(order_id As String) As String
+        Return Preview_Bill(New Report_order_detial, "select format(o.order_date,'dd MMM yy','TH') as order_dateTH, o.*, c.customer_name, d.order_prd_qty, d.order_prd_remark, p.product_name, p.product_size, p.product_unit from tbl_order_processing o left join tbl_customer c ON o.customer_id = c.customer_id left join tbl_order_processing_prd d ON o.order_id = d.order_id left join tbl_product p ON d.product_id = p.product_id where o.order_id = @ID", order_id)
+    End Function
+
+    ''' <summary>A product delivery bill with the products taken out of stock.</summary>
+    Friend Function Fuc_Print_product_delivery(bill_number As String) As String
+        Return Preview_Bill(New Print_product_delivery, "select format(d.bill_date,'dd MMM yy','TH') as bill_dateTH, d.*, c.customer_name, c.customer_add, c.customer_phone, c.customer_taxid, p.product_code, p.product_name, p.product_size, p.product_unit, s.product_remark, s.quantity_out, s.product_weight_unit_out, s.quantity_out * s.product_weight_unit_out AS total_weight_out " &
+            "from tbl_product_delivery d left join tbl_customer c ON d.customer_id = c.customer_id left join tbl_product_stock s ON d.bill_number = s.bill_number left join tbl_product p ON s.product_id = p.product_id where d.bill_number = @ID", bill_number)
+    End Function
+#End Region
+
 End Module

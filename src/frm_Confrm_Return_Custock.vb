@@ -26,7 +26,7 @@ Public Class frm_Confrm_Return_Custock
         With frm_New_Sale
             .RETURN_Cus_Stock_tb_Product()
             .RETURN_Status_TO_NEW()
-            .UpdateData_TB_SaleUpdate()
+            .UpdateDATA_Tb_Sale() : .Insert_into_tb_Sale_Detail()
             .Delete_tb_Billoflanding_Detail()
 
             Try

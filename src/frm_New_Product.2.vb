@@ -124,6 +124,31 @@ Partial Public Class frm_New_Product
 
     End Sub
 
+    ''' <summary>Replaces the quantity-based prices stored for the product with the rows of ListView2.</summary>
+    Private Sub Confirm_Sav_Price_Sale_IF()
+        If txt_Prd_ID.Text = "" Then Return
+        connect()
+        Dim Cn_Use As SqlClient.SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
+        Using c As New SqlClient.SqlCommand("delete from tb_Price_Sale_IF where Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID", Cn_Use)
+            c.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+            c.Parameters.AddWithValue("@Prd_ID", txt_Prd_ID.Text)
+            c.ExecuteNonQuery()
+        End Using
+        For Each Row As ListViewItem In ListView2.Items
+            Using c As New SqlClient.SqlCommand("insert into tb_Price_Sale_IF (Prd_ID,Shop_ID,Detail,prd_Name,prd_Unit,Price_sale_IF,Qty_Max,Qty_Min) values(@Prd_ID,@Shop_ID,@Detail,@prd_Name,@prd_Unit,@Price_sale_IF,@Qty_Max,@Qty_Min)", Cn_Use)
+                c.Parameters.AddWithValue("@Prd_ID", txt_Prd_ID.Text)
+                c.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+                c.Parameters.AddWithValue("@Detail", Row.SubItems(7).Text)
+                c.Parameters.AddWithValue("@prd_Name", Row.SubItems(2).Text)
+                c.Parameters.AddWithValue("@prd_Unit", Row.SubItems(3).Text)
+                c.Parameters.AddWithValue("@Price_sale_IF", Val(Row.SubItems(6).Text.Replace(",", "")))
+                c.Parameters.AddWithValue("@Qty_Max", Val(Row.SubItems(5).Text.Replace(",", "")))
+                c.Parameters.AddWithValue("@Qty_Min", Val(Row.SubItems(4).Text.Replace(",", "")))
+                c.ExecuteNonQuery()
+            End Using
+        Next
+    End Sub
+
     Private Sub txt_Prd_ID_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txt_Prd_ID.ButtonClick
         ' MousePosition is in screen coordinates, which is what ContextMenuStrip.Show(Point)
         ' expects, so the menu opens at the cursor.

@@ -121,7 +121,7 @@ Public Class frm_New_Quotation_Prc_Selec
         With frm_New_Quotation_prd
 
             .XtraTabControl2.SelectedTabPage = .XtraTabPage6
-            .Color_Listview4()
+            .Color_Listview1()
             .Call_Total()
 
         End With
@@ -242,7 +242,7 @@ Public Class frm_New_Quotation_Prc_Selec
         frm_New_Quotation_prd.ListView1.Items(find_ListView.Index).SubItems(12).Text = P_summary_point.ToString("#,##0.00")
 
         Me.Close()
-        frm_New_Quotation_prd.Color_Listview4()
+        frm_New_Quotation_prd.Color_Listview1()
         frm_New_Quotation_prd.Call_Total()
 
         PlaySoundEffect_Select()

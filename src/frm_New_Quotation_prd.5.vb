@@ -48,7 +48,7 @@ Partial Public Class frm_New_Quotation_prd
     End Sub
 
     ''' <summary>The quotation's serial numbers in ListView5_SN.</summary>
-    Private Sub Reset_Listview5_SN()
+    Friend Sub Reset_Listview5_SN()
         connect()
         Dim c As New SqlCommand("select * from tb_Quotation_Prd_SN where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID", If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
         c.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)

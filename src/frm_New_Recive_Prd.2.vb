@@ -134,6 +134,12 @@ Partial Public Class frm_New_Recive_Prd
 
     End Sub
 
+    Friend Sub Color_Listview_Prd()
+        For i As Integer = 0 To ListView_Prd.Items.Count - 1
+            ListView_Prd.Items(i).BackColor = If(i Mod 2 = 0, Color.White, Color.LightYellow)
+        Next
+    End Sub
+
     Friend Sub Reset_Listview_Prd()
         Sql = "select TOP 100 prd_id,prd_name,Prd_Qty,prd_unit,prd_cos,prd_Sale,Prd_Detail " &
                     "from tb_product " &

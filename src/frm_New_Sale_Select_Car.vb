@@ -170,27 +170,10 @@ Public Class frm_New_Sale_Select_Car
                 .Lbl_Cus_Address2.Text = cmd.Rows(0).Item("Cus_Address2").ToString
                 .Lbl_Cus_Phone.Text = cmd.Rows(0).Item("Cus_Phone").ToString
                 .Lbl_Cus_Email.Text = cmd.Rows(0).Item("Cus_Email").ToString
-                .Txt_Credit_Date.Text = cmd.Rows(0).Item("Cus_Credit_Date")
-                .Lbl_Cus_Taxid.Text = cmd.Rows(0).Item("Cus_Tax_ID").ToString
-                'Lable Show Car
-                .Lbl_Car_Vin.Text = cmd.Rows(0).Item("Car_Vin").ToString
-                .Lbl_Car_EngNo.Text = cmd.Rows(0).Item("Car_EngNo").ToString
-                .Lbl_Car_Bran.Text = cmd.Rows(0).Item("Car_Bran").ToString
-                .Lbl_Car_Color.Text = cmd.Rows(0).Item("Car_Color").ToString
-                .Lbl_Car_Model.Text = cmd.Rows(0).Item("Car_Bran").ToString & " " & cmd.Rows(0).Item("Car_Model").ToString
-                .Lbl_Car_Year.Text = cmd.Rows(0).Item("Car_year").ToString
-                .Lbl_Car_RegNo.Text = cmd.Rows(0).Item("Car_RegNo").ToString
-
-                .Txt_Car_Color.Text = cmd.Rows(0).Item("Car_Color").ToString
-                .txt_Car_RegNo.Text = cmd.Rows(0).Item("Car_RegNo").ToString
-                .txt_Car_Vin.Text = cmd.Rows(0).Item("Car_Vin").ToString
-                .txt_Car_Model.Text = cmd.Rows(0).Item("Car_Model").ToString
-                .Txt_Car_Eng.Text = cmd.Rows(0).Item("Car_EngNo").ToString
+                .Lbl_Taxinvoice.Text = cmd.Rows(0).Item("Cus_Tax_ID").ToString
                 .txt_Scan_Barcode.Focus()
 
                 .Call_Mouney_Chang()
-
-                .txt_Car_Mile.Text = "0"
 
 
             End With

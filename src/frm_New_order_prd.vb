@@ -112,6 +112,33 @@ Partial Public Class frm_New_order_prd
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Totals of the order lines (column 4 quantity, 7 line cost) and their VAT by Vat_Type at the
+    ''' shop's Vat_Per: "Ex vat" adds it, "in vat" takes it out of the cost, "No vat" has none.
+    ''' </summary>
+    Friend Sub Call_Total()
+        connect()
+        Dim Vat_Per As Double = 7
+        Using c As New SqlClient.SqlCommand("select Vat_Per from Tb_Program_Setting Where Shop_ID=@Shop_ID", If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+            c.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+            Dim o As Object = c.ExecuteScalar()
+            If o IsNot Nothing AndAlso Not IsDBNull(o) Then Vat_Per = CDbl(o)
+        End Using
+        Dim Total_Cos As Double = Sum_Column_Currency(ListView1, 7), Vat As Double = 0
+        If Vat_Type.Text = "Ex vat" Then Vat = Total_Cos * Vat_Per / 100
+        If Vat_Type.Text = "in vat" Then Vat = Total_Cos - Total_Cos / (1 + Vat_Per / 100)
+        txt_Total_Qty.Text = Sum_Column_Currency(ListView1, 4).ToString("#,##0.00")
+        txt_Total_Cos.Text = Total_Cos.ToString("#,##0.00")
+        Txt_Vat.Text = Vat.ToString("#,##0.00")
+        txt_Total_Cos_Vat.Text = (If(Vat_Type.Text = "Ex vat", Total_Cos + Vat, Total_Cos)).ToString("#,##0.00")
+    End Sub
+
+    Friend Sub Color_Listview_Prd()
+        For i As Integer = 0 To ListView_Prd.Items.Count - 1
+            ListView_Prd.Items(i).BackColor = If(i Mod 2 = 0, Color.White, Color.LightYellow)
+        Next
+    End Sub
+
     Friend Sub Check_Amount_Low_Stock_Color()
         Try
             Dim int_num As Integer = 0

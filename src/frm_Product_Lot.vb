@@ -249,12 +249,6 @@ Public Class frm_Product_Lot
             End With
         End If
 
-        If frm_New_Quotation_Prc_Selec.Visible Then
-            With frm_New_Quotation_Prc_Selec
-                .Combo_Lotid.Text = lotid
-            End With
-        End If
-
         ' The dialog closes only after a lot with a positive balance was passed on.
         Me.Close()
     End Sub

@@ -22,17 +22,14 @@ Public Class frm_Report_Stock
 
     Private Sub Btn_Report_1_Click(sender As Object, e As EventArgs) Handles Btn_Report_1.Click
         ' frm_Report_Select_show is the dialog's default instance, so one form and its control
-        ' values are reused by every menu item. Each handler therefore resets the visibility of
-        ' all five group boxes.
+        ' values are reused by every menu item. Each handler therefore sets the visibility of the
+        ' date box and of the one filter list (Txt_DL_Name), which it fills with that report's choices.
         With frm_Report_Select_show
             .DateTimePicker1.Value = DateTimePicker1.Value 'เริ่มวันที่
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานการรับเข้าจำนวนสินค้า"
             .GroupBox1_Day.Visible = True
-            .GroupBox2_GroupName.Visible = False
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = False
-            .GroupBox5_DL.Visible = True
+            .GroupBox2_DL_Name.Visible = True
             .Txt_DL_Name.Items.Clear()
             ' Sql is assigned just before the fill call, which takes no query argument; keep this
             ' order.
@@ -95,10 +92,7 @@ Public Class frm_Report_Stock
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานการตัดเบิกสินค้า"
             .GroupBox1_Day.Visible = True
-            .GroupBox2_GroupName.Visible = False
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = False
-            .GroupBox5_DL.Visible = True
+            .GroupBox2_DL_Name.Visible = True
             .Txt_DL_Name.Items.Clear()
             Sql = "select Distinct DL_Name from TB_Dealer Order by DL_Name ASC"
             cmd_excuteComboBoxAndListBox(.Txt_DL_Name)
@@ -152,16 +146,13 @@ Public Class frm_Report_Stock
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานสต็อกสินค้าคงเหลือ"
             .GroupBox1_Day.Visible = False
-            .GroupBox2_GroupName.Visible = True
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = False
+            .GroupBox2_DL_Name.Visible = True
             ' The wait cursor is set before the product-group list is filled from the database.
             Cursor.Current = Cursors.WaitCursor
-            .Txt_Prd_GroupName.Items.Clear()
+            .Txt_DL_Name.Items.Clear()
             Sql = "select Distinct P_GrName from TB_Product Order by P_GrName ASC"
-            cmd_excuteComboBoxAndListBox(.Txt_Prd_GroupName)
-            .Txt_Prd_GroupName.Items.Add("ทั้งหมด")
-            .GroupBox5_DL.Visible = False
+            cmd_excuteComboBoxAndListBox(.Txt_DL_Name)
+            .Txt_DL_Name.Items.Add("ทั้งหมด")
             .ShowDialog()
         End With
     End Sub
@@ -173,15 +164,12 @@ Public Class frm_Report_Stock
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานสต็อกสินค้าคงเหลือ(ที่มีจำนวน)"
             .GroupBox1_Day.Visible = False
-            .GroupBox2_GroupName.Visible = True
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = False
+            .GroupBox2_DL_Name.Visible = True
             Cursor.Current = Cursors.WaitCursor
-            .Txt_Prd_GroupName.Items.Clear()
+            .Txt_DL_Name.Items.Clear()
             Sql = "select Distinct P_GrName from TB_Product Order by P_GrName ASC"
-            cmd_excuteComboBoxAndListBox(.Txt_Prd_GroupName)
-            .Txt_Prd_GroupName.Items.Add("ทั้งหมด")
-            .GroupBox5_DL.Visible = False
+            cmd_excuteComboBoxAndListBox(.Txt_DL_Name)
+            .Txt_DL_Name.Items.Add("ทั้งหมด")
             .ShowDialog()
         End With
     End Sub
@@ -191,7 +179,7 @@ Public Class frm_Report_Stock
     Friend Sub Report_3_1()
         Cursor.Current = Cursors.WaitCursor
         With frm_Report_Select_show
-            If .Txt_Prd_GroupName.Text = "ทั้งหมด" Then
+            If .Txt_DL_Name.Text = "ทั้งหมด" Then
                 ' The LEFT JOIN keeps products with no row in View_Prd_Qty_Balance; isnull turns
                 ' their balance and total into 0. For example, a balance of 12 at a price of 35
                 ' gives Total_Price 420.
@@ -202,7 +190,7 @@ Public Class frm_Report_Stock
 
             Dim Report_Prd_Stock As New Report_Print_Preview_Stock
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
-            sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_Prd_GroupName.Text)
+            sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_DL_Name.Text)
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
@@ -219,7 +207,7 @@ Public Class frm_Report_Stock
     Friend Sub Report_3_2()
         Cursor.Current = Cursors.WaitCursor
         With frm_Report_Select_show
-            If .Txt_Prd_GroupName.Text = "ทั้งหมด" Then
+            If .Txt_DL_Name.Text = "ทั้งหมด" Then
                 Sql = String.Format("select T1.P_ID, P_Name,P_Detail, P_GrName,P_Unit,P_Bran,P_ON_OFF, isnull(V1.Qty_Balance,0)as Qty_Balance, P_Qty_Min,P_Price, (isnull(V1.Qty_Balance,0)*P_price)as Total_Price from TB_Product T1 Left join View_Prd_Qty_Balance V1 ON T1.P_ID=V1.P_ID Where isnull(V1.Qty_Balance,0)>0 ORDER BY P_Bran,P_GrName,P_Name ASC")
             Else
                 Sql = String.Format("select T1.P_ID, P_Name,P_Detail, P_GrName,P_Unit,P_Bran,P_ON_OFF, isnull(V1.Qty_Balance,0)as Qty_Balance, P_Qty_Min,P_Price, (isnull(V1.Qty_Balance,0)*P_price)as Total_Price from TB_Product T1 Left join View_Prd_Qty_Balance V1 ON T1.P_ID=V1.P_ID Where isnull(V1.Qty_Balance,0)>0 AND P_GrName=@GrName ORDER BY P_Bran,P_GrName,P_Name ASC")
@@ -227,7 +215,7 @@ Public Class frm_Report_Stock
 
             Dim Report_Prd_Stock As New Report_Print_Preview_Stock
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
-            sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_Prd_GroupName.Text)
+            sqlRD.Parameters.Add("@GrName", DbType.String, .Txt_DL_Name.Text)
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
@@ -247,15 +235,12 @@ Public Class frm_Report_Stock
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานสินค้าคงเหลือ(ประจำเลขล็อต)"
             .GroupBox1_Day.Visible = False
-            .GroupBox2_GroupName.Visible = False
-            .GroupBox3_Lot.Visible = True
-            .GroupBox4_Storage.Visible = False
-            .Txt_Lot_ID.Items.Clear()
+            .GroupBox2_DL_Name.Visible = True
+            .Txt_DL_Name.Items.Clear()
             ' Lots are listed newest-first by text order of P_Lotid, with "ทั้งหมด" appended last.
             Sql = "select Distinct P_Lotid from TB_In_Out_Sub Order by P_Lotid DESC"
-            cmd_excuteComboBoxAndListBox(.Txt_Lot_ID)
-            .Txt_Lot_ID.Items.Add("ทั้งหมด")
-            .GroupBox5_DL.Visible = False
+            cmd_excuteComboBoxAndListBox(.Txt_DL_Name)
+            .Txt_DL_Name.Items.Add("ทั้งหมด")
             .ShowDialog()
         End With
     End Sub
@@ -265,7 +250,7 @@ Public Class frm_Report_Stock
     Friend Sub Report_4()
         Cursor.Current = Cursors.WaitCursor
         With frm_Report_Select_show
-            If .Txt_Lot_ID.Text = "ทั้งหมด" Then
+            If .Txt_DL_Name.Text = "ทั้งหมด" Then
                 ' Qty_Balanch is the sum in minus the sum out for each group. For example, 100
                 ' received and 30 issued gives 70. Rows with status 'NEW' or '0' are left out of
                 ' both sums.
@@ -276,7 +261,7 @@ Public Class frm_Report_Stock
 
             Dim Report_Prd_Stock_Lot As New Report_Print_Preview_Stock_Lot
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
-            sqlRD.Parameters.Add("@Lotid", DbType.String, .Txt_Lot_ID.Text)
+            sqlRD.Parameters.Add("@Lotid", DbType.String, .Txt_DL_Name.Text)
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
@@ -328,15 +313,12 @@ Public Class frm_Report_Stock
         With frm_Report_Select_show
             .Lbl_Title.Text = "รายงานสินค้าคงเหลือ(ประจำช่องเก็บ)"
             .GroupBox1_Day.Visible = False
-            .GroupBox2_GroupName.Visible = False
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = True
-            .Txt_P_Zone.Items.Clear()
+            .GroupBox2_DL_Name.Visible = True
+            .Txt_DL_Name.Items.Clear()
             ' The zone list comes from PST3, the same column Report_5 filters on with @Zone.
             Sql = "select Distinct PST3 from TB_Location_Store Order by PST3 ASC"
-            cmd_excuteComboBoxAndListBox(.Txt_P_Zone)
-            .Txt_P_Zone.Items.Add("ทั้งหมด")
-            .GroupBox5_DL.Visible = False
+            cmd_excuteComboBoxAndListBox(.Txt_DL_Name)
+            .Txt_DL_Name.Items.Add("ทั้งหมด")
             .ShowDialog()
         End With
     End Sub
@@ -347,7 +329,7 @@ Public Class frm_Report_Stock
     Friend Sub Report_5()
         Cursor.Current = Cursors.WaitCursor
         With frm_Report_Select_show
-            If .Txt_P_Zone.Text = "ทั้งหมด" Then
+            If .Txt_DL_Name.Text = "ทั้งหมด" Then
                 ' The sums use the same in-minus-out rule and status exclusions as Report_4. Rows
                 ' are ordered by location and then by the PST columns, so slots appear in layout
                 ' order.
@@ -358,7 +340,7 @@ Public Class frm_Report_Stock
 
             Dim Report_Prd_Stock_Storage As New Report_Print_Preview_Stock_Storage
             Dim sqlRD As New Telerik.Reporting.SqlDataSource
-            sqlRD.Parameters.Add("@Zone", DbType.String, .Txt_P_Zone.Text)
+            sqlRD.Parameters.Add("@Zone", DbType.String, .Txt_DL_Name.Text)
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 sqlRD.ConnectionString = Cn_Report
                 sqlRD.SelectCommand = Sql
@@ -377,10 +359,7 @@ Public Class frm_Report_Stock
             .DateTimePicker2.Value = DateTimePicker2.Value 'ถึงวันที่
             .Lbl_Title.Text = "รายงานการตัดเบิกแสดงรายการบิล"
             .GroupBox1_Day.Visible = True
-            .GroupBox2_GroupName.Visible = False
-            .GroupBox3_Lot.Visible = False
-            .GroupBox4_Storage.Visible = False
-            .GroupBox5_DL.Visible = True
+            .GroupBox2_DL_Name.Visible = True
             .Txt_DL_Name.Items.Clear()
             Sql = "select Distinct DL_Name from TB_Dealer Order by DL_Name ASC"
             cmd_excuteComboBoxAndListBox(.Txt_DL_Name)

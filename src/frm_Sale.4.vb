@@ -217,4 +217,50 @@ Partial Public Class frm_Sale
     End Sub
 #End Region
 
+#Region "Bills"
+    ''' <summary>
+    ''' The shop's sale bills dated within DateTimePicker1-2, narrowed by status, user and the search
+    ''' text (bill number, customer name or phone); "ทั้งหมด" and the hint text mean any.
+    ''' </summary>
+    Friend Sub Search_data_bill()
+        Dim Text As String = If(txt_Search.Text = Search_Hint, "", txt_Search.Text.Trim)
+        Dim Tb As DataTable = Sl_Table("select S.*, C.Cus_Name_Last, C.Cus_Phone from tb_Sale S left join tb_Customer C ON S.Cus_ID=C.Cus_ID where S.Shop_ID=@Shop_ID AND CAST(S.SA_Date AS date) Between @Date1 AND @Date2" &
+            " AND (@Status=N'ทั้งหมด' OR S.SA_Status=@Status) AND (@User=N'ทั้งหมด' OR @User='' OR S.User_Name=@User) AND (S.SA_ID like @Text OR C.Cus_Name_Last like @Text OR C.Cus_Phone like @Text) order by S.SA_Date, S.SA_ID",
+            "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text, "@Date1", DateTimePicker1.Value.Date, "@Date2", DateTimePicker2.Value.Date, "@Status", ComboBox_Status.Text, "@User", ComboBox_Username.Text, "@Text", "%" & Text & "%")
+        ListView1.Items.Clear()
+        For Each r As DataRow In Tb.Rows
+            Dim N As Func(Of String, String) = Function(c) Val(r(c).ToString).ToString("#,##0.00")
+            Dim D As Func(Of String, String) = Function(c) If(IsDBNull(r(c)), "", CDate(r(c)).ToString("dd/MM/yyyy"))
+            Dim Total As Double = Val(r("S_Ex_vat").ToString) + Val(r("S_Vat").ToString)
+            Dim Owed As Double = Math.Max(0, Total - Val(r("SA_Recive_Money").ToString) - Val(r("SA_Rv_Credit_Money").ToString) + Val(r("SA_Ton_Money").ToString))
+            ListView1.Items.Add(New ListViewItem({(ListView1.Items.Count + 1).ToString, D("SA_Date"), r("SA_ID").ToString, r("Cus_ID").ToString, r("Cus_Name_Last").ToString, N("SA_Qty"), N("SA_Total_Sale"),
+                (Val(r("SA_Discount").ToString) + Val(r("SA_Discou_Bill").ToString)).ToString("#,##0.00"), N("S_Ex_vat"), N("S_Vat"), Total.ToString("#,##0.00"), r("SA_Status").ToString,
+                N("SA_Recive_Money"), N("SA_Rv_Credit_Money"), N("SA_Ton_Money"), D("SA_Pay_Date"), r("Cus_Phone").ToString, D("Receipet_Date"), N("SA_Discount"), N("SA_Discou_Bill"),
+                r("User_Name").ToString, Owed.ToString("#,##0.00"), r("PO_Number").ToString, D("PO_Date_RV"), N("E_Point"), N("U_Point")}) With {.BackColor = If(ListView1.Items.Count Mod 2 = 0, Color.White, Color.LightYellow)})
+        Next
+    End Sub
+
+    ''' <summary>Shows the focused bill in frm_Sale_Detail: a BILLING bill can take its money there, a paid one be printed again.</summary>
+    Private Sub GetData_totexbox()
+        If Not Pick_Bill() Then Return
+        With frm_Sale_Detail
+            .Load_Bill(SA_ID)
+            .Btn_Confirm.Visible = Status_Bill = "BILLING"
+            .Btn_Return_Bill.Visible = False
+            .ShowDialog()
+        End With
+    End Sub
+
+    ''' <summary>Shows the focused RETURN bill in frm_Sale_Detail, where its goods go back to stock.</summary>
+    Private Sub GetData_frm_Sale_Detail_Return_Bill()
+        If Not Pick_Bill() Then Return
+        With frm_Sale_Detail
+            .Load_Bill(SA_ID)
+            .Btn_Confirm.Visible = False : .Btn_Preview.Visible = False : .Btn_Return_Bill.Visible = True
+            .ShowDialog()
+        End With
+        Search_data_bill()
+    End Sub
+#End Region
+
 End Class

@@ -143,4 +143,88 @@ Partial Public Class frm_Sale_Detail
         Lbl_Money_Chang.Text = (Money(Txt_Cas_Monney.Text) + Money(Txt_Credit_Monney.Text) - Money(Txt_Total_Sale_Vat.Text)).ToString("#,##0.00")
     End Sub
 
+    Private Function Sd_Table(text As String, ParamArray args() As Object) As DataTable
+        connect()
+        Dim Tb As New DataTable
+        Using c As New SqlCommand(text, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)), da As New SqlDataAdapter(c)
+            For i = 0 To args.Length - 1 Step 2
+                c.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+            Next
+            da.Fill(Tb)
+        End Using
+        Return Tb
+    End Function
+
+    Private Sub Get_data_Shop_totexbox()
+        Dim Tb As DataTable = Sd_Table("select * from tb_Shop Where Shop_ID=@Shop_ID", "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+        If Tb.Rows.Count = 0 Then msg_error("ยังไม่พบข้อมูล Shop !", "ผิดพลาด") : Return
+        Dim r As DataRow = Tb.Rows(0)
+        Lbl_shp_ID.Text = r("Shop_ID").ToString : Lbl_shp_Name.Text = r("Shop_Name").ToString
+        Lbl_shp_Address.Text = r("Shop_Address").ToString : Lbl_shp_Address2.Text = r("Shop_Address2").ToString
+        Lbl_shp_Phone.Text = r("Shop_Phone").ToString : Lbl_shp_Email.Text = r("Shop_Email").ToString : Lbl_TaxID.Text = r("Shop_Tax_ID").ToString
+    End Sub
+
+    ''' <summary>
+    ''' VAT of the price after discount by Vat_Type: "Ex vat" adds the shop's Vat_Per, "in vat" takes it
+    ''' out of the price (1,070.00 at 7 % holds 70.00), "No vat" has none.
+    ''' </summary>
+    Private Sub Call_Vat()
+        Dim Tb As DataTable = Sd_Table("select Vat_Per from Tb_Program_Setting Where Shop_ID=@Shop_ID", "@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+        Dim Per As Double = If(Tb.Rows.Count > 0, Val(Tb.Rows(0)(0).ToString), 7)
+        Dim Net As Double = Money(txt_Total_SaleNex_Ex_Vat.Text), Vat As Double = 0
+        If Vat_Type.Text = "Ex vat" Then Vat = Net * Per / 100
+        If Vat_Type.Text = "in vat" Then Vat = Net - Net / (1 + Per / 100)
+        Txt_Vat.Text = Vat.ToString("#,##0.00")
+        Txt_Total_Sale_Vat.Text = (If(Vat_Type.Text = "Ex vat", Net + Vat, Net)).ToString("#,##0.00")
+    End Sub
+
+    Private Sub Stripe(Lv As ListView)
+        For i = 0 To Lv.Items.Count - 1
+            Lv.Items(i).BackColor = If(i Mod 2 = 0, Color.White, Color.LightYellow)
+        Next
+    End Sub
+
+    Friend Sub Color_Listview1()
+        Stripe(ListView1)
+    End Sub
+
+    Friend Sub Color_Listview2()
+        Stripe(ListView2)
+    End Sub
+
+    ''' <summary>Fills the form with sale bill SA_ID of the signed-in shop: customer, totals, lines, packages and serials.</summary>
+    Friend Sub Load_Bill(SA_ID As String)
+        Dim Shop As String = Frm_main.StatusLbl_Shop_ID.Text
+        Dim Sale As DataTable = Sd_Table("select S.*, C.Cus_Name_Last, C.Cus_Address, C.Cus_Address2, C.Cus_Phone, C.Cus_Email, C.Cus_Tax_ID as Cus_Tax from tb_Sale S left join tb_Customer C ON S.Cus_ID=C.Cus_ID where S.Shop_ID=@Shop_ID AND S.SA_ID=@SA_ID", "@Shop_ID", Shop, "@SA_ID", SA_ID)
+        If Sale.Rows.Count = 0 Then Return
+        Dim r As DataRow = Sale.Rows(0)
+        txt_SA_ID.Text = r("SA_ID").ToString
+        Lbl_Cus_id.Text = r("Cus_ID").ToString : Lbl_Cus_Name.Text = r("Cus_Name_Last").ToString : Lbl_Cus_Address.Text = r("Cus_Address").ToString
+        Lbl_Cus_Address2.Text = r("Cus_Address2").ToString : Lbl_Cus_Phone.Text = r("Cus_Phone").ToString : Lbl_Cus_Email.Text = r("Cus_Email").ToString : Lbl_Cus_Tax_ID.Text = r("Cus_Tax").ToString
+        If Not IsDBNull(r("SA_Date")) Then DateTimePicker1_Sale.Value = CDate(r("SA_Date"))
+        If Not IsDBNull(r("Receipet_Date")) Then DateTimePicker2_Receipet.Value = CDate(r("Receipet_Date"))
+        Lbl_Bil_Head2.Text = r("SA_Status").ToString
+        txt_Total_Qty.Text = Val(r("SA_Qty").ToString).ToString("#,##0.00")
+        Txt_Total_DiscountNex.Text = Val(r("SA_Discou_Bill").ToString).ToString("#,##0.00")
+        Txt_Total_Price.Text = Val(r("SA_Total_Sale").ToString).ToString("#,##0.00")
+        txt_Total_SaleNex_Ex_Vat.Text = (Val(r("SA_Total_Sale").ToString) - Val(r("SA_Discou_Bill").ToString)).ToString("#,##0.00")
+        Txt_Cascear.Text = r("User_Name").ToString : Txt_PC_name.Text = r("PC_name").ToString
+        Lbl_Money.Text = r("SA_Recive_Money").ToString : Lbl_Money_Credid.Text = r("SA_Rv_Credit_Money").ToString : Lbl_Money_Chang.Text = r("SA_Ton_Money").ToString
+        Lbl_E_point.Text = Val(r("E_Point").ToString).ToString("#,##0.00") : Lbl_U_point.Text = Val(r("U_Point").ToString).ToString("#,##0.00")
+        ListView1.Items.Clear()
+        For Each d As DataRow In Sd_Table("select * from tb_Sale_Detail where Shop_ID=@Shop_ID AND SA_ID=@SA_ID", "@Shop_ID", Shop, "@SA_ID", SA_ID).Rows
+            Dim Qty As Double = Val(d("prd_Qty").ToString), Price As Double = Val(d("Prd_Sale").ToString), Dis As Double = Qty * Price * Val(d("prd_Discount").ToString) / 100
+            ListView1.Items.Add(New ListViewItem({(ListView1.Items.Count + 1).ToString, d("prd_id").ToString, d("prd_name").ToString, d("prd_unit").ToString, Qty.ToString("#,##0.00"), Price.ToString("#,##0.00"),
+                (Qty * Price).ToString("#,##0.00"), d("prd_Discount").ToString, Dis.ToString("#,##0.00"), (Qty * Price - Dis).ToString("#,##0.00"), d("PK_ID").ToString,
+                Val(d("Prd_Point").ToString).ToString("#,##0.00"), (Qty * Val(d("Prd_Point").ToString)).ToString("#,##0.00"), "", "", d("prd_Status").ToString}))
+        Next
+        ListView2.Items.Clear()
+        For Each d As DataRow In Sd_Table("select * from tb_Sale_Detail_PK where SA_ID=@SA_ID", "@SA_ID", SA_ID).Rows
+            ListView2.Items.Add(New ListViewItem({(ListView2.Items.Count + 1).ToString, d("PK_id").ToString, d("PK_name").ToString}))
+        Next
+        Reset_Listview5_SN()
+        Color_Listview1()
+        Color_Listview2()
+        Call_Vat()
+    End Sub
 End Class

@@ -275,9 +275,8 @@ Public Class frm_Sale_calendar
 
     Private Sub Service_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Service_ToolStripMenuItem.Click
         Cursor.Current = Cursors.WaitCursor
-        frm_New_Sale.DateTimePicker1_service.Value = Today
+        frm_New_Sale.DateTimePicker1_Sale.Value = Today
         frm_New_Sale.DateTimePicker2_RECEIPET.Value = Today
-        frm_New_Sale.DateTimePicker3_carRecive.Value = Today
         ' With the setting "ON" the bill form opens as a modal dialog. Otherwise Frm_main hosts
         ' it.
         If My.Settings.Frm_Sale_FullScreen = "ON" Then
@@ -343,9 +342,8 @@ Public Class frm_Sale_calendar
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         Cursor.Current = Cursors.WaitCursor
         ' `day` is never 0 here, because the menu only opens from a cell with a real day Tag.
-        frm_New_Sale.DateTimePicker1_service.Value = New Date(currentDate.Year, currentDate.Month, day)
+        frm_New_Sale.DateTimePicker1_Sale.Value = New Date(currentDate.Year, currentDate.Month, day)
         frm_New_Sale.DateTimePicker2_RECEIPET.Value = New Date(currentDate.Year, currentDate.Month, day)
-        frm_New_Sale.DateTimePicker3_carRecive.Value = New Date(currentDate.Year, currentDate.Month, day)
         If My.Settings.Frm_Sale_FullScreen = "ON" Then
             frm_New_Sale.ShowDialog()
         Else
@@ -356,7 +354,7 @@ Public Class frm_Sale_calendar
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
         frm_Sale.DateTimePicker1.Value = New Date(currentDate.Year, currentDate.Month, day)
         frm_Sale.DateTimePicker2.Value = New Date(currentDate.Year, currentDate.Month, day)
-        frm_Sale.Filter_Date()
+        frm_Sale.Search_data_bill()
 
         Frm_main.showform(frm_Sale)
     End Sub

@@ -215,6 +215,21 @@ Partial Public Class frm_insert_Mouney
         g.DrawString(printString, font_Head16, Brushes.Black, xPos, yPos, sf)
     End Sub
 
+    ''' <summary>Money received and paid per bank book between DateTimePicker2 and DateTimePicker3.</summary>
+    Private Sub Print_Preview()
+        Cursor.Current = Cursors.WaitCursor
+        Dim Data As New Telerik.Reporting.SqlDataSource With {.ConnectionString = If(My.Settings.Swicht_ConnectionString_Control = "", Cn_Report, Cn_Report2),
+            .SelectCommand = "select Book_ID, Book_Name, Book_S, SUM(M_RCV) as TotalRCV, SUM(M_Pay) as TotalPay from tb_Book_Bank where FT_Date Between @Date1 AND @Date2 group by Book_ID, Book_Name, Book_S order by Book_ID"}
+        Data.Parameters.Add("@Date1", DbType.Date, DateTimePicker2.Value.Date)
+        Data.Parameters.Add("@Date2", DbType.Date, DateTimePicker3.Value.Date)
+        Dim Report As New Report_Preview_Total_Book_Bank With {.DataSource = Data}
+        With frm_Repot_Print_Preview
+            .ReportViewer_PrintPreview.ReportSource = Report
+            .ReportViewer_PrintPreview.RefreshReport()
+            .ShowDialog()
+        End With
+    End Sub
+
     Private Sub Btn_Print_Report_Date_Click(sender As Object, e As EventArgs) Handles Btn_Print_Report_Date.Click
         PlaySoundEffect_Click()
         Print_Preview()

@@ -3303,7 +3303,13 @@ CREATE TABLE [dbo].[tb_Version] (
 GO
 
 CREATE TABLE [dbo].[tb_BillofLanding_Detail] (
-    [Prd_ID] nvarchar(255) NULL
+    [Prd_ID] nvarchar(255) NULL,
+    [SA_ID] nvarchar(255) NULL,
+    [FT_Date] datetime NULL,
+    [Prd_Name] nvarchar(255) NULL,
+    [Prd_Unit] nvarchar(255) NULL,
+    [Prd_Qty] decimal(18,2) NULL,
+    [Shop_ID] nvarchar(255) NULL
 );
 GO
 
