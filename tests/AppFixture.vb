@@ -42,12 +42,16 @@ Public Class AppFixture
         Ui.Start()
     End Sub
 
+    ''' <summary>The checkout above the test assembly, else the one ELVO_ROOT names.</summary>
     Private Shared Function RepoRoot() As String
-        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until d Is Nothing OrElse Directory.Exists(Path.Combine(d.FullName, "stubs"))
-            d = d.Parent
-        Loop
-        Return d.FullName
+        For Each folder As String In {AppDomain.CurrentDomain.BaseDirectory, If(Environment.GetEnvironmentVariable("ELVO_ROOT"), "/")}
+            Dim d = New DirectoryInfo(folder)
+            Do Until d Is Nothing OrElse Directory.Exists(Path.Combine(d.FullName, "stubs"))
+                d = d.Parent
+            Loop
+            If d IsNot Nothing Then Return d.FullName
+        Next
+        Throw New DirectoryNotFoundException("checkout not found")
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
