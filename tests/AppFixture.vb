@@ -10,7 +10,8 @@ Imports System.Threading
 Public Class AppFixture
     Implements IDisposable
 
-    Public Const Port As Integer = 14339
+    ''' <summary>ELVO_TEST_PORT, else 14339.</summary>
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("ELVO_TEST_PORT"), "14339"))
     Private ReadOnly server As Process
 
     Public Sub New()
@@ -55,6 +56,7 @@ Public Class AppFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Stop()
         Try
             server.Kill()
         Catch

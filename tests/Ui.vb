@@ -7,21 +7,42 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private marshal As Control
+    Private uiThread As Thread
+
+    ''' <summary>Exceptions raised on the UI thread, recorded rather than ending its loop.</summary>
+    Public ReadOnly Errors As New List(Of Exception)
 
     Public Sub Start()
         If marshal IsNot Nothing Then Return
+        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+        AddHandler Application.ThreadException, Sub(s, e)
+                                                     Errors.Add(e.Exception)
+                                                     Console.Error.WriteLine(e.Exception)
+                                                 End Sub
         Dim ready As New ManualResetEvent(False)
-        Dim t As New Thread(Sub()
-                                marshal = New Control()
-                                marshal.CreateControl()
-                                Dim h = marshal.Handle
-                                ready.Set()
-                                Application.Run()
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.IsBackground = True
-        t.Start()
+        uiThread = New Thread(Sub()
+                                  marshal = New Control()
+                                  marshal.CreateControl()
+                                  Dim h = marshal.Handle
+                                  ready.Set()
+                                  Application.Run()
+                              End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
         ready.WaitOne()
+    End Sub
+
+    ''' <summary>Disposes every form (no closing questions) and ends the UI thread's loop.</summary>
+    Public Sub [Stop]()
+        If marshal Is Nothing Then Return
+        Post(Sub()
+                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                     f.Dispose()
+                 Next
+                 Application.ExitThread()
+             End Sub)
+        uiThread.Join(10000)
     End Sub
 
     ''' <summary>Runs f on the UI thread and waits for it.</summary>
@@ -47,6 +68,21 @@ Public Module Ui
             Thread.Sleep(100)
         Loop While DateTime.Now < until
         Throw New TimeoutException("no " & what & " opened")
+    End Function
+
+    ''' <summary>Waits for an open form of type T.</summary>
+    Public Function WaitFor(Of T As Form)() As T
+        Return DirectCast(WaitFor(Function(f) TypeOf f Is T, GetType(T).Name), T)
+    End Function
+
+    ''' <summary>Clicks a menu element of the form's accordion (its group must be expanded), without waiting.</summary>
+    Public Sub ClickElement(owner As Form, element As Object)
+        Dim row = Run(Function() AllControls(owner).OfType(Of Button)().First(Function(b) b.Tag Is element))
+        Post(Sub() row.PerformClick())
+    End Sub
+
+    Public Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
     ''' <summary>Waits for a message box, returns its text and presses the button with that text.</summary>

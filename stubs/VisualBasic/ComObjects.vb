@@ -21,7 +21,7 @@ Module ComObjects
     ''' <summary>Looks in the program and the libraries beside it.</summary>
     Private Function FindComClass(name As String) As Type
         Dim assemblies As New List(Of Assembly) From {GetType(ComObjects).Assembly}
-        For Each library In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.dll")
+        For Each library In IO.Directory.GetFiles(IO.Path.GetDirectoryName(GetType(ComObjects).Assembly.Location), "*.dll")
             Try
                 assemblies.Add(Assembly.LoadFrom(library))
             Catch ex As Exception
