@@ -46,10 +46,10 @@ Public Class frm_Menu_Service_Claim
         For i = 0 To DT_Proj.Rows.Count - 1
             Dim Bq_name As New Button
             ' The button Name carries PJ_ID, and Get_Btn_Project reads the id back from it.
-            Bq_name.Name = DT_Proj(i)("PJ_ID").ToString
+            Bq_name.Name = DT_Proj.Rows(i)("PJ_ID").ToString
             ' The position prefix is part of Text, so Lbl_PJ_Name and the house caption show it
             ' too, e.g. "3. " for row index 2.
-            Bq_name.Text = (i + 1) & ". " & DT_Proj(i)("PJ_Name").ToString
+            Bq_name.Text = (i + 1) & ". " & DT_Proj.Rows(i)("PJ_Name").ToString
             Bq_name.Height = 50
             Bq_name.Width = PanelControl1.Width - 10
             Bq_name.Font = New Font("LilyUPC", 24, FontStyle.Bold)
@@ -141,16 +141,16 @@ Public Class frm_Menu_Service_Claim
         Dim Preview As Image = My.Resources.Pic_Home
         For i = 0 To DT_Home.Rows.Count - 1
             Dim Bq_name As New Button
-            Bq_name.Name = DT_Home(i)("H_ID").ToString
-            Bq_name.Text = (i + 1) & ". " & DT_Home(i)("H_Name").ToString
+            Bq_name.Name = DT_Home.Rows(i)("H_ID").ToString
+            Bq_name.Text = (i + 1) & ". " & DT_Home.Rows(i)("H_Name").ToString
             Bq_name.Height = 180
             Bq_name.Width = 200
 
-            If IsDBNull(DT_Home(i)("H_Pic")) = False AndAlso DT_Home(i)("H_Pic") IsNot Nothing Then
+            If IsDBNull(DT_Home.Rows(i)("H_Pic")) = False AndAlso DT_Home.Rows(i)("H_Pic") IsNot Nothing Then
                 ' Covers H_Pic values that are not Byte() or cannot be decoded; these fall back to
                 ' the default picture.
                 Try
-                    Dim byte_array = CType(DT_Home(i)("H_Pic"), Byte())
+                    Dim byte_array = CType(DT_Home.Rows(i)("H_Pic"), Byte())
                     If byte_array.Length > 0 Then
                         Dim img As Image
                         img = Image.FromStream(New IO.MemoryStream(byte_array))

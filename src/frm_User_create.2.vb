@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public Class frm_user_create
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frm_New_UserAccount_Load(sender As Object, e As EventArgs)
+    Private Sub frm_New_UserAccount_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.Home_icon
 

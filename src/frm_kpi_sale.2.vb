@@ -16,7 +16,7 @@ Imports ElvoVio._0._0.frm_ConditionPipeline
 Partial Public Class frm_kpi_sale
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frm_kpi_sale_Load(sender As Object, e As EventArgs)
+    Private Sub frm_kpi_sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         PanelControl3_Size.Height = 1500
         ' The date range defaults to the whole current month, from its first to its last day.

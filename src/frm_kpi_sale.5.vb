@@ -386,7 +386,7 @@ Partial Public Class frm_kpi_sale
                         SUM(ISNULL(Tiv.Bil_Tax_PriceSNext_Vat, 0)) AS Bil_Tax_PriceSNext_Vat
                     FROM TB_Reservation TR 
                         LEFT JOIN tbl_receipt Tiv ON TR.Re_ID = Tiv.Bil_Tax_SaleID 
-                        LEFT JOIN tb_User_Account Tus ON TR.User_EM = Tus.user_id
+                        LEFT JOIN tb_User_Account Tus ON TR.User_EM = Tus.Username
                     WHERE 
                          {0} {1}
                     GROUP BY 

@@ -82,7 +82,7 @@ Partial Public Class frm_kpi_sale
                     FROM TB_Purchase_agreement TA 
                         LEFT JOIN tbl_receipt Tiv ON TA.Pu_ID = Tiv.Bil_Tax_SaleID 
                         LEFT JOIN TB_Reservation Tre ON TA.Re_ID = Tre.Re_ID 
-                        LEFT JOIN tb_User_Account Tus ON Tre.User_EM = Tus.user_id
+                        LEFT JOIN tb_User_Account Tus ON Tre.User_EM = Tus.Username
                     WHERE 
                         {startDate} {additionalCondition}
                     GROUP BY 
@@ -517,7 +517,7 @@ Partial Public Class frm_kpi_sale
                         SUM(ISNULL(Tiv.Bil_Tax_PriceSNext_Vat, 0)) AS Bil_Tax_PriceSNext_Vat
                     FROM TB_Reservation TR 
                         LEFT JOIN tbl_receipt Tiv ON TR.Re_ID = Tiv.Bil_Tax_SaleID 
-                        LEFT JOIN tb_User_Account Tus ON TR.User_EM = Tus.user_id
+                        LEFT JOIN tb_User_Account Tus ON TR.User_EM = Tus.Username
                     WHERE 
                          {startDate} {additionalCondition}
                     GROUP BY 

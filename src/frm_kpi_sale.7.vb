@@ -44,7 +44,7 @@ Partial Public Class frm_kpi_sale
                     FROM TB_Purchase_agreement TA 
                         LEFT JOIN tbl_receipt Tiv ON TA.Pu_ID = Tiv.Bil_Tax_SaleID 
                         LEFT JOIN TB_Reservation Tre ON TA.Re_ID = Tre.Re_ID 
-                        LEFT JOIN tb_User_Account Tus ON Tre.User_EM = Tus.user_id
+                        LEFT JOIN tb_User_Account Tus ON Tre.User_EM = Tus.Username
                     WHERE 
                         {0} {1}
                     GROUP BY 

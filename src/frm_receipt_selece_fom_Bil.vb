@@ -6,7 +6,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
     ''' <summary>
     ''' Sets the default filters and grid layout for all four bill pages, then fills each grid.
     ''' </summary>
-    Private Sub frm_invoice_selece_fom_Bil_Load(sender As Object, e As EventArgs)
+    Private Sub frm_invoice_selece_fom_Bil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
 
         ' The date range defaults to the first through the last day of the current month, e.g. 1

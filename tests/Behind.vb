@@ -33,8 +33,8 @@ Public Module Behind
         Scalar("insert into tb_Shop (Shop_ID, Shop_Name) values (@p0, @p1)", ShopID, "บริษัท ทดสอบ")
         Dim id = Scalar("insert into tb_User_Account (Username, Password, Shop_ID, FirstName, LastName, Division, admin, manage) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7); select SCOPE_IDENTITY()",
                         UserName, "1234", ShopID, "ผู้ดูแล", "ระบบ", "กรรมการบริหาร", "1", "1")
-        For n = 1 To 60
-            Scalar("insert into tb_User_Permission_access (user_id, permiss_code, permiss_value) values (@p0, @p1, 1)", CInt(id), "chk_" & n)
+        For n = 1 To 65
+            Scalar("insert into tb_User_Permission_access (user_id, permiss_code, permiss_value) values (@p0, @p1, 1)", CInt(id), CStr(n))
         Next
         seeded = True
     End Sub

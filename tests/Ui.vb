@@ -81,6 +81,24 @@ Public Module Ui
         Post(Sub() row.PerformClick())
     End Sub
 
+    ''' <summary>Clicks a grid cell as a user does (CellClick, CellContentClick, then CellMouseClick), without waiting; the handle is set once the click's handlers have returned.</summary>
+    Public Function ClickCell(grid As DataGridView, col As Integer, row As Integer) As WaitHandle
+        Dim done As New ManualResetEvent(False)
+        Post(Sub()
+                 Try
+                     grid.CurrentCell = grid.Rows(row).Cells(col)
+                     Dim e As New DataGridViewCellEventArgs(col, row)
+                     For Each m In {"OnCellClick", "OnCellContentClick"}
+                         GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {e})
+                     Next
+                     GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                 Finally
+                     done.Set()
+                 End Try
+             End Sub)
+        Return done
+    End Function
+
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
@@ -90,7 +108,8 @@ Public Module Ui
         Dim box = WaitFor(Function(f) f.GetType().Name = "MessageBoxForm", "message box")
         Return Run(Function()
                        Dim text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                       Dim b = box.Controls.OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = button)
+                       Dim b = box.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
+                       If b Is Nothing Then Throw New InvalidOperationException("no " & button & " button on: " & text)
                        b.PerformClick()
                        Return text
                    End Function)

@@ -139,7 +139,7 @@ CREATE TABLE [dbo].[tb_Product] (
     [Prd_QtyInbox] decimal(18,2) NULL,
     [Prd_CosAVG] decimal(18,2) NULL,
     [Price_Unit] decimal(18,2) NULL,
-    [Line_ID] nvarchar(255) NULL,
+    [Line_ID] int NULL,
     [P_Bran] nvarchar(255) NULL,
     [P_Detail] nvarchar(255) NULL,
     [P_GrName] nvarchar(255) NULL,
@@ -242,7 +242,7 @@ CREATE TABLE [dbo].[TB_Project] (
     [PJ_Remark] nvarchar(255) NULL,
     [PJ_Status] nvarchar(255) NULL DEFAULT (N'รอดำเนินการ'),
     [PJ_videoMaxziseMB] decimal(18,2) NULL DEFAULT (100),
-    [RowsID] nvarchar(255) NULL
+    [RowsID] int NULL
 );
 GO
 
@@ -282,7 +282,7 @@ CREATE TABLE [dbo].[tb_Book_Bank] (
     [Book_Remark] nvarchar(255) NULL,
     [Book_Status] nvarchar(255) NULL,
     [Book_Type] nvarchar(255) NULL,
-    [bookid] nvarchar(255) NULL,
+    [bookid] AS ([LineID]),
     [LineID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [BK_Name] nvarchar(255) NULL,
     [BK_Number] nvarchar(255) NULL
@@ -310,7 +310,7 @@ CREATE TABLE [dbo].[TB_Home] (
     [H_Status] nvarchar(255) NULL,
     [H_Status_plan] nvarchar(255) NULL DEFAULT (N'รอดำเนินการ'),
     [PJ_ID] nvarchar(255) NULL,
-    [RowsID] nvarchar(255) NULL
+    [RowsID] int NULL
 );
 GO
 
@@ -1263,6 +1263,7 @@ CREATE TABLE [dbo].[TB_Claim] (
     [Shop_ID] nvarchar(255) NULL,
     [Total_Price] decimal(18,2) NULL,
     [Total_PriceSV] decimal(18,2) NULL,
+    [Total_PriceNet] AS (ISNULL([Total_Price],0)+ISNULL([Total_PriceSV],0)),
     [User_EM] nvarchar(255) NULL,
     [User_SV] nvarchar(255) NULL
 );
@@ -1303,7 +1304,7 @@ CREATE TABLE [dbo].[tbl_invoice_Header_ap] (
     [pj_id] nvarchar(255) NULL,
     [po_id] int NULL,
     [remark] nvarchar(255) NULL,
-    [supplier_id] int NULL,
+    [supplier_id] nvarchar(255) NULL,
     [total_amount] decimal(18,2) NULL,
     [updated_at] datetime NULL DEFAULT (GETDATE()),
     [vat_amount] decimal(18,2) NULL,
@@ -1490,7 +1491,7 @@ GO
 CREATE TABLE [dbo].[TB_Purchase_numofpay] (
     [Num_date_Pay] datetime NULL,
     [Num_instalment_Price] decimal(18,2) NULL,
-    [Num_of_Pay] decimal(18,2) NULL,
+    [Num_of_Pay] nvarchar(255) NULL,
     [Pu_ID] nvarchar(255) NULL
 );
 GO
@@ -1610,7 +1611,7 @@ CREATE TABLE [dbo].[tbl_payment_header] (
     [payment_ref] nvarchar(255) NULL,
     [payment_status] nvarchar(255) NULL,
     [remark] nvarchar(255) NULL,
-    [supplier_id] int NULL,
+    [supplier_id] nvarchar(255) NULL,
     [total_amount] decimal(18,2) NULL,
     [updated_at] datetime NULL DEFAULT (GETDATE())
 );
@@ -1935,7 +1936,7 @@ GO
 
 CREATE TABLE [dbo].[tb_Home_Interested_Tracking_Theme] (
     [IsActive] bit NULL DEFAULT (1),
-    [ThemeID] nvarchar(255) NULL,
+    [ThemeID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [ThemeName] nvarchar(255) NULL
 );
 GO
@@ -2349,6 +2350,10 @@ CREATE TABLE [dbo].[TB_Grand_Default_target] (
     [target_value] decimal(18,2) NULL
 );
 GO
+-- The target rows that TB_Reservation and TB_Purchase_agreement name by their kpi_target_id defaults.
+INSERT INTO [dbo].[TB_Grand_Default_target] (target_id, target_detail, target_value) VALUES (N'เปิดใบจอง', N'เปิดใบจอง', 0), (N'เปิดใบสัญญา', N'เปิดใบสัญญา', 0);
+GO
+
 
 CREATE TABLE [dbo].[TB_Home_Interested_User_Theme] (
     [IsTeam] bit NULL DEFAULT (0),
@@ -2705,9 +2710,9 @@ CREATE TABLE [dbo].[TB_Claim_Prd] (
     [Prd_Qty] decimal(18,2) NULL,
     [Prd_Unit] nvarchar(255) NULL,
     [RowsID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [Prd_Total_price] decimal(18,2) NULL,
-    [Prd_Total_priceNext] decimal(18,2) NULL,
-    [Prd_Total_priceSV] decimal(18,2) NULL
+    [Prd_Total_price] AS (ISNULL([Prd_Qty],0)*ISNULL([Prd_Price],0)),
+    [Prd_Total_priceNext] AS (ISNULL([Prd_Qty],0)*(ISNULL([Prd_Price],0)+ISNULL([Prd_PriceSV],0))),
+    [Prd_Total_priceSV] AS (ISNULL([Prd_Qty],0)*ISNULL([Prd_PriceSV],0))
 );
 GO
 
@@ -2871,7 +2876,7 @@ CREATE TABLE [dbo].[TB_Home_Interested_Tracking_Transfer] (
     [FromThemeID] nvarchar(255) NULL,
     [FromUser] nvarchar(255) NULL,
     [InterestedID] nvarchar(255) NULL,
-    [LogID] nvarchar(255) NULL,
+    [LogID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Note] nvarchar(255) NULL,
     [ToThemeID] nvarchar(255) NULL,
     [ToUser] nvarchar(255) NULL,

@@ -52,6 +52,21 @@ Namespace DevExpress.XtraEditors
             IconOptions = New FormIconOptions(Me)
             Appearance = New AppearanceObject(Me)
         End Sub
+
+        ' Mono raises Activated for an MDI child before its Load; WinForms raises it after Load.
+        Private _loaded, _activatedEarly As Boolean
+        Protected Overrides Sub OnActivated(e As EventArgs)
+            If Not _loaded Then
+                _activatedEarly = True
+                Return
+            End If
+            MyBase.OnActivated(e)
+        End Sub
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            _loaded = True
+            If _activatedEarly Then MyBase.OnActivated(e)
+        End Sub
     End Class
 
     ''' <summary>Message boxes: a real modal WinForms MessageBox; returns what the user pressed.</summary>

@@ -1,0 +1,243 @@
+<Collection("App")>
+Public Class FinanceTests
+    Public Sub New(app As AppFixture)
+    End Sub
+
+    ''' <summary>Opens the element's groups, clicks it in Frm_main's menu and waits for its screen.</summary>
+    Private Shared Function Open(Of T As Form)(element As Func(Of Frm_main, Object), group As Func(Of Frm_main, DevExpress.XtraBars.Navigation.AccordionControlElement)) As T
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_finance.Expanded = True
+                   main.AccordionControlElement3.Expanded = True
+                   main.AccordionControlElement2.Expanded = True
+                   If group IsNot Nothing Then group(main).Expanded = True
+               End Sub)
+        Ui.ClickElement(main, element(main))
+        Return Ui.WaitFor(Of T)()
+    End Function
+
+    <Fact>
+    Public Sub Bank_book_is_added_with_the_users_access_and_a_duplicate_is_refused()
+        Dim list = Open(Of frm_Book_Bank_Lis)(Function(m) m.btn_book_bank, Nothing)
+        Dim id = "FB" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Ui.Post(Sub() list.Btn_Open.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_Book_Bank_ad)()
+        Ui.Run(Sub()
+                   ad.Txt_Book_ID.Text = id
+                   ad.Txt_Book_Name.Text = "บัญชีทดสอบ"
+                   ad.Txt_Bank_Name.Text = "กสิกรไทย"
+                   ad.Txt_Loca.Text = "สีลม"
+               End Sub)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุกลุ่ม/ประเภท !", Ui.AnswerMessage())
+        Ui.Run(Sub() ad.Combo_Type_Book.Text = "ออมทรัพย์")
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("เพิ่มข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(Behind.UserName, Behind.Scalar("select User_Permiss from TB_Book_Bank_Permiss where Book_ID=@p0", id))
+        Ui.Run(Sub()
+                   ad.Txt_Book_ID.Text = id
+                   ad.Txt_Book_Name.Text = "x" : ad.Txt_Bank_Name.Text = "x" : ad.Txt_Loca.Text = "x" : ad.Combo_Type_Book.Text = "x"
+               End Sub)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Assert.Equal("เลขบัญชีซ้ำ ไม่สามารถลงหมายเลขบัญชี ซ้ำกันได้ !", Ui.AnswerMessage())
+        Ui.Run(Sub() ad.Close())
+        Assert.Contains(id, Ui.Run(Function() list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).ToList()))
+    End Sub
+
+    ''' <summary>Clicks the content of a grid cell (a button column) as the user does.</summary>
+    Private Shared Sub ClickCell(grid As DataGridView, col As Integer, row As Integer)
+        Ui.Post(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)}))
+    End Sub
+
+    Private Shared Function RowOf(grid As DataGridView, col As Integer, value As String) As Integer
+        Return Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(col).Value) = value).Index)
+    End Function
+
+    Private Shared Function NewBook(type As String) As String
+        Dim id = "FB" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID,Book_Name,Book_Bank_Name,Book_Loca,Book_Type,Book_Status,Book_Remark,Activate1,Activate2,Activate3,Activate4,Activate5,Activate6,Activate7,Activate8,Activate9) values (@p0,@p1,'กรุงไทย','บางนา',@p2,'เปิดใช้','',1,1,1,1,1,1,1,1,1)", id, "บัญชี " & id, type)
+        Behind.Scalar("insert into TB_Book_Bank_Permiss (Book_ID,User_Permiss) values (@p0,@p1)", id, Behind.UserName)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Money_is_transferred_between_two_books_and_more_than_the_balance_is_refused()
+        Dim a = NewBook("กระแสรายวัน"), b = NewBook("กระแสรายวัน")
+        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values ('seed-0',@p0,5000)", a)
+        Dim list = Open(Of frm_Book_Bank_Lis)(Function(m) m.btn_book_bank, Nothing)
+        Ui.Run(Sub() list.Get_Data_To_GridView1())
+        ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, a))
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Trans_monney.PerformClick())
+        Dim tr = Ui.WaitFor(Of frm_Book_Bank_Trans_money)()
+        Assert.Equal("5,000.00", Ui.Run(Function() tr.Txt_Money_Balance.Text))
+        Ui.Post(Sub() tr.Txt_Book_ID_2.PerformClick(Nothing))
+        Dim sel = Ui.WaitFor(Of frm_Book_Bank_select)()
+        ClickCell(sel.DataGridView1, 5, RowOf(sel.DataGridView1, 2, b))
+        Ui.WaitFor(Function(f) f Is tr AndAlso Ui.Run(Function() tr.Txt_Book_ID_2.Text) = b, "destination")
+        Ui.Run(Sub() tr.Txt_Money_Trans.Text = "6000")
+        Ui.Post(Sub() tr.btn_confrim.PerformClick())
+        Assert.Equal("ยอดเงินคงเหลือ ไม่เพียงพอต่อการโอน !", Ui.AnswerMessage())
+        Ui.Run(Sub() tr.Txt_Money_Trans.Text = "1200")
+        Ui.Post(Sub() tr.btn_confrim.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("โอนยอดเงิน สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(1200D, CDec(Behind.Scalar("select Income from TB_Book_Bank_Transaction where Trans_book_id=@p0", b)))
+        Assert.Equal("3,800.00", Ui.Run(Function() GetTotal_Money_Balanse(a)))
+    End Sub
+
+    Private Shared Function ColOf(grid As DataGridView, header As String) As Integer
+        Return Ui.Run(Function() grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = header).Index)
+    End Function
+
+    Private Shared Function NewCustomer() As String
+        Dim id = "FC" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into TB_Customer (CS_ID,CS_Name,CS_Search) values (@p0,@p1,@p1)", id, "ลูกค้า " & id)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Receipt_for_a_reservation_is_saved_with_its_line_and_previewed()
+        Dim cus = NewCustomer(), book = NewBook("ออมทรัพย์"), re = "RE" & cus
+        Behind.Scalar("insert into TB_Reservation (Re_ID,Re_date,Cus_ID,PJ_Name,Home_name,Home_Detail,Re_Price) values (@p0,GETDATE(),@p1,'โครงการ ก','A-1','บ้านเดี่ยว',25000)", re, cus)
+        Dim list = Open(Of frm_receipt_Bil_List)(Function(m) m.btn_create_receipt_lit, Function(m) m.btn_create_receipt)
+        Ui.Post(Sub() list.Btn_Open.PerformClick())
+        Dim rc = Ui.WaitFor(Of frm_receipt_create)()
+        Ui.Post(Sub() rc.btn_Save.PerformClick())
+        Assert.Equal("กรุณาลงชื่อลูกค้า !", Ui.AnswerMessage())
+        Ui.Post(Sub() rc.Txt_Cus_ID.PerformClick(Nothing))
+        Dim cs = Ui.WaitFor(Of frm_customer_select)()
+        Ui.Run(Sub()
+                   cs.Txt_Search.Text = cus
+                   cs.Btn_Search.PerformClick()
+               End Sub)
+        ClickCell(cs.DataGridView1, ColOf(cs.DataGridView1, "เลือก"), 0)
+        Ui.WaitFor(Function(f) f Is rc AndAlso Ui.Run(Function() rc.Txt_Cus_ID.Text) = cus, "customer")
+        Ui.Post(Sub() rc.Txt_Bil_ID_Form_Service.PerformClick(Nothing))
+        Dim sb = Ui.WaitFor(Of frm_receipt_selece_fom_Bil)()
+        ClickCell(sb.DataGridView1, ColOf(sb.DataGridView1, "เลือก"), RowOf(sb.DataGridView1, 5, re))
+        Ui.WaitFor(Function(f) f Is rc AndAlso Ui.Run(Function() rc.Txt_Bil_ID_Form_Service.Text) = re, "bill")
+        Ui.Run(Sub()
+                   If rc.Txt_Bil_ID.Text = "" Then rc.Txt_Bil_ID.PerformClick(Nothing)
+                   rc.Combo_EM_Money.Text = "ผู้ดูแล ระบบ"
+                   rc.Combo_Book_Name.Focus()
+                   rc.Combo_Book_Name.SelectedIndex = rc.Combo_Book_Name.Items.IndexOf("บัญชี " & book & " บางนา")
+               End Sub)
+        Dim bil = Ui.Run(Function() rc.Txt_Bil_ID.Text)
+        Ui.Post(Sub() rc.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Ui.Run(Sub() pv.Close())
+        Assert.Equal(book, Behind.Scalar("select Bil_Book_ID from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, re))
+        Assert.Equal(25000D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0", bil)))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_receipt_detail where BilS_Tax_ID=@p0", bil)))
+    End Sub
+
+    Private Shared Sub PickCustomer(cus As String)
+        Dim cs = Ui.WaitFor(Of frm_customer_select)()
+        Ui.Run(Sub()
+                   cs.Txt_Search.Text = cus
+                   cs.Btn_Search.PerformClick()
+               End Sub)
+        ClickCell(cs.DataGridView1, ColOf(cs.DataGridView1, "เลือก"), 0)
+    End Sub
+
+    <Fact>
+    Public Sub Instalment_of_a_contract_is_collected_by_receipt()
+        Dim cus = NewCustomer(), book = NewBook("ออมทรัพย์"), pu = "PU" & cus, home = "H" & cus
+        Behind.Scalar("insert into TB_Home (H_ID,H_Name) values (@p0,@p0)", home)
+        Behind.Scalar("insert into TB_Purchase_agreement (Pu_ID,Cus_ID,Home_ID,PJ_Name,Home_name,Home_Detail,Pu_instalment_Price) values (@p0,@p1,@p2,'โครงการ ก',@p2,'บ้านแฝด',3500)", pu, cus, home)
+        For n = 1 To 2
+            Behind.Scalar("insert into TB_Purchase_numofpay (Pu_ID,Num_of_Pay,Num_date_Pay,Num_instalment_Price) values (@p0,@p1,DATEADD(month,@p1,GETDATE()),3500)", pu, n)
+        Next
+        Dim list = Open(Of frm_instalment_NumOfpay)(Function(m) m.btn_instalment_num_Of_pay_lit, Function(m) m.btn_create_receipt)
+        Ui.Post(Sub() list.Txt_Cus_Name.PerformClick(Nothing))
+        PickCustomer(cus)
+        Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() list.DataGridView1.Rows.Count) = 3, "instalments")
+        ClickCell(list.DataGridView1, ColOf(list.DataGridView1, "เลือก"), 0)
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Open_Create.PerformClick())
+        Dim rc = Ui.WaitFor(Of frm_receipt_create)()
+        Ui.Run(Sub()
+                   If rc.Txt_Bil_ID.Text = "" Then rc.Txt_Bil_ID.PerformClick(Nothing)
+                   rc.Combo_Book_Name.Focus()
+                   rc.Combo_Book_Name.SelectedIndex = rc.Combo_Book_Name.Items.IndexOf("บัญชี " & book & " บางนา")
+               End Sub)
+        Dim bil = Ui.Run(Function() rc.Txt_Bil_ID.Text)
+        Ui.Post(Sub() rc.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Assert.Equal(3500D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, pu & "-1")))
+        Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(0).Cells(11).Value)) = bil, "paid instalment")
+    End Sub
+
+    Private Shared Function NewCreditPO(dealer As String) As Integer
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit) values (@p0,@p1,'30')", dealer, "ร้าน " & dealer)
+        Dim po = CInt(Behind.Scalar("insert into tbl_PO_Header (po_number,po_date,type_payment,po_status,po_supplier_id,discount_amount,vat_type,vat_percent,vat_amount,total_amount) values (@p0,GETDATE(),'เครดิต','อนุมัติ',@p1,0,0,7,140,2140); select SCOPE_IDENTITY()", "PO" & dealer, dealer))
+        Behind.Scalar("insert into tbl_PO_item (po_id,product_id,quantity,unit_price,unit_service_cost,discount_amount) values (@p0,'P1',2,500,0,0),(@p0,'P2',1,1000,0,0)", po)
+        Return po
+    End Function
+
+    <Fact>
+    Public Sub Supplier_invoice_is_recorded_against_a_credit_PO()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim po = NewCreditPO(dealer)
+        Dim list = Open(Of frm_invoice_AP_check_bill_PO)(Function(m) m.btn_check_po_bill, Function(m) m.btn_AP_invoice_suppiler)
+        Dim row = RowOf(list.DataGridView1, 4, "PO" & dealer)
+        Ui.Post(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(ColOf(list.DataGridView1, "เลือก"), row)}))
+        Dim iv = Ui.WaitFor(Of frm_invoice_AP_create_bill)()
+        Assert.Equal(2, Ui.Run(Function() iv.DataGridView1_insert_invoice.Rows.Count))
+        Ui.Post(Sub() iv.btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุเลขอ้างอิงใบแจ้งหนี้จากผู้จำหน่าย !", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   iv.txt_DL_invoice_no.Text = "INV-" & dealer
+                   iv.txt_amount_due.Text = iv.txt_total_price_Grand.Text
+               End Sub)
+        Dim number = Ui.Run(Function() iv.Txt_bill_Number.Text)
+        Ui.Post(Sub() iv.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Assert.Equal(2140D, CDec(Behind.Scalar("select total_amount from tbl_invoice_Header_ap where invoice_number=@p0 and po_id=@p1", number, po)))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_invoice_item_ap i join tbl_invoice_Header_ap h on h.invoice_id=i.invoice_id where h.invoice_number=@p0", number)))
+        Assert.Equal(number, Ui.Run(Function() CStr(list.DataGridView1.Rows(row).Cells(10).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub Payment_voucher_pays_two_supplier_invoices_from_a_book()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), book = NewBook("กระแสรายวัน")
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit,DL_BankName,DL_BookNumber,DL_BookName) values (@p0,@p1,'30','ออมสิน','123-4','ร้าน')", dealer, "ร้าน " & dealer)
+        Dim ids = {1000, 2500}.Select(Function(amount, n) CStr(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,supplier_id,invoice_no,amount_due,due_date,total_amount) values (@p0,GETDATE(),@p1,@p0,@p2,DATEADD(day,30,GETDATE()),@p2); select SCOPE_IDENTITY()", "AP" & n & dealer, dealer, amount))).ToList()
+        Dim list = Open(Of frm_Payment_bill_list)(Function(m) m.btn_Payment, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.Post(Sub() list.Btn_Open_create.PerformClick())
+        Dim pm = Ui.WaitFor(Of frm_Payment_create_bill)()
+        Ui.Post(Sub() pm.btn_Save.PerformClick())
+        Assert.Equal("กรุณา เลือกเจ้าหนี้ !", Ui.AnswerMessage())
+        Ui.Post(Sub() pm.txt_supplier_id.PerformClick(Nothing))
+        Dim sel = Ui.WaitFor(Of frm_Payment_select_bill_invoice)()
+        Ui.Run(Sub()
+                   sel.combo_dealer_Name.Focus()
+                   sel.combo_dealer_Name.SelectedIndex = sel.combo_dealer_Name.Items.IndexOf("ร้าน " & dealer)
+                   For Each id In ids
+                       sel.DataGridView1.Rows(RowOf(sel.DataGridView1, 0, id)).Cells(11).Value = True
+                   Next
+               End Sub)
+        Ui.Post(Sub() sel.Btn_confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.WaitFor(Function(f) f Is pm AndAlso Ui.Run(Function() pm.txt_supplier_id.Text) = dealer, "supplier")
+        Ui.Run(Sub()
+                   pm.txt_payment_ref.Text = "TR-" & dealer
+                   pm.Combo_MybookName.Text = "บัญชี " & book & " บางนา"
+               End Sub)
+        Dim number = Ui.Run(Function() pm.Txt_bill_Number.Text)
+        Ui.Post(Sub() pm.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_payment_item i join tbl_payment_header h on h.payment_id=i.payment_id where h.payment_number=@p0", number)))
+        Assert.Equal("-3,500.00", Ui.Run(Function() CDec(GetTotal_Money_Balanse(book)).ToString("#,##0.00")))
+    End Sub
+End Class

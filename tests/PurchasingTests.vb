@@ -1,0 +1,218 @@
+<Collection("App")>
+Public Class PurchasingTests
+    Public Sub New(app As AppFixture)
+    End Sub
+
+    Private Shared Function Open(Of T As Form)(element As Func(Of Frm_main, Object), Optional inOrders As Boolean = True) As T
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_purchase.Expanded = True
+                   If inOrders Then main.btn_open_purorder.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, element(main))
+        Return Ui.WaitFor(Of T)()
+    End Function
+
+    Private Shared Function Uid(prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    Private Shared Function Column(grid As DataGridView, index As Integer) As List(Of String)
+        Return Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList())
+    End Function
+
+    ''' <summary>Picks a list item as a user does (the forms act only on a focused list).</summary>
+    Private Shared Sub Pick(box As ComboBox, item As String)
+        Ui.Run(Sub()
+                   box.Focus()
+                   box.SelectedItem = item
+               End Sub)
+    End Sub
+
+    ''' <summary>A supplier, a material (standard and maximum price) and an approved requisition of it for a new project and house.</summary>
+    Private Shared Function SeedRequisition(qty As Integer, price As Decimal) As (pj As String, h As String, prd As String, dl As String, mr As String, material As String)
+        Dim s = (pj:=Uid("PJ"), h:=Uid("H"), prd:=Uid("P"), dl:=Uid("DL"), mr:=Uid("MR"), material:=Uid("M"))
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p0)", s.pj)
+        Behind.Scalar("insert into TB_Home (H_ID, H_Name, PJ_ID) values (@p0, @p0, @p1)", s.h, s.pj)
+        Behind.Scalar("insert into TB_Product (P_ID, P_Name, P_GrName, P_Unit, P_Price, P_Price_max) values (@p0, @p0, @p1, @p2, 100, 120)", s.prd, "ปูน", "ถุง")
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name, DL_Group, DL_CreditM) values (@p0, @p0, @p1, 1000)", s.dl, "วัสดุ")
+        Dim mrId = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, pj_id, h_id, mr_status) values (@p0, @p1, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()",
+                                 s.mr, Today, s.pj, s.h, "อนุมัติ")
+        Behind.Scalar("insert into tbl_MR_item (material_id, mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, @p2, @p3, @p4, 0)", s.material, CInt(mrId), s.prd, qty, price)
+        Behind.Scalar("insert into tb_User_Account (Username, FirstName, LastName, Classified) values (@p0, @p1, @p0, @p2)", s.pj, "หัวหน้า", "หัวหน้าควบคุมงาน")
+        Return s
+    End Function
+
+    ''' <summary>Presses the PO form's supplier button and double-clicks the supplier in frm_Dealer_Select.</summary>
+    Private Shared Sub ChooseDealer(po As frm_PO_Create_bill, id As String)
+        Ui.Post(Sub() po.Txt_Bil_DL_ID.PerformClick(po.Txt_Bil_DL_ID.Properties.Buttons(0)))
+        Dim sel = Ui.WaitFor(Of frm_Dealer_Select)()
+        Ui.Run(Sub()
+                   sel.txt_Search.Text = id
+                   sel.Search_Data()
+                   sel.ListView1.Items(0).Selected = True
+                   sel.ListView1.Items(0).Focused = True
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sel.ListView1, {EventArgs.Empty})
+               End Sub)
+    End Sub
+
+    Private Shared Function ClosePreview() As String
+        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Return Ui.Run(Function()
+                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
+                          p.Close()
+                          Return info
+                      End Function)
+    End Function
+
+    Private Shared Sub ClickCell(grid As DataGridView, row As Integer, col As Integer)
+        Ui.Run(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)}))
+    End Sub
+
+    ''' <summary>A purchase order of two units of a product (as the PO form saves it).</summary>
+    Private Shared Sub SeedOrder(prd As String, dl As String, price As Decimal, Optional pj As String = Nothing, Optional h As String = Nothing)
+        Dim id = Behind.Scalar("insert into tbl_PO_Header (po_number, po_date, po_supplier_id, po_status, pj_id, h_id, type_payment, vat_percent, vat_type, discount_amount) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 0, 0); select SCOPE_IDENTITY()",
+                               Uid("PO"), Today, dl, "อนุมัติ", pj, h, "เครดิต")
+        Behind.Scalar("insert into tbl_PO_item (material_id, po_id, product_id, quantity, unit_price, unit_service_cost, discount_amount) values (@p0, @p1, @p2, 2, @p3, 0, 0)", Uid("M"), CInt(id), prd, price)
+    End Sub
+
+    <Fact>
+    Public Sub Supplier_is_added_with_its_credit_limit_and_shown_in_the_list()
+        Dim list = Open(Of frm_Dealer_List)(Function(m) m.btn_suppiler, False)
+        Ui.Post(Sub() list.Btn_Open.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_Dealer_ad)()
+        Dim id = Ui.Run(Function()
+                            ad.txt_ID.PerformClick(ad.txt_ID.Properties.Buttons(0))
+                            Return ad.txt_ID.Text
+                        End Function)
+        Ui.Run(Sub()
+                   ad.Txt_SmartCard_ID.Text = "1100000000001"
+                   ad.Txt_Add1.Text = "1" : ad.Txt_Add2.Text = "2" : ad.Txt_Add6.Text = "กทม" : ad.Txt_Add7.Text = "ไทย" : ad.Txt_Post_ID.Text = "10100"
+                   ad.Txt_Credit_Day.Text = "30" : ad.Txt_Credit_Money.Text = "50000"
+               End Sub)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Assert.Equal("กรุณา ใส่ข้อมูล Name - Lastname !", Ui.AnswerMessage())
+        Ui.Run(Sub() ad.txt_Name_Last.Text = "ร้านวัสดุ " & id)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("เพิ่มข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(50000D, CDec(Behind.Scalar("select DL_CreditM from TB_Dealer where DL_ID=@p0", id)))
+        Ui.Run(Sub() ad.Close())
+        Dim row = Column(list.DataGridView1, 3).IndexOf(id)
+        Assert.Equal("50,000.00", Ui.Run(Function() list.DataGridView1.Rows(row).Cells(13).Value))
+    End Sub
+
+    <Fact>
+    Public Sub Requisitioned_material_is_turned_into_a_purchase_order()
+        Dim s = SeedRequisition(10, 150D)
+        Dim check = Open(Of frm_PO_check_prd_mr)(Function(m) m.btn_check_produck_mr)
+        Pick(check.combo_PJ_Name, s.pj)
+        Pick(check.combo_H_Home, s.h)
+        Dim row = Column(check.DataGridView1_Select, 4).IndexOf(s.mr)
+        Assert.True(row >= 0)
+        Ui.Run(Sub() check.DataGridView1_Select.Rows(row).Cells(13).Value = True)
+        Ui.Post(Sub() check.Btn_Confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Dim po = Ui.WaitFor(Of frm_PO_Create_bill)()
+        Assert.Equal("1,500.00", Ui.Run(Function() Convert.ToString(po.DataGridView1_insertPO.Rows(0).Cells(10).Value)))
+        Ui.Run(Sub()
+                   po.DateTimePicker2_delivery.Value = Today.AddDays(3)
+                   po.Combo_payment.Text = "เครดิต"
+               End Sub)
+        ChooseDealer(po, s.dl)
+        Pick(po.combo_approved_by, "หัวหน้า " & s.pj)
+        Ui.Post(Sub() po.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal(1500D, CDec(Behind.Scalar("select sum(i.quantity*i.unit_price) from tbl_PO_item i join tbl_PO_Header h on h.po_id=i.po_id where i.material_id=@p0 and h.po_supplier_id=@p1", s.material, s.dl)))
+    End Sub
+
+    <Fact>
+    Public Sub Past_prices_of_a_material_are_compared_and_the_lowest_filtered()
+        Dim s = SeedRequisition(1, 1D)
+        Dim dl2 = Uid("DL")
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p0)", dl2)
+        SeedOrder(s.prd, s.dl, 95D)
+        SeedOrder(s.prd, dl2, 90D)
+        Dim cmp = Open(Of frm_Comparison_prd_price)(Function(m) m.btn_compare_price)
+        Ui.Run(Sub()
+                   cmp.txt_Search.Text = s.prd
+                   cmp.Btn_Search.PerformClick()
+               End Sub)
+        Assert.Equal({"90.00", "95.00"}, Column(cmp.DataGridView1, 5))
+        Assert.Equal({dl2, s.dl}, Column(cmp.DataGridView1, 6))
+        Ui.Run(Sub()
+                   cmp.CheckEdit_filter_price.Focus()
+                   cmp.CheckEdit_filter_price.Checked = True
+               End Sub)
+        Assert.Equal({dl2}, Column(cmp.DataGridView1, 6))
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_order_is_made_from_requisitions_printed_and_cancelled()
+        Dim s = SeedRequisition(4, 25D)
+        Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
+        Ui.Post(Sub() list.Btn_Open_OR.PerformClick())
+        Dim po = Ui.WaitFor(Of frm_PO_Create_bill)()
+        Ui.Post(Sub() po.Btn_Open_ad.PerformClick())
+        Dim sel = Ui.WaitFor(Of frm_PR_select_prd_fromMR)()
+        Pick(sel.combo_PJ_Name, s.pj)
+        Pick(sel.combo_H_Home, s.h)
+        Ui.Run(Sub() sel.DataGridView1_Select.Rows(Column(sel.DataGridView1_Select, 4).IndexOf(s.mr)).Cells(13).Value = True)
+        Ui.Post(Sub() sel.Btn_Confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        ChooseDealer(po, s.dl)
+        Ui.Run(Sub()
+                   po.DateTimePicker2_delivery.Value = Today.AddDays(2)
+                   po.Combo_payment.Text = "เครดิต"
+               End Sub)
+        Pick(po.combo_approved_by, "หัวหน้า " & s.pj)
+        Ui.Post(Sub() po.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Dim number = CStr(Behind.Scalar("select po_number from tbl_PO_Header where po_supplier_id=@p0", s.dl))
+        Assert.Equal(100D, CDec(Behind.Scalar("select sum(quantity*unit_price) from tbl_PO_item i join tbl_PO_Header h on h.po_id=i.po_id where h.po_number=@p0", number)))
+        Ui.Run(Sub() list.Search_Data_To_DataGridView1())
+        ClickCell(list.DataGridView1, Column(list.DataGridView1, 5).IndexOf(number), 2)
+        Ui.Post(Sub() list.btn_print_pr.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Post(Sub() list.btn_po_cancle.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ยกเลิกรายการสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from tbl_PO_Header where po_number=@p0", number)))
+        Assert.DoesNotContain(number, Column(list.DataGridView1, 5))
+    End Sub
+
+    <Fact>
+    Public Sub Ordered_lines_are_listed_and_their_order_printed()
+        Dim s = SeedRequisition(1, 1D)
+        SeedOrder(s.prd, s.dl, 80D, s.pj, s.h)
+        Dim lines = Open(Of frm_PO_prd_list)(Function(m) m.btn_PO_detail_item)
+        Ui.Run(Sub()
+                   lines.txt_Search.Text = s.prd
+                   lines.Btn_Search.PerformClick()
+               End Sub)
+        Dim row = Column(lines.DataGridView1, 7).IndexOf(s.prd)
+        Assert.Equal("160.00", Ui.Run(Function() Convert.ToString(lines.DataGridView1.Rows(row).Cells(11).Value)))
+        ClickCell(lines.DataGridView1, row, 2)
+        Ui.Post(Sub() lines.btn_print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_prices_are_flagged_against_standard_and_maximum_price()
+        Dim s = SeedRequisition(1, 1D)
+        SeedOrder(s.prd, s.dl, 100D)
+        SeedOrder(s.prd, s.dl, 110D)
+        SeedOrder(s.prd, s.dl, 130D)
+        Dim audit = Open(Of frm_over_max_price)(Function(m) m.btn_check_price_order)
+        Ui.Run(Sub()
+                   audit.txt_Search.Text = s.prd
+                   audit.Btn_Search.PerformClick()
+               End Sub)
+        Dim flags = Ui.Run(Function() audit.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(9).Value & " " & r.Cells(11).Value & " " & r.Cells(12).Value).OrderBy(Function(x) x).ToList())
+        Assert.Equal({"100.00 0.00 ปกติ", "110.00 10.00 เกินราคากลาง", "130.00 30.00 เกินเพดาน"}, flags)
+    End Sub
+End Class

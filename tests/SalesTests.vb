@@ -1,0 +1,201 @@
+Imports System.IO
+
+<Collection("App")>
+Public Class SalesTests
+    Public Sub New(app As AppFixture)
+    End Sub
+
+    <Fact>
+    Public Sub Customer_read_from_the_ID_card_is_saved()
+        Dim dir = Path.Combine(Path.GetTempPath(), "idcard_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim citizen = DateTime.Now.Ticks.ToString().Substring(5, 13)
+        File.WriteAllLines(Path.Combine(dir, "card.txt"), {"Citizenid=" & citizen, "Th_Prefix=นาย", "Th_Firstname=ทดสอบ" & citizen, "Th_Lastname=บัตร",
+                           "Birthday=1980-05-01", "Issue=2020-01-02", "addrHouseNo=12", "addrVillageNo=3", "addrTambol=ในเมือง", "addrAmphur=เมือง", "addrProvince=ขอนแก่น"}, Text.Encoding.UTF8)
+        Environment.SetEnvironmentVariable("THAI_IDCARD_DIR", dir)
+
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_customer)
+        Dim list = Ui.WaitFor(Of frm_customer_list)()
+        Ui.Post(Sub() list.Btn_Open.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_customer_ad)()
+        Ui.Post(Sub() ad.Btn_Open_Smart_Card.PerformClick())
+        Dim card = Ui.WaitFor(Of frm_Smart_Card_ID)()
+        Ui.Run(Sub() card.Btn_Read.PerformClick())
+        Ui.Run(Sub() card.Btn_OK.PerformClick())
+        Assert.Equal(citizen, Ui.Run(Function() ad.Txt_SmartCard_ID.Text))
+        Assert.Equal("ขอนแก่น", Ui.Run(Function() ad.Txt_Add7.Text))
+
+        ' The post code is left empty first: the save asks for it.
+        Ui.Run(Sub() ad.genarate_ID_Auto())
+        Dim id = Ui.Run(Function() ad.txt_ID.Text)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Assert.Contains("รหัสไปรษณีย์", Ui.AnswerMessage())
+        Ui.Run(Sub() ad.Txt_Post_ID.Text = "40000")
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(citizen, Behind.Scalar("select CS_Smart_ID from TB_Customer where CS_ID=@p0", id))
+        Assert.Equal("นาย ทดสอบ" & citizen & " บัตร", Behind.Scalar("select CS_Name from TB_Customer where CS_ID=@p0", id))
+        Ui.Run(Sub() ad.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Prospect_is_captured_and_a_repeated_phone_is_refused()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "พื้นที่ " & tag)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Run(Sub() main.btn_Interested.PerformClick())
+        Dim list = Ui.WaitFor(Of frm_interested_in_Home_List_ALL)()
+        For Each nick In {"ก" & tag, "ข" & tag}
+            Ui.Post(Sub() list.btn_open_ad.PerformClick())
+            Dim ad = Ui.WaitFor(Of frm_interested_in_Home_ad)()
+            Ui.Run(Sub()
+                       ad.Txt_Project_Name.SelectedItem = "พื้นที่ " & tag
+                       ad.txt_Nic_Name.Text = nick
+                       ad.Txt_Contac.Text = "09" & tag
+                       ' What the salesperson picker fills.
+                       ad.Txt_user_name.Text = "ผู้ดูแล ระบบ" : ad.Lbl_user_id.Text = "7" : ad.lbl_Theme_id.Text = "3"
+                       ad.CheckEdit_Line_Post.Checked = False
+                   End Sub)
+            Ui.Post(Sub() ad.btn_Save.PerformClick())
+            If nick.StartsWith("ก") Then
+                Ui.AnswerMessage("Yes")
+                Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+            Else
+                Assert.Contains("เบอร์โทรซ้ำ", Ui.AnswerMessage())
+            End If
+            Ui.Run(Sub() ad.Close())
+        Next
+        Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id='7'", "09" & tag, "พื้นที่ " & tag))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested where IR_Contact=@p0", "09" & tag)))
+    End Sub
+
+    ''' <summary>Raises a grid's cell click (and mouse click) as a user's click on that cell does.</summary>
+    Private Sub Click_Cell(grid As DataGridView, col As Integer, row As Integer)
+        Dim t = GetType(DataGridView), f = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        t.GetMethod("OnCellClick", f).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+        t.GetMethod("OnCellMouseClick", f).Invoke(grid, {New DataGridViewCellMouseEventArgs(col, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
+    <Fact>
+    Public Sub Follow_up_team_gets_a_leader()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim uid = Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()", "tm" & tag, Behind.ShopID, "ทีม" & tag, "หนึ่ง", "ฝ่ายขาย")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Post(Sub() main.btn_Interested_Theme.PerformClick())
+        Dim theme = Ui.WaitFor(Of frm_interested_Theme)()
+        Ui.Run(Sub() theme.txt_theme_ad.Text = "ab")
+        Ui.Post(Sub() theme.Btn_Save_ad.PerformClick())
+        Assert.Contains("ชื่อธีม", Ui.AnswerMessage())
+        Ui.Run(Sub() theme.txt_theme_ad.Text = "ทีมขาย " & tag)
+        Ui.Post(Sub() theme.Btn_Save_ad.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Dim row = Ui.Run(Function() theme.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = "ทีมขาย " & tag).Index)
+        Ui.Run(Sub() Click_Cell(theme.DataGridView1, 3, row))
+        Ui.Post(Sub() theme.btn_user_access.PerformClick())
+        Dim access = Ui.WaitFor(Of frm_interested_user_access)()
+        Dim urow = Ui.Run(Function()
+                              access.Text_Search.Text = "ทีม" & tag
+                              access.Get_Data_To_GridView1()
+                              Click_Cell(access.DataGridView1, 5, 0)
+                              Return access.DataGridView1.Rows.Count
+                          End Function)
+        Assert.Equal(1, urow)
+        Ui.Post(Sub() access.Btn_ad_name_access.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested_User_Theme ut join tb_Home_Interested_Tracking_Theme t on t.ThemeID=ut.ThemeID where t.ThemeName=@p0 and ut.user_id=@p1 and ut.IsTeam=1 and ut.IsTeamLeader=1", "ทีมขาย " & tag, CInt(uid))))
+        Assert.Equal("ทีม" & tag & " หนึ่ง", Ui.Run(Function() CStr(theme.DataGridView1.Rows(row).Cells(4).Value)))
+        Ui.Run(Sub() theme.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Prospect_is_transferred_to_another_salesperson_with_history()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim ins = "insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()"
+        Dim fromId = CInt(Behind.Scalar(ins, "fa" & tag, Behind.ShopID, "เก่า" & tag, "ก", "ฝ่ายขาย"))
+        Dim toId = CInt(Behind.Scalar(ins, "fb" & tag, Behind.ShopID, "ใหม่" & tag, "ข", "ฝ่ายขาย"))
+        Dim themeId = CInt(Behind.Scalar("insert into tb_Home_Interested_Tracking_Theme (ThemeName) values (@p0); select SCOPE_IDENTITY()", "ทีมโอน " & tag))
+        Behind.Scalar("insert into TB_Home_Interested (IR_Date, IR_GroupName, IR_Nic_Name, IR_Contact, IR_user_id, ThemeID) values (@p0, @p1, @p2, @p3, @p4, @p5)", Today, "พื้นที่", "นัด" & tag, "08" & tag, CStr(fromId), CStr(themeId))
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Run(Sub() main.btn_interested_transfer.PerformClick())
+        Dim hist = Ui.WaitFor(Of frm_interested_Tranfer_Hist)()
+        Ui.Post(Sub() hist.Btn_Open.PerformClick())
+        Dim tr = Ui.WaitFor(Of frm_interested_Transfer_EM)()
+        ' No new salesperson yet: the save asks for one.
+        Ui.Post(Sub() tr.btn_Save.PerformClick())
+        Assert.Contains("พนง. ใหม่", Ui.AnswerMessage())
+        Dim n = Ui.Run(Function()
+                           tr.Txt_Search.Text = "นัด" & tag
+                           tr.Get_Data_To_GridView1()
+                           Dim rows = tr.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(1).Value) = CStr(fromId)).ToList()
+                           For Each r In rows
+                               r.Cells(12).Value = True
+                           Next
+                           ' What the salesperson picker fills.
+                           tr.Lbl_user_id_new.Text = CStr(toId) : tr.lbl_Theme_id_New.Text = CStr(themeId) : tr.Txt_user_name_New.Text = "ใหม่" & tag & " ข"
+                           Return rows.Count
+                       End Function)
+        Assert.Equal(1, n)
+        Ui.Post(Sub() tr.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("( 1 )", Ui.AnswerMessage())
+        Assert.Equal(CStr(toId), Behind.Scalar("select IR_user_id from TB_Home_Interested where IR_Contact=@p0", "08" & tag))
+        Assert.Equal(CStr(fromId), Behind.Scalar("select FromUser from TB_Home_Interested_Tracking_Transfer where ToUser=@p0", CStr(toId)))
+    End Sub
+
+    <Fact>
+    Public Sub Sales_KPI_target_is_set_for_a_follow_up_status()
+        Dim status = "โทรนัด" & DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID, Follo_Date, Follo_Status) values (@p0, @p1, @p2)", "1", Today, status)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_kpi_sale)
+        Ui.Post(Sub() main.btn_kpi_sale_target.PerformClick())
+        Dim tg = Ui.WaitFor(Of frm_kpi_sale_Target)()
+        Dim row = Ui.Run(Function() tg.DataGridView1_Interested.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = status))
+        Ui.Run(Sub()
+                   row.Cells(3).Value = "สิบ"
+                   row.Cells(4).Value = True
+               End Sub)
+        Ui.Post(Sub() tg.Btn_Save.PerformClick())
+        Assert.Contains("ตัวเลข", Ui.AnswerMessage())
+        Ui.Run(Sub() row.Cells(3).Value = "12")
+        Ui.Post(Sub() tg.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(12D, CDec(Behind.Scalar("select target_value from TB_Home_Interested_target where target_id=@p0 and target_on_off=1", status)))
+    End Sub
+
+    <Fact>
+    Public Sub Sales_KPI_dashboard_counts_a_salespersons_reservations()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4)", "kp" & tag, Behind.ShopID, "เคพี" & tag, "ขาย", "ฝ่ายขาย")
+        For Each n In {1, 2}
+            Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5)", Behind.ShopID, "RK" & tag & n, Today, "CS", 1000, "kp" & tag)
+        Next
+        Behind.Scalar("update TB_Grand_Default_target set target_value=4 where target_id=@p0", "เปิดใบจอง")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_kpi_sale)
+        Ui.Run(Sub() main.btn_kpi_sale_open.PerformClick())
+        Dim kpi = Ui.WaitFor(Of frm_kpi_sale)()
+        ' Mono's DataGridView inserts the link cell that the code puts in column 4 instead of replacing it,
+        ' so the percentage may sit one cell further right: look for it in the row.
+        Dim cells = Ui.Run(Function() kpi.DataGridView3_Reservation.Rows.Cast(Of DataGridViewRow)().
+                               Where(Function(r) CStr(r.Cells(2).Value) = "เคพี" & tag & " ขาย").
+                               Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToList()).ToList())
+        Assert.Single(cells)
+        Assert.Equal({"4.00", "2"}, {cells(0)(3), cells(0)(4)})
+        Assert.Contains("50.00 %", cells(0))
+    End Sub
+End Class

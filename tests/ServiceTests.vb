@@ -1,0 +1,174 @@
+<Collection("App")>
+Public Class ServiceTests
+    Public Sub New(app As AppFixture)
+    End Sub
+
+    Private Shared Function Open(Of T As Form)(element As Func(Of Frm_main, Object)) As T
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_service.Expanded = True)
+        Ui.ClickElement(main, element(main))
+        Return Ui.WaitFor(Of T)()
+    End Function
+
+    ''' <summary>A project the user may see, a sold house in it and its buyer; returns the id suffix.</summary>
+    Private Shared Function SeedHouse() As String
+        Dim k = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Seed()
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & k, "โครงการ " & k)
+        Behind.Scalar("insert into tb_User_Project (PJ_ID, Username) values (@p0, @p1)", "PJ" & k, Behind.UserName)
+        Behind.Scalar("insert into TB_Home (H_ID, PJ_ID, H_Name, H_Status) values (@p0, @p1, @p2, @p3)", "H" & k, "PJ" & k, "บ้าน " & k, "ปิดการขาย")
+        Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name, CS_Search, CS_Phone) values (@p0, @p1, @p1, @p2)", "CS" & k, "ลูกค้า " & k, "0812345678")
+        Behind.Scalar("insert into TB_Reservation (Re_ID, Home_ID, Cus_ID) values (@p0, @p1, @p2)", "RE" & k, "H" & k, "CS" & k)
+        Return k
+    End Function
+
+    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
+    Private Shared Function ClosePreview() As String
+        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Return Ui.Run(Function()
+                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
+                          p.Close()
+                          Return info
+                      End Function)
+    End Function
+
+    ''' <summary>Raises a repair request from the service dashboard's house tile; returns its number.</summary>
+    Private Shared Function RaiseRequest(k As String, ParamArray details() As String) As String
+        Dim menu = Open(Of frm_Menu_Service_Claim)(Function(m) m.btn_menu_service)
+        Ui.Run(Sub() menu.Btn_Search_Project.PerformClick())
+        Ui.Run(Sub() Ui.AllControls(menu.FlowLayoutPanel1).OfType(Of Button)().First(Function(b) b.Name = "PJ" & k).PerformClick())
+        Ui.Run(Sub() Ui.AllControls(menu.FlowLayoutPanel2).OfType(Of Button)().First(Function(b) b.Name = "H" & k).PerformClick())
+        Ui.Post(Sub() menu.Btn_Create_infrom.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_Bil_infrom_ad)()
+        Dim id = Ui.Run(Function() ad.Txt_Bil_IF_ID.Text)
+        For i = 0 To details.Length - 1
+            If i > 0 Then Ui.ClickCell(ad.DataGridView1, 0, 0)
+            Dim n = i
+            Ui.Run(Sub() ad.DataGridView1.Rows(n).Cells(3).Value = details(n))
+        Next
+        Ui.ClickCell(ad.DataGridView1, 0, 0)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุรายการแจ้งช่องที่ว่าง !", Ui.AnswerMessage())
+        Ui.ClickCell(ad.DataGridView1, 1, details.Length)
+        Ui.Post(Sub() ad.txt_User_SV.PerformClick(ad.txt_User_SV.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Of frm_select_username)()
+        Dim row = Ui.Run(Function() pick.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = Behind.UserName).Index)
+        Ui.ClickCell(pick.DataGridView1, 4, row)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Repair_request_is_raised_from_the_house_tile_with_its_lines()
+        Dim k = SeedHouse()
+        Dim id = RaiseRequest(k, "หลังคารั่ว", "ประตูฝืด")
+        Assert.Equal("CS" & k, Behind.Scalar("select Cus_ID from TB_infrom where IF_ID=@p0", id))
+        Assert.Equal(Behind.UserName, Behind.Scalar("select User_SV from TB_infrom where IF_ID=@p0", id))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_infrom_Detail where IF_ID=@p0", id)))
+    End Sub
+    ''' <summary>Clicks the "..." cell of the list row whose column 4 holds the request number, opening its menu.</summary>
+    Private Shared Sub RowMenu(grid As DataGridView, id As String, Optional idCol As Integer = 4)
+        Dim pos = Ui.Run(Function() New Integer() {
+            grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "...").Index,
+            grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(idCol).Value) = id).Index})
+        Ui.ClickCell(grid, pos(0), pos(1))
+    End Sub
+
+    <Fact>
+    Public Sub Repair_request_is_edited_sent_to_the_service_team_and_deleted()
+        Dim k = SeedHouse()
+        Dim id = RaiseRequest(k, "ท่อน้ำซึม")
+        Dim list = Open(Of frm_Bil_infrom_Lits)(Function(m) m.btn_bill_inform)
+        Ui.Run(Sub() list.Btn_Search.PerformClick())
+        RowMenu(list.DataGridView1, id)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_Bil_infrom_ad)()
+        Ui.ClickCell(ad.DataGridView1, 0, 0)
+        Ui.Run(Sub() ad.DataGridView1.Rows(1).Cells(3).Value = "ก๊อกน้ำหลวม")
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_infrom_Detail where IF_ID=@p0", id)))
+
+        Ui.Post(Sub() list.btn_Line_Post.PerformClick())
+        Dim post = Ui.WaitFor(Of frm_Bil_infrom_LinePost)()
+        Ui.Post(Sub() post.Btn_Line_Post.PerformClick())
+        Assert.Equal("กรุณาเช็คเลือกรายการที่ต้องการส่ง !", Ui.AnswerMessage())
+        Ui.Run(Sub() post.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = id).Cells(11).Value = True)
+        Ui.Post(Sub() post.Btn_Line_Post.PerformClick())
+        Assert.Equal("กรุณาเชื่อต่ออินเทอร์เน็ต !", Ui.AnswerMessage())
+        Ui.Run(Sub() post.Close())
+
+        Ui.Post(Sub() list.Btn_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+        RowMenu(list.DataGridView1, id)
+        Ui.Post(Sub() list.Btn_Delete.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการลบ สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_infrom where IF_ID=@p0", id)))
+    End Sub
+    ''' <summary>Adds a material/service to the claim catalogue in frm_Prd_Claim.</summary>
+    Private Shared Sub AddClaimItem(prd As frm_Prd_Claim, name As String, qty As String, price As String, priceSV As String)
+        Ui.Run(Sub()
+                   prd.Combo_Group_Prd.Text = "วัสดุซ่อม"
+                   prd.Txt_Prd_name.Text = name : prd.Txt_Qty.Text = qty : prd.Txt_Unit.Text = "ชิ้น"
+                   prd.Txt_Prd_Price.Text = price : prd.Txt_Prd_PriceSV.Text = priceSV
+                   prd.btn_Save.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Repair_claim_is_made_from_a_request_with_supplier_and_lines_then_printed_and_deleted()
+        Dim k = SeedHouse()
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name, DL_Group) values (@p0, @p1, @p2)", "DL" & k, "ช่างซ่อม " & k, "เจ้าหนี้งานเคลม")
+        Dim id = RaiseRequest(k, "กระเบื้องแตก")
+        Dim list = Open(Of frm_Bil_infrom_Lits)(Function(m) m.btn_bill_inform)
+        Ui.Run(Sub() list.Btn_Search.PerformClick())
+        RowMenu(list.DataGridView1, id)
+        Ui.Post(Sub() list.Btn_Create_Bil_Claim.PerformClick())
+        Dim cl = Ui.WaitFor(Of frm_Bil_Claim_ad)()
+        Dim clId = Ui.Run(Function() cl.Txt_Bil_CL_ID.Text)
+        Ui.Post(Sub() cl.btn_Save.PerformClick())
+        Assert.Equal("กรุณา ระบุเจ้าหนี้ !", Ui.AnswerMessage())
+        Ui.Post(Sub() cl.Txt_DL_ID.PerformClick(cl.Txt_DL_ID.Properties.Buttons(0)))
+        Dim dl = Ui.WaitFor(Of frm_Dealer_Select)()
+        Ui.Run(Sub()
+                   Dim it = dl.ListView1.Items.Cast(Of ListViewItem)().First(Function(x) x.SubItems(1).Text = "DL" & k)
+                   it.Selected = True : it.Focused = True
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dl.ListView1, {EventArgs.Empty})
+               End Sub)
+        Ui.ClickCell(cl.DataGridView1, 0, 0)
+        Dim prd = Ui.WaitFor(Of frm_Prd_Claim)()
+        AddClaimItem(prd, "กระเบื้อง " & k, "2", "150", "50")
+        AddClaimItem(prd, "ค่าช่างปูกระเบื้อง " & k, "1", "0", "300")
+        Ui.Run(Sub()
+                   For Each r In prd.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) CStr(x.Cells(4).Value).EndsWith(k))
+                       r.Cells(12).Value = True
+                   Next
+                   prd.Btn_ad_Claim.PerformClick()
+               End Sub)
+        Ui.Post(Sub() cl.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("DL" & k, Behind.Scalar("select DL_ID from TB_Claim where CL_ID=@p0 and IF_ID=@p1", clId, id))
+        Assert.Equal(700.0, CDbl(Behind.Scalar("select sum(Prd_Qty * (Prd_Price + Prd_PriceSV)) from TB_Claim_Sub where CL_ID=@p0", clId)))
+
+        Dim claims = Open(Of frm_Bil_Claim_List)(Function(m) m.btn_service_claim)
+        Ui.Run(Sub() claims.Btn_Search.PerformClick())
+        Dim pos = Ui.Run(Function() New Integer() {
+            claims.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "...").Index,
+            claims.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing AndAlso CType(r.Tag, Tuple(Of String, String)).Item1 = clId).Index})
+        Ui.ClickCell(claims.DataGridView1, pos(0), pos(1))
+        Ui.Post(Sub() claims.Btn_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Post(Sub() claims.Btn_Delete.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการลบ สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Claim_Sub where CL_ID=@p0", clId)))
+    End Sub
+End Class

@@ -1,0 +1,149 @@
+<Collection("App")>
+Public Class SettingsTests
+    Private ReadOnly main As Frm_main
+
+    Public Sub New(app As AppFixture)
+        main = Behind.OpenMain()
+    End Sub
+
+    Private Sub Open(group As Object, element As Object)
+        Ui.Run(Sub() group.Expanded = True)
+        Ui.ClickElement(main, element)
+    End Sub
+
+    <Fact>
+    Public Sub Connect_database_lists_the_catalogs_and_saves_the_connection()
+        Open(main.group_menu_config, main.Btn_ConnectDatabase)
+        Dim f = Ui.WaitFor(Of frm_connect_database)()
+        Assert.Contains("ElvoVio", Ui.Run(Function() f.Combo_Database_Name.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToList()))
+        Ui.Run(Sub() f.Txt_Password.Text = "")
+        Ui.Post(Sub() f.Btn_Connect_Test.PerformClick())
+        Assert.Equal("กรุณาระบุค่าการเชื่อมต่อให้ครบถ้วน", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Txt_Password.Text = "test")
+        Ui.Post(Sub() f.Btn_Connect_Test.PerformClick())
+        Assert.StartsWith("เชื่อมต่อข้อมูล สำเร็จแล้ว", Ui.AnswerMessage())
+        ' The screen then closes the main window, which asks first; keep it open.
+        Ui.AnswerMessage("No")
+        Assert.Equal("Server", ElvoVio._0._0.My.MySettings.Default.Swicht_ConnectionString_Control)
+        Assert.Equal("127.0.0.1," & AppFixture.Port, ElvoVio._0._0.My.MySettings.Default.ServerName_Cn_Control)
+    End Sub
+
+    <Fact>
+    Public Sub Register_screen_finds_no_licence_and_checks_its_fields()
+        ' frm_Login enables this element for an executive, as the seeded user is.
+        Ui.Run(Sub() main.btn_register_program.Enabled = True)
+        Open(main.group_menu_help, main.btn_register_program)
+        Dim f = Ui.WaitFor(Of frm_Register)()
+        Assert.NotEqual("**ลงทะเบียนแล้ว**", Ui.Run(Function() f.Btn_Register.Text))
+        Ui.Run(Sub() f.Txt_Name.Text = "")
+        Ui.Post(Sub() f.Btn_Register.PerformClick())
+        Assert.Equal("กรุณาระบุชื่อผู้ใช้งาน !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Shop_profile_is_updated_and_an_empty_address_refused()
+        Open(main.group_menu_config, main.Btn_OpenShop)
+        Dim f = Ui.WaitFor(Of frm_Shop)()
+        Assert.Equal(Behind.ShopID, Ui.Run(Function() f.txt_Shop_ID.Text))
+        Ui.Run(Sub() f.txt_Shop_Address.Text = "")
+        Ui.Post(Sub() f.btn_Update.PerformClick())
+        Assert.Equal("กรุณา ใส่ข้อมูล Address !", Ui.AnswerMessage())
+        Dim address = "99 ถนนพหลโยธิน " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Ui.Run(Sub()
+                   f.txt_Shop_Address.Text = address
+                   f.txt_Shop_Phone.Text = "021234567"
+                   f.Combo_Z_X.Text = "1"
+                   f.Combo_Z_Y.Text = "1"
+               End Sub)
+        Ui.Post(Sub() f.btn_Update.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(address, CStr(Behind.Scalar("select Shop_Address from tb_Shop where Shop_ID = @p0", Behind.ShopID)))
+        Assert.Equal("021234567", CStr(Behind.Scalar("select Shop_Phone from tb_Shop where Shop_ID = @p0", Behind.ShopID)))
+    End Sub
+
+    <Fact>
+    Public Sub User_is_created_for_an_employee_with_permissions()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายขาย" & tag)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "EU" & tag, "พนักงาน" & tag, catId)
+        Behind.Scalar("insert into tb_User_Permission (permiss_catgory, permiss_code, permiss_name, permiss_rows) values (@p0, @p1, @p2, 1)", "หมวด" & tag, "chk_" & tag, "ดูรายงาน")
+        Open(main.group_menu_config, main.Btn_UserLogin)
+        Dim list = Ui.WaitFor(Of frm_user_list)()
+        Ui.Post(Sub() list.btn_ad_user.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_user_create)()
+        Ui.Post(Sub() f.txt_Emproyee_Name.PerformClick(f.txt_Emproyee_Name.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Of frm_em_select)()
+        Ui.Run(Sub()
+                   pick.Txt_Search.Text = tag
+                   pick.Btn_Search.PerformClick()
+                   Dim col = pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick.DataGridView1, {New DataGridViewCellEventArgs(col, 0)})
+               End Sub)
+        Ui.Run(Sub()
+                   f.txt_Username.Text = "u" & tag
+                   f.txt_password.Text = "abcd"
+                   f.txt_Last_name.Text = "ใจดี"
+                   f.Combo_category_division.Text = "ฝ่ายขาย" & tag
+                   f.Combo_Brodt_Master_CEO.Text = "พนักงาน" & tag
+                   f.Combo_manage.Text = "พนักงาน" & tag
+                   f.Combo_supervisor.Text = "พนักงาน" & tag
+                   Dim row = f.DataGridView_permission.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "chk_" & tag)
+                   row.Cells(3).Value = True
+               End Sub)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.Equal("รหัสผ่าน ต้องเป็นตัวเลขเท่านั้น !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.txt_password.Text = "4321")
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกการตั้งค่าสิทธิ์การใช้งานสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("เพิ่มข้อมูลและกำหนดสิทธิ์ผู้ใช้งาน สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("EU" & tag, CStr(Behind.Scalar("select EM_ID from tb_User_Account where Username = @p0", "u" & tag)))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_User_Permission_access a join tb_User_Account u on u.user_id = a.user_id where u.Username = @p0 and a.permiss_code = @p1", "u" & tag, "chk_" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Program_settings_save_the_image_size_and_limits()
+        If CInt(Behind.Scalar("select count(*) from TB_Project")) = 0 Then Behind.Scalar("insert into TB_Project (PJ_Limit_image) values (@p0)", 10)
+        Open(main.group_menu_config, main.Btn_ProgramSetting)
+        Dim f = Ui.WaitFor(Of frm_program_config)()
+        Ui.Run(Sub()
+                   f.Combo_SizeImage.Text = "800 x 600"
+                   f.Numeric_MaximumImage_inspection.Value = 7
+               End Sub)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลการตั้งค่าขนาดรูปภาพ สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(800, ElvoVio._0._0.My.MySettings.Default.SizeImage_Width)
+        Assert.Equal(7, CInt(Behind.Scalar("select max(LimitImage_inspection) from tb_Setting")))
+    End Sub
+
+    <Fact>
+    Public Sub Help_topic_row_is_added_and_saved()
+        Open(main.group_menu_help, main.btn_open_help_menu)
+        Dim f = Ui.WaitFor(Of frm_help_menu)()
+        Dim title = "วิธีออกบิล " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim opening = GetType(ToolStripDropDown).GetMethod("OnOpening", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Ui.Run(Sub()
+                   opening.Invoke(f.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
+                   f.btn_ad.PerformClick()
+                   Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
+                   r.Cells(3).Value = "การขาย"
+                   r.Cells(4).Value = "H01"
+                   r.Cells(5).Value = title
+                   r.Cells(11).Value = "https://example.org/v"
+                   f.DataGridView1.CurrentCell = r.Cells(3)
+                   opening.Invoke(f.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
+               End Sub)
+        Ui.Post(Sub() f.btn_ad.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("https://example.org/v", CStr(Behind.Scalar("select youtube_link from tbl_help_menu where menu_title = @p0", title)))
+    End Sub
+End Class
