@@ -138,7 +138,7 @@ Public Class frm_Bil_infrom_LinePost
                             LinkCell.LinkBehavior = LinkBehavior.NeverUnderline
                             LinkCell.LinkColor = Color.Blue
                             LinkCell.VisitedLinkColor = Color.Blue
-                            .Rows(i).Cells(2) = LinkCell
+                            .Rows(i).Cells.RemoveAt(2) : .Rows(i).Cells.Insert(2, LinkCell)
                             .Rows(i).Cells(2).Style.BackColor = Color.LightPink
                         Else
                             .Rows(i).Cells(2) = CellPlaint

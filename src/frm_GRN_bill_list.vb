@@ -393,7 +393,7 @@ Public Class frm_GRN_bill_list
                             emptyCell.Value = ""
                             ' The button cell is swapped for a plain text cell, so subtotal and
                             ' total rows show no "..." button.
-                            .Rows(i).Cells(0) = emptyCell
+                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, emptyCell)
 
                             ''//รวม เดือน
                             .Rows(i).Cells(colIndexLabel).Value = "รวม " & DtSerch.Rows(i)("grn_dateTH").ToString()
@@ -407,7 +407,7 @@ Public Class frm_GRN_bill_list
 
                             ''//ป้องกัน สกรีนบนสุดสีขาว ด้านหน้าคอลัมนล์ ตอนเรียกมาใหม่
                             emptyCell.Value = ""
-                            .Rows(i).Cells(0) = emptyCell
+                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, emptyCell)
 
                             ''//รวมทั้งหมด
                             .Rows(i).Cells(colIndexLabel).Value = "รวมทั้งหมด "

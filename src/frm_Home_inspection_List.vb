@@ -273,7 +273,7 @@ Public Class frm_Home_inspection_List
                                 linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                                 linkCell.LinkColor = Color.Blue
                                 linkCell.VisitedLinkColor = Color.Blue
-                                .Rows(row).Cells(13) = linkCell
+                                .Rows(row).Cells.RemoveAt(13) : .Rows(row).Cells.Insert(13, linkCell)
                                 .Rows(row).Cells(13).Style.BackColor = Color.LightPink
                             Else
                                 ' วันที่ยังเหลือมากกว่า 3 วัน

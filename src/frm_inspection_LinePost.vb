@@ -130,13 +130,13 @@ Public Class frm_inspection_LinePost
 
                         ' Set color based on days remaining
                         If daysRemaining < 0 Then
-                            .Rows(i).Cells(9) = newCell
+                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Gray
                         ElseIf daysRemaining < 2 Then
-                            .Rows(i).Cells(9) = newCell
+                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Red
                         Else
-                            .Rows(i).Cells(9) = newCell
+                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Black
                         End If
 

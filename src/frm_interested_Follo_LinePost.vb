@@ -184,14 +184,14 @@ Public Class frm_interested_Follo_LinePost
                         ' Negative values show in gray, 0 or 1 (today or tomorrow) in red, and 2
                         ' or more in black.
                         If idx < 0 Then
-                            .Rows(i).Cells(7) = Cell
+                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Gray
                         ElseIf idx < 2 Then
-                            .Rows(i).Cells(7) = Cell
+                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Red
 
                         Else
-                            .Rows(i).Cells(7) = Cell
+                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Black
 
                         End If

@@ -236,10 +236,10 @@ Public Class frm_interested_in_Home_ad
 
                 Cursor.Current = Cursors.WaitCursor
 
-                Sql = "select * from tb_User_Account Where Username='" & Replace(Txt_user_name.Text, "'", "''") & "'"
+                Sql = "select * from tb_User_Account Where user_id='" & Replace(Lbl_user_id.Text, "'", "''") & "'"
                 Dim Table_tb_User As DataTable = cmd_excuteTeDataTable()
 
-                ' This assumes the username matches at least one account. Row 0 is read outside
+                ' This assumes the picked user_id matches an account. Row 0 is read outside
                 ' the Try, so a missing account is not caught by the handler below. Only "1"
                 ' enables sending.
                 Dim Line_Post_ON_OFF As String = Table_tb_User.Rows(0).Item("Line_Post_ON_OFF").ToString   '==1    Line_Token

@@ -408,7 +408,7 @@ Public Class frm_invoice_AP_bill_list
                             ' Swapping the checkbox for a text cell is what keeps this row out of
                             ' a voucher. Btn_confirm_Click only reads cells that are still
                             ' DataGridViewCheckBoxCell.
-                            .Rows(a).Cells(22) = disabledCell
+                            .Rows(a).Cells.RemoveAt(22) : .Rows(a).Cells.Insert(22, disabledCell)
                         Else
                             .Rows(a).Cells(5).Style.ForeColor = Color.Red
                             .Rows(a).Cells(19).Style.ForeColor = Color.Red
@@ -442,7 +442,7 @@ Public Class frm_invoice_AP_bill_list
                         ' Replacing column 0 removes the "..." button and replacing column 22
                         ' removes the checkbox. Summary rows therefore cannot open the menu or be
                         ' picked for payment.
-                        .Rows(a).Cells(0) = disabledCell
+                        .Rows(a).Cells.RemoveAt(0) : .Rows(a).Cells.Insert(0, disabledCell)
                         .Rows(a).Cells(22) = disabledCell2
 
 
@@ -463,7 +463,7 @@ Public Class frm_invoice_AP_bill_list
                         disabledCell.Value = ""
                         disabledCell2.Value = ""
 
-                        .Rows(a).Cells(0) = disabledCell
+                        .Rows(a).Cells.RemoveAt(0) : .Rows(a).Cells.Insert(0, disabledCell)
                         .Rows(a).Cells(22) = disabledCell2
                         .Rows(a).Cells(6).Value = "รวมทั้งหมด "
                         .Rows(a).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight

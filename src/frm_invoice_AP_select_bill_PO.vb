@@ -260,7 +260,7 @@ Public Class frm_invoice_AP_select_bill_PO
                             ' column.
                             Dim cellIndex As Integer = 11
                             Dim buttonCellTextBoxCell As New DataGridViewTextBoxCell()
-                            .Rows(i).Cells(cellIndex) = buttonCellTextBoxCell
+                            .Rows(i).Cells.RemoveAt(cellIndex) : .Rows(i).Cells.Insert(cellIndex, buttonCellTextBoxCell)
 
                             ' ใส่ข้อความและปรับรูปแบบ
                             .Rows(i).Cells(cellIndex).Value = "ไม่สามารถเลือกได้"

@@ -36,7 +36,9 @@ Public Class BudgetTests
     End Function
 
     Private Function RowOf(grid As DataGridView, col As Integer, value As String) As Integer
-        Return Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(col).Value) = value).Index)
+        Dim r = Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(x) CStr(x.Cells(col).Value) = value))
+        Assert.True(r IsNot Nothing, value & " not among: " & String.Join(", ", Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().Select(Function(x) CStr(x.Cells(col).Value)).ToArray())))
+        Return r.Index
     End Function
     ''' <summary>The inner grid of a DevExpress grid, the row whose field shows value, and the column of another field.</summary>
     Private Function GridCell(gc As DevExpress.XtraGrid.GridControl, field As String, value As String, Optional column As String = Nothing) As Tuple(Of DataGridView, Integer, Integer)
@@ -340,6 +342,11 @@ Public Class BudgetTests
                    materials.Btn_Search.PerformClick()
                End Sub)
         Assert.Equal({inUse}, Answer(Ui.ClickCell(materials.DataGridView1, 10, RowOf(materials.DataGridView1, 2, p1)), "OK"))
+        ' The lists stay open as tabs: leave them unfiltered for the other tests.
+        Ui.Run(Sub()
+                   projects.txt_Search.Text = "" : projects.Btn_Search.PerformClick()
+                   materials.txt_Search.Text = "" : materials.Btn_Search.PerformClick()
+               End Sub)
 
         ' A budget line already requisitioned; the screen shows what was requisitioned against it.
         Dim budget = Open(Of frm_Home_budget)(main.btn_home_budget)

@@ -108,9 +108,79 @@ Public Class CashTests
                             End Function)
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        ' The list behind refreshes first; a failed refresh shows its message before the success one.
+        Dim first = Ui.AnswerMessage()
+        If first <> "บันทึกข้อมูลสำเร็จ" Then Ui.AnswerMessage()
         Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", first)
         Assert.Equal("2100.00|H" & tag & "|PJ" & tag & "|" & bk, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+h_id+'|'+pj_id+'|'+mybook_id from tbl_cash_expense_header where expense_number=@p0", number)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_cash_expense_detail d join tbl_cash_expense_header h on h.expense_id=d.expense_id where expense_number=@p0", number)))
+    End Sub
+
+    <Fact>
+    Public Sub Cash_ledger_shows_a_new_receipt_with_its_running_balance_and_prints_it()
+        Dim ledger = OpenCash(Of frm_cash_balance_history)(Function(m) m.btn_cash_budget_balance)
+        Ui.Post(Sub() ledger.btn_create_income.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_cash_income_create)()
+        Dim number = Ui.Run(Function()
+                                f.DataGridView1.Rows(0).Cells(4).Value = "300.00"
+                                f.CalculateTotal()
+                                Return f.Txt_bill_Number.Text
+                            End Function)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        ClosePreview()
+        Dim row = Ui.Run(Function()
+                             ledger.Search_Data_To_DataGridView1()
+                             Return ledger.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value) = number).Index
+                         End Function)
+        Dim cells = Ui.Run(Function() ledger.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)).ToArray()).ToArray())
+        Assert.Equal({"รายรับ", "300.00", "0.00"}, {cells(row)(3), cells(row)(8), cells(row)(9)})
+        Dim before = If(row = 0, 0, CDbl(cells(row - 1)(10)))
+        Assert.Equal(before + 300, CDbl(cells(row)(10)))
+        Ui.Run(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ledger.DataGridView1, {New DataGridViewCellEventArgs(1, row)}))
+        Ui.Post(Sub() ledger.Btn_pm_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+    End Sub
+
+    ''' <summary>A project of the user's with one closed-sale house: sale 1,000,000, cash spent 850,000.</summary>
+    Private Shared Function ProfitProject() As String
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "กำไร " & tag)
+        Behind.Scalar("insert into tb_User_Project (PJ_ID, Username) values (@p0, @p1)", "PJ" & tag, Behind.UserName)
+        Behind.Scalar("insert into TB_Home (H_ID, H_Name, PJ_ID, H_Status) values (@p0, @p1, @p2, N'ปิดการขาย')", "H" & tag, "บ้าน " & tag, "PJ" & tag)
+        Behind.Scalar("insert into TB_Home_Sale (S_H_ID, S_PJ_ID, S_Price_Sale) values (@p0, @p1, 1000000)", "H" & tag, "PJ" & tag)
+        Behind.Scalar("insert into tbl_cash_expense_header (expense_number, h_id, pj_id, total_amount) values (@p0, @p0, @p1, 850000)", "H" & tag, "PJ" & tag)
+        Return tag
+    End Function
+
+    Private Shared Function ReportRow(main As Frm_main, element As Object, grid As Func(Of Form, DataGridView), key As String) As String()
+        Ui.Run(Sub() main.group_menu_report.Expanded = True)
+        Ui.ClickElement(main, element)
+        Dim f = Ui.WaitFor(Function(x) x.MdiParent Is main AndAlso Ui.Run(Function() grid(x) IsNot Nothing), "report")
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do
+            Dim r = Ui.Run(Function() grid(f).Rows.Cast(Of DataGridViewRow)().Select(Function(x) x.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)).ToArray()).FirstOrDefault(Function(c) c.Contains(key)))
+            If r IsNot Nothing Then Return r
+            Threading.Thread.Sleep(200)
+        Loop While DateTime.Now < until
+        Throw New TimeoutException(key & " not shown")
+    End Function
+
+    <Fact>
+    Public Sub Profit_per_house_is_sales_less_spending()
+        Dim tag = ProfitProject()
+        Dim main = Behind.OpenMain()
+        Dim r = ReportRow(main, main.Btn_Home_Profit, Function(x) If(TypeOf x Is frm_Money_Total_Home, DirectCast(x, frm_Money_Total_Home).DataGridView1, Nothing), "บ้าน " & tag)
+        Assert.Equal({"850,000.00", "1,000,000.00", "150,000.00", "15.00 %"}, {r(7), r(11), r(13), r(14)})
+    End Sub
+
+    <Fact>
+    Public Sub Profit_per_project_sums_its_houses()
+        Dim tag = ProfitProject()
+        Dim main = Behind.OpenMain()
+        Dim r = ReportRow(main, main.Btn_Project_Profit, Function(x) If(TypeOf x Is frm_Money_Total_Project, DirectCast(x, frm_Money_Total_Project).DataGridView1, Nothing), "PJ" & tag)
+        Assert.Equal({"850,000.00", "1,000,000.00", "150,000.00", "15.00 %"}, {r(9), r(13), r(15), r(16)})
     End Sub
 End Class

@@ -77,8 +77,31 @@ Public Class ForemanTests
         Ui.Post(Sub() mr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Assert.Equal("Pages: 1", ClosePreview())
         Dim id = Behind.Scalar("select mr_id from tbl_MR_Header where h_id=@p0", "H" & k)
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0 and quantity=3", id)))
     End Sub
+
+    <Fact>
+    Public Sub House_status_is_changed_from_the_dashboard()
+        Dim k = MakeHouse()
+        Dim dash = OpenHouse(k)
+        Ui.Post(Sub() dash.Btn_Open3_Edit_Status.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Home_Edit_Pic)()
+        Ui.Run(Sub() f.Txt_H_Status.Text = "สร้างเสร็จ")
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("เปลี่ยนสถานะ สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("สร้างเสร็จ", Behind.Scalar("select H_Status from TB_Home where H_ID=@p0", "H" & k))
+    End Sub
+
+    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
+    Private Shared Function ClosePreview() As String
+        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Return Ui.Run(Function()
+                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
+                          p.Close()
+                          Return info
+                      End Function)
+    End Function
 End Class

@@ -116,4 +116,42 @@ Public Class HrTests
         Ui.Run(Sub() f.Close())
         Assert.Equal(cat, CStr(Behind.Scalar("select c.category_name from TB_Emproyee e join TB_Emproyee_Category c on c.category_id = e.category_id where e.EM_ID = @p0", id)))
     End Sub
+
+    <Fact>
+    Public Sub Pay_slip_is_issued_for_an_employee_and_previewed()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายบัญชี" & tag)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "ES" & tag, "พนักงาน" & tag, catId)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Book_Loca, Book_Status, Activate7) values (@p0, @p1, @p2, @p3, '1')", "B" & tag, "บัญชี" & tag, "สาขา1", "เปิดใช้")
+        ClickItem(main.btn_salary_bil)
+        Dim bil = Ui.WaitFor(Of frm_em_salary_bil)()
+        Ui.Post(Sub() bil.Btn_ad_bil.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_em_salary_slip_ad)()
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.Equal("กรุณาเลือรายชื่อพนักงาน !", Ui.AnswerMessage())
+        Ui.Post(Sub() f.txt_Name_Last.PerformClick(f.txt_Name_Last.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Of frm_em_select)()
+        Ui.Run(Sub()
+                   pick.Txt_Search.Text = tag
+                   pick.Btn_Search.PerformClick()
+                   Dim col = pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick.DataGridView1, {New DataGridViewCellEventArgs(col, 0)})
+               End Sub)
+        Ui.Run(Sub()
+                   If f.DataGridView1.Rows.Count = 0 Then f.Gridview1_adnew_rows()
+                   f.DataGridView1.Rows(0).Cells(3).Value = "เงินเดือน"
+                   f.DataGridView1.Rows(0).Cells(4).Value = "15000"
+                   f.Datagridview_Sum_Price()
+                   f.Combo_Book_Name.Focus()
+                   f.Combo_Book_Name.SelectedItem = "บัญชี" & tag & " สาขา1"
+               End Sub)
+        Assert.Equal("15,000.00", Ui.Run(Function() f.Txt_total_income.Text))
+        Dim slip = Ui.Run(Function() f.Txt_slip_id.Text)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("ES" & tag, CStr(Behind.Scalar("select Em_id from TB_Emproyee_salary_bil where bil_id = @p0", slip)))
+    End Sub
 End Class

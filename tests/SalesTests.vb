@@ -69,6 +69,7 @@ Public Class SalesTests
                 Assert.Contains("เบอร์โทรซ้ำ", Ui.AnswerMessage())
             End If
             Ui.Run(Sub() ad.Close())
+            Do While Ui.Run(Function() ad.Visible) : Threading.Thread.Sleep(100) : Loop
         Next
         Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id='7'", "09" & tag, "พื้นที่ " & tag))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested where IR_Contact=@p0", "09" & tag)))
@@ -197,5 +198,27 @@ Public Class SalesTests
         Assert.Single(cells)
         Assert.Equal({"4.00", "2"}, {cells(0)(3), cells(0)(4)})
         Assert.Contains("50.00 %", cells(0))
+    End Sub
+
+    <Fact>
+    Public Sub Daily_follow_up_count_is_checked_against_its_target()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim uid = CInt(Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()", "fd" & tag, Behind.ShopID, "ตาม" & tag, "วัน", "ฝ่ายขาย"))
+        Dim rid = CInt(Behind.Scalar("insert into TB_Home_Interested (IR_Date, IR_Nic_Name, IR_Contact, IR_user_id) values (@p0, @p1, @p2, @p3); select SCOPE_IDENTITY()", Today, "ลูก" & tag, "07" & tag, CStr(uid)))
+        For Each st In {"โทร", "นัดดูบ้าน"}
+            Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID, Follo_Date, Follo_Detail, Follo_Status) values (@p0, @p1, @p2, @p3)", CStr(rid), Today, "คุย", st)
+        Next
+        Behind.Scalar("update TB_Grand_Default_target set target_value=4 where target_id=@p0", "ติดตามผู้สนใจ")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_kpi_sale)
+        Ui.Run(Sub() main.btn_check_count_follo.PerformClick())
+        Dim day = Ui.WaitFor(Of frm_Kpi_count_follo_day)()
+        Ui.Run(Sub() day.Btn_Search.PerformClick())
+        Dim row = Ui.Run(Function()
+                             Dim i = day.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "ตาม" & tag & " วัน").Index
+                             Return {CStr(day.DataGridView1.Rows(i).Cells(4).Value), CStr(day.DataGridView1.Rows(i).Cells(5).Value)}
+                         End Function)
+        Assert.Equal({"2", "50.00 %"}, row)
     End Sub
 End Class

@@ -112,6 +112,8 @@ Public Class SettingsTests
         Open(main.group_menu_config, main.Btn_ProgramSetting)
         Dim f = Ui.WaitFor(Of frm_program_config)()
         Ui.Run(Sub()
+                   f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+                   f.ToggleSwitch1.IsOn = True
                    f.Combo_SizeImage.Text = "800 x 600"
                    f.Numeric_MaximumImage_inspection.Value = 7
                End Sub)
@@ -125,12 +127,17 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub Help_topic_row_is_added_and_saved()
+        Behind.Scalar("insert into tbl_help_menu (menu_category, menu_title) values (@p0, @p1)", "การขาย", "เริ่มต้น")
         Open(main.group_menu_help, main.btn_open_help_menu)
         Dim f = Ui.WaitFor(Of frm_help_menu)()
         Dim title = "วิธีออกบิล " & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim opening = GetType(ToolStripDropDown).GetMethod("OnOpening", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' A click on a row's "..." cell opens the row menu (add a row on a saved row, save on a new one).
+        Dim clickMenuCell = Sub(row As Integer)
+                                Dim g = f.DataGridView1
+                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                            End Sub
         Ui.Run(Sub()
-                   opening.Invoke(f.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
+                   clickMenuCell(0)
                    f.btn_ad.PerformClick()
                    Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
                    r.Cells(3).Value = "การขาย"
@@ -138,7 +145,7 @@ Public Class SettingsTests
                    r.Cells(5).Value = title
                    r.Cells(11).Value = "https://example.org/v"
                    f.DataGridView1.CurrentCell = r.Cells(3)
-                   opening.Invoke(f.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
+                   clickMenuCell(r.Index)
                End Sub)
         Ui.Post(Sub() f.btn_ad.PerformClick())
         Ui.AnswerMessage("Yes")

@@ -2350,8 +2350,8 @@ CREATE TABLE [dbo].[TB_Grand_Default_target] (
     [target_value] decimal(18,2) NULL
 );
 GO
--- The target rows that TB_Reservation and TB_Purchase_agreement name by their kpi_target_id defaults.
-INSERT INTO [dbo].[TB_Grand_Default_target] (target_id, target_detail, target_value) VALUES (N'เปิดใบจอง', N'เปิดใบจอง', 0), (N'เปิดใบสัญญา', N'เปิดใบสัญญา', 0);
+-- The target rows the code names: the kpi_target_id defaults of TB_Reservation and TB_Purchase_agreement, and the daily follow-up target.
+INSERT INTO [dbo].[TB_Grand_Default_target] (target_id, target_detail, target_value) VALUES (N'เปิดใบจอง', N'เปิดใบจอง', 0), (N'เปิดใบสัญญา', N'เปิดใบสัญญา', 0), (N'ติดตามผู้สนใจ', N'ติดตามผู้สนใจ', 0);
 GO
 
 
