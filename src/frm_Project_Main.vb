@@ -502,7 +502,7 @@ Public Class frm_Project_Main
         With frm_Home_inspection
             Sql = String.Format("select Th.* , Tpj.PJ_Name from TB_Home Th INNER JOIN TB_Project Tpj ON Th.PJ_ID=Tpj.PJ_ID Where Th.H_ID='" & Replace(Btn_H_ID, "'", "''") & "'")
             Dim DtW As DataTable = cmd_excuteTeDataTable()
-
+            .Clear_textbox()
             .Lbl_Home_ID.Text = DtW.Rows(0)("H_ID").ToString
             .txt_HomeName.Text = DtW.Rows(0)("H_Name").ToString & "  " & DtW.Rows(0)("H_Detail").ToString
             ' Address parts are joined with single spaces, so blank parts leave double spaces.
@@ -513,7 +513,6 @@ Public Class frm_Project_Main
             If Not frm_Home_inspection_List.Visible Then
                 frm_main.Open_frm_Home_inspection_List()
             End If
-            .Clear_textbox()
             .ShowDialog()
         End With
 

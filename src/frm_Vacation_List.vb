@@ -322,6 +322,7 @@ Public Class frm_Vacation_List
 
 
                 .txt_Remark.Text = dt.Rows(0)("V_Remark").ToString
+                .Rows_id = Rows_id
 
                 .Btn_Save.Text = "แก้ไขข้อมูล"
                 .Btn_Save.ForeColor = Color.Red

@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors
 Public Class frm_Vacation_ad
     Dim Foman_id As String
     Dim Em_id As String
-    Dim Rows_id As String
+    Friend Rows_id As String
     Dim Detail As String
     Dim Old_Vacation_date_end As Date
     Dim qty_day As Integer
@@ -377,7 +377,7 @@ Public Class frm_Vacation_ad
         With frm_Repot_Print_Preview
 
             Cursor.Current = Cursors.WaitCursor
-            M_cd.Sql = "select  T2.V_em_name,T1.Division,T1.Supervisor_name,T2.V_detail,T2.V_Remark,T2.V_Status,T2.V_Type,T2.V_Vacation_date, Format(T2.V_Vacation_date,'dd MMMM yyyy','TH')as V_Vacation_dateTH, Format(T2.V_Vacation_date_end,'dd MMMM yyyy','TH')as V_Vacation_date_endTH, DATEDIFF(day, V_Vacation_date, V_Vacation_date_end)+1 AS DateDiff_qty , T3.Shop_Name,T3.Shop_Address,T3.Shop_Address2,T3.Shop_Phone,T3.Pic from tb_User_Account T1 inner join TB_Work_Vacation T2 ON (T1.FirstName+' '+T1.LastName)=t2.V_em_name inner join tb_Shop T3 ON T1.Shop_ID=T3.Shop_ID Where FORMAT(V_Vacation_date_end,'yyyy-MM-dd','EN') ='" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.V_em_name='" & Replace(ComboBox_Em_name.Text, "'", "''") & "'"
+            M_cd.Sql = "select  T2.V_em_name,T1.Division,T1.Supervisor_name,T2.V_supervisor_name,T2.V_detail,T2.V_Remark,T2.V_Status,T2.V_Type,T2.V_Vacation_date, Format(T2.V_Vacation_date,'dd MMMM yyyy','TH')as V_Vacation_dateTH, Format(T2.V_Vacation_date_end,'dd MMMM yyyy','TH')as V_Vacation_date_endTH, DATEDIFF(day, V_Vacation_date, V_Vacation_date_end)+1 AS DateDiff_qty , T3.Shop_Name,T3.Shop_Address,T3.Shop_Address2,T3.Shop_Phone,T3.Pic from tb_User_Account T1 inner join TB_Work_Vacation T2 ON (T1.FirstName+' '+T1.LastName)=t2.V_em_name inner join tb_Shop T3 ON T1.Shop_ID=T3.Shop_ID Where FORMAT(V_Vacation_date_end,'yyyy-MM-dd','EN') ='" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.V_em_name='" & Replace(ComboBox_Em_name.Text, "'", "''") & "'"
             Dim Report As New Print_Preview_Vacationt_List
             '====== กำหนด Report เรียกขึ้นมา =======
             Dim SQLDS As New Telerik.Reporting.SqlDataSource()

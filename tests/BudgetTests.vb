@@ -6,6 +6,7 @@ Public Class BudgetTests
     Private ReadOnly main As Frm_main
 
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
         main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_budget.Expanded = True)
     End Sub

@@ -1,6 +1,7 @@
 <Collection("App")>
 Public Class FinanceTests
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
     End Sub
 
     ''' <summary>Opens the element's groups, clicks it in Frm_main's menu and waits for its screen.</summary>

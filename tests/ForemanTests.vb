@@ -3,6 +3,7 @@ Imports ElvoVio._0._0
 <Collection("App")>
 Public Class ForemanTests
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
     End Sub
 
     ''' <summary>A project the admin may see, one house under it with a budget of two materials.</summary>
@@ -93,6 +94,197 @@ Public Class ForemanTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("เปลี่ยนสถานะ สำเร็จ", Ui.AnswerMessage())
         Assert.Equal("สร้างเสร็จ", Behind.Scalar("select H_Status from TB_Home where H_ID=@p0", "H" & k))
+    End Sub
+
+    <Fact>
+    Public Sub Requisition_lines_are_listed_and_the_MR_prints()
+        Dim k = MakeHouse()
+        Dim id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p3, 'a', 'b', @p4); select SCOPE_IDENTITY()", "MR" & k, Today, "PJ" & k, "H" & k, "อนุมัติ")
+        For Each p In {"A", "B"}
+            Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_forman.Expanded = True
+                   main.btn_open_materail_mr.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, main.btn_mr_detail)
+        Dim list = Ui.WaitFor(Of frm_MR_prd_list)()
+        Dim lines = Ui.Run(Function()
+                               list.txt_Search.Text = "MR" & k
+                               list.Btn_Search.PerformClick()
+                               Return list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) CStr(r.Cells(7).Value) <> "")
+                           End Function)
+        Assert.Equal(2, lines)
+        Ui.Run(Sub()
+                   Dim col = list.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "...").Index
+                   Dim row = list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing).Index
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(col, row)})
+               End Sub)
+        Ui.Post(Sub() list.btn_print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+    End Sub
+
+
+    <Fact>
+    Public Sub Requisition_is_approved_from_the_MR_list()
+        Dim k = MakeHouse()
+        Dim id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, approved_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p1, @p3, @p4, 'a', @p5, @p6); select SCOPE_IDENTITY()", "MR" & k, Today, Today.AddDays(2), "PJ" & k, "H" & k, "หัวหน้า ช่าง", "รออนุมัติ")
+        For Each p In {"A", "B"}
+            Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_forman.Expanded = True
+                   main.btn_open_materail_mr.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, main.btn_mr_bil)
+        Dim list = Ui.WaitFor(Of frm_MR_bill_list)()
+        Ui.Run(Sub()
+                   Dim row = list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing AndAlso CType(r.Tag, Tuple(Of String, String, String)).Item1 = CStr(CInt(id))).Index
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(0, row)})
+               End Sub)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim mr = Ui.WaitFor(Of frm_MR_Create_bill)()
+        Ui.Run(Sub() mr.combo_Status.Text = "อนุมัติ")
+        Ui.Post(Sub() mr.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("อนุมัติ", Behind.Scalar("select mr_status from tbl_MR_Header where mr_id=@p0", id))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub House_picture_is_stored_from_the_dashboard()
+        Dim k = MakeHouse()
+        Dim dash = OpenHouse(k)
+        Ui.Post(Sub() dash.Btn_Edit_Pic.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Home_Edit_Pic)()
+        Ui.Run(Sub()
+                   f.PictureBox1.Image = New Drawing.Bitmap(40, 30)
+                   f.Check_Open_Btn_Pic()
+               End Sub)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Dim pic = CType(Behind.Scalar("select H_Pic from TB_Home where H_ID=@p0", "H" & k), Byte())
+        Assert.Equal(100, Drawing.Image.FromStream(New IO.MemoryStream(pic)).Width)
+    End Sub
+
+    <Fact>
+    Public Sub Inspection_from_the_dashboard_is_saved_and_printed()
+        Dim k = MakeHouse()
+        Dim dash = OpenHouse(k)
+        Ui.Post(Sub() dash.btn_Home_inspection.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Home_inspection)()
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุจุดที่ตรวจสอบ !", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   f.Combo_checklist_name.Text = "ระบบน้ำ"
+                   f.Combo_inspector_name.Text = "หัวหน้า ช่าง"
+                   f.Combo_checklist_status.Text = "รอแก้ไข"
+                   f.txt_owner_name.Text = "เจ้าของ " & k
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("รอแก้ไข", Behind.Scalar("select checklist_status from TB_Home_inspection where H_ID=@p0 and owner_name=@p1", "H" & k, "เจ้าของ " & k))
+    End Sub
+
+    <Fact>
+    Public Sub Line_post_without_a_network_takes_the_codes_own_message()
+        Dim k = MakeHouse()
+        Behind.Scalar("insert into TB_Home_inspection (inspection_id, H_ID, owner_name, inspector_name, inspection_date, appointment_date, checklist_name, checklist_status, line_post) values (@p0, @p1, 'o', @p2, @p3, @p4, 'ระบบไฟฟ้า', 'รอแก้ไข', 0)", "IS-" & k, "H" & k, "หัวหน้า ช่าง", Today, Today.AddDays(1))
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_forman.Expanded = True)
+        Ui.ClickElement(main, main.btn_home_inspection)
+        Dim list = Ui.WaitFor(Of frm_Home_inspection_List)()
+        Ui.Post(Sub() list.btn_Line_Post.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_inspection_LinePost)()
+        Ui.Run(Sub()
+                   f.DateTimePicker1.Value = Today
+                   f.DateTimePicker2.Value = Today
+                   f.Btn_Search.PerformClick()
+                   f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = "IS-" & k).Cells(11).Value = True
+               End Sub)
+        Ui.Post(Sub() f.Btn_Line_Post.PerformClick())
+        Assert.Equal("กรุณาเชื่อต่ออินเทอร์เน็ต !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(0, CInt(Behind.Scalar("select line_post from TB_Home_inspection where inspection_id=@p0", "IS-" & k)))
+    End Sub
+
+    ''' <summary>Clicks the row of a DevExpress grid whose cells hold the value, as a mouse click does.</summary>
+    Private Shared Sub ClickGridRow(grid As Control, value As String)
+        Dim g = Ui.AllControls(grid).OfType(Of DataGridView)().First()
+        Dim row = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.Value) = value)).Index
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+    End Sub
+
+    <Fact>
+    Public Sub Project_phase_is_planned_and_the_Gantt_prints()
+        Dim k = MakeHouse()
+        Behind.Scalar("update TB_Project set PJ_Date_Start=@p1, PJ_Date_End=@p2, PJ_Status=@p3, PJ_Category='บ้าน' where PJ_ID=@p0", "PJ" & k, Today.AddDays(-1), Today.AddDays(30), "รอดำเนินการ")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_forman.Expanded = True)
+        Ui.ClickElement(main, main.btn_plan_project)
+        Dim f = Ui.WaitFor(Of frm_plan_project_gantt_chart)()
+        Ui.Run(Sub()
+                   f.SearchControl1.Text = "โครงการ " & k
+                   f.getdata_GridControl1()
+               End Sub)
+        Ui.Run(Sub() ClickGridRow(f.GridControl1, "โครงการ " & k))
+        Ui.Post(Sub() f.Btn_ad_phase.PerformClick())
+        Dim ph = Ui.WaitFor(Of frm_plan_phase_ad)()
+        Ui.Run(Sub()
+                   ph.Txt_phase_name.Text = "งานฐานราก " & k
+                   ph.DateTimePicker1_Start.Value = Today
+                   ph.DateTimePicker2_End.Value = Today.AddDays(5)
+                   ph.Txt_Amont_Day.Text = "5"
+               End Sub)
+        Ui.Post(Sub() ph.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลแผนดำเนินการสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() ph.Close())
+        Closed(ph)
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_plan_project_phase where project_id=@p0 and phase_name=@p1", "PJ" & k, "งานฐานราก " & k)))
+        Ui.Post(Sub() f.Btn_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+    End Sub
+
+    <Fact>
+    Public Sub House_task_is_planned_and_the_Gantt_prints()
+        Dim k = MakeHouse()
+        Behind.Scalar("update TB_Home set H_Date_Start=@p1, H_Date_End=@p2, H_Status_plan=@p3 where H_ID=@p0", "H" & k, Today.AddDays(-1), Today.AddDays(30), "รอดำเนินการ")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_forman.Expanded = True)
+        Ui.ClickElement(main, main.btn_plan_home)
+        Dim f = Ui.WaitFor(Of frm_plan_home_gantt_chart)()
+        Ui.Run(Sub()
+                   f.SearchControl1.Text = "บ้าน " & k
+                   f.getdata_GridControl1()
+               End Sub)
+        Ui.Run(Sub() ClickGridRow(f.GridControl1, "บ้าน " & k))
+        Ui.Post(Sub() f.Btn_ad_task.PerformClick())
+        Dim t = Ui.WaitFor(Of frm_plan_task_ad)()
+        Ui.Post(Sub() t.Btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุแผนดำเนินการ !", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   t.Txt_task_name.Text = "เทพื้น " & k
+                   t.DateTimePicker1_Start.Value = Today
+                   t.DateTimePicker2_End.Value = Today.AddDays(3)
+                   t.Txt_Amont_Day.Text = "3"
+               End Sub)
+        Ui.Post(Sub() t.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลแผนดำเนินการสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() t.Close())
+        Closed(t)
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_plan_home_task where home_id=@p0 and task_name=@p1", "H" & k, "เทพื้น " & k)))
+        Ui.Post(Sub() f.Btn_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
     End Sub
 
     ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>

@@ -3,6 +3,7 @@ Public Class HrTests
     Private ReadOnly main As Frm_main
 
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
         main = Behind.OpenMain()
     End Sub
 
@@ -76,6 +77,9 @@ Public Class HrTests
     ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
     Private Shared Function ClosePreview() As String
         Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Threading.Thread.Sleep(1500) : Ui.Run(Sub()
+                                                 Dim b As New Bitmap(p.Width, p.Height) : p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height)) : b.Save("/tmp/hr3_prev_" & Guid.NewGuid().ToString("N").Substring(0, 4) & ".png")
+                                             End Sub)
         Return Ui.Run(Function()
                           Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
                           p.Close()
@@ -153,5 +157,223 @@ Public Class HrTests
         Assert.Equal("Pages: 1", ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal("ES" & tag, CStr(Behind.Scalar("select Em_id from TB_Emproyee_salary_bil where bil_id = @p0", slip)))
+    End Sub
+
+    Private Shared Sub CellClick(g As DataGridView, col As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    <Fact>
+    Public Sub Duty_is_assigned_to_an_employee_and_previewed()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายขาย" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id, Em_status) values (@p0, @p1, @p2, 'ทำงาน')", "ER" & tag, "พนักงาน" & tag, catId)
+        Dim rid = Behind.Scalar("insert into TB_Emproyee_Responsi (Division, Detail) values (@p0, @p1); select SCOPE_IDENTITY()", cat, "ดูแลลูกค้า" & tag)
+        ClickItem(main.btn_Responsibility_em)
+        Dim f = Ui.WaitFor(Of frm_em_Responsibility)()
+        Ui.Run(Sub()
+                   f.Txt_Search.Text = tag
+                   f.Btn_Search.PerformClick()
+                   CellClick(f.DataGridView1, 5, 0)
+               End Sub)
+        ClickItem(f.btn_ad_Responsi_id)
+        Dim pick = Ui.WaitFor(Of frm_Responsibility_select)()
+        Ui.Post(Sub() pick.Btn_save.PerformClick())
+        Assert.Equal("กรุณาเช็คเลือกรายการ !", Ui.AnswerMessage())
+        Ui.Run(Sub() pick.DataGridView1.Rows(0).Cells(4).Value = True)
+        Ui.Post(Sub() pick.Btn_save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("ดูแลลูกค้า" & tag, Ui.Run(Function() CStr(f.DataGridView2.Rows(0).Cells(3).Value)))
+        ClickItem(f.btn_print_respn)
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(CInt(rid), CInt(Behind.Scalar("select Responsi_id from TB_Emproyee_Responsi_s where em_id = @p0", "ER" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Compensation_is_assigned_to_an_employee_and_previewed()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายผลิต" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "EC" & tag, "พนักงาน" & tag, catId)
+        Behind.Scalar("insert into TB_Emproyee_compensation (Division, Detail) values (@p0, @p1), (@p0, @p2)", cat, "ค่าเดินทาง" & tag, "ค่าอาหาร" & tag)
+        ClickItem(main.btn_compensation_em)
+        Dim list = Ui.WaitFor(Of frm_compensa_emproyee_list)()
+        Ui.Run(Sub()
+                   list.Txt_Search.Text = tag
+                   list.Btn_Search.PerformClick()
+                   CellClick(list.DataGridView1, 4, 0)
+               End Sub)
+        ClickItem(list.Btn_ad_com)
+        Dim f = Ui.WaitFor(Of frm_em_ad_compensation)()
+        ClickItem(f.Btn_ad_com)
+        Dim pick = Ui.WaitFor(Of frm_select_compensation)()
+        Ui.Run(Sub()
+                   For Each r As DataGridViewRow In pick.DataGridView1.Rows
+                       r.Cells(4).Value = If(r.Index = 0, "x", "700")
+                       r.Cells(5).Value = True
+                   Next
+               End Sub)
+        Ui.Post(Sub() pick.btn_Save.PerformClick())
+        Assert.Equal("กรุณระบุจำนวนเงินเป็นตัวเลข !", Ui.AnswerMessage())
+        Ui.Run(Sub() pick.DataGridView1.Rows(0).Cells(4).Value = "1500")
+        Ui.Post(Sub() pick.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("2,200.00", Ui.Run(Function() CStr(f.DataGridView1.Rows(2).Cells(5).Value)))
+        Ui.Run(Sub() f.Close())
+        ClickItem(list.Btn_print_com)
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(2200, CInt(Behind.Scalar("select sum(Amount) from TB_Emproyee_compensation_record where Em_ID = @p0", "EC" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Evaluation_criterion_is_saved_once_and_renamed()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายประเมิน" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "EQ" & tag, "พนักงาน" & tag, catId)
+        ClickItem(main.btn_ad_query_default)
+        Dim f = Ui.WaitFor(Of frm_em_query_default)()
+        Dim detail = "ตรงต่อเวลา" & tag
+        Ui.Run(Sub() f.Txt_QR_Detail.Text = detail)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุหมวดหมู่/ฝ่าย !", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   f.Combo_Division.SelectedItem = cat
+                   f.Txt_QR_Detail.Text = detail
+                   f.btn_Save.PerformClick()
+                   f.Txt_QR_Detail.Text = detail
+               End Sub)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.Equal("รายการนี้มีอยู่แล้ว !", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value) = detail).Index
+                   GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+               End Sub)
+        ClickItem(f.btn_edit_name)
+        Dim ed = Ui.WaitFor(Of frm_em_query_default_editName)()
+        Ui.Run(Sub() ed.txt_Name_New.Text = "ขยัน" & tag)
+        Ui.Post(Sub() ed.Btn_Save_Edit.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(cat, CStr(Behind.Scalar("select QR_Group from TB_Emproyee_Query_default where QR_Detail = @p0", "ขยัน" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Employee_is_scored_only_with_a_login_and_the_sheet_previewed()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายคะแนน" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2), (@p3, @p4, @p2)", "EN" & tag, "ไร้ยูสเซอร์" & tag, catId, "EU" & tag, "มียูสเซอร์" & tag)
+        Dim uid = Behind.Scalar("insert into tb_User_Account (Username, EM_ID, Shop_ID) values (@p0, @p1, 'S01'); select SCOPE_IDENTITY()", "u" & tag, "EU" & tag)
+        Behind.Scalar("insert into TB_Emproyee_Category_access (category_id, user_id, can_view_all) values (@p0, @p1, 1), (@p0, @p2, 0)", catId, CInt(M_permiss.Login_userid), uid)
+        Behind.Scalar("insert into TB_Emproyee_Query_default (QR_Group, QR_Detail, Row_Order) values (@p0, @p1, 1), (@p0, @p2, 2)", cat, "ตรงเวลา" & tag, "ขยัน" & tag)
+        ClickItem(main.btn_query_bill_em)
+        Dim list = Ui.WaitFor(Of frm_em_query_bil)()
+        Ui.Post(Sub() list.Btn_ad_score_em.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Emproyee_ad_score)()
+        For Each who In {"ไร้ยูสเซอร์", "มียูสเซอร์"}
+            Ui.Post(Sub() f.txt_Name_Last.PerformClick(f.txt_Name_Last.Properties.Buttons(0)))
+            Dim pick = Ui.WaitFor(Of frm_em_select)()
+            Ui.Post(Sub()
+                        pick.Txt_Search.Text = who & tag
+                        pick.Btn_Search.PerformClick()
+                        CellClick(pick.DataGridView1, pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index, 0)
+                    End Sub)
+            If who = "ไร้ยูสเซอร์" Then
+                Assert.Equal("รายชื่อนี้ยังไม่มีการสร้างยูเชอร์สำหรับล็อกอินเข้าระบบ ไม่สามารถให้คะแนนได้ !", Ui.AnswerMessage())
+                Ui.Run(Sub() pick.Close())
+                While Ui.Run(Function() pick.Visible) : Threading.Thread.Sleep(100) : End While
+            End If
+        Next
+        Dim bill = Ui.Run(Function()
+                              f.DataGridView1.Rows(0).Cells(7).Value = True
+                              f.DataGridView1.Rows(1).Cells(5).Value = True
+                              Return f.Txt_Bil_QR_ID.Text
+                          End Function)
+        Ui.Post(Sub() f.Btn_ad_Query.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub()
+                   Dim row = list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = bill).Index
+                   CellClick(list.DataGridView1, 4, row)
+               End Sub)
+        ClickItem(list.btn_print_bill_score)
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("EU" & tag, CStr(Behind.Scalar("select QR_em_id from TB_Emproyee_Query_bil where QR_bill = @p0", bill)))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Emproyee_Query_sub where QR_bill = @p0", bill)))
+    End Sub
+
+    <Fact>
+    Public Sub Salary_income_and_deduction_items_are_set_for_an_employee()
+        Dim tag = Unique("")
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายเงินเดือน" & tag)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id, Em_status) values (@p0, @p1, @p2, 'ทำงาน')", "EF" & tag, "พนักงาน" & tag, catId)
+        ClickItem(main.btn_emproyee_list)
+        Dim list = Ui.WaitFor(Of frm_em_list)()
+        Ui.Run(Sub()
+                   list.Txt_Search.Text = tag
+                   list.Btn_Search.PerformClick()
+                   CellClick(list.DataGridView1, 5, 0)
+               End Sub)
+        ClickItem(list.Btn_salary_start)
+        Dim s = Ui.WaitFor(Of frm_em_salary_start)()
+        For Each item In {Tuple.Create(s.Btn_salary_1, "เงินเดือน", "15000"), Tuple.Create(s.Btn_salary_1, "ค่าตำแหน่ง", "2000"), Tuple.Create(s.Btn_salary_2, "ประกันสังคม", "750")}
+            ClickItem(item.Item1)
+            Dim f = Ui.WaitFor(Of frm_em_salary_start_ad)()
+            If item.Item2 = "เงินเดือน" Then
+                Ui.Post(Sub() f.btn_Save.PerformClick())
+                Assert.Equal("กรุณาระบุรายการ !", Ui.AnswerMessage())
+                Ui.Run(Sub()
+                           f.Txt_detail.Text = item.Item2
+                           f.Txt_M_money.Text = "abc"
+                       End Sub)
+                Ui.Post(Sub() f.btn_Save.PerformClick())
+                Assert.Equal("กรุณาระบุจำนวนเงินให้ถูกต้อง !", Ui.AnswerMessage())
+            End If
+            Ui.Run(Sub()
+                       f.Txt_detail.Text = item.Item2
+                       f.Txt_M_money.Text = item.Item3
+                   End Sub)
+            Ui.Post(Sub() f.btn_Save.PerformClick())
+            Ui.AnswerMessage("Yes")
+            Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+            Ui.Run(Sub() f.Close())
+            While Ui.Run(Function() f.Visible) : Threading.Thread.Sleep(100) : End While
+        Next
+        Assert.Equal("17,000", Ui.Run(Function() CStr(s.DataGridView1.Rows(2).Cells(4).Value)))
+        Assert.Equal("750.00", Ui.Run(Function() CStr(s.DataGridView2.Rows(0).Cells(4).Value)))
+        Ui.Run(Sub()
+                   s.Close()
+                   list.Close()
+               End Sub)
+        Assert.Equal(16250, CInt(Behind.Scalar("select sum(M_income) - sum(M_paid) from TB_Emproyee_salary_start where Em_id = @p0", "EF" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Payroll_details_are_listed_with_totals_and_previewed()
+        Dim tag = Unique("")
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายจ่าย" & tag)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "ED" & tag, "พนักงาน" & tag, catId)
+        Behind.Scalar("insert into TB_Emproyee_salary_bil (bil_id, Em_id, sr_date, sr_dateF_cycle, sr_dateT_cycle, sr_payment_date) values (@p0, @p1, @p2, @p2, @p2, @p2)", "SB" & tag, "ED" & tag, Date.Today)
+        Behind.Scalar("insert into TB_Emproyee_salary_sub (bil_id, Em_id, M_type, M_detail, M_income, M_paid) values (@p0, @p1, 'รายการเงินได้', 'เงินเดือน', 12000, 0), (@p0, @p1, 'รายการเงินหัก', 'ประกันสังคม', 0, 600)", "SB" & tag, "ED" & tag)
+        ClickItem(main.btn_salary_bil_detail)
+        Dim f = Ui.WaitFor(Of frm_em_salary_detail)()
+        Dim total = Ui.Run(Function()
+                               f.Txt_Search.Text = "พนักงาน" & tag
+                               f.Btn_Search.PerformClick()
+                               Dim last = f.DataGridView1.Rows(2)
+                               Return String.Join("|", last.Cells(10).Value, last.Cells(11).Value, last.Cells(12).Value)
+                           End Function)
+        Assert.Equal("12,000.00|600.00|11,400.00", total)
+        Ui.Post(Sub() f.Btn_Print.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() f.Close())
     End Sub
 End Class

@@ -1,6 +1,7 @@
 <Collection("App")>
 Public Class MainTests
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
     End Sub
 
     <Fact>

@@ -1,6 +1,7 @@
 <Collection("App")>
 Public Class SaleTransactionTests
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
     End Sub
 
     ''' <summary>A project the user may see, one house in it and a customer; returns the house id.</summary>

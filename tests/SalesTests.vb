@@ -3,6 +3,7 @@ Imports System.IO
 <Collection("App")>
 Public Class SalesTests
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
     End Sub
 
     <Fact>

@@ -45,6 +45,17 @@ Public Module Ui
         uiThread.Join(10000)
     End Sub
 
+    ''' <summary>Closes dialogs a failed test left open, so the next test starts from the main window.</summary>
+    Public Sub CloseDialogs()
+        If marshal Is Nothing Then Return
+        For attempt = 1 To 5
+            Dim left = Run(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).Reverse().ToList())
+            If left.Count = 0 Then Return
+            Post(Sub() left.ForEach(Sub(f) f.Close()))
+            Thread.Sleep(300)
+        Next
+    End Sub
+
     ''' <summary>Runs f on the UI thread and waits for it.</summary>
     Public Function Run(Of T)(f As Func(Of T)) As T
         Return DirectCast(marshal.Invoke(f), T)
