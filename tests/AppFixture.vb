@@ -45,7 +45,7 @@ Public Class AppFixture
 
     ''' <summary>The checkout above the test assembly, else the one ELVO_ROOT names.</summary>
     Private Shared Function RepoRoot() As String
-        For Each folder As String In {AppDomain.CurrentDomain.BaseDirectory, If(Environment.GetEnvironmentVariable("ELVO_ROOT"), "/")}
+        For Each folder As String In {Path.GetDirectoryName(GetType(AppFixture).Assembly.Location), If(Environment.GetEnvironmentVariable("ELVO_ROOT"), "/")}
             Dim d = New DirectoryInfo(folder)
             Do Until d Is Nothing OrElse Directory.Exists(Path.Combine(d.FullName, "stubs"))
                 d = d.Parent

@@ -3,7 +3,6 @@ Public Class HrTests
     Private ReadOnly main As Frm_main
 
     Public Sub New(app As AppFixture)
-        Ui.CloseDialogs()
         main = Behind.OpenMain()
     End Sub
 
@@ -77,9 +76,6 @@ Public Class HrTests
     ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
     Private Shared Function ClosePreview() As String
         Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Threading.Thread.Sleep(1500) : Ui.Run(Sub()
-                                                 Dim b As New Bitmap(p.Width, p.Height) : p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height)) : b.Save("/tmp/hr3_prev_" & Guid.NewGuid().ToString("N").Substring(0, 4) & ".png")
-                                             End Sub)
         Return Ui.Run(Function()
                           Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
                           p.Close()
@@ -288,7 +284,7 @@ Public Class HrTests
             If who = "ไร้ยูสเซอร์" Then
                 Assert.Equal("รายชื่อนี้ยังไม่มีการสร้างยูเชอร์สำหรับล็อกอินเข้าระบบ ไม่สามารถให้คะแนนได้ !", Ui.AnswerMessage())
                 Ui.Run(Sub() pick.Close())
-                While Ui.Run(Function() pick.Visible) : Threading.Thread.Sleep(100) : End While
+                While Ui.Run(Function() pick.Visible OrElse pick.Modal) : Threading.Thread.Sleep(100) : End While
             End If
         Next
         Dim bill = Ui.Run(Function()
@@ -345,7 +341,7 @@ Public Class HrTests
             Ui.AnswerMessage("Yes")
             Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
             Ui.Run(Sub() f.Close())
-            While Ui.Run(Function() f.Visible) : Threading.Thread.Sleep(100) : End While
+            While Ui.Run(Function() f.Visible OrElse f.Modal) : Threading.Thread.Sleep(100) : End While
         Next
         Assert.Equal("17,000", Ui.Run(Function() CStr(s.DataGridView1.Rows(2).Cells(4).Value)))
         Assert.Equal("750.00", Ui.Run(Function() CStr(s.DataGridView2.Rows(0).Cells(4).Value)))
