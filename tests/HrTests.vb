@@ -3,6 +3,7 @@ Public Class HrTests
     Private ReadOnly main As Frm_main
 
     Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
         main = Behind.OpenMain()
     End Sub
 
