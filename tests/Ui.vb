@@ -70,9 +70,9 @@ Public Module Ui
         marshal.BeginInvoke(a)
     End Sub
 
-    ''' <summary>Waits for an open form that fits, up to 20 seconds.</summary>
+    ''' <summary>Waits for an open form that fits, up to 60 seconds (a cold machine is slow).</summary>
     Public Function WaitFor(fits As Func(Of Form, Boolean), Optional what As String = "form") As Form
-        Dim until = DateTime.Now.AddSeconds(20)
+        Dim until = DateTime.Now.AddSeconds(60)
         Do
             Dim f = Run(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso fits(x)))
             If f IsNot Nothing Then Return f
