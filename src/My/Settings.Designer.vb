@@ -787,18 +787,6 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property Skin_Menu() As String
-            Get
-                Return CType(Me("Skin_Menu"),String)
-            End Get
-            Set
-                Me("Skin_Menu") = value
-            End Set
-        End Property
-        
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property Title_Bill_Receipe() As String
             Get
                 Return CType(Me("Title_Bill_Receipe"),String)
