@@ -25,7 +25,7 @@ Partial Public Class frm_insert_Mouney
                 ' received and 1200 paid gives 3800, shown as "3,800.00".
                 Dim Total_ALL_Monney = T_Monney_RCV - Total_Monney_Pay
 
-                Dim request As HttpWebRequest = WebRequest.Create("https://notify-api.line.me/api/notify")
+                Dim request As HttpWebRequest = WebRequest.Create(My.Settings.Line_Notify_Url)
                 Dim postData As String = String.Format("message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการบันทึกข้อมูล> " & Lbl_Type.Text _
                                                        & Environment.NewLine & " ชื่อบัญชี> " & Combo_BK_Name.Text & Environment.NewLine & _
                                                        "ยอดเงิน> " & Txt_Total_Monney.Text & " บาท " & Environment.NewLine & "ผู้รับเงิน> " & Combo_EM_RCV.Text & Environment.NewLine & _

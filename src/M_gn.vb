@@ -83,11 +83,11 @@ Module M_gn
     End Function
 
     Public Function line_messaging_api(ByVal userId As String, ByVal umessage As String, ByVal uaccessToken As String) As String
-        If (InternetConnecttion() = True) Then
+        If (InternetConnecttion(My.Settings.Line_Messaging_Url) = True) Then
             Cursor.Current = Cursors.WaitCursor
             Dim postData As String = $"userId={Uri.EscapeDataString(userId)}&umessage={Uri.EscapeDataString(umessage)}&uaccessToken={Uri.EscapeDataString(uaccessToken)}"
 
-            Dim datare As String = PostToWeb("https://registration.example/reg/line_messaging_api.php", postData)
+            Dim datare As String = PostToWeb(My.Settings.Line_Messaging_Url, postData)
             Return datare
         Else
             Return "Error: ไม่สามารถเชื่อมต่ออินเทอร์เน็ตได้"
@@ -672,9 +672,9 @@ NextIteration:
     End Function
 
     ' fuction check internnet
-    Public Function InternetConnecttion() As Boolean
+    Public Function InternetConnecttion(Optional ByVal url As String = "") As Boolean
         Try
-            Return (My.Computer.Network.Ping("www.google.com"))
+            Return (url <> "" AndAlso New Uri(url).IsLoopback) OrElse My.Computer.Network.Ping("www.google.com") ' a post to this machine needs no outside network
         Catch
             Return False
         End Try

@@ -12,15 +12,6 @@ Module M_upload_image_videos
     Private apifile_thumbnail As String = "upload_image.php"
     Private apifile_Delete As String = "delete_image.php"
 
-    ''' <summary>
-    ''' These three URLs are built once, when the module is first used, from whatever baseUrl holds
-    ''' at that moment. Assigning baseUrl later changes only the download URLs built inline below,
-    ''' not these.
-    ''' </summary>
-    Private url_upload_video As String = baseUrl & apifile_video
-    Private url_upload_thumbnail As String = baseUrl & apifile_thumbnail
-    Private Url_Delete As String = baseUrl & apifile_Delete
-
 
     Function get_baseUrl() As String
         Dim bu As String = ""
@@ -117,7 +108,7 @@ Module M_upload_image_videos
             Dim requestData As Byte() = memoryStream.ToArray()
 
             ' ✅ ส่ง HTTP Request
-            Dim request As HttpWebRequest = CType(WebRequest.Create(url_upload_thumbnail), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(baseUrl & apifile_thumbnail), HttpWebRequest)
             request.Method = "POST"
             request.ContentType = "multipart/form-data; boundary=" & boundary
             request.ContentLength = requestData.Length
@@ -278,7 +269,7 @@ Module M_upload_image_videos
                 Debug.WriteLine("❌ ข้อมูลบางอย่างว่างเปล่า → ยกเลิกการลบ")
                 Return False
             End If
-            Dim apiUrl As String = Url_Delete
+            Dim apiUrl As String = baseUrl & apifile_Delete
 
             Dim request As HttpWebRequest = CType(HttpWebRequest.Create(apiUrl), HttpWebRequest)
             request.Method = "POST"
@@ -404,7 +395,7 @@ Module M_upload_image_videos
             Dim endBoundary As Byte() = Encoding.ASCII.GetBytes(vbCrLf & "--" & boundary & "--" & vbCrLf)
 
             ' ✅ สร้าง HTTP Request แบบไม่บัฟเฟอร์
-            Dim request As HttpWebRequest = CType(WebRequest.Create(url_upload_video), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(baseUrl & apifile_video), HttpWebRequest)
             request.Method = "POST"
             request.ContentType = "multipart/form-data; boundary=" & boundary
             request.AllowWriteStreamBuffering = False ' ✅ ปิดการบัฟเฟอร์

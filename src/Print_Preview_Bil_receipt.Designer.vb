@@ -224,7 +224,7 @@ Partial Class Print_Preview_Bil_receipt
         Me.Total_Price_NextFooterTextBox.Style.Font.Bold = True
         Me.Total_Price_NextFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_Price_NextFooterTextBox.Format = "{0:N2}"
-        Me.Total_Price_NextFooterTextBox.Value = "= Fields.Total_Price_Next"
+        Me.Total_Price_NextFooterTextBox.Value = "= Fields.Bil_Tax_PriceSNext"
         '
         'lbl_Total_Price_NextFooterTextBox
         '
@@ -242,7 +242,7 @@ Partial Class Print_Preview_Bil_receipt
         Me.Total_VatFooterTextBox.Style.Font.Bold = True
         Me.Total_VatFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_VatFooterTextBox.Format = "{0:N2}"
-        Me.Total_VatFooterTextBox.Value = "= Fields.Total_Vat"
+        Me.Total_VatFooterTextBox.Value = "= Fields.Bil_Tax_Vat"
         '
         'lbl_Total_VatFooterTextBox
         '
@@ -260,7 +260,7 @@ Partial Class Print_Preview_Bil_receipt
         Me.Total_Price_Vat_NextFooterTextBox.Style.Font.Bold = True
         Me.Total_Price_Vat_NextFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_Price_Vat_NextFooterTextBox.Format = "{0:N2}"
-        Me.Total_Price_Vat_NextFooterTextBox.Value = "= Fields.Total_Price_Vat_Next"
+        Me.Total_Price_Vat_NextFooterTextBox.Value = "= Fields.Bil_Tax_PriceSNext_Vat"
         '
         'lbl_Total_Price_Vat_NextFooterTextBox
         '

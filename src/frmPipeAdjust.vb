@@ -727,7 +727,7 @@ Public Class frmPipeAdjust
         Dim locationDisplayName As String = GetLocationDisplayName(info.LocationID, warehouseName)
         ' The cell is replaced with a plain read-only text cell, so it can show a location name
         ' whatever the column type is.
-        row.Cells.RemoveAt(GridColumnIndex.Location) : row.Cells.Insert(GridColumnIndex.Location, New DataGridViewTextBoxCell())
+        row.Cells(GridColumnIndex.Location) = New DataGridViewTextBoxCell() : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(GridColumnIndex.Location + 1)
         row.Cells(GridColumnIndex.Location).ReadOnly = True
         row.Cells(GridColumnIndex.Location).Value = locationDisplayName
 

@@ -517,7 +517,7 @@ Public Class frmPipeReceiveList
     ''' </summary>
     Private Sub SetSummaryRowStyle(row As DataGridViewRow, caption As String, isGrandTotal As Boolean)
         row.Height = 24
-        row.Cells.RemoveAt(0) : row.Cells.Insert(0, New DataGridViewTextBoxCell())
+        row.Cells(0) = New DataGridViewTextBoxCell() : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(1)
 
         row.Cells(3).Value = caption
         row.Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight

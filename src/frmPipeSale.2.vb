@@ -279,7 +279,7 @@ Partial Public Class frmPipeSale
             locationCell.ValueMember = "location_id"
             locationCell.DisplayMember = "location_display"
             locationCell.DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton
-            row.Cells.RemoveAt(7) : row.Cells.Insert(7, locationCell)
+            row.Cells(7) = locationCell : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(8)
 
             row.Cells(7).Style.BackColor = Color.PaleGreen
             row.Cells(7).Style.ForeColor = DataGridView1.DefaultCellStyle.ForeColor
@@ -312,7 +312,7 @@ Partial Public Class frmPipeSale
 
         Dim locationCell As New DataGridViewTextBoxCell
         locationCell.Value = ""
-        row.Cells.RemoveAt(7) : row.Cells.Insert(7, locationCell)
+        row.Cells(7) = locationCell : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(8)
         row.Cells(7).Style.BackColor = Color.White
         row.Cells(7).Style.ForeColor = DataGridView1.DefaultCellStyle.ForeColor
         row.Cells(7).ToolTipText = ""
@@ -324,7 +324,7 @@ Partial Public Class frmPipeSale
         Dim toolTip As String = "สินค้านี้ยังไม่มีจำนวนคงเหลือในระบบ กรุณารับเข้าสินค้าก่อนจึงจะขาย/ออก IV ได้"
         Dim locationCell As New DataGridViewTextBoxCell
         locationCell.Value = "ไม่มีสต็อกคงเหลือ"
-        row.Cells.RemoveAt(7) : row.Cells.Insert(7, locationCell)
+        row.Cells(7) = locationCell : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(8)
         row.Cells(7).Style.BackColor = Color.MistyRose
         row.Cells(7).Style.ForeColor = Color.Red
         row.Cells(7).ToolTipText = toolTip

@@ -391,7 +391,7 @@ Partial Public Class frmPipeSale
 
         ' Puts a plain text cell in place of whatever cell type the column uses, so the loaded
         ' name shows as text. With no name but an ID, it shows e.g. "Location ID 12".
-        row.Cells.RemoveAt(GridColumnIndex.Location) : row.Cells.Insert(GridColumnIndex.Location, New DataGridViewTextBoxCell())
+        row.Cells(GridColumnIndex.Location) = New DataGridViewTextBoxCell() : If row.Cells.Count > row.DataGridView.ColumnCount Then row.Cells.RemoveAt(GridColumnIndex.Location + 1)
         row.Cells(GridColumnIndex.Location).Value = locationDisplay
     End Sub
 

@@ -130,7 +130,7 @@ Public Class frm_Bil_infrom_LinePost
                         ' NumericUpDown_day. With 5 chosen, rows 4 or 5 days out show as plain
                         ' black text.
                         If daysUntilAppointment < 0 Then
-                            .Rows(i).Cells(2) = CellPlaint
+                            .Rows(i).Cells(2) = CellPlaint : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(3)
                             .Rows(i).Cells(2).Style.ForeColor = Color.Gray
                         ElseIf daysUntilAppointment <= 3 Then
                             Dim LinkCell As New DataGridViewLinkCell()
@@ -138,10 +138,10 @@ Public Class frm_Bil_infrom_LinePost
                             LinkCell.LinkBehavior = LinkBehavior.NeverUnderline
                             LinkCell.LinkColor = Color.Blue
                             LinkCell.VisitedLinkColor = Color.Blue
-                            .Rows(i).Cells.RemoveAt(2) : .Rows(i).Cells.Insert(2, LinkCell)
+                            .Rows(i).Cells(2) = LinkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(3)
                             .Rows(i).Cells(2).Style.BackColor = Color.LightPink
                         Else
-                            .Rows(i).Cells(2) = CellPlaint
+                            .Rows(i).Cells(2) = CellPlaint : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(3)
                             .Rows(i).Cells(2).Style.ForeColor = Color.Black
                         End If
                     End If
@@ -220,7 +220,7 @@ Public Class frm_Bil_infrom_LinePost
                     Exit Sub
                 Else
                     ' The internet check runs only once at least one row is ticked.
-                    If InternetConnecttion() = False Then
+                    If InternetConnecttion(My.Settings.Line_Messaging_Url) = False Then
                         msg_confirm("กรุณาเชื่อต่ออินเทอร์เน็ต !", "แจ้งเตือน")
                         Exit Sub
                     End If

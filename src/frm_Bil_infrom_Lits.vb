@@ -186,7 +186,7 @@ Public Class frm_Bil_infrom_Lits
                         ' what a click on column 3 looks for to open the notify menu, so past and
                         ' later appointments cannot open it.
                         If daysUntilAppointment < 0 Then
-                            .Rows(r).Cells.RemoveAt(3) : .Rows(r).Cells.Insert(3, grayCell)
+                            .Rows(r).Cells(3) = grayCell : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(4)
                             .Rows(r).Cells(3).Style.ForeColor = Color.Gray
                         ElseIf daysUntilAppointment <= 3 Then
                             Dim linkCell As New DataGridViewLinkCell()
@@ -194,10 +194,10 @@ Public Class frm_Bil_infrom_Lits
                             linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                             linkCell.LinkColor = Color.Blue
                             linkCell.VisitedLinkColor = Color.Blue
-                            .Rows(r).Cells.RemoveAt(3) : .Rows(r).Cells.Insert(3, linkCell)
+                            .Rows(r).Cells(3) = linkCell : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(4)
                             .Rows(r).Cells(3).Style.BackColor = Color.LightPink
                         Else
-                            .Rows(r).Cells.RemoveAt(3) : .Rows(r).Cells.Insert(3, grayCell)
+                            .Rows(r).Cells(3) = grayCell : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(4)
                             .Rows(r).Cells(3).Style.ForeColor = Color.Black
                         End If
                     End If

@@ -406,7 +406,7 @@ Public Class frm_Bil_infrom_ad
     Friend Sub Line_Post_Messege()
         ' The check box is hidden on load, so this runs only if other code ticks it.
         If CheckEdit_Line_Post.Checked = True Then
-            If M_gn.InternetConnecttion = True Then
+            If M_gn.InternetConnecttion(My.Settings.Line_Notify_Url) = True Then
                 Cursor.Current = Cursors.WaitCursor
 
                 Dim cmd_User As SqlClient.SqlCommand = New_Command("select * from tb_User_Account Where Username=@Username")
@@ -442,7 +442,7 @@ Public Class frm_Bil_infrom_ad
                             Exit Sub
                         End If
 
-                        Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create("https://notify-api.line.me/api/notify")
+                        Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(My.Settings.Line_Notify_Url)
                         Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes("message=" & Message)
                         request.Method = "POST"
                         request.ContentType = "application/x-www-form-urlencoded"

@@ -250,6 +250,7 @@ Public Class frm_Dealer_List
             .Txt_Post_ID.Text = dt.Rows(0).Item("DL_Post_ID").ToString
             .Txt_Taxid.Text = dt.Rows(0).Item("DL_Taxid").ToString
             .Txt_Credit_Day.Text = dt.Rows(0).Item("DL_Credit").ToString
+            .Txt_Credit_Money.Text = dt.Rows(0).Item("DL_CreditM").ToString
             .Txt_Book_Name.Text = dt.Rows(0).Item("DL_BookName").ToString
             .Txt_Book_Number.Text = dt.Rows(0).Item("DL_BookNumber").ToString
             .Txt_Bank_Name.Text = dt.Rows(0).Item("DL_BankName").ToString

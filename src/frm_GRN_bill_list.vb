@@ -393,7 +393,7 @@ Public Class frm_GRN_bill_list
                             emptyCell.Value = ""
                             ' The button cell is swapped for a plain text cell, so subtotal and
                             ' total rows show no "..." button.
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, emptyCell)
+                            .Rows(i).Cells(0) = emptyCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
 
                             ''//รวม เดือน
                             .Rows(i).Cells(colIndexLabel).Value = "รวม " & DtSerch.Rows(i)("grn_dateTH").ToString()
@@ -407,7 +407,7 @@ Public Class frm_GRN_bill_list
 
                             ''//ป้องกัน สกรีนบนสุดสีขาว ด้านหน้าคอลัมนล์ ตอนเรียกมาใหม่
                             emptyCell.Value = ""
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, emptyCell)
+                            .Rows(i).Cells(0) = emptyCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
 
                             ''//รวมทั้งหมด
                             .Rows(i).Cells(colIndexLabel).Value = "รวมทั้งหมด "

@@ -346,7 +346,7 @@ Public Class frm_GRN_detail
                             cell.Value = ""
                             ' Column 0 is a button column. Swapping in a plain text cell gives
                             ' summary rows no button.
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, cell)
+                            .Rows(i).Cells(0) = cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(cellColSpan).Value = "รวม (" & dt.Rows(i)("division_name").ToString & ")"
                             .Rows(i).Cells(cellColSpan).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                             For j As Integer = 0 To .Columns.Count - 1
@@ -355,7 +355,7 @@ Public Class frm_GRN_detail
                         ElseIf dt.Rows(i)("Rows_order") = 3 Then
                             .Rows(i).Height = 24
                             cell.Value = ""
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, cell)
+                            .Rows(i).Cells(0) = cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(cellColSpan).Value = "รวมทั้งหมด "
                             .Rows(i).Cells(cellColSpan).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                             For j As Integer = 0 To .Columns.Count - 1

@@ -222,7 +222,7 @@ Public Class frm_GRN_select_bill_PO
                         ' DataGridViewButtonCell test in CellClick ignores it. Convert.ToString
                         ' turns a DBNull GRN number into an empty string.
                         If Not String.IsNullOrEmpty(Convert.ToString(dt.Rows(i)("GRN_number"))) OrElse dt.Rows(i).Item("po_status").ToString() = "รออนุมัติ" Then
-                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, New DataGridViewTextBoxCell())
+                            .Rows(i).Cells(9) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(10)
                             .Rows(i).Cells(9).Value = "ไม่สามารถเลือกได้"
                             .Rows(i).Cells(9).Style.ForeColor = Color.Gray
                             .Rows(i).Cells(9).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)

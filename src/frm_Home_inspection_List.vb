@@ -264,7 +264,7 @@ Public Class frm_Home_inspection_List
                             Cell_Black.Value = tb1.Rows(row)("appointment_date").ToString
                             If days < 0 Then
                                 ' วันที่ผ่านไปแล้ว
-                                .Rows(row).Cells(13) = Cell_Black
+                                .Rows(row).Cells(13) = Cell_Black : If .Rows(row).Cells.Count > .Rows(row).DataGridView.ColumnCount Then .Rows(row).Cells.RemoveAt(14)
                                 .Rows(row).Cells(13).Style.ForeColor = Color.Gray
                             ElseIf days <= 3 Then
                                 ' ตัวเลือกที่เหลือไม่เกิน 3 วัน ให้แสดงเป็นลิงค์สีฟ้า
@@ -273,11 +273,11 @@ Public Class frm_Home_inspection_List
                                 linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                                 linkCell.LinkColor = Color.Blue
                                 linkCell.VisitedLinkColor = Color.Blue
-                                .Rows(row).Cells.RemoveAt(13) : .Rows(row).Cells.Insert(13, linkCell)
+                                .Rows(row).Cells(13) = linkCell : If .Rows(row).Cells.Count > .Rows(row).DataGridView.ColumnCount Then .Rows(row).Cells.RemoveAt(14)
                                 .Rows(row).Cells(13).Style.BackColor = Color.LightPink
                             Else
                                 ' วันที่ยังเหลือมากกว่า 3 วัน
-                                .Rows(row).Cells(13) = Cell_Black
+                                .Rows(row).Cells(13) = Cell_Black : If .Rows(row).Cells.Count > .Rows(row).DataGridView.ColumnCount Then .Rows(row).Cells.RemoveAt(14)
                                 .Rows(row).Cells(13).Style.ForeColor = Color.Black
                             End If
                         End If

@@ -281,6 +281,7 @@ Public Class frm_Login
     End Function
 
     Private Function CreateUserAccountCommand(sql As String, username As String, password As String) As SqlCommand
+        M_cd.connect()
         Dim connection As SqlConnection = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
         Dim command As New SqlCommand(sql, connection)
         command.Parameters.Add("@username", SqlDbType.NVarChar).Value = username

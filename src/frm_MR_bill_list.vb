@@ -321,7 +321,7 @@ Public Class frm_MR_bill_list
                     .Rows(ix).Height = 24
                     ' The "..." button cell is swapped for a plain text cell, so total rows show
                     ' no button.
-                    .Rows(ix).Cells.RemoveAt(0) : .Rows(ix).Cells.Insert(0, New DataGridViewTextBoxCell)
+                    .Rows(ix).Cells(0) = New DataGridViewTextBoxCell : If .Rows(ix).Cells.Count > .Rows(ix).DataGridView.ColumnCount Then .Rows(ix).Cells.RemoveAt(1)
                     .Rows(ix).Cells(0).Value = ""
 
                     ' Right-aligns the "รวม ..." label in the bill-number column.
@@ -334,7 +334,7 @@ Public Class frm_MR_bill_list
 
                 ElseIf dt.Rows(ix)("Rows_order") = 3 Then
                     .Rows(ix).Height = 24
-                    .Rows(ix).Cells.RemoveAt(0) : .Rows(ix).Cells.Insert(0, New DataGridViewTextBoxCell)
+                    .Rows(ix).Cells(0) = New DataGridViewTextBoxCell : If .Rows(ix).Cells.Count > .Rows(ix).DataGridView.ColumnCount Then .Rows(ix).Cells.RemoveAt(1)
                     .Rows(ix).Cells(0).Value = ""
                     .Rows(ix).Cells(5).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     ' ลูปเพื่อเปลี่ยนสีของเซลล์ในแถว

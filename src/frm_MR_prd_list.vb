@@ -322,7 +322,7 @@ cte_po_number AS (
                     .Rows(i).Height = 24
                     ' Swapping in a text cell removes the "..." button from total rows. A button
                     ' cell would show the column text because UseColumnTextForButtonValue is on.
-                    .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, New DataGridViewTextBoxCell())
+                    .Rows(i).Cells(0) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                     .Rows(i).Cells(0).Value = ""
                     .Rows(i).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     For j As Integer = 0 To .Columns.Count - 1
@@ -330,7 +330,7 @@ cte_po_number AS (
                     Next
                 ElseIf dt.Rows(i)("Rows_order") = 3 Then
                     .Rows(i).Height = 24
-                    .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, New DataGridViewTextBoxCell())
+                    .Rows(i).Cells(0) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                     .Rows(i).Cells(0).Value = ""
                     .Rows(i).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     For j As Integer = 0 To .Columns.Count - 1

@@ -374,7 +374,7 @@ Public Class frm_Make_an_appointment
             Dim Msg_date_end As String = Car_Regis + Environment.NewLine + Msg_de + Msg_ty
 
             Dim message = String.Format("message=" & Shop_Name & Environment.NewLine & Msg_date_end)
-            Dim request = DirectCast(WebRequest.Create("https://notify-api.line.me/api/notify"), HttpWebRequest)
+            Dim request = DirectCast(WebRequest.Create(My.Settings.Line_Notify_Url), HttpWebRequest)
             Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes(message)
             request.Method = "POST"
             request.ContentType = "application/x-www-form-urlencoded"

@@ -184,6 +184,7 @@ Partial Public Class frm_New_Recive_Prd
 
     Private Sub Insert_into_tb_Recive()
         Cursor.Current = Cursors.WaitCursor
+        connect()
 
         Dim C_Total_Cos As Double = Sum_Column_Currency(ListView1, 7)
         Sql = "insert into tb_Recive values(@Rcv_Date,@FT_Date,@Rcv_ID,@DL_ID,@DL_Name,@Rcv_Qty,@Rcv_Total_Cos,@Rcv_Status,@Rcv_OrderID,@Rcv_DL_inv_ID,@Shop_ID,@Discount,@Ex_Vat,@C_Vat,@RCV_Remark)"

@@ -363,7 +363,7 @@ Public Class frm_PO_bill_cash
                             ' UseColumnTextForButtonValue. A plain text cell replaces the button
                             ' so summary rows have nothing to click. A new cell is made each
                             ' iteration because a cell can belong to only one row.
-                            cellUns.Value = "" : .Rows(i).Cells(0) = cellUns
+                            cellUns.Value = "" : .Rows(i).Cells(0) = cellUns : If .Rows(i).Cells.Count > .Columns.Count Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(6).Value = "รวม " & dt1.Rows(i)("po_dateTH").ToString
                             .Rows(i).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                             For j As Integer = 0 To .Columns.Count - 1
@@ -371,7 +371,7 @@ Public Class frm_PO_bill_cash
                             Next
                         ElseIf dt1.Rows(i)("Rows_order") = 3 Then
                             .Rows(i).Height = 24
-                            cellUns.Value = "" : .Rows(i).Cells(0) = cellUns
+                            cellUns.Value = "" : .Rows(i).Cells(0) = cellUns : If .Rows(i).Cells.Count > .Columns.Count Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(6).Value = "รวมทั้งหมด "
                             .Rows(i).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                             For j As Integer = 0 To .Columns.Count - 1

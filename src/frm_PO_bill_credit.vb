@@ -402,7 +402,7 @@ Public Class frm_PO_bill_credit
                             chk.Value = ""
                             ' Putting an empty text cell in place of the button cell keeps the
                             ' "..." button off summary rows.
-                            .Rows(i).Cells(0) = chk
+                            .Rows(i).Cells(0) = chk : If .Rows(i).Cells.Count > .Columns.Count Then .Rows(i).Cells.RemoveAt(1)
 
                             .Rows(i).Cells(6).Value = "รวม " & dt.Rows(i).Item("po_dateTH").ToString
                             .Rows(i).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -412,7 +412,7 @@ Public Class frm_PO_bill_credit
                         ElseIf dt.Rows(i).Item("Rows_order") = 3 Then
                             .Rows(i).Height = 24
                             chk.Value = ""
-                            .Rows(i).Cells(0) = chk
+                            .Rows(i).Cells(0) = chk : If .Rows(i).Cells.Count > .Columns.Count Then .Rows(i).Cells.RemoveAt(1)
 
                             .Rows(i).Cells(6).Value = "รวมทั้งหมด "
                             .Rows(i).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -454,7 +454,10 @@ Public Class frm_PO_bill_credit
     End Sub
 
     Private Sub DataGridView1_CellClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).Tag Is Nothing Then Exit Sub
+        Dim data = CType(DataGridView1.Rows(e.RowIndex).Tag, Tuple(Of String, String, String, String))
+        po_id = data.Item1 : po_number = data.Item2 : po_status = data.Item3 : invoice_number = data.Item4
+        If DataGridView1.Columns(e.ColumnIndex).HeaderText = "..." Then ContextMenuStrip1.Show(MousePosition)
     End Sub
 
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As CancelEventArgs) Handles ContextMenuStrip1.Opening

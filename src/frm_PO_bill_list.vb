@@ -485,7 +485,7 @@ Public Class frm_PO_bill_list
                                 S1.Value = ""
                                 ' row is the same object as .Rows(i); the cell is replaced for
                                 ' this row only.
-                                row.Cells(0) = S1
+                                row.Cells(0) = S1 : If row.Cells.Count > .Columns.Count Then row.Cells.RemoveAt(1)
 
                                 '=============================
                                 .Rows(i).Cells(6).Value = "รวม " & dt.Rows(i).Item("po_dateTH").ToString() 'ชื่อผู้ขาย'
@@ -500,7 +500,7 @@ Public Class frm_PO_bill_list
                                 '=============================
 
                                 S1.Value = ""
-                                row.Cells(0) = S1
+                                row.Cells(0) = S1 : If row.Cells.Count > .Columns.Count Then row.Cells.RemoveAt(1)
 
                                 '=============================
                                 .Rows(i).Cells(6).Value = "รวมทั้งหมด " 'ชื่อผู้ขาย'

@@ -338,7 +338,7 @@ Public Class frm_PO_prd_list
                 ElseIf DT.Rows(J)("Rows_order") = 2 Then
 
                     .Rows(J).Height = 24
-                    .Rows(J).Cells.RemoveAt(0) : .Rows(J).Cells.Insert(0, New DataGridViewTextBoxCell())
+                    .Rows(J).Cells(0) = New DataGridViewTextBoxCell() : If .Rows(J).Cells.Count > .Rows(J).DataGridView.ColumnCount Then .Rows(J).Cells.RemoveAt(1)
                     .Rows(J).Cells(0).Value = ""
                     .Rows(J).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     For C = 0 To .Columns.Count - 1
@@ -346,7 +346,7 @@ Public Class frm_PO_prd_list
                     Next
                 ElseIf DT.Rows(J)("Rows_order") = 3 Then
                     .Rows(J).Height = 24
-                    .Rows(J).Cells.RemoveAt(0) : .Rows(J).Cells.Insert(0, New DataGridViewTextBoxCell())
+                    .Rows(J).Cells(0) = New DataGridViewTextBoxCell() : If .Rows(J).Cells.Count > .Rows(J).DataGridView.ColumnCount Then .Rows(J).Cells.RemoveAt(1)
                     .Rows(J).Cells(0).Value = ""
                     .Rows(J).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     For C = 0 To .Columns.Count - 1

@@ -244,7 +244,7 @@ Public Class frm_PO_select_prd_fromPR
                         ' cell is what blocks the pick, because the click handler only reacts to
                         ' button cells.
                         If Not String.IsNullOrEmpty(Convert.ToString(dt.Rows(i)("po_number"))) OrElse dt.Rows(i)("pr_status").ToString() = "รออนุมัติ" Then
-                            .Rows(i).Cells.RemoveAt(11) : .Rows(i).Cells.Insert(11, New DataGridViewTextBoxCell())
+                            .Rows(i).Cells(11) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(12)
                             .Rows(i).Cells(11).Value = "ไม่สามารถเลือกได้"
                             .Rows(i).Cells(11).Style.ForeColor = Color.Gray
                             .Rows(i).Cells(11).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)

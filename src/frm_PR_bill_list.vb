@@ -366,7 +366,7 @@ Public Class frm_PR_bill_list
                             EmptyCell.Value = ""
                             ' Swapping the button cell for an empty text cell hides the "..."
                             ' button on summary rows.
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, EmptyCell)
+                            .Rows(i).Cells(0) = EmptyCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
 
                             .Rows(i).Cells(column_count_All).Value = "รวม (" & dt_pm.Rows(i)("pr_dateTH").ToString & ")"
                             .Rows(i).Cells(column_count_All).Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -376,7 +376,7 @@ Public Class frm_PR_bill_list
                         ElseIf dt_pm.Rows(i)("Rows_order") = 3 Then '***** Total
                             .Rows(i).Height = 24
                             EmptyCell.Value = ""
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, EmptyCell)
+                            .Rows(i).Cells(0) = EmptyCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
 
                             .Rows(i).Cells(column_count_All).Value = "รวมทั้งหมด "
                             .Rows(i).Cells(column_count_All).Style.Alignment = DataGridViewContentAlignment.MiddleRight

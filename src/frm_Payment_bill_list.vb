@@ -217,7 +217,7 @@ Public Class frm_Payment_bill_list
                         ElseIf dt.Rows(r)("Rows_order") = 2 Then
                             .Rows(r).Height = 24
                             c0.Value = ""
-                            .Rows(r).Cells(0) = c0
+                            .Rows(r).Cells(0) = c0 : If .Rows(r).Cells.Count > .Columns.Count Then .Rows(r).Cells.RemoveAt(1)
                             .Rows(r).Cells(4).Value = "รวม " & dt.Rows(r)("payment_dateTH").ToString
                             .Rows(r).Cells(4).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                             For c As Integer = 0 To .Columns.Count - 1
@@ -226,7 +226,7 @@ Public Class frm_Payment_bill_list
                         ElseIf dt.Rows(r)("Rows_order") = 3 Then
                             .Rows(r).Height = 24
                             c0.Value = ""
-                            .Rows(r).Cells(0) = c0
+                            .Rows(r).Cells(0) = c0 : If .Rows(r).Cells.Count > .Columns.Count Then .Rows(r).Cells.RemoveAt(1)
 
                             .Rows(r).Cells(4).Value = "รวมทั้งหมด "
                             .Rows(r).Cells(4).Style.Alignment = DataGridViewContentAlignment.MiddleRight

@@ -381,7 +381,7 @@ Public Class frm_Payment_credit_detail
                         ElseIf Tabble.Rows(i)("Rows_order") = 2 Then
                             .Rows(i).Height = 24
                             Cell.Value = ""
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, Cell)
+                            .Rows(i).Cells(0) = Cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(col_sum).Value = "รวม (" & Tabble.Rows(i)("payment_dateTH").ToString & ")"
                             .Rows(i).Cells(col_sum).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 
@@ -393,7 +393,7 @@ Public Class frm_Payment_credit_detail
                         ElseIf Tabble.Rows(i)("Rows_order") = 3 Then
                             .Rows(i).Height = 24
                             Cell.Value = ""
-                            .Rows(i).Cells.RemoveAt(0) : .Rows(i).Cells.Insert(0, Cell)
+                            .Rows(i).Cells(0) = Cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(1)
                             .Rows(i).Cells(col_sum).Value = "รวมทั้งหมด "
                             .Rows(i).Cells(col_sum).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 

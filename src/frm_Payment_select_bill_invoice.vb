@@ -181,7 +181,7 @@ Public Class frm_Payment_select_bill_invoice
                             Next
 
                             ' เพิ่ม TextBox ใส่ข้อความ
-                            .Rows(row).Cells.RemoveAt(11) : .Rows(row).Cells.Insert(11, New DataGridViewTextBoxCell())
+                            .Rows(row).Cells(11) = New DataGridViewTextBoxCell() : If .Rows(row).Cells.Count > .Rows(row).DataGridView.ColumnCount Then .Rows(row).Cells.RemoveAt(12)
                             .Rows(row).Cells(11).Value = "ไม่สามารถเลือกได้"
                             .Rows(row).Cells(11).Style.ForeColor = Color.Gray
                             ' The italic font is derived from the grid's default font so the size

@@ -625,7 +625,7 @@ Public Class frm_Product_Select
                             ' The cell is swapped to a button only for an allowed tier. The click
                             ' handler checks for a button cell, so greyed text prices cannot be
                             ' picked.
-                            .Rows(RowIndex).Cells(ColPrice1) = btnPrice
+                            .Rows(RowIndex).Cells(ColPrice1) = btnPrice : If .Rows(RowIndex).Cells.Count > .Rows(RowIndex).DataGridView.ColumnCount Then .Rows(RowIndex).Cells.RemoveAt(ColPrice1 + 1)
                             .Rows(RowIndex).Cells(ColPrice1).Style.BackColor = Color.FromArgb(CType(CType(225, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(255, Byte), Integer))
                             .Rows(RowIndex).Cells(ColPrice1).Style.SelectionBackColor = Color.FromArgb(CType(CType(190, Byte), Integer), CType(CType(227, Byte), Integer), CType(CType(255, Byte), Integer))
                             .Rows(RowIndex).Cells(ColPrice1).Style.ForeColor = Color.Navy
@@ -634,7 +634,7 @@ Public Class frm_Product_Select
                         Else
                             Dim cellPrice As New DataGridViewTextBoxCell
                             cellPrice.Value = priceS.ToString("#,##0.00")
-                            .Rows(RowIndex).Cells(ColPrice1) = cellPrice
+                            .Rows(RowIndex).Cells(ColPrice1) = cellPrice : If .Rows(RowIndex).Cells.Count > .Rows(RowIndex).DataGridView.ColumnCount Then .Rows(RowIndex).Cells.RemoveAt(ColPrice1 + 1)
                             .Rows(RowIndex).Cells(ColPrice1).Style.BackColor = Color.Gainsboro
                             .Rows(RowIndex).Cells(ColPrice1).Style.ForeColor = Color.DarkGray
                         End If
@@ -643,7 +643,7 @@ Public Class frm_Product_Select
                             Dim btnPrice As New DataGridViewButtonCell
                             btnPrice.Value = priceS2.ToString("#,##0.00")
                             btnPrice.FlatStyle = FlatStyle.Flat
-                            .Rows(RowIndex).Cells(ColPrice2) = btnPrice
+                            .Rows(RowIndex).Cells(ColPrice2) = btnPrice : If .Rows(RowIndex).Cells.Count > .Rows(RowIndex).DataGridView.ColumnCount Then .Rows(RowIndex).Cells.RemoveAt(ColPrice2 + 1)
                             .Rows(RowIndex).Cells(ColPrice2).Style.BackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
                             .Rows(RowIndex).Cells(ColPrice2).Style.SelectionBackColor = Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(225, Byte), Integer))
                             .Rows(RowIndex).Cells(ColPrice2).Style.ForeColor = Color.MediumVioletRed
@@ -652,7 +652,7 @@ Public Class frm_Product_Select
                         Else
                             Dim cellPrice As New DataGridViewTextBoxCell
                             cellPrice.Value = priceS2.ToString("#,##0.00")
-                            .Rows(RowIndex).Cells(ColPrice2) = cellPrice
+                            .Rows(RowIndex).Cells(ColPrice2) = cellPrice : If .Rows(RowIndex).Cells.Count > .Rows(RowIndex).DataGridView.ColumnCount Then .Rows(RowIndex).Cells.RemoveAt(ColPrice2 + 1)
                             .Rows(RowIndex).Cells(ColPrice2).Style.BackColor = Color.Gainsboro
                             .Rows(RowIndex).Cells(ColPrice2).Style.ForeColor = Color.DarkGray
                         End If

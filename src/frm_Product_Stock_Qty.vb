@@ -728,7 +728,7 @@ Public Class frm_Product_Stock_Qty
                             ' Swapping in a link cell marks rows with stock in outbound transfer.
                             ' CellClick opens the transfer dialog only when column 12 holds a link
                             ' cell, so rows with zero transfer never open it.
-                            .Rows(i).Cells(12) = qty_Transfer
+                            .Rows(i).Cells(12) = qty_Transfer : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(13)
                         End If
                         If CDbl(detailDt.Rows(i)("Claim_Qty")) > 0 Then
                             .Rows(i).Cells(13).Style.ForeColor = Color.Red

@@ -230,7 +230,7 @@ Partial Public Class frm_Sale
         ListView1.Items.Clear()
         For Each r As DataRow In Tb.Rows
             Dim N As Func(Of String, String) = Function(c) Val(r(c).ToString).ToString("#,##0.00")
-            Dim D As Func(Of String, String) = Function(c) If(IsDBNull(r(c)), "", CDate(r(c)).ToString("dd/MM/yyyy"))
+            Dim D As Func(Of String, String) = Function(c) If(IsDate(r(c)), CDate(r(c)).ToString("dd/MM/yyyy"), r(c).ToString)
             Dim Total As Double = Val(r("S_Ex_vat").ToString) + Val(r("S_Vat").ToString)
             Dim Owed As Double = Math.Max(0, Total - Val(r("SA_Recive_Money").ToString) - Val(r("SA_Rv_Credit_Money").ToString) + Val(r("SA_Ton_Money").ToString))
             ListView1.Items.Add(New ListViewItem({(ListView1.Items.Count + 1).ToString, D("SA_Date"), r("SA_ID").ToString, r("Cus_ID").ToString, r("Cus_Name_Last").ToString, N("SA_Qty"), N("SA_Total_Sale"),

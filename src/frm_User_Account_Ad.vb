@@ -201,7 +201,7 @@ Public Class frm_User_Account_Ad
                     ' ✅ ทำให้ cell[3] ว่าง (ไม่เป็น null, ไม่ readonly)
                     Dim emptyCell As New DataGridViewTextBoxCell()
                     emptyCell.Value = ""
-                    .Rows(r).Cells.RemoveAt(3) : .Rows(r).Cells.Insert(3, emptyCell)
+                    .Rows(r).Cells(3) = emptyCell : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(4)
 
                     For j As Integer = 0 To .Columns.Count - 1
                         .Rows(r).Cells(j).Style.ForeColor = Color.Blue

@@ -221,7 +221,7 @@ Partial Public Class frm_user_create
                     ' ให้เซลล์ Checkbox ว่าง และไม่สามารถเลือกได้ (Text ว่าง)
                     Dim textCell As New DataGridViewTextBoxCell()
                     textCell.Value = ""
-                    .Rows(i).Cells.RemoveAt(3) : .Rows(i).Cells.Insert(3, textCell)
+                    .Rows(i).Cells(3) = textCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(4)
 
                     ' กำหนดสีพื้นหลัง เฉพาะหัวหมวด
                     For j As Integer = 0 To .Columns.Count - 1

@@ -263,7 +263,7 @@ Public Class frm_cash_bill_list
                                 hiddenCell.Value = ""
                                 ' Swapping the button cell for an empty text cell removes the
                                 ' "..." button from summary rows.
-                                .Rows(ind).Cells.RemoveAt(0) : .Rows(ind).Cells.Insert(0, hiddenCell)
+                                .Rows(ind).Cells(0) = hiddenCell : If .Rows(ind).Cells.Count > .Rows(ind).DataGridView.ColumnCount Then .Rows(ind).Cells.RemoveAt(1)
                                 rowNo = 5
                                 .Rows(ind).Cells(rowNo).Value = "รวม (" & dt.Rows(ind)("cash_dateTH").ToString & ")"
                                 .Rows(ind).Cells(rowNo).Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -273,7 +273,7 @@ Public Class frm_cash_bill_list
                             ElseIf dt.Rows(ind)("Rows_order") = 3 Then
                                 .Rows(ind).Height = 24
                                 hiddenCell.Value = ""
-                                .Rows(ind).Cells.RemoveAt(0) : .Rows(ind).Cells.Insert(0, hiddenCell)
+                                .Rows(ind).Cells(0) = hiddenCell : If .Rows(ind).Cells.Count > .Rows(ind).DataGridView.ColumnCount Then .Rows(ind).Cells.RemoveAt(1)
                                 rowNo = 5
                                 .Rows(ind).Cells(rowNo).Value = "รวมทั้งหมด "
                                 .Rows(ind).Cells(rowNo).Style.Alignment = DataGridViewContentAlignment.MiddleRight

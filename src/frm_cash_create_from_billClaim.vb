@@ -323,7 +323,7 @@ Public Class frm_cash_create_from_billClaim
                     .Rows(i).Cells(3).Value = dt.Rows(i).Item("Prd_Name").ToString
                     .Rows(i).Cells(4).Value = dt.Rows(i).Item("Prd_Unit").ToString
                     .Rows(i).Cells(5).Value = dt.Rows(i).Item("Prd_Qty").ToString
-                    .Rows(i).Cells(6).Value = SafeToDoubleString(dt.Rows(i).Item("Prd_Total_priceNext"), "#,##0.00")
+                    .Rows(i).Cells(6).Value = SafeToDoubleString(Val(dt.Rows(i).Item("Prd_Price").ToString) + Val(dt.Rows(i).Item("Prd_PriceSV").ToString), "#,##0.00")
                 Next
             End With
             ' Totals are computed only after every line is filled in.

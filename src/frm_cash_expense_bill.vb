@@ -298,7 +298,7 @@ Public Class frm_cash_expense_bill
                             ' This swaps the button cell for a blank text cell so subtotal rows
                             ' show no menu button. dgv is created anew on each pass because a cell
                             ' instance can belong to only one row.
-                            .Rows(loop_row).Cells(0) = dgv
+                            .Rows(loop_row).Cells(0) = dgv : If .Rows(loop_row).Cells.Count > .Columns.Count Then .Rows(loop_row).Cells.RemoveAt(1)
                             ' The month label comes from expense_dateTH, which the MonthlySummary
                             ' query builds from the earliest date in that month.
                             .Rows(loop_row).Cells(8).Value = "รวม " & dt.Rows(loop_row)("expense_dateTH").ToString
@@ -312,7 +312,7 @@ Public Class frm_cash_expense_bill
                             .Rows(loop_row).Height = 24
 
                             dgv.Value = ""
-                            .Rows(loop_row).Cells(0) = dgv
+                            .Rows(loop_row).Cells(0) = dgv : If .Rows(loop_row).Cells.Count > .Columns.Count Then .Rows(loop_row).Cells.RemoveAt(1)
                             .Rows(loop_row).Cells(8).Value = "รวมทั้งหมด "
                             .Rows(loop_row).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 

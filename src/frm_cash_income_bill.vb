@@ -195,7 +195,7 @@ Public Class frm_cash_income_bill
                             _cell_column1.Value = ""
                             ' Swaps the button cell for a text cell. Otherwise the column would
                             ' still show "..." on summary rows.
-                            .Rows(j).Cells(0) = _cell_column1
+                            .Rows(j).Cells(0) = _cell_column1 : If .Rows(j).Cells.Count > .Columns.Count Then .Rows(j).Cells.RemoveAt(1)
                             .Rows(j).Cells(5).Value = "รวม " & dt.Rows(j)("income_dateTH").ToString
                             .Rows(j).Cells(5).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 
@@ -206,7 +206,7 @@ Public Class frm_cash_income_bill
                         ElseIf dt.Rows(j)("Rows_order") = 3 Then
                             .Rows(j).Height = 24
                             _cell_column1.Value = ""
-                            .Rows(j).Cells(0) = _cell_column1
+                            .Rows(j).Cells(0) = _cell_column1 : If .Rows(j).Cells.Count > .Columns.Count Then .Rows(j).Cells.RemoveAt(1)
                             .Rows(j).Cells(5).Value = "รวมทั้งหมด "
                             .Rows(j).Cells(5).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 

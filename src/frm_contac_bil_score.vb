@@ -498,7 +498,7 @@ Public Class frm_contac_bil_score
                                 ' show the count per rating.
                                 Dim c As New DataGridViewTextBoxCell()
                                 c.Value = dt_data.Rows(i)(scoreFields(j)).ToString()
-                                .Rows(i).Cells(2 + j) = c
+                                .Rows(i).Cells(2 + j) = c : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(2 + j + 1)
                             Next
                             .Rows(i).Cells(7).Value = CDbl(dt_data.Rows(i)("Total_AVG")).ToString("#,##0.00")
 

@@ -562,7 +562,7 @@ INNER JOIN TB_Emproyee em ON bil.QR_em_id=em.Em_ID where QR_bill='" & Replace(QR
                             ' A check box cell cannot show a count, so each of the five level
                             ' cells in the summary row is replaced by a text cell. Counts 0, 1, 3,
                             ' 2, 0 then appear as those numbers.
-                            .Rows(d).Cells.RemoveAt(2 + c) : .Rows(d).Cells.Insert(2 + c, cell)
+                            .Rows(d).Cells(2 + c) = cell : If .Rows(d).Cells.Count > .Rows(d).DataGridView.ColumnCount Then .Rows(d).Cells.RemoveAt(2 + c + 1)
                         Next
 
                         For k = 0 To .Columns.Count - 1

@@ -108,7 +108,7 @@ Public Class frm_image_link_post_toEM
                     msg_confirm("กรุณาเช็คเลือกรายการที่ต้องการส่ง !", "แจ้งเตือน")
                     Exit Sub
                 End If
-                If Not InternetConnecttion() Then
+                If Not InternetConnecttion(My.Settings.Line_Messaging_Url) Then
                     msg_confirm("กรุณาเชื่อต่ออินเทอร์เน็ต !", "แจ้งเตือน")
                     Exit Sub
                 End If

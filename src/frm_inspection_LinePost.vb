@@ -130,13 +130,13 @@ Public Class frm_inspection_LinePost
 
                         ' Set color based on days remaining
                         If daysRemaining < 0 Then
-                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
+                            .Rows(i).Cells(9) = newCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(10)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Gray
                         ElseIf daysRemaining < 2 Then
-                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
+                            .Rows(i).Cells(9) = newCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(10)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Red
                         Else
-                            .Rows(i).Cells.RemoveAt(9) : .Rows(i).Cells.Insert(9, newCell)
+                            .Rows(i).Cells(9) = newCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(10)
                             .Rows(i).Cells(9).Style.ForeColor = Color.Black
                         End If
 
@@ -223,7 +223,7 @@ Public Class frm_inspection_LinePost
                     Exit Sub
                 End If
                 ' The connection check runs only after at least one row is ticked.
-                If Not InternetConnecttion() Then
+                If Not InternetConnecttion(My.Settings.Line_Messaging_Url) Then
                     msg_confirm("กรุณาเชื่อต่ออินเทอร์เน็ต !", "แจ้งเตือน")
                     Exit Sub
                 End If

@@ -184,14 +184,14 @@ Public Class frm_interested_Follo_LinePost
                         ' Negative values show in gray, 0 or 1 (today or tomorrow) in red, and 2
                         ' or more in black.
                         If idx < 0 Then
-                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
+                            .Rows(i).Cells(7) = Cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(8)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Gray
                         ElseIf idx < 2 Then
-                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
+                            .Rows(i).Cells(7) = Cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(8)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Red
 
                         Else
-                            .Rows(i).Cells.RemoveAt(7) : .Rows(i).Cells.Insert(7, Cell)
+                            .Rows(i).Cells(7) = Cell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(8)
                             .Rows(i).Cells(7).Style.ForeColor = Color.Black
 
                         End If
@@ -269,7 +269,7 @@ Public Class frm_interested_Follo_LinePost
                     M_cd.msg_confirm("กรุณาเช็คเลือกรายการที่ต้องการส่ง !", "แจ้งเตือน")
                     Exit Sub
                 Else
-                    If M_gn.InternetConnecttion() = False Then
+                    If M_gn.InternetConnecttion(My.Settings.Line_Messaging_Url) = False Then
                         M_cd.msg_confirm("กรุณาเชื่อต่ออินเทอร์เน็ต !", "แจ้งเตือน")
                         Exit Sub
                     End If

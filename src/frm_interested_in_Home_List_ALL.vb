@@ -328,7 +328,7 @@ Public Class frm_interested_in_Home_List_ALL
                             txtCell.Value = dt.Rows(i).Item("Follo_Appointment_dateTH").ToString()
 
                             If daysUntilAppointment < 0 Then
-                                .Rows(i).Cells.RemoveAt(11) : .Rows(i).Cells.Insert(11, txtCell)
+                                .Rows(i).Cells(11) = txtCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(12)
                                 .Rows(i).Cells(11).Style.ForeColor = Color.Gray
                             ElseIf daysUntilAppointment <= 3 Then
                                 Dim linkCell As New DataGridViewLinkCell()
@@ -336,10 +336,10 @@ Public Class frm_interested_in_Home_List_ALL
                                 linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                                 linkCell.LinkColor = Color.Blue
                                 linkCell.VisitedLinkColor = Color.Blue
-                                .Rows(i).Cells.RemoveAt(11) : .Rows(i).Cells.Insert(11, linkCell)
+                                .Rows(i).Cells(11) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(12)
                                 .Rows(i).Cells(11).Style.BackColor = Color.LightPink
                             Else
-                                .Rows(i).Cells.RemoveAt(11) : .Rows(i).Cells.Insert(11, txtCell)
+                                .Rows(i).Cells(11) = txtCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(12)
                                 .Rows(i).Cells(11).Style.ForeColor = Color.Black
                             End If
                         End If

@@ -232,7 +232,7 @@ Public Class frm_interested_in_Home_ad
     Friend Sub Line_Post_Messege()
 
         If CheckEdit_Line_Post.Checked = True Then
-            If InternetConnecttion() = True Then
+            If InternetConnecttion(My.Settings.Line_Messaging_Url) = True Then
 
                 Cursor.Current = Cursors.WaitCursor
 

@@ -408,7 +408,7 @@ Public Class frm_invoice_AP_bill_list
                             ' Swapping the checkbox for a text cell is what keeps this row out of
                             ' a voucher. Btn_confirm_Click only reads cells that are still
                             ' DataGridViewCheckBoxCell.
-                            .Rows(a).Cells.RemoveAt(22) : .Rows(a).Cells.Insert(22, disabledCell)
+                            .Rows(a).Cells(22) = disabledCell : If .Rows(a).Cells.Count > .Rows(a).DataGridView.ColumnCount Then .Rows(a).Cells.RemoveAt(23)
                         Else
                             .Rows(a).Cells(5).Style.ForeColor = Color.Red
                             .Rows(a).Cells(19).Style.ForeColor = Color.Red
@@ -442,8 +442,8 @@ Public Class frm_invoice_AP_bill_list
                         ' Replacing column 0 removes the "..." button and replacing column 22
                         ' removes the checkbox. Summary rows therefore cannot open the menu or be
                         ' picked for payment.
-                        .Rows(a).Cells.RemoveAt(0) : .Rows(a).Cells.Insert(0, disabledCell)
-                        .Rows(a).Cells(22) = disabledCell2
+                        .Rows(a).Cells(0) = disabledCell : If .Rows(a).Cells.Count > .Rows(a).DataGridView.ColumnCount Then .Rows(a).Cells.RemoveAt(1)
+                        .Rows(a).Cells(22) = disabledCell2 : If .Rows(a).Cells.Count > .Rows(a).DataGridView.ColumnCount Then .Rows(a).Cells.RemoveAt(23)
 
 
                         ' The month label goes in the supplier column (6), right-aligned, as 'รวม
@@ -463,8 +463,8 @@ Public Class frm_invoice_AP_bill_list
                         disabledCell.Value = ""
                         disabledCell2.Value = ""
 
-                        .Rows(a).Cells.RemoveAt(0) : .Rows(a).Cells.Insert(0, disabledCell)
-                        .Rows(a).Cells(22) = disabledCell2
+                        .Rows(a).Cells(0) = disabledCell : If .Rows(a).Cells.Count > .Rows(a).DataGridView.ColumnCount Then .Rows(a).Cells.RemoveAt(1)
+                        .Rows(a).Cells(22) = disabledCell2 : If .Rows(a).Cells.Count > .Rows(a).DataGridView.ColumnCount Then .Rows(a).Cells.RemoveAt(23)
                         .Rows(a).Cells(6).Value = "รวมทั้งหมด "
                         .Rows(a).Cells(6).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 

@@ -263,7 +263,7 @@ Public Class frm_invoice_AP_check_bill_PO
                             Next
                             Dim col_2 As Integer = 11
                             ' แทนที่ปุ่มเลือก (index 11) ด้วยข้อความ
-                            .Rows(i).Cells.RemoveAt(col_2) : .Rows(i).Cells.Insert(col_2, New DataGridViewTextBoxCell())
+                            .Rows(i).Cells(col_2) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(col_2 + 1)
                             .Rows(i).Cells(col_2).Value = "ไม่สามารถเลือกได้"
                             .Rows(i).Cells(col_2).Style.ForeColor = Color.Gray
                             .Rows(i).Cells(col_2).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)

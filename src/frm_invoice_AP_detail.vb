@@ -326,7 +326,7 @@ Public Class frm_invoice_AP_detail
                             BT_Column0.Value = ""
                             ' Summary rows get a plain text cell so column 0 shows no "..." button
                             ' on them.
-                            .Rows(r).Cells(0) = BT_Column0
+                            .Rows(r).Cells(0) = BT_Column0 : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(1)
                             ' A NULL division name gives the label "รวม ()".
                             .Rows(r).Cells(lastColIndex).Value = "รวม (" & DT.Rows(r).Item("division_name").ToString & ")"
                             .Rows(r).Cells(lastColIndex).Style.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -337,7 +337,7 @@ Public Class frm_invoice_AP_detail
                         ElseIf DT.Rows(r).Item("Rows_order") = 3 Then
                             .Rows(r).Height = 24
                             BT_Column0.Value = ""
-                            .Rows(r).Cells(0) = BT_Column0
+                            .Rows(r).Cells(0) = BT_Column0 : If .Rows(r).Cells.Count > .Rows(r).DataGridView.ColumnCount Then .Rows(r).Cells.RemoveAt(1)
 
                             .Rows(r).Cells(lastColIndex).Value = "รวมทั้งหมด "
                             .Rows(r).Cells(lastColIndex).Style.Alignment = DataGridViewContentAlignment.MiddleRight

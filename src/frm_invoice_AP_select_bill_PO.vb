@@ -260,7 +260,7 @@ Public Class frm_invoice_AP_select_bill_PO
                             ' column.
                             Dim cellIndex As Integer = 11
                             Dim buttonCellTextBoxCell As New DataGridViewTextBoxCell()
-                            .Rows(i).Cells.RemoveAt(cellIndex) : .Rows(i).Cells.Insert(cellIndex, buttonCellTextBoxCell)
+                            .Rows(i).Cells(cellIndex) = buttonCellTextBoxCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(cellIndex + 1)
 
                             ' ใส่ข้อความและปรับรูปแบบ
                             .Rows(i).Cells(cellIndex).Value = "ไม่สามารถเลือกได้"

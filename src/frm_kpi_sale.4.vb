@@ -283,7 +283,7 @@ Partial Public Class frm_kpi_sale
                                 End If
                                 ' The click handler tests for this cell type, so only status rows
                                 ' open the menu.
-                                .Rows(i).Cells.RemoveAt(5) : .Rows(i).Cells.Insert(5, CarcCell)
+                                .Rows(i).Cells(5) = CarcCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(6)
                                 .Rows(i).Cells(5).Style.BackColor = Color.LightGray
                             Else
                                 ' Total rows are gray and bold across every column.
@@ -487,7 +487,7 @@ Partial Public Class frm_kpi_sale
                                         CarcCell.VisitedLinkColor = Color.Blue
                                     End If
                                 End If
-                                .Rows(i).Cells.RemoveAt(5) : .Rows(i).Cells.Insert(5, CarcCell)
+                                .Rows(i).Cells(5) = CarcCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(6)
                                 .Rows(i).Cells(5).Style.BackColor = Color.LightGray
                             Else
                                 For ii As Integer = 0 To .Columns.Count - 1

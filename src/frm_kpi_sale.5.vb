@@ -220,7 +220,7 @@ Partial Public Class frm_kpi_sale
                                 ' The value is copied before the swap because the new cell starts
                                 ' empty; styles set after the swap apply to the new cell.
                                 linkCell.Value = .Rows(rowIndex1).Cells(colIndex).Value
-                                .Rows(rowIndex1).Cells.RemoveAt(colIndex) : .Rows(rowIndex1).Cells.Insert(colIndex, linkCell) ' ใส่ LinkCell ลงใน DataGridView
+                                .Rows(rowIndex1).Cells(colIndex) = linkCell : If .Rows(rowIndex1).Cells.Count > .Rows(rowIndex1).DataGridView.ColumnCount Then .Rows(rowIndex1).Cells.RemoveAt(colIndex + 1) ' ใส่ LinkCell ลงใน DataGridView
 
                                 ' เปลี่ยนสีลิงก์ตามเงื่อนไข
                                 If rowValue < headerValue Then
@@ -508,7 +508,7 @@ Partial Public Class frm_kpi_sale
 
                                 linkCell.VisitedLinkColor = Color.Blue
                             End If
-                            .Rows(i).Cells.RemoveAt(4) : .Rows(i).Cells.Insert(4, linkCell)
+                            .Rows(i).Cells(4) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(5)
                             .Rows(i).Cells(4).Style.BackColor = Color.LightGray
 
                         Else

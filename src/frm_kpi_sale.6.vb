@@ -213,7 +213,7 @@ Partial Public Class frm_kpi_sale
                         End If
 
                         ' แทนที่ Cell เดิมใน Row นี้
-                        dgv4.Rows(i).Cells.RemoveAt(4) : dgv4.Rows(i).Cells.Insert(4, linkCell)
+                        dgv4.Rows(i).Cells(4) = linkCell : If dgv4.Rows(i).Cells.Count > dgv4.Rows(i).DataGridView.ColumnCount Then dgv4.Rows(i).Cells.RemoveAt(5)
                         ' The style is set after the swap because the new cell does not carry the
                         ' old cell's style.
                         dgv4.Rows(i).Cells(4).Style.BackColor = Color.LightGray

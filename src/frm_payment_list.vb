@@ -667,7 +667,7 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
                     ' A plain text cell replaces the button cell in column 0 so the summary row
                     ' shows no "..." button, since that column puts its text on every button cell.
                     emptyCell.Value = ""
-                    .Cells.RemoveAt(0) : .Cells.Insert(0, emptyCell)
+                    .Cells(0) = emptyCell : If .Cells.Count > .DataGridView.ColumnCount Then .Cells.RemoveAt(1)
 
                     ' กำหนดข้อความสรุป
                     .Cells(3).Value = "รวมยอดชำระ"

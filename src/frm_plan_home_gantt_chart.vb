@@ -500,7 +500,7 @@ Public Class frm_plan_home_gantt_chart
                             linkCell.LinkColor = Color.Black
                             linkCell.VisitedLinkColor = Color.Black
                             ' เพิ่ม cell ลงใน DataGridView
-                            .Rows(i).Cells.RemoveAt(columnIndex) : .Rows(i).Cells.Insert(columnIndex, linkCell)
+                            .Rows(i).Cells(columnIndex) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(columnIndex + 1)
                             .Rows(i).Cells(columnIndex).Style.BackColor = Color.FromArgb(128, 179, 255)
 
                             ' คำนวณค่า diff_days
@@ -540,7 +540,7 @@ Public Class frm_plan_home_gantt_chart
                             linkCell.LinkColor = Color.Black
                             linkCell.VisitedLinkColor = Color.Black
                             ' เพิ่ม cell ลงใน DataGridView
-                            .Rows(i).Cells.RemoveAt(columnIndex) : .Rows(i).Cells.Insert(columnIndex, linkCell)
+                            .Rows(i).Cells(columnIndex) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(columnIndex + 1)
                             .Rows(i).Cells(columnIndex).Style.BackColor = Color.FromArgb(128, 179, 255)
 
                         End If
@@ -622,7 +622,7 @@ Public Class frm_plan_home_gantt_chart
                                 linkCell.LinkColor = Color.Black
                                 linkCell.VisitedLinkColor = Color.Black
                                 ' เพิ่ม cell ลงใน DataGridView
-                                .Rows(i).Cells.RemoveAt(column.Index) : .Rows(i).Cells.Insert(column.Index, linkCell)
+                                .Rows(i).Cells(column.Index) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(column.Index + 1)
 
                                 ' ใส่สี
                                 If dt.Rows(i)("status").ToString = "ดำเนินการสำเร็จ" AndAlso tsk_date_success >= firstDayOfMonth AndAlso tsk_date_success <= lastDayOfMonth Then
@@ -753,7 +753,7 @@ Public Class frm_plan_home_gantt_chart
                                 linkCell.LinkColor = Color.Black
                                 linkCell.VisitedLinkColor = Color.Black
                                 ' เพิ่ม cell ลงใน DataGridView
-                                .Rows(i).Cells.RemoveAt(column.Index) : .Rows(i).Cells.Insert(column.Index, linkCell)
+                                .Rows(i).Cells(column.Index) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(column.Index + 1)
                                 ' ใส่สี
                                 If dt.Rows(i)("status").ToString() = "ดำเนินการสำเร็จ" AndAlso currentDate = tsk_date_success Then
                                     .Rows(i).Cells(column.Index).Style.BackColor = Color.FromArgb(0, 230, 0) ' สีเขียว

@@ -526,7 +526,7 @@ Public Class frm_plan_project_gantt_chart
                             .VisitedLinkColor = System.Drawing.Color.Black
                         }
                         ' ใส่เลขวัน
-                        dgv.Rows(i).Cells(dateColumnIndex) = cell_link_day
+                        dgv.Rows(i).Cells(dateColumnIndex) = cell_link_day : If dgv.Rows(i).Cells.Count > dgv.Rows(i).DataGridView.ColumnCount Then dgv.Rows(i).Cells.RemoveAt(dateColumnIndex + 1)
                         ' ระบายสีพื้นหลัง
                         dgv.Rows(i).Cells(dateColumnIndex).Style.BackColor = Color.FromArgb(128, 179, 255)
 
@@ -585,7 +585,7 @@ Public Class frm_plan_project_gantt_chart
                             .VisitedLinkColor = System.Drawing.Color.Black
                         }
                         ' ใส่เลขวัน
-                        dgv.Rows(i).Cells(dateColumnIndex) = cell_link_day
+                        dgv.Rows(i).Cells(dateColumnIndex) = cell_link_day : If dgv.Rows(i).Cells.Count > dgv.Rows(i).DataGridView.ColumnCount Then dgv.Rows(i).Cells.RemoveAt(dateColumnIndex + 1)
                         ' ระบายสีพื้นหลัง
                         dgv.Rows(i).Cells(dateColumnIndex).Style.BackColor = Color.FromArgb(128, 179, 255)
                     End If
@@ -664,7 +664,7 @@ Public Class frm_plan_project_gantt_chart
                                 .VisitedLinkColor = System.Drawing.Color.Black
                             }
                             ' ใส่เลขวัน
-                            Me.DataGridView1.Rows(i).Cells(col.Index) = cell_link_day
+                            Me.DataGridView1.Rows(i).Cells(col.Index) = cell_link_day : If Me.DataGridView1.Rows(i).Cells.Count > Me.DataGridView1.Rows(i).DataGridView.ColumnCount Then Me.DataGridView1.Rows(i).Cells.RemoveAt(col.Index + 1)
 
                             ' 🎯 ถ้าเป็นเดือนที่ date_success อยู่ → สีเขียว
                             If dt.Rows(i)("status").ToString = "ดำเนินการสำเร็จ" AndAlso successDate >= firstDay AndAlso successDate <= lastDay Then
@@ -803,7 +803,7 @@ Public Class frm_plan_project_gantt_chart
                                 .LinkColor = System.Drawing.Color.Black,
                                 .VisitedLinkColor = System.Drawing.Color.Black
                             }
-                            Me.DataGridView1.Rows(i).Cells(col.Index) = cell_link_day
+                            Me.DataGridView1.Rows(i).Cells(col.Index) = cell_link_day : If Me.DataGridView1.Rows(i).Cells.Count > Me.DataGridView1.Rows(i).DataGridView.ColumnCount Then Me.DataGridView1.Rows(i).Cells.RemoveAt(col.Index + 1)
                             ' ***ระบายสี Day
 
                             ' ✅ ตรวจสอบสถานะ "ดำเนินการสำเร็จ" และ currentDate == date_success → สี 00E600

@@ -154,7 +154,7 @@ Public Class frm_product_select_delivery
                             ' The totals row's checkbox cell is swapped for a text cell with an
                             ' empty value, so it cannot be ticked and the TypeOf checks in
                             ' btn_confirm_Click skip this row.
-                            .Rows(rc).Cells.RemoveAt(c) : .Rows(rc).Cells.Insert(c, New DataGridViewTextBoxCell())
+                            .Rows(rc).Cells(c) = New DataGridViewTextBoxCell() : If .Rows(rc).Cells.Count > .Rows(rc).DataGridView.ColumnCount Then .Rows(rc).Cells.RemoveAt(c + 1)
                             .Rows(rc).Cells(c).Value = ""
                         End If
                         .Rows(rc).Cells(c).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)

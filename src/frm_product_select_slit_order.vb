@@ -194,7 +194,7 @@ Public Class frm_product_select_slit_order
                         ' the total row shows no select button.
                         If j = 12 Then
                             ' สำหรับคอลัมน์ "เลือก" ใส่ค่าว่างหรือเว้นไว้
-                            .Rows(lastRow).Cells.RemoveAt(j) : .Rows(lastRow).Cells.Insert(j, New DataGridViewTextBoxCell())
+                            .Rows(lastRow).Cells(j) = New DataGridViewTextBoxCell() : If .Rows(lastRow).Cells.Count > .Rows(lastRow).DataGridView.ColumnCount Then .Rows(lastRow).Cells.RemoveAt(j + 1)
                             .Rows(lastRow).Cells(j).Value = ""
                         End If
                         .Rows(lastRow).Cells(j).Style.Font = New Font("Tahoma", 10, FontStyle.Bold) ' ตัวหนา

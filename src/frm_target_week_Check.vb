@@ -601,7 +601,7 @@ Public Class frm_target_week_Check
                             linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                             linkCell.LinkColor = Color.Black
                             linkCell.VisitedLinkColor = Color.Black
-                            .Rows(I).Cells.RemoveAt(dateColumnIndex) : .Rows(I).Cells.Insert(dateColumnIndex, linkCell) ' เพิ่ม LinkCell ในคอลัมน์ที่ถูกต้อง
+                            .Rows(I).Cells(dateColumnIndex) = linkCell : If .Rows(I).Cells.Count > .Rows(I).DataGridView.ColumnCount Then .Rows(I).Cells.RemoveAt(dateColumnIndex + 1) ' เพิ่ม LinkCell ในคอลัมน์ที่ถูกต้อง
                             .Rows(I).Cells(dateColumnIndex).Style.BackColor = Color.FromArgb(128, 179, 255) ' สีปกติ
 
                             ' daysDiff runs from today to the task end, not from the cell's own
@@ -650,7 +650,7 @@ Public Class frm_target_week_Check
                             linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                             linkCell.LinkColor = Color.Black
                             linkCell.VisitedLinkColor = Color.Black
-                            .Rows(I).Cells.RemoveAt(dateColumnIndex) : .Rows(I).Cells.Insert(dateColumnIndex, linkCell) ' เพิ่ม LinkCell ในคอลัมน์ที่ถูกต้อง
+                            .Rows(I).Cells(dateColumnIndex) = linkCell : If .Rows(I).Cells.Count > .Rows(I).DataGridView.ColumnCount Then .Rows(I).Cells.RemoveAt(dateColumnIndex + 1) ' เพิ่ม LinkCell ในคอลัมน์ที่ถูกต้อง
                             .Rows(I).Cells(dateColumnIndex).Style.BackColor = Color.FromArgb(128, 179, 255) ' สีปกติ
                         End If
 
@@ -737,7 +737,7 @@ Public Class frm_target_week_Check
                                 linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                                 linkCell.LinkColor = Color.Black
                                 linkCell.VisitedLinkColor = Color.Black
-                                .Rows(I).Cells.RemoveAt(columnPart.Index) : .Rows(I).Cells.Insert(columnPart.Index, linkCell) ' เพิ่ม LinkCell ในคอลัมน์
+                                .Rows(I).Cells(columnPart.Index) = linkCell : If .Rows(I).Cells.Count > .Rows(I).DataGridView.ColumnCount Then .Rows(I).Cells.RemoveAt(columnPart.Index + 1) ' เพิ่ม LinkCell ในคอลัมน์
 
                                 If dt.Rows(I)("status").ToString() = "ดำเนินการสำเร็จ" Then
                                     ' Later days overwrite the cell, so the green success colour
@@ -853,7 +853,7 @@ Public Class frm_target_week_Check
                                 linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                                 linkCell.LinkColor = Color.Black
                                 linkCell.VisitedLinkColor = Color.Black
-                                .Rows(I).Cells.RemoveAt(columnPart.Index) : .Rows(I).Cells.Insert(columnPart.Index, linkCell) ' เพิ่ม LinkCell ในคอลัมน์
+                                .Rows(I).Cells(columnPart.Index) = linkCell : If .Rows(I).Cells.Count > .Rows(I).DataGridView.ColumnCount Then .Rows(I).Cells.RemoveAt(columnPart.Index + 1) ' เพิ่ม LinkCell ในคอลัมน์
 
                                 If dt.Rows(I)("status").ToString() = "ดำเนินการสำเร็จ" Then
                                     If currentDay = date_success Then

@@ -104,7 +104,7 @@ Public Class frm_total_Recive_Money
                         linkCell.LinkBehavior = LinkBehavior.NeverUnderline
                         linkCell.LinkColor = Color.Blue
                         linkCell.VisitedLinkColor = Color.Black
-                        .Rows(i).Cells.RemoveAt(2) : .Rows(i).Cells.Insert(2, linkCell)     ' Pay_Bil_ID
+                        .Rows(i).Cells(2) = linkCell : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(3)     ' Pay_Bil_ID
                         '=============================================================================================================
                         .Rows(i).Cells(3).Value = dt.Rows(i)("CS_Name").ToString
                         .Rows(i).Cells(4).Value = dt.Rows(i)("GF_ID").ToString

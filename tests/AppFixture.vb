@@ -13,6 +13,9 @@ Public Class AppFixture
     ''' <summary>ELVO_TEST_PORT, else 14339.</summary>
     Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("ELVO_TEST_PORT"), "14339"))
     Private ReadOnly server As Process
+    ''' <summary>The file the LINE stand-in (stubs/LineNotify, on Port + 100) appends each message it receives to.</summary>
+    Public Shared LineLog As String
+    Private ReadOnly lineServer As Process
 
     Public Sub New()
         Dim root = RepoRoot()
@@ -30,6 +33,12 @@ Public Class AppFixture
             If line Is Nothing Then Throw New InvalidOperationException("SQL Server stand-in did not start")
         Loop Until line.StartsWith("listening")
         server.StandardOutput.BaseStream.CopyToAsync(Stream.Null)
+        LineLog = Path.Combine(data, "line.log")
+        dll = Environment.GetEnvironmentVariable("ELVO_LINENOTIFY")
+        If String.IsNullOrEmpty(dll) Then dll = Path.Combine(root, "stubs", "LineNotify", "bin", "Debug", "net10.0", "LineNotify.dll")
+        lineServer = Process.Start(New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --log ""{2}""", dll, Port + 100, LineLog)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        If Not If(lineServer.StandardOutput.ReadLine(), "").StartsWith("listening") Then Throw New InvalidOperationException("LINE stand-in did not start")
+        lineServer.StandardOutput.BaseStream.CopyToAsync(Stream.Null)
 
         With ElvoVio._0._0.My.MySettings.Default
             .Swicht_ConnectionString_Control = "Server"
@@ -37,6 +46,8 @@ Public Class AppFixture
             .Databass_Cn_Control = "ElvoVio"
             .UserName_Cn_Control = "sa"
             .Password_Cn_Control = "test"
+            .Line_Notify_Url = String.Format("http://127.0.0.1:{0}/api/notify", Port + 100)
+            .Line_Messaging_Url = String.Format("http://127.0.0.1:{0}/reg/line_messaging_api.php", Port + 100)
         End With
         ' The stand-in serves as the SQL Server LocalDB 2019 that frm_Login looks for at start.
         Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Microsoft SQL Server Local DB\Installed Versions\15.0").Close()
@@ -58,6 +69,7 @@ Public Class AppFixture
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Stop()
         Try
+            lineServer.Kill()
             server.Kill()
         Catch
         End Try

@@ -71,7 +71,7 @@ Public Class CashTests
                End Sub)
     End Sub
 
-    <Fact(Skip:="Mono's DataGridViewButtonCell.GetValue throws NullReferenceException when the list refreshes after the save")>
+    <Fact>
     Public Sub Petty_cash_expense_for_a_house_and_supplier_is_saved_and_previewed()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim dl = New Random().Next(100000, 999999).ToString()
@@ -109,11 +109,8 @@ Public Class CashTests
                             End Function)
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        ' The list behind refreshes first; a failed refresh shows its message before the success one.
-        Dim first = Ui.AnswerMessage()
-        If first <> "บันทึกข้อมูลสำเร็จ" Then Ui.AnswerMessage()
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", ClosePreview())
-        Assert.Equal("บันทึกข้อมูลสำเร็จ", first)
         Assert.Equal("2100.00|H" & tag & "|PJ" & tag & "|" & bk, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+h_id+'|'+pj_id+'|'+mybook_id from tbl_cash_expense_header where expense_number=@p0", number)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_cash_expense_detail d join tbl_cash_expense_header h on h.expense_id=d.expense_id where expense_number=@p0", number)))
     End Sub

@@ -173,7 +173,7 @@ Public Class FinanceTests
         Ui.Post(Sub() rc.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.Run(Sub() pv.Close())
         Assert.Equal(3500D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, pu & "-1")))
         Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(0).Cells(11).Value)) = bil, "paid instalment")
     End Sub
@@ -204,13 +204,13 @@ Public Class FinanceTests
         Ui.Post(Sub() iv.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.Run(Sub() pv.Close())
         Assert.Equal(2140D, CDec(Behind.Scalar("select total_amount from tbl_invoice_Header_ap where invoice_number=@p0 and po_id=@p1", number, po)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_invoice_item_ap i join tbl_invoice_Header_ap h on h.invoice_id=i.invoice_id where h.invoice_number=@p0", number)))
         Assert.Equal(number, Ui.Run(Function() CStr(list.DataGridView1.Rows(row).Cells(10).Value)))
     End Sub
 
-    <Fact(Skip:="the voucher saves, but refreshing frm_Payment_bill_list then fails under Mono (NullReferenceException in DataGridViewButtonCell.GetValue)")>
+    <Fact>
     Public Sub Payment_voucher_pays_two_supplier_invoices_from_a_book()
         Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), book = NewBook("กระแสรายวัน")
         Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit,DL_BankName,DL_BookNumber,DL_BookName) values (@p0,@p1,'30','ออมสิน','123-4','ร้าน')", dealer, "ร้าน " & dealer)
@@ -240,27 +240,52 @@ Public Class FinanceTests
         Ui.Post(Sub() pm.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() Ui.WaitFor(Of frm_Repot_Print_Preview)().Close())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.Run(Sub() pv.Close())
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_payment_item i join tbl_payment_header h on h.payment_id=i.payment_id where h.payment_number=@p0", number)))
         Assert.Equal("-3,500.00", Ui.Run(Function() CDec(GetTotal_Money_Balanse(book)).ToString("#,##0.00")))
     End Sub
 
     <Fact>
-    Public Sub Credit_PO_is_listed_with_its_status_for_payment_checks()
+    Public Sub Credit_POs_show_whether_they_are_paid_and_one_is_printed()
         Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        NewCreditPO(dealer)
+        Dim paid = NewCreditPO(dealer)
+        NewCreditPO(dealer & "b")
+        Dim iv = Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,po_id,supplier_id) values (@p0,@p1,@p2); select SCOPE_IDENTITY()", "IV" & dealer, paid, dealer)
+        Dim pm = Behind.Scalar("insert into tbl_payment_header (payment_number,payment_status) values (@p0,N'ชำระแล้ว'); select SCOPE_IDENTITY()", "PM" & dealer)
+        Behind.Scalar("insert into tbl_payment_item (payment_id,invoice_id) values (@p0,@p1)", CInt(pm), CInt(iv))
         Dim list = Open(Of frm_PO_bill_credit)(Function(m) m.btn_PO_bill_credit, Function(m) m.btn_open_Payment)
-        Dim row = RowOf(list.DataGridView1, 5, "PO" & dealer)
-        Assert.Equal({"ร้าน " & dealer, "อนุมัติ"}, Ui.Run(Function() {CStr(list.DataGridView1.Rows(row).Cells(6).Value), CStr(list.DataGridView1.Rows(row).Cells(17).Value)}))
+        Dim rows = {RowOf(list.DataGridView1, 5, "PO" & dealer), RowOf(list.DataGridView1, 5, "PO" & dealer & "b")}
+        Assert.Equal({"ร้าน " & dealer & " ชำระแล้ว", "ร้าน " & dealer & "b ค้างชำระ"}, Ui.Run(Function() rows.Select(Function(r) list.DataGridView1.Rows(r).Cells(6).Value & " " & list.DataGridView1.Rows(r).Cells(22).Value).ToArray()))
+        Ui.ClickCell(list.DataGridView1, 0, rows(0)).WaitOne()
+        Ui.Post(Sub() list.Btn_po_Print.PerformClick())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Assert.Contains("po.po_id = '" & paid & "'", Ui.Run(Function() DirectCast(DirectCast(pv.ReportViewer_PrintPreview.ReportSource, Telerik.Reporting.Report).DataSource, Telerik.Reporting.SqlDataSource).SelectCommand))
+        Ui.Run(Sub() pv.Close())
     End Sub
 
     <Fact>
-    Public Sub Repair_claim_awaiting_payment_is_listed_with_its_items()
-        Dim cus = NewCustomer(), cl = "CL" & cus
-        Behind.Scalar("insert into TB_Claim (CL_ID,CL_Date,Cus_ID,CL_Remark,Total_Price,Total_PriceSV) values (@p0,GETDATE(),@p1,'',800,400)", cl, cus)
-        Behind.Scalar("insert into TB_Claim_Sub (CL_ID,Prd_Name) values (@p0,'ท่อ PVC'),(@p0,'ก๊อกน้ำ')", cl)
+    Public Sub Repair_claim_is_paid_to_its_technician_by_a_cash_voucher()
+        Dim cus = NewCustomer(), cl = "CL" & cus, book = NewBook("เงินสด")
+        Behind.Scalar("insert into TB_Project (PJ_ID,PJ_Name) values (@p0,@p0)", "PJ" & cus)
+        Behind.Scalar("insert into TB_Home (H_ID,H_Name,PJ_ID) values (@p0,@p0,@p1)", "H" & cus, "PJ" & cus)
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name) values (@p0,@p1)", "T" & cus, "ช่าง " & cus)
+        Behind.Scalar("insert into TB_Claim (CL_ID,CL_Date,Cus_ID,PJ_ID,Home_ID,DL_ID,CL_Remark,Total_Price,Total_PriceSV) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,'',500,300)", cl, cus, "PJ" & cus, "H" & cus, "T" & cus)
+        Behind.Scalar("insert into TB_Claim_Sub (CL_ID,Prd_Name,Prd_Unit,Prd_Qty,Prd_Price,Prd_PriceSV) values (@p0,'ท่อ PVC','เส้น',2,150,100),(@p0,'ก๊อกน้ำ','ตัว',1,200,100)", cl)
         Dim list = Open(Of frm_cash_create_from_billClaim)(Function(m) m.btn_service_claim_payment, Function(m) m.btn_paid_service)
         Dim row = RowOf(list.DataGridView1, 3, cl)
-        Assert.Equal({"ก๊อกน้ำ" & vbCr & "ท่อ PVC", "1,200.00"}, Ui.Run(Function() {CStr(list.DataGridView1.Rows(row).Cells(8).Value), CStr(list.DataGridView1.Rows(row).Cells(12).Value)}))
+        Assert.Equal({"ก๊อกน้ำ" & vbCr & "ท่อ PVC", "800.00"}, Ui.Run(Function() {CStr(list.DataGridView1.Rows(row).Cells(8).Value), CStr(list.DataGridView1.Rows(row).Cells(12).Value)}))
+        ClickCell(list.DataGridView1, 0, row)
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim ex = Ui.WaitFor(Of frm_cash_expense_create)()
+        Assert.Equal("800.00", Ui.Run(Function() ex.txt_total_amount.Text))
+        Ui.Run(Sub() ex.Combo_MybookName.Text = "บัญชี " & book & " บางนา")
+        Dim number = Ui.Run(Function() ex.Txt_bill_Number.Text)
+        Ui.Post(Sub() ex.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.Run(Sub() pv.Close())
+        Assert.Equal("800.00|T" & cus & "|" & book, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+supplier_id+'|'+b.Book_ID from tbl_cash_expense_header h join TB_Book_Bank b on b.bookid=h.mybook_id where expense_number=@p0 and ref_number=@p1", number, cl)))
+        Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(RowOf(list.DataGridView1, 3, cl)).Cells(13).Value)) = cl, "voucher reference")
     End Sub
 End Class

@@ -195,9 +195,10 @@ Public Class ForemanTests
     End Sub
 
     <Fact>
-    Public Sub Line_post_without_a_network_takes_the_codes_own_message()
+    Public Sub Inspection_is_sent_to_the_inspector_by_LINE()
         Dim k = MakeHouse()
-        Behind.Scalar("insert into TB_Home_inspection (inspection_id, H_ID, owner_name, inspector_name, inspection_date, appointment_date, checklist_name, checklist_status, line_post) values (@p0, @p1, 'o', @p2, @p3, @p4, 'ระบบไฟฟ้า', 'รอแก้ไข', 0)", "IS-" & k, "H" & k, "หัวหน้า ช่าง", Today, Today.AddDays(1))
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ช่าง', '1', @p3, @p4)", "ins" & k, Behind.ShopID, "ตรวจ" & k, "tok" & k, "U" & k & "0123456789abcdef")
+        Behind.Scalar("insert into TB_Home_inspection (inspection_id, H_ID, owner_name, location, inspector_name, inspection_date, appointment_date, checklist_name, checklist_status, line_post) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 'ระบบไฟฟ้า', 'รอแก้ไข', 0)", "IS-" & k, "H" & k, "เจ้าของ " & k, "บ้าน " & k, "ตรวจ" & k & " ช่าง", Today, Today.AddDays(1))
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_forman.Expanded = True)
         Ui.ClickElement(main, main.btn_home_inspection)
@@ -211,9 +212,14 @@ Public Class ForemanTests
                    f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = "IS-" & k).Cells(11).Value = True
                End Sub)
         Ui.Post(Sub() f.Btn_Line_Post.PerformClick())
-        Assert.Equal("กรุณาเชื่อต่ออินเทอร์เน็ต !", Ui.AnswerMessage())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("ส่งข้อความสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
-        Assert.Equal(0, CInt(Behind.Scalar("select line_post from TB_Home_inspection where inspection_id=@p0", "IS-" & k)))
+        Assert.Equal(1, CInt(Behind.Scalar("select line_post from TB_Home_inspection where inspection_id=@p0", "IS-" & k)))
+        Dim sent = IO.File.ReadAllText(AppFixture.LineLog)
+        Assert.Contains("token=tok" & k & " user=U" & k & "0123456789abcdef" & vbLf & "(มีการนัดหมายสรวจสอบบ้าน)", sent)
+        Assert.Contains("ชื่อบ้าน : บ้าน " & k, sent)
+        Assert.Contains("เจ้าของบ้าน : เจ้าของ " & k, sent)
     End Sub
 
     ''' <summary>Clicks the row of a DevExpress grid whose cells hold the value, as a mouse click does.</summary>

@@ -24,4 +24,25 @@ Public Class LoginTests
         Ui.Post(Sub() login.Btn_login.PerformClick())
         Assert.Equal("กรุณากรอก Password !", Ui.AnswerMessage())
     End Sub
+
+    <Fact>
+    Public Sub Login_with_a_wrong_password_is_refused_by_the_user_table()
+        ' Frm_main's Load stamps the database version, as on every login after the first.
+        Behind.OpenMain()
+        Dim login = Ui.Run(Function()
+                               Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
+                               f.Show()
+                               Return f
+                           End Function)
+        Dim until = DateTime.Now.AddSeconds(30)
+        Do Until Ui.Run(Function() login.Btn_login.Enabled) OrElse DateTime.Now > until
+            Threading.Thread.Sleep(200)
+        Loop
+        Ui.Run(Sub()
+                   login.Txt_username1.Text = Behind.UserName
+                   login.Txt_password1.Text = "wrong"
+               End Sub)
+        Ui.Post(Sub() login.Btn_login.PerformClick())
+        Assert.Equal("Username password ไม่ถูกต้อง !", Ui.AnswerMessage())
+    End Sub
 End Class

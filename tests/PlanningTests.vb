@@ -231,7 +231,7 @@ Public Class PlanningTests
         Assert.Equal("งานA" & u & "|ดำเนินการแล้ว", CStr(Behind.Scalar("select string_agg(W_detail+'|'+W_Status,',') from TB_Work_Plan where W_detail like @p0", "%" & u)))
     End Sub
 
-    <Fact(Skip:="passes alone; in the whole run the goal form finds no recorder from state other tests leave")>
+    <Fact>
     Public Sub Okr_goal_is_saved_under_a_category_and_needs_more_than_a_day()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "ฝ่าย " & u)
@@ -246,6 +246,8 @@ Public Class PlanningTests
         Ui.Run(Sub()
                    f.Combo_group_Name.Text = "ฝ่าย " & u
                    f.combo_taget_name.Text = "ยอดขาย " & u
+                   ' The form's clear step picks an account without a name, when another test left one.
+                   f.Combo_EmName.SelectedItem = "ผู้ดูแล ระบบ"
                End Sub)
         Ui.Post(Sub() f.Btn_Save_taget.PerformClick())
         Assert.Equal("ระยะการวางแผนงานควรมากกว่า 1 วัน !", Ui.AnswerMessage())

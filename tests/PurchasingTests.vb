@@ -101,6 +101,12 @@ Public Class PurchasingTests
         Ui.Run(Sub() ad.Close())
         Dim row = Column(list.DataGridView1, 3).IndexOf(id)
         Assert.Equal("50,000.00", Ui.Run(Function() list.DataGridView1.Rows(row).Cells(13).Value))
+        Behind.Scalar("update TB_Dealer set DL_CreditM=75000 where DL_ID=@p0", id)
+        ClickCell(list.DataGridView1, row, 0)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Assert.Same(ad, Ui.WaitFor(Of frm_Dealer_ad)())
+        Assert.Equal(75000D, CDec(Ui.Run(Function() ad.Txt_Credit_Money.Text)))
+        Ui.Run(Sub() ad.Close())
     End Sub
 
     <Fact>
@@ -150,7 +156,7 @@ Public Class PurchasingTests
         Assert.Equal({dl2}, Column(cmp.DataGridView1, 6))
     End Sub
 
-    <Fact(Skip:="Mono's DataGridViewButtonCell.GetValue throws NullReferenceException when the PO list refreshes after the save")>
+    <Fact>
     Public Sub Purchase_order_is_made_from_requisitions_printed_and_cancelled()
         Dim s = SeedRequisition(4, 25D)
         Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
@@ -163,6 +169,7 @@ Public Class PurchasingTests
         Ui.Run(Sub() sel.DataGridView1_Select.Rows(Column(sel.DataGridView1_Select, 4).IndexOf(s.mr)).Cells(13).Value = True)
         Ui.Post(Sub() sel.Btn_Confirm.PerformClick())
         Ui.AnswerMessage("Yes")
+        Ui.WaitFor(Function(f) f Is po AndAlso Not sel.Visible, "PO lines")
         ChooseDealer(po, s.dl)
         Ui.Run(Sub()
                    po.DateTimePicker2_delivery.Value = Today.AddDays(2)

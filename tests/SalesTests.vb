@@ -42,7 +42,7 @@ Public Class SalesTests
         Ui.Run(Sub() ad.Close())
     End Sub
 
-    <Fact(Skip:="passes alone; in the whole run the prospect form sometimes opens after the wait ends")>
+    <Fact>
     Public Sub Prospect_is_captured_and_a_repeated_phone_is_refused()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "พื้นที่ " & tag)
@@ -74,6 +74,37 @@ Public Class SalesTests
         Next
         Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id='7'", "09" & tag, "พื้นที่ " & tag))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested where IR_Contact=@p0", "09" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Prospect_is_sent_to_the_salesperson_by_LINE()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "พื้นที่ " & tag)
+        Dim uid = Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ขาย', '1', @p3, @p4); select SCOPE_IDENTITY()", "ln" & tag, Behind.ShopID, "ขาย" & tag, "tok" & tag, "U" & tag & "0123456789")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Run(Sub() main.btn_Interested.PerformClick())
+        Dim list = Ui.WaitFor(Of frm_interested_in_Home_List_ALL)()
+        Ui.Post(Sub() list.btn_open_ad.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_interested_in_Home_ad)()
+        Ui.Run(Sub()
+                   ad.Txt_Project_Name.SelectedItem = "พื้นที่ " & tag
+                   ad.txt_Nic_Name.Text = "ค" & tag
+                   ad.Txt_Contac.Text = "08" & tag
+                   ' What the salesperson picker fills.
+                   ad.Txt_user_name.Text = "ขาย" & tag & " ขาย" : ad.Lbl_user_id.Text = CStr(uid) : ad.lbl_Theme_id.Text = "3"
+                   ad.CheckEdit_Line_Post.Checked = True
+               End Sub)
+        Ui.Post(Sub() ad.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Assert.Contains("ชื่อ : ค" & tag, Ui.AnswerMessage("Yes"))
+        Ui.Run(Sub() ad.Close())
+        Dim sent = File.ReadAllText(AppFixture.LineLog)
+        Assert.Contains("token=tok" & tag & " user=U" & tag & "0123456789" & vbLf & vbLf & "(ผู้สนใจบ้าน)", sent)
+        Assert.Contains("พื้นที่สนใจ : พื้นที่ " & tag & vbLf, sent)
+        Assert.Contains("เบอร์โทร : 08" & tag, sent)
     End Sub
 
     ''' <summary>Raises a grid's cell click (and mouse click) as a user's click on that cell does.</summary>

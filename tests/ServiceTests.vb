@@ -82,6 +82,7 @@ Public Class ServiceTests
     Public Sub Repair_request_is_edited_sent_to_the_service_team_and_deleted()
         Dim k = SeedHouse()
         Dim id = RaiseRequest(k, "ท่อน้ำซึม")
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ซ่อม', '1', @p3, @p4)", "sv" & k, Behind.ShopID, "ช่าง" & k, "tok" & k, "U" & k & "0123456789abcdef")
         Dim list = Open(Of frm_Bil_infrom_Lits)(Function(m) m.btn_bill_inform)
         Ui.Run(Sub() list.Btn_Search.PerformClick())
         RowMenu(list.DataGridView1, id)
@@ -89,6 +90,9 @@ Public Class ServiceTests
         Dim ad = Ui.WaitFor(Of frm_Bil_infrom_ad)()
         Ui.ClickCell(ad.DataGridView1, 0, 0)
         Ui.Run(Sub() ad.DataGridView1.Rows(1).Cells(3).Value = "ก๊อกน้ำหลวม")
+        Ui.Post(Sub() ad.txt_User_SV.PerformClick(ad.txt_User_SV.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Of frm_select_username)()
+        Ui.ClickCell(pick.DataGridView1, 4, Ui.Run(Function() pick.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "sv" & k).Index))
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
@@ -101,8 +105,13 @@ Public Class ServiceTests
         Assert.Equal("กรุณาเช็คเลือกรายการที่ต้องการส่ง !", Ui.AnswerMessage())
         Ui.Run(Sub() post.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = id).Cells(11).Value = True)
         Ui.Post(Sub() post.Btn_Line_Post.PerformClick())
-        Assert.Equal("กรุณาเชื่อต่ออินเทอร์เน็ต !", Ui.AnswerMessage())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("ส่งข้อความสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() post.Close())
+        Dim sent = IO.File.ReadAllText(AppFixture.LineLog)
+        Assert.Contains("token=tok" & k & " user=U" & k & "0123456789abcdef" & vbLf & "(แจ้งวันเข้าซ่อม)", sent)
+        Assert.Contains("โครงการ : โครงการ " & k & " บ้าน (บ้าน " & k & ")", sent)
+        Assert.Contains("ชื่อลูกค้า : ลูกค้า " & k, sent)
 
         Ui.Post(Sub() list.Btn_Print.PerformClick())
         Assert.Equal("Pages: 1", ClosePreview())
@@ -122,7 +131,7 @@ Public Class ServiceTests
                End Sub)
     End Sub
 
-    <Fact(Skip:="passes alone; in the whole run a list other tests fill changes what the claim picker shows")>
+    <Fact>
     Public Sub Repair_claim_is_made_from_a_request_with_supplier_and_lines_then_printed_and_deleted()
         Dim k = SeedHouse()
         Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name, DL_Group) values (@p0, @p1, @p2)", "DL" & k, "ช่างซ่อม " & k, "เจ้าหนี้งานเคลม")
@@ -138,6 +147,8 @@ Public Class ServiceTests
         Ui.Post(Sub() cl.Txt_DL_ID.PerformClick(cl.Txt_DL_ID.Properties.Buttons(0)))
         Dim dl = Ui.WaitFor(Of frm_Dealer_Select)()
         Ui.Run(Sub()
+                   ' The picker is one form kept between uses: its search box still holds an earlier search.
+                   dl.txt_Search.Text = "ช่างซ่อม " & k : dl.Search_Data()
                    Dim it = dl.ListView1.Items.Cast(Of ListViewItem)().First(Function(x) x.SubItems(1).Text = "DL" & k)
                    it.Selected = True : it.Focused = True
                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dl.ListView1, {EventArgs.Empty})

@@ -30,6 +30,36 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub New_database_is_created_with_its_tables_and_first_shop_and_user()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into TB_Product (Prd_ID, Prd_Name) values (@p0, @p1)", "P" & tag, "สินค้า " & tag)
+        Open(main.group_menu_config, main.Btn_ConnectDatabase)
+        Dim f = Ui.WaitFor(Of frm_connect_database)()
+        Ui.Run(Sub() f.Txt_Password.Text = "test")
+        Ui.Post(Sub() f.btn_create_new_database.PerformClick())
+        Dim prompt = Ui.WaitFor(Function(x) x.Text = "ยืนยันรหัสผ่าน", "password prompt")
+        Ui.Run(Sub()
+                   prompt.Controls.OfType(Of TextBox)().Single().Text = "jo1234"
+                   prompt.AcceptButton.PerformClick()
+               End Sub)
+        Dim c = Ui.WaitFor(Of frm_create_newDatabase)()
+        Ui.Run(Sub() c.txtNewDatabaseName.Text = "ElvoVio")
+        Ui.Post(Sub() c.btn_create_new_database.PerformClick())
+        Assert.Equal("ไม่สามารถสร้างฐานข้อมูลได้ เนื่องจากชื่อ 'ElvoVio' มีอยู่แล้ว", Ui.AnswerMessage())
+        Ui.Run(Sub() c.txtNewDatabaseName.Text = "Db" & tag)
+        Ui.Post(Sub() c.btn_create_new_database.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการสร้างฐานข้อมูลและใส่ค่าพื้นฐานเรียบร้อยแล้ว", Ui.AnswerMessage())
+        ' Each copied table's source may be empty (an error each); the list of copied ones ends it.
+        Do
+        Loop Until Ui.AnswerMessage().StartsWith("คัดลอกตารางสำเร็จ")
+        Ui.CloseDialogs()
+        Assert.Equal("1234", CStr(Behind.Scalar("select Password from [Db" & tag & "].dbo.tb_User_Account where Username = 'admin' and Shop_ID = 'S01'")))
+        Assert.Equal("สินค้า " & tag, CStr(Behind.Scalar("select Prd_Name from [Db" & tag & "].dbo.TB_Product where Prd_ID = @p0", "P" & tag)))
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from [Db" & tag & "].dbo.TB_Home")))
+    End Sub
+
+    <Fact>
     Public Sub Register_screen_finds_no_licence_and_checks_its_fields()
         ' frm_Login enables this element for an executive, as the seeded user is.
         Ui.Run(Sub() main.btn_register_program.Enabled = True)

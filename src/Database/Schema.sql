@@ -131,7 +131,7 @@ CREATE TABLE [dbo].[tb_Product] (
     [prd_pic] varbinary(max) NULL,
     [Prd_Discount] decimal(18,2) NULL,
     [Prd_Point] decimal(18,2) NULL,
-    [Prd_Link] bit NULL,
+    [Prd_Link] int NULL,
     [Prd_Chk_Stock] bit NULL,
     [Prd_SN] nvarchar(255) NULL,
     [Prd_Open_Price_Sale_IF] bit NULL,
@@ -1148,7 +1148,7 @@ CREATE TABLE [dbo].[Tb_Program_Setting] (
     [RV] nvarchar(255) NULL,
     [Token] nvarchar(200) NULL,
     [Userid_Line] nvarchar(100) NULL,
-    [Vat_Ount] decimal(18,2) NULL,
+    [Vat_Ount] nvarchar(255) NULL,
     [Vat_Per] decimal(18,2) NULL,
     [Shop_ID] nvarchar(255) NULL,
     [Cus_ID] nvarchar(255) NULL,
@@ -1982,7 +1982,9 @@ CREATE TABLE [dbo].[TB_Claim_Sub] (
     [Prd_Price] decimal(18,2) NULL,
     [Prd_PriceSV] decimal(18,2) NULL,
     [Prd_Qty] decimal(18,2) NULL,
-    [Prd_Total_priceNext] decimal(18,2) NULL,
+    [Prd_Total_price] AS (ISNULL([Prd_Qty],0)*ISNULL([Prd_Price],0)),
+    [Prd_Total_priceNext] AS (ISNULL([Prd_Qty],0)*(ISNULL([Prd_Price],0)+ISNULL([Prd_PriceSV],0))),
+    [Prd_Total_priceSV] AS (ISNULL([Prd_Qty],0)*ISNULL([Prd_PriceSV],0)),
     [Prd_Unit] nvarchar(255) NULL,
     [Shop_ID] nvarchar(255) NULL
 );
@@ -2076,7 +2078,7 @@ CREATE TABLE [dbo].[tbl_cash_expense_header] (
     [pj_id] nvarchar(255) NULL,
     [ref_number] nvarchar(255) NULL,
     [remark] nvarchar(255) NULL,
-    [supplier_id] int NULL,
+    [supplier_id] nvarchar(255) NULL,
     [total_amount] decimal(18,2) NULL,
     [updated_at] datetime NULL DEFAULT (GETDATE())
 );

@@ -1035,6 +1035,30 @@ Namespace My
                 Me("frm_Storage_Panal_Pal3_Heigth2") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://notify-api.line.me/api/notify")>  _
+        Public Property Line_Notify_Url() As String
+            Get
+                Return CType(Me("Line_Notify_Url"),String)
+            End Get
+            Set
+                Me("Line_Notify_Url") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://registration.example/reg/line_messaging_api.php")>  _
+        Public Property Line_Messaging_Url() As String
+            Get
+                Return CType(Me("Line_Messaging_Url"),String)
+            End Get
+            Set
+                Me("Line_Messaging_Url") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

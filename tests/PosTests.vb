@@ -1,0 +1,185 @@
+<Collection("App")>
+Public Class PosTests
+    Public Sub New(app As AppFixture)
+        Ui.CloseDialogs()
+    End Sub
+
+    ''' <summary>Frm_main behind the licence with the shop and the cashier (sale rights) of the retail screens; a product of the shop; returns its id.</summary>
+    Private Function Seed_Product(tag As String, Optional qty As Integer = 10) As String
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.StatusLbl_Shop_ID.Text = Behind.ShopID
+                   main.StatusLabel_Username.Text = "cashier"
+               End Sub)
+        If CInt(Behind.Scalar("select count(*) from tb_User_Account where Username='cashier'")) = 0 Then
+            Behind.Scalar("insert into tb_User_Account (Username, Password, Shop_ID, FirstName, Chk_3, Chk_5, Chk_11, Chk_13) values ('cashier', '1234', @p0, N'แคชเชียร์', '1', '1', '1', '1')", Behind.ShopID)
+        End If
+        Behind.Scalar("insert into tb_Product (Prd_Date, Prd_ID, Prd_Name, Prd_Detail, Prd_Qty, Prd_Unit, Prd_Cos, Prd_Sale, Prd_Grp_ID, Prd_Grp_Name, Prd_Srv, Prd_Low, Prd_Discount, Prd_Point, Prd_Link, Prd_Chk_Stock, Prd_SN, Prd_Open_Price_Sale_IF, Shop_ID, Prd_QtyInbox, Prd_CosAVG, Price_Unit) values (@p0, @p1, @p2, '', @p3, N'ชิ้น', 60, 100, 'G1', N'ทั่วไป', '0', '0', 0, 0, 0, 1, '0', 0, @p4, 1, 60, 1)",
+                      Today, "P" & tag, "สินค้า " & tag, qty, Behind.ShopID)
+        Return "P" & tag
+    End Function
+
+    ''' <summary>The shop's bill prefixes and VAT rate, and its profit share, as the settings screens leave them.</summary>
+    Private Sub Seed_Setting()
+        If CInt(Behind.Scalar("select count(*) from Tb_Program_Setting where Shop_ID=@p0", Behind.ShopID)) = 0 Then
+            Behind.Scalar("insert into Tb_Program_Setting (Shop_ID, IV, RV, OD, BL, Vat_Ount, Vat_Per) values (@p0, 'IV', 'RV', 'OD', 'BL', 'No vat', 7)", Behind.ShopID)
+            Behind.Scalar("update tb_Shop set Shop_persen_profit=0 where Shop_ID=@p0", Behind.ShopID)
+        End If
+    End Sub
+
+    ''' <summary>Raises a control's event as a user's key or click does (OnKeyPress, OnDoubleClick...).</summary>
+    Private Sub Raise(c As Control, what As String, Optional e As EventArgs = Nothing)
+        Ui.Run(Sub() GetType(Control).GetMethod(what, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)}))
+    End Sub
+
+    ''' <summary>A bill of the shop dated today with one line of 2 x 100 of the product.</summary>
+    Private Sub Seed_Bill(bill As String, pid As String, status As String)
+        Behind.Scalar("insert into tb_Sale (SA_Date, SA_ID, Cus_ID, Cus_Name, SA_Qty, SA_Total_Sale, SA_Discount, SA_Status, SA_Recive_Money, SA_Rv_Credit_Money, SA_Ton_Money, SA_Discou_Bill, User_Name, Shop_ID, S_Ex_vat, S_vat) values (@p0, @p1, '0', '-', 2, 200, 0, @p2, 0, 0, 0, 0, 'cashier', @p3, 200, 0)",
+                      Today, bill, status, Behind.ShopID)
+        Behind.Scalar("insert into tb_Sale_Detail (FT_Date, SA_ID, Prd_ID, Prd_Name, Prd_Unit, Prd_Qty, Prd_Sale, prd_Discount, PK_ID, prd_Status, Shop_ID) values (@p0, @p1, @p2, N'สินค้า', N'ชิ้น', 2, 100, 0, 'NO', 'CUSTOCK', @p3)", Today, bill, pid, Behind.ShopID)
+    End Sub
+
+    ''' <summary>frm_Sale as frm_Sale_calendar opens it, showing the bill.</summary>
+    Private Function Open_Bills(bill As String) As frm_Sale
+        Dim main = Behind.OpenMain()
+        Dim list = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Sale)
+        Ui.Run(Sub()
+                   main.showform(list)
+                   list.txt_Search.Text = bill
+                   list.Btn_Search.PerformClick()
+                   list.ListView1.Items(0).Selected = True
+                   list.ListView1.Items(0).Focused = True
+               End Sub)
+        Return list
+    End Function
+
+    <Fact>
+    Public Sub Product_list_searches_and_deletes_a_product()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Product)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Product)()
+        Ui.Run(Sub()
+                   f.txt_Search.Text = pid
+                   f.Btn_Search.PerformClick()
+               End Sub)
+        Assert.Equal({"สินค้า " & tag, "10.00"}, Ui.Run(Function() {f.ListView1.Items(0).SubItems(3).Text, f.ListView1.Items(0).SubItems(5).Text}))
+        Ui.Run(Sub() f.ListView1.Items(0).Selected = True)
+        Ui.Post(Sub() f.btn_Delete.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from tb_Product where Prd_ID=@p0", pid)))
+    End Sub
+    <Fact>
+    Public Sub New_product_is_added_with_its_prices()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Product(tag)
+        Behind.Scalar("insert into tb_Unit (Unit) values (@p0)", "กล่อง" & tag)
+        Behind.Scalar("insert into tb_Gruop_Product (Grp_prd_ID, Grp_prd_Name) values (@p0, @p1)", "G" & tag, "กลุ่ม" & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Product)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Product)()
+        Ui.Post(Sub() f.btn_Ad_Save.PerformClick())
+        Dim n = Ui.WaitFor(Of frm_New_Product)()
+        Ui.Run(Sub()
+                   n.txt_Prd_ID.Text = "N" & tag
+                   n.txt_Prd_Name.Text = "ใหม่ " & tag
+                   n.Cmb_Unit.Text = "กล่อง" & tag
+                   n.txt_Price_Cos.Text = "40.00"
+                   n.txt_Price_Sale.Text = "55.50"
+                   n.Combo_Grub_Name.Text = "กลุ่ม" & tag
+               End Sub)
+        Ui.Post(Sub() n.btn_Ad_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() n.Close())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(55.5D, CDec(Behind.Scalar("select Prd_Sale from tb_Product where Prd_ID=@p0 and Shop_ID=@p1 and Prd_Cos=40 and Prd_Unit=@p2", "N" & tag, Behind.ShopID, "กล่อง" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Sale_of_a_scanned_product_cuts_its_stock()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Seed_Setting()
+        Dim main = Behind.OpenMain()
+        Dim list = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Sale)
+        Ui.Run(Sub() main.showform(list))
+        Ui.Run(Sub() list.CheckButton1.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_New_Sale)()
+        Dim bill = Ui.Run(Function() f.txt_SA_ID.Text)
+        Ui.Run(Sub()
+                   f.txt_Ad_Qty1.Text = "3"
+                   f.txt_Scan_Barcode.Text = pid
+               End Sub)
+        Raise(f.txt_Scan_Barcode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("300.00", Ui.Run(Function() f.Txt_Total_Sale_Vat.Text))
+        Ui.Run(Sub()
+                   f.XtraTabControl3.SelectedTabPage = f.XtraTabPage9
+                   f.txt_Money_Cas.Text = "500"
+               End Sub)
+        Ui.Post(Sub() f.Btn_Confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(7D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
+        Assert.Equal(200D, CDec(Behind.Scalar("select SA_Ton_Money from tb_Sale where SA_ID=@p0 and SA_Status='RECEIPET'", bill)))
+        Assert.Equal(3D, CDec(Behind.Scalar("select Prd_Qty from tb_Sale_Detail where SA_ID=@p0 and Prd_ID=@p1 and prd_Status='CUSTOCK'", bill, pid)))
+    End Sub
+
+    <Fact>
+    Public Sub Bill_list_cancels_a_new_bill()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Bill("B" & tag, Seed_Product(tag), "NEW")
+        Dim list = Open_Bills("B" & tag)
+        Assert.Equal({"B" & tag, "200.00", "NEW"}, Ui.Run(Function() {list.ListView1.Items(0).SubItems(2).Text, list.ListView1.Items(0).SubItems(10).Text, list.ListView1.Items(0).SubItems(11).Text}))
+        Ui.Post(Sub() list.Btn_Canceled.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("Canceled", Ui.Run(Function() list.ListView1.Items(0).SubItems(11).Text))
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("Canceled", Behind.Scalar("select SA_Status from tb_Sale where SA_ID=@p0", "B" & tag))
+    End Sub
+
+    <Fact>
+    Public Sub Bill_detail_takes_the_money_of_a_billing_bill()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Bill("B" & tag, Seed_Product(tag), "BILLING")
+        Dim list = Open_Bills("B" & tag)
+        Ui.Post(Sub() Raise(list.ListView1, "OnDoubleClick"))
+        Dim d = Ui.WaitFor(Of frm_Sale_Detail)()
+        Assert.Equal({"200.00", "สินค้า"}, Ui.Run(Function() {d.Txt_Total_Sale_Vat.Text, d.ListView1.Items(0).SubItems(2).Text}))
+        Ui.Run(Sub() d.Txt_Cas_Monney.Text = "250")
+        Ui.Post(Sub() d.Btn_Confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(50D, CDec(Behind.Scalar("select SA_Ton_Money from tb_Sale where SA_ID=@p0 and SA_Status='RECEIPET' and SA_Recive_Money=250", "B" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Goods_are_received_into_stock()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Seed_Setting()
+        Behind.Scalar("insert into tb_Dealer (DL_ID, DL_Name) values (@p0, @p1)", "D" & tag, "ผู้ขาย " & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Recive_Prd)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_Recive_Prd)()
+        Ui.Run(Sub() f.txt_DL_ID.Text = "D" & tag)
+        Raise(f.txt_DL_ID, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Ui.Run(Sub()
+                   f.txt_Ad_Qty1.Text = "5"
+                   f.txt_Scan_Barcode.Text = pid
+               End Sub)
+        Raise(f.txt_Scan_Barcode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Dim rcv = Ui.Run(Function() f.txt_Recive_ID.Text)
+        Ui.Post(Sub() f.CheckButton6.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(15D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
+        Assert.Equal(5D, CDec(Behind.Scalar("select Rcv_Qty from tb_Recive where DL_ID=@p0", "D" & tag)))
+    End Sub
+End Class
