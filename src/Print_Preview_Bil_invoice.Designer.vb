@@ -166,7 +166,7 @@ Partial Class Print_Preview_Bil_invoice
         Me.CS_NameDataTextBox.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.75R), Telerik.Reporting.Drawing.Unit.Cm(0R))
         Me.CS_NameDataTextBox.Name = "CS_NameDataTextBox"
         Me.CS_NameDataTextBox.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.375R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
-        Me.CS_NameDataTextBox.Value = "= Fields.CS_Name"
+        Me.CS_NameDataTextBox.Value = "= Fields.Cus_Name_Last"
         '
         'BilS_Prd_NameDataTextBox
         '
@@ -217,7 +217,7 @@ Partial Class Print_Preview_Bil_invoice
         Me.Total_Price_NextFooterTextBox.Style.Font.Bold = True
         Me.Total_Price_NextFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_Price_NextFooterTextBox.Format = "{0:N2}"
-        Me.Total_Price_NextFooterTextBox.Value = "= Fields.Total_Price_Next"
+        Me.Total_Price_NextFooterTextBox.Value = "= Fields.Bil_Tax_PriceSNext"
         '
         'lbl_Total_Price_NextFooterTextBox
         '
@@ -235,7 +235,7 @@ Partial Class Print_Preview_Bil_invoice
         Me.Total_VatFooterTextBox.Style.Font.Bold = True
         Me.Total_VatFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_VatFooterTextBox.Format = "{0:N2}"
-        Me.Total_VatFooterTextBox.Value = "= Fields.Total_Vat"
+        Me.Total_VatFooterTextBox.Value = "= Fields.Bil_Tax_Vat"
         '
         'lbl_Total_VatFooterTextBox
         '
@@ -253,7 +253,7 @@ Partial Class Print_Preview_Bil_invoice
         Me.Total_Price_Vat_NextFooterTextBox.Style.Font.Bold = True
         Me.Total_Price_Vat_NextFooterTextBox.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.Total_Price_Vat_NextFooterTextBox.Format = "{0:N2}"
-        Me.Total_Price_Vat_NextFooterTextBox.Value = "= Fields.Total_Price_Vat_Next"
+        Me.Total_Price_Vat_NextFooterTextBox.Value = "= Fields.Bil_Tax_PriceSNext_Vat"
         '
         'lbl_Total_Price_Vat_NextFooterTextBox
         '

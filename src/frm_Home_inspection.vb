@@ -178,6 +178,7 @@ Public Class frm_Home_inspection
         ' ค้นหาใน SQL 
         Sql = $"select image_id,inspection_id, image_path from TB_Home_inspection_images WHERE {where_image} ORDER BY uploaded_at"
         Dim ImageDataTable As DataTable = cmd_excutedatatable()
+        baseUrl = get_baseUrl()
 
         ' ล้าง FlowLayoutPanel ก่อนเพิ่ม Button ใหม่
         FlowLayoutPanel1.Controls.Clear()

@@ -111,13 +111,14 @@ Partial Class frm_New_Billing_Note
         Call_Total()
     End Sub
 
-    ''' <summary>Sums the picked bills; "in vat" totals already hold the VAT, "Ex vat" adds 7 %.</summary>
+    ''' <summary>Sums the picked bills; "in vat" totals already hold the VAT, "Ex vat" adds 7 %. The note can be issued once a bill is picked.</summary>
     Private Sub Call_Total()
         Dim Total As Double = ListView1.Items.Cast(Of ListViewItem).Sum(Function(i) CDbl(i.SubItems(5).Text))
         Dim Vat As Double = If(Combo_Vat_Type.SelectedIndex = 1, Total * 7 / 100, Total * 7 / 107)
         Txt_Total_Price.Text = Total.ToString("#,##0.00")
         Txt_Vat.Text = Vat.ToString("#,##0.00")
         txt_Total_SaleNex_Vat.Text = (If(Combo_Vat_Type.SelectedIndex = 1, Total + Vat, Total)).ToString("#,##0.00")
+        Btn_Confirm.Visible = ListView1.Items.Count > 0
     End Sub
 
     Private Sub Btn_Confirm_Click(sender As Object, e As EventArgs) Handles Btn_Confirm.Click

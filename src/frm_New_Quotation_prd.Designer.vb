@@ -440,7 +440,7 @@ Partial Class frm_New_Quotation_prd
         Me.GroupControl5.Name = "GroupControl5"
         Me.GroupControl5.Size = New System.Drawing.Size(658, 442)
         Me.GroupControl5.Text = "GroupControl5"
-        Me.ListView_Prd.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader15, Me.ColumnHeader9})
+        Me.ListView_Prd.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader15, Me.ColumnHeader9, New System.Windows.Forms.ColumnHeader() With {.Width = 100}, New System.Windows.Forms.ColumnHeader() With {.Width = 100}})
         Me.ListView_Prd.FullRowSelect = True
         Me.ListView_Prd.View = System.Windows.Forms.View.Details
         Me.ListView_Prd.Location = New System.Drawing.Point(8, 28)

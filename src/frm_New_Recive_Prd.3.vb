@@ -363,6 +363,7 @@ Partial Public Class frm_New_Recive_Prd
             cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
             cmd.Parameters.AddWithValue("Rcv_ID", txt_Recive_ID.Text)
             cmd.Parameters.AddWithValue("Prd_ID", Prd_ID)
+            connect()
 
             Dim Result As Integer = cmd.ExecuteNonQuery()
             If Result = 0 Then

@@ -27,8 +27,8 @@ Partial Public Class frm_New_order_prd
         Return Tb
     End Function
 
-    ''' <summary>Opens the price and quantity dialog for one product; its OK adds the line.</summary>
-    Private Sub Pick_Product(Prd_ID As String)
+    ''' <summary>Opens the price and quantity dialog for one product; its OK adds the line, or with Edit its edit button sets the listed line.</summary>
+    Private Sub Pick_Product(Prd_ID As String, Optional Edit As Boolean = False)
         Dim Tb As DataTable = Od_Table("select * from tb_Product where Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID", "@Prd_ID", Prd_ID)
         If Tb.Rows.Count = 0 Then msg_error("กรุณาเลือก รายการสินค้า !", "ผิดพลาด") : Return
         With frm_New_Oder_Prc_Selec
@@ -38,6 +38,7 @@ Partial Public Class frm_New_order_prd
             .txt_Prc_Cos.Text = CDbl(Tb.Rows(0)("Prd_Cos")).ToString("#,##0.00")
             .txt_Prc_Sale.Text = CDbl(Tb.Rows(0)("Prd_Sale")).ToString("#,##0.00")
             .txt_Prd_Qty.Text = "1"
+            .btn_Confirm.Visible = Not Edit : .btn_Confirm_Edit.Visible = Edit
             .ShowDialog()
         End With
     End Sub
@@ -51,7 +52,7 @@ Partial Public Class frm_New_order_prd
     End Sub
 
     Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
-        If ListView1.FocusedItem IsNot Nothing Then Pick_Product(ListView1.FocusedItem.SubItems(1).Text)
+        If ListView1.FocusedItem IsNot Nothing Then Pick_Product(ListView1.FocusedItem.SubItems(1).Text, True)
     End Sub
 
     Private Sub List_DragEnter(sender As Object, e As DragEventArgs) Handles ListView1.DragEnter, ListView_Prd.DragEnter, ListView_prd_Pic.DragEnter

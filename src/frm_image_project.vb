@@ -41,6 +41,7 @@ Public Class frm_image_project
     ''' </summary>
     Private Sub frm_image_project_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Lbl_ProjectName.Text = ""
+        baseUrl = get_baseUrl()
         '1. Image ข้อมูล
         Getdata_combo_category_image()
         '2. link ข้อมูล

@@ -359,6 +359,7 @@ Partial Public Class frm_invoice_ad
         ' The header is already saved when this runs. If one insert fails, the rest are skipped
         ' and only a message is shown, so the header keeps the rows inserted before the failure.
         Try
+            connect()
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Sql = "insert into TB_Bil_Taxinvoice_Sub (BilS_Tax_Shop_ID,BilS_Tax_ID,BilS_Prd_ID,BilS_Prd_Name,BilS_Prd_Unit,BilS_Qty,BilS_Price,BilS_Discount,BilS_PriceNet) values(@BilS_Tax_Shop_ID,@BilS_Tax_ID,@BilS_Prd_ID,@BilS_Prd_Name,@BilS_Prd_Unit,@BilS_Qty,@BilS_Price,@BilS_Discount,@BilS_PriceNet)"
                 If My.Settings.Swicht_ConnectionString_Control = "" Then

@@ -16,6 +16,9 @@ Public Class AppFixture
     ''' <summary>The file the LINE stand-in (stubs/LineNotify, on Port + 100) appends each message it receives to.</summary>
     Public Shared LineLog As String
     Private ReadOnly lineServer As Process
+    ''' <summary>Base URL (for tb_Setting.imgto_servername) of the media upload stand-in (stubs/MediaServer, on Port + 200), and its folder.</summary>
+    Public Shared MediaUrl, MediaData As String
+    Private ReadOnly mediaServer As Process
 
     Public Sub New()
         Dim root = RepoRoot()
@@ -39,6 +42,13 @@ Public Class AppFixture
         lineServer = Process.Start(New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --log ""{2}""", dll, Port + 100, LineLog)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         If Not If(lineServer.StandardOutput.ReadLine(), "").StartsWith("listening") Then Throw New InvalidOperationException("LINE stand-in did not start")
         lineServer.StandardOutput.BaseStream.CopyToAsync(Stream.Null)
+        MediaData = Path.Combine(data, "media")
+        dll = Environment.GetEnvironmentVariable("ELVO_MEDIASERVER")
+        If String.IsNullOrEmpty(dll) Then dll = Path.Combine(root, "stubs", "MediaServer", "bin", "Debug", "net10.0", "MediaServer.dll")
+        mediaServer = Process.Start(New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --data ""{2}""", dll, Port + 200, MediaData)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        If Not If(mediaServer.StandardOutput.ReadLine(), "").StartsWith("listening") Then Throw New InvalidOperationException("media stand-in did not start")
+        mediaServer.StandardOutput.BaseStream.CopyToAsync(Stream.Null)
+        MediaUrl = String.Format("http://127.0.0.1:{0}/", Port + 200)
 
         With ElvoVio._0._0.My.MySettings.Default
             .Swicht_ConnectionString_Control = "Server"
@@ -70,6 +80,7 @@ Public Class AppFixture
         Ui.Stop()
         Try
             lineServer.Kill()
+            mediaServer.Kill()
             server.Kill()
         Catch
         End Try

@@ -29,7 +29,7 @@ Public Module Behind
     ''' <summary>The settings row, a shop and a user with every permission.</summary>
     Public Sub Seed()
         If seeded Then Return
-        Scalar("insert into tb_Setting (DB_Version, LimitImage_inspection) values (@p0, 10)", "")
+        Scalar("insert into tb_Setting (DB_Version, LimitImage_inspection, imgto_servername) values (@p0, 10, @p1)", "", AppFixture.MediaUrl)
         Scalar("insert into tb_Shop (Shop_ID, Shop_Name) values (@p0, @p1)", ShopID, "บริษัท ทดสอบ")
         Dim id = Scalar("insert into tb_User_Account (Username, Password, Shop_ID, FirstName, LastName, Division, admin, manage) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7); select SCOPE_IDENTITY()",
                         UserName, "1234", ShopID, "ผู้ดูแล", "ระบบ", "กรรมการบริหาร", "1", "1")

@@ -173,7 +173,7 @@ Public Class ForemanTests
     End Sub
 
     <Fact>
-    Public Sub Inspection_from_the_dashboard_is_saved_and_printed()
+    Public Sub Inspection_from_the_dashboard_is_saved_with_a_photo_and_printed()
         Dim k = MakeHouse()
         Dim dash = OpenHouse(k)
         Ui.Post(Sub() dash.btn_Home_inspection.PerformClick())
@@ -186,12 +186,26 @@ Public Class ForemanTests
                    f.Combo_checklist_status.Text = "รอแก้ไข"
                    f.txt_owner_name.Text = "เจ้าของ " & k
                End Sub)
+        ' The photo goes to the media server under the inspection's number and comes back as a tile (fitted to 600x400).
+        Dim pic = IO.Path.Combine(IO.Path.GetTempPath(), "ท่อ" & k & ".png"), id = Ui.Run(Function() f.Txt_inspection_id.Text)
+        Using b As New Drawing.Bitmap(40, 30)
+            b.Save(pic, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Ui.Post(Sub() f.btn_adNew_image.PerformClick())
+        Dim ad = Ui.WaitFor(Of frm_Home_inspection_ad_image)()
+        Ui.Post(Sub() ad.btn_Selec_Pic.PerformClick())
+        Ui.PickFile(pic)
+        Ui.Post(Sub() ad.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal(533, Ui.Run(Function() f.FlowLayoutPanel1.Controls(0).BackgroundImage.Width))
+        Assert.True(IO.File.Exists(IO.Path.Combine(AppFixture.MediaData, "Images", "Home_inspection_images", id & "_ท่อ" & k & ".jpg")))
         Ui.Post(Sub() f.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal("รอแก้ไข", Behind.Scalar("select checklist_status from TB_Home_inspection where H_ID=@p0 and owner_name=@p1", "H" & k, "เจ้าของ " & k))
+        Assert.Equal(id, Behind.Scalar("select h.inspection_id from TB_Home_inspection h join TB_Home_inspection_images i on i.inspection_id=h.inspection_id where h.H_ID=@p0", "H" & k))
     End Sub
 
     <Fact>

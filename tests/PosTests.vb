@@ -32,6 +32,12 @@ Public Class PosTests
         Ui.Run(Sub() GetType(Control).GetMethod(what, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)}))
     End Sub
 
+    ''' <summary>Waits for the preview the job opens and closes it.</summary>
+    Private Sub Close_Preview(Of T As Form)()
+        Dim w = Ui.WaitFor(Of T)()
+        Ui.Run(Sub() w.Close())
+    End Sub
+
     ''' <summary>A bill of the shop dated today with one line of 2 x 100 of the product.</summary>
     Private Sub Seed_Bill(bill As String, pid As String, status As String)
         Behind.Scalar("insert into tb_Sale (SA_Date, SA_ID, Cus_ID, Cus_Name, SA_Qty, SA_Total_Sale, SA_Discount, SA_Status, SA_Recive_Money, SA_Rv_Credit_Money, SA_Ton_Money, SA_Discou_Bill, User_Name, Shop_ID, S_Ex_vat, S_vat) values (@p0, @p1, '0', '-', 2, 200, 0, @p2, 0, 0, 0, 0, 'cashier', @p3, 200, 0)",
@@ -121,7 +127,7 @@ Public Class PosTests
                End Sub)
         Ui.Post(Sub() f.Btn_Confirm.PerformClick())
         Ui.AnswerMessage("Yes")
-        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Close_Preview(Of PrintPreviewDialog)()
         Ui.Run(Sub() f.Close())
         Assert.Equal(7D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
         Assert.Equal(200D, CDec(Behind.Scalar("select SA_Ton_Money from tb_Sale where SA_ID=@p0 and SA_Status='RECEIPET'", bill)))
@@ -152,7 +158,7 @@ Public Class PosTests
         Ui.Run(Sub() d.Txt_Cas_Monney.Text = "250")
         Ui.Post(Sub() d.Btn_Confirm.PerformClick())
         Ui.AnswerMessage("Yes")
-        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Close_Preview(Of PrintPreviewDialog)()
         Ui.Run(Sub() list.Close())
         Assert.Equal(50D, CDec(Behind.Scalar("select SA_Ton_Money from tb_Sale where SA_ID=@p0 and SA_Status='RECEIPET' and SA_Recive_Money=250", "B" & tag)))
     End Sub
@@ -173,13 +179,129 @@ Public Class PosTests
                    f.txt_Scan_Barcode.Text = pid
                End Sub)
         Raise(f.txt_Scan_Barcode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-        Dim rcv = Ui.Run(Function() f.txt_Recive_ID.Text)
         Ui.Post(Sub() f.CheckButton6.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() Ui.WaitFor(Of PrintPreviewDialog)().Close())
+        Close_Preview(Of PrintPreviewDialog)()
         Ui.Run(Sub() f.Close())
         Assert.Equal(15D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
         Assert.Equal(5D, CDec(Behind.Scalar("select Rcv_Qty from tb_Recive where DL_ID=@p0", "D" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_order_is_saved_with_its_lines()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Seed_Setting()
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_order_prd)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_order_prd)()
+        Ui.Run(Sub()
+                   f.txt_DL_ID.Text = "D" & tag
+                   f.txt_DL_Name.Text = "ผู้ขาย " & tag
+                   f.txt_Search.Text = pid
+                   f.Btn_Search.PerformClick()
+                   f.ListView_Prd.Items(0).Focused = True
+               End Sub)
+        Ui.Post(Sub() Raise(f.ListView_Prd, "OnDoubleClick"))
+        Dim p = Ui.WaitFor(Of frm_New_Oder_Prc_Selec)()
+        Ui.Run(Sub()
+                   p.txt_Prd_Qty.Text = "4"
+                   p.btn_Confirm.PerformClick()
+               End Sub)
+        Assert.Equal("240.00", Ui.Run(Function() f.ListView1.Items(0).SubItems(7).Text))
+        Ui.Post(Sub() f.CheckButton2.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Close_Preview(Of PrintPreviewDialog)()
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(4D, CDec(Behind.Scalar("select D.Prd_Qty from tb_Order O join tb_Order_Detail D on D.Order_ID=O.Order_ID where O.DL_ID=@p0 and D.Prd_ID=@p1 and O.Order_Status='NEW'", "D" & tag, pid)))
+    End Sub
+
+    <Fact>
+    Public Sub Billing_note_is_made_from_delivered_bills()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Bill("B" & tag, Seed_Product(tag), "DELIVERY NOTE")
+        Seed_Setting()
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & tag, "ลูกค้า " & tag)
+        Behind.Scalar("update tb_Sale set Cus_ID=@p1, SA_Total_SaleNex=200 where SA_ID=@p0", "B" & tag, "C" & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Billing_Note)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_Billing_Note)()
+        Ui.Run(Sub() f.Txt_cus_ID.Text = "C" & tag)
+        Raise(f.Txt_cus_ID, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Ui.Run(Sub() f.ListView2.Items(0).Selected = True)
+        Raise(f.ListView2, "OnDoubleClick")
+        Assert.Equal("200.00", Ui.Run(Function() f.txt_Total_SaleNex_Vat.Text))
+        Ui.Post(Sub() f.Btn_Confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.AnswerMessage()
+        Close_Preview(Of PrintPreviewDialog)()
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(200D, CDec(Behind.Scalar("select Bil_Total_Monney from tb_BilLing B join tb_BilLing_Detail D on D.Bil_ID=B.Bil_ID where D.SA_ID=@p0 and B.Bil_Cus_ID=@p1", "B" & tag, "C" & tag)))
+        Assert.Equal("BILLING", Behind.Scalar("select SA_Status from tb_Sale where SA_ID=@p0", "B" & tag))
+    End Sub
+
+    <Fact>
+    Public Sub Tax_invoice_is_saved_with_its_lines_and_totals()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & tag, "ลูกค้า " & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_invoice_ad)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_invoice_ad)()
+        Ui.Run(Sub() f.Txt_Cus_ID.Text = "C" & tag)
+        Raise(f.Txt_Cus_ID, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Ui.Run(Sub() f.Txt_Prd_ID.Text = pid)
+        Raise(f.Txt_Prd_ID, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Dim bill = Ui.Run(Function()
+                              f.Txt_Prd_Qty.Text = "3"
+                              f.Btn_Ad_Prd.PerformClick()
+                              f.Combo_Approve.Text = "cashier"
+                              f.Combo_EM_Money.Text = "cashier"
+                              Return f.Txt_Bil_ID.Text
+                          End Function)
+        Assert.Equal({"ลูกค้า " & tag, "300.00", "19.63"}, Ui.Run(Function() {f.Txt_CusName.Text, f.Txt_Total_Next_vat.Text, f.Txt_Vat.Text}))
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Close_Preview(Of frm_Repot_Print_Preview)()
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(300D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from TB_Bil_Taxinvoice where Bil_Tax_ID=@p0 and Bil_Tax_CusID=@p1", bill, "C" & tag)))
+        Assert.Equal(3D, CDec(Behind.Scalar("select BilS_Qty from TB_Bil_Taxinvoice_Sub where BilS_Tax_ID=@p0 and BilS_Prd_ID=@p1", bill, pid)))
+    End Sub
+
+    <Fact>
+    Public Sub Quotation_issues_its_lines_from_stock()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Seed_Setting()
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Quotation_prd)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_Quotation_prd)()
+        Ui.Run(Sub()
+                   Ui.AllControls(f.txt_Qt_ID).OfType(Of Button)().First().PerformClick()
+                   f.txt_Cus_ID.Text = "C" & tag
+                   f.Combo_Detail.Text = "ใช้งาน " & tag
+                   f.XtraTabControl2.SelectedTabPage = f.XtraTabPage4
+                   f.txt_Search.Text = pid
+                   f.Btn_Search.PerformClick()
+                   f.ListView_Prd.Items(0).Focused = True
+               End Sub)
+        Ui.Post(Sub() Raise(f.ListView_Prd, "OnDoubleClick"))
+        Dim p = Ui.WaitFor(Of frm_New_Quotation_Prc_Selec)()
+        Ui.Run(Sub()
+                   p.txt_Prd_Qty.Text = "2"
+                   p.btn_Confirm.PerformClick()
+               End Sub)
+        Dim qt = Ui.Run(Function() f.txt_Qt_ID.Text)
+        Assert.Equal("2", Ui.Run(Function() f.ListView1.Items(0).SubItems(4).Text))
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Close_Preview(Of PrintPreviewDialog)()
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(8D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
+        Assert.Equal(2D, CDec(Behind.Scalar("select Prd_Qty from tb_Quotation_Detail where Qt_ID=@p0 and Prd_ID=@p1", qt, pid)))
     End Sub
 End Class

@@ -27,12 +27,12 @@ Public Class ReportsTests
                           p.Close()
                           Return info & vbLf & String.Join(vbLf, texts)
                       End Function)
-        While Ui.Run(Function() p.Visible)
+        While Ui.Run(Function() p.Visible OrElse p.Modal)
             Threading.Thread.Sleep(100)
         End While
     End Function
 
-    ''' <summary>Opens a menu element's screen (its group and sub-group expanded).</summary>
+    ''' <summary>Opens a screen from an accordion element (its groups expanded first) or a menu item of the main window.</summary>
     Private Shared Function Open(Of T As Form)(groups As Func(Of Frm_main, Object()), element As Func(Of Frm_main, Object)) As T
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() groups(main).ToList().ForEach(Sub(g) g.Expanded = True))
@@ -41,6 +41,7 @@ Public Class ReportsTests
         Return Ui.WaitFor(Of T)()
     End Function
 
+    ''' <summary>Clicks the screen's print button and returns what the preview shows.</summary>
     Private Shared Function Print(f As Form, Optional button As String = "Btn_Print") As String
         Ui.Post(Sub() DirectCast(f.Controls.Find(button, True)(0), Button).PerformClick())
         Return PreviewText()
@@ -64,6 +65,7 @@ Public Class ReportsTests
         text = Print(Open(Of frm_Loan_paid_list)(groups, Function(m) m.btn_loan_payment))
         Assert.Contains("LP" & u, text)
     End Sub
+
     ''' <summary>Finds the list's rows by the word (any salesperson), clicks the "..." cell of the row showing it and prints it with the row menu's item.</summary>
     Private Shared Function PrintRow(Of T As Form)(element As Func(Of Frm_main, Object), word As String, item As Func(Of T, ToolStripItem)) As String
         Dim f = Open(Of T)(Function(m) {m.group_menu_sale}, element)
@@ -106,7 +108,7 @@ Public Class ReportsTests
         Assert.Contains("121,028.04", text)
     End Sub
     <Fact>
-    Public Sub List_screens_print_the_suppliers_leaves_and_prospects_made()
+    Public Sub List_screens_print_the_suppliers_inspections_leaves_meetings_and_prospects_made()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit,DL_Phone) values (@p0,@p1,'45','021234567')", "DL" & u, "ร้านวัสดุ " & u)
         Behind.Scalar("insert into TB_Work_Vacation (V_Vacation_date,V_Vacation_date_end,V_detail,V_em_name,V_supervisor_name,V_Type,V_Status) values (GETDATE(),GETDATE(),@p0,@p1,'หัวหน้า','ลาป่วย','อนุมัติ')", "ไข้หวัด " & u, "พนักงาน " & u)
@@ -114,9 +116,20 @@ Public Class ReportsTests
         Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID,Follo_Date,Follo_Detail,Follo_Status) values (@p0,@p2,@p1,'สนใจมาก')", CStr(ir), "โทรนัด " & u, Date.Today)
         Dim text = Print(Open(Of frm_Dealer_List)(Function(m) {m.group_menu_purchase}, Function(m) m.btn_suppiler), "Btn_Print_Report")
         Assert.Contains("ร้านวัสดุ " & u, text)
+        Behind.Scalar("insert into TB_Project (PJ_ID,PJ_Name) values (@p0,@p1)", "PI" & u, "โครงการ " & u)
+        Behind.Scalar("insert into TB_Home (H_ID,H_Name,PJ_ID) values (@p0,@p1,@p2)", "HI" & u, "บ้าน " & u, "PI" & u)
+        Behind.Scalar("insert into TB_Home_inspection (inspection_id,H_ID,owner_name,inspector_name,inspection_date,appointment_date,checklist_name,checklist_status) values (@p0,@p1,@p2,'ช่างตรวจ',@p3,@p3,'ระบบประปา','รอแก้ไข')", "IN" & u, "HI" & u, "เจ้าของ " & u, Date.Today)
+        text = Print(Open(Of frm_Home_inspection_List)(Function(m) {m.group_menu_forman}, Function(m) m.btn_home_inspection))
+        Assert.Contains("บ้าน " & u, text)
+        Assert.Contains("เจ้าของ " & u, text)
         text = Print(Open(Of frm_Vacation_List)(Function(m) {m.group_menu_hr}, Function(m) m.btn_approve_horiday))
         Assert.Contains("ไข้หวัด " & u, text)
         Assert.Contains("พนักงาน " & u, text)
+        Dim mt = Behind.Scalar("insert into TB_Meeting (Meet_date,Meet_division,Meet_topic) values (@p0,'ฝ่ายขาย',@p1); select SCOPE_IDENTITY()", Date.Today, "ประชุม " & u)
+        Behind.Scalar("insert into TB_Meeting_sub (Meet_id,Meet_1,Meet_2,Meet_3,Meet_4) values (@p0,@p1,@p2,'ทีมขาย','รอดำเนินการ')", CStr(mt), "เรื่องย่อย " & u, Date.Today)
+        text = Print(Open(Of frm_meeting_lis)(Function(m) {}, Function(m) m.Btn_meeting_save))
+        Assert.Contains("ประชุม " & u, text)
+        Assert.Contains("เรื่องย่อย " & u, text)
         text = Print(Open(Of frm_interested_in_Home_List_ALL)(Function(m) {}, Function(m) m.btn_Interested))
         Assert.Contains("คุณ " & u, text)
         Assert.Contains("โทรนัด " & u, text)
@@ -157,9 +170,11 @@ Public Class ReportsTests
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim uid = Behind.Scalar("insert into tb_User_Account (Username,Shop_ID,FirstName,LastName,Division) values (@p0,'S01',@p1,'ขาย','ขาย'); select SCOPE_IDENTITY()", "kp" & u, "เซลส์" & u)
         Dim ir = Behind.Scalar("insert into TB_Home_Interested (IR_Date,IR_Nic_Name,IR_Contact,IR_user_id) values (@p0,@p1,'0833333333',@p2); select SCOPE_IDENTITY()", Date.Today, "คุณ " & u, CStr(uid))
-        Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID,Follo_Date,Follo_Detail,Follo_Status) values (@p0,@p1,@p2,'โทร')", CStr(ir), Date.Today, "คุยแล้ว " & u)
-        Behind.Scalar("insert into TB_Reservation (Shop_ID,Re_ID,Re_date,Cus_ID,Re_Price,User_EM) values ('S01',@p0,@p1,'CS',1000,@p2)", "RK" & u, Date.Today, "kp" & u)
-        Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID,Pu_ID,Pu_date,Re_ID,Cus_ID,Pu_H_Price) values ('S01',@p0,@p1,@p2,'CS',1500000)", "PK" & u, Date.Today, "RK" & u)
+        Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID,Follo_Date,Follo_Detail,Follo_Status) values (@p0,@p1,@p2,@p3)", CStr(ir), Date.Today, "คุยแล้ว " & u, "โทร" & u)
+        Behind.Scalar("insert into TB_Home_Interested_target (target_id,target_value,target_on_off) values (@p0,3,'1')", "โทร" & u)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID,Re_ID,Re_date,Cus_ID,Re_Price,User_EM,kpi_target_id) values ('S01',@p0,@p1,'CS',1000,@p2,'เปิดใบจอง')", "RK" & u, Date.Today, "kp" & u)
+        Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID,Pu_ID,Pu_date,Re_ID,Cus_ID,Pu_H_Price,kpi_target_id) values ('S01',@p0,@p1,@p2,'CS',1500000,'เปิดใบสัญญา')", "PK" & u, Date.Today, "RK" & u)
+        Behind.Scalar("update TB_Grand_Default_target set target_value=4 where target_id in ('เปิดใบจอง','เปิดใบสัญญา')")
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_sale.Expanded = True)
         Ui.ClickElement(main, main.btn_kpi_sale)
@@ -167,7 +182,7 @@ Public Class ReportsTests
         Dim kpi = Ui.WaitFor(Of frm_kpi_sale)()
         For Each item In {kpi.btn_Print_report_follo_day, kpi.btn_Print_report_Interested, kpi.btn_Print_Report_Reservation, kpi.btn_Print_Report_Agreement}
             Ui.Post(Sub() item.PerformClick())
-            IO.File.WriteAllText("/tmp/reports/kpi_" & item.Name & ".txt", PreviewText()) 'DEBUG
+            Assert.Contains(If(item Is kpi.btn_Print_report_Interested, "โทร", "เซลส์") & u, PreviewText())
         Next
     End Sub
 End Class

@@ -322,9 +322,9 @@ Public Class SaleTransactionTests
     End Sub
 
     ''' <summary>Opens the project media screen (pictures, videos, links) on a new project of its own.</summary>
-    Private Function Open_Media(tag As String) As frm_image_project
-        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name, PJ_Limit_image, PJ_Limit_video, PJ_videoMaxziseMB) values (@p0, @p1, 5, 2, 10)", "PM" & tag, "โครงการ " & tag)
-        Behind.Scalar("insert into tb_User_Project (PJ_ID, Username) values (@p0, @p1)", "PM" & tag, Behind.UserName)
+    Private Function Open_Media(tag As String, Optional make As Boolean = True) As frm_image_project
+        If make Then Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name, PJ_Limit_image, PJ_Limit_video, PJ_videoMaxziseMB) values (@p0, @p1, 5, 2, 10)", "PM" & tag, "โครงการ " & tag)
+        If make Then Behind.Scalar("insert into tb_User_Project (PJ_ID, Username) values (@p0, @p1)", "PM" & tag, Behind.UserName)
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_sale.Expanded = True)
         Ui.ClickElement(main, main.btn_imege_project)
@@ -381,23 +381,11 @@ Public Class SaleTransactionTests
         Ui.Run(Sub() f.Close())
     End Sub
 
-    ''' <summary>Answers an open file dialog with the file, as a user types its name and clicks Open.</summary>
-    Private Sub Pick_File(file As String)
-        Dim dlg = Ui.WaitFor(Function(x) x.GetType().Name = "DialogForm", "file dialog")
-        Ui.Run(Sub()
-                   Ui.AllControls(dlg).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   Ui.AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-               End Sub)
-        Do While Ui.Run(Function() dlg.Visible)
-            Threading.Thread.Sleep(50)
-        Loop
-    End Sub
-
     <Fact>
-    Public Sub Project_video_and_picture_are_picked_and_shown_then_refused_without_a_media_server()
+    Public Sub Project_video_and_picture_are_stored_on_the_media_server_shown_again_and_deleted()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim clip = IO.Path.Combine(IO.Path.GetTempPath(), "clip" & tag & ".mp4"), pic = IO.Path.Combine(IO.Path.GetTempPath(), "pic" & tag & ".png")
-        IO.File.WriteAllBytes(clip, New Byte(1023) {})
+        IO.File.WriteAllBytes(clip, Enumerable.Range(0, 70000).Select(Function(i) CByte(i Mod 251)).ToArray())
         Using b As New Bitmap(40, 30)
             b.Save(pic, Imaging.ImageFormat.Png)
         End Using
@@ -406,7 +394,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() f.btn_adNew_video.PerformClick())
         Dim vd = Ui.WaitFor(Of frm_video_project_ad)()
         Ui.Post(Sub() vd.btn_Selec_Video.PerformClick())
-        Pick_File(clip)
+        Ui.PickFile(clip)
         Assert.Equal("Playing: clip" & tag & ".mp4", Ui.Run(Function() vd.AxWindowsMediaPlayer1.Text))
         Assert.Equal("clip" & tag, Ui.Run(Function() vd.txt_videoName.Text))
         Ui.Run(Sub() vd.Combo_Category_video.Text = "วิดีโอ" & tag)
@@ -414,25 +402,55 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() vd.Btn_Save.PerformClick())
         Assert.Contains("ภาพปก", Ui.AnswerMessage())
         Ui.Post(Sub() vd.btn_Selec_Pic.PerformClick())
-        Pick_File(pic)
+        Ui.PickFile(pic)
         Ui.Post(Sub() vd.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        Assert.Contains("ไม่พบชื่อเซิร์ฟเวอร์", Ui.AnswerMessage())
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() vd.Close())
+        Dim stored = IO.Path.Combine(AppFixture.MediaData, "Videos", "Home_videos", "clip" & tag)
+        Assert.Equal(IO.File.ReadAllBytes(clip), IO.File.ReadAllBytes(stored & ".mp4"))
         Ui.Run(Sub() f.XtraTabControl1.SelectedTabPage = f.XtraTabPage1)
         Ui.Post(Sub() f.btn_adNew_image.PerformClick())
         Dim im = Ui.WaitFor(Of frm_image_project_ad)()
         Ui.Post(Sub() im.btn_Selec_Pic.PerformClick())
-        Pick_File(pic)
+        Ui.PickFile(pic)
         Ui.Run(Sub()
                    im.Combo_Category_image.Text = "ภาพ" & tag
                    im.txt_imageName.Text = "หน้าบ้าน" & tag
                End Sub)
-        Assert.NotNull(Ui.Run(Function() im.PictureBox1.Image))
         Ui.Post(Sub() im.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        Assert.Contains("ไม่พบชื่อเซิร์ฟเวอร์", Ui.AnswerMessage())
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() im.Close())
+        Ui.Run(Sub() f.Close())
+        ' Reopened: the tiles and the edit forms show what the server holds (pictures are fitted to 600x400 on upload).
+        f = Open_Media(tag, False)
+        Dim tile = Ui.Run(Function() CType(f.FlowLayoutPanel2.Controls(0), Button))
+        Assert.Equal(533, Ui.Run(Function() tile.BackgroundImage.Width))
+        Ui.Run(Sub() tile.PerformClick())
+        Ui.Post(Sub() f.Btn_edit_image.PerformClick())
+        im = Ui.WaitFor(Of frm_image_project_ad)()
+        Assert.Equal(533, Ui.Run(Function() im.PictureBox1.Image.Width))
+        Ui.Run(Sub() im.Close())
+        Ui.Run(Sub() tile.PerformClick())
+        Ui.Post(Sub() f.Btn_delete_image.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ลบข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.False(IO.File.Exists(IO.Path.Combine(AppFixture.MediaData, "Images", "Home_images", "หน้าบ้าน" & tag & ".jpg")))
+        Ui.Run(Sub() f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3)
+        tile = Ui.Run(Function() CType(f.FlowLayoutPanel3.Controls(0), Button))
+        Assert.Equal(533, Ui.Run(Function() tile.BackgroundImage.Width))
+        Ui.Run(Sub() tile.PerformClick())
+        Ui.Post(Sub() f.btn_edit_video.PerformClick())
+        vd = Ui.WaitFor(Of frm_video_project_ad)()
+        Assert.Equal(IO.File.ReadAllBytes(clip), IO.File.ReadAllBytes(Ui.Run(Function() vd.AxWindowsMediaPlayer1.URL)))
+        Assert.Equal(533, Ui.Run(Function() vd.PictureBox1.Image.Width))
+        Ui.Run(Sub() vd.Close())
+        Ui.Run(Sub() tile.PerformClick())
+        Ui.Post(Sub() f.btn_delete_video.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ลบข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.False(IO.File.Exists(stored & ".mp4") OrElse IO.File.Exists(stored & ".jpg"))
         Ui.Run(Sub() f.Close())
         Assert.Equal(0, CInt(Behind.Scalar("select (select count(*) from TB_Home_videos where pj_id=@p0) + (select count(*) from TB_Home_images where pj_id=@p0)", "PM" & tag)))
     End Sub

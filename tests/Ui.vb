@@ -67,7 +67,14 @@ Public Module Ui
 
     ''' <summary>Starts a on the UI thread without waiting (for what opens a modal dialog).</summary>
     Public Sub Post(a As Action)
-        marshal.BeginInvoke(a)
+        marshal.BeginInvoke(Sub()
+                                Try
+                                    a()
+                                Catch ex As Exception
+                                    Errors.Add(ex)
+                                    Console.Error.WriteLine(ex)
+                                End Try
+                            End Sub)
     End Sub
 
     ''' <summary>Waits for an open form that fits, up to 60 seconds (a cold machine is slow).</summary>
@@ -114,15 +121,30 @@ Public Module Ui
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    ''' <summary>Waits for a message box, returns its text and presses the button with that text.</summary>
+    ''' <summary>Waits for a message box, returns its text, presses the button with that text and waits until the box is gone.</summary>
     Public Function AnswerMessage(Optional button As String = "OK") As String
         Dim box = WaitFor(Function(f) f.GetType().Name = "MessageBoxForm", "message box")
-        Return Run(Function()
-                       Dim text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                       Dim b = box.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
-                       If b Is Nothing Then Throw New InvalidOperationException("no " & button & " button on: " & text)
-                       b.PerformClick()
-                       Return text
-                   End Function)
+        Dim answered = Run(Function()
+                               Dim text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                               Dim b = box.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
+                               If b Is Nothing Then Throw New InvalidOperationException("no " & button & " button on: " & text)
+                               b.PerformClick()
+                               Return text
+                           End Function)
+        ' The code that showed the box goes on (e.g. clears its form) once the box is gone: wait for that.
+        Do While Run(Function() box.Visible) : Thread.Sleep(20) : Loop
+        Return answered
     End Function
+
+    ''' <summary>Answers an open file dialog with the file, as a user types its name and clicks Open.</summary>
+    Public Sub PickFile(file As String)
+        Dim dlg = WaitFor(Function(x) x.GetType().Name = "DialogForm", "file dialog")
+        Run(Sub()
+                AllControls(dlg).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+            End Sub)
+        Do While Run(Function() dlg.Visible)
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
 End Module

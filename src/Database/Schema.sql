@@ -3,7 +3,7 @@
 -- Columns the queries only read as derived values (totals, balances) are computed columns: [c] AS (expr).
 -- Run once on a new, empty catalog. It inserts no rows.
 -- Left out (the program creates them itself): the tbl_pipe_* tables (M_check_pipe_table, M_pipe_global),
--- TB_Print_Check_Waranty, TB_Bil_Taxinvoice(_Sub), tb_Sale_Installment(_Payment), tb_Sale_Deposit(_item) (M_uptable),
+-- TB_Print_Check_Waranty, tb_Sale_Installment(_Payment), tb_Sale_Deposit(_item) (M_uptable),
 -- and the TB_AW_* / TB_Shop_Cycle* / TB_Shop_Close* / TB_Sale_Cancel_Audit tables and View_AW_Active_Money
 -- (M_Login_Migrations and its migration scripts).
 
@@ -2172,7 +2172,7 @@ CREATE TABLE [dbo].[TB_Home_videos] (
     [category_video] nvarchar(255) NULL,
     [pj_id] nvarchar(255) NULL,
     [uploaded_at] datetime NULL DEFAULT (GETDATE()),
-    [video_id] nvarchar(255) NULL,
+    [video_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [video_name] nvarchar(255) NULL,
     [video_path] nvarchar(255) NULL
 );
@@ -2701,6 +2701,47 @@ CREATE TABLE [dbo].[tb_BilLing] (
     [Bil_Pay_Date] datetime NULL,
     [Bil_Remark] nvarchar(255) NULL,
     [Shop_ID] nvarchar(255) NULL
+);
+GO
+
+CREATE TABLE [dbo].[TB_Bil_Taxinvoice] (
+    [RowsID] int NULL,
+    [Bil_Tax_ID] nvarchar(50) NULL,
+    [Bil_Tax_Date] date NULL,
+    [Bil_Tax_CusID] nvarchar(50) NULL,
+    [Bil_Tax_Shop_ID] nvarchar(50) NULL,
+    [Bil_Tax_SaleID] nvarchar(50) NULL,
+    [Bil_Tax_Type_Sale] nvarchar(50) NULL,
+    [Bil_Tax_Type_VatName] nvarchar(50) NULL,
+    [Bil_Tax_Remark] nvarchar(100) NULL,
+    [Bil_Tax_Qty] float NULL,
+    [Bil_Tax_PriceS] float NULL,
+    [Bil_Tax_Discount] float NULL,
+    [Bil_Tax_PriceSNext] float NULL,
+    [Bil_Tax_PriceSExvat] float NULL,
+    [Bil_Tax_Vat_Persen] float NULL,
+    [Bil_Tax_Vat] float NULL,
+    [Bil_Tax_PriceSNext_Vat] float NULL,
+    [Bil_Tax_Approve] nvarchar(50) NULL,
+    [Bil_Tax_EM_Money] nvarchar(50) NULL,
+    [DateTimeNow] datetime NOT NULL DEFAULT (getdate()),
+    [Bil_Tax_BankName] nvarchar(50) NULL,
+    [Bil_Tax_BankNameSub] nvarchar(50) NULL,
+    [Bil_Tax_NumberCheck] nvarchar(50) NULL,
+    [Bil_Tax_DateCheck] date NULL
+);
+GO
+
+CREATE TABLE [dbo].[TB_Bil_Taxinvoice_Sub] (
+    [BilS_Tax_Shop_ID] nvarchar(50) NULL,
+    [BilS_Tax_ID] nvarchar(50) NULL,
+    [BilS_Prd_ID] nvarchar(50) NULL,
+    [BilS_Prd_Name] nvarchar(50) NULL,
+    [BilS_Prd_Unit] nvarchar(50) NULL,
+    [BilS_Qty] float NULL,
+    [BilS_Price] float NULL,
+    [BilS_Discount] float NULL,
+    [BilS_PriceNet] float NULL
 );
 GO
 
