@@ -2,8 +2,19 @@ Imports System.Reflection
 
 <Collection("App")>
 Public Class ReportsTests
+    Implements IDisposable
     Public Sub New(app As AppFixture)
         Ui.CloseDialogs()
+        CloseScreens()
+    End Sub
+
+    ''' <summary>Screens other tests left open would print what they loaded then, and those printed here would do the same to later tests.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseScreens()
+    End Sub
+
+    Private Shared Sub CloseScreens()
+        Ui.Run(Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.IsMdiChild).ToList().ForEach(Sub(f) f.Close()))
     End Sub
 
     ''' <summary>Waits for the print preview, returns the texts its pages show (or its error line) and closes it.</summary>
@@ -106,6 +117,8 @@ Public Class ReportsTests
         text = PrintRow(Of frm_Home_Sale_List)(Function(m) m.btn_bill_sale, cus, Function(f) f.Btn_Re_Print)
         Assert.Contains("RC" & u, text)
         Assert.Contains("121,028.04", text)
+        ' Rows seeded with only the columns these prints read would trip the sale screens of later tests.
+        Behind.Scalar("delete from tbl_receipt_detail where BilS_Tax_ID=@p0; delete from tbl_receipt where Bil_Tax_ID=@p0; delete from TB_Home_Sale where S_Bil_ID=@p1; delete from TB_Cancle_Bil where CL_ID=@p2; delete from TB_Purchase_agreement where Pu_ID=@p3; delete from TB_Reservation where Re_ID=@p4; delete from TB_Home where H_ID=@p5; delete from TB_Project where PJ_ID=@p6; delete from TB_Customer where CS_ID=@p7", "RC" & u, "HS" & u, "CL" & u, "PU" & u, "RE" & u, "H" & u, "PJ" & u, "C" & u)
     End Sub
     <Fact>
     Public Sub List_screens_print_the_suppliers_inspections_leaves_meetings_and_prospects_made()

@@ -70,7 +70,7 @@ Public Class SalesTests
                 Assert.Contains("เบอร์โทรซ้ำ", Ui.AnswerMessage())
             End If
             Ui.Run(Sub() ad.Close())
-            Do While Ui.Run(Function() ad.Visible) : Threading.Thread.Sleep(100) : Loop
+            Do While Ui.Run(Function() ad.Visible OrElse ad.Modal) : Threading.Thread.Sleep(100) : Loop
         Next
         Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id='7'", "09" & tag, "พื้นที่ " & tag))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested where IR_Contact=@p0", "09" & tag)))
