@@ -27,6 +27,9 @@ Public Class PlanningTests
             If name = "เงินกู้ธนาคาร" Then
                 Ui.AnswerMessage("Yes")
                 Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+                ' The form clears itself once the message has returned: wait for that before typing again.
+                Dim t0 = Now
+                Do While Ui.Run(Function() f.txt_type_code.Text <> "") AndAlso Now < t0.AddSeconds(10) : Threading.Thread.Sleep(100) : Loop
             Else
                 Assert.Equal("รหัสหรืออักษรย่อนี้ มีอยู่แล้วไม่ควรซ้ำกัน !", Ui.AnswerMessage())
             End If

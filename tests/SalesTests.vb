@@ -46,6 +46,7 @@ Public Class SalesTests
     Public Sub Prospect_is_captured_and_a_repeated_phone_is_refused()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "พื้นที่ " & tag)
+        Dim admin = CStr(Behind.Scalar("select user_id from tb_User_Account where Username='admin'"))
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_sale.Expanded = True)
         Ui.ClickElement(main, main.btn_Customer_interested)
@@ -59,7 +60,7 @@ Public Class SalesTests
                        ad.txt_Nic_Name.Text = nick
                        ad.Txt_Contac.Text = "09" & tag
                        ' What the salesperson picker fills.
-                       ad.Txt_user_name.Text = "ผู้ดูแล ระบบ" : ad.Lbl_user_id.Text = "7" : ad.lbl_Theme_id.Text = "3"
+                       ad.Txt_user_name.Text = "ผู้ดูแล ระบบ" : ad.Lbl_user_id.Text = admin : ad.lbl_Theme_id.Text = "3"
                        ad.CheckEdit_Line_Post.Checked = False
                    End Sub)
             Ui.Post(Sub() ad.btn_Save.PerformClick())
@@ -72,7 +73,7 @@ Public Class SalesTests
             Ui.Run(Sub() ad.Close())
             Do While Ui.Run(Function() ad.Visible OrElse ad.Modal) : Threading.Thread.Sleep(100) : Loop
         Next
-        Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id='7'", "09" & tag, "พื้นที่ " & tag))
+        Assert.Equal("ก" & tag, Behind.Scalar("select IR_Nic_Name from TB_Home_Interested where IR_Contact=@p0 and IR_GroupName=@p1 and IR_user_id=@p2", "09" & tag, "พื้นที่ " & tag, admin))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Home_Interested where IR_Contact=@p0", "09" & tag)))
     End Sub
 
@@ -101,7 +102,12 @@ Public Class SalesTests
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Assert.Contains("ชื่อ : ค" & tag, Ui.AnswerMessage("Yes"))
         Ui.Run(Sub() ad.Close())
-        Dim sent = File.ReadAllText(AppFixture.LineLog)
+        ' The post follows the answer once the message box has returned.
+        Dim sent = "", t0 = Now
+        Do Until sent.Contains("token=tok" & tag) OrElse Now > t0.AddSeconds(10)
+            Threading.Thread.Sleep(200)
+            If File.Exists(AppFixture.LineLog) Then sent = File.ReadAllText(AppFixture.LineLog)
+        Loop
         Assert.Contains("token=tok" & tag & " user=U" & tag & "0123456789" & vbLf & vbLf & "(ผู้สนใจบ้าน)", sent)
         Assert.Contains("พื้นที่สนใจ : พื้นที่ " & tag & vbLf, sent)
         Assert.Contains("เบอร์โทร : 08" & tag, sent)
