@@ -59,6 +59,16 @@ Public Class PosTests
         Return list
     End Function
 
+    ''' <summary>What a handler does after its message box returns comes a moment after the answer: reads until it shows, up to 10 seconds.</summary>
+    Private Shared Function Eventually(Of T)(read As Func(Of T), want As T) As T
+        Dim until = Now.AddSeconds(10)
+        Do
+            Dim v = read()
+            If Equals(v, want) OrElse Now > until Then Return v
+            Threading.Thread.Sleep(100)
+        Loop
+    End Function
+
     <Fact>
     Public Sub Product_list_searches_and_deletes_a_product()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
@@ -74,8 +84,8 @@ Public Class PosTests
         Ui.Run(Sub() f.ListView1.Items(0).Selected = True)
         Ui.Post(Sub() f.btn_Delete.PerformClick())
         Ui.AnswerMessage("Yes")
+        Assert.Equal(0, Eventually(Function() CInt(Behind.Scalar("select count(*) from tb_Product where Prd_ID=@p0", pid)), 0))
         Ui.Run(Sub() f.Close())
-        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from tb_Product where Prd_ID=@p0", pid)))
     End Sub
     <Fact>
     Public Sub New_product_is_added_with_its_prices()
@@ -142,7 +152,7 @@ Public Class PosTests
         Assert.Equal({"B" & tag, "200.00", "NEW"}, Ui.Run(Function() {list.ListView1.Items(0).SubItems(2).Text, list.ListView1.Items(0).SubItems(10).Text, list.ListView1.Items(0).SubItems(11).Text}))
         Ui.Post(Sub() list.Btn_Canceled.PerformClick())
         Ui.AnswerMessage("Yes")
-        Assert.Equal("Canceled", Ui.Run(Function() list.ListView1.Items(0).SubItems(11).Text))
+        Assert.Equal("Canceled", Eventually(Function() Ui.Run(Function() list.ListView1.Items(0).SubItems(11).Text), "Canceled"))
         Ui.Run(Sub() list.Close())
         Assert.Equal("Canceled", Behind.Scalar("select SA_Status from tb_Sale where SA_ID=@p0", "B" & tag))
     End Sub
