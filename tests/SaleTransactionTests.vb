@@ -353,6 +353,7 @@ Public Class SaleTransactionTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() ad.Close())
+        Do While Ui.Run(Function() ad.Visible OrElse ad.Modal) : Threading.Thread.Sleep(100) : Loop
         Ui.ClickCell(f.DataGridView1, 0, 0).WaitOne()
         Ui.Post(Sub() f.btn_edit_link.PerformClick())
         ad = Ui.WaitFor(Of frm_image_link_ad)()
