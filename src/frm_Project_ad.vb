@@ -210,7 +210,7 @@ Public Class frm_Project_ad
         Txt_Floman_Phone.Text = ""
         Txt_Floman_Email.Text = ""
         Txt_Floman_LineID.Text = ""
-        Combo_Book_Name.Text = ""
+        Combo_Book_Name.SelectedIndex = -1
         Txt_Project_BookID.Text = ""
         DateTimePicker1_Start.Value = Today()
         DateTimePicker2_End.Value = Today()

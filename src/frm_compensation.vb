@@ -314,7 +314,7 @@ Public Class frm_compensation
                 INNER JOIN TB_Emproyee_Category cat ON em.category_id=cat.category_id 
                 Order by cat.category_name ASC"
             cmd_excuteComboBoxAndListBox(.Combo_Division)
-            .Combo_Division.Text = M_permiss.Division
+            .Combo_Division.Text = DivisionSelect
             .Txt_Detail.Text = Detail
             .ShowDialog()
         End With

@@ -28,14 +28,14 @@ Public Class frm_contac_group_Edit
 
         Sql = "UPDATE TB_contac_group_user SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & real_escape_string(txt_group_Old.Text) & "'"
 
-        If cmd_excuteNonquery() = 0 Then
+        If cmd_excuteNonquery() < 0 Then
             msg_confirm("แก้ไข TB_contac_group_user ไม่สำเร็จ", "แจ้งเตือน")
             Exit Sub
         End If
 
         Sql = "UPDATE TB_contac SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & real_escape_string(txt_group_Old.Text) & "'"
 
-        If cmd_excuteNonquery() = 0 Then
+        If cmd_excuteNonquery() < 0 Then
             msg_confirm("แก้ไข TB_contac ไม่สำเร็จ", "แจ้งเตือน")
             Exit Sub
         End If

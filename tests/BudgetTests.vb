@@ -106,7 +106,7 @@ Public Class BudgetTests
         Assert.Equal({"กรุณา ใส่ข้อมูล ชื่อโครงการ !"}, Click(ad.btn_Save, "OK"))
         Ui.Run(Sub() ad.Close())
         Assert.NotEqual(ids(0), ids(1))
-        Assert.Equal(book, Behind.Scalar("select PJ_BookID from TB_Project where PJ_ID=@p0", ids(0)))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Project where PJ_BookID=@p0", book)))
 
         ' Edit the first through the row's "..." menu.
         Ui.ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 2, ids(0)))

@@ -212,7 +212,7 @@ Public Class ForemanTests
     Public Sub Inspection_is_sent_to_the_inspector_by_LINE()
         Dim k = MakeHouse()
         Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ช่าง', '1', @p3, @p4)", "ins" & k, Behind.ShopID, "ตรวจ" & k, "tok" & k, "U" & k & "0123456789abcdef")
-        Behind.Scalar("insert into TB_Home_inspection (inspection_id, H_ID, owner_name, location, inspector_name, inspection_date, appointment_date, checklist_name, checklist_status, line_post) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 'ระบบไฟฟ้า', 'รอแก้ไข', 0)", "IS-" & k, "H" & k, "เจ้าของ " & k, "บ้าน " & k, "ตรวจ" & k & " ช่าง", Today, Today.AddDays(1))
+        Behind.Scalar("insert into TB_Home_inspection (inspection_id, H_ID, owner_name, location, inspector_name, inspection_date, appointment_date, checklist_name, checklist_status, line_post) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 'ระบบไฟฟ้า', 'รอแก้ไข', 0)", "IS-" & k, "H" & k, "เจ้าของ " & k, "1/2 ถนนสุขุมวิท", "ตรวจ" & k & " ช่าง", Today, Today.AddDays(1))
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_forman.Expanded = True)
         Ui.ClickElement(main, main.btn_home_inspection)

@@ -100,6 +100,16 @@ Public Class HrInfoTests
         Ui.Run(Sub() f.txt_group_ad.Text = g & "1")
         Ui.Post(Sub() f.Btn_Save_ad.PerformClick())
         Assert.Equal("ชื่อกลู่มหรือหมวดหมู่นี้มีอยู่แล้ว !", Ui.AnswerMessage())
+        ' A group with no contacts yet is renamed through the row's "..." menu.
+        Ui.ClickCell(f.DataGridView1, 0, Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = g & "2").Index)).WaitOne()
+        Ui.Post(Sub() f.btn_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Of frm_contac_group_Edit)()
+        Ui.Run(Sub() ed.txt_group_New.Text = g & "3")
+        Ui.Post(Sub() ed.Btn_Save_Edit.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() ed.Close())
+        Assert.Contains(g & "3", Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToList()))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_contac_group_user where ct_group like @p0 and ct_username='admin'", g & "%")))
         Ui.Run(Sub() f.Close())
     End Sub

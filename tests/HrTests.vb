@@ -70,8 +70,16 @@ Public Class HrTests
                    f.Txt_Detail.Text = detail
                    f.btn_Save.PerformClick()
                End Sub)
+        ' Renamed through the row's "..." menu, it keeps its position.
+        Ui.ClickCell(f.DataGridView1, 0, Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value) = detail).Index)).WaitOne()
+        ClickItem(f.btn_edit)
+        Dim ed = Ui.WaitFor(Of frm_compensation_edit)()
+        Ui.Run(Sub() ed.Txt_Detail.Text = detail & "มือถือ")
+        Ui.Post(Sub() ed.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไข สำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
-        Assert.Equal(cat, CStr(Behind.Scalar("select Division from TB_Emproyee_compensation where Detail = @p0", detail)))
+        Assert.Equal(cat, CStr(Behind.Scalar("select Division from TB_Emproyee_compensation where Detail = @p0", detail & "มือถือ")))
     End Sub
 
     ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>

@@ -45,4 +45,27 @@ Public Class LoginTests
         Ui.Post(Sub() login.Btn_login.PerformClick())
         Assert.Equal("Username password ไม่ถูกต้อง !", Ui.AnswerMessage())
     End Sub
+
+    <Fact>
+    Public Sub File_upgrade_starts_the_updater_on_yes_only()
+        Dim login = Ui.Run(Function()
+                               Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
+                               f.Show()
+                               Return f
+                           End Function)
+        Ui.WaitFor(Function(f) f Is login AndAlso f.Visible)
+        Dim errors = Ui.Errors.Count
+        Ui.Post(Sub() login.Btn_Load_File.PerformClick())
+        Ui.AnswerMessage("No")
+        Assert.True(Ui.Run(Function() login.Visible))
+        Ui.Post(Sub() login.Btn_Load_File.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do While Ui.Run(Function() login.Visible) AndAlso Ui.Errors.Count = errors AndAlso DateTime.Now < until
+            Threading.Thread.Sleep(100)
+        Loop
+        ' AutoUpdate.exe (the stand-in) beside the program: Process.Start finds it and the window closes.
+        Assert.Equal(errors, Ui.Errors.Count)
+        Assert.False(Ui.Run(Function() login.Visible))
+    End Sub
 End Class
