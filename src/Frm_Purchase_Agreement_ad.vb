@@ -270,9 +270,9 @@ Public Class frm_Purchase_Agreement_ad
 
         ElseIf btn_Save.Text = "แก้ไขข้อมูล" Then
 
-            ' Edit mode needs a receipt whose Bil_Tax_SaleID equals this contract ID. The filter
-            ' on T2 drops contracts without one, and Rows(0) below then has no row to read.
-            Sql = String.Format("SELECT T1.Pu_H_Deposit, T2.Bil_Tax_ID FROM TB_Purchase_agreement T1 Left join tbl_receipt T2 ON T1.Pu_ID=T2.Bil_Tax_SaleID Where T2.Bil_Tax_SaleID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'")
+            ' The filter on T1 reads the contract's row with or without a receipt (Bil_Tax_ID is
+            ' then empty).
+            Sql = String.Format("SELECT T1.Pu_H_Deposit, T2.Bil_Tax_ID FROM TB_Purchase_agreement T1 Left join tbl_receipt T2 ON T1.Pu_ID=T2.Bil_Tax_SaleID Where T1.Pu_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'")
             Dim P As DataTable = cmd_excuteTeDataTable()  'แจ้งเตือน ไม่ให้เปลี่ยนหรือแก้ไขค่ามัดจำ
             Bil_Tax_ID = P.Rows(0)("Bil_Tax_ID").ToString
             ' The stored deposit is kept in a field because Update_Table compares it again after

@@ -324,9 +324,9 @@ Module M_bil
             .Btn_Reset.Enabled = False
             .CheckEdit_Create_invoice.Checked = False
             .CheckEdit_Create_invoice.Visible = False
-            ' Only staff whose Division is "ขาย" are listed, as "FirstName LastName". Text is
+            ' The same salesperson list as a new reservation, as "FirstName LastName". Text is
             ' set below in the same form so it matches an item.
-            Sql = "select CONCAT_WS(' ', FirstName, LastName) AS FullName from tb_User_Account Where Division='ขาย' Order by FullName ASC"
+            Sql = "select CONCAT_WS(' ', FirstName, LastName) AS FullName from tb_User_Account Where Division like '%ขาย%' OR Division like '%การตลาด%' Order by FullName ASC"
             cmd_excuteComboBoxAndListBox(.Combo_EM_Name)
             .Combo_EM_Name.Text = dtH.Rows(0)("FirstName").ToString & " " & dtH.Rows(0)("LastName").ToString
             ' This holds the Username that User_EM joins on; the combo text is only the

@@ -299,7 +299,7 @@ Module M_home_sale
 					bh.CS_Phone,
 					Username,
 					--ราคาตัวบ้าน
-                    ISNULL(tc.H_Price_Sale,0) AS Home_price_sale,
+                    ISNULL(pja.H_Price_Sale,0) AS Home_price_sale,
 
 					--งบประมาณก่อสร้าง
                     ISNULL(tc.Total_cost,0) AS Construction_budget,

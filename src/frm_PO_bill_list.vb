@@ -681,7 +681,7 @@ Public Class frm_PO_bill_list
                 dl.DL_Taxid
             FROM dbo.tbl_PO_Header AS po
             LEFT OUTER JOIN dbo.TB_Dealer AS dl ON po.po_supplier_id = dl.DL_ID
-			LEFT OUTER JOIN dbo.TB_Book_Bank AS b ON po.mybook_id = b.Book_ID
+			LEFT OUTER JOIN dbo.TB_Book_Bank AS b ON po.mybook_id = b.bookid
             Where po.po_id='{po_id}'"
             Dim dt As DataTable
             dt = M_cd.cmd_excuteTeDataTable()

@@ -257,8 +257,8 @@ Public Class frm_Reservation_ad
 
             ElseIf btn_Save.Text = "แก้ไขข้อมูล" Then 'Edit
                 'Check Cus_ID and Price
-                Dim Cmd_Re As SqlCommand = New_Command("SELECT T1.Cus_ID,T1.Re_Price, T2.Bil_Tax_ID FROM TB_Reservation T1 Left join tbl_receipt T2 ON T1.Re_ID=T2.Bil_Tax_SaleID Where T2.Bil_Tax_SaleID=@Re_ID")
-                ' The WHERE on T2 returns a row only when the reservation already has a receipt.
+                Dim Cmd_Re As SqlCommand = New_Command("SELECT T1.Cus_ID,T1.Re_Price, T2.Bil_Tax_ID FROM TB_Reservation T1 Left join tbl_receipt T2 ON T1.Re_ID=T2.Bil_Tax_SaleID Where T1.Re_ID=@Re_ID")
+                ' The WHERE on T1 returns a row whether or not the reservation has a receipt.
                 ' The three reads below rely on Rows(0) being present.
                 Cmd_Re.Parameters.AddWithValue("Re_ID", Txt_Bil_Re_ID.Text)
                 Dim DT_Re As DataTable = Get_DataTable(Cmd_Re)

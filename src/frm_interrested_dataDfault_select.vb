@@ -158,6 +158,28 @@ Public Class frm_interrested_dataDfault_select
     End Sub
 
     Private Sub btn_delete_Click(sender As Object, e As EventArgs) Handles btn_delete.Click
+        If confirm("คุณต้องการลบข้อมูล   " & nameSelect & "   ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
+        connect()
+
+        Sql = "delete from TB_Home_Interested_dataDefault where id=@id"
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
+            cmd = New SqlClient.SqlCommand(Sql, Cn)
+        Else
+            cmd = New SqlClient.SqlCommand(Sql, Cn2)
+        End If
+
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("id", idSelect)
+
+        If cmd.ExecuteNonQuery = 0 Then
+            msg_confirm("ลบ TB_Home_Interested_dataDefault ไม่สำเร็จ", "แจ้งเตือน")
+            Exit Sub
+        End If
+
+        Get_Data_To_GridView1()
+        ' Reloads the follow-up screen's choices so the deleted name is gone there too.
+        frm_interested_Follo.comboDefault_select()
+        msg_ok("ลบข้อมูล สำเร็จ", "สำเร็จ")
     End Sub
 End Class
