@@ -4,19 +4,24 @@ Public Class LoginTests
         Ui.CloseDialogs()
     End Sub
 
-    <Fact>
-    Public Sub Login_with_empty_password_shows_the_programs_error()
+    Private Function ShowLogin() As frm_Login
         Dim login = Ui.Run(Function()
                                Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
                                f.Show()
                                Return f
                            End Function)
         Ui.WaitFor(Function(f) f Is login AndAlso f.Visible)
-        ' frm_Login's Load checks the vendor's server and LocalDB; answer what it asks.
+        ' frm_Login's Load checks the vendor's server and LocalDB before it enables the login.
         Dim until = DateTime.Now.AddSeconds(30)
         Do Until Ui.Run(Function() login.Btn_login.Enabled) OrElse DateTime.Now > until
             Threading.Thread.Sleep(200)
         Loop
+        Return login
+    End Function
+
+    <Fact>
+    Public Sub Login_with_empty_password_shows_the_programs_error()
+        Dim login = ShowLogin()
         Ui.Run(Sub()
                    login.Txt_username1.Text = ""
                    login.Txt_password1.Text = ""
@@ -29,15 +34,7 @@ Public Class LoginTests
     Public Sub Login_with_a_wrong_password_is_refused_by_the_user_table()
         ' Frm_main's Load stamps the database version, as on every login after the first.
         Behind.OpenMain()
-        Dim login = Ui.Run(Function()
-                               Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
-                               f.Show()
-                               Return f
-                           End Function)
-        Dim until = DateTime.Now.AddSeconds(30)
-        Do Until Ui.Run(Function() login.Btn_login.Enabled) OrElse DateTime.Now > until
-            Threading.Thread.Sleep(200)
-        Loop
+        Dim login = ShowLogin()
         Ui.Run(Sub()
                    login.Txt_username1.Text = Behind.UserName
                    login.Txt_password1.Text = "wrong"
@@ -48,12 +45,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub File_upgrade_starts_the_updater_on_yes_only()
-        Dim login = Ui.Run(Function()
-                               Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Login
-                               f.Show()
-                               Return f
-                           End Function)
-        Ui.WaitFor(Function(f) f Is login AndAlso f.Visible)
+        Dim login = ShowLogin()
         Dim errors = Ui.Errors.Count
         Ui.Post(Sub() login.Btn_Load_File.PerformClick())
         Ui.AnswerMessage("No")
