@@ -116,6 +116,37 @@ Public Class CashTests
     End Sub
 
     <Fact>
+    Public Sub Petty_cash_expense_is_opened_for_edit_from_its_list_and_saved()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        ' A voucher as the expense screen stores it: a supplier, a house, a cash book and two lines.
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "โครงการ " & tag)
+        Behind.Scalar("insert into TB_Home (H_ID, H_Name, H_Detail, PJ_ID) values (@p0, @p1, @p2, @p3)", "H" & tag, "บ้าน " & tag, "2 ชั้น", "PJ" & tag)
+        Dim bk = CInt(Behind.Scalar("insert into tb_Book_Bank (Book_Name, Book_Loca, Book_Status, Activate5) values (@p0, @p1, N'เปิดใช้', 1); select SCOPE_IDENTITY()", "เงินสด", "สาขา" & tag))
+        Dim dl = New Random().Next(100000, 999999).ToString()
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name, DL_Group) values (@p0, @p1, @p2)", dl, "ร้านวัสดุ " & tag, "วัสดุ")
+        Dim id = CInt(Behind.Scalar("insert into tbl_cash_expense_header (expense_number, expense_date, supplier_id, pj_id, h_id, total_amount, remark, created_by, mybook_id) values (@p0, @p1, @p2, @p3, @p4, 2100, '', @p5, @p6); select SCOPE_IDENTITY()", "EX" & tag, Today, dl, "PJ" & tag, "H" & tag, "ผู้ดูแล ระบบ", CStr(bk)))
+        Behind.Scalar("insert into tbl_cash_expense_detail (expense_id, description, unit, quantity, unit_price) values (@p0, N'ปูน', N'ถุง', 10, 120), (@p0, N'ทราย', N'คิว', 2, 450)", id)
+        Dim bill = OpenCash(Of frm_cash_expense_bill)(Function(m) m.btn_cash_budget_expense)
+        Dim at = Ui.Run(Function()
+                            bill.Search_Data_To_DataGridView1()
+                            Return {bill.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "...").Index,
+                                    bill.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing AndAlso r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) Convert.ToString(c.Value) = "EX" & tag)).Index}
+                        End Function)
+        Ui.ClickCell(bill.DataGridView1, at(0), at(1)).WaitOne()
+        Ui.Post(Sub() bill.Btn_pm_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Function(x) TypeOf x Is frm_cash_expense_create OrElse x.GetType().Name = "MessageBoxForm", "expense edit")
+        Assert.IsType(Of frm_cash_expense_create)(ed)
+        Dim f = DirectCast(ed, frm_cash_expense_create)
+        Assert.Equal({"ปูน", "ทราย"}, Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(3).Value)).Where(Function(t) t <> "").ToArray()))
+        Ui.Run(Sub() f.Txt_Remark.Text = "แก้ไข " & tag)
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("แก้ไข " & tag & "|2100.00|2", CStr(Behind.Scalar("select remark+'|'+format(total_amount,'0.00')+'|'+cast((select count(*) from tbl_cash_expense_detail where expense_id=@p0) as nvarchar(9)) from tbl_cash_expense_header where expense_id=@p0", id)))
+    End Sub
+
+    <Fact>
     Public Sub Cash_ledger_shows_a_new_receipt_with_its_running_balance_and_prints_it()
         Dim ledger = OpenCash(Of frm_cash_balance_history)(Function(m) m.btn_cash_budget_balance)
         Ui.Post(Sub() ledger.btn_create_income.PerformClick())

@@ -97,12 +97,12 @@ Public Class FinanceTests
 
     Private Shared Function NewCustomer() As String
         Dim id = "FC" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Behind.Scalar("insert into TB_Customer (CS_ID,CS_Name,CS_Search) values (@p0,@p1,@p1)", id, "ลูกค้า " & id)
+        Behind.Scalar("insert into TB_Customer (CS_ID,CS_Name) values (@p0,@p1)", id, "ลูกค้า " & id)
         Return id
     End Function
 
     <Fact>
-    Public Sub Receipt_for_a_reservation_is_saved_with_its_line_and_previewed()
+    Public Sub Receipt_for_a_reservation_is_saved_with_its_line_and_receiver_and_previewed()
         Dim cus = NewCustomer(), book = NewBook("ออมทรัพย์"), re = "RE" & cus
         Behind.Scalar("insert into TB_Reservation (Re_ID,Re_date,Cus_ID,PJ_Name,Home_name,Home_Detail,Re_Price) values (@p0,GETDATE(),@p1,'โครงการ ก','A-1','บ้านเดี่ยว',25000)", re, cus)
         Dim list = Open(Of frm_receipt_Bil_List)(Function(m) m.btn_create_receipt_lit, Function(m) m.btn_create_receipt)
@@ -137,6 +137,34 @@ Public Class FinanceTests
         Assert.Equal(book, Behind.Scalar("select Bil_Book_ID from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, re))
         Assert.Equal(25000D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0", bil)))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_receipt_detail where BilS_Tax_ID=@p0", bil)))
+        Assert.Equal("ผู้ดูแล ระบบ", Behind.Scalar("select Bil_Tax_EM_Money from tbl_receipt where Bil_Tax_ID=@p0", bil))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_is_opened_for_edit_from_its_list_and_saved()
+        Dim cus = NewCustomer(), book = NewBook("ออมทรัพย์"), bil = "RC" & cus
+        ' A receipt as the receipt screen stores it, with one line.
+        Behind.Scalar("insert into tbl_receipt (RowsID,Bil_Tax_ID,Bil_Tax_Date,Bil_Tax_CusID,Bil_Tax_Shop_ID,Bil_Tax_SaleID,Bil_Tax_Type_Sale,Bil_Tax_Type_VatName,Bil_Tax_Remark,Bil_Tax_Qty,Bil_Tax_PriceS,Bil_Tax_Discount,Bil_Tax_PriceSNext,Bil_Tax_PriceSExvat,Bil_Tax_Vat_Persen,Bil_Tax_Vat,Bil_Tax_PriceSNext_Vat,Bil_Tax_Approve,Bil_Tax_EM_Money,Bil_Tax_BankName,Bil_Tax_BankNameSub,Bil_Tax_NumberCheck,Bil_Tax_DateCheck,Bil_Book_ID) " &
+                      "values ('1',@p0,@p1,@p2,@p3,@p4,N'เงินสด',N'ราคารวมภาษี','',1,25000,0,25000,23364.49,7,1635.51,25000,'-',N'ผู้ดูแล ระบบ','','','',@p1,@p5)", bil, Today, cus, Behind.ShopID, "RE" & cus, book)
+        Behind.Scalar("insert into tbl_receipt_detail (BilS_Tax_Shop_ID,BilS_Tax_ID,BilS_Prd_ID,BilS_Prd_Name,BilS_Prd_Unit,BilS_Qty,BilS_Price,BilS_Discount) values (@p0,@p1,'-',N'เงินจอง',N'หลัง',1,25000,0)", Behind.ShopID, bil)
+        Dim list = Open(Of frm_receipt_Bil_List)(Function(m) m.btn_create_receipt_lit, Function(m) m.btn_create_receipt)
+        Ui.Run(Sub() list.Search_Data())
+        ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, bil))
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim ed = DirectCast(Ui.WaitFor(Function(f) TypeOf f Is frm_receipt_create AndAlso Ui.Run(Function() DirectCast(f, frm_receipt_create).btn_Save.Text) = "แก้ไขข้อมูล", "receipt edit"), frm_receipt_create)
+        ' The line comes back with its net.
+        Assert.Equal({"เงินจอง", "25,000.00"}, Ui.Run(Function() {CStr(ed.DataGridView1.Rows(0).Cells(3).Value), CStr(ed.DataGridView1.Rows(0).Cells(8).Value)}))
+        Ui.Run(Sub()
+                   ed.Txt_Remark.Text = "แก้ไข " & cus
+                   ed.CheckEdit_Print_Poppy.Checked = False
+               End Sub)
+        Ui.Post(Sub() ed.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Ui.Run(Sub() pv.Close())
+        Assert.Equal("แก้ไข " & cus & "|1", CStr(Behind.Scalar("select Bil_Tax_Remark+'|'+cast((select count(*) from tbl_receipt_detail where BilS_Tax_ID=@p0) as nvarchar(9)) from tbl_receipt where Bil_Tax_ID=@p0", bil)))
     End Sub
 
     Private Shared Sub PickCustomer(cus As String)
@@ -287,5 +315,51 @@ Public Class FinanceTests
         Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.Run(Sub() pv.Close())
         Assert.Equal("800.00|T" & cus & "|" & book, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+supplier_id+'|'+b.Book_ID from tbl_cash_expense_header h join TB_Book_Bank b on b.bookid=h.mybook_id where expense_number=@p0 and ref_number=@p1", number, cl)))
         Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(RowOf(list.DataGridView1, 3, cl)).Cells(13).Value)) = cl, "voucher reference")
+    End Sub
+
+    Private Shared Function RowWith(grid As DataGridView, value As String) As Integer
+        Return Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.Value) = value)).Index)
+    End Function
+
+    <Fact>
+    Public Sub Supplier_invoice_prints_its_supplier_lines_and_totals()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), number = "AP" & dealer
+        Dim po = NewCreditPO(dealer)
+        Dim iv = CInt(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,created_by,po_id,supplier_id,invoice_no,amount_due,due_date,remark,discount_amount,vat_type,vat_percent,vat_amount,total_amount) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,2140,DATEADD(day,30,GETDATE()),'',0,0,7,140,2140); select SCOPE_IDENTITY()",
+                                    number, "ผู้ดูแล ระบบ", po, dealer, "INV-" & dealer))
+        Behind.Scalar("insert into tbl_invoice_item_ap (invoice_id,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount) select @p0,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount from tbl_PO_item where po_id=@p1", iv, po)
+        Dim list = Open(Of frm_invoice_AP_bill_list)(Function(m) m.btn_AP_invoice, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.ClickCell(list.DataGridView1, 2, RowWith(list.DataGridView1, number)).WaitOne()
+        Ui.Post(Sub() list.Btn_po_Print.PerformClick())
+        Dim text = ReportsTests.PreviewText()
+        For Each part In {number, "ผู้จำหน่าย" & vbLf & "ร้าน " & dealer, "INV-" & dealer, Join({"P1", "", "", "2.00", "500.00", "0.00", "0.00", "1,000.00"}, vbLf),
+                          Join({"P2", "", "", "1.00", "1,000.00", "0.00", "0.00", "1,000.00"}, vbLf), "รวมเงิน" & vbLf & "2,000.00", "ภาษีมูลค่าเพิ่ม" & vbLf & "140.00", "ยอดสุทธิ" & vbLf & "2,140.00"}
+            Assert.Contains(part, text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Cash_bill_prints_its_supplier_lines_and_totals()
+        Behind.OpenMain()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 8), dl = CStr(New Random().Next(100000000, 999999999))
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Taxid) values (@p0,@p1,'0105500000001')", dl, "ร้าน " & u)
+        Dim items = {"ปูน", "ทราย"}.Select(Function(n) CInt(Behind.Scalar("insert into tbl_expense_category_item (item_code,item_name,item_unit) values (@p0,@p1,'ถุง'); select SCOPE_IDENTITY()", n & u, n))).ToList()
+        Dim cash = CInt(Behind.Scalar("insert into tbl_cash_Header (cash_number,cash_date,created_by,supplier_id,remark,discount_amount,vat_type,vat_percent,vat_amount,total_amount,withholding_percen,withholding_amount,total_after_withholding) values (@p0,@p1,@p2,@p3,'',0,0,7,63,963,0,0,963); select SCOPE_IDENTITY()",
+                                      "CS" & u, Today, "ผู้ดูแล ระบบ", CInt(dl)))
+        Behind.Scalar("insert into tbl_cash_item (cash_id,item_id,quantity,unit_price,unit_discount) values (@p0,@p1,3,100,0),(@p0,@p2,2,300,0)", cash, items(0), items(1))
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_cash_bill_list
+                              f.Show()
+                              f.Search_Data_To_DataGridView1()
+                              Return f
+                          End Function)
+        Ui.ClickCell(list.DataGridView1, 2, RowWith(list.DataGridView1, "CS" & u)).WaitOne()
+        Ui.Post(Sub() list.Btn_Print.PerformClick())
+        Dim text = ReportsTests.PreviewText()
+        Ui.Run(Sub() list.Close())
+        For Each part In {"CS" & u, "ผู้จำหน่าย" & vbLf & "ร้าน " & u, Join({"ปูน" & u, "ปูน", "ถุง", "3.00", "100.00", "0.00", "300.00"}, vbLf),
+                          Join({"ทราย" & u, "ทราย", "ถุง", "2.00", "300.00", "0.00", "600.00"}, vbLf), "รวมเงิน" & vbLf & "900.00", "ภาษีมูลค่าเพิ่ม" & vbLf & "63.00", "ยอดรวมสุทธิ" & vbLf & "963.00"}
+            Assert.Contains(part, text)
+        Next
     End Sub
 End Class

@@ -129,7 +129,13 @@ Public Class ForemanTests
     <Fact>
     Public Sub Requisition_is_approved_from_the_MR_list()
         Dim k = MakeHouse()
-        Dim id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, approved_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p1, @p3, @p4, 'a', @p5, @p6); select SCOPE_IDENTITY()", "MR" & k, Today, Today.AddDays(2), "PJ" & k, "H" & k, "หัวหน้า ช่าง", "รออนุมัติ")
+        Dim id As Object
+        ' The list counts a requisition as ordered when a PO has its id (m.mr_id = pon.po_id), and then refuses the edit: take an id no PO has.
+        Do
+            id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, approved_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p1, @p3, @p4, 'a', @p5, @p6); select SCOPE_IDENTITY()", "MR" & k, Today, Today.AddDays(2), "PJ" & k, "H" & k, "หัวหน้า ช่าง", "รออนุมัติ")
+            If CInt(Behind.Scalar("select count(*) from tbl_PO_item where po_id=@p0", CInt(id))) = 0 Then Exit Do
+            Behind.Scalar("delete from tbl_MR_Header where mr_id=@p0", CInt(id))
+        Loop
         For Each p In {"A", "B"}
             Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
         Next
@@ -234,6 +240,40 @@ Public Class ForemanTests
         Assert.Contains("token=tok" & k & " user=U" & k & "0123456789abcdef" & vbLf & "(มีการนัดหมายสรวจสอบบ้าน)", sent)
         Assert.Contains("ชื่อบ้าน : บ้าน " & k, sent)
         Assert.Contains("เจ้าของบ้าน : เจ้าของ " & k, sent)
+    End Sub
+
+    <Fact>
+    Public Sub Inspection_from_the_list_picks_its_house_and_is_saved()
+        Dim k = MakeHouse()
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_forman.Expanded = True)
+        Ui.ClickElement(main, main.btn_home_inspection)
+        Dim list = Ui.WaitFor(Of frm_Home_inspection_List)()
+        Ui.Post(Sub() list.Btn_Open_ad.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Home_inspection)()
+        Ui.Post(Sub() f.txt_HomeName.PerformClick(f.txt_HomeName.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Function(x) TypeOf x Is frm_Home_Select OrElse x.GetType().Name = "MessageBoxForm", "house picker")
+        Assert.IsType(Of frm_Home_Select)(pick)
+        ' The house's row carries its budget (2 lines of 10 x 150).
+        Dim g = DirectCast(pick, frm_Home_Select).DataGridView1
+        Dim at = Ui.Run(Function() {g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือกรายการ").Index,
+                                    g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "H" & k).Index})
+        Assert.Equal("3,000.00", Ui.Run(Function() CStr(g.Rows(at(1)).Cells(5).Value)))
+        Ui.ClickCell(g, at(0), at(1)).WaitOne()
+        Closed(pick)
+        Assert.Equal("H" & k, Ui.Run(Function() f.Lbl_Home_ID.Text))
+        Ui.Run(Sub()
+                   f.Combo_checklist_name.Text = "ระบบไฟฟ้า"
+                   f.Combo_inspector_name.Text = "หัวหน้า ช่าง"
+                   f.Combo_checklist_status.Text = "รอแก้ไข"
+                   f.txt_owner_name.Text = "เจ้าของ " & k
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", ClosePreview())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("ระบบไฟฟ้า", Behind.Scalar("select checklist_name from TB_Home_inspection where H_ID=@p0 and owner_name=@p1", "H" & k, "เจ้าของ " & k))
     End Sub
 
     ''' <summary>Clicks the row of a DevExpress grid whose cells hold the value, as a mouse click does.</summary>

@@ -141,7 +141,7 @@ Public Class PlanningTests
     End Sub
 
     <Fact>
-    Public Sub Loan_repayment_refuses_an_overpayment_and_closes_a_paid_off_contract()
+    Public Sub Loan_repayment_refuses_an_overpayment_closes_a_paid_off_contract_and_is_edited()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into tbl_loan_type (loan_type_code,loan_type_name) values(@p0,@p1)", "LP" & u, "ประเภท " & u)
         Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate) values(@p0,@p1,5)", "CP" & u, "ผู้ให้กู้ " & u)
@@ -163,7 +163,8 @@ Public Class PlanningTests
             Ui.Run(Sub()
                        f.Combo_method.Text = "เงินสด"
                        f.txt_payment_amount.Text = amount
-                       f.Combo_Book_Name.Text = "บัญชี " & u
+                       f.Combo_Book_Name.Focus()
+                       f.Combo_Book_Name.SelectedIndex = f.Combo_Book_Name.Items.IndexOf("บัญชี " & u)
                    End Sub)
             Ui.Post(Sub() f.btn_Confrim.PerformClick())
             If amount = "1100" Then Assert.Equal("คุณไม่ควรชำระเกินกว่ายอดคงค้าง !", Ui.AnswerMessage())
@@ -174,6 +175,25 @@ Public Class PlanningTests
         Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
         Ui.Run(Sub() pv.Close())
         Assert.Equal("CLOSE|1050.00", CStr(Behind.Scalar("select c.status+'|'+format(sum(p.payment_amount),'0.00') from tbl_loan_contract c join tbl_loan_payment p on p.contract_id=c.contract_id where c.contract_no=@p0 group by c.status", "LN-T-" & u)))
+        ' Edited from the list's row menu: the repayment opens with its amount and a remark is saved.
+        Dim at = Ui.Run(Function()
+                            list.Get_Data_To_GridView1()
+                            Return {list.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "...").Index,
+                                    list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = "LN-T-" & u).Index}
+                        End Function)
+        Ui.ClickCell(list.DataGridView1, at(0), at(1)).WaitOne()
+        Ui.Post(Sub() list.Btn_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Function(x) (TypeOf x Is frm_Loan_paid AndAlso Ui.Run(Function() DirectCast(x, frm_Loan_paid).btn_Confrim.Text) = "แก้ไขข้อมูล") OrElse x.GetType().Name = "MessageBoxForm", "repayment edit")
+        Assert.IsType(Of frm_Loan_paid)(ed)
+        f = DirectCast(ed, frm_Loan_paid)
+        Assert.Equal("1,050.00", Ui.Run(Function() f.txt_payment_amount.Text))
+        Ui.Run(Sub() f.txt_pay_remark.Text = "แก้ไข " & u)
+        Ui.Post(Sub() f.btn_Confrim.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
+        Ui.Run(Sub() pv.Close())
+        Assert.Equal("แก้ไข " & u & "|1050.00|BP" & u, CStr(Behind.Scalar("select p.remark+'|'+format(p.payment_amount,'0.00')+'|'+p.book_id from tbl_loan_payment p join tbl_loan_contract c on c.contract_id=p.contract_id where c.contract_no=@p0", "LN-T-" & u)))
     End Sub
 
     <Fact>
@@ -263,6 +283,40 @@ Public Class PlanningTests
         Assert.Equal("บันทึกหัวข้อแผนงานสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
         Assert.Equal("ยอดขาย " & u & "|รอดำเนินการ|" & em, CStr(Behind.Scalar("select tg_name+'|'+isnull(tg_status,'?')+'|'+isnull(W_em_name,'?') from TB_taget_week where Group_name=@p0", "ฝ่าย " & u)))
+    End Sub
+
+    <Fact>
+    Public Sub Okr_goal_chat_shows_a_sent_message_with_its_time()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "แชท " & u)
+        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "แชท " & u)
+        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", "แชท " & u, "คุย " & u)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName) values (@p0, @p1, @p2, @p3)", "ch" & u, Behind.ShopID, "แชท" & u, "เพื่อน")
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
+        Ui.ClickElement(main, main.btn_Traget_main)
+        Ui.Post(Sub() main.btn_Traget_check.PerformClick())
+        Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
+        Ui.Run(Sub()
+                   wk.SearchControl1.Text = u
+                   wk.Btn_Search.PerformClick()
+               End Sub)
+        Dim hit = Ui.Run(Function()
+                             Dim g = Ui.AllControls(wk.GridControl1).OfType(Of DataGridView)().First()
+                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "คุย " & u)).Index)
+                         End Function)
+        Ui.ClickCell(hit.Item1, 1, hit.Item2).WaitOne(5000)
+        Ui.Post(Sub() wk.btn_post_message.PerformClick())
+        Dim chat = Ui.WaitFor(Of frm_target_Chat)()
+        Dim shown = Ui.Run(Function()
+                               Ui.AllControls(chat.FlowLayoutPanel1).OfType(Of Button)().First(Function(b) b.Name = "ch" & u).PerformClick()
+                               chat.txtMessage.Text = "นัดประชุม " & u
+                               chat.btnSend.PerformClick()
+                               Return Ui.AllControls(chat.FlowLayoutPanel2_message).OfType(Of Label)().Select(Function(l) l.Text).ToList()
+                           End Function)
+        Ui.Run(Sub() chat.Close())
+        Assert.Contains(shown, Function(t) t Like "นัดประชุม " & u & vbCrLf & "##:##")
+        Assert.Equal(Today, CDate(Behind.Scalar("select message_datetime from TB_taget_chat_msg where user_receiver=@p0", "ch" & u)).Date)
     End Sub
 
     <Fact>

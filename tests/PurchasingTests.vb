@@ -157,8 +157,9 @@ Public Class PurchasingTests
     End Sub
 
     <Fact>
-    Public Sub Purchase_order_is_made_from_requisitions_printed_and_cancelled()
+    Public Sub Cash_purchase_order_is_made_from_requisitions_printed_edited_and_cancelled()
         Dim s = SeedRequisition(4, 25D)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Book_Loca, Book_Status, Activate5) values (@p0, @p1, @p2, @p3, '1')", "B" & s.dl, "บัญชี " & s.dl, "สาขา", "เปิดใช้")
         Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
         Ui.Post(Sub() list.Btn_Open_OR.PerformClick())
         Dim po = Ui.WaitFor(Of frm_PO_Create_bill)()
@@ -173,8 +174,9 @@ Public Class PurchasingTests
         ChooseDealer(po, s.dl)
         Ui.Run(Sub()
                    po.DateTimePicker2_delivery.Value = Today.AddDays(2)
-                   po.Combo_payment.Text = "เครดิต"
+                   po.Combo_payment.Text = "เงินสด"
                End Sub)
+        Pick(po.Combo_MybookName, "บัญชี " & s.dl & " สาขา")
         Pick(po.combo_approved_by, "หัวหน้า " & s.pj)
         Ui.Post(Sub() po.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
@@ -185,6 +187,14 @@ Public Class PurchasingTests
         Ui.Run(Sub() list.Search_Data_To_DataGridView1())
         ClickCell(list.DataGridView1, Column(list.DataGridView1, 5).IndexOf(number), 2)
         Ui.Post(Sub() list.btn_print_pr.PerformClick())
+        Assert.Equal("Pages: 1", ClosePreview())
+        ' Edit: the order shows the book it pays from and saves as it is.
+        Ui.Post(Sub() list.Btn_po_Edit.PerformClick())
+        po = Ui.WaitFor(Of frm_PO_Create_bill)()
+        Assert.Equal("บัญชี " & s.dl & " สาขา", Ui.Run(Function() po.Combo_MybookName.Text))
+        Ui.Post(Sub() po.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", ClosePreview())
         Ui.Post(Sub() list.btn_po_cancle.PerformClick())
         Ui.AnswerMessage("Yes")
@@ -222,5 +232,24 @@ Public Class PurchasingTests
                End Sub)
         Dim flags = Ui.Run(Function() audit.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(9).Value & " " & r.Cells(11).Value & " " & r.Cells(12).Value).OrderBy(Function(x) x).ToList())
         Assert.Equal({"100.00 0.00 ปกติ", "110.00 10.00 เกินราคากลาง", "130.00 30.00 เกินเพดาน"}, flags)
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_order_prints_its_supplier_lines_and_totals()
+        Dim s = SeedRequisition(1, 1D)
+        Dim prd2 = Uid("P"), number = Uid("PO")
+        Behind.Scalar("insert into TB_Product (P_ID, P_Name, P_Unit) values (@p0, @p1, @p2)", prd2, "เหล็กเส้น", "เส้น")
+        Dim id = CInt(Behind.Scalar("insert into tbl_PO_Header (po_number, po_date, po_supplier_id, po_status, pj_id, h_id, type_payment, vat_percent, vat_type, discount_amount, approved_by) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 0, 0, @p7); select SCOPE_IDENTITY()",
+                                    number, Today, s.dl, "อนุมัติ", s.pj, s.h, "เครดิต", "หัวหน้า " & s.pj))
+        Behind.Scalar("insert into tbl_PO_item (material_id, po_id, product_id, quantity, unit_price, unit_service_cost, discount_amount) values (@p0, @p1, @p2, 9, 118, 0, 0), (@p3, @p1, @p4, 12, 380, 0, 0)", Uid("M"), id, s.prd, Uid("M"), prd2)
+        Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
+        Ui.Run(Sub() list.Search_Data_To_DataGridView1())
+        ClickCell(list.DataGridView1, Column(list.DataGridView1, 5).IndexOf(number), 2)
+        Ui.Post(Sub() list.btn_print_po.PerformClick())
+        Dim text = ReportsTests.PreviewText()
+        For Each part In {number, "ผู้จำหน่าย" & vbLf & s.dl, "ผู้อนุมัติ" & vbLf & "หัวหน้า " & s.pj, Join({s.prd, s.prd, "ถุง", "9.00", "118.00", "0.00", "0.00", "1,062.00"}, vbLf),
+                          Join({prd2, "เหล็กเส้น", "เส้น", "12.00", "380.00", "0.00", "0.00", "4,560.00"}, vbLf), "รวมเงิน" & vbLf & "5,622.00", "ภาษีมูลค่าเพิ่ม" & vbLf & "393.54", "ยอดสุทธิ" & vbLf & "6,015.54"}
+            Assert.Contains(part, text)
+        Next
     End Sub
 End Class

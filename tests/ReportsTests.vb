@@ -97,7 +97,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Sale_documents_print_the_reservation_contract_cancellation_and_closing_receipt_made()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6), cus = "ลูกค้า " & u
-        Behind.Scalar("insert into TB_Customer (CS_ID,CS_Name,CS_Search,CS_Phone) values (@p0,@p1,@p1,'0899999999')", "C" & u, cus)
+        Behind.Scalar("insert into TB_Customer (CS_ID,CS_Name,CS_Phone) values (@p0,@p1,'0899999999')", "C" & u, cus)
         Behind.Scalar("insert into TB_Project (PJ_ID,PJ_Name) values (@p0,@p1)", "PJ" & u, "โครงการ " & u)
         Behind.Scalar("insert into TB_Home (H_ID,H_Name,PJ_ID,H_Detail) values (@p0,@p1,@p2,'บ้านเดี่ยว')", "H" & u, "A-" & u, "PJ" & u)
         Behind.Scalar("insert into TB_Reservation (Shop_ID,Re_ID,Re_date,Cus_ID,Home_ID,PJ_Name,Home_name,Home_Detail,Re_Price) values ('S01',@p0,GETDATE(),@p1,@p2,@p3,@p4,'บ้านเดี่ยว',25000)", "RE" & u, "C" & u, "H" & u, "โครงการ " & u, "A-" & u)

@@ -103,6 +103,7 @@ Public Class SaleTransactionTests
         Assert.Contains("ใบสัญญา", Ui.AnswerMessage())
         Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price) values (@p0, @p1, @p2, @p3, @p4, @p5)", Behind.ShopID, "RS" & tag, Today, "CS" & tag, hid, 5000)
         Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID, Pu_ID, Pu_date, Re_ID, Cus_ID, Home_ID, Pu_H_Price, Pu_H_Deposit) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", Behind.ShopID, "PS" & tag, Today, "RS" & tag, "CS" & tag, hid, 1500000, 50000)
+        Seed_Receipt("RCS" & tag, "PS" & tag, tag, 50000)
         Ui.Post(Sub() dash.Btn_Sale_Create.PerformClick())
         Dim sale = Ui.WaitFor(Of frm_Home_Sale)()
         Dim sid = Ui.Run(Function()
@@ -115,6 +116,8 @@ Public Class SaleTransactionTests
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Assert.Equal("ปิดการขาย", Behind.Scalar("select H_Status from TB_Home where H_ID=@p0", hid))
         Assert.Equal("PS" & tag, Behind.Scalar("select S_Pu_ID from TB_Home_Sale where S_Bil_ID=@p0 and S_H_ID=@p1", sid, hid))
+        ' The house has no budget lines: left to pay is its price less the contract's receipt.
+        Assert.Equal(1450000D, CDec(Behind.Scalar("select S_Price_Sale from TB_Home_Sale where S_Bil_ID=@p0", sid)))
     End Sub
 
     <Fact>
@@ -171,12 +174,10 @@ Public Class SaleTransactionTests
     Public Sub Reservation_is_edited_and_cancelled_from_its_list()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim hid = Seed_House(tag)
-        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4)", "rl" & tag, Behind.ShopID, "จอง" & tag, "ดี", "ขาย")
-        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Home_name, PJ_Name, Re_Day1, Re_Day2, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 30, @p7, @p8)", Behind.ShopID, "RL" & tag, Today, "CS" & tag, hid, "บ้าน " & tag, "โครงการ " & tag, 5000, "rl" & tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Home_name, PJ_Name, Re_Day1, Re_Day2, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 30, @p7, @p8)", Behind.ShopID, "RL" & tag, Today, "CS" & tag, hid, "บ้าน " & tag, "โครงการ " & tag, 5000, "sale" & tag)
         Behind.Scalar("insert into TB_Reservation_Extra_Free (Re_ID, Extra_Free, Extra_Price) values (@p0, @p1, @p2)", "RL" & tag, "แอร์", 12000)
-        Seed_Receipt("RCL" & tag, "RL" & tag, tag, 5000)
         Dim list = Open_List(Of frm_Reservation_list)(Function(m) m.btn_reservation_list, "RL" & tag, "RL" & tag)
-        ' Edit: a new remark, same customer and price.
+        ' Edit (no receipt yet; the salesperson is of ฝ่ายขาย): a new remark, same customer and price.
         Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
         Dim re = Ui.WaitFor(Of frm_Reservation_ad)()
         Assert.Equal("5,000.00", Ui.Run(Function() re.Txt_Price.Text))
@@ -229,7 +230,6 @@ Public Class SaleTransactionTests
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim hid = Seed_House(tag)
         Behind.Scalar("update TB_Home set H_Status=@p0 where H_ID=@p1", "ปิดการขาย", hid)
-        Behind.Scalar("update TB_Customer set CS_Search=@p0 where CS_ID=@p1", "ลูกค้า " & tag & " 0800000000", "CS" & tag)
         Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price) values (@p0, @p1, @p2, @p3, @p4, 5000)", Behind.ShopID, "RA" & tag, Today, "CS" & tag, hid)
         Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID, Pu_ID, Pu_date, Re_ID, Cus_ID, Home_ID, Pu_H_Price, Pu_H_Deposit) values (@p0, @p1, @p2, @p3, @p4, @p5, 1500000, 50000)", Behind.ShopID, "PA" & tag, Today, "RA" & tag, "CS" & tag, hid)
         Behind.Scalar("insert into TB_Home_Sale (S_Bil_ID, S_Pu_ID, S_H_ID, S_Cus_ID) values (@p0, @p1, @p2, @p3)", "SA" & tag, "PA" & tag, hid, "CS" & tag)
@@ -258,7 +258,6 @@ Public Class SaleTransactionTests
         Dim hid = Seed_House(tag)
         Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, 5000, @p5)", Behind.ShopID, "RP" & tag, Today, "CS" & tag, hid, "sale" & tag)
         Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID, Pu_ID, Pu_date, Re_ID, Cus_ID, PJ_Name, Home_ID, Home_name, Home_Detail, Home_Qty, Pu_H_Price, Pu_H_Deposit, Pu_H_Remaining_balance, Pu_Num_of_payment, Pu_instalment_Price, Pu_Within_date, Pu_Department_date, Pu_Pay_Damager) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, 1, 1500000, 50000, 1445000, 5, 10000, @p2, @p2, 1000)", Behind.ShopID, "PL" & tag, Today, "RP" & tag, "CS" & tag, "โครงการ " & tag, hid, "บ้าน " & tag, "บ้านเดี่ยว")
-        Seed_Receipt("RCP" & tag, "PL" & tag, tag, 50000)
         Dim list = Open_List(Of frm_Purchase_Agreement_List)(Function(m) m.btn_purchase_agreement, "PL" & tag, "PL" & tag)
         ' Bank copy: the price typed for the bank, written out in words.
         Ui.Post(Sub() list.Btn_Pu_Print1_2.PerformClick())
@@ -274,7 +273,7 @@ Public Class SaleTransactionTests
         Assert.Contains("ลูกค้า " & tag, text)
         Assert.Contains("50,000.00", text)
         Ui.Run(Sub() bank.Close())
-        ' Edit: a remark, same deposit.
+        ' Edit (no receipt yet): a remark, same deposit.
         Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
         Dim pu = Ui.WaitFor(Of frm_Purchase_Agreement_ad)()
         Ui.Run(Sub() pu.txt_Remark.Text = "ธนาคารอนุมัติแล้ว")
@@ -301,7 +300,6 @@ Public Class SaleTransactionTests
     Public Sub Sale_is_cancelled_from_its_list()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim hid = Seed_House(tag)
-        Behind.Scalar("update TB_Customer set CS_Search=@p0 where CS_ID=@p1", "ลูกค้า " & tag & " 0800000000", "CS" & tag)
         Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price) values (@p0, @p1, @p2, @p3, @p4, 5000)", Behind.ShopID, "RH" & tag, Today, "CS" & tag, hid)
         Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID, Pu_ID, Pu_date, Re_ID, Cus_ID, PJ_Name, Home_ID, Home_name, Pu_H_Price, Pu_H_Deposit) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 1500000, 50000)", Behind.ShopID, "PH" & tag, Today, "RH" & tag, "CS" & tag, "โครงการ " & tag, hid, "บ้าน " & tag)
         Behind.Scalar("insert into TB_Home_Sale (S_Bil_ID, S_Pu_ID, S_H_ID, S_Cus_ID, S_Date, S_Price_Sale) values (@p0, @p1, @p2, @p3, @p4, 1445000)", "SH" & tag, "PH" & tag, hid, "CS" & tag, Today)

@@ -7,7 +7,7 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub Customer_read_from_the_ID_card_is_saved()
+    Public Sub Customer_read_from_the_ID_card_is_saved_and_found_by_name_and_phone()
         Dim dir = Path.Combine(Path.GetTempPath(), "idcard_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim citizen = DateTime.Now.Ticks.ToString().Substring(5, 13)
@@ -33,13 +33,24 @@ Public Class SalesTests
         Dim id = Ui.Run(Function() ad.txt_ID.Text)
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Assert.Contains("รหัสไปรษณีย์", Ui.AnswerMessage())
-        Ui.Run(Sub() ad.Txt_Post_ID.Text = "40000")
+        Dim phone = "09" & citizen.Substring(5, 8)
+        Ui.Run(Sub()
+                   ad.Txt_Post_ID.Text = "40000"
+                   ad.txt_Phone.Text = phone
+               End Sub)
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Assert.Equal(citizen, Behind.Scalar("select CS_Smart_ID from TB_Customer where CS_ID=@p0", id))
         Assert.Equal("นาย ทดสอบ" & citizen & " บัตร", Behind.Scalar("select CS_Name from TB_Customer where CS_ID=@p0", id))
         Ui.Run(Sub() ad.Close())
+        For Each word In {"ทดสอบ" & citizen, phone}
+            Assert.Equal({id}, Ui.Run(Function()
+                                          list.Txt_Search.Text = word
+                                          list.Btn_Search.PerformClick()
+                                          Return list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToArray()
+                                      End Function))
+        Next
     End Sub
 
     <Fact>
@@ -111,6 +122,40 @@ Public Class SalesTests
         Assert.Contains("token=tok" & tag & " user=U" & tag & "0123456789" & vbLf & vbLf & "(ผู้สนใจบ้าน)", sent)
         Assert.Contains("พื้นที่สนใจ : พื้นที่ " & tag & vbLf, sent)
         Assert.Contains("เบอร์โทร : 08" & tag, sent)
+    End Sub
+
+    <Fact>
+    Public Sub Home_type_picklist_name_is_deleted_from_the_follow_up_screen()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim admin = CStr(Behind.Scalar("select user_id from tb_User_Account where Username='admin'"))
+        Behind.Scalar("insert into TB_Home_Interested (IR_Date, IR_Nic_Name, IR_Contact, IR_user_id) values (@p0, @p1, @p2, @p3)", Today, "ป" & tag, "06" & tag, admin)
+        Behind.Scalar("insert into TB_Home_Interested_dataDefault (group_name, name_select) values (@p0, @p1)", "ประเภทบ้าน", "ทาวน์" & tag)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Run(Sub() main.btn_Interested.PerformClick())
+        Dim list = Ui.WaitFor(Of frm_interested_in_Home_List_ALL)()
+        Ui.Run(Sub()
+                   list.Txt_Search.Text = "ป" & tag
+                   list.Get_Data_To_GridView1()
+               End Sub)
+        Ui.ClickCell(list.DataGridView1, 0, 0).WaitOne()
+        Ui.Post(Sub() list.Btn_Follo_ad.PerformClick())
+        Dim follo = Ui.WaitFor(Of frm_interested_Follo)()
+        Dim types = Function() Ui.Run(Function() follo.Combo_home_type.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToList())
+        Assert.Contains("ทาวน์" & tag, types())
+        Ui.Post(Sub() follo.btn_homeType_ad.PerformClick())
+        Dim pick = Ui.WaitFor(Of frm_interrested_dataDfault_select)()
+        Dim row = Ui.Run(Function() pick.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = "ทาวน์" & tag).Index)
+        Ui.ClickCell(pick.DataGridView1, 0, row).WaitOne()
+        Ui.Post(Sub() pick.btn_delete.PerformClick())
+        Assert.Contains("ทาวน์" & tag, Ui.AnswerMessage("Yes"))
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Assert.DoesNotContain("ทาวน์" & tag, Ui.Run(Function() pick.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).ToList()))
+        Assert.DoesNotContain("ทาวน์" & tag, types())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Home_Interested_dataDefault where name_select=@p0", "ทาวน์" & tag)))
+        Ui.Run(Sub() pick.Close())
+        Ui.Run(Sub() follo.Close())
     End Sub
 
     ''' <summary>Raises a grid's cell click (and mouse click) as a user's click on that cell does.</summary>
@@ -213,21 +258,35 @@ Public Class SalesTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Assert.Equal(12D, CDec(Behind.Scalar("select target_value from TB_Home_Interested_target where target_id=@p0 and target_on_off=1", status)))
+        Assert.Equal(3, CInt(Behind.Scalar("select count(*) from TB_Grand_Default_target where target_value > 0")))
     End Sub
 
     <Fact>
-    Public Sub Sales_KPI_dashboard_counts_a_salespersons_reservations()
+    Public Sub Sales_KPI_dashboard_opens_before_targets_are_set_and_counts_a_salespersons_reservations()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4)", "kp" & tag, Behind.ShopID, "เคพี" & tag, "ขาย", "ฝ่ายขาย")
         For Each n In {1, 2}
             Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5)", Behind.ShopID, "RK" & tag & n, Today, "CS", 1000, "kp" & tag)
         Next
-        Behind.Scalar("update TB_Grand_Default_target set target_value=4 where target_id=@p0", "เปิดใบจอง")
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_sale.Expanded = True)
         Ui.ClickElement(main, main.btn_kpi_sale)
-        Ui.Run(Sub() main.btn_kpi_sale_open.PerformClick())
-        Dim kpi = Ui.WaitFor(Of frm_kpi_sale)()
+        ' Opens the dashboard; the only message it may show is that of the interest grid before any
+        ' follow-up target is switched on.
+        Dim open = Function()
+                       Ui.Post(Sub() main.btn_kpi_sale_open.PerformClick())
+                       Do
+                           Dim f = Ui.WaitFor(Function(x) TypeOf x Is frm_kpi_sale OrElse x.GetType().Name = "MessageBoxForm", "dashboard")
+                           If TypeOf f Is frm_kpi_sale Then Return DirectCast(f, frm_kpi_sale)
+                           Assert.Equal("ไม่มีข้อมูลที่จะแสดง", Ui.AnswerMessage())
+                       Loop
+                   End Function
+        ' The targets a new catalog starts with.
+        Dim first = open()
+        Assert.Contains("เคพี" & tag & " ขาย", Ui.Run(Function() first.DataGridView3_Reservation.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToList()))
+        Ui.Run(Sub() first.Close())
+        Behind.Scalar("update TB_Grand_Default_target set target_value=4 where target_id=@p0", "เปิดใบจอง")
+        Dim kpi = open()
         ' Mono's DataGridView inserts the link cell that the code puts in column 4 instead of replacing it,
         ' so the percentage may sit one cell further right: look for it in the row.
         Dim cells = Ui.Run(Function() kpi.DataGridView3_Reservation.Rows.Cast(Of DataGridViewRow)().

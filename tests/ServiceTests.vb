@@ -18,7 +18,7 @@ Public Class ServiceTests
         Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & k, "โครงการ " & k)
         Behind.Scalar("insert into tb_User_Project (PJ_ID, Username) values (@p0, @p1)", "PJ" & k, Behind.UserName)
         Behind.Scalar("insert into TB_Home (H_ID, PJ_ID, H_Name, H_Status) values (@p0, @p1, @p2, @p3)", "H" & k, "PJ" & k, "บ้าน " & k, "ปิดการขาย")
-        Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name, CS_Search, CS_Phone) values (@p0, @p1, @p1, @p2)", "CS" & k, "ลูกค้า " & k, "0812345678")
+        Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name, CS_Phone) values (@p0, @p1, @p2)", "CS" & k, "ลูกค้า " & k, "0812345678")
         Behind.Scalar("insert into TB_Reservation (Re_ID, Home_ID, Cus_ID) values (@p0, @p1, @p2)", "RE" & k, "H" & k, "CS" & k)
         Return k
     End Function

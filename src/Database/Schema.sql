@@ -1,7 +1,7 @@
 -- Schema of the program's database: every table and view the program uses and does not create itself.
 -- Columns come from the program's queries; a table used by several product lines carries all their columns.
 -- Columns the queries only read as derived values (totals, balances) are computed columns: [c] AS (expr).
--- Run once on a new, empty catalog. It inserts no rows.
+-- Run once on a new, empty catalog. It inserts only the default KPI target rows (TB_Grand_Default_target).
 -- Left out (the program creates them itself): the tbl_pipe_* tables (M_check_pipe_table, M_pipe_global),
 -- TB_Print_Check_Waranty, tb_Sale_Installment(_Payment), tb_Sale_Deposit(_item) (M_uptable),
 -- and the TB_AW_* / TB_Shop_Cycle* / TB_Shop_Close* / TB_Sale_Cancel_Audit tables and View_AW_Active_Money
@@ -79,7 +79,7 @@ CREATE TABLE [dbo].[tb_Customer] (
     [CS_Phone] nvarchar(255) NULL,
     [CS_Pic] varbinary(max) NULL,
     [CS_Post_ID] nvarchar(255) NULL,
-    [CS_Search] nvarchar(255) NULL,
+    [CS_Search] AS (ISNULL([CS_ID],N'')+N' '+ISNULL([CS_Name],N'')+N' '+ISNULL([CS_Phone],N'')),
     [CS_Smart_ID] nvarchar(255) NULL,
     [CS_Taxid] nvarchar(255) NULL,
     [Cus_Address] nvarchar(255) NULL,
@@ -262,7 +262,6 @@ CREATE TABLE [dbo].[tb_Book_Bank] (
     [T_M_Pay] decimal(18,2) NULL,
     [M_Total_Next] decimal(18,2) NULL,
     [Shop_ID] nvarchar(255) NULL,
-    [Remark] nvarchar(255) NULL,
     [EM_RCV] nvarchar(255) NULL,
     [EM_Pay] nvarchar(255) NULL,
     [Cus_ID] nvarchar(255) NULL,
@@ -540,7 +539,7 @@ CREATE TABLE [dbo].[tbl_receipt] (
     [Bil_Tax_Date] datetime NULL,
     [Bil_Tax_DateCheck] datetime NULL,
     [Bil_Tax_Discount] decimal(18,2) NULL,
-    [Bil_Tax_EM_Money] decimal(18,2) NULL,
+    [Bil_Tax_EM_Money] nvarchar(255) NULL,
     [Bil_Tax_ID] nvarchar(255) NULL,
     [Bil_Tax_NumberCheck] nvarchar(255) NULL,
     [Bil_Tax_PriceS] decimal(18,2) NULL,
@@ -1593,7 +1592,8 @@ CREATE TABLE [dbo].[tbl_home_budget] (
     [HS_P_ID] nvarchar(255) NULL,
     [HS_P_Price] decimal(18,2) NULL,
     [HS_P_PriceS] decimal(18,2) NULL,
-    [HS_P_Qty] int NULL
+    [HS_P_Qty] int NULL,
+    [HS_P_T_Price] AS (ISNULL([HS_P_Qty],0)*(ISNULL([HS_P_Price],0)+ISNULL([HS_P_PriceS],0)))
 );
 GO
 
@@ -1961,7 +1961,8 @@ CREATE TABLE [dbo].[tbl_receipt_detail] (
     [BilS_Price] decimal(18,2) NULL,
     [BilS_Qty] decimal(18,2) NULL,
     [BilS_Tax_ID] nvarchar(255) NULL,
-    [BilS_Tax_Shop_ID] nvarchar(255) NULL
+    [BilS_Tax_Shop_ID] nvarchar(255) NULL,
+    [BilS_PriceNet] AS (ISNULL([BilS_Qty],0)*ISNULL([BilS_Price],0)-ISNULL([BilS_Discount],0))
 );
 GO
 
@@ -2353,7 +2354,8 @@ CREATE TABLE [dbo].[TB_Grand_Default_target] (
 );
 GO
 -- The target rows the code names: the kpi_target_id defaults of TB_Reservation and TB_Purchase_agreement, and the daily follow-up target.
-INSERT INTO [dbo].[TB_Grand_Default_target] (target_id, target_detail, target_value) VALUES (N'เปิดใบจอง', N'เปิดใบจอง', 0), (N'เปิดใบสัญญา', N'เปิดใบสัญญา', 0), (N'ติดตามผู้สนใจ', N'ติดตามผู้สนใจ', 0);
+-- Each starts at 1 (not 0: the dashboard's totals divide by the sum of the targets; not NULL: the target screen saves the value it shows as a number).
+INSERT INTO [dbo].[TB_Grand_Default_target] (target_id, target_detail, target_value) VALUES (N'เปิดใบจอง', N'เปิดใบจอง', 1), (N'เปิดใบสัญญา', N'เปิดใบสัญญา', 1), (N'ติดตามผู้สนใจ', N'ติดตามผู้สนใจ', 1);
 GO
 
 
@@ -3199,7 +3201,7 @@ GO
 
 CREATE TABLE [dbo].[TB_taget_chat_msg] (
     [is_read] bit NULL,
-    [message_datetime] datetime NULL,
+    [message_datetime] datetime NULL DEFAULT (GETDATE()),
     [message_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [message_text] nvarchar(255) NULL,
     [tg_id] int NULL,
