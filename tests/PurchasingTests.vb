@@ -22,6 +22,16 @@ Public Class PurchasingTests
         Return Ui.Run(Function() grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToList())
     End Function
 
+    ''' <summary>The row that shows value in the column, once the list has drawn it (a list redraws when it regains focus).</summary>
+    Private Shared Function RowOf(grid As DataGridView, col As Integer, value As String) As Integer
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do
+            Dim row = Column(grid, col).IndexOf(value)
+            If row >= 0 OrElse DateTime.Now > until Then Return row
+            Threading.Thread.Sleep(200)
+        Loop
+    End Function
+
     ''' <summary>Picks a list item as a user does (the forms act only on a focused list).</summary>
     Private Shared Sub Pick(box As ComboBox, item As String)
         Ui.Run(Sub()
@@ -185,7 +195,7 @@ Public Class PurchasingTests
         Dim number = CStr(Behind.Scalar("select po_number from tbl_PO_Header where po_supplier_id=@p0", s.dl))
         Assert.Equal(100D, CDec(Behind.Scalar("select sum(quantity*unit_price) from tbl_PO_item i join tbl_PO_Header h on h.po_id=i.po_id where h.po_number=@p0", number)))
         Ui.Run(Sub() list.Search_Data_To_DataGridView1())
-        ClickCell(list.DataGridView1, Column(list.DataGridView1, 5).IndexOf(number), 2)
+        ClickCell(list.DataGridView1, RowOf(list.DataGridView1, 5, number), 2)
         Ui.Post(Sub() list.btn_print_pr.PerformClick())
         Assert.Equal("Pages: 1", ClosePreview())
         ' Edit: the order shows the book it pays from and saves as it is.
@@ -244,7 +254,7 @@ Public Class PurchasingTests
         Behind.Scalar("insert into tbl_PO_item (material_id, po_id, product_id, quantity, unit_price, unit_service_cost, discount_amount) values (@p0, @p1, @p2, 9, 118, 0, 0), (@p3, @p1, @p4, 12, 380, 0, 0)", Uid("M"), id, s.prd, Uid("M"), prd2)
         Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
         Ui.Run(Sub() list.Search_Data_To_DataGridView1())
-        ClickCell(list.DataGridView1, Column(list.DataGridView1, 5).IndexOf(number), 2)
+        ClickCell(list.DataGridView1, RowOf(list.DataGridView1, 5, number), 2)
         Ui.Post(Sub() list.btn_print_po.PerformClick())
         Dim text = ReportsTests.PreviewText()
         For Each part In {number, "ผู้จำหน่าย" & vbLf & s.dl, "ผู้อนุมัติ" & vbLf & "หัวหน้า " & s.pj, Join({s.prd, s.prd, "ถุง", "9.00", "118.00", "0.00", "0.00", "1,062.00"}, vbLf),

@@ -104,6 +104,11 @@ Public Module Ui
         Dim done As New ManualResetEvent(False)
         Post(Sub()
                  Try
+                     ' A click closes a row menu left open by an earlier one, so that it opens anew (Opening) for this row.
+                     Dim owner = grid.FindForm()
+                     For Each menu In owner.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Where(Function(x) GetType(ContextMenuStrip).IsAssignableFrom(x.FieldType)).Select(Function(x) TryCast(x.GetValue(owner), ContextMenuStrip))
+                         If menu IsNot Nothing AndAlso menu.Visible Then menu.Close()
+                     Next
                      grid.CurrentCell = grid.Rows(row).Cells(col)
                      Dim e As New DataGridViewCellEventArgs(col, row)
                      For Each m In {"OnCellClick", "OnCellContentClick"}
