@@ -122,7 +122,7 @@ Public Class PlanningTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
         Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() pv.Close())
+        Ui.CloseDialog(pv)
         Assert.Equal("LC" & u & "|12000.00|12.00|2", CStr(Behind.Scalar("select lt.loan_type_code+'|'+format(c.loan_amount,'0.00')+'|'+format(c.interest_rate,'0.00')+'|'+cast(c.year_count as nvarchar(9)) from tbl_loan_contract c join tbl_loan_type lt on lt.loan_type_id=c.loan_type_id join tbl_loan_creditor cr on cr.creditor_id=c.creditor_id where cr.creditor_code=@p0", "CC" & u)))
     End Sub
 
@@ -173,7 +173,7 @@ Public Class PlanningTests
         Ui.AnswerMessage()
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
         Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() pv.Close())
+        Ui.CloseDialog(pv)
         Assert.Equal("CLOSE|1050.00", CStr(Behind.Scalar("select c.status+'|'+format(sum(p.payment_amount),'0.00') from tbl_loan_contract c join tbl_loan_payment p on p.contract_id=c.contract_id where c.contract_no=@p0 group by c.status", "LN-T-" & u)))
         ' Edited from the list's row menu: the repayment opens with its amount and a remark is saved.
         Dim at = Ui.Run(Function()
@@ -182,6 +182,11 @@ Public Class PlanningTests
                                     list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = "LN-T-" & u).Index}
                         End Function)
         Ui.ClickCell(list.DataGridView1, at(0), at(1)).WaitOne()
+        ' The row menu enables its edit item as it opens.
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do Until Ui.Run(Function() list.Btn_Edit.Enabled) OrElse DateTime.Now > until
+            Threading.Thread.Sleep(100)
+        Loop
         Ui.Post(Sub() list.Btn_Edit.PerformClick())
         Dim ed = Ui.WaitFor(Function(x) (TypeOf x Is frm_Loan_paid AndAlso Ui.Run(Function() DirectCast(x, frm_Loan_paid).btn_Confrim.Text) = "แก้ไขข้อมูล") OrElse x.GetType().Name = "MessageBoxForm", "repayment edit")
         Assert.IsType(Of frm_Loan_paid)(ed)
@@ -192,7 +197,7 @@ Public Class PlanningTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
         pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() pv.Close())
+        Ui.CloseDialog(pv)
         Assert.Equal("แก้ไข " & u & "|1050.00|BP" & u, CStr(Behind.Scalar("select p.remark+'|'+format(p.payment_amount,'0.00')+'|'+p.book_id from tbl_loan_payment p join tbl_loan_contract c on c.contract_id=p.contract_id where c.contract_no=@p0", "LN-T-" & u)))
     End Sub
 
@@ -250,7 +255,7 @@ Public Class PlanningTests
         Assert.Equal("ลบข้อมูล สำเร็จ", Ui.AnswerMessage())
         Ui.Post(Sub() list.Btn_Print.PerformClick())
         Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() pv.Close())
+        Ui.CloseDialog(pv)
         Assert.Equal("งานA" & u & "|ดำเนินการแล้ว", CStr(Behind.Scalar("select string_agg(W_detail+'|'+W_Status,',') from TB_Work_Plan where W_detail like @p0", "%" & u)))
     End Sub
 

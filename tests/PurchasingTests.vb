@@ -69,11 +69,9 @@ Public Class PurchasingTests
 
     Private Shared Function ClosePreview() As String
         Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
+        Dim info = Ui.Run(Function() Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text)
+        Ui.CloseDialog(p)
+        Return info
     End Function
 
     Private Shared Sub ClickCell(grid As DataGridView, row As Integer, col As Integer)

@@ -141,6 +141,13 @@ Public Module Ui
         Return answered
     End Function
 
+    ''' <summary>Closes a form shown with ShowDialog and waits until that ShowDialog has returned, so the form can be shown again.</summary>
+    Public Sub CloseDialog(f As Form)
+        Run(Sub() f.Close())
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do While Run(Function() f.Modal) AndAlso DateTime.Now < until : Thread.Sleep(20) : Loop
+    End Sub
+
     ''' <summary>Answers an open file dialog with the file, as a user types its name and clicks Open.</summary>
     Public Sub PickFile(file As String)
         Dim dlg = WaitFor(Function(x) x.GetType().Name = "DialogForm", "file dialog")
