@@ -293,24 +293,8 @@ Public Class PlanningTests
     <Fact>
     Public Sub Okr_goal_chat_shows_a_sent_message_with_its_time()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "แชท " & u)
-        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "แชท " & u)
-        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", "แชท " & u, "คุย " & u)
         Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName) values (@p0, @p1, @p2, @p3)", "ch" & u, Behind.ShopID, "แชท" & u, "เพื่อน")
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
-        Ui.ClickElement(main, main.btn_Traget_main)
-        Ui.Post(Sub() main.btn_Traget_check.PerformClick())
-        Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
-        Ui.Run(Sub()
-                   wk.SearchControl1.Text = u
-                   wk.Btn_Search.PerformClick()
-               End Sub)
-        Dim hit = Ui.Run(Function()
-                             Dim g = Ui.AllControls(wk.GridControl1).OfType(Of DataGridView)().First()
-                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "คุย " & u)).Index)
-                         End Function)
-        Ui.ClickCell(hit.Item1, 1, hit.Item2).WaitOne(5000)
+        Dim wk = OpenGoal("แชท " & u, "คุย " & u)
         Ui.Post(Sub() wk.btn_post_message.PerformClick())
         Dim chat = Ui.WaitFor(Of frm_target_Chat)()
         Dim shown = Ui.Run(Function()
@@ -324,26 +308,32 @@ Public Class PlanningTests
         Assert.Equal(Today, CDate(Behind.Scalar("select message_datetime from TB_taget_chat_msg where user_receiver=@p0", "ch" & u)).Date)
     End Sub
 
-    <Fact>
-    Public Sub Kpi_action_is_added_to_a_picked_goal_and_needs_a_step()
-        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "ทีม " & u)
-        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "ทีม " & u)
-        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", "ทีม " & u, "เป้า " & u)
+    ''' <summary>A goal of a group the user may see, picked on the goal check screen opened from the menu.</summary>
+    Private Function OpenGoal(group As String, goal As String) As frm_target_week_Check
+        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", group)
+        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", group)
+        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", group, goal)
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_paln.Expanded = True)
         Ui.ClickElement(main, main.btn_Traget_main)
         Ui.Post(Sub() main.btn_Traget_check.PerformClick())
         Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
         Ui.Run(Sub()
-                   wk.SearchControl1.Text = u
+                   wk.SearchControl1.Text = goal.Split(" "c)(1)
                    wk.Btn_Search.PerformClick()
                End Sub)
         Dim hit = Ui.Run(Function()
                              Dim g = Ui.AllControls(wk.GridControl1).OfType(Of DataGridView)().First()
-                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "เป้า " & u)).Index)
+                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = goal)).Index)
                          End Function)
         Ui.ClickCell(hit.Item1, 1, hit.Item2).WaitOne(5000)
+        Return wk
+    End Function
+
+    <Fact>
+    Public Sub Kpi_action_is_added_to_a_picked_goal_and_needs_a_step()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u)
         Ui.Post(Sub() wk.Btn_ad_task.PerformClick())
         Dim f = Ui.WaitFor(Of frm_target_ad_task)()
         Ui.Post(Sub() f.Btn_Save_taget.PerformClick())
