@@ -203,10 +203,7 @@ Public Class ForemanTests
         Ui.PickFile(pic)
         Ui.Post(Sub() ad.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do While Ui.Run(Function() f.FlowLayoutPanel1.Controls.Count = 0 OrElse f.FlowLayoutPanel1.Controls(0).BackgroundImage Is Nothing) AndAlso DateTime.Now < until
-            Threading.Thread.Sleep(100)
-        Loop
+        Ui.WaitUntil(Function() Ui.Run(Function() f.FlowLayoutPanel1.Controls.Count > 0 AndAlso f.FlowLayoutPanel1.Controls(0).BackgroundImage IsNot Nothing))
         Assert.Equal(533, Ui.Run(Function() f.FlowLayoutPanel1.Controls(0).BackgroundImage.Width))
         Assert.True(IO.File.Exists(IO.Path.Combine(AppFixture.MediaData, "Images", "Home_inspection_images", id & "_ท่อ" & k & ".jpg")))
         Ui.Post(Sub() f.Btn_Save.PerformClick())

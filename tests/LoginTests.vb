@@ -12,10 +12,7 @@ Public Class LoginTests
                            End Function)
         Ui.WaitFor(Function(f) f Is login AndAlso f.Visible)
         ' frm_Login's Load checks the vendor's server and LocalDB before it enables the login.
-        Dim until = DateTime.Now.AddSeconds(30)
-        Do Until Ui.Run(Function() login.Btn_login.Enabled) OrElse DateTime.Now > until
-            Threading.Thread.Sleep(200)
-        Loop
+        Ui.WaitUntil(Function() Ui.Run(Function() login.Btn_login.Enabled), 30)
         Return login
     End Function
 
@@ -52,10 +49,7 @@ Public Class LoginTests
         Assert.True(Ui.Run(Function() login.Visible))
         Ui.Post(Sub() login.Btn_Load_File.PerformClick())
         Ui.AnswerMessage("Yes")
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do While Ui.Run(Function() login.Visible) AndAlso Ui.Errors.Count = errors AndAlso DateTime.Now < until
-            Threading.Thread.Sleep(100)
-        Loop
+        Ui.WaitUntil(Function() Not Ui.Run(Function() login.Visible) OrElse Ui.Errors.Count <> errors)
         ' AutoUpdate.exe (the stand-in) beside the program: Process.Start finds it and the window closes.
         Assert.Equal(errors, Ui.Errors.Count)
         Assert.False(Ui.Run(Function() login.Visible))

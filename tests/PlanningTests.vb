@@ -183,10 +183,7 @@ Public Class PlanningTests
                         End Function)
         Ui.ClickCell(list.DataGridView1, at(0), at(1)).WaitOne()
         ' The row menu enables its edit item as it opens.
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do Until Ui.Run(Function() list.Btn_Edit.Enabled) OrElse DateTime.Now > until
-            Threading.Thread.Sleep(100)
-        Loop
+        Ui.WaitUntil(Function() Ui.Run(Function() list.Btn_Edit.Enabled))
         Ui.Post(Sub() list.Btn_Edit.PerformClick())
         Dim ed = Ui.WaitFor(Function(x) (TypeOf x Is frm_Loan_paid AndAlso Ui.Run(Function() DirectCast(x, frm_Loan_paid).btn_Confrim.Text) = "แก้ไขข้อมูล") OrElse x.GetType().Name = "MessageBoxForm", "repayment edit")
         Assert.IsType(Of frm_Loan_paid)(ed)
@@ -294,7 +291,7 @@ Public Class PlanningTests
     Public Sub Okr_goal_chat_shows_a_sent_message_with_its_time()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName) values (@p0, @p1, @p2, @p3)", "ch" & u, Behind.ShopID, "แชท" & u, "เพื่อน")
-        Dim wk = OpenGoal("แชท " & u, "คุย " & u)
+        Dim wk = OpenGoal("แชท " & u, "คุย " & u, u)
         Ui.Post(Sub() wk.btn_post_message.PerformClick())
         Dim chat = Ui.WaitFor(Of frm_target_Chat)()
         Dim shown = Ui.Run(Function()
@@ -309,7 +306,7 @@ Public Class PlanningTests
     End Sub
 
     ''' <summary>A goal of a group the user may see, picked on the goal check screen opened from the menu.</summary>
-    Private Function OpenGoal(group As String, goal As String) As frm_target_week_Check
+    Private Function OpenGoal(group As String, goal As String, search As String) As frm_target_week_Check
         Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", group)
         Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", group)
         Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", group, goal)
@@ -319,7 +316,7 @@ Public Class PlanningTests
         Ui.Post(Sub() main.btn_Traget_check.PerformClick())
         Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
         Ui.Run(Sub()
-                   wk.SearchControl1.Text = goal.Split(" "c)(1)
+                   wk.SearchControl1.Text = search
                    wk.Btn_Search.PerformClick()
                End Sub)
         Dim hit = Ui.Run(Function()
@@ -333,7 +330,7 @@ Public Class PlanningTests
     <Fact>
     Public Sub Kpi_action_is_added_to_a_picked_goal_and_needs_a_step()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u)
+        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u, u)
         Ui.Post(Sub() wk.Btn_ad_task.PerformClick())
         Dim f = Ui.WaitFor(Of frm_target_ad_task)()
         Ui.Post(Sub() f.Btn_Save_taget.PerformClick())

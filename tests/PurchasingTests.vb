@@ -24,12 +24,12 @@ Public Class PurchasingTests
 
     ''' <summary>The row that shows value in the column, once the list has drawn it (a list redraws when it regains focus).</summary>
     Private Shared Function RowOf(grid As DataGridView, col As Integer, value As String) As Integer
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do
-            Dim row = Column(grid, col).IndexOf(value)
-            If row >= 0 OrElse DateTime.Now > until Then Return row
-            Threading.Thread.Sleep(200)
-        Loop
+        Dim row = -1
+        Ui.WaitUntil(Function()
+                         row = Column(grid, col).IndexOf(value)
+                         Return row >= 0
+                     End Function)
+        Return row
     End Function
 
     ''' <summary>Picks a list item as a user does (the forms act only on a focused list).</summary>

@@ -144,8 +144,15 @@ Public Module Ui
     ''' <summary>Closes a form shown with ShowDialog and waits until that ShowDialog has returned, so the form can be shown again.</summary>
     Public Sub CloseDialog(f As Form)
         Run(Sub() f.Close())
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do While Run(Function() f.Modal) AndAlso DateTime.Now < until : Thread.Sleep(20) : Loop
+        WaitUntil(Function() Not Run(Function() f.Modal))
+    End Sub
+
+    ''' <summary>Waits until cond holds, up to the seconds given; the caller's own assertion tells if it never did.</summary>
+    Public Sub WaitUntil(cond As Func(Of Boolean), Optional seconds As Integer = 10)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do Until cond() OrElse DateTime.Now > until
+            Thread.Sleep(100)
+        Loop
     End Sub
 
     ''' <summary>Answers an open file dialog with the file, as a user types its name and clicks Open.</summary>
