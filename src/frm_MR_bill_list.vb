@@ -139,19 +139,20 @@ Public Class frm_MR_bill_list
             M_cd.Sql = String.Format("
             WITH cte_PO_number AS (
                 SELECT 
-                    d.po_id, 
+                    mi.mr_id, 
                     h.po_number
                 FROM tbl_PO_item d
                 INNER JOIN tbl_PO_Header h ON d.po_id = h.po_id
-                GROUP BY d.po_id, h.po_number
+                INNER JOIN tbl_MR_item mi ON d.material_id = mi.material_id
+                GROUP BY mi.mr_id, h.po_number
             ),
 
             cte_PO_numberAGG AS (
                 SELECT 
-                    po_id, 
+                    mr_id, 
                     STRING_AGG(po_number, CHAR(13)) WITHIN GROUP (ORDER BY po_number ASC) AS po_numbers
                 FROM cte_PO_number
-                GROUP BY po_id
+                GROUP BY mr_id
             ),
 
             cte_MR_item_total AS (
@@ -188,7 +189,7 @@ Public Class frm_MR_bill_list
                 FROM tbl_MR_Header m  
                 INNER JOIN tb_Project pj ON m.pj_id = pj.PJ_ID  
                 INNER JOIN tb_Home th ON m.h_id = th.H_ID  
-                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.po_id  
+                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.mr_id  
                 LEFT JOIN cte_MR_item_total t ON m.mr_id = t.mr_id
                 WHERE {0}
             )
@@ -220,7 +221,7 @@ Public Class frm_MR_bill_list
             FROM tbl_MR_Header m  
                 INNER JOIN tb_Project pj ON m.pj_id = pj.PJ_ID  
                 INNER JOIN tb_Home th ON m.h_id = th.H_ID  
-                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.po_id  
+                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.mr_id  
                 LEFT JOIN cte_MR_item_total t ON m.mr_id = t.mr_id
                 WHERE {0}
             GROUP BY m.mr_date
@@ -250,7 +251,7 @@ Public Class frm_MR_bill_list
             FROM tbl_MR_Header m  
                 INNER JOIN tb_Project pj ON m.pj_id = pj.PJ_ID  
                 INNER JOIN tb_Home th ON m.h_id = th.H_ID  
-                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.po_id  
+                LEFT JOIN cte_PO_numberAGG pon ON m.mr_id = pon.mr_id  
                 LEFT JOIN cte_MR_item_total t ON m.mr_id = t.mr_id
                 WHERE {0}
             ORDER BY Rows_order_date, Rows_order, mr_number ASC;

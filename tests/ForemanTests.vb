@@ -129,13 +129,7 @@ Public Class ForemanTests
     <Fact>
     Public Sub Requisition_is_approved_from_the_MR_list()
         Dim k = MakeHouse()
-        Dim id As Object
-        ' The list counts a requisition as ordered when a PO has its id (m.mr_id = pon.po_id), and then refuses the edit: take an id no PO has.
-        Do
-            id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, approved_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p1, @p3, @p4, 'a', @p5, @p6); select SCOPE_IDENTITY()", "MR" & k, Today, Today.AddDays(2), "PJ" & k, "H" & k, "หัวหน้า ช่าง", "รออนุมัติ")
-            If CInt(Behind.Scalar("select count(*) from tbl_PO_item where po_id=@p0", CInt(id))) = 0 Then Exit Do
-            Behind.Scalar("delete from tbl_MR_Header where mr_id=@p0", CInt(id))
-        Loop
+        Dim id = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, approved_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p2, @p1, @p3, @p4, 'a', @p5, @p6); select SCOPE_IDENTITY()", "MR" & k, Today, Today.AddDays(2), "PJ" & k, "H" & k, "หัวหน้า ช่าง", "รออนุมัติ")
         For Each p In {"A", "B"}
             Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
         Next
@@ -159,6 +153,43 @@ Public Class ForemanTests
         Assert.Equal("Pages: 1", ClosePreview())
         Assert.Equal("อนุมัติ", Behind.Scalar("select mr_status from tbl_MR_Header where mr_id=@p0", id))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub Requisition_list_shows_the_orders_made_from_its_lines()
+        Dim k = MakeHouse()
+        ' Requisitions a (lines A, B), b (line A) and c (line B); PO 1 takes both lines of a, PO 2 and PO 3 the line of b, as the PO screen stores them.
+        Dim mr As New Dictionary(Of String, Integer)
+        For Each r In {"a", "b", "c"}
+            mr(r) = CInt(Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p1, @p2, @p3, 'a', 'b', @p4); select SCOPE_IDENTITY()", "MR" & k & r, Today, "PJ" & k, "H" & k, "อนุมัติ"))
+            For Each p In If(r = "a", {"A", "B"}, If(r = "b", {"A"}, {"B"}))
+                Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", mr(r), p & k)
+            Next
+        Next
+        For Each o In {(1, "a"), (2, "b"), (3, "b")}
+            Dim po = Behind.Scalar("insert into tbl_PO_Header (po_number, po_date, pj_id, h_id, po_status) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()", "PO" & k & "-" & o.Item1, Today, "PJ" & k, "H" & k, "อนุมัติ")
+            Behind.Scalar("insert into tbl_PO_item (material_id, po_id, product_id, quantity, unit_price) select material_id, @p0, product_id, quantity, unit_price from tbl_MR_item where mr_id=@p1", CInt(po), mr(o.Item2))
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_forman.Expanded = True
+                   main.btn_open_materail_mr.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, main.btn_mr_bil)
+        Dim list = Ui.WaitFor(Of frm_MR_bill_list)()
+        Dim rowOf = Function(r As String) Ui.Run(Function() list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Tag IsNot Nothing AndAlso CType(x.Tag, Tuple(Of String, String, String)).Item1 = CStr(mr(r))).Index)
+        Dim shown = Function(r As String) Ui.Run(Function() CStr(list.DataGridView1.Rows(rowOf(r)).Cells(14).Value))
+        Assert.Equal("PO" & k & "-1", shown("a"))
+        Assert.Equal("PO" & k & "-2" & vbCr & "PO" & k & "-3", shown("b"))
+        Assert.Equal("", shown("c"))
+        Ui.ClickCell(list.DataGridView1, 0, rowOf("b")).WaitOne()
+        Assert.Equal("2. แก้ไขใบเบิกวัสดุ(ออกใบขอซื้อแล้ว)", Ui.Run(Function() If(list.Btn_Open_Edit.Enabled, "", list.Btn_Open_Edit.Text)))
+        Ui.ClickCell(list.DataGridView1, 0, rowOf("c")).WaitOne()
+        Assert.True(Ui.Run(Function() list.Btn_Open_Edit.Enabled AndAlso Color.Gray <> list.DataGridView1.Rows(rowOf("c")).Cells(5).Style.ForeColor))
+        Ui.Run(Sub()
+                   list.ContextMenuStrip1.Close()
+                   list.Close()
+               End Sub)
     End Sub
 
     <Fact>

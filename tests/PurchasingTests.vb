@@ -42,14 +42,15 @@ Public Class PurchasingTests
 
     ''' <summary>A supplier, a material (standard and maximum price) and an approved requisition of it for a new project and house.</summary>
     Private Shared Function SeedRequisition(qty As Integer, price As Decimal) As (pj As String, h As String, prd As String, dl As String, mr As String, material As String)
-        Dim s = (pj:=Uid("PJ"), h:=Uid("H"), prd:=Uid("P"), dl:=Uid("DL"), mr:=Uid("MR"), material:=Uid("M"))
+        Dim s = (pj:=Uid("PJ"), h:=Uid("H"), prd:=Uid("P"), dl:=Uid("DL"), mr:=Uid("MR"), material:="")
         Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p0)", s.pj)
         Behind.Scalar("insert into TB_Home (H_ID, H_Name, PJ_ID) values (@p0, @p0, @p1)", s.h, s.pj)
         Behind.Scalar("insert into TB_Product (P_ID, P_Name, P_GrName, P_Unit, P_Price, P_Price_max) values (@p0, @p0, @p1, @p2, 100, 120)", s.prd, "ปูน", "ถุง")
         Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name, DL_Group, DL_CreditM) values (@p0, @p0, @p1, 1000)", s.dl, "วัสดุ")
         Dim mrId = Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, pj_id, h_id, mr_status) values (@p0, @p1, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()",
                                  s.mr, Today, s.pj, s.h, "อนุมัติ")
-        Behind.Scalar("insert into tbl_MR_item (material_id, mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, @p2, @p3, @p4, 0)", s.material, CInt(mrId), s.prd, qty, price)
+        Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, @p2, @p3, 0)", CInt(mrId), s.prd, qty, price)
+        s.material = CStr(Behind.Scalar("select material_id from tbl_MR_item where mr_id=@p0", CInt(mrId)))
         Behind.Scalar("insert into tb_User_Account (Username, FirstName, LastName, Classified) values (@p0, @p1, @p0, @p2)", s.pj, "หัวหน้า", "หัวหน้าควบคุมงาน")
         Return s
     End Function
