@@ -2260,7 +2260,7 @@ CREATE TABLE [dbo].[tbl_customer] (
 GO
 
 CREATE TABLE [dbo].[tbl_MR_item] (
-    [material_id] nvarchar(255) NULL DEFAULT (NEWID()),
+    [material_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [mr_id] int NULL,
     [product_id] nvarchar(255) NULL,
     [quantity] decimal(18,2) NULL,
