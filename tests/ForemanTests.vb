@@ -38,6 +38,17 @@ Public Class ForemanTests
         Return dash
     End Function
 
+    ''' <summary>Opens a screen of the menu's material-requisition group.</summary>
+    Private Shared Function OpenRequisitions(Of T As Form)(element As Func(Of Frm_main, Object)) As T
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_forman.Expanded = True
+                   main.btn_open_materail_mr.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, element(main))
+        Return Ui.WaitFor(Of T)()
+    End Function
+
     ''' <summary>Waits until a dialog has closed, so its owner takes clicks again.</summary>
     Private Shared Sub Closed(f As Form)
         Dim until = DateTime.Now.AddSeconds(20)
@@ -103,13 +114,7 @@ Public Class ForemanTests
         For Each p In {"A", "B"}
             Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
         Next
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub()
-                   main.group_menu_forman.Expanded = True
-                   main.btn_open_materail_mr.Expanded = True
-               End Sub)
-        Ui.ClickElement(main, main.btn_mr_detail)
-        Dim list = Ui.WaitFor(Of frm_MR_prd_list)()
+        Dim list = OpenRequisitions(Of frm_MR_prd_list)(Function(m) m.btn_mr_detail)
         Dim lines = Ui.Run(Function()
                                list.txt_Search.Text = "MR" & k
                                list.Btn_Search.PerformClick()
@@ -133,13 +138,7 @@ Public Class ForemanTests
         For Each p In {"A", "B"}
             Behind.Scalar("insert into tbl_MR_item (mr_id, product_id, quantity, unit_price, unit_service_cost) values (@p0, @p1, 2, 150, 20)", CInt(id), p & k)
         Next
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub()
-                   main.group_menu_forman.Expanded = True
-                   main.btn_open_materail_mr.Expanded = True
-               End Sub)
-        Ui.ClickElement(main, main.btn_mr_bil)
-        Dim list = Ui.WaitFor(Of frm_MR_bill_list)()
+        Dim list = OpenRequisitions(Of frm_MR_bill_list)(Function(m) m.btn_mr_bil)
         Ui.Run(Sub()
                    Dim row = list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing AndAlso CType(r.Tag, Tuple(Of String, String, String)).Item1 = CStr(CInt(id))).Index
                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(0, row)})
@@ -170,13 +169,7 @@ Public Class ForemanTests
             Dim po = Behind.Scalar("insert into tbl_PO_Header (po_number, po_date, pj_id, h_id, po_status) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()", "PO" & k & "-" & o.Item1, Today, "PJ" & k, "H" & k, "อนุมัติ")
             Behind.Scalar("insert into tbl_PO_item (material_id, po_id, product_id, quantity, unit_price) select material_id, @p0, product_id, quantity, unit_price from tbl_MR_item where mr_id=@p1", CInt(po), mr(o.Item2))
         Next
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub()
-                   main.group_menu_forman.Expanded = True
-                   main.btn_open_materail_mr.Expanded = True
-               End Sub)
-        Ui.ClickElement(main, main.btn_mr_bil)
-        Dim list = Ui.WaitFor(Of frm_MR_bill_list)()
+        Dim list = OpenRequisitions(Of frm_MR_bill_list)(Function(m) m.btn_mr_bil)
         Dim rowOf = Function(r As String) Ui.Run(Function() list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Tag IsNot Nothing AndAlso CType(x.Tag, Tuple(Of String, String, String)).Item1 = CStr(mr(r))).Index)
         Dim shown = Function(r As String) Ui.Run(Function() CStr(list.DataGridView1.Rows(rowOf(r)).Cells(14).Value))
         Assert.Equal("PO" & k & "-1", shown("a"))
