@@ -243,7 +243,7 @@ Public Class HrInfoTests
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_contac_Query_default where QR_Detail like @p0", q & "%")))
         Ui.Run(Sub() f.Close())
     End Sub
-    <Fact(Skip:="passes alone; in the whole run the group set in frm_contac_ad is sometimes not seen by the save's check (cause not found; answering the message box first did not help)")>
+    <Fact>
     Public Sub Contacts_are_added_to_a_group_and_their_list_printed()
         Behind.Seed()
         Dim g = "ผู้ขาย " & Guid.NewGuid().ToString("N").Substring(0, 6)

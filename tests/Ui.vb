@@ -136,8 +136,9 @@ Public Module Ui
                                b.PerformClick()
                                Return text
                            End Function)
-        ' The code that showed the box goes on (e.g. clears its form) once the box is gone: wait for that.
-        Do While Run(Function() box.Visible) : Thread.Sleep(20) : Loop
+        ' The code that showed the box goes on (e.g. clears its form) once the box's modal loop has ended, not when it is hidden
+        ' (Mono runs calls from here inside that loop until then): wait for that.
+        Do While Run(Function() box.Visible OrElse box.Modal) : Thread.Sleep(20) : Loop
         Return answered
     End Function
 
