@@ -104,7 +104,7 @@ Public Class BudgetTests
         ' A required field left empty is refused with its message.
         Ui.Run(Sub() ad.genarate_ID_Auto())
         Assert.Equal({"กรุณา ใส่ข้อมูล ชื่อโครงการ !"}, Click(ad.btn_Save, "OK"))
-        Ui.Run(Sub() ad.Close())
+        Ui.CloseDialog(ad)
         Assert.NotEqual(ids(0), ids(1))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Project where PJ_BookID=@p0", book)))
 
@@ -161,7 +161,7 @@ Public Class BudgetTests
                    rename.Combo_GroupName_New.Text = "หมวด " & tag
                End Sub)
         Assert.Equal({"คุณต้องการแก้ไขข้อมูล ใช่หรือไม่ ?", "แก้ไขชื่อหมวดหมู่สำเร็จ"}, Click(rename.Btn_Save, "Yes", "OK"))
-        Ui.Run(Sub() ad.Close())
+        Ui.CloseDialog(ad)
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Product where P_GrName=@p0", "หมวด " & tag)))
 
         ' Edit the first from the list's edit column.
@@ -213,7 +213,7 @@ Public Class BudgetTests
                 Assert.Equal({"คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "เพิ่มข้อมูล สำเร็จ"}, Click(ad.btn_Save, "Yes", "OK"))
             End If
         Next
-        Ui.Run(Sub() ad.Close())
+        Ui.CloseDialog(ad)
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Home where PJ_ID=@p0", "PJ-" & tag)))
         Using img = Image.FromStream(New IO.MemoryStream(CType(Behind.Scalar("select H_Pic from TB_Home where H_ID=@p0", ids(1)), Byte())))
             Assert.Equal(New Size(250, 250), img.Size)

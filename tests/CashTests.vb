@@ -21,16 +21,6 @@ Public Class CashTests
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
-    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
-    End Function
-
     <Fact>
     Public Sub Daily_budget_received_is_saved_with_its_lines_and_previewed()
         Dim bill = OpenCash(Of frm_cash_income_bill)(Function(m) m.btn_cash_budget_daily)
@@ -49,7 +39,7 @@ Public Class CashTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal(1750.5, CDbl(Behind.Scalar("select total_amount from tbl_cash_income_header where income_number=@p0", number)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_cash_income_detail d join tbl_cash_income_header h on h.income_id=d.income_id where income_number=@p0", number)))
     End Sub
@@ -110,7 +100,7 @@ Public Class CashTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal("2100.00|H" & tag & "|PJ" & tag & "|" & bk, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+h_id+'|'+pj_id+'|'+mybook_id from tbl_cash_expense_header where expense_number=@p0", number)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_cash_expense_detail d join tbl_cash_expense_header h on h.expense_id=d.expense_id where expense_number=@p0", number)))
     End Sub
@@ -142,7 +132,7 @@ Public Class CashTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal("แก้ไข " & tag & "|2100.00|2", CStr(Behind.Scalar("select remark+'|'+format(total_amount,'0.00')+'|'+cast((select count(*) from tbl_cash_expense_detail where expense_id=@p0) as nvarchar(9)) from tbl_cash_expense_header where expense_id=@p0", id)))
     End Sub
 
@@ -159,7 +149,7 @@ Public Class CashTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        ClosePreview()
+        Ui.ClosePreview()
         Dim row = Ui.Run(Function()
                              ledger.Search_Data_To_DataGridView1()
                              Return ledger.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value) = number).Index
@@ -170,7 +160,7 @@ Public Class CashTests
         Assert.Equal(before + 300, CDbl(cells(row)(10)))
         Ui.Run(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ledger.DataGridView1, {New DataGridViewCellEventArgs(1, row)}))
         Ui.Post(Sub() ledger.Btn_pm_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
 
     ''' <summary>A project of the user's with one closed-sale house: sale 1,000,000, cash spent 850,000.</summary>

@@ -89,7 +89,7 @@ Public Class ForemanTests
         Ui.Post(Sub() mr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Dim id = Behind.Scalar("select mr_id from tbl_MR_Header where h_id=@p0", "H" & k)
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0 and quantity=3", id)))
     End Sub
@@ -127,7 +127,7 @@ Public Class ForemanTests
                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(col, row)})
                End Sub)
         Ui.Post(Sub() list.btn_print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
 
 
@@ -149,7 +149,7 @@ Public Class ForemanTests
         Ui.Post(Sub() mr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal("อนุมัติ", Behind.Scalar("select mr_status from tbl_MR_Header where mr_id=@p0", id))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0", id)))
     End Sub
@@ -233,7 +233,7 @@ Public Class ForemanTests
         Ui.Post(Sub() f.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal("รอแก้ไข", Behind.Scalar("select checklist_status from TB_Home_inspection where H_ID=@p0 and owner_name=@p1", "H" & k, "เจ้าของ " & k))
         Assert.Equal(id, Behind.Scalar("select h.inspection_id from TB_Home_inspection h join TB_Home_inspection_images i on i.inspection_id=h.inspection_id where h.H_ID=@p0", "H" & k))
@@ -296,7 +296,7 @@ Public Class ForemanTests
         Ui.Post(Sub() f.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal("ระบบไฟฟ้า", Behind.Scalar("select checklist_name from TB_Home_inspection where H_ID=@p0 and owner_name=@p1", "H" & k, "เจ้าของ " & k))
     End Sub
@@ -336,7 +336,7 @@ Public Class ForemanTests
         Closed(ph)
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_plan_project_phase where project_id=@p0 and phase_name=@p1", "PJ" & k, "งานฐานราก " & k)))
         Ui.Post(Sub() f.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
 
     <Fact>
@@ -369,16 +369,6 @@ Public Class ForemanTests
         Closed(t)
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_plan_home_task where home_id=@p0 and task_name=@p1", "H" & k, "เทพื้น " & k)))
         Ui.Post(Sub() f.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
-
-    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
-    End Function
 End Class

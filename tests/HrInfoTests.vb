@@ -12,16 +12,6 @@ Public Class HrInfoTests
         Ui.Post(Sub() item(main).PerformClick())
     End Sub
 
-    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
-    End Function
-
     ''' <summary>Records two topics for a new position in an information screen (interview topics or
     ''' company rules), checks the empty-field and duplicate messages, then prints them.</summary>
     Private Shared Sub RecordAndPrint(Of T As Form)(table As String, record As Func(Of Frm_main, ToolStripMenuItem), print As Func(Of Frm_main, ToolStripMenuItem),
@@ -51,8 +41,8 @@ Public Class HrInfoTests
         Dim p = Ui.WaitFor(Of frm_Print_information)()
         Ui.Run(Sub() p.Combo_Division.Text = cat)
         Ui.Post(Sub() p.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
-        Ui.Run(Sub() p.Close())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
+        Ui.CloseDialog(p)
     End Sub
 
     <Fact>
@@ -81,7 +71,7 @@ Public Class HrInfoTests
         Assert.Equal(name, Behind.Scalar("select Lbl_Name from TB_Em_Organiz_Division where Lbl_id=@p0", "C3"))
         Assert.Equal(name, Ui.Run(Function() slot.Text))
         Ui.Post(Sub() chart.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
     <Fact>
     Public Sub Contact_groups_are_added_for_the_user()
@@ -163,7 +153,7 @@ Public Class HrInfoTests
         Ui.Post(Sub() f.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.StartsWith("บันทึกข้อมูล สำเร็จ รวม (", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Work_Vacation where V_Type=@p0 and V_Status=@p1", kind, "ขอลาหยุด")))
         Ui.Run(Sub() f.Close())
     End Sub
@@ -272,7 +262,7 @@ Public Class HrInfoTests
                End Sub)
         Assert.Equal(2, Ui.Run(Function() f.DataGridView1.Rows.Count))
         Ui.Post(Sub() f.btn_print_contac_list.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
     End Sub
     <Fact>

@@ -82,16 +82,6 @@ Public Class HrTests
         Assert.Equal(cat, CStr(Behind.Scalar("select Division from TB_Emproyee_compensation where Detail = @p0", detail & "มือถือ")))
     End Sub
 
-    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
-    End Function
-
     <Fact>
     Public Sub Employee_is_added_and_its_application_form_previewed()
         Dim cat = Unique("ช่างไม้")
@@ -121,7 +111,7 @@ Public Class HrTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("เพิ่มข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal(cat, CStr(Behind.Scalar("select c.category_name from TB_Emproyee e join TB_Emproyee_Category c on c.category_id = e.category_id where e.EM_ID = @p0", id)))
     End Sub
@@ -159,7 +149,7 @@ Public Class HrTests
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal("ES" & tag, CStr(Behind.Scalar("select Em_id from TB_Emproyee_salary_bil where bil_id = @p0", slip)))
     End Sub
@@ -192,7 +182,7 @@ Public Class HrTests
         Assert.Equal("บันทึกสำเร็จ", Ui.AnswerMessage())
         Assert.Equal("ดูแลลูกค้า" & tag, Ui.Run(Function() CStr(f.DataGridView2.Rows(0).Cells(3).Value)))
         ClickItem(f.btn_print_respn)
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
         Assert.Equal(CInt(rid), CInt(Behind.Scalar("select Responsi_id from TB_Emproyee_Responsi_s where em_id = @p0", "ER" & tag)))
     End Sub
@@ -230,7 +220,7 @@ Public Class HrTests
         Assert.Equal("2,200.00", Ui.Run(Function() CStr(f.DataGridView1.Rows(2).Cells(5).Value)))
         Ui.Run(Sub() f.Close())
         ClickItem(list.Btn_print_com)
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() list.Close())
         Assert.Equal(2200, CInt(Behind.Scalar("select sum(Amount) from TB_Emproyee_compensation_record where Em_ID = @p0", "EC" & tag)))
     End Sub
@@ -309,7 +299,7 @@ Public Class HrTests
                    CellClick(list.DataGridView1, 4, row)
                End Sub)
         ClickItem(list.btn_print_bill_score)
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() list.Close())
         Assert.Equal("EU" & tag, CStr(Behind.Scalar("select QR_em_id from TB_Emproyee_Query_bil where QR_bill = @p0", bill)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Emproyee_Query_sub where QR_bill = @p0", bill)))
@@ -378,7 +368,7 @@ Public Class HrTests
                            End Function)
         Assert.Equal("12,000.00|600.00|11,400.00", total)
         Ui.Post(Sub() f.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Run(Sub() f.Close())
     End Sub
 End Class

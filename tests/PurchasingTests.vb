@@ -68,13 +68,6 @@ Public Class PurchasingTests
                End Sub)
     End Sub
 
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Dim info = Ui.Run(Function() Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text)
-        Ui.CloseDialog(p)
-        Return info
-    End Function
-
     Private Shared Sub ClickCell(grid As DataGridView, row As Integer, col As Integer)
         Ui.Run(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)}))
     End Sub
@@ -107,7 +100,7 @@ Public Class PurchasingTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("เพิ่มข้อมูล สำเร็จ", Ui.AnswerMessage())
         Assert.Equal(50000D, CDec(Behind.Scalar("select DL_CreditM from TB_Dealer where DL_ID=@p0", id)))
-        Ui.Run(Sub() ad.Close())
+        Ui.CloseDialog(ad)
         Dim row = Column(list.DataGridView1, 3).IndexOf(id)
         Assert.Equal("50,000.00", Ui.Run(Function() list.DataGridView1.Rows(row).Cells(13).Value))
         Behind.Scalar("update TB_Dealer set DL_CreditM=75000 where DL_ID=@p0", id)
@@ -140,7 +133,7 @@ Public Class PurchasingTests
         Ui.Post(Sub() po.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal(1500D, CDec(Behind.Scalar("select sum(i.quantity*i.unit_price) from tbl_PO_item i join tbl_PO_Header h on h.po_id=i.po_id where i.material_id=@p0 and h.po_supplier_id=@p1", s.material, s.dl)))
     End Sub
 
@@ -190,13 +183,13 @@ Public Class PurchasingTests
         Ui.Post(Sub() po.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Dim number = CStr(Behind.Scalar("select po_number from tbl_PO_Header where po_supplier_id=@p0", s.dl))
         Assert.Equal(100D, CDec(Behind.Scalar("select sum(quantity*unit_price) from tbl_PO_item i join tbl_PO_Header h on h.po_id=i.po_id where h.po_number=@p0", number)))
         Ui.Run(Sub() list.Search_Data_To_DataGridView1())
         ClickCell(list.DataGridView1, RowOf(list.DataGridView1, 5, number), 2)
         Ui.Post(Sub() list.btn_print_pr.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         ' Edit: the order shows the book it pays from and saves as it is.
         Ui.Post(Sub() list.Btn_po_Edit.PerformClick())
         po = Ui.WaitFor(Of frm_PO_Create_bill)()
@@ -204,7 +197,7 @@ Public Class PurchasingTests
         Ui.Post(Sub() po.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Post(Sub() list.btn_po_cancle.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("ยกเลิกรายการสำเร็จ", Ui.AnswerMessage())
@@ -225,7 +218,7 @@ Public Class PurchasingTests
         Assert.Equal("160.00", Ui.Run(Function() Convert.ToString(lines.DataGridView1.Rows(row).Cells(11).Value)))
         ClickCell(lines.DataGridView1, row, 2)
         Ui.Post(Sub() lines.btn_print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
 
     <Fact>

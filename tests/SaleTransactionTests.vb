@@ -47,7 +47,7 @@ Public Class SaleTransactionTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() preview.Close())
+        Ui.CloseDialog(preview)
         Assert.Equal(5000D, CDec(Behind.Scalar("select Re_Price from TB_Reservation where Re_ID=@p0 and Home_ID=@p1", reId, hid)))
         Assert.Equal("sale" & tag, Behind.Scalar("select User_EM from TB_Reservation where Re_ID=@p0", reId))
         Assert.Equal("แอร์", Behind.Scalar("select Extra_Free from TB_Reservation_Extra_Free where Re_ID=@p0", reId))
@@ -83,7 +83,7 @@ Public Class SaleTransactionTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() preview.Close())
+        Ui.CloseDialog(preview)
         Assert.Equal(50000D, CDec(Behind.Scalar("select Pu_H_Deposit from TB_Purchase_agreement where Pu_ID=@p0 and Re_ID=@p1 and Home_ID=@p2", puId, "RC" & tag, hid)))
     End Sub
 
@@ -186,7 +186,7 @@ Public Class SaleTransactionTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() preview.Close())
+        Ui.CloseDialog(preview)
         Assert.Equal("โอนภายในเดือนนี้", Behind.Scalar("select Re_Remark from TB_Reservation where Re_ID=@p0", "RL" & tag))
         ' Cancel: a request for the reservation's house.
         Ui.Post(Sub() list.Btn_Delete.PerformClick())
@@ -281,7 +281,7 @@ Public Class SaleTransactionTests
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.Run(Sub() preview.Close())
+        Ui.CloseDialog(preview)
         Assert.Equal("ธนาคารอนุมัติแล้ว", Behind.Scalar("select Pu_Remark from TB_Purchase_agreement where Pu_ID=@p0", "PL" & tag))
         ' Cancel: a request for the contract's house.
         Ui.Post(Sub() list.Btn_Delete.PerformClick())
@@ -350,7 +350,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() ad.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() ad.Close())
+        Ui.CloseDialog(ad)
         Do While Ui.Run(Function() ad.Visible OrElse ad.Modal) : Threading.Thread.Sleep(100) : Loop
         Ui.ClickCell(f.DataGridView1, 0, 0).WaitOne()
         Ui.Post(Sub() f.btn_edit_link.PerformClick())
@@ -405,7 +405,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() vd.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() vd.Close())
+        Ui.CloseDialog(vd)
         Dim stored = IO.Path.Combine(AppFixture.MediaData, "Videos", "Home_videos", "clip" & tag)
         Assert.Equal(IO.File.ReadAllBytes(clip), IO.File.ReadAllBytes(stored & ".mp4"))
         Ui.Run(Sub() f.XtraTabControl1.SelectedTabPage = f.XtraTabPage1)
@@ -420,7 +420,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() im.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Ui.Run(Sub() im.Close())
+        Ui.CloseDialog(im)
         Ui.Run(Sub() f.Close())
         ' Reopened: the tiles and the edit forms show what the server holds (pictures are fitted to 600x400 on upload).
         f = Open_Media(tag, False)

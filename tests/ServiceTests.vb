@@ -23,16 +23,6 @@ Public Class ServiceTests
         Return k
     End Function
 
-    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error) and closes it.</summary>
-    Private Shared Function ClosePreview() As String
-        Dim p = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Return Ui.Run(Function()
-                          Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
-                          Return info
-                      End Function)
-    End Function
-
     ''' <summary>Raises a repair request from the service dashboard's house tile; returns its number.</summary>
     Private Shared Function RaiseRequest(k As String, ParamArray details() As String) As String
         Dim menu = Open(Of frm_Menu_Service_Claim)(Function(m) m.btn_menu_service)
@@ -58,7 +48,7 @@ Public Class ServiceTests
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Return id
     End Function
 
@@ -96,7 +86,7 @@ Public Class ServiceTests
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_infrom_Detail where IF_ID=@p0", id)))
 
         Ui.Post(Sub() list.btn_Line_Post.PerformClick())
@@ -114,7 +104,7 @@ Public Class ServiceTests
         Assert.Contains("ชื่อลูกค้า : ลูกค้า " & k, sent)
 
         Ui.Post(Sub() list.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         RowMenu(list.DataGridView1, id)
         Ui.Post(Sub() list.Btn_Delete.PerformClick())
         Ui.AnswerMessage("Yes")
@@ -166,7 +156,7 @@ Public Class ServiceTests
         Ui.Post(Sub() cl.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal("DL" & k, Behind.Scalar("select DL_ID from TB_Claim where CL_ID=@p0 and IF_ID=@p1", clId, id))
         Assert.Equal(700.0, CDbl(Behind.Scalar("select sum(Prd_Qty * (Prd_Price + Prd_PriceSV)) from TB_Claim_Sub where CL_ID=@p0", clId)))
 
@@ -177,7 +167,7 @@ Public Class ServiceTests
             claims.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Tag IsNot Nothing AndAlso CType(r.Tag, Tuple(Of String, String)).Item1 = clId).Index})
         Ui.ClickCell(claims.DataGridView1, pos(0), pos(1))
         Ui.Post(Sub() claims.Btn_Print.PerformClick())
-        Assert.Equal("Pages: 1", ClosePreview())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
         Ui.Post(Sub() claims.Btn_Delete.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("ดำเนินการลบ สำเร็จ", Ui.AnswerMessage())

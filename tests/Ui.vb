@@ -148,6 +148,14 @@ Public Module Ui
         WaitUntil(Function() Not Run(Function() f.Modal))
     End Sub
 
+    ''' <summary>Waits for the print preview, returns its page line ("Pages: n" or the error), then closes it as CloseDialog does.</summary>
+    Public Function ClosePreview() As String
+        Dim p = WaitFor(Of frm_Repot_Print_Preview)()
+        Dim info = Run(Function() AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text)
+        CloseDialog(p)
+        Return info
+    End Function
+
     ''' <summary>Waits until cond holds, up to the seconds given; the caller's own assertion tells if it never did.</summary>
     Public Sub WaitUntil(cond As Func(Of Boolean), Optional seconds As Integer = 10)
         Dim until = DateTime.Now.AddSeconds(seconds)
