@@ -132,8 +132,7 @@ Public Class FinanceTests
         Ui.Post(Sub() rc.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal(book, Behind.Scalar("select Bil_Book_ID from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, re))
         Assert.Equal(25000D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0", bil)))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_receipt_detail where BilS_Tax_ID=@p0", bil)))
@@ -162,8 +161,7 @@ Public Class FinanceTests
         Ui.Post(Sub() ed.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("แก้ไข " & cus & "|1", CStr(Behind.Scalar("select Bil_Tax_Remark+'|'+cast((select count(*) from tbl_receipt_detail where BilS_Tax_ID=@p0) as nvarchar(9)) from tbl_receipt where Bil_Tax_ID=@p0", bil)))
     End Sub
 
@@ -201,7 +199,7 @@ Public Class FinanceTests
         Ui.Post(Sub() rc.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal(3500D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, pu & "-1")))
         Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(0).Cells(11).Value)) = bil, "paid instalment")
     End Sub
@@ -232,7 +230,7 @@ Public Class FinanceTests
         Ui.Post(Sub() iv.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal(2140D, CDec(Behind.Scalar("select total_amount from tbl_invoice_Header_ap where invoice_number=@p0 and po_id=@p1", number, po)))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_invoice_item_ap i join tbl_invoice_Header_ap h on h.invoice_id=i.invoice_id where h.invoice_number=@p0", number)))
         Assert.Equal(number, Ui.Run(Function() CStr(list.DataGridView1.Rows(row).Cells(10).Value)))
@@ -268,7 +266,7 @@ Public Class FinanceTests
         Ui.Post(Sub() pm.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_payment_item i join tbl_payment_header h on h.payment_id=i.payment_id where h.payment_number=@p0", number)))
         Assert.Equal("-3,500.00", Ui.Run(Function() CDec(GetTotal_Money_Balanse(book)).ToString("#,##0.00")))
     End Sub
@@ -312,7 +310,7 @@ Public Class FinanceTests
         Ui.Post(Sub() ex.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)() : Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("800.00|T" & cus & "|" & book, CStr(Behind.Scalar("select format(total_amount,'0.00')+'|'+supplier_id+'|'+b.Book_ID from tbl_cash_expense_header h join TB_Book_Bank b on b.bookid=h.mybook_id where expense_number=@p0 and ref_number=@p1", number, cl)))
         Ui.WaitFor(Function(f) f Is list AndAlso Ui.Run(Function() CStr(list.DataGridView1.Rows(RowOf(list.DataGridView1, 3, cl)).Cells(13).Value)) = cl, "voucher reference")
     End Sub

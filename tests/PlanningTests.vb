@@ -121,8 +121,7 @@ Public Class PlanningTests
         Ui.Post(Sub() f.btn_Confrim.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("LC" & u & "|12000.00|12.00|2", CStr(Behind.Scalar("select lt.loan_type_code+'|'+format(c.loan_amount,'0.00')+'|'+format(c.interest_rate,'0.00')+'|'+cast(c.year_count as nvarchar(9)) from tbl_loan_contract c join tbl_loan_type lt on lt.loan_type_id=c.loan_type_id join tbl_loan_creditor cr on cr.creditor_id=c.creditor_id where cr.creditor_code=@p0", "CC" & u)))
     End Sub
 
@@ -172,8 +171,7 @@ Public Class PlanningTests
         Ui.AnswerMessage("Yes")
         Ui.AnswerMessage()
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("CLOSE|1050.00", CStr(Behind.Scalar("select c.status+'|'+format(sum(p.payment_amount),'0.00') from tbl_loan_contract c join tbl_loan_payment p on p.contract_id=c.contract_id where c.contract_no=@p0 group by c.status", "LN-T-" & u)))
         ' Edited from the list's row menu: the repayment opens with its amount and a remark is saved.
         Dim at = Ui.Run(Function()
@@ -193,8 +191,7 @@ Public Class PlanningTests
         Ui.Post(Sub() f.btn_Confrim.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูล สำเร็จ", Ui.AnswerMessage())
-        pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("แก้ไข " & u & "|1050.00|BP" & u, CStr(Behind.Scalar("select p.remark+'|'+format(p.payment_amount,'0.00')+'|'+p.book_id from tbl_loan_payment p join tbl_loan_contract c on c.contract_id=p.contract_id where c.contract_no=@p0", "LN-T-" & u)))
     End Sub
 
@@ -251,8 +248,7 @@ Public Class PlanningTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("ลบข้อมูล สำเร็จ", Ui.AnswerMessage())
         Ui.Post(Sub() list.Btn_Print.PerformClick())
-        Dim pv = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(pv)
+        Ui.ClosePreview()
         Assert.Equal("งานA" & u & "|ดำเนินการแล้ว", CStr(Behind.Scalar("select string_agg(W_detail+'|'+W_Status,',') from TB_Work_Plan where W_detail like @p0", "%" & u)))
     End Sub
 

@@ -35,12 +35,9 @@ Public Class ReportsTests
                               Next
                           Next
                           Dim info = Ui.AllControls(p).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = "PageInfo").Text
-                          p.Close()
                           Return info & vbLf & String.Join(vbLf, texts)
                       End Function)
-        While Ui.Run(Function() p.Visible OrElse p.Modal)
-            Threading.Thread.Sleep(100)
-        End While
+        Ui.CloseDialog(p)
     End Function
 
     ''' <summary>Opens a screen from an accordion element (its groups expanded first) or a menu item of the main window.</summary>

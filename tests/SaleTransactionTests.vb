@@ -46,8 +46,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() re.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(preview)
+        Ui.ClosePreview()
         Assert.Equal(5000D, CDec(Behind.Scalar("select Re_Price from TB_Reservation where Re_ID=@p0 and Home_ID=@p1", reId, hid)))
         Assert.Equal("sale" & tag, Behind.Scalar("select User_EM from TB_Reservation where Re_ID=@p0", reId))
         Assert.Equal("แอร์", Behind.Scalar("select Extra_Free from TB_Reservation_Extra_Free where Re_ID=@p0", reId))
@@ -82,8 +81,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() pu.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(preview)
+        Ui.ClosePreview()
         Assert.Equal(50000D, CDec(Behind.Scalar("select Pu_H_Deposit from TB_Purchase_agreement where Pu_ID=@p0 and Re_ID=@p1 and Home_ID=@p2", puId, "RC" & tag, hid)))
     End Sub
 
@@ -185,8 +183,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() re.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(preview)
+        Ui.ClosePreview()
         Assert.Equal("โอนภายในเดือนนี้", Behind.Scalar("select Re_Remark from TB_Reservation where Re_ID=@p0", "RL" & tag))
         ' Cancel: a request for the reservation's house.
         Ui.Post(Sub() list.Btn_Delete.PerformClick())
@@ -280,8 +277,7 @@ Public Class SaleTransactionTests
         Ui.Post(Sub() pu.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Dim preview = Ui.WaitFor(Of frm_Repot_Print_Preview)()
-        Ui.CloseDialog(preview)
+        Ui.ClosePreview()
         Assert.Equal("ธนาคารอนุมัติแล้ว", Behind.Scalar("select Pu_Remark from TB_Purchase_agreement where Pu_ID=@p0", "PL" & tag))
         ' Cancel: a request for the contract's house.
         Ui.Post(Sub() list.Btn_Delete.PerformClick())
