@@ -146,20 +146,26 @@ Partial Public Class Ad_New_Jumnum
             Try
                 ' If the file cannot be loaded as an image, the previous picture and the button
                 ' states stay as they were.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldImage As Image = PictureBox1.Image
+                Using fileImage As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(fileImage)
+                End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
             End Try
         End If
     End Sub
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
         SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
@@ -178,9 +184,9 @@ Partial Public Class Ad_New_Jumnum
     Private Sub Open_Cus()
         With frm_Select_Cus
             .Lbl_Open.Text = "Ad_New_Jumnum"
-            .ShowDialog()
-            .txt_Search.Focus()
+            .ActiveControl = .txt_Search
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
     End Sub
     '==========================================================================STEP_2================================= 
