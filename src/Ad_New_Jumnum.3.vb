@@ -75,6 +75,10 @@ Partial Public Class Ad_New_Jumnum
             Dim MS As MemoryStream = New MemoryStream()
             newBitmap.Save(MS, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim ByteFiles As Byte() = MS.ToArray()
+            MS.Dispose()
+            newGraphics.Dispose()
+            newBitmap.Dispose()
+            bit.Dispose()
             cmd.Parameters.AddWithValue("Prd_image", ByteFiles)
         End If
         cmd.Parameters.AddWithValue("EM_Name", Txt_EM_Name.Text)
@@ -199,6 +203,10 @@ Partial Public Class Ad_New_Jumnum
                         Dim MS As New MemoryStream
                         newBitmap.Save(MS, System.Drawing.Imaging.ImageFormat.Bmp)
                         Dim ByteFiles As Byte() = MS.ToArray()
+                        MS.Dispose()
+                        newGraphics.Dispose()
+                        newBitmap.Dispose()
+                        bit.Dispose()
                         sqlCommand2.Parameters.AddWithValue("Prd_image", ByteFiles)
                     End If
                     sqlCommand2.Parameters.AddWithValue("EM_Name", Txt_EM_Name.Text)
