@@ -52,7 +52,7 @@ Partial Public Class Ad_New_Jumnum
             .Txt_Prd_Price.Enabled = False
 
             '---Searching count level(loop Add)
-            M_cd.Sql = "select count (*) as Qty_Count from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select count (*) as Qty_Count from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt_count As DataTable = M_cd.cmd_excuteTeDataTable
             Dim num As Integer = dt_count.Rows(0)("Qty_Count")
             .txt_Count_Level_ID.Text = num + 1
@@ -134,7 +134,7 @@ Partial Public Class Ad_New_Jumnum
             M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text & "' AND Level_ID='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             If M_cd.cmd_excuteScalar > 0 Then
 
-                M_cd.Sql = "delete from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text & "' AND Level_ID='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+                M_cd.Sql = "delete from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID='" & Level_ID.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
                 If M_cd.cmd_excuteNonquery() = 0 Then
                     M_cd.msg_confirm("กระบวนการ ลบข้อมูล ผิดพลาด !", "แจ้งเตือน")
                 Else
@@ -177,12 +177,14 @@ Partial Public Class Ad_New_Jumnum
                             "ระบบจะทำการลบหรือล้างข้อมูลบิลเลขที่ " & txt_Bil_ID.Text & vbCrLf &
                             "คุณต้องการดำเนินการ ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
             Try
-                M_cd.Sql = "delete from tb_Jumnum Where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+                M_cd.Sql = "delete from tb_Jumnum Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
                 If M_cd.cmd_excuteNonquery = 0 Then
 
                 End If
             Catch ex As Exception
             End Try
+            Me.Close()
+            Exit Sub
 
         End If
 
