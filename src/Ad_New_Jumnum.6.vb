@@ -214,6 +214,10 @@ Partial Public Class Ad_New_Jumnum
                     resized.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
                     arrImage = ms.ToArray()
                     cmd.Parameters.AddWithValue("Prd_image", arrImage)
+                    ms.Dispose()
+                    g.Dispose()
+                    resized.Dispose()
+                    bm.Dispose()
                 End With
 
             End If
@@ -260,7 +264,7 @@ Partial Public Class Ad_New_Jumnum
 
         End If
 
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
 
     End Sub
 #End Region
