@@ -102,9 +102,9 @@ Partial Public Class Ad_New_Jumnum
                     Dim dtL As DataTable = cmd_excuteTeDataTable()
                     Dim Prd_Price As String = CDbl(dtL.Rows(0).Item("Prd_Price")).ToString("#,##0.00")
                     Dim Persen_Price As String = CDbl(dtL.Rows(0).Item("Persen_Price")).ToString("#,##0.00")
-                    ' The text goes through String.Format, so a { or } in any value, such as the
-                    ' remark, throws a FormatException, which the Catch reports.
-                    Dim LineNoti_String As String = String.Format(Environment.NewLine & "(ออกใบรับบริการ)" & Environment.NewLine _
+                    ' The text is passed to String.Format as an argument, so a { or } in any value,
+                    ' such as the remark, is sent as written.
+                    Dim LineNoti_String As String = String.Format("{0}", Environment.NewLine & "(ออกใบรับบริการ)" & Environment.NewLine _
                                                                             & "ใบสัญญา : " & dtL.Rows(0)("Contract_Number").ToString & Environment.NewLine _
                                                                             & "วันที่ : " & dtL.Rows(0)("Date_Bil_TH").ToString & Environment.NewLine _
                                                                             & "ลูกค้า : " & dtL.Rows(0)("Cus_Name_Last").ToString & Environment.NewLine _
@@ -159,7 +159,7 @@ Partial Public Class Ad_New_Jumnum
                     Dim Level_ID As String = dtL.Rows(0).Item("Level_ID").ToString
                     Dim Total_Price As String = CDbl(dtL.Rows(0).Item("Total_Price")).ToString("#,##0.00")
 
-                    Dim LineNoti_String As String = String.Format(Environment.NewLine & "(รับชำระดอกเบี้ย)" & Environment.NewLine _
+                    Dim LineNoti_String As String = String.Format("{0}", Environment.NewLine & "(รับชำระดอกเบี้ย)" & Environment.NewLine _
                                                                             & "ใบสัญญา : " & dtL.Rows(0)("Contract_Number").ToString & Environment.NewLine _
                                                                             & "วันที่ชำระ : " & dtL.Rows(0)("Date_SV_TH").ToString & Environment.NewLine _
                                                                             & "ลูกค้า : " & dtL.Rows(0)("Cus_Name_Last").ToString & Environment.NewLine _
@@ -212,7 +212,7 @@ Partial Public Class Ad_New_Jumnum
                     Dim Level_ID As String = dtL.Rows(0).Item("Level_ID").ToString
                     Dim Total_Price As String = CDbl(dtL.Rows(0).Item("Total_Price")).ToString("#,##0.00")
 
-                    Dim LineNoti_String As String = String.Format(Environment.NewLine & "(ไถ่ถอนทรัพย์สิน)" & Environment.NewLine _
+                    Dim LineNoti_String As String = String.Format("{0}", Environment.NewLine & "(ไถ่ถอนทรัพย์สิน)" & Environment.NewLine _
                                                                             & "ใบสัญญา : " & dtL.Rows(0)("Contract_Number").ToString & Environment.NewLine _
                                                                             & "วันที่ชำระ : " & dtL.Rows(0)("Date_SV_TH").ToString & Environment.NewLine _
                                                                             & "ลูกค้า : " & dtL.Rows(0)("Cus_Name_Last").ToString & Environment.NewLine _
