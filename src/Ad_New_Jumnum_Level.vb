@@ -162,6 +162,9 @@ Public Class Ad_New_Jumnum_Level
                             Dok_Bath = Txt_Prd_PriceNext.Text
 
                         ElseIf Type_Dok = "ตามเดือน" Then
+                            Lbl_Prd_PriceNextBath.Text = "บาท/เดือน"
+                            Lbl_L_Type_Dok.Text = "(คิด" & Type_Dok & ") ดอกเบี้ย :"
+                            Dok_Bath = Txt_Prd_PriceNext.Text
                         End If
 
                         ' With pay type "หักดอก", interest shows as 0 and the total is principal
@@ -392,9 +395,7 @@ Public Class Ad_New_Jumnum_Level
                     M_cd.cmd.Parameters.AddWithValue("Date_Service", M_gn.GetdateStart(DateTimePicker3_Service.Value))
                     M_cd.cmd.Parameters.AddWithValue("Date_Start", M_gn.GetdateStart(DateTimePicker1_Start.Value))
                     M_cd.cmd.Parameters.AddWithValue("Date_END", M_gn.GetdateStart(DateTimePicker2_END.Value))
-                    ' Inside the With block, .Txt_Qty_Day reads Ad_New_Jumnum's field, not this
-                    ' form's Txt_Qty_Day.
-                    M_cd.cmd.Parameters.AddWithValue("Qty_Day", .Txt_Qty_Day.Text)
+                    M_cd.cmd.Parameters.AddWithValue("Qty_Day", Txt_Qty_Day.Text)
                     M_cd.cmd.Parameters.AddWithValue("Alert_Day", Txt_Prd_Alert.Text)
                     M_cd.cmd.Parameters.AddWithValue("Prd_Price", CDbl(Txt_Prd_Price.Text))
                     M_cd.cmd.Parameters.AddWithValue("Persen_Price", CDbl(Txt_Persen_Price.Text))
@@ -786,9 +787,9 @@ Public Class Ad_New_Jumnum_Level
     End Sub
 
     Private Sub Txt_Over_Day_Bath_TextChanged(sender As Object, e As EventArgs) Handles Txt_Over_Day_Bath.TextChanged
-        ' Focus here is the method, not the Focused property. The call moves input focus to this
-        ' box, and the total is recalculated when that succeeds.
-        If Txt_Over_Day_Bath.Focus Then
+        ' Focused is the property, not the Focus method. The total is recalculated only when this
+        ' box already has input focus.
+        If Txt_Over_Day_Bath.Focused Then
 
             If Txt_Over_Day_Bath.Text <> "" Then
                 Call Calcurato_Total_Price()
@@ -798,7 +799,7 @@ Public Class Ad_New_Jumnum_Level
     End Sub
 
     Private Sub Txt_Dok_Bath_TextChanged(sender As Object, e As EventArgs) Handles Txt_Dok_Bath.TextChanged
-        If Txt_Dok_Bath.Focus Then
+        If Txt_Dok_Bath.Focused Then
             If Txt_Dok_Bath.Text <> "" Then
                 Call Calcurato_Total_Price()
             End If
@@ -806,7 +807,7 @@ Public Class Ad_New_Jumnum_Level
     End Sub
 
     Private Sub Txt_Orther_Bath_TextChanged(sender As Object, e As EventArgs) Handles Txt_Orther_Bath.TextChanged
-        If Txt_Orther_Bath.Focus Then
+        If Txt_Orther_Bath.Focused Then
             If Txt_Orther_Bath.Text <> "" Then
                 Call Calcurato_Total_Price()
             End If
