@@ -102,7 +102,7 @@ Public Class Ad_New_Jumnum_Price
         M_cd.Sql = "select count(Code_ID) from tb_Jumnum_Price"
         Dim MyPay_ID As String
         If M_cd.cmd_excuteScalar() > 0 Then
-            M_cd.Sql = "select TOP(1) getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd, Code_ID,SUBSTRING(Code_ID,CHARINDEX('',Code_ID)+7,6)as Maxid from tb_Jumnum_Price Order by Maxid DESC"
+            M_cd.Sql = "select TOP(1) getdate()as To_day,format(Getdate(),'yyMMdd','TH')as YYMMdd, Code_ID,SUBSTRING(Code_ID,CHARINDEX('',Code_ID)+7,6)as Maxid from tb_Jumnum_Price Order by LEN(SUBSTRING(Code_ID,CHARINDEX('',Code_ID)+7,6)) DESC, SUBSTRING(Code_ID,CHARINDEX('',Code_ID)+7,6) DESC"
 
             Dim DT As DataTable = M_cd.cmd_excuteTeDataTable()
             Dim PAY_ID As String = DT.Rows(0).Item("YYMMdd")
@@ -248,8 +248,9 @@ Public Class Ad_New_Jumnum_Price
     Private Sub DataGridView1_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
         If (e.Exception.Message = "DataGridViewComboBoxCell value is not valid.") Then
             Dim value As Object = DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            If Not CType(Me.DataGridView1.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).Items.Contains(value) Then
-                CType(Me.DataGridView1.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).Items.Add(value)
+            Dim cell As DataGridViewComboBoxCell = TryCast(Me.DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewComboBoxCell)
+            If cell IsNot Nothing AndAlso Not cell.Items.Contains(value) Then
+                cell.Items.Add(value)
                 e.ThrowException = False
             End If
         End If
@@ -310,6 +311,7 @@ Public Class Ad_New_Jumnum_Price
     ''' Only Code_ID is captured here. Select_List_OK needs nothing else.
     ''' </summary>
     Private Sub DataGridView1_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         With DataGridView1
             Code_ID = .Rows(e.RowIndex).Cells(2).Value
             If Code_ID <> Nothing Then
