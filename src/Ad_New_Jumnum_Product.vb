@@ -52,11 +52,15 @@ Public Class Ad_New_Jumnum_Product
             Me.Txt_Prd_Type.Text = ""
             Me.Txt_Prd_Bran.Text = ""
             Try
-                ' Re-runs the query set just above. Code_ID is taken from the first type row. On
-                ' an empty result the exception is swallowed and Code_ID keeps its previous value.
+                ' Re-runs the query set just above. Code_ID is taken from the first type row that
+                ' carries one. On an empty result the exception is swallowed and Code_ID keeps its
+                ' previous value.
                 Dim dth As DataTable = M_cd.cmd_excuteTeDataTable
 
                 Code_ID = dth.Rows(0)("Code_ID").ToString
+                For Each r As DataRow In dth.Rows
+                    If Code_ID.Trim() = "" Then Code_ID = r("Code_ID").ToString
+                Next
             Catch ex As Exception
 
             End Try
@@ -523,11 +527,11 @@ Public Class Ad_New_Jumnum_Product
                     If ListView3.SelectedItems.Count > 0 Then
                         Dim i As Integer = ListView3.FocusedItem.Index
                         Dim Prd_Name As String = ListView3.Items(i).SubItems(1).Text
-                        ' The lookup filters on Prd_Name alone and has no ORDER BY, so if the same
-                        ' model name exists under several groups, whichever row comes back first
-                        ' supplies type, brand and pricing. With the LEFT JOIN, the pricing fields
-                        ' come back blank when the group has no price row.
-                        M_cd.Sql = "select * from tb_Jumnum_Prd_List T1 Left join tb_Jumnum_Price T2 ON T1.Code_ID=T2.Code_ID Where T1.Prd_Name='" & Replace(Prd_Name, "'", "''") & "'"
+                        ' The lookup filters on Prd_Name with the same group, type and brand filters
+                        ' as the model list, and has no ORDER BY, so if several rows still match,
+                        ' whichever row comes back first supplies type, brand and pricing. With the
+                        ' LEFT JOIN, the pricing fields come back blank when the group has no price row.
+                        M_cd.Sql = "select * from tb_Jumnum_Prd_List T1 Left join tb_Jumnum_Price T2 ON T1.Code_ID=T2.Code_ID Where T1.Prd_Name='" & Replace(Prd_Name, "'", "''") & "' AND T1.Prd_Group Like '%" & Replace(Me.Txt_Group.Text, "'", "''") & "%' AND T1.Prd_Type Like '%" & Replace(Me.Txt_Prd_Type.Text, "'", "''") & "%' AND T1.Prd_Bran Like '%" & Replace(Me.Txt_Prd_Bran.Text, "'", "''") & "%'"
                         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
                         .Txt_Prd_Type.Text = dt.Rows(0).Item("Prd_Type").ToString
                         .Txt_Prd_Bran.Text = dt.Rows(0).Item("Prd_Bran").ToString
@@ -562,9 +566,9 @@ Public Class Ad_New_Jumnum_Product
                 Exit Sub
             End If
             Try
-                ' The delete matches Prd_Name alone, so every row with this model name goes, in
-                ' every group, type and brand.
-                M_cd.Sql = "delete from tb_Jumnum_Prd_List Where Prd_Name='" & Replace(Prd_Name, "'", "''") & "'"
+                ' The delete matches Prd_Name within the same group, type and brand filters as the
+                ' model list.
+                M_cd.Sql = "delete from tb_Jumnum_Prd_List Where Prd_Name='" & Replace(Prd_Name, "'", "''") & "' AND Prd_Group Like '%" & Replace(Me.Txt_Group.Text, "'", "''") & "%' AND Prd_Type Like '%" & Replace(Me.Txt_Prd_Type.Text, "'", "''") & "%' AND Prd_Bran Like '%" & Replace(Me.Txt_Prd_Bran.Text, "'", "''") & "%'"
                 If M_cd.cmd_excuteNonquery = 0 Then
                     Exit Sub
                 Else
