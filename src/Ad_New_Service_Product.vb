@@ -88,6 +88,7 @@ Public Class Ad_New_Service_Product
         M_cd.Sql = "select Distinct Prd_Type from tb_Myservice_Prd_List Order By Prd_Type ASC"
         Dim ConDt As DataTable = M_cd.cmd_excuteTeDataTable()
         ListView1.Items.Clear()
+        M_Prd_Type = ""
         For i = 0 To ConDt.Rows.Count - 1
             Dim data(2) As String
             ' Count is read before Add, so numbering is 1-based; the third row shows "3".
@@ -154,6 +155,7 @@ Public Class Ad_New_Service_Product
         Txt_Prd_Type.Text = ""
         Txt_Prd_Bran.Text = ""
         Txt_Name_Model.Text = ""
+        M_Prd_Type = ""
         ListView1.Items.Clear()
         ListView2.Items.Clear()
         ListView3.Items.Clear()
@@ -207,7 +209,11 @@ Public Class Ad_New_Service_Product
             Dim i As Integer
             i = ListView2.FocusedItem.Index
             M_Prd_Bran = ListView2.Items(i).SubItems(1).Text
-            M_cd.Sql = "select Distinct Prd_Name from tb_Myservice_Prd_List Where Prd_Type='" & Replace(M_Prd_Type, "'", "''") & "' AND Prd_Bran='" & Replace(M_Prd_Bran, "'", "''") & "' Order By Prd_Name ASC"
+            If String.IsNullOrEmpty(M_Prd_Type) Then
+                M_cd.Sql = "select Distinct Prd_Name from tb_Myservice_Prd_List Where Prd_Bran='" & Replace(M_Prd_Bran, "'", "''") & "' Order By Prd_Name ASC"
+            Else
+                M_cd.Sql = "select Distinct Prd_Name from tb_Myservice_Prd_List Where Prd_Type='" & Replace(M_Prd_Type, "'", "''") & "' AND Prd_Bran='" & Replace(M_Prd_Bran, "'", "''") & "' Order By Prd_Name ASC"
+            End If
             Dim ConDt As DataTable = M_cd.cmd_excuteTeDataTable()
             ListView3.Items.Clear()
             For a = 0 To ConDt.Rows.Count - 1
