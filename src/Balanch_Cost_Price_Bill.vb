@@ -6,6 +6,15 @@ Public Class Balanch_Cost_Price_Bill
     ''' </summary>
     Private isLoadingReportFilters As Boolean = True
 
+    Private totalRowFont As Font
+
+    Private Sub Balanch_Cost_Price_Bill_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If totalRowFont IsNot Nothing Then
+            totalRowFont.Dispose()
+            totalRowFont = Nothing
+        End If
+    End Sub
+
     Private Sub Balanch_Cost_Price_Bill_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range runs from the first day of the month one year back to the last day of
         ' the current month, about thirteen whole months.
@@ -226,7 +235,8 @@ Public Class Balanch_Cost_Price_Bill
         If totalItem.Tag Is Nothing OrElse totalItem.Tag.ToString() <> "TOTAL" Then Return
 
         totalItem.UseItemStyleForSubItems = False
-        totalItem.Font = New Font(ListView1.Font, FontStyle.Bold)
+        If totalRowFont Is Nothing Then totalRowFont = New Font(ListView1.Font, FontStyle.Bold)
+        totalItem.Font = totalRowFont
         For Each subItem As ListViewItem.ListViewSubItem In totalItem.SubItems
             subItem.BackColor = Color.Gainsboro
             subItem.ForeColor = Color.Black
