@@ -224,7 +224,7 @@ Public Class Balanch_Cost_Price_D_M_Y
     Private Sub Search_Total_Price_Balanch()
         Try
             ' Reset first so the boxes show zeros, not the previous range, when the query fails or
-            ' returns no row. The exception is swallowed, so the total row then shows zeros.
+            ' returns no row. The exception is reported, and the total row then shows zeros.
             Txt_Total_Cost.Text = "0.00"
             Txt_Total_Price.Text = "0.00"
             Txt_Total_Discount.Text = "0.00"
@@ -250,6 +250,7 @@ Public Class Balanch_Cost_Price_D_M_Y
             ' reset value above has no suffix.
             Txt_Total_Balanch_Persen.Text = CDbl(s1.Rows(0)("Balanch_Persen")).ToString("#,##0.00") & " %"
         Catch ex As Exception
+            M_cd.msg_confirm(ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     Private Sub ComboBox_Chart_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Chart_Type.SelectedIndexChanged
