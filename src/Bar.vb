@@ -198,6 +198,7 @@ Public Class Bar
                     Dim iInicio As Integer = iFin - 20
                     If iInicio < rect.X + 4 Then iInicio = rect.X + 4
                     rectMeta = New Rectangle(iInicio, rect.Y + 2, iFin - iInicio, rect.Height - 4)
+                    oGrad3 = New LinearGradientBrush(rectMeta, Color.FromArgb(0, aColores(1)), aColores(1), LinearGradientMode.Horizontal)
                 End If
 
                 rectOutline = New Rectangle(rect.X + 3, rect.Y + 3, rect.Width - 6, rect.Height - 6)
