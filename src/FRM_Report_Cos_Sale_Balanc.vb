@@ -121,13 +121,12 @@ Public Class frm_Report_Cos_Sale_Balanc
         If Radio_Date.Checked = True Then
 
             If Txt_Prd_Group.Text = "ทั้งหมด" Then
-                ' The whole query is used as the format string, so a { or } in the search text or
-                ' group name makes String.Format throw a FormatException, and this branch is
-                ' outside the Try. Row numbers here come from SQL and follow Bil_date only, while
-                ' the month and year modes number rows as i + 1.
-                Sql = String.Format("SELECT ROW_NUMBER()OVER (ORDER BY Bil_date) AS row_number, FORMAT(Bil_date,'dd MMMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date,P_Name ASC")
+                ' The query is built by concatenation only, so a { or } in the search text or
+                ' group name is kept as typed. Rows are numbered as i + 1 in display order, as in
+                ' the month and year modes.
+                Sql = "SELECT ROW_NUMBER()OVER (ORDER BY Bil_date) AS row_number, FORMAT(Bil_date,'dd MMMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date,P_Name ASC"
             Else
-                Sql = String.Format("SELECT ROW_NUMBER()OVER (ORDER BY Bil_date) AS row_number, FORMAT(Bil_date,'dd MMMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date,P_Name ASC")
+                Sql = "SELECT ROW_NUMBER()OVER (ORDER BY Bil_date) AS row_number, FORMAT(Bil_date,'dd MMMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date,P_Name ASC"
             End If
 
             Dim DT_Result As DataTable = cmd_excuteTeDataTable()
@@ -139,7 +138,7 @@ Public Class frm_Report_Cos_Sale_Balanc
             For i As Integer = 0 To DT_Result.Rows.Count - 1
                 DataGridView1.Rows.Add()
                 DataGridView1.Rows(i).Height = 25
-                DataGridView1.Rows(i).Cells(0).Value = DT_Result.Rows(i)("row_number").ToString()
+                DataGridView1.Rows(i).Cells(0).Value = (i + 1).ToString()
                 DataGridView1.Rows(i).Cells(1).Value = DT_Result.Rows(i)("Bil_dateTH").ToString()
                 DataGridView1.Rows(i).Cells(2).Value = DT_Result.Rows(i)("P_GrName").ToString()
                 DataGridView1.Rows(i).Cells(3).Value = DT_Result.Rows(i)("P_ID").ToString()
@@ -268,8 +267,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
                     ' An aggregate query with no GROUP BY always returns exactly one row, so
                     ' Rows(0) exists even when nothing matches. The sums are then DBNull and CDbl
-                    ' throws, and the empty Catch leaves the totals boxes showing the previous
-                    ' search's figures.
+                    ' throws, and the Catch clears the totals boxes.
                     Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
@@ -338,7 +336,11 @@ Public Class frm_Report_Cos_Sale_Balanc
             End If
 
         Catch ex As Exception
-
+            Txt_T_Qty.Clear()
+            Txt_T_PriceCos.Clear()
+            Txt_T_PriceSale.Clear()
+            Txt_T_Balanc.Clear()
+            Txt_T_Persen.Clear()
         End Try
     End Sub
 
