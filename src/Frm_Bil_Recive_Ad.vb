@@ -857,7 +857,20 @@ Public Class frm_Bil_Recive_Ad
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         Else
-            Insert_into_TB_BilS_in_Out()
+            Try
+                Insert_into_TB_BilS_in_Out()
+            Catch ex As Exception
+                ' The stock lines could not all be written, so the header and the lines written
+                ' so far are removed and the form is kept as it is.
+                Try
+                    Sql = "delete from TB_BilS_in_Out Where BilS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' AND BilS_Shop_ID='" & Txt_Shop_ID.Text.Replace("'", "''") & "'"
+                    cmd_excuteNonquery()
+                    Sql = "delete from TB_Bil_RCV Where Bil_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' AND Bil_Shop_ID='" & Txt_Shop_ID.Text.Replace("'", "''") & "'"
+                    cmd_excuteNonquery()
+                Catch
+                End Try
+                Exit Sub
+            End Try
             msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
             Print_Preview_RCV()
             Clear_TextBox()
@@ -915,7 +928,7 @@ Public Class frm_Bil_Recive_Ad
             Next
         Catch ex As Exception
             msg_confirm("ไม่สามารถบันทึกข้อมูลTB_BilS_in_Out_Prd ได้ ! " & ex.Message, "แจ้งเตือน")
-            Exit Sub
+            Throw
         End Try
 
         Try
@@ -977,7 +990,7 @@ Public Class frm_Bil_Recive_Ad
             End If
         Catch ex As Exception
             msg_confirm("ไม่สามารถบันทึกข้อมูลTB_BilS_in_Out_SN ได้ ! " & ex.Message, "แจ้งเตือน")
-            Exit Sub
+            Throw
         End Try
 
 
