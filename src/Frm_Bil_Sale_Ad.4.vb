@@ -88,7 +88,8 @@ Partial Public Class frm_Bil_Sale_Ad
         If priceColumnIndex = 6 Then
             If Not ValidateManualSalePrice(productId, CDbl(DataGridView1.Rows(currentCell.RowIndex).Cells(6).Value)) Then
                 UpdateSalePriceCellStyle(currentCell.RowIndex)
-                DataGridView1.CurrentCell = DataGridView1.Rows(currentCell.RowIndex).Cells(6)
+                Dim rejectedRowIndex As Integer = currentCell.RowIndex
+                DataGridView1.BeginInvoke(New MethodInvoker(Sub() DataGridView1.CurrentCell = DataGridView1.Rows(rejectedRowIndex).Cells(6)))
                 Exit Sub
             End If
         End If
@@ -169,6 +170,8 @@ Partial Public Class frm_Bil_Sale_Ad
             ' Bill discount equals the sum of line discounts plus the end-of-bill discount.
             ' Example: 30.00 plus 20.00 gives 50.00.
             TotalDiscount = DiscountList + Txt_Discount_Bil.Text
+        Else
+            TotalDiscount = DiscountList
         End If
         Txt_Total_Discount.Text = TotalDiscount.ToString("#,##0.00")
 
