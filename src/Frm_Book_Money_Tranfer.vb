@@ -99,7 +99,13 @@ Public Class frm_Book_Money_Tranfer
 
         'ตรวจสอบยอดคงเหลือ เพื่อโอนยอดเงิน 
         Dim balance_book_1 As Double = CDbl(Txt_Money_Balanc1.Text), OnlTran As Double = CDbl(Txt_MoneyOnl.Text)
-        ' Moving the whole balance is allowed; only an amount above the balance is refused.
+        If OnlTran <= 0 Then
+            Txt_MoneyOnl.Focus()
+            Txt_MoneyOnl.SelectAll()
+            Call M_cd.msg_confirm("กรุณากรอกจำนวนเงินมากกว่า 0 !", "แจ้งเตือน")
+            Exit Sub
+        End If
+        ' Moving the whole balance is allowed; an amount above the balance is refused.
         If OnlTran > balance_book_1 Then
             Call M_cd.msg_confirm("ยอดเงินไม่เพียงพอ !", "แจ้งเตือน")
             Exit Sub
