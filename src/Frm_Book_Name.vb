@@ -61,7 +61,7 @@ Public Class Frm_Book_Name
             cmd.Parameters.AddWithValue("Book_Name", Txt_BookName.Text)
             If cmd.ExecuteScalar() > 0 Then
                 msg_error("ชื่อสมุดบัญชีนี้มีอยู่แล้ว กรุณาระบุชื่อให้แตกต่าง !", "ผิดพลาด")
-                Txt_BookID.Focus()
+                Txt_BookName.Focus()
                 Exit Sub
             End If
             ''################################ ส่วนของการบันทึก #####################################
@@ -305,6 +305,7 @@ Public Class Frm_Book_Name
                 msg_ok("ลบข้อมูลสำเร็จ", "สำเร็จ")
             End If
         Catch ex As Exception
+            msg_error("ลบข้อมูล ไม่สำเร็จ : " & ex.Message, "ผิดพลาด")
 
         End Try
     End Sub
