@@ -88,6 +88,13 @@ Public Class frm_Calendar
 
     Private Sub AddLabelDayToFlDay(ByVal startDayAtFlNumber As Integer, ByVal totalDaysInMonth As Integer)
         For Each fl As FlowLayoutPanel In listFlDay
+            For c As Integer = fl.Controls.Count - 1 To 0 Step -1
+                Dim ctl As Control = fl.Controls(c)
+                Dim ctlFont As Font = ctl.Font
+                Dim ownFont As Boolean = ctlFont IsNot fl.Font
+                ctl.Dispose()
+                If ownFont Then ctlFont.Dispose()
+            Next
             fl.Controls.Clear()
             ' Tag 0 marks a cell outside the month; AddNewAppointment ignores clicks on it.
             ' Resetting BackColor also clears the last highlight for today.
