@@ -57,7 +57,7 @@ Public Class Frm_Copy_Type_Ad
         End If
         If Txt_Type_Name.Text = "" Then
             msg_confirm("กรุณา ระบุประเภทของสัญญา !", "แจ้งเตือน")
-            Txt_Bil_ID.Focus()
+            Txt_Type_Name.Focus()
             Exit Sub
         End If
         '---------------------------------------------------------
@@ -127,9 +127,9 @@ Public Class Frm_Copy_Type_Ad
                 End Try
             Next
             sql = "select count (*) from TB_Type_Sub Where TY_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
-            ' Success means at least one line exists under the new code, so copying a type with no
-            ' lines reports failure even though the header was saved.
-            If cmd_excuteScalar() > 0 Then
+            ' Success means the source had no lines, or at least one line exists under the new
+            ' code.
+            If DT_Sub.Rows.Count = 0 OrElse cmd_excuteScalar() > 0 Then
                 Txt_Type_Name.Text = ""
                 ' Only lists that are open are refreshed.
                 If Frm_Type_List.Visible = True Then Frm_Type_List.Search_Data()
