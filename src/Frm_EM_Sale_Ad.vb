@@ -74,14 +74,18 @@ Public Class Frm_EM_Sale_Ad
             Try
                 ' Image.FromFile keeps the file locked until the image is disposed. A file that
                 ' cannot be loaded is ignored, and the picture and buttons stay as they were.
+                Dim oldImage As Image = Me.PictureBox1.Image
                 Me.PictureBox1.Image = System.Drawing.Image.FromFile(Me.OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
             End Try
         End If
     End Sub
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As Image = Me.PictureBox1.Image
         Me.PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
 
@@ -214,6 +218,10 @@ Public Class Frm_EM_Sale_Ad
             ' target pixel count (40,000 pixels at 200×200), not on the source file.
             newImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim jj As Byte() = ms.ToArray()
+            ms.Dispose()
+            g.Dispose()
+            newImage.Dispose()
+            pic.Dispose()
             M_cd.cmd.Parameters.AddWithValue("EM_Pic", jj)
         End If
         M_cd.cmd.Parameters.AddWithValue("EM_Smart_ID", Txt_SmartCard_ID.Text)
@@ -284,6 +292,10 @@ Public Class Frm_EM_Sale_Ad
             Dim ms As New MemoryStream()
             newImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim jj As Byte() = ms.ToArray()
+            ms.Dispose()
+            g.Dispose()
+            newImage.Dispose()
+            pic.Dispose()
             M_cd.cmd.Parameters.AddWithValue("EM_Pic", jj)
         End If
         M_cd.cmd.Parameters.AddWithValue("EM_Smart_ID", Txt_SmartCard_ID.Text)
@@ -327,6 +339,7 @@ Public Class Frm_EM_Sale_Ad
         txt_Phone.Text = ""
         txt_Email.Text = ""
         PictureBox1.Image = Nothing
+        Check_Open_Btn_Pic()
         txt_ID.Enabled = True
         Btn_Select_Open.Enabled = True
         btn_Save.Text = "บันทึกข้อมูล"
