@@ -70,9 +70,7 @@ Partial Public Class Frm_Gu_Ad
 
                     Cycle = CDbl(Combo_Dok_Persen.Text)
 
-                    If Cycle > 1 Then  'Sum Percent
-                        Cycle = Cycle / 100
-                    End If
+                    Cycle = Cycle / 100  'Sum Percent
 
                     ' Sum Total Dok
                     Total_Price_Dokbeed = CDbl(ComboBox2_Cycle.Text)
@@ -297,9 +295,7 @@ Partial Public Class Frm_Gu_Ad
 
                     Dok_Persent = CDbl(Combo_Dok_Persen.Text)
 
-                    If Dok_Persent > 1 Then  ' Calculater Dok
-                        Dok_Persent = Dok_Persent / 100
-                    End If
+                    Dok_Persent = Dok_Persent / 100  ' Calculater Dok
 
                     ' Calculator
                     Total_Mount = Cycle / 12
