@@ -5,6 +5,8 @@ Partial Public Class Frm_Gu_Ad
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "SQL Function"
+    Private Gumoney_Sub_Saved As Boolean
+
     Private Sub Insert_into()
 
         Cursor.Current = Cursors.WaitCursor
@@ -67,6 +69,7 @@ Partial Public Class Frm_Gu_Ad
             ' The schedule is written only when the header insert affected a row. Header and
             ' schedule are separate commands, so a schedule failure leaves the header saved.
             inser_TB_Gumoney_Sub()
+            If Not Gumoney_Sub_Saved Then Exit Sub
             M_cd.msg_ok("ดำเนินการ สำเร็จ", "สำเร็จ")
             If Frm_Gu_List.Visible Then
                 Frm_Gu_List.Search_Data()
@@ -133,6 +136,7 @@ Partial Public Class Frm_Gu_Ad
         Else
             ' Updating also rewrites the schedule through the same delete-then-insert path.
             inser_TB_Gumoney_Sub()
+            If Not Gumoney_Sub_Saved Then Exit Sub
             M_cd.msg_ok("แก้ใขข้อมูล สำเร็จ", "สำเร็จ")
         End If
     End Sub
@@ -181,6 +185,7 @@ Partial Public Class Frm_Gu_Ad
     Private Sub inser_TB_Gumoney_Sub()
 
         Cursor.Current = Cursors.WaitCursor
+        Gumoney_Sub_Saved = False
 
         ' Single quotes are doubled so a shop or bill ID containing an apostrophe stays inside the
         ' SQL literal.
@@ -189,13 +194,11 @@ Partial Public Class Frm_Gu_Ad
         ' schedule instead of appending a second copy. This is what lets the update path reuse
         ' this method.
         If M_cd.cmd_excuteScalar > 0 Then
-            ' Errors from the delete are swallowed, and the inserts below still run.
+            ' Errors from the delete are reported, and the inserts below are skipped.
             Try
                 M_cd.Sql = "delete from TB_Gumoney_Sub Where Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "' AND GFS_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
                 Dim dr As Integer = M_cd.cmd_excuteNonquery
-                If dr = 0 Then
-                Else
-                End If
+                If dr = -1 Then Exit Sub
 
             Catch ex As Exception
 
@@ -254,6 +257,7 @@ Partial Public Class Frm_Gu_Ad
             Exit Sub
         End Try
 
+        Gumoney_Sub_Saved = True
         Sen_insert_to_TB_BOOK_Sub()
 
     End Sub
@@ -269,11 +273,10 @@ Partial Public Class Frm_Gu_Ad
         Cursor.Current = Cursors.WaitCursor
 
         Dim report As New Print_Preview_Gu_M
-        ' Format with culture 'TH' renders Thai month names. DATEDIFF(YEAR, ...) counts year
-        ' boundaries crossed, not full years, so someone born on the last day of a year counts as
-        ' 1 year old on the next day.
+        ' Format with culture 'TH' renders Thai month names. Ages count full years, one less
+        ' while this year's birthday is still ahead.
         M_cd.Sql = String.Format("select * , Format(GF_Date,'dd MMMM yyyy','TH')as GF_DateTH, " &
-                                 "DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) AS CS_Ege, " &
+                                 "DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()) - CASE WHEN DATEADD(YEAR, DATEDIFF(YEAR, TEM.EM_Birthday , GETDATE()), TEM.EM_Birthday) > GETDATE() THEN 1 ELSE 0 END AS EM_Ege, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()) - CASE WHEN DATEADD(YEAR, DATEDIFF(YEAR, TCS.CS_Birthday , GETDATE()), TCS.CS_Birthday) > GETDATE() THEN 1 ELSE 0 END AS CS_Ege, " &
                                  "(TEM2.EM_ID)as EM_ID2 , (TEM2.EM_Name)as EM_Name2, (TEM3.EM_Name)as EM_Name3 " &
                                  "from TB_Gumoney TGUR " &
                                  "inner join TB_Customer TCS ON TGUR.GF_CusID=TCS.CS_ID " &
