@@ -246,7 +246,7 @@ Public Class Frm_Guarantee_Extran_Ad
                     ' above gives +1, +2, … for a step of 1.
                     X = (X + e) * (CDbl(Combo3_Amout_Day.Text) - 1)
                     Dim st As DateTime
-                    st = DateTimePicker1.Value.AddDays(ListView1.Items.Count + X)
+                    st = DateTimePicker1.Value.AddDays(ListView1.Items.Count + 1 + X)
                     Sub_items(2) = (Format(st, "dd MMM yyyy"))
                 End If
 
