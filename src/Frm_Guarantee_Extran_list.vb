@@ -400,7 +400,18 @@ Public Class Frm_Guarantee_Extran_list
             Try
                 sql = "delete from TB_Guarantee_EX Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND EX_ID='" & EX_ID & "'"
                 Dim res As Integer = cmd_excuteNonquery()
-                If res <> 0 Then
+                If res > 0 Then
+                    '------------- Reset linked sale agreement sub rows
+                    connect()
+                    sql = "Update TB_Guarantee_Ful_Sub SET GFS_Status='ค้างชำระ', EX_ID='-' Where Shop_ID=@Shop_ID AND EX_ID=@EX_ID AND GFS_Status='รับสภาพหนี้'"
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
+                        cmd = New SqlCommand(sql, cn)
+                    Else
+                        cmd = New SqlCommand(sql, cn2)
+                    End If
+                    cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
+                    cmd.Parameters.AddWithValue("EX_ID", EX_ID)
+                    cmd.ExecuteNonQuery()
                     Search_Data()
                     msg_ok("ดำเนินการลบข้อมูล สำเร็จ", "สำเร็จ")
                 End If
