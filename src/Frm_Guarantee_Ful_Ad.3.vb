@@ -39,8 +39,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             Next
             '///////////////////////////////////คำนวณ////////////////////////////
             Dim Txt_ProjectC As Double = Txt_PriceS_Net.Text
-            ' Here the rate is always divided by 100, unlike Calculator, which only divides values
-            ' above 1.
+            ' Here the rate is always divided by 100, as in Calculator.
             Dim Cycle_Dok As Double = Combo_Dok_Persen.Text / 100
             Dim Formart_Number As String = "###,###,##0.00"
             Dim sum_num_d_balance As Double = Txt_ProjectC
@@ -164,11 +163,8 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                     Dim p, r, n As Double
                     n = ComboBox2_Cycle.Text
                     r = Combo_Dok_Persen.Text
-                    ' A rate above 1 is read as a percent and divided by 100. A rate of 1 or less
-                    ' is used as it is, as a fraction.
-                    If r > 1 Then
-                        r = r / 100
-                    End If
+                    ' The rate is always read as a percent and divided by 100.
+                    r = r / 100
                     Dim t As Double = n / 12
                     ' The net price box holds text formatted with group separators, and the
                     ' implicit conversion to Double must parse it back in the current culture.
@@ -183,9 +179,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
                     Dim Futute_value As Double = 0.0
                     Dim r, Pv, Pmi, Ip, PCip As Double
                     r = Combo_Dok_Persen.Text
-                    If r > 1 Then
-                        r = r / 100
-                    End If
+                    r = r / 100
 
                     Pv = Txt_PriceS_Net.Text
                     'Pmt
@@ -254,7 +248,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
             If confirm("คุณต้องการแก้ใขข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
                 Exit Sub
             End If
-            Update_Table()
+            If Not Update_Table() Then Exit Sub
             Print_Preview_Guarantee_Ful()
             Clear_TextBox()
         End If
@@ -314,7 +308,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
 
 
     End Sub
-    Private Sub Update_Table()
+    Private Function Update_Table() As Boolean
         Cursor.Current = Cursors.WaitCursor
         connect()
 
@@ -357,11 +351,12 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         Dim ret As Integer = cmd.ExecuteNonQuery
         If ret = 0 Then
             msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
-            Exit Sub
+            Return False
         End If
         inser_TB_Guarantee_Ful_Sub()
         msg_ok("แก้ใขข้อมูล สำเร็จ", "สำเร็จ")
-    End Sub
+        Return True
+    End Function
     Private Sub Clear_TextBox()
         Txt_Add_ID.Text = ""
         Txt_Cus_ID.Text = ""
