@@ -17,14 +17,10 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         If M_cd.cmd_excuteScalar > 0 Then
             Try
 
-                ' A failed delete is silently ignored. The inserts below then add to whatever rows
+                ' A failed delete stops the save, so no rows are inserted on top of the rows that
                 ' remain.
                 M_cd.Sql = "delete from TB_Guarantee_Ful_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND GFS_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
-                If M_cd.cmd_excuteNonquery = 0 Then
-
-                Else
-
-                End If
+                If M_cd.cmd_excuteNonquery = -1 Then Exit Sub
 
             Catch ex As Exception
 
@@ -336,7 +332,7 @@ Partial Public Class Frm_Guarantee_Ful_Ad
         ' returns no rows, and Rows(0) throws.
         Dim SumPirceS As Double = tb.Rows(0)("GF_Price_Cycle") * tb.Rows(0)("GF_Cycle")
         Dim Msg1 As String
-        Msg1 = String.Format(Environment.NewLine _
+        Msg1 = (Environment.NewLine _
                           & "**เปิดสัญาซื้อขาย**" & Environment.NewLine _
                           & "เลขที่สัญญา : " & tb.Rows(0)("GF_ID").ToString() & Environment.NewLine _
                           & "วันที่ : " & tb.Rows(0)("GF_DateTH").ToString() & Environment.NewLine _
