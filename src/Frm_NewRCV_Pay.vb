@@ -185,6 +185,14 @@ Public Class Frm_NewRCV_Pay
             Exit Sub
         End If
 
+        For r As Integer = 0 To DataGridView1.Rows.Count - 1
+            If CStr(DataGridView1.Rows(r).Cells(4).Value) <> "" AndAlso Not IsNumeric(DataGridView1.Rows(r).Cells(5).Value) Then
+                msg_confirm("กรุณากรอกข้อมูลเป็นตัวเลข !" & vbNewLine & vbNewLine &
+                            "ในคอลัม ( จำนวนเงิน )", "แจ้งเตือน")
+                Exit Sub
+            End If
+        Next
+
         If confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
             Exit Sub
         End If
@@ -203,6 +211,7 @@ Public Class Frm_NewRCV_Pay
         With DataGridView1
             connect()
             For i As Integer = 0 To .Rows.Count - 1
+                If CStr(.Rows(i).Cells(4).Value) = "" Then Continue For
                 Sql = "insert into TB_Book_Bank_Sub(Shop_ID,Date1,Book_ID,Cus_ID,Bil_ID,Bil_Number,Bil_Detail,Type1,RCV,PAY) values(@Shop_ID,@Date1,@Book_ID,@Cus_ID,@Bil_ID,@Bil_Number,@Bil_Detail,@Type1,@RCV,@PAY)"
                 If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New System.Data.SqlClient.SqlCommand(Sql, Cn)
