@@ -23,7 +23,7 @@ Public Class frm_New_Oder_Prc_Selec
     End Sub
 
     Private Sub btn_Confirm_Click(sender As Object, e As EventArgs) Handles btn_Confirm.Click
-        Dim Prd_item = frm_New_order_prd.ListView1.FindItemWithText(txt_Prd_ID.Text)
+        Dim Prd_item = Find_Prd_Row(txt_Prd_ID.Text)
         If frm_New_order_prd.ListView1.Items.Count = 0 Then
             AdNew_Prd_ID()
         Else
@@ -68,11 +68,18 @@ Public Class frm_New_Oder_Prc_Selec
         frm_New_order_prd.ListView1.Items.Add(newRowItems)
     End Sub
 
+    Private Function Find_Prd_Row(ByVal prdID As String) As ListViewItem
+        For Each item As ListViewItem In frm_New_order_prd.ListView1.Items
+            If item.SubItems.Count > 1 AndAlso item.SubItems(1).Text = prdID Then Return item
+        Next
+        Return Nothing
+    End Function
+
     Private Sub btn_Confirm_Edit_Click(sender As Object, e As EventArgs) Handles btn_Confirm_Edit.Click
-        Dim Prd_item = frm_New_order_prd.ListView1.FindItemWithText(txt_Prd_ID.Text)
+        Dim Prd_item = Find_Prd_Row(txt_Prd_ID.Text)
         ' This replaces the line's quantity instead of adding to it, and the product must already
         ' be listed.
-        Dim New_Qy As Integer = CDbl(txt_Prd_Qty.Text)
+        Dim New_Qy As Double = CDbl(txt_Prd_Qty.Text)
         Dim New_Prc_Cos As Double = CDbl(txt_Prc_Cos.Text)
         Dim New_Prc_Sale As Double = CDbl(txt_Prc_Sale.Text)
         frm_New_order_prd.ListView1.Items(Prd_item.Index).SubItems(4).Text = New_Qy.ToString("#,##0.00")
