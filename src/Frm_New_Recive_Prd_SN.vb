@@ -48,7 +48,13 @@ Public Class frm_New_Recive_Prd_SN
                 Exit Sub
             End If
 
-            Dim item As ListViewItem = ListView1.FindItemWithText(BarCode)
+            Dim item As ListViewItem = Nothing
+            For Each lv As ListViewItem In ListView1.Items
+                If lv.SubItems(3).Text = BarCode Then
+                    item = lv
+                    Exit For
+                End If
+            Next
             If ListView1.Items.Count = 0 Then
                 Dim Prd_i(4) As String
                 Prd_i(0) = CStr(ListView1.Items.Count + 1)
@@ -115,7 +121,7 @@ Public Class frm_New_Recive_Prd_SN
             Prd_SN = Me.ListView1.SelectedItems(0).SubItems(3).Text
 
             If confirm("   ซีเรียลนัมเบอร์  " & Prd_SN & " " & ControlChars.CrLf & ControlChars.CrLf & "คุณต้องการลบรายการซีเรียลนี้ ใช่หรือไม่ !", "ยืนยัน") = vbYes Then
-                ListView1.Items.Remove(ListView1.FocusedItem)
+                ListView1.Items.Remove(Me.ListView1.SelectedItems(0))
                 PlaySoundEffect_Delete()
 
                 txt_Scan_Barcode.Text = ""
@@ -141,6 +147,9 @@ Public Class frm_New_Recive_Prd_SN
             ListView1.Items(I).BackColor = Color.White
             ListView1.Items(I + 1).BackColor = Color.LightYellow
         Next
+        If ListView1.Items.Count Mod 2 = 1 Then
+            ListView1.Items(ListView1.Items.Count - 1).BackColor = Color.White
+        End If
 
         Dim Num_Rows As Integer
         Num_Rows = ListView1.Items.Count
@@ -165,13 +174,15 @@ Public Class frm_New_Recive_Prd_SN
         Dim Qty As String = Lbl_Row.Text
 
         Try
-            Sql = "delete from tb_Recive_Prd_SN where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND " &
-                        "Prd_ID='" & prd_ID & "'"
+            Sql = "delete from tb_Recive_Prd_SN where Shop_ID=@Shop_ID AND " &
+                        "Prd_ID=@BarCode"
 
-            cmd_excuteNonquery()
+            connect()
+            Create_Barcode_Command(Sql, prd_ID).ExecuteNonQuery()
 
         Catch ex As Exception
-
+            msg_error(ex.Message, "ผิดพลาด")
+            Exit Sub
         End Try
 
         For I As Integer = 0 To ListView1.Items.Count - 1
@@ -206,15 +217,19 @@ Public Class frm_New_Recive_Prd_SN
         Frm_New_Rcv_Prc_Selec.Txt_New_Qty.ReadOnly = True
 
         Try
-            Sql = "select * from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_ID='" & prd_ID & "'"
-            Dim ds As DataTable
-            ds = cmd_excuteTeDataTable()
+            Sql = "select * from tb_Product where Shop_ID=@Shop_ID AND prd_ID=@BarCode"
+            Dim ds As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(Create_Barcode_Command(Sql, prd_ID))
+                da.Fill(ds)
+            End Using
 
-            Dim ds2 As DataTable
-            ds2 = executeSql("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Recive_Detail " _
-                              & "Where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_ID='" & prd_ID & "'")
+            Dim ds2 As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(Create_Barcode_Command("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Recive_Detail " _
+                              & "Where Shop_ID=@Shop_ID AND Prd_ID=@BarCode", prd_ID))
+                da.Fill(ds2)
+            End Using
 
-            Dim Oln_Prd_Qty As Double = ds2(0)("Total_Prd_Qty")
+            Dim Oln_Prd_Qty As Double = ds2.Rows(0)("Total_Prd_Qty")
 
             Dim Avg_Cos As Double = ds.Rows(0)("prd_Cos").ToString()
             Dim Total_OlnCos As Double = Oln_Prd_Qty * Avg_Cos
@@ -237,9 +252,11 @@ Public Class frm_New_Recive_Prd_SN
             End With
 
         Catch ex As Exception
-            Sql = "select * from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_ID='" & prd_ID & "'"
-            Dim ds As DataTable
-            ds = cmd_excuteTeDataTable()
+            Sql = "select * from tb_Product where Shop_ID=@Shop_ID AND prd_ID=@BarCode"
+            Dim ds As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(Create_Barcode_Command(Sql, prd_ID))
+                da.Fill(ds)
+            End Using
             With Frm_New_Rcv_Prc_Selec
                 .txt_Prd_ID.Text = ds.Rows(0)("prd_ID").ToString()
                 .Lbl_Prd_Name.Text = ds.Rows(0)("prd_Name").ToString()
@@ -279,6 +296,7 @@ Public Class frm_New_Recive_Prd_SN
             End If
 
         Catch ex As Exception
+            msg_error(ex.Message, "ผิดพลาด")
         End Try
 
     End Sub
