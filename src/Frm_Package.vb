@@ -170,17 +170,17 @@ Public Class frm_Package
             If confirm("คุณต้องการลบข้อมูล แพ็คเกจ   " & My_PK_ID & " " & vbNewLine & vbNewLine & " ชื่อรายการ  " & My_ProductName & "   ใช่หรือไม่ ?" _
                      , "ยืนยัน") = vbNo Then Exit Sub
 
+            '--ลบตารางลูก
+            Sql = "delete from tb_Package_Detail where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND PK_ID = '" & My_PK_ID.Replace("'", "''") & "'"
+            If cmd_excuteNonquery() = -1 Then
+                msg_error("ไม่สามารถลบข้อมูล tb_Package_Detail ได้ !", "ผิดพลาด")
+                Exit Sub
+            End If
+
             '--ลบตารางแม้
             Sql = "delete from tb_Package where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND PK_ID = '" & My_PK_ID.Replace("'", "''") & "'"
             If cmd_excuteNonquery() = 0 Then
                 msg_error("ไม่สามารถลบข้อมูล tb_Package ได้ !", "ผิดพลาด")
-                Exit Sub
-            End If
-
-            '--ลบตารางลูก
-            Sql = "delete from tb_Package_Detail where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND PK_ID = '" & My_PK_ID.Replace("'", "''") & "'"
-            If cmd_excuteNonquery() = 0 Then
-                msg_error("ไม่สามารถลบข้อมูล tb_Package_Detail ได้ !", "ผิดพลาด")
                 Exit Sub
             End If
 
@@ -211,6 +211,8 @@ Public Class frm_Package
 
     Private Sub ToolStrip_print_Barcode_Click(sender As Object, e As EventArgs) Handles ToolStrip_print_Barcode.Click
         Try
+            ' กดนอก ListView ก็ยังปิดได้
+            If ListView1.FocusedItem Is Nothing Then Exit Sub
             Dim i As Integer = ListView1.FocusedItem.Index
             Dim My_PK As String = ListView1.Items(i).SubItems(2).Text
             Dim My_PK_Name As String = ListView1.Items(i).SubItems(3).Text
@@ -222,7 +224,7 @@ Public Class frm_Package
             End Using
 
         Catch ex As Exception
-            ' ไม่ต้องแสดง error (กดนอก ListView ก็ยังปิดได้)
+            msg_error(ex.Message, "ผิดพลาด")
         End Try
     End Sub
 
