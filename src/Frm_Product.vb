@@ -120,6 +120,11 @@ Partial Public Class frm_Product
             ' text as Unicode.
             Sql = "select * from tb_Product where Shop_ID=N'" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "' AND prd_ID=N'" & Replace(prd_ID, "'", "''") & "'"
             Dim dt As DataTable = cmd_excuteTeDataTable()
+            If dt.Rows.Count = 0 Then
+                Cursor.Current = Cursors.Default
+                msg_error("กรุณาเลือก รายการ !", "ผิดพลาด")
+                Exit Sub
+            End If
             With frm_New_Product
                 .txt_Prd_ID.Text = dt.Rows(0)("prd_ID").ToString
                 .txt_Prd_Name.Text = dt.Rows(0)("prd_Name").ToString
