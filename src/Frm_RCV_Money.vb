@@ -401,29 +401,29 @@ Public Class frm_RCV_Money
 
     ' ตัวหนา
     Public Sub FormatString_fnt_bold(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-        Dim drawFont As Font = New Font("Angsana New", 10, FontStyle.Bold)
-        Dim drawFormat As StringFormat = New StringFormat()
+        Using drawFont As Font = New Font("Angsana New", 10, FontStyle.Bold), drawFormat As StringFormat = New StringFormat()
 
-        drawFormat.Alignment = align
+            drawFormat.Alignment = align
 
-        g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+            g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
     Public Sub FormatStringMini(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-        Dim drawFont As Font = New Font("Angsana New", 8)
-        Dim drawFormat As StringFormat = New StringFormat()
+        Using drawFont As Font = New Font("Angsana New", 8), drawFormat As StringFormat = New StringFormat()
 
-        drawFormat.Alignment = align
-        g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+            drawFormat.Alignment = align
+            g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
     Public Sub FormatString_Normal(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
 
-        Dim drawFont As Font = New Font("Angsana New", 10)
-        Dim drawFormat As StringFormat = New StringFormat()
+        Using drawFont As Font = New Font("Angsana New", 10), drawFormat As StringFormat = New StringFormat()
 
-        drawFormat.Alignment = align
+            drawFormat.Alignment = align
 
-        g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+            g.DrawString(printString, drawFont, Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
 End Class
