@@ -176,7 +176,7 @@ Public Class Frm_Receive_List
                     ' The percent is filled only when a sale exists, so unsold rows leave this
                     ' cell blank. For example, cost 1,000 and sale 1,200 give a profit of 200,
                     ' shown as "20.00 %".
-                    If CDbl(Da.Rows(i)("Bil_Prd_Price_sale")) > 0 Then
+                    If CDbl(Da.Rows(i)("Bil_Prd_Price_sale")) > 0 AndAlso CDbl(Da.Rows(i)("Prd_Price_cost")) <> 0 Then
                         Dim Profit As Double = (CDbl(Da.Rows(i)("Bil_Sale_Profit")) / CDbl(Da.Rows(i)("Prd_Price_cost"))) * 100
                         .Rows(i).Cells(19).Value = Profit.ToString("#,##0.00") & " %"
                     End If
@@ -333,11 +333,16 @@ Public Class Frm_Receive_List
         M_bil.Print_Preview_Bill_Receive(Bil_R_ID)
     End Sub
     Private Sub Btn_Export_Excel_Click(sender As Object, e As EventArgs) Handles Btn_Export_Excel.Click
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Export_To_Excel()
         End If
     End Sub
     Private Sub Export_To_Excel()
+        Dim ExcelApp As Excel.Application = Nothing
+        Dim xlWb As Excel.Workbook = Nothing
+        Dim xlWs As Excel.Worksheet = Nothing
         Try
             With DataGridView1
                 SaveFileDialog1.Title = "Save Excel File"
@@ -346,12 +351,12 @@ Public Class Frm_Receive_List
                 ' Set the Cursor to Hour Glass
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
                 ' Create a new instance of Excel.
-                Dim ExcelApp As New Excel.Application
+                ExcelApp = New Excel.Application
                 ' Create a new Workbook
                 ExcelApp.Workbooks.Add()
                 ' Connect to the Sheet once it's created
-                Dim xlWb As Excel.Workbook = ExcelApp.ActiveWorkbook
-                Dim xlWs As Excel.Worksheet = CType(xlWb.ActiveSheet, Excel.Worksheet)
+                xlWb = ExcelApp.ActiveWorkbook
+                xlWs = CType(xlWb.ActiveSheet, Excel.Worksheet)
                 ' Row 1 gets all 23 grid headers. Data starts on row 2.
                 Dim intRow As Integer = 1
                 Dim intCol As Integer = 1
@@ -399,12 +404,24 @@ Public Class Frm_Receive_List
                 releaseObject(xlWs)
                 releaseObject(xlWb)
                 releaseObject(ExcelApp)
+                ExcelApp = Nothing
                 ' Set the Cursor to Default
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
                 M_cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End With
         Catch ex As Exception
-
+            If ExcelApp IsNot Nothing Then
+                Try
+                    ExcelApp.DisplayAlerts = False
+                    ExcelApp.Quit()
+                Catch
+                End Try
+                If xlWs IsNot Nothing Then releaseObject(xlWs)
+                If xlWb IsNot Nothing Then releaseObject(xlWb)
+                releaseObject(ExcelApp)
+            End If
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     Private Sub Btn_Delete_Click(sender As Object, e As EventArgs) Handles Btn_Delete.Click
