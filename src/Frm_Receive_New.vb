@@ -254,7 +254,13 @@ Public Class Frm_Receive_New
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
                 ' An unreadable file is ignored and the current picture stays.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldImage As Image = PictureBox1.Image
+                Using fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
+                    Using loaded As Image = Image.FromStream(fs)
+                        PictureBox1.Image = New Bitmap(loaded)
+                    End Using
+                End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
             End Try
@@ -270,7 +276,7 @@ Public Class Frm_Receive_New
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
         SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
@@ -585,6 +591,10 @@ Public Class Frm_Receive_New
             Dim mystream As New MemoryStream()
             modifyImage.Save(mystream, Imaging.ImageFormat.Bmp)
             Dim chart() As Byte = mystream.ToArray
+            mystream.Dispose()
+            Graph.Dispose()
+            modifyImage.Dispose()
+            sourceimage.Dispose()
             M_cd.cmd.Parameters.AddWithValue("Prd_image", chart)
         End If
 
