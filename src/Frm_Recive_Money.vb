@@ -14,6 +14,10 @@ Public Class Frm_Recive_Money
     ''' </summary>
     Private RowsID As Integer = 0
     ''' <summary>
+    ''' Set by Update_Status_TB_Guarantee_Ful_Sub. False when an instalment row updated nothing.
+    ''' </summary>
+    Private GFS_Update_OK As Boolean = True
+    ''' <summary>
     ''' Clear_TextBox regenerates the next receipt number. Open list forms are refreshed so they
     ''' show the saved receipt.
     ''' </summary>
@@ -221,6 +225,9 @@ Public Class Frm_Recive_Money
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
             Update_Status_TB_Guarantee_Ful_Sub()
+            If Not GFS_Update_OK Then
+                Exit Sub
+            End If
             msg_ok("ดำเนินการ สำเร็จ", "สำเร็จ")
             Print_Preview_ReciveMoney_Cycle(Txt_Pay_Bil_ID.Text)
             Line_Message_Post()
@@ -269,6 +276,7 @@ Public Class Frm_Recive_Money
     ''' nothing stops the loop, before the ledger entry is written.
     ''' </summary>
     Private Sub Update_Status_TB_Guarantee_Ful_Sub()
+        GFS_Update_OK = True
         connect()
         For i As Integer = 0 To ListView1.Items.Count - 1
             If ListView1.Items(i).Checked = True Then
@@ -295,6 +303,7 @@ Public Class Frm_Recive_Money
                 Dim re As Integer = cmd.ExecuteNonQuery
                 If re = 0 Then
                     msg_error("ดำเนินการ ไม่สำเร็จ !", "ผิดพลาด")
+                    GFS_Update_OK = False
                     Exit Sub
                 End If
             End If
@@ -427,7 +436,7 @@ Public Class Frm_Recive_Money
             MyCycle += By_Dt.Rows(r).Item("GFS_Cycle").ToString() & "  "
             T_PayCycle += By_Dt.Rows(r).Item("GFS_PriceCycle").ToString()
         Next
-        Dim MyMessage As String = String.Format(Environment.NewLine & "**ชำระค่างวดสัญาซื้อขาย**" & Environment.NewLine & "เลขที่สัญญา : " & By_Dt.Rows(0).Item("GF_ID").ToString() & Environment.NewLine & "วันชำระ : " & By_Dt.Rows(0).Item("Pay_DateTH").ToString() & Environment.NewLine & "ลูกค้า : " & By_Dt.Rows(0).Item("CS_Name").ToString() & Environment.NewLine & "สินค้า : " & By_Dt.Rows(0).Item("GF_Product").ToString() & Environment.NewLine & "เงินต้น : " & CDbl(By_Dt.Rows(0).Item("GF_PriceS_Net")).ToString("#,##0.00") & Environment.NewLine & "การชำระ : " & By_Dt.Rows(0).Item("GF_Type_Cycle").ToString() & Environment.NewLine & "งวดที่ : " & MyCycle.ToString() & Environment.NewLine & "ยอดชำระ : " & T_PayCycle.ToString("#,##0.00") & Environment.NewLine & "ยอดหนี้คงเหลือ : " & T_GFS_PriceCycle.ToString("#,##0.00"))
+        Dim MyMessage As String = String.Format("{0}", Environment.NewLine & "**ชำระค่างวดสัญาซื้อขาย**" & Environment.NewLine & "เลขที่สัญญา : " & By_Dt.Rows(0).Item("GF_ID").ToString() & Environment.NewLine & "วันชำระ : " & By_Dt.Rows(0).Item("Pay_DateTH").ToString() & Environment.NewLine & "ลูกค้า : " & By_Dt.Rows(0).Item("CS_Name").ToString() & Environment.NewLine & "สินค้า : " & By_Dt.Rows(0).Item("GF_Product").ToString() & Environment.NewLine & "เงินต้น : " & CDbl(By_Dt.Rows(0).Item("GF_PriceS_Net")).ToString("#,##0.00") & Environment.NewLine & "การชำระ : " & By_Dt.Rows(0).Item("GF_Type_Cycle").ToString() & Environment.NewLine & "งวดที่ : " & MyCycle.ToString() & Environment.NewLine & "ยอดชำระ : " & T_PayCycle.ToString("#,##0.00") & Environment.NewLine & "ยอดหนี้คงเหลือ : " & T_GFS_PriceCycle.ToString("#,##0.00"))
 
         Call Line_Message_Post_ShopToken(MyMessage)
     End Sub
