@@ -508,7 +508,7 @@ Public Class Frm_Recive_Money_GU
 
         ' The context menu opens at the mouse position, and only for the status column, which is
         ' found by its header text.
-        If DataGridView1.Columns(e.ColumnIndex).HeaderText = "สถานะ" Then
+        If e.RowIndex >= 0 AndAlso DataGridView1.Columns(e.ColumnIndex).HeaderText = "สถานะ" Then
             Cycle = DataGridView1.Rows(e.RowIndex).Cells(2).Value
             Dim pos As System.Drawing.Point
             ' Obtain the pointer position
