@@ -215,8 +215,7 @@ Public Class Frm_Recive_Money_GU_List
 
                     ' This branch is reached for closed or unpaid instalments that already carry a
                     ' bill ID, because And binds tighter than Or in the condition above. Any other
-                    ' status with a bill ID leaves the menu items as the previous opening set
-                    ' them.
+                    ' status with a bill ID disables every action.
                     Btn_Open_Bill.Enabled = False 'เปิดบิล
                     Btn_Print_Preview.Enabled = False 'reprint พิมพ์บิล
 
@@ -231,6 +230,10 @@ Public Class Frm_Recive_Money_GU_List
                         Btn_Edit.Enabled = False
                     End If
 
+                Else
+                    Btn_Open_Bill.Enabled = False 'เปิดบิล
+                    Btn_Edit.Enabled = False 'แก้ใข
+                    Btn_Print_Preview.Enabled = False 'reprint พิมพ์บิล
                 End If
             Else
                 Btn_Open_Bill.Enabled = False 'เปิดบิล
