@@ -146,7 +146,7 @@ Public Class Frm_Recive_Money_List_EX
     End Sub
 
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As CancelEventArgs) Handles ContextMenuStrip1.Opening
-        If ListView1.SelectedItems.Count > 0 Then
+        If ListView1.SelectedItems.Count > 0 AndAlso ListView1.FocusedItem.SubItems.Count > 11 Then
             Dim i As Integer = ListView1.FocusedItem.Index
             Dim G As String = ListView1.Items(i).SubItems(10).Text
             Dim A As String = ListView1.Items(i).SubItems(11).Text
