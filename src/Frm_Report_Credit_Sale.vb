@@ -17,8 +17,8 @@ Public Class frm_Report_Credit_Sale
 
     Private Sub Btn_Report_sale_detail_Click(sender As Object, e As EventArgs) Handles Btn_Report_sale_detail.Click
         Cursor.Current = Cursors.WaitCursor
-        ' Detail rows are filtered on FT_Date, but the footer totals below use Receipet_Date, so
-        ' the two can cover different bills. The inner joins also drop any bill missing its
+        ' Detail rows are filtered on FT_Date, and the footer totals below use the same filter
+        ' and joins, so the two cover the same bills. The inner joins drop any bill missing its
         ' customer, product or car row.
         M_cn.Sql = String.Format("SELECT 
     -- วันที่ / เอกสาร
@@ -73,7 +73,7 @@ INNER JOIN tb_Customer TC ON TS.Cus_ID = TC.Cus_ID
 INNER JOIN tb_Product TP ON TSD.Prd_ID = TP.Prd_ID
 INNER JOIN tb_Car car ON TS.Car_Vin = car.Car_Vin
 where TS.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' 
-AND TS.FT_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' 
+AND TS.FT_Date >= '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND TS.FT_Date < '" & M_gn.GetdateStart(DateTimePicker2.Value.AddDays(1)) & "' 
 ORDER BY TSD.SA_ID")
 
         ' Each click builds a new report and data source, and the viewer keeps only the last one.
@@ -102,8 +102,11 @@ ORDER BY TSD.SA_ID")
     ISNULL(SUM(TS.SaleEx_Vat), 0)       AS Sum_SaleExVat,
     ISNULL(SUM(TS.S_Vat), 0)            AS Sum_Vat
 FROM tb_Sale TS
+INNER JOIN tb_Customer TC ON TS.Cus_ID = TC.Cus_ID
+INNER JOIN tb_Car car ON TS.Car_Vin = car.Car_Vin
 Where TS.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' 
-AND TS.Receipet_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "'")
+AND TS.FT_Date >= '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND TS.FT_Date < '" & M_gn.GetdateStart(DateTimePicker2.Value.AddDays(1)) & "'
+AND EXISTS (SELECT 1 FROM tb_Sale_Detail TSD INNER JOIN tb_Product TP ON TSD.Prd_ID = TP.Prd_ID WHERE TSD.SA_ID = TS.SA_ID)")
         If Dt.Rows.Count > 0 Then
             ' Discounts add line and bill discounts, for example 150 + 50 gives "200.00". The
             ' grand total adds the pre-VAT sale and the VAT, for example 1000 + 70 gives
@@ -111,11 +114,11 @@ AND TS.Receipet_Date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' 
             Dim Sum_Discount As Double = Dt.Rows(0)("Sum_Discount") + Dt.Rows(0)("Sum_Discount_Bill")
             Dim Grand_Total As Double = Dt.Rows(0)("Sum_SaleExVat") + Dt.Rows(0)("Sum_Vat")
             cookbookReport.txt_total_discout.Value = Sum_Discount.ToString("#,##0.00")
-            cookbookReport.txt_total_ex_vat.Value = CDbl(Dt(0)("Sum_SaleExVat")).ToString("#,##0.00")
-            cookbookReport.txt_total_s_vat.Value = CDbl(Dt(0)("Sum_Vat")).ToString("#,##0.00")
+            cookbookReport.txt_total_ex_vat.Value = CDbl(Dt.Rows(0)("Sum_SaleExVat")).ToString("#,##0.00")
+            cookbookReport.txt_total_s_vat.Value = CDbl(Dt.Rows(0)("Sum_Vat")).ToString("#,##0.00")
             cookbookReport.txt_grand_total.Value = Grand_Total.ToString("#,##0.00")
         End If
-        ' The header dates are the same GetdateStart values that the query uses.
+        ' The header dates are the GetdateStart values of the two pickers.
         cookbookReport.txt_Date1.Value = M_gn.GetdateStart(DateTimePicker1.Value)
         cookbookReport.txt_Date2.Value = M_gn.GetdateStart(DateTimePicker2.Value)
 
