@@ -34,9 +34,9 @@ Public Class Frm_Report_Receive_Sale
     Private Sub Btn_Open_Cus_Click(sender As Object, e As EventArgs) Handles Btn_Open_Cus.Click
         With frm_Select_Cus
             .Lbl_Open.Text = "Report_Receive_Sale"
-            .ShowDialog()
-            .txt_Search.Focus()
+            .ActiveControl = .txt_Search
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
     End Sub
 
