@@ -432,6 +432,9 @@ Public Class Frm_Sale_List
         M_cd.msg_ok("ดำเนินการลบสำเร็จ", "สำเร็จ")
     End Sub
     Private Sub Export_To_Excel()
+        Dim excel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             With DataGridView1
                 SaveFileDialog1.Title = "Save Excel File"
@@ -440,10 +443,10 @@ Public Class Frm_Sale_List
                     Exit Sub
                 End If
                 Cursor.Current = Cursors.WaitCursor
-                Dim excel As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application()
+                excel = New Microsoft.Office.Interop.Excel.Application()
                 excel.Workbooks.Add(System.Reflection.Missing.Value)
-                Dim workbook As Microsoft.Office.Interop.Excel.Workbook = excel.ActiveWorkbook
-                Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = workbook.ActiveSheet
+                workbook = excel.ActiveWorkbook
+                worksheet = workbook.ActiveSheet
                 ' Row 1 holds every grid header, including the button column's "...".
                 Dim rowcount As Integer = 1
                 Dim colcount As Integer = 1
@@ -486,6 +489,18 @@ Public Class Frm_Sale_List
                 M_cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End With
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If excel IsNot Nothing Then
+                Try
+                    If workbook IsNot Nothing Then workbook.Close(False)
+                    excel.Quit()
+                Catch
+                End Try
+                If worksheet IsNot Nothing Then releaseObject(worksheet)
+                If workbook IsNot Nothing Then releaseObject(workbook)
+                releaseObject(excel)
+            End If
+            M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     Private Sub releaseObject(obj As Object)
