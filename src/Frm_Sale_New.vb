@@ -108,9 +108,10 @@ Public Class Frm_Sale_New
     Private Sub Open_Cus()
         With frm_Select_Cus
             .Lbl_Open.Text = "Frm_Sale_New"
-            .ShowDialog()
+            .ActiveControl = .txt_Search
             .txt_Search.Focus()
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
     End Sub
 
@@ -243,9 +244,12 @@ Public Class Frm_Sale_New
     Private Sub Btn_Open_FileLocation_Click(sender As Object, e As EventArgs) Handles Btn_Open_FileLocation.Click
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Try
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldImage As Image = PictureBox1.Image
+                PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error("ไม่สามารถเปิดไฟล์รูปภาพได้ ! " & ex.Message, "ผิดพลาด")
             End Try
         End If
 
@@ -546,6 +550,10 @@ Public Class Frm_Sale_New
                 Dim ms As New MemoryStream()
                 newImage.Save(ms, Imaging.ImageFormat.Bmp)
                 Dim bytes As Byte() = ms.ToArray
+                graphNewImage.Dispose()
+                newImage.Dispose()
+                resizeImage.Dispose()
+                ms.Dispose()
 
                 M_cd.cmd.Parameters.AddWithValue("Prd_image", bytes)
             End If
