@@ -358,6 +358,7 @@ Partial Public Class frm_Save_Money
                             For nRow = 0 To DataGridView1.Rows.Count - 1
                                 DataGridView1.Rows(nRow).Cells(2).Value = nRow + 1
                             Next
+                            Calcultor_Total()
                         Else
                             nC = (nC + 1) Mod .Columns.Count
                             oC = .CurrentRow.Cells(nC)
@@ -579,6 +580,8 @@ Partial Public Class frm_Save_Money
         ' The input boxes go back to their placeholders and defaults (quantity 1.00, price
         ' 0.00) so the next item starts clean.
         Txt_Group.Clear()
+        Txt_Group.Text = "กลุ่มประเภท"
+        Txt_Group.ForeColor = Color.Gray
         Txt_Detail.Clear()
         Txt_Detail.Text = "รายการ"
         Txt_Detail.ForeColor = Color.Gray
