@@ -100,7 +100,7 @@ Public Class frm_Select_Detail
                 Next
             End With
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
