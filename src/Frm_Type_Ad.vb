@@ -330,6 +330,7 @@ Public Class Frm_Type_Ad
             Dim detail As String = ""
             Dim report As New Print_Preview_Type
             Dim Count As Integer = Me.DataGridView1.Rows.Count - 1
+            T1 = Nothing : T2 = Nothing : T3 = Nothing
             For I As Integer = 0 To Count
                 If I = 0 Then
                     T1 = "          " & Me.DataGridView1.Rows(I).Cells(2).Value
