@@ -148,7 +148,7 @@ Public Class Frm_Type_List
 
             Dim Line As Integer = ListView1.FocusedItem.Index
             Dim Bill_ID As String = ListView1.Items.Item(Line).SubItems(1).Text
-            Dim Bill_Name As String = ListView1.Items.Item(Line).SubItems(2).Text
+            Dim Bill_Name As String = ListView1.Items.Item(Line).SubItems(3).Text
 
             ' A type referenced by any contract in TB_Guarantee_Ful cannot be deleted.
             M_cd.Sql = "select count (*) from TB_Guarantee_Ful where GF_TypeID='" & Bill_ID.Replace("'", "''") & "'"
@@ -161,14 +161,15 @@ Public Class Frm_Type_List
                     Exit Sub
                 End If
                 Try
-                    ' Sub-rows are removed before the parent. Any failure here is ignored, so the
-                    ' parent delete is still attempted.
+                    ' Sub-rows are removed before the parent. If this fails, an error is shown and
+                    ' the parent is kept.
                     M_cd.Sql = "delete from TB_Type_Sub where TY_ID = '" & Bill_ID.Replace("'", "''") & "'"
-                    If M_cd.cmd_excuteNonquery() = 0 Then
-
+                    If M_cd.cmd_excuteNonquery() < 0 Then
+                        Exit Sub
                     End If
                 Catch ex As Exception
-
+                    M_cd.msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
+                    Exit Sub
                 End Try
                 M_cd.Sql = "delete from TB_Type where TY_ID = '" & Bill_ID.Replace("'", "''") & "'"
                 ' If zero rows are deleted, an error is shown and the list is not refreshed.
