@@ -77,7 +77,7 @@ Public Class Gmail_Message_Post
             ' This column supplies the SMTP password paired with Shop_Email.
             Dim Titel_Bill As String = rp_dt.Rows(0)("Titel_Bill").ToString
 
-            Dim message As New System.Net.Mail.MailMessage
+            Using message As New System.Net.Mail.MailMessage
             message.From = New System.Net.Mail.MailAddress(Shop_Email)
 
             message.To.Add(email_register)
@@ -93,20 +93,26 @@ Public Class Gmail_Message_Post
                 i = i + 1
             Next
             message.Body = "เรียนลูกค้า ร้าน " & Shop_Name & vbCrLf & Txt_Heand_Messege_Post.Text & vbCrLf & vbCrLf & otp_text & vbCrLf
-            Dim SmtpDataPost As New System.Net.Mail.SmtpClient("Smtp.gmail.com")
+            Using SmtpDataPost As New System.Net.Mail.SmtpClient("Smtp.gmail.com")
             ' Port 587 with EnableSsl makes SmtpClient upgrade the plain connection with STARTTLS.
             SmtpDataPost.Port = 587
             SmtpDataPost.EnableSsl = True
             SmtpDataPost.Credentials = New System.Net.NetworkCredential(Shop_Email, Titel_Bill)
 
             SmtpDataPost.Send(message)
+            End Using
 
             Cursor.Current = Cursors.Default
             MsgBox("กระบวนการส่งเมลล์ สำเร็จ " & vbCrLf & otp_text, MsgBoxStyle.Information, "ระบบได้ส่งข้อความทางเมลล์ สำเร็จ OK")
+            End Using
 
-            ' The count is saved only after Send succeeds. If this update throws, the Catch still
-            ' shows the mail error and opens the security page, even though the mail went out.
-            Update_Count_Port()
+            ' The count is saved only after Send succeeds. If this update throws, its own error
+            ' is shown and the form still closes, since the mail went out.
+            Try
+                Update_Count_Port()
+            Catch ex2 As Exception
+                M_cd.msg_error(ex2.Message, "ผิดพลาด")
+            End Try
             Me.Close()
         Catch ex As Exception
             Cursor.Current = Cursors.Default
