@@ -151,11 +151,13 @@ Public Class Jumnum_Line_Post
                 ia += 1
             Next
             EMessage.Body = "เรียนลูกค้า ร้าน " & Shop_Name_post & vbNewLine & "แจ้งเตือนรอบการชำระประจำงวด" & vbNewLine & vbNewLine & detail & vbNewLine
-            Dim smtpSever As New SmtpClient("Smtp.gmail.com")
-            smtpSever.Port = 587
-            smtpSever.EnableSsl = True
-            smtpSever.Credentials = New System.Net.NetworkCredential(sendGmail, Password_sendGmail)
-            smtpSever.Send(EMessage)
+            Using smtpSever As New SmtpClient("Smtp.gmail.com")
+                smtpSever.Port = 587
+                smtpSever.EnableSsl = True
+                smtpSever.Credentials = New System.Net.NetworkCredential(sendGmail, Password_sendGmail)
+                smtpSever.Send(EMessage)
+            End Using
+            EMessage.Dispose()
             Cursor.Current = Cursors.Default
             MsgBox("กระบวนการส่งเมลล์ สำเร็จ " & vbNewLine & detail, vbInformation, "ระบบได้ส่งข้อความทางเมลล์ สำเร็จ OK")
 
@@ -200,7 +202,7 @@ Public Class Jumnum_Line_Post
             message = ""
             message = LTrim(RTrim(Txt_shop_name.Text & vbNewLine & Txt_Messeg_Ad.Text))
             Lbl_num.Text = Len(message)
-            Dim msg = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS=" + message))
+            Dim msg = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS={0}", message))
             If IsNumeric(msg) Then
                 Lbl_credit.Text = msg
             Else
@@ -235,7 +237,7 @@ Public Class Jumnum_Line_Post
                 M_cd.msg_confirm("จำนวนอักษรไม่ควรเกิน 150 !", "แจ้งเตือน")
                 Exit Sub
             End If
-            Dim msg = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS=" + message))
+            Dim msg = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS={0}", message))
             If Not IsNumeric(msg) Then
                 M_cd.msg_confirm(msg, "แจ้งเตือน")
                 Exit Sub
@@ -324,7 +326,7 @@ Public Class Jumnum_Line_Post
             Txt_Qty_Post_Line.Text = dt.Rows(0)("Qty_Line_Post").ToString
             Txt_Qty_Post_sms.Text = dt.Rows(0)("Qty_sms_post").ToString
         Catch ex As Exception
-
+            M_cd.msg_confirm("โหลดจำนวนครั้งที่ส่งไม่สำเร็จ ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
