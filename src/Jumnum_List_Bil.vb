@@ -84,10 +84,18 @@ Public Class Jumnum_List_Bil
         InitPagingControls()
     End Sub
 
+    ''' <summary>
+    ''' True on first show and before each child dialog opens, so the list reloads only then.
+    ''' </summary>
+    Private reloadOnActivate As Boolean = True
+
     Private Sub Jumnum_List_Bil_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        ' This runs every time the form regains focus, including after a child dialog closes. It
-        ' keeps the current page so edits show up without jumping back to page 1.
-        Searcth_Listview(False)
+        ' This runs on first show and after a child dialog of this screen closes. It keeps the
+        ' current page so edits show up without jumping back to page 1.
+        If reloadOnActivate Then
+            reloadOnActivate = False
+            Searcth_Listview(False)
+        End If
     End Sub
 
     Private Sub BtnSearch_ArrowButtonClick(sender As Object, e As EventArgs) Handles BtnSearch.ArrowButtonClick
@@ -208,7 +216,7 @@ Public Class Jumnum_List_Bil
         End If
     End Sub
     Private Sub Txt_Status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Status.SelectedIndexChanged
-        If Combo_Status.Focus Then
+        If Combo_Status.Focused Then
             Searcth_Listview()
         End If
     End Sub
@@ -899,7 +907,7 @@ SELECT
                     ' ignores it.
                     Amount_Day = If(.Rows(e.RowIndex).Cells(13).Value Is Nothing OrElse IsDBNull(.Rows(e.RowIndex).Cells(13).Value), 0, Convert.ToInt32(.Rows(e.RowIndex).Cells(13).Value))
                     Alert_Day = If(.Rows(e.RowIndex).Cells(14).Value Is Nothing OrElse IsDBNull(.Rows(e.RowIndex).Cells(14).Value), 0, Convert.ToInt32(.Rows(e.RowIndex).Cells(14).Value))
-                    Bil_type_pay = If(.Rows(e.RowIndex).Cells(19).Value Is Nothing OrElse IsDBNull(.Rows(e.RowIndex).Cells(19).Value), String.Empty, .Rows(e.RowIndex).Cells(19).Value.ToString())
+                    Bil_type_pay = If(.Rows(e.RowIndex).Cells(22).Value Is Nothing OrElse IsDBNull(.Rows(e.RowIndex).Cells(22).Value), String.Empty, .Rows(e.RowIndex).Cells(22).Value.ToString())
                     If e.Button = MouseButtons.Left Then
 
                         If .Columns(e.ColumnIndex).HeaderText = "..." Then
@@ -965,6 +973,7 @@ SELECT
     Private Sub Select_List_OK()
         ' Uses the bill from the last row clicked and the current shop.
         Select_List_OK(Bil_ID, Frm_main.StatusLbl_Shop_ID.Text)
+        reloadOnActivate = True
         Ad_New_Jumnum.ShowDialog()
     End Sub
 
@@ -1042,7 +1051,7 @@ SELECT
 
 
             ' Lapsed bills open with the add-level and exit buttons disabled.
-            If Combo_Status.Text = "หลุดสัญญา" Then
+            If Permiss_dt.Rows(0).Item("Status").ToString = "หลุดสัญญา" Then
                 'ปรับปรุง หลุดนัดหมายชำระ
                 .Btn_Ad_Level.Enabled = False
                 .Btn_Out_Off_Bill_Exit.Enabled = False
@@ -1108,6 +1117,7 @@ SELECT
             .Txt_Qty_Post_Line.Text = Data_dt.Rows(0).Item("Qty_Line_Post").ToString
             .Txt_Qty_Post_Email.Text = Data_dt.Rows(0).Item("Qty_Gmail_Post").ToString
             .Txt_Qty_Post_sms.Text = Data_dt.Rows(0).Item("Qty_sms_post").ToString
+            reloadOnActivate = True
             .ShowDialog()
         End With
     End Sub
@@ -1125,6 +1135,7 @@ SELECT
             .txt_level_id.Text = dt.Rows(0).Item("Level_ID").ToString()
             .txt_cus_name.Text = dt.Rows(0).Item("Cus_Name_Last").ToString()
             .Txt_Remark_pay.Text = dt.Rows(0).Item("Remark_pay").ToString()
+            reloadOnActivate = True
             .ShowDialog()
         End With
     End Sub
@@ -1158,6 +1169,7 @@ SELECT
             ' The principal can be typed only for a new bill. Select_List_OK locks it for existing
             ' ones.
             .Txt_Prd_Price.Enabled = True
+            reloadOnActivate = True
             .ShowDialog()
         End With
     End Sub
