@@ -53,7 +53,7 @@ Private Function ClaimReplacementHistoryReady() As String
         "AND CHARINDEX(N'AW_UNUSED_REPLACEMENT',OBJECT_DEFINITION(OBJECT_ID('dbo.sp_AW_Claim_Assert_Replacement')))>0",
         "AND OBJECT_ID('dbo.sp_AW_Unused_Action','P') IS NOT NULL AND OBJECT_ID('dbo.sp_AW_Unused_Authorize','P') IS NOT NULL",
         "AND EXISTS(SELECT 1 FROM sys.indexes i WHERE i.object_id=OBJECT_ID('dbo.TB_AW_Claim_Serial') AND i.name='UX_AW_Claim_ReplacementLifecycle' AND i.is_unique=1 AND i.is_disabled=0 AND i.has_filter=1",
-        "AND REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(i.filter_definition,N' ',N''),N'[',N''),N']',N''),N'(',N''),N')',N'')=N'New_SerialISNOTNULLANDClaim_Kind=''CUSTOMER''",
+        "AND REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(i.filter_definition,N' ',N''),N'[',N''),N']',N''),N'(',N''),N')',N'')=N'New_SerialISNOTNULLANDClaim_Kind=''CUSTOMER'''",
         "AND (SELECT COUNT(*) FROM sys.index_columns k WHERE k.object_id=i.object_id AND k.index_id=i.index_id AND k.key_ordinal>0)=2",
         "AND EXISTS(SELECT 1 FROM sys.index_columns k JOIN sys.columns c ON c.object_id=k.object_id AND c.column_id=k.column_id WHERE k.object_id=i.object_id AND k.index_id=i.index_id AND k.key_ordinal=1 AND c.name='New_Serial')",
         "AND EXISTS(SELECT 1 FROM sys.index_columns k JOIN sys.columns c ON c.object_id=k.object_id AND c.column_id=k.column_id WHERE k.object_id=i.object_id AND k.index_id=i.index_id AND k.key_ordinal=2 AND c.name='New_Warranty_ID'))"})
