@@ -44,7 +44,7 @@ Module M_Shop_Cycle
     Friend Function CycleNumberMax(kind As String, shop As String) As DataTable
         Using db As New SqlConnection(ClaimConnectionText)
             db.Open()
-            ApplyShopCycleScope(db, SessionCycleActor, False)
+            ApplyShopCycleScope(db, ResolveCycleActor(db), False)
             Using cmd As New SqlCommand("dbo.sp_SC_Number_Max", db)
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.Parameters.Add("@kind", SqlDbType.VarChar, 16).Value = kind
