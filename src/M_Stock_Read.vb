@@ -132,6 +132,7 @@ CREATE TABLE #reserved(Shop_ID NVARCHAR(50) COLLATE DATABASE_DEFAULT,P_ID NVARCH
 
     Friend Function ReadStockProjection(connectionText As String, actor As String, shop As String, category As String, search As String, stockType As String, limited As Boolean, maximum As Integer, saleSelection As Boolean, page As Integer, size As Integer, Optional productsXml As String = "<products />", Optional onlyActive As Boolean = False) As DataSet
         Dim timer = Stopwatch.StartNew()
+        Dim outcome As String = "FAILED"
         Try
             Using connection As New SqlConnection(connectionText)
                 connection.Open()
@@ -166,12 +167,13 @@ CREATE TABLE #reserved(Shop_ID NVARCHAR(50) COLLATE DATABASE_DEFAULT,P_ID NVARCH
                             adapter.Fill(data)
                         End Using
                         transaction.Commit()
+                        outcome = "OK"
                         Return data
                     End Using
                 End Using
             End Using
         Finally
-            LogPerformance("stock.read", timer.ElapsedMilliseconds, "OK")
+            LogPerformance("stock.read", timer.ElapsedMilliseconds, outcome)
         End Try
     End Function
 
@@ -179,7 +181,8 @@ CREATE TABLE #reserved(Shop_ID NVARCHAR(50) COLLATE DATABASE_DEFAULT,P_ID NVARCH
         Dim xml As XElement = New XElement(XName.Get("products"), From id In products.Distinct(StringComparer.OrdinalIgnoreCase) Select New XElement(XName.Get("p"), New XAttribute(XName.Get("id"), id)))
         ' Table 2 holds the rows. Page 1 with size 0 returns every matching shop row for these
         ' products, with duplicates removed ignoring case.
-        Return ReadStockProjection(connectionText, actor, shop, "", "", "", False, 0, False, 1, 0, xml.ToString(), False).Tables(2)
+        ' An empty id list is sent in a form that keeps the product filter, so no rows match.
+        Return ReadStockProjection(connectionText, actor, shop, "", "", "", False, 0, False, 1, 0, If(xml.HasElements, xml.ToString(), "<products></products>"), False).Tables(2)
     End Function
 
     Friend Function SaleStockCacheSql() As String
