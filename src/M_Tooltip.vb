@@ -59,6 +59,8 @@ Module M_Tooltip
 
         AddHandler tooltipPanel.MouseEnter, AddressOf TooltipPanel_MouseEnter
         AddHandler tooltipPanel.MouseLeave, AddressOf TooltipPanel_MouseLeave
+        AddHandler tooltipLabel.MouseLeave, AddressOf TooltipPanel_MouseLeave
+        AddHandler tooltipLink.MouseLeave, AddressOf TooltipPanel_MouseLeave
     End Sub
 
     Sub ShowTooltip(targetControl As Control, message As String, Optional link As String = Nothing, Optional txtName As String = Nothing)
@@ -69,11 +71,13 @@ Module M_Tooltip
 
         If String.IsNullOrEmpty(link) OrElse String.IsNullOrEmpty(txtName) Then
             tooltipLink.Visible = False
+            tooltipPanel.Width = Math.Max(280, tooltipLabel.Right + 10)
         Else
             tooltipLink.Visible = True
             tooltipLink.Text = txtName
             tooltipLink.Tag = link
             tooltipLink.Left = tooltipLabel.Right + 5
+            tooltipPanel.Width = Math.Max(280, tooltipLink.Right + 10)
         End If
 
         Dim screenPos = Cursor.Position
@@ -90,6 +94,8 @@ Module M_Tooltip
         tooltipPanel.BringToFront()
         tooltipPanel.Visible = True
 
+        toolTipTimer.Stop()
+        fadeOutTimer.Stop()
         fadeInTimer.Start()
     End Sub
 
@@ -126,11 +132,13 @@ Module M_Tooltip
     Private Sub TooltipPanel_MouseEnter(sender As Object, e As EventArgs)
         ' Hovering freezes the tooltip at its current opacity. Leaving restarts the full 2000 ms
         ' wait.
+        fadeInTimer.Stop()
         toolTipTimer.Stop()
         fadeOutTimer.Stop()
     End Sub
 
     Private Sub TooltipPanel_MouseLeave(sender As Object, e As EventArgs)
+        If tooltipPanel.ClientRectangle.Contains(tooltipPanel.PointToClient(Cursor.Position)) Then Exit Sub
         toolTipTimer.Start()
     End Sub
 
