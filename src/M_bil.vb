@@ -235,7 +235,7 @@ Module M_bil
             'ระยะเวลาดำเนินการ
             .DateTime_Within_date.Value = CDate(dtH.Rows(0)("Pu_Within_date").ToString)
             .Combo_Txt_Department_Lands.Text = dtH.Rows(0)("Pu_Department_Lands").ToString
-            .DateTime_Department_date.Value = CDate(dtH.Rows(0)("Pu_Within_date").ToString)
+            .DateTime_Department_date.Value = CDate(dtH.Rows(0)("Pu_Department_Date").ToString)
 
             'เบี้ยปรับผิดนัด
             .Txt_Pay_Damager.Text = CDbl(dtH.Rows(0)("Pu_Pay_Damager")).ToString("#,##0.00")
@@ -304,6 +304,7 @@ Module M_bil
                 ' There is one grid row per query row, numbered from 1 in column 2 and ticked
                 ' in column 3.
                 For i = 0 To dtH.Rows.Count - 1
+                    If dtH.Rows.Count = 1 AndAlso IsDBNull(dtH.Rows(i)("Extra_Free")) AndAlso IsDBNull(dtH.Rows(i)("Extra_Price")) Then Exit For
                     .Rows.Add()
                     .Rows(i).Height = 25
                     .Rows(i).Cells(2).Value = i + 1
@@ -710,11 +711,12 @@ Module M_bil
             ' whatever that bill's date is. Reprinting an earlier slip therefore shows the
             ' year total as it stands now, not as of that slip.
             Dim dt_sumY As DataTable = cmd_excuteTeDataTable()
-            rp.Lbl_Sum.Value = "เงินสะสม ปี " & dt_sumY.Rows(0)("sr_yearTH").ToString
             If dt_sumY.Rows.Count > 0 Then
+                rp.Lbl_Sum.Value = "เงินสะสม ปี " & dt_sumY.Rows(0)("sr_yearTH").ToString
                 rp.T3_1.Value = "เงินได้สะสม "
                 rp.T3_2.Value = CDbl(dt_sumY.Rows(0)("M_income")).ToString("#,##0.00")
             Else
+                rp.Lbl_Sum.Value = "เงินสะสม ปี " & year
                 rp.T3_1.Value = "เงินได้สะสม "
                 rp.T3_2.Value = "0.00"
             End If
@@ -751,12 +753,14 @@ Module M_bil
             ' These are the totals of this one bill. M_balance is the net pay, and it is also
             ' the amount written out in words below.
             Dim dt_T As DataTable = cmd_excuteTeDataTable()
+            If dt_T.Rows.Count > 0 Then
             rp.txt_Total_income.Value = CDbl(dt_T.Rows(0)("M_income")).ToString("#,##0.00")
             rp.txt_Total_pay.Value = CDbl(dt_T.Rows(0)("M_paid")).ToString("#,##0.00")
             rp.txt_Total_Next.Value = CDbl(dt_T.Rows(0)("M_balance")).ToString("#,##0.00")
 
             Dim thaiMoney As New MoneyExt
             rp.Txt_total_Next_TH.Value = "( " & thaiMoney.NumberToThaiWord(dt_T.Rows(0)("M_balance")) & " )"
+            End If
 
 
 
@@ -1155,6 +1159,7 @@ LEFT JOIN Loan_Payment
             CTE_Main AS (
                 SELECT
                     FORMAT(C.Follo_Date, 'dd MMM yy', 'TH') AS Follo_DateTH,
+                    C.Follo_Date AS Follo_Sort_Date,
                     H.IR_user_id,
                     H.FirstName, 
                     H.LastName,
@@ -1199,6 +1204,7 @@ LEFT JOIN Loan_Payment
             CTE_Summary AS (
                 SELECT
                     'รวมติดตาม' AS Follo_DateTH,
+                    NULL AS Follo_Sort_Date,
                     H.IR_user_id,
                     '' AS FirstName,
                     'รวมติดตาม' AS LastName,
@@ -1245,6 +1251,7 @@ LEFT JOIN Loan_Payment
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Main
@@ -1261,6 +1268,7 @@ LEFT JOIN Loan_Payment
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Summary
@@ -1269,7 +1277,7 @@ LEFT JOIN Loan_Payment
                 Is_Total_Row,
                 IR_user_id,
                 rows_order,
-                Follo_DateTH;"
+                Follo_Sort_Date;"
 
             ' The per-user summary row divides the summed count by target × number of distinct
             ' follow-up days. Example: 12 follow-ups over 4 days with a target of 5 gives 12 /
