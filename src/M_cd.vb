@@ -2,9 +2,9 @@ Imports System.Data.SqlClient
 Imports System.IO
 
 Module M_cd
-    Friend Declare Ansi Function GetKeyboardLayoutName Lib "user32" Alias "GetKeyboardLayoutNameA" (ByVal pwszKLID As String) As Long
+    Friend Declare Ansi Function GetKeyboardLayoutName Lib "user32" Alias "GetKeyboardLayoutNameA" (ByVal pwszKLID As String) As Integer
     Const KLF_ACTIVATE = &H1
-    Friend Declare Ansi Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal Flags As Long) As Long
+    Friend Declare Ansi Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal Flags As Integer) As Integer
     Friend Const STR_LANG_ENGLISH As String = "00000409"
     Friend Const STR_LANG_THAI As String = "0000041E"
     Public Enum EnumLangue
