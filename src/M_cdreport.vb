@@ -22,10 +22,15 @@ Module M_cdreport
             Dim da As SqlClient.SqlDataAdapter
             Dim Rs_Report As New DataTable
             Cn_Ads.ConnectionString = Cn_Report
-            Cn_Ads.Open()
-            da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
-            da.Fill(Rs_Report)
-            Cn_Ads.Close()
+            Try
+                Cn_Ads.Open()
+                da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
+                da.Fill(Rs_Report)
+            Finally
+                If da IsNot Nothing Then da.Dispose()
+                Cn_Ads.Close()
+                Cn_Ads.Dispose()
+            End Try
             Cn_Ads = Nothing
             Return Rs_Report
         Else
@@ -33,10 +38,15 @@ Module M_cdreport
             Dim da As SqlClient.SqlDataAdapter
             Dim Rs_Report As New DataTable
             Cn_Ads.ConnectionString = Cn_Report2
-            Cn_Ads.Open()
-            da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
-            da.Fill(Rs_Report)
-            Cn_Ads.Close()
+            Try
+                Cn_Ads.Open()
+                da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
+                da.Fill(Rs_Report)
+            Finally
+                If da IsNot Nothing Then da.Dispose()
+                Cn_Ads.Close()
+                Cn_Ads.Dispose()
+            End Try
             Cn_Ads = Nothing
             Return Rs_Report
         End If
