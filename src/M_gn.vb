@@ -23,6 +23,7 @@ Module M_gn
     Friend RequestUrl As String = "https://registration.example/reg/api.php"
     Friend pjname As String = "Cyvivel_Control"
     Private Timers As New Dictionary(Of String, Timer)
+    Private TimerActions As New Dictionary(Of String, Action)
 
     Public Function de(ByVal cmb As String) As String
         To_day = GetdateStart(Today)
@@ -753,7 +754,7 @@ NextIteration:
     Public Function CropImage(originalImage As Image, ByVal Pic_circle As String) As Image
         Dim roundedImage As New Bitmap(originalImage.Width, originalImage.Height)
         Using g As Graphics = Graphics.FromImage(roundedImage)
-            Dim shapePath As New GraphicsPath()
+            Using shapePath As New GraphicsPath()
             If Pic_circle = "1" Then
                 ' Create a circular path
                 shapePath.AddEllipse(0, 0, roundedImage.Width, roundedImage.Height)
@@ -768,11 +769,13 @@ NextIteration:
             End If
 
             ' Set the clip region to the path
-            Dim clipRegion As New Region(shapePath)
+            Using clipRegion As New Region(shapePath)
 
             ' Draw the original image onto the new image with the clip region set
             g.Clip = clipRegion
             g.DrawImage(originalImage, Point.Empty)
+            End Using
+            End Using
         End Using
         Return roundedImage
     End Function
@@ -783,12 +786,14 @@ NextIteration:
             Dim newTimer As New Timer()
             AddHandler newTimer.Tick, Sub()
                                           newTimer.Stop()
-                                          action.Invoke()
+                                          TimerActions(formName).Invoke()
                                       End Sub
 
             ' Add the new timer to the dictionary
             Timers.Add(formName, newTimer)
         End If
+
+        TimerActions(formName) = action
 
         ' Retrieve the timer again (either existing or newly created)
         Dim delayedActionTimer As Timer = Timers(formName)
@@ -1036,7 +1041,7 @@ NextIteration:
     End Function
 
     Public Function PromptPassword(ByVal title As String) As String
-        Dim promptForm As New Form()
+        Using promptForm As New Form()
         Dim promptLabel As New Label() With {.Text = "กรุณาใส่รหัสผ่าน:", .AutoSize = True, .Top = 10, .Left = 10}
         Dim passwordBox As New TextBox() With {.Top = 30, .Left = 10, .Width = 200, .UseSystemPasswordChar = True}
         Dim okButton As New Button() With {.Text = "OK", .Top = 60, .Left = 10, .DialogResult = DialogResult.OK}
@@ -1057,6 +1062,7 @@ NextIteration:
         Else
             Return Nothing
         End If
+        End Using
     End Function
 
     Public Class MoneyExt
