@@ -101,7 +101,7 @@ Module M_grid_chart
                         Dim x As Integer = icolorObjetivo - 20
                         If x < r.X + 4 Then x = r.X + 4
                         r5 = New Rectangle(x, r.Y + 2, icolorObjetivo - x, r.Height - 4)
-                        backBrush3 = New LinearGradientBrush(r5, Color.FromArgb(0, aColores(1)), aColores(1), LinearGradientMode.Horizontal)
+                        If r5.Width > 0 Then backBrush3 = New LinearGradientBrush(r5, Color.FromArgb(0, aColores(1)), aColores(1), LinearGradientMode.Horizontal)
                     End If
                     r6 = New Rectangle(r.X + 3, r.Y + 3, r.Width - 6, r.Height - 6)
                 Else
