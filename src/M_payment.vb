@@ -79,6 +79,7 @@ Module M_payment
             ppv.ClientSize = New Size(900, 900)
             ppv.PrintPreviewControl.Zoom = 1
             ppv.ShowDialog()
+            ppv.Dispose()
         End Sub
 
 
@@ -142,7 +143,9 @@ Module M_payment
             If My.Settings.Shop_image() <> vbNullString Then
 
                 Dim pic_img() As Byte = Convert.FromBase64String(My.Settings.Shop_image()) ' แปลงเป็น byte array
-                e.Graphics.DrawImage(Image.FromStream(New IO.MemoryStream(pic_img)), 30, 15, 90, 90) ' แปลง Byte array เป็น bit Stream
+                Using ms As New IO.MemoryStream(pic_img), img As Image = Image.FromStream(ms)
+                    e.Graphics.DrawImage(img, 30, 15, 90, 90) ' แปลง Byte array เป็น bit Stream
+                End Using
 
                 e.Graphics.DrawString(dt.Rows(0)("Shop_Name").ToString, fnt_tub_bold, Brushes.Black, tabx(3), 20)
                 e.Graphics.DrawString(dt.Rows(0)("Shop_Address").ToString, fnt_Normal, Brushes.Black, tabx(3), 40)
@@ -309,35 +312,39 @@ Module M_payment
 
             ln_Y_pay = ln_Y_pay + 40
             e.Graphics.DrawString("**หมายเหตุ : ลูกค้าจะได้รับใบเสร็จรับเงินก็ต่อเมื่อได้ชำระยอดเงินครบตามจำนวนแล้วเท่านั้น**", fnt_tub_bold, Brushes.Black, tabx(1), ln_Y_pay)
+            fnt_14_bold.Dispose()
+            fnt_tub_bold.Dispose()
+            fnt_Normal.Dispose()
+            fnt_mini.Dispose()
 
         End Sub
         Public Sub FormatString_12_Bold(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-            Dim fnt_14_bold As New Font("Tahoma", 12, FontStyle.Bold)
-            Dim f As StringFormat = New StringFormat
-            f.Alignment = align
-            g.DrawString(printString, fnt_14_bold, Brushes.Black, xPos, yPos, f)
+            Using fnt_14_bold As New Font("Tahoma", 12, FontStyle.Bold), f As StringFormat = New StringFormat
+                f.Alignment = align
+                g.DrawString(printString, fnt_14_bold, Brushes.Black, xPos, yPos, f)
+            End Using
         End Sub
         ''' <summary>
         ''' With StringAlignment.Far, xPos is the right edge of the text. With Near, it is the left
         ''' edge.
         ''' </summary>
         Public Sub FormatString_fnt_Normal(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-            Dim fnt_Normal As New Font("Tahoma", 10.5, FontStyle.Regular)
-            Dim f As StringFormat = New StringFormat
-            f.Alignment = align
-            g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            Using fnt_Normal As New Font("Tahoma", 10.5, FontStyle.Regular), f As StringFormat = New StringFormat
+                f.Alignment = align
+                g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            End Using
         End Sub
         Public Sub FormatString_fnt_mini(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-            Dim fnt_Normal As New Font("Tahoma", 9, FontStyle.Regular)
-            Dim f As StringFormat = New StringFormat
-            f.Alignment = align
-            g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            Using fnt_Normal As New Font("Tahoma", 9, FontStyle.Regular), f As StringFormat = New StringFormat
+                f.Alignment = align
+                g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            End Using
         End Sub
         Public Sub FormatString_fnt_Normal_bold(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
-            Dim fnt_Normal As New Font("Tahoma", 10.5, FontStyle.Bold)
-            Dim f As StringFormat = New StringFormat
-            f.Alignment = align
-            g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            Using fnt_Normal As New Font("Tahoma", 10.5, FontStyle.Bold), f As StringFormat = New StringFormat
+                f.Alignment = align
+                g.DrawString(printString, fnt_Normal, Brushes.Black, xPos, yPos, f)
+            End Using
         End Sub
     End Class
 
