@@ -44,6 +44,10 @@ Module M_permiss
                 Manage = rowUser("Manage").ToString()
             End If
 
+            If dt_User.Rows.Count = 0 Then
+                Permissions.Clear()
+                Exit Sub
+            End If
             Dim userId = dt_User.Rows(0)("user_id").ToString()
             ' โหลดสิทธิ์การใช้งาน
             Sql = String.Format("select 
