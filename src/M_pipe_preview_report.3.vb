@@ -671,9 +671,10 @@ SELECT
 
 FROM ReportData
                 ORDER BY
-    row_type,
+    CASE WHEN row_type = 3 THEN 1 ELSE 0 END,
     sort_year DESC,
     sort_month DESC,
+    row_type,
     sort_date DESC,
     sort_id DESC;
             ", whereProductionDate)
