@@ -519,7 +519,7 @@ Module M_pipe_production_process
     End Function
 
     Private Sub ResetCustomerOrderProductionItemStatus(customerOrderID As Integer, activeConnection As SqlConnection, transaction As SqlTransaction)
-        ' The item filter and link predicate here must match the ones in
+        ' The item filter and link predicate here must cover every item counted in
         ' UpdateCustomerOrderHeaderStatusFromItems, because the header rollup assumes every item
         ' it counts was reset by this statement. An output links to an item by source_item_id.
         ' When source_item_id is empty or 0, it links by the same pipe_id plus the order ID on
@@ -528,6 +528,7 @@ Module M_pipe_production_process
             UPDATE tbl_pipe_customer_order_item
             SET item_status = @item_status
             WHERE customer_order_id = @customer_order_id
+              AND ISNULL(item_status, N'') <> @cancelled_item
               AND (
                     ISNULL(production_required, 0) > 0
                     OR EXISTS (
@@ -546,11 +547,11 @@ Module M_pipe_production_process
                                     )
                                 )
                               )
-                          AND ISNULL(hdr.production_status, N'') <> @production_cancelled_status
                     )
                   )
         ", activeConnection, transaction)
             cmd.Parameters.AddWithValue("@item_status", PipeCustomerOrderStatusWaiting)
+            cmd.Parameters.AddWithValue("@cancelled_item", "ยกเลิก")
             cmd.Parameters.AddWithValue("@customer_order_id", customerOrderID)
             cmd.Parameters.AddWithValue("@production_cancelled_status", "ยกเลิก")
             cmd.ExecuteNonQuery()
@@ -567,6 +568,7 @@ Module M_pipe_production_process
             SET item_status = @completed_status
             FROM tbl_pipe_customer_order_item itm
             WHERE itm.customer_order_id = @customer_order_id
+              AND ISNULL(itm.item_status, N'') <> @cancelled_item
               AND EXISTS (
                     SELECT 1
                     FROM tbl_pipe_production_header hdr
@@ -595,6 +597,7 @@ Module M_pipe_production_process
             cmd.Parameters.AddWithValue("@completed_status", PipeCustomerOrderStatusCompleted)
             cmd.Parameters.AddWithValue("@customer_order_id", customerOrderID)
             cmd.Parameters.AddWithValue("@product_output_type", PipeOutputTypeProduct)
+            cmd.Parameters.AddWithValue("@cancelled_item", "ยกเลิก")
             cmd.Parameters.AddWithValue("@cut_draft_status", PipeProductionStatusDraft)
             cmd.Parameters.AddWithValue("@roll_draft_status", PipeRollProductionStatusDraft)
             cmd.Parameters.AddWithValue("@production_cancelled_status", "ยกเลิก")
@@ -614,6 +617,7 @@ Module M_pipe_production_process
                 SUM(CASE WHEN ISNULL(item_status, N'') = @waiting_status THEN 1 ELSE 0 END) AS waiting_required
             FROM tbl_pipe_customer_order_item
             WHERE customer_order_id = @customer_order_id
+              AND ISNULL(item_status, N'') <> @cancelled_item
               AND (
                     ISNULL(production_required, 0) > 0
                     OR EXISTS (
@@ -638,6 +642,7 @@ Module M_pipe_production_process
         ", activeConnection, transaction)
             cmd.Parameters.AddWithValue("@completed_status", PipeCustomerOrderStatusCompleted)
             cmd.Parameters.AddWithValue("@waiting_status", PipeCustomerOrderStatusWaiting)
+            cmd.Parameters.AddWithValue("@cancelled_item", "ยกเลิก")
             cmd.Parameters.AddWithValue("@customer_order_id", customerOrderID)
             cmd.Parameters.AddWithValue("@production_cancelled_status", "ยกเลิก")
             Using reader As SqlDataReader = cmd.ExecuteReader
