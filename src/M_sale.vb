@@ -265,14 +265,15 @@ Module M_sale
 
             ' The dialog renders pages by running the same PrintPage handler, so previewing
             ' queries the database just as printing does.
-            Dim ppd As New PrintPreviewDialog With {
+            Using ppd As New PrintPreviewDialog With {
                 .Document = _doc,
                 .ClientSize = New Size(900, 900)
             }
 
-            ' Zoom 1 shows the page at 100 %.
-            ppd.PrintPreviewControl.Zoom = 1
-            ppd.ShowDialog()
+                ' Zoom 1 shows the page at 100 %.
+                ppd.PrintPreviewControl.Zoom = 1
+                ppd.ShowDialog()
+            End Using
         End Sub
 
         ''' <summary>
@@ -349,8 +350,9 @@ Module M_sale
             ' clear it. Without a logo they start at CollumX(1) = 50.
             If My.Settings.Shop_image <> Nothing Then
                 Dim bytimg() As Byte = Convert.FromBase64String(My.Settings.Shop_image)
-                Dim img = Image.FromStream(New System.IO.MemoryStream(bytimg))
-                e.Graphics.DrawImage(img, 30, 15, 90, 90)
+                Using ms As New System.IO.MemoryStream(bytimg), img As Image = Image.FromStream(ms)
+                    e.Graphics.DrawImage(img, 30, 15, 90, 90)
+                End Using
                 e.Graphics.DrawString("" & dt.Rows(0)("Shop_Name").ToString, fntNormalBold, Brushes.Black, CollumX(3), 20)
                 e.Graphics.DrawString("" & dt.Rows(0)("Shop_Address").ToString, fntNormal, Brushes.Black, CollumX(3), 40)
                 e.Graphics.DrawString("" & dt.Rows(0)("Shop_Address2").ToString, fntNormal, Brushes.Black, CollumX(3), 60)
@@ -708,10 +710,10 @@ Module M_sale
         End Sub
 
         Protected Sub FormatString_fnt_Normal(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-            Dim f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Regular)
-            Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-            drawFormat.Alignment = align
-            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            Using f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Regular), drawFormat As New System.Drawing.StringFormat
+                drawFormat.Alignment = align
+                g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            End Using
         End Sub
 
         ''' <summary>
@@ -906,8 +908,9 @@ Module M_sale
 
                 If My.Settings.Shop_image <> Nothing Then
                     Dim bytimg() As Byte = Convert.FromBase64String(My.Settings.Shop_image)
-                    Dim img = Image.FromStream(New System.IO.MemoryStream(bytimg))
-                    e.Graphics.DrawImage(img, 30, 15, 90, 90)
+                    Using ms As New System.IO.MemoryStream(bytimg), img As Image = Image.FromStream(ms)
+                        e.Graphics.DrawImage(img, 30, 15, 90, 90)
+                    End Using
                     e.Graphics.DrawString("" & dt.Rows(0)("Shop_Name").ToString, fntNormalBold, Brushes.Black, CollumX(3), 20)
                     e.Graphics.DrawString("" & dt.Rows(0)("Shop_Address").ToString, fntNormal, Brushes.Black, CollumX(3), 40)
                     e.Graphics.DrawString("" & dt.Rows(0)("Shop_Address2").ToString, fntNormal, Brushes.Black, CollumX(3), 60)
@@ -1297,7 +1300,7 @@ Module M_sale
             FormatString_fnt_Normal(e.Graphics, dt.Rows(0)("SA_Qty").ToString(), CollumX(8), heightLine80, StringAlignment.Far)
             heightLine80 += heightLine
             FormatString_fnt_Normal(e.Graphics, "รวมส่วนลด", CollumX(1), heightLine80, StringAlignment.Near)
-            FormatString_fnt_Normal(e.Graphics, dt.Rows(0)("SA_Discount").ToString(), CollumX(8), heightLine80, StringAlignment.Far)
+            FormatString_fnt_Normal(e.Graphics, (Convert.ToDecimal(dt.Rows(0)("SA_Discount")) + Convert.ToDecimal(dt.Rows(0)("SA_Discou_Bill"))).ToString(), CollumX(8), heightLine80, StringAlignment.Far)
             heightLine80 += heightLine
             FormatString_fnt_Normal(e.Graphics, "ภาษีมูลค่าเพิ่ม", CollumX(1), heightLine80, StringAlignment.Near)
             FormatString_fnt_Normal(e.Graphics, dt.Rows(0)("S_Vat").ToString(), CollumX(8), heightLine80, StringAlignment.Far)
