@@ -15,7 +15,7 @@ Module M_table
         Sql = "select DB_Version from tb_Program_Setting"
         Dim d_r As DataTable = cmd_excuteTeDataTable()
         ' This expects at least one settings row and compares against the first one only.
-        If (d_r.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text) Then
+        If (IsDBNull(d_r.Rows(0)("DB_Version")) OrElse d_r.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text) Then
 
             ' ตรวจสอบแต่ละคอลัมน์และเพิ่มถ้าไม่มี
 
