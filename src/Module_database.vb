@@ -196,6 +196,7 @@ Module Module_database
 
     Friend Sub cmd_excuteComboBoxAndListBox(ByVal your_comboBox_or_ListBox As Object)
         connect()
+        Try
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             DR = cmd.ExecuteReader
@@ -216,8 +217,10 @@ Module Module_database
             End While
             DR.Close()
         End If
-
-        CloseConnect()
+        Finally
+            If DR IsNot Nothing Then DR.Close()
+            CloseConnect()
+        End Try
     End Sub
 
 
@@ -225,15 +228,15 @@ Module Module_database
         connect()
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
-            ' ExecuteScalar returns the first column of the first row, and it must hold image
-            ' bytes. The MemoryStream is left open because Image.FromStream needs its stream for
+            ' ExecuteScalar returns the first column of the first row, which holds image bytes or
+            ' nothing. The MemoryStream is left open because Image.FromStream needs its stream for
             ' as long as the image lives.
-            Dim buffer() As Byte = cmd.ExecuteScalar
-            Your_PictureBox.Image = Image.FromStream(New IO.MemoryStream(buffer))
+            Dim buffer() As Byte = TryCast(cmd.ExecuteScalar, Byte())
+            Your_PictureBox.Image = If(buffer Is Nothing, Nothing, Image.FromStream(New IO.MemoryStream(buffer)))
         Else
             cmd = New SqlCommand(Sql, Cn2)
-            Dim buffer() As Byte = cmd.ExecuteScalar
-            Your_PictureBox.Image = Image.FromStream(New IO.MemoryStream(buffer))
+            Dim buffer() As Byte = TryCast(cmd.ExecuteScalar, Byte())
+            Your_PictureBox.Image = If(buffer Is Nothing, Nothing, Image.FromStream(New IO.MemoryStream(buffer)))
         End If
 
         CloseConnect()
@@ -295,7 +298,7 @@ Module Module_database
 
     Friend Declare Function LoadKeyboardLayout Lib "user32" _
         Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, _
-            ByVal flags As Long) As Long
+            ByVal flags As Integer) As Long
 
     Private Const KLF_ACTIVATE = 1
     ''' <summary>
@@ -328,7 +331,7 @@ Module Module_database
             Exit Function
         Else '不同则切换
             strCurLang = Space(8)
-            strCurLang = LoadKeyboardLayout(strLangID, KLF_ACTIVATE)
+            Call LoadKeyboardLayout(strLangID, KLF_ACTIVATE)
             Call GetKeyboardLayoutName(strCurLang)
         End If
 
