@@ -124,10 +124,11 @@ Public Class Preview_Delivery_Note
 		'
 		'labelsGroupHeaderSection
 		'
-		Me.labelsGroupHeaderSection.Height = Telerik.Reporting.Drawing.Unit.Cm(0.132R)
+		Me.labelsGroupHeaderSection.Height = Telerik.Reporting.Drawing.Unit.Cm(4.485R)
+		Me.labelsGroupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.titleTextBox, Me.TextBox41, Me.TextBox40, Me.TextBox39, Me.TextBox38, Me.TextBox14, Me.TextBox18, Me.TextBox43, Me.Txt_PO_Date_RV, Me.PictureBox1, Me.TextBox47, Me.TextBox46, Me.TextBox45, Me.TextBox48, Me.Txt_Shop_Tax_id, Me.Txt_Shop_phone, Me.Txt_Shop_Name, Me.Txt_Shop_Add, Me.Lbl_Tax_Cus, Me.Txt_Tax_Cus, Me.TextBox12, Me.TextBox20, Me.TextBox27, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox21})
 		Me.labelsGroupHeaderSection.Name = "labelsGroupHeaderSection"
-		Me.labelsGroupHeaderSection.PrintOnEveryPage = True
-		Me.labelsGroupHeaderSection.Style.Visible = False
+		Me.labelsGroupHeaderSection.PrintOnEveryPage = False
+		Me.labelsGroupHeaderSection.Style.Visible = True
 		'
 		'sA_IDGroupFooterSection
 		'
@@ -641,8 +642,7 @@ Public Class Preview_Delivery_Note
 		'
 		'reportHeader
 		'
-		Me.reportHeader.Height = Telerik.Reporting.Drawing.Unit.Cm(4.485R)
-		Me.reportHeader.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox2, Me.titleTextBox, Me.TextBox41, Me.TextBox40, Me.TextBox39, Me.TextBox38, Me.TextBox14, Me.TextBox18, Me.TextBox43, Me.Txt_PO_Date_RV, Me.PictureBox1, Me.TextBox47, Me.TextBox46, Me.TextBox45, Me.TextBox48, Me.Txt_Shop_Tax_id, Me.Txt_Shop_phone, Me.Txt_Shop_Name, Me.Txt_Shop_Add, Me.Lbl_Tax_Cus, Me.Txt_Tax_Cus, Me.TextBox12, Me.TextBox20, Me.TextBox27, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox21})
+		Me.reportHeader.Height = Telerik.Reporting.Drawing.Unit.Cm(0R)
 		Me.reportHeader.Name = "reportHeader"
 		'
 		'TextBox2
@@ -1027,6 +1027,7 @@ Public Class Preview_Delivery_Note
 		Me.DataSource = Me.SqlDataSource1
 		group1.GroupFooter = Me.labelsGroupFooterSection
 		group1.GroupHeader = Me.labelsGroupHeaderSection
+		group1.Groupings.Add(New Telerik.Reporting.Grouping("=Fields.SA_ID"))
 		group1.Name = "labelsGroup"
 		group2.GroupFooter = Me.sA_IDGroupFooterSection
 		group2.GroupHeader = Me.sA_IDGroupHeaderSection
@@ -1071,8 +1072,8 @@ Public Class Preview_Delivery_Note
 	''' </summary>
 	Friend WithEvents SqlDataSource1 As Telerik.Reporting.SqlDataSource
 	''' <summary>
-	''' This group has no grouping expression, and both of its sections are hidden with near-zero
-	''' height.
+	''' This group breaks on SA_ID; its header holds the shop, bill and customer details, and its
+	''' footer is hidden with near-zero height.
 	''' </summary>
 	Friend WithEvents labelsGroupHeaderSection As Telerik.Reporting.GroupHeaderSection
 	Friend WithEvents labelsGroupFooterSection As Telerik.Reporting.GroupFooterSection
