@@ -1442,7 +1442,7 @@ Partial Class Print_Preview_RECEIPT
         styleRule4.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         styleRule4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {styleRule1, styleRule2, styleRule3, styleRule4})
-        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.938R)
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.0R)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
