@@ -16,6 +16,7 @@ Partial Public Class Print_preview_Delivery_P
     ''' Row height is the DeliveryItems height divided by this: 134 mm / 20 = 6.7 mm per line.
     ''' </summary>
     Private Const LayoutRowsPerPage As Integer = 20
+    Private templateVisibleCache As Boolean()
 
     Public Sub New()
         Me.InitializeComponent()
@@ -132,9 +133,12 @@ Partial Public Class Print_preview_Delivery_P
             End If
         Next
 
-        ' Read before the row loop because row 0 writes data into the templates themselves; read
-        ' afterwards, a blank first row would hide that column on every row.
-        Dim templateVisible As Boolean() = templates.Select(Function(t) t.Visible AndAlso Not String.IsNullOrEmpty(Convert.ToString(t.Value))).ToArray()
+        ' Read once, on the first call, because row 0 writes data into the templates themselves;
+        ' read afterwards, a blank first row would hide that column on every row.
+        If Me.templateVisibleCache Is Nothing Then
+            Me.templateVisibleCache = templates.Select(Function(t) t.Visible AndAlso Not String.IsNullOrEmpty(Convert.ToString(t.Value))).ToArray()
+        End If
+        Dim templateVisible As Boolean() = Me.templateVisibleCache
         ' Same order as ItemTemplates; column colIndex takes its value from fieldNames(colIndex).
         Dim fieldNames As String() = New String() {"quantity", "item_product_name", "unit_price", "total_amount"}
         For rowIndex = 0 To items.Rows.Count - 1
@@ -177,7 +181,7 @@ Partial Public Class Print_preview_Delivery_P
                     Dim totalAmount As Decimal = If(row.IsNull("total_amount"), 0D, Convert.ToDecimal(row("total_amount")))
                     target.Value = totalAmount.ToString("#,##0.00", CultureInfo.GetCultureInfo("en-US"))
                 Else
-                    target.Value = CStr(row(fieldNames(colIndex)))
+                    target.Value = Convert.ToString(row(fieldNames(colIndex)))
                 End If
             Next
         Next
