@@ -100,7 +100,9 @@ Public Class PrinterSaleDepositReceipt
             Try
                 Dim bin As Byte() = Convert.FromBase64String(My.Settings.Shop_image)
                 Using ms As New MemoryStream(bin)
-                    e.Graphics.DrawImage(Image.FromStream(ms), leftX, topY, 80, 80)
+                    Using img As Image = Image.FromStream(ms)
+                        e.Graphics.DrawImage(img, leftX, topY, 80, 80)
+                    End Using
                 End Using
             Catch
             End Try
@@ -149,6 +151,10 @@ Public Class PrinterSaleDepositReceipt
             ' fits on a fresh page.
             If y + itemRowHeight > 900 Then
                 e.HasMorePages = True
+                fontNormal.Dispose()
+                fontSmall.Dispose()
+                fontBold.Dispose()
+                fontTitle.Dispose()
                 Return
             End If
 
@@ -204,6 +210,10 @@ Public Class PrinterSaleDepositReceipt
         ' The payment block, amount in words and signatures are reached only once every item has
         ' been placed, so they appear on the last page alone.
         e.HasMorePages = False
+        fontNormal.Dispose()
+        fontSmall.Dispose()
+        fontBold.Dispose()
+        fontTitle.Dispose()
     End Sub
 
     ''' <summary>
