@@ -351,7 +351,7 @@ Public Class Report_Print_Preview_Bil_Cut
         Me.TextBox2.Style.Font.Name = "Tahoma"
         Me.TextBox2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox2.StyleName = "Caption"
-        Me.TextBox2.Value = "เลขล็อต"
+        Me.TextBox2.Value = "จำนวน"
         '
         'TextBox1
         '
@@ -407,7 +407,7 @@ Public Class Report_Print_Preview_Bil_Cut
         Me.TextBox7.Style.Font.Name = "Tahoma"
         Me.TextBox7.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox7.StyleName = "Caption"
-        Me.TextBox7.Value = "จำนวน"
+        Me.TextBox7.Value = "หน่วย"
         '
         'SqlDataSource1
         '
