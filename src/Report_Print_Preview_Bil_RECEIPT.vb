@@ -1354,7 +1354,7 @@ Public Class Report_Print_Preview_Bil_RECEIPT
         StyleRule4.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         StyleRule4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {StyleRule1, StyleRule2, StyleRule3, StyleRule4})
-        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.676R)
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20R)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
