@@ -828,7 +828,7 @@ Public Class Report_Print_Preview_Cos_Sale_Balanc
         Me.TextBox15.Style.Font.Size = Unit.Point(10.0R)
         Me.TextBox15.Style.TextAlign = HorizontalAlign.Right
         Me.TextBox15.StyleName = "Data"
-        Me.TextBox15.Value = "= (Fields.Price_Balanc*100)/ Fields.P_T_PriceS"
+        Me.TextBox15.Value = "= IIf(Fields.P_T_PriceS = 0, Null, (Fields.Price_Balanc*100)/ IIf(Fields.P_T_PriceS = 0, 1, Fields.P_T_PriceS))"
         '
         'TextBox16
         '
