@@ -148,7 +148,9 @@ Public Module ServiceReceiptPrinter
             If My.Settings.Logo_to_Bill = "ON" Then
                 Try
                     Dim BinaryData As Byte() = DirectCast(Dat.Rows(0)("Pic"), Byte())
-                    e.Graphics.DrawImage(Drawing.Image.FromStream(New MemoryStream(BinaryData)), 30, 30, PicX, PicY)
+                    Using logo As Drawing.Image = Drawing.Image.FromStream(New MemoryStream(BinaryData))
+                        e.Graphics.DrawImage(logo, 30, 30, PicX, PicY)
+                    End Using
 
                     e.Graphics.DrawString(Dat.Rows(0)("Shop_Name").ToString, Bil_Font_Topic, Brushes.Black, ArrX(3), SteemY)
                     SteemY += 20
@@ -257,7 +259,7 @@ Public Module ServiceReceiptPrinter
 
             Steem_List += 25
             '                ยอดรวม 
-            Dim Last As Integer = 380
+            Dim Last As Integer = Math.Max(380, Steem_List)
             e.Graphics.DrawLine(Pens.Black, ArrX(1), Last, 780, Last)
 
             ' Only the exact text "NonVat" selects the short block. Any other Type_Vat value gets
@@ -332,7 +334,9 @@ Public Module ServiceReceiptPrinter
             If My.Settings.Logo_to_Bill = "ON" Then
                 Try
                     Dim BinaryData As Byte() = DirectCast(Dat.Rows(0)("Pic"), Byte())
-                    e.Graphics.DrawImage(Drawing.Image.FromStream(New MemoryStream(BinaryData)), 30, S + 30, PicX, PicY)
+                    Using logo As Drawing.Image = Drawing.Image.FromStream(New MemoryStream(BinaryData))
+                        e.Graphics.DrawImage(logo, 30, S + 30, PicX, PicY)
+                    End Using
 
                     e.Graphics.DrawString(Dat.Rows(0)("Shop_Name").ToString, Bil_Font_Topic, Brushes.Black, ArrX(3), Tic)
                     Tic += 20
@@ -434,7 +438,7 @@ Public Module ServiceReceiptPrinter
 
             S_List += 25
             '                ยอดรวม 
-            Dim Last_S As Integer = 930
+            Dim Last_S As Integer = Math.Max(930, S_List)
             e.Graphics.DrawLine(Pens.Black, ArrX(1), Last_S, 780, Last_S)
 
             If Dat.Rows(0)("Type_Vat").ToString() = "NonVat" Then
@@ -584,44 +588,54 @@ Public Module ServiceReceiptPrinter
     ''' ends it at x. A new Font and StringFormat are created on every call.
     ''' </summary>
     Private Sub FormatString_total(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
-        Dim _font As Font = New Font("cordia new", 14)
-        Dim sf As StringFormat = New StringFormat()
-        sf.Alignment = align
-        g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+        Using _font As Font = New Font("cordia new", 14)
+            Using sf As StringFormat = New StringFormat()
+                sf.Alignment = align
+                g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+            End Using
+        End Using
     End Sub
 
     ''' <summary>
     ''' This draws with the same font and size as FormatString_total and FormatString_mini_TH.
     ''' </summary>
     Private Sub FormatString(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
-        Dim _font As Font = New Font("cordia new", 14)
-        Dim sf As StringFormat = New StringFormat()
-        sf.Alignment = align
-        g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+        Using _font As Font = New Font("cordia new", 14)
+            Using sf As StringFormat = New StringFormat()
+                sf.Alignment = align
+                g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+            End Using
+        End Using
     End Sub
 
     Private Sub FormatString_14_Bold(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
-        Dim _font As Font = New Font("cordia new", 14, FontStyle.Bold)
-        Dim sf As StringFormat = New StringFormat()
-        sf.Alignment = align
-        g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+        Using _font As Font = New Font("cordia new", 14, FontStyle.Bold)
+            Using sf As StringFormat = New StringFormat()
+                sf.Alignment = align
+                g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+            End Using
+        End Using
     End Sub
 
     Private Sub FormatString_mini_TH(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
-        Dim _font As Font = New Font("cordia new", 14)
-        Dim sf As StringFormat = New StringFormat()
-        sf.Alignment = align
-        g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+        Using _font As Font = New Font("cordia new", 14)
+            Using sf As StringFormat = New StringFormat()
+                sf.Alignment = align
+                g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+            End Using
+        End Using
     End Sub
 
     ''' <summary>
     ''' At 12 pt this is the smaller font, used for the English subheaders.
     ''' </summary>
     Private Sub FormatString_mini_EN(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
-        Dim _font As Font = New Font("cordia new", 12)
-        Dim sf As StringFormat = New StringFormat()
-        sf.Alignment = align
-        g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+        Using _font As Font = New Font("cordia new", 12)
+            Using sf As StringFormat = New StringFormat()
+                sf.Alignment = align
+                g.DrawString(printString, _font, Brushes.Black, xPos, yPos, sf)
+            End Using
+        End Using
     End Sub
 
 End Module
