@@ -51,11 +51,12 @@ Public Module ServiceReportQuery
 
     Public Function BuildPeriodSummary(whereCondition As String, period As String) As String
         Dim periodExpression As String
+        Dim dateColumn As String = If(whereCondition IsNot Nothing AndAlso whereCondition.Contains("Date_Bil >= '"), "Date_Bil", "Date_Rcv")
         Select Case period
-            ' Periods always group on Date_Rcv, even when the filter used Date_Bil.
-            Case "Day" : periodExpression = "CONVERT(date, Date_Rcv)"
-            Case "Month" : periodExpression = "DATEFROMPARTS(YEAR(Date_Rcv), MONTH(Date_Rcv), 1)"
-            Case "Year" : periodExpression = "DATEFROMPARTS(YEAR(Date_Rcv), 1, 1)"
+            ' Periods group on the same date column that the filter used.
+            Case "Day" : periodExpression = "CONVERT(date, " & dateColumn & ")"
+            Case "Month" : periodExpression = "DATEFROMPARTS(YEAR(" & dateColumn & "), MONTH(" & dateColumn & "), 1)"
+            Case "Year" : periodExpression = "DATEFROMPARTS(YEAR(" & dateColumn & "), 1, 1)"
             Case Else : Throw New ArgumentException("Invalid report period.")
         End Select
 
