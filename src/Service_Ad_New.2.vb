@@ -90,9 +90,12 @@ Partial Public Class Service_Ad_New
     Private Sub Btn_Open_FileLocation_Click(sender As Object, e As EventArgs) Handles Btn_Open_FileLocation.Click
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
             End Try
         End If
     End Sub
@@ -103,9 +106,9 @@ Partial Public Class Service_Ad_New
     End Sub
 
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
