@@ -387,6 +387,9 @@ Partial Public Class Service_Ad_New
             ' photo's content.
             bmp.Save(MStream, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim arrImage() As Byte = MStream.ToArray
+            g.Dispose()
+            bmp.Dispose()
+            NewBMP.Dispose()
             cmd.Parameters.AddWithValue("Prd_image", arrImage)
 
         End If
