@@ -16,8 +16,7 @@ Partial Public Class Service_Ad_New
         If cmd_excuteScalar() > 0 Then
             Try
                 Sql = "delete from tb_Myservice_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
-                If cmd_excuteNonquery() = 0 Then
-                End If
+                If cmd_excuteNonquery() = -1 Then Exit Sub
             Catch ex As Exception
             End Try
         End If
@@ -104,6 +103,10 @@ Partial Public Class Service_Ad_New
             resized.Save(ms, ImageFormat.Bmp)
 
             Dim bytes As Byte() = ms.ToArray()
+            ms.Dispose()
+            g.Dispose()
+            resized.Dispose()
+            original.Dispose()
             cmd.Parameters.AddWithValue("Prd_image", CType(bytes, Byte()))
 
         End If
@@ -258,7 +261,13 @@ Partial Public Class Service_Ad_New
             Txt_Price.SelectAll()
 
         Else
-            Dim Item As ListViewItem = ListView1.FindItemWithText(Txt_Prd_ID_List_Sub.Text)
+            Dim Item As ListViewItem = Nothing
+            For Each Existing As ListViewItem In ListView1.Items
+                If Existing.SubItems(2).Text = Txt_Prd_ID_List_Sub.Text Then
+                    Item = Existing
+                    Exit For
+                End If
+            Next
             If ListView1.Items.Count = 0 Then
                 Ad_New_List()
             Else
