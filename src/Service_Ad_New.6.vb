@@ -58,7 +58,9 @@ Partial Public Class Service_Ad_New
                 ' when the logo is off.
                 Try
                     Dim img As Byte() = DirectCast(DT_Shop.Rows(0)("Pic"), Byte())
-                    e.Graphics.DrawImage(Image.FromStream(New MemoryStream(img)), 30, 30, Zis_Pic_X, Zis_Pic_Y)
+                    Using ms As New MemoryStream(img), logo As Image = Image.FromStream(ms)
+                        e.Graphics.DrawImage(logo, 30, 30, Zis_Pic_X, Zis_Pic_Y)
+                    End Using
                     e.Graphics.DrawString(DT_Shop.Rows(0)("Shop_Name").ToString(), font2, Brushes.Black, X(3), PmsY)
                     PmsY = PmsY + 20
                     e.Graphics.DrawString(DT_Shop.Rows(0)("Shop_Address").ToString & "", font15, Brushes.Black, X(3), PmsY)
@@ -244,7 +246,9 @@ Partial Public Class Service_Ad_New
             If My.Settings.Logo_to_Bill = "ON" Then
                 Try
                     Dim img As Byte() = DirectCast(DT_Shop.Rows(0)("Pic"), Byte())
-                    e.Graphics.DrawImage(Image.FromStream(New MemoryStream(img)), 30, PmsYNew + 30, Zis_Pic_X, Zis_Pic_Y)
+                    Using ms As New MemoryStream(img), logo As Image = Image.FromStream(ms)
+                        e.Graphics.DrawImage(logo, 30, PmsYNew + 30, Zis_Pic_X, Zis_Pic_Y)
+                    End Using
                     e.Graphics.DrawString(DT_Shop.Rows(0)("Shop_Name").ToString(), font2, Brushes.Black, X(3), PmsYNew1)
                     PmsYNew1 = PmsYNew1 + 20
                     e.Graphics.DrawString(DT_Shop.Rows(0)("Shop_Address").ToString & "", font15, Brushes.Black, X(3), PmsYNew1)
@@ -394,6 +398,12 @@ Partial Public Class Service_Ad_New
                     PmsY3New = PmsY3New + 30
                     FormatString_total(e.Graphics, "หมายเหตุ : " & Txt_Bil_Remark.Text, X(1), PmsY3New, StringAlignment.Near)
             End Select
+
+            font.Dispose()
+            font2.Dispose()
+            font3.Dispose()
+            font15.Dispose()
+            font12.Dispose()
 
             'ใบเล็ก
         Else
