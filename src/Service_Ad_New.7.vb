@@ -15,6 +15,8 @@ Partial Public Class Service_Ad_New
         sf.Alignment = align
 
         g.DrawString(printString, SampleFont, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        SampleFont.Dispose()
     End Sub
     Sub FormatString(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim SampleFont As Font = New Font("cordia new", 14)
@@ -22,6 +24,8 @@ Partial Public Class Service_Ad_New
         sf.Alignment = align
 
         g.DrawString(printString, SampleFont, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        SampleFont.Dispose()
     End Sub
     Sub FormatString_14_Bold(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim SampleFont As Font = New Font("cordia new", 14, FontStyle.Bold)
@@ -29,6 +33,8 @@ Partial Public Class Service_Ad_New
         sf.Alignment = align
 
         g.DrawString(printString, SampleFont, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        SampleFont.Dispose()
     End Sub
     Sub FormatString_mini_TH(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim SampleFont As Font = New Font("cordia new", 14)
@@ -36,6 +42,8 @@ Partial Public Class Service_Ad_New
         sf.Alignment = align
 
         g.DrawString(printString, SampleFont, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        SampleFont.Dispose()
     End Sub
     Sub FormatString_mini_EN(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim SampleFont As Font = New Font("cordia new", 12)
@@ -43,6 +51,8 @@ Partial Public Class Service_Ad_New
         sf.Alignment = align
 
         g.DrawString(printString, SampleFont, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        SampleFont.Dispose()
     End Sub
 #End Region
 
