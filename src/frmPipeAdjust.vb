@@ -237,6 +237,7 @@ Public Class frmPipeAdjust
     End Sub
 
     Private Sub txt_adjust_number_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txt_adjust_number.ButtonClick
+        If FormMode = "Edit" AndAlso EditID > 0 Then Return
         RunBillNumber()
     End Sub
 
@@ -1123,7 +1124,7 @@ Public Class frmPipeAdjust
                 reference_no = @reference_no,
                 adjust_status = @adjust_status,
                 adjust_remark = @adjust_remark,
-                created_by = @created_by,
+                created_by = ISNULL(created_by, @created_by),
                 updated_at = GETDATE()
             WHERE adjust_id = @adjust_id
         ", activeConnection, transaction)
