@@ -352,7 +352,7 @@ Public Class frmPipeBilling
     End Sub
 
     ''' <summary>
-    ''' Adds a row only when the grid has no rows at all.
+    ''' Adds a blank row when the grid has no rows or holds only item rows.
     ''' </summary>
     Private Sub EnsureBlankRow()
         If DataGridView1.Rows.Count = 0 Then
@@ -365,6 +365,7 @@ Public Class frmPipeBilling
                 Exit Sub
             End If
         Next
+        AddBlankRow()
     End Sub
 
     ''' <summary>
