@@ -515,7 +515,7 @@ ORDER BY
 
                 ' Only detail rows get a number. Subtotal and total rows leave this cell blank.
                 .Cells(GridColumnIndex.RowNo).Value =
-                If(rowKind = "DETAIL", (i + 1).ToString(), "")
+                If(rowKind = "DETAIL", dt.Rows(i)("row_no").ToString(), "")
 
                 .Cells(GridColumnIndex.BillingDate).Value = dt.Rows(i)("billing_date_th").ToString()
                 .Cells(GridColumnIndex.BillingNumber).Value = dt.Rows(i)("billing_number").ToString()
