@@ -7,6 +7,9 @@ Imports System.ComponentModel
 Public Class frmPipeCategory
     Private _id As String
     Private _name As String
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     Private Sub frmPipeCategory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -45,7 +48,10 @@ Public Class frmPipeCategory
     ''' every add or edit.
     ''' </summary>
     Private Sub frmPipeCategory_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
@@ -167,7 +173,7 @@ Public Class frmPipeCategory
             .txt_code.Text = dtb.Rows(0)("category_code").ToString()
             .txt_name.Text = dtb.Rows(0)("category_name").ToString()
             .txt_remark.Text = dtb.Rows(0)("category_remark").ToString()
-            .ToggleSwitch1.IsOn = CBool(dtb.Rows(0)("is_active").ToString())
+            .ToggleSwitch1.IsOn = Not IsDBNull(dtb.Rows(0)("is_active")) AndAlso CBool(dtb.Rows(0)("is_active").ToString())
             Call M_pipe_global.SetToggleStatus(.ToggleSwitch1)
             ' The code cannot be changed in edit mode.
             .txt_code.Enabled = False
