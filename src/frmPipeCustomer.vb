@@ -168,6 +168,10 @@ Public Class frmPipeCustomer
         With frmPipeCustomer_create_update
             Sql = $"SELECT * FROM tbl_pipe_customer Where customer_id='" & Replace(_id, "'", "''") & "'"
             Dim dt As DataTable = cmd_excuteTeDataTable()
+            If dt.Rows.Count = 0 Then
+                msg_error($"ไม่พบข้อมูล ({_name}) !", "ผิดพลาด")
+                Exit Sub
+            End If
 
             .EditID = dt.Rows(0)("customer_id").ToString()
             .txt_code.Text = dt.Rows(0)("customer_code").ToString()
