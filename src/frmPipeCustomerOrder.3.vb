@@ -187,7 +187,7 @@ Partial Public Class frmPipeCustomerOrder
     End Sub
 
     Private Sub txt_customer_order_number_Click(sender As Object, e As EventArgs) Handles txt_customer_order_number.Click
-        Run_bil_number()
+        If IsNewOrderMode() Then Run_bil_number()
     End Sub
 
     Private Sub txt_customer_code_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txt_customer_code.ButtonClick
@@ -216,10 +216,10 @@ Partial Public Class frmPipeCustomerOrder
 
     Private Sub Combo_payment_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_payment_type.SelectedIndexChanged
         If Combo_payment_type.Text = PaymentTypeCredit Then
-            ' Choosing credit reloads the customer, and its credit days decide the type again: a
-            ' customer with zero or missing credit days is switched straight back to cash. If no
-            ' customer row is found, nothing is reloaded.
-            get_data_customer(CStr(CustomerID))
+            ' Choosing credit with no credit days reloads only the customer's credit days, and they
+            ' decide the type again: a customer with zero or missing credit days is switched
+            ' straight back to cash. If no customer row is found, nothing is reloaded.
+            If GetCreditDays() = 0 Then LoadCustomerCreditDays()
         Else
             txt_credit_days.Text = "0"
             DateTime_due_date.Value = DateTime_customer_order_date.Value
@@ -227,6 +227,22 @@ Partial Public Class frmPipeCustomerOrder
         ApplyPaymentTypeState()
         CalculateAndSetDueDate()
         UpdateContextMessage()
+    End Sub
+
+    Private Sub LoadCustomerCreditDays()
+        Dim creditDay As Object = Nothing
+        Try
+            M_cd.connect()
+            Using cmd As New SqlClient.SqlCommand("SELECT credit_day FROM tbl_pipe_customer WHERE customer_id = @customer_id", GetActiveConnection())
+                cmd.Parameters.AddWithValue("@customer_id", CustomerID)
+                creditDay = cmd.ExecuteScalar()
+            End Using
+        Finally
+            M_cd.CloseConnect()
+        End Try
+        If creditDay Is Nothing Then Return
+        txt_credit_days.Text = If(IsDBNull(creditDay), "0", creditDay.ToString())
+        ApplyPaymentTypeDefaultFromCreditDays()
     End Sub
 
     Private Sub ApplyPaymentTypeDefaultFromCreditDays()
