@@ -6,6 +6,8 @@ Imports DevExpress.XtraCharts.Series
 Partial Public Class frmPipeCustomerOrder
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private _confirmCaptionBeforeLock As String = Nothing
+
     ''' <summary>
     ''' When no downstream document uses the order, the controls are switched back on, so a form
     ''' reused after the blocking documents are cancelled becomes editable again.
@@ -17,6 +19,9 @@ Partial Public Class frmPipeCustomerOrder
         End If
 
         btn_confirm.Enabled = False
+        If _confirmCaptionBeforeLock Is Nothing Then
+            _confirmCaptionBeforeLock = btn_confirm.Text
+        End If
         btn_confirm.Text = "(ถูกนำไปใช้ต่อแล้ว)"
         btn_ad_item.Enabled = False
         btn_delete_item.Enabled = False
@@ -40,6 +45,11 @@ Partial Public Class frmPipeCustomerOrder
         btn_delete_item.Enabled = True
         Combo_order_status.Enabled = True
         DataGridView1.ReadOnly = False
+        If _confirmCaptionBeforeLock IsNot Nothing Then
+            btn_confirm.Text = _confirmCaptionBeforeLock
+            _confirmCaptionBeforeLock = Nothing
+            UpdateContextMessage()
+        End If
     End Sub
 
     Private Sub LoadCustomerOrderItems(ByVal orderID As Integer)
