@@ -9,6 +9,12 @@ Public Class frmPipeCustomerOrder_Item
     Friend CustomerID As Integer = 0
 
     ''' <summary>
+    ''' Set while the Activated search runs, so the reactivation that follows closing an error
+    ''' message does not search again.
+    ''' </summary>
+    Private activatedSearchRunning As Boolean = False
+
+    ''' <summary>
     ''' These indexes must follow the order of the AddTextColumn calls in SetupDataGridView, because
     ''' cells are written by position. Letting users reorder columns changes only DisplayIndex, so
     ''' the indexes stay valid.
@@ -122,7 +128,10 @@ Public Class frmPipeCustomerOrder_Item
     ''' closes, so the grid reloads every time.
     ''' </summary>
     Private Sub frmPipeCustomerOrder_Item_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If activatedSearchRunning Then Exit Sub
+        activatedSearchRunning = True
         Call Search_data_to_dataGridView1()
+        activatedSearchRunning = False
     End Sub
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
         Call Search_data_to_dataGridView1()
