@@ -25,7 +25,7 @@ Partial Public Class frmPipeCut
         M_cd.Sql = "
             SELECT
                 lct.location_id,
-                lct.warehouse_id,
+                ISNULL(bal.warehouse_id, lct.warehouse_id) AS warehouse_id,
                 CASE
                     WHEN ISNULL(wh.warehouse_name, N'') = N'' THEN ISNULL(lct.location_name, N'')
                     ELSE wh.warehouse_name + N' / ' + ISNULL(lct.location_name, N'')
