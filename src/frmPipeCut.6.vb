@@ -575,7 +575,6 @@ Partial Public Class frmPipeCut
                 start_time = @start_time,
                 end_time = @end_time,
                 production_remark = @production_remark,
-                created_by = @created_by,
                 updated_at = GETDATE()
             WHERE production_id = @production_id
         "
