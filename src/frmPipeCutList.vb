@@ -158,7 +158,7 @@ Public Class frmPipeCutList
                     FROM tbl_pipe_production_output
                     GROUP BY production_id
                 )
-                SELECT TOP(500)
+                SELECT
                     hdr.production_id,
                     FORMAT(hdr.production_date,'yyyyMM') AS production_month_key,
                     FORMAT(hdr.production_date,'MMMM yyyy','TH') AS production_month_th,
