@@ -153,7 +153,6 @@ Partial Public Class frmPipeInvoice
                     vat_amount = @vat_amount,
                     net_total = @net_total,
                     iv_remark = @iv_remark,
-                    created_by = @created_by,
                     updated_at = GETDATE()
                 WHERE iv_id = @iv_id
             "
