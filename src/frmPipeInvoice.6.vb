@@ -399,6 +399,8 @@ Partial Public Class frmPipeInvoice
                 Return
             End If
         Next
+
+        AddBlankRow()
     End Sub
 
     Private Sub DeleteBlankRows()
