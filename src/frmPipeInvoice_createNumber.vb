@@ -74,9 +74,11 @@ Public Class frmPipeInvoice_createNumber
 
     Private Sub EnsurePeriodControl()
         Dim connection As SqlConnection = GetActiveConnection()
-        ' UPDLOCK with HOLDLOCK keeps two dialogs opening at once from both inserting the control
-        ' row for the same period.
+        ' UPDLOCK with HOLDLOCK inside one transaction keeps two dialogs opening at once from both
+        ' inserting the control row for the same period.
         Dim sql As String = "
+            SET XACT_ABORT ON
+            BEGIN TRANSACTION
             IF NOT EXISTS
             (
                 SELECT 1
@@ -89,6 +91,7 @@ Public Class frmPipeInvoice_createNumber
                 VALUES
                     (@period_code, 0, 0, 4, GETDATE())
             END
+            COMMIT TRANSACTION
         "
         Using CMD As New SqlCommand(sql, connection)
             CMD.Parameters.AddWithValue("@period_code", _periodCode)
