@@ -405,7 +405,7 @@ Public Class frmPipeInvoice_list
             row.Cells(GridColumnIndex.CustomerName).ToolTipText = dt.Rows(i)("customer_name").ToString
             row.Cells(GridColumnIndex.TotalQty).Value = FormatNumberValue(dt.Rows(i)("total_qty"), "#,##0.##")
             row.Cells(GridColumnIndex.TotalWeightActual).Value = FormatNumberValue(dt.Rows(i)("total_weight_actual"), "#,##0.00")
-            row.Cells(GridColumnIndex.TotalAmount).Value = FormatNumberValue(dt.Rows(i)("total_amount"), "#,##0.00")
+            row.Cells(GridColumnIndex.TotalAmount).Value = FormatNumberValue(dt.Rows(i)("amount_after_discount"), "#,##0.00")
             row.Cells(GridColumnIndex.VatAmount).Value = FormatNumberValue(dt.Rows(i)("vat_amount"), "#,##0.00")
             row.Cells(GridColumnIndex.NetTotal).Value = FormatNumberValue(dt.Rows(i)("net_total"), "#,##0.00")
             row.Cells(GridColumnIndex.DueDate).Value = dt.Rows(i)("due_date_th").ToString
