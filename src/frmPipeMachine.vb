@@ -173,7 +173,7 @@ Public Class frmPipeMachine
             .combo_type.Text = dt.Rows(0)("machine_type").ToString()
             .txt_name.Text = dt.Rows(0)("machine_name").ToString()
             .txt_remark.Text = dt.Rows(0)("machine_remark").ToString()
-            .ToggleSwitch1.IsOn = dt.Rows(0)("is_active").ToString()
+            .ToggleSwitch1.IsOn = Not IsDBNull(dt.Rows(0)("is_active")) AndAlso Convert.ToBoolean(dt.Rows(0)("is_active"))
             SetToggleStatus(.ToggleSwitch1)
             ' The code is read-only while editing.
             .txt_code.Enabled = False
