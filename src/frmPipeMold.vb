@@ -11,6 +11,9 @@ Public Class frmPipeMold
     ''' </summary>
     Private _id As String
     Private _name As String
+    ' Set while the Activated reload runs, so the activation that follows closing an error
+    ' message does not rerun the search.
+    Private _activatedSearchRunning As Boolean
 
     Private Sub frmPipeMold_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
@@ -52,9 +55,12 @@ Public Class frmPipeMold
     Private Sub frmPipeMold_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Activated fires again whenever the form regains focus, including after the create/update
         ' dialog closes, so the types and the list reload each time.
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         M_pipe_global.LoadComboBox(Me.combo_type, "tbl_pipe_mold", "mold_type", "", "ทั้งหมด", True)
 
         Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
@@ -210,7 +216,7 @@ Public Class frmPipeMold
             .txt_size.Text = Dt.Rows(0)("mold_size").ToString
             .txt_remark.Text = Dt.Rows(0)("mold_remark").ToString
 
-            .ToggleSwitch1.IsOn = CBool(Dt.Rows(0)("is_active").ToString())
+            .ToggleSwitch1.IsOn = Not IsDBNull(Dt.Rows(0)("is_active")) AndAlso Convert.ToBoolean(Dt.Rows(0)("is_active"))
             M_pipe_global.SetToggleStatus(.ToggleSwitch1)
 
             .txt_code.Enabled = False
