@@ -117,6 +117,7 @@ Public Class frmPipePrintLayoutSetting
         If report Is Nothing Then Exit Sub
 
         Dim existingLayout As DataTable = LoadExistingLayout()
+        If existingLayout Is Nothing Then Exit Sub
         Dim itemNames As New List(Of String)()
         CollectLayoutItemNames(report, itemNames)
         itemNames.Sort()
@@ -234,8 +235,7 @@ Public Class frmPipePrintLayoutSetting
     End Function
 
     Private Function LoadExistingLayout() As DataTable
-        ' Any failure returns an empty table, so the grid then shows design items only, with no
-        ' stored values.
+        ' Any failure shows a message and returns Nothing, so the caller leaves the grid empty.
         Try
             M_cd.Sql = "
                 SELECT *
@@ -244,8 +244,9 @@ Public Class frmPipePrintLayoutSetting
                 ORDER BY sort_order, item_name
             "
             Return M_cd.cmd_excuteTeDataTable()
-        Catch
-            Return New DataTable()
+        Catch ex As Exception
+            M_cd.msg_confirm("โหลดค่าตำแหน่งรายงานผิดพลาด: " & ex.Message, "แจ้งเตือน")
+            Return Nothing
         End Try
     End Function
 
@@ -630,8 +631,8 @@ Public Class frmPipePrintLayoutSetting
         Dim hit As DataGridView.HitTestInfo = DataGridView1.HitTest(clientPoint.X, clientPoint.Y)
         Dim targetRowIndex As Integer = hit.RowIndex
 
-        ' A drop outside any row targets the last row.
-        If targetRowIndex < 0 Then targetRowIndex = DataGridView1.Rows.Count - 1
+        ' A drop outside any row targets the position after the last row.
+        If targetRowIndex < 0 Then targetRowIndex = DataGridView1.Rows.Count
         If targetRowIndex = DragSourceRowIndex Then Exit Sub
 
         ' Clone copies the row's cells and settings but not their values, so the values are copied
