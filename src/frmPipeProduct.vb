@@ -503,7 +503,7 @@ Public Class frmPipeProduct
                             ).value('.', 'NVARCHAR(MAX)'), 1, 1, ''), '') AS transform_path_display
                     ) tr
                     WHERE {0}
-                    ORDER BY ty.type_name,cat.category_name,prd.pipe_name" & pagingSql, whereSql)
+                    ORDER BY ty.type_name,cat.category_name,prd.pipe_name,prd.pipe_id" & pagingSql, whereSql)
                 Dim dtRead As DataTable = M_cd.cmd_excuteTeDataTable()
 
                 ' Auto-size is switched off while rows are built, so widths are not recalculated
@@ -863,7 +863,7 @@ Public Class frmPipeProduct
             .LoadRollTemplateData()
             .LoadProductImage()
             .ApplyProductTypeEditLock()
-            Dim isActive As Boolean = Convert.ToBoolean(dtRead.Rows(0)("is_active"))
+            Dim isActive As Boolean = IsDBNull(dtRead.Rows(0)("is_active")) OrElse Convert.ToBoolean(dtRead.Rows(0)("is_active"))
             .ToggleSwitch1.IsOn = isActive
             M_pipe_global.SetToggleStatus(.ToggleSwitch1)
             .txt_code.Enabled = False
