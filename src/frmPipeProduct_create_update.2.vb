@@ -230,8 +230,8 @@ Partial Public Class frmPipeProduct_create_update
 
         combo_type.BackColor = bgColor
         combo_type.ForeColor = fgColor
-        ' A new Font is built on every selection change.
-        combo_type.Font = New Font(combo_type.Font, FontStyle.Bold)
+        ' A bold Font is built only once, when the current font is not already bold.
+        If Not combo_type.Font.Bold Then combo_type.Font = New Font(combo_type.Font, FontStyle.Bold)
     End Sub
 
     Private Sub GetPipeTypeColor(typeCode As String, typeName As String, ByRef backColor As Color, ByRef foreColor As Color)
