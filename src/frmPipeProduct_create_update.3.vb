@@ -441,7 +441,7 @@ Partial Public Class frmPipeProduct_create_update
                 ISNULL(machine_type, N'') AS machine_type,
                 CASE
                     WHEN machine_code IS NULL OR machine_code = '' THEN machine_name
-                    ELSE machine_name
+                    ELSE machine_code + N' - ' + machine_name
                 END AS machine_display
             FROM tbl_pipe_machine
             WHERE ISNULL(is_active, 1) = 1
@@ -455,7 +455,7 @@ Partial Public Class frmPipeProduct_create_update
                 ISNULL(mold_type, N'') AS mold_type,
                 CASE
                     WHEN mold_code IS NULL OR mold_code = '' THEN mold_name
-                    ELSE mold_name
+                    ELSE mold_code + N' - ' + mold_name
                 END AS mold_display
             FROM tbl_pipe_mold
             WHERE ISNULL(is_active, 1) = 1
