@@ -529,7 +529,8 @@ Partial Public Class frmPipeProduct_create_update
         SaveFileDialog1.Filter = "Image File (*.jpg)|*.jpg|PNG File (*.png)|*.png|Bitmap File (*.bmp)|*.bmp"
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            Dim exportFormats() As System.Drawing.Imaging.ImageFormat = {System.Drawing.Imaging.ImageFormat.Jpeg, System.Drawing.Imaging.ImageFormat.Png, System.Drawing.Imaging.ImageFormat.Bmp}
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, exportFormats(SaveFileDialog1.FilterIndex - 1))
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
