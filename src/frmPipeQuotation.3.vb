@@ -274,6 +274,7 @@ Partial Public Class frmPipeQuotation
     Private Sub CalculateRowTotal(row As DataGridViewRow)
         If Not IsItemRow(row) Then Return
         Dim qty As Decimal = GetGridDecimal(row, 7)
+        qty = Decimal.Round(qty, 0, MidpointRounding.AwayFromZero)
         Dim price As Decimal = GetGridDecimal(row, 8)
         Dim discount As Decimal = GetGridDecimal(row, 9)
         ' Example: quantity 10, price 150.00 and discount 100.00 give 1,400.00. A discount larger
@@ -486,7 +487,7 @@ Partial Public Class frmPipeQuotation
                     vat_amount = @vat_amount,
                     net_total = @net_total,
                     quotation_remark = @quotation_remark,
-                    created_by = @created_by,
+                    created_by = created_by,
                     updated_at = GETDATE()
                 WHERE quotation_id = @quotation_id
             "
