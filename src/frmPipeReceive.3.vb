@@ -395,7 +395,7 @@ Partial Public Class frmPipeReceive
                 txt_total_price.Text = M_gn.SafeToDoubleString(total, "#,##0.00")
 
                 'เงื่อนไข VAT
-                discount = Val(txt_discountAmount.Text) ' ใช้ Val แทน CDec เพื่อแปลงตัวเลข
+                discount = GetValueDecimal(txt_discountAmount.Text) ' ใช้ GetValueDecimal เพื่อแปลงตัวเลข (ตัดเครื่องหมายคั่นหลักพัน)
                 Dim strPercent As String = txt_vat_percent.Text.Replace("%", "").Trim()
                 ' The " %" suffix is removed first, and Val returns 0 for empty text.
                 Dim vatPercent As Decimal = Val(strPercent)
