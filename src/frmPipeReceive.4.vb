@@ -281,7 +281,7 @@ Partial Public Class frmPipeReceive
                 vat_amount = @vat_amount,
                 net_total = @net_total,
                 receive_status = @receive_status,
-                created_by = @created_by,
+                created_by = created_by,
                 updated_at = GETDATE()
             WHERE receive_id = @receive_id
         "
@@ -312,7 +312,7 @@ Partial Public Class frmPipeReceive
         command.Parameters.AddWithValue("@vat_amount", GetVatAmount())
         command.Parameters.AddWithValue("@net_total", GetFooterAmount(txt_total_price_Grand))
         command.Parameters.AddWithValue("@receive_status", Combo_receive_status.Text.Trim())
-        ' The update also writes this, so created_by takes the current account on every edit.
+        ' Only the insert stores this; the update keeps the original created_by.
         command.Parameters.AddWithValue("@created_by", M_pipe_production_process.GetPipeCurrentAccountFullName())
     End Sub
 
