@@ -181,13 +181,19 @@ Public Class frmPipeReceiveList
         Create_bil()
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' Activated fires again whenever this form regains focus, including after the receive or
     ''' supplier dialogs close. That refresh is what shows a newly saved or edited receipt, and it
     ''' also covers the first load.
     ''' </summary>
     Private Sub frmPipeReceiveList_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_search.KeyPress
         ' Handled stops the Enter key from reaching the text box after the search has started.
