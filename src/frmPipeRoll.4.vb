@@ -422,9 +422,19 @@ Partial Public Class frmPipeRoll
         ' Only the reference of the active source is kept. A stock bill never holds an order ID or
         ' required date, and an order bill never holds a stock customer.
         If Not isCustomerOrder Then
+            If CustomerOrderID > 0 Then
+                txt_customer_order_number.Text = ""
+                txt_customer_name.Text = ""
+                lbl_customer_name.Text = "-"
+            End If
             CustomerOrderID = 0
             CustomerRequiredDate = DBNull.Value
         Else
+            If StockCustomerID > 0 Then
+                txt_customer_order_number.Text = ""
+                txt_customer_name.Text = ""
+                lbl_customer_name.Text = "-"
+            End If
             StockCustomerID = 0
         End If
 
