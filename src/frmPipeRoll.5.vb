@@ -309,7 +309,7 @@ Partial Public Class frmPipeRoll
             .Tag = New OutputRowInfo With {
                 .SourceInputRowNo = sourceRowNo,
                 .AllowAutoSourceInput = False,
-                .PipeID = CInt(orderRow("pipe_id")),
+                .PipeID = If(IsDBNull(orderRow("pipe_id")), 0, CInt(orderRow("pipe_id"))),
                 .SourceDocumentID = CustomerOrderID,
                 .SourceItemID = If(IsDBNull(orderRow("customer_order_item_id")), DBNull.Value, orderRow("customer_order_item_id")),
                 .WarehouseID = If(IsDBNull(orderRow("warehouse_id")), DBNull.Value, orderRow("warehouse_id")),
@@ -345,8 +345,11 @@ Partial Public Class frmPipeRoll
             .Cells(13).Value = productionQty.ToString("#,##0.##")
         End With
 
-        ' The template is applied for every order output row, whether or not it is formula-linked.
-        ApplyRollTemplateFromOutputPipe(CInt(orderRow("pipe_id")))
+        ' The template is applied for every order output row that has a pipe, whether or not it is
+        ' formula-linked.
+        If Not IsDBNull(orderRow("pipe_id")) Then
+            ApplyRollTemplateFromOutputPipe(CInt(orderRow("pipe_id")))
+        End If
 
     End Sub
 
