@@ -95,6 +95,7 @@ Partial Public Class frmPipeRoll
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
         If dt.Rows.Count = 0 Then
             M_cd.msg_confirm("ไม่พบข้อมูลท่อเหล็กปลายทางที่เลือก !", "แจ้งเตือน")
+            If CountOutputRows() = 0 Then AddOutputPickerRow()
             Exit Sub
         End If
 
