@@ -208,7 +208,17 @@ Public Class frmPipeRollList
                     ISNULL(hdr.production_status, N'') AS production_status,
                     ISNULL(hdr.operator_name, N'') AS operator_name,
                     ISNULL(hdr.created_by, N'') AS created_by,
-                    ISNULL(hdr.production_remark, N'') AS production_remark
+                    ISNULL(hdr.production_remark, N'') AS production_remark,
+                    SUM(ISNULL(inp.input_qty, 0)) OVER (PARTITION BY FORMAT(hdr.production_date,'yyyyMM')) AS month_input_qty,
+                    SUM(ISNULL(inp.input_weight, 0)) OVER (PARTITION BY FORMAT(hdr.production_date,'yyyyMM')) AS month_input_weight,
+                    SUM(ISNULL(outp.output_qty, 0)) OVER (PARTITION BY FORMAT(hdr.production_date,'yyyyMM')) AS month_output_qty,
+                    SUM(ISNULL(outp.output_weight, 0)) OVER (PARTITION BY FORMAT(hdr.production_date,'yyyyMM')) AS month_output_weight,
+                    SUM(ISNULL(outp.defective_qty, 0)) OVER (PARTITION BY FORMAT(hdr.production_date,'yyyyMM')) AS month_defective_qty,
+                    SUM(ISNULL(inp.input_qty, 0)) OVER () AS grand_input_qty,
+                    SUM(ISNULL(inp.input_weight, 0)) OVER () AS grand_input_weight,
+                    SUM(ISNULL(outp.output_qty, 0)) OVER () AS grand_output_qty,
+                    SUM(ISNULL(outp.output_weight, 0)) OVER () AS grand_output_weight,
+                    SUM(ISNULL(outp.defective_qty, 0)) OVER () AS grand_defective_qty
                 FROM tbl_pipe_production_header hdr
                 LEFT JOIN tbl_pipe_customer_order_header ord ON hdr.customer_order_id = ord.customer_order_id
                 LEFT JOIN tbl_pipe_customer cus ON ord.customer_id = cus.customer_id
@@ -244,8 +254,8 @@ Public Class frmPipeRollList
                     currentMonthTh = monthTh
                 End If
 
-                AddDataRowToSummary(monthSummary, dt.Rows(i))
-                AddDataRowToSummary(grandSummary, dt.Rows(i))
+                LoadSummaryFromRow(monthSummary, dt.Rows(i), "month_")
+                LoadSummaryFromRow(grandSummary, dt.Rows(i), "grand_")
                 rowNo += 1
 
                 Dim r As Integer = DataGridView1.Rows.Add()
@@ -346,13 +356,13 @@ Public Class frmPipeRollList
         End If
     End Sub
 
-    Private Sub AddDataRowToSummary(summary As SummaryValue, row As DataRow)
+    Private Sub LoadSummaryFromRow(summary As SummaryValue, row As DataRow, prefix As String)
         If summary Is Nothing OrElse row Is Nothing Then Return
-        summary.InputQty += SafeToDecimal(row("input_qty"))
-        summary.InputWeight += SafeToDecimal(row("input_weight"))
-        summary.OutputQty += SafeToDecimal(row("output_qty"))
-        summary.OutputWeight += SafeToDecimal(row("output_weight"))
-        summary.DefectiveQty += SafeToDecimal(row("defective_qty"))
+        summary.InputQty = SafeToDecimal(row(prefix & "input_qty"))
+        summary.InputWeight = SafeToDecimal(row(prefix & "input_weight"))
+        summary.OutputQty = SafeToDecimal(row(prefix & "output_qty"))
+        summary.OutputWeight = SafeToDecimal(row(prefix & "output_weight"))
+        summary.DefectiveQty = SafeToDecimal(row(prefix & "defective_qty"))
     End Sub
 
     Private Sub AddSummaryRow(labelText As String, summary As SummaryValue, isGrandTotal As Boolean)
