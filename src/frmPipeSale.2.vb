@@ -301,9 +301,8 @@ Partial Public Class frmPipeSale
                 row.Cells(7).Value = itemTag.LocationID
             End If
         Catch ex As Exception
-            itemTag.LocationID = 0
-            itemTag.WarehouseID = 0
             SetEmptyLocationCell(row)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
