@@ -331,7 +331,7 @@ Partial Public Class frmPipeSale
                 .QuotationItemID = source.QuotationItemID,
                 .MaxSaleQty = source.MaxSaleQty,
                 .Quantity = allocatedQty,
-                .DiscountAmount = source.DiscountAmount
+                .DiscountAmount = If(allocatedQty > 0, source.DiscountAmount, 0D)
             })
             remainingQty -= allocatedQty
         Next
