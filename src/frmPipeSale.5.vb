@@ -70,7 +70,7 @@ Partial Public Class frmPipeSale
     Private Sub DetachSaleCopyAllocationGroup(group As SaleCopyAllocationGroup)
         If group Is Nothing Then Return
         Dim affectedRows = DataGridView1.Rows.Cast(Of DataGridViewRow)().
-            Where(Function(row) DirectCast(row.Tag, SaleItemTag).CopyAllocationGroup Is group).ToList()
+            Where(Function(row) TryCast(row.Tag, SaleItemTag) IsNot Nothing AndAlso DirectCast(row.Tag, SaleItemTag).CopyAllocationGroup Is group).ToList()
         ' All rows are allocated before any group reference is cleared. Allocation walks every row
         ' that still shares the group, so clearing it inside the loop would change the results for
         ' later rows.
