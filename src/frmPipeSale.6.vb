@@ -258,6 +258,8 @@ Partial Public Class frmPipeSale
                 Return
             End If
         Next
+
+        AddBlankRow()
     End Sub
 
     Private Sub DeleteBlankRows()
