@@ -118,10 +118,14 @@ Partial Public Class frmPipeSale
                 transaction = Nothing
 
                 ' These steps run after commit, so a failure in them does not undo the saved sale.
-                frmPipeSale_list.Search_data_to_dataGridView1()
-                M_cd.msg_ok("บันทึกใบขาย/เบิกสินค้า สำเร็จ", "สำเร็จ")
-                M_pipe_preview_bill.Fuc_Print_preview_Delivery(newSaleID)
-                OpenInvoiceAfterSaleSaved(newSaleID)
+                Try
+                    frmPipeSale_list.Search_data_to_dataGridView1()
+                    M_cd.msg_ok("บันทึกใบขาย/เบิกสินค้า สำเร็จ", "สำเร็จ")
+                    M_pipe_preview_bill.Fuc_Print_preview_Delivery(newSaleID)
+                    OpenInvoiceAfterSaleSaved(newSaleID)
+                Catch postSaveEx As Exception
+                    M_cd.msg_confirm(postSaveEx.Message, "แจ้งเตือน")
+                End Try
                 Close()
             End Using
         Catch ex As Exception
