@@ -207,13 +207,14 @@ Public Class frmPipeSale_search_select_item
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         If e.RowIndex < 0 Then Exit Sub
-        ' A single click toggles only on the tick column. A double click toggles from any column.
+        ' A single click toggles only on the tick column. A double click toggles from any other column.
         If e.ColumnIndex <> GridColumnIndex.SelectCheck Then Exit Sub
         ToggleSelection(DataGridView1.Rows(e.RowIndex))
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
+        If e.ColumnIndex = GridColumnIndex.SelectCheck Then Exit Sub
         ToggleSelection(DataGridView1.Rows(e.RowIndex))
     End Sub
 
