@@ -34,12 +34,18 @@ Public Class frmPipeType
         End With
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' Activated fires every time the form regains focus, so the grid reloads and the selection is
     ''' lost.
     ''' </summary>
     Private Sub frmPipeType_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Call Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
