@@ -7,6 +7,9 @@ Public Class frmPipeWarehouse
     ''' </summary>
     Dim _id As String
     Dim _name As String
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
 
     Private Sub frmPipeWarehouse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -43,7 +46,10 @@ Public Class frmPipeWarehouse
     ''' changes show at once.
     ''' </summary>
     Private Sub frmPipeWarehouse_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
@@ -177,7 +183,7 @@ Public Class frmPipeWarehouse
             .txt_code.Text = da_aa.Rows(0)("warehouse_code").ToString()
             .txt_name.Text = da_aa.Rows(0)("warehouse_name").ToString()
             .txt_remark.Text = da_aa.Rows(0)("warehouse_remark").ToString()
-            .ToggleSwitch1.IsOn = CBool(da_aa.Rows(0)("is_active").ToString())
+            .ToggleSwitch1.IsOn = Not IsDBNull(da_aa.Rows(0)("is_active")) AndAlso Convert.ToBoolean(da_aa.Rows(0)("is_active"))
             SetToggleStatus(.ToggleSwitch1)
 
             ' The code cannot be changed in edit mode; only the name, remark and status can.
