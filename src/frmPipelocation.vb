@@ -162,6 +162,10 @@ Public Class frmPipelocation
 
 
             Dim dt As DataTable = cmd_excuteTeDataTable()
+            If dt Is Nothing OrElse dt.Rows.Count = 0 Then
+                msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
             .EditID = dt.Rows(0)("location_id").ToString()
             .WarehouseID = dt.Rows(0)("warehouse_id").ToString()
 
