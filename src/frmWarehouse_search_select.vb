@@ -97,6 +97,7 @@ Public Class frmWarehouse_search_select
 
                         M_cd.Sql = String.Format("SELECT * FROM tbl_pipe_warehouse Where warehouse_id='" & Replace(_id, "'", "''") & "'")
                         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
+                        If dt.Rows.Count = 0 Then Exit Sub
                         .WarehouseID = CInt(dt.Rows(0)("warehouse_id").ToString())
                         .txt_code_wh.Text = dt.Rows(0)("warehouse_code").ToString()
                         .txt_name_wh.Text = dt.Rows(0)("warehouse_name").ToString()
