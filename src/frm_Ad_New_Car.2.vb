@@ -134,6 +134,17 @@ Partial Public Class frm_Ad_New_Car
             Exit Sub
         End If
 
+        If Not IsNumeric(Txt_Persen_Sen.Text) Then
+            msg_error("กรุณกรอกข้อมูลเป็นตัวเลข !", "ผิดพลาด")
+            Txt_Persen_Sen.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(Txt_Persen_Recive.Text) Then
+            msg_error("กรุณกรอกข้อมูลเป็นตัวเลข !", "ผิดพลาด")
+            Txt_Persen_Recive.Focus()
+            Exit Sub
+        End If
+
         ' Declining exits before connect() and before the wait cursor is set.
         If confirm("คุณต้องการเพิ่มการ์ดข้อมูลรถยนต์ ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
@@ -165,11 +176,11 @@ Partial Public Class frm_Ad_New_Car
         cmd.Parameters.AddWithValue("Car_Color", Comb_Car_New_Color.Text)
         cmd.Parameters.AddWithValue("Car_Year", Comb_Car_New_Year.Text)
         cmd.Parameters.AddWithValue("Cus_ID", txt_Cus_New_ID.Text)
-        cmd.Parameters.AddWithValue("Cus_Name", txt_Cus_Name_Last.Text)
+        cmd.Parameters.AddWithValue("Cus_Name", txt_Cus_New_Name.Text)
         cmd.Parameters.AddWithValue("Car_Remark", txt_Car_New_Remark.Text)
 
-        ' CDbl throws on empty or non-numeric text. These boxes must hold a number before Save, or
-        ' the exception is raised after the user has already confirmed.
+        ' CDbl throws on empty or non-numeric text. Both boxes are checked for a number before the
+        ' user is asked to confirm.
         cmd.Parameters.AddWithValue("Persen_Sen", CDbl(Txt_Persen_Sen.Text))
         cmd.Parameters.AddWithValue("Persen_Recive", CDbl(Txt_Persen_Recive.Text))
         cmd.Parameters.AddWithValue("Weight", txt_Car_Weight.Text).ToString()
@@ -286,7 +297,7 @@ Partial Public Class frm_Ad_New_Car
         cmd.Parameters.AddWithValue("Car_Color", Comb_Car_New_Color.Text)
         cmd.Parameters.AddWithValue("Car_Year", Comb_Car_New_Year.Text)
         cmd.Parameters.AddWithValue("Cus_ID", txt_Cus_New_ID.Text)
-        cmd.Parameters.AddWithValue("Cus_Name", txt_Cus_Name_Last.Text)
+        cmd.Parameters.AddWithValue("Cus_Name", txt_Cus_New_Name.Text)
         cmd.Parameters.AddWithValue("Car_Remark", txt_Car_New_Remark.Text)
         cmd.Parameters.AddWithValue("Persen_Sen", CDbl(Txt_Persen_Sen.Text))
         cmd.Parameters.AddWithValue("Persen_Recive", CDbl(Txt_Persen_Recive.Text))
