@@ -20,13 +20,14 @@ Partial Public Class frm_Ad_New_Car
             Panel_Transport.Visible = False
         End If
 
-        ' Any error while loading fuel types is swallowed. The fuel list stays unfilled and the
+        ' Any error while loading fuel types is shown to the user. The fuel list stays unfilled and the
         ' rest of the form still loads.
         Try
             ' Fuel types are the product names in this product group.
             M_cn.Sql = "select Prd_Name from tb_Product Where Prd_Grp_Name='น้ำมันเชื้อเพลิง'"
             M_cn.cmd_excuteComboBoxAndListBox(Comb_Car_Type_Fuel)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
