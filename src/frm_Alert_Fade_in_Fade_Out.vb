@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Public Class frm_Alert_Fade_in_Fade_Out
 
 
-    Private Sub frm_Alert_Fade_in_Fade_Out_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frm_Alert_Fade_in_Fade_Out_Load(sender As Object, e As EventArgs) Handles Me.Shown
         Fade_in()
     End Sub
     Private Sub frm_Alert_Fade_in_Fade_Out_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
