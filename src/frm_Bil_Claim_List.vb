@@ -103,6 +103,8 @@ Public Class frm_Bil_Claim_List
 
                 If combo_H_Home.Text <> "ทั้งหมด" Then Search += " AND H_Name = '" & combo_H_Home.Text.Replace("'", "''") & "'"
 
+                Search += " AND cl.Shop_ID = '" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND cl.PJ_ID IN (SELECT PJ_ID FROM tb_User_Project WHERE Username = '" & Frm_main.Lbl_Username.Text.Replace("'", "''") & "')"
+
                 ' product_names collapses each claim's TB_Claim_Sub rows into one CR-separated,
                 ' name-sorted string, so joining it keeps one result row per claim.
                 ' Referense_number is DISTINCT, so a claim referenced by several
@@ -366,7 +368,8 @@ Public Class frm_Bil_Claim_List
             'สำหรับรายละเอียดการเคลม เเก้ไข
             M_cd.Sql = $"SELECT * FROM TB_infrom_detail Where IF_ID='" & Dt_main.Rows(0)("IF_ID").ToString.Replace("'", "''") & "' AND Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' ORDER BY IF_Detail ASC"
             Dim Dt_Detail As DataTable = M_cd.cmd_excuteTeDataTable()
-            ' With no detail rows, DataGridView2 is left untouched.
+            ' With no detail rows, DataGridView2 is left empty.
+            .DataGridView2.Rows.Clear()
             If Dt_Detail.Rows.Count > 0 Then
                 With .DataGridView2
                     .Rows.Clear()
@@ -410,7 +413,7 @@ Public Class frm_Bil_Claim_List
                 M_cd.Sql = "delete from TB_Claim_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND CL_ID='" & CL_ID.Replace("'", "''") & "'"
                 Dim countRow As Integer = M_cd.cmd_excuteNonquery()
 
-                If countRow = 0 Then
+                If countRow <= 0 Then
                     M_cd.msg_confirm("ดำเนินการลบ TB_Claim_Sub ไม่สำเร็จ", "แจ้งเตือน")
                     Exit Sub
                 Else
@@ -418,7 +421,7 @@ Public Class frm_Bil_Claim_List
                     M_cd.Sql = "delete from TB_Claim Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND CL_ID='" & CL_ID.Replace("'", "''") & "'"
                     Dim countRow_Claim As Integer = M_cd.cmd_excuteNonquery()
 
-                    If countRow_Claim = 0 Then
+                    If countRow_Claim <= 0 Then
                         M_cd.msg_confirm("ดำเนินการไม่สำเร็จ", "แจ้งเตือน")
                         Exit Sub
                     Else
@@ -431,7 +434,8 @@ Public Class frm_Bil_Claim_List
                 End If
 
             Catch ex As Exception
-
+                M_cd.msg_confirm("ดำเนินการลบ ไม่สำเร็จ !" & ex.Message, "แจ้งเตือน")
+                Get_Data_To_GridView1()
             End Try
 
         End If
