@@ -8,6 +8,7 @@ Partial Public Class frm_Bil_Claim_List_head
     Dim Chk_12 As String
     Dim Chk_22 As String
     Dim selectedClaimShop As String
+    Dim skipNextActivatedSearch As Boolean
 
     Private Sub frm_Bil_Claim_List_head_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -40,8 +41,12 @@ Partial Public Class frm_Bil_Claim_List_head
     End Sub
     'Refresh Search---------------------------------------------------------
     Private Sub frm_Tranfer_Detail_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' The list reloads every time the form is activated, so changes made in dialogs opened
-        ' from here show when they close.
+        ' The list reloads when the form is activated, so changes made in dialogs opened
+        ' from here show when they close. Closing a search warning does not search again.
+        If skipNextActivatedSearch Then
+            skipNextActivatedSearch = False
+            Exit Sub
+        End If
         Search_Data()
     End Sub
 
@@ -144,6 +149,7 @@ Partial Public Class frm_Bil_Claim_List_head
         Try
             RenderClaimBillSummary(ReadClaimBillSummary(DateTimePicker1.Value, DateTimePicker2.Value, Txt_Shop_Name.Text, txt_Search.Text))
         Catch ex As Exception
+            skipNextActivatedSearch = True
             msg_confirm("เรียกรายการข้อมูลผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         Finally
             Cursor.Current = Cursors.Default
