@@ -9,6 +9,7 @@ Public Class frm_Bil_Claim_ad
     Dim Total_Price As Double
     Dim Total_PriceSV As Double
     Dim Total_PriceNet As Double
+    Dim sub_Saved As Boolean
     Public user_EM As String
     Public user_EM_SV As String
 
@@ -275,6 +276,16 @@ Public Class frm_Bil_Claim_ad
             Exit Sub
         End If
         Insert_TB_Claim_Sub()
+        If Not sub_Saved Then
+            ' The header is removed again, so the claim is not left without its lines and Save
+            ' can be retried under the same number.
+            connect()
+            cmd = New SqlCommand("delete from TB_Claim_Sub Where Shop_ID=@Shop_ID AND CL_ID=@CL_ID; delete from TB_Claim Where Shop_ID=@Shop_ID AND CL_ID=@CL_ID", If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
+            cmd.Parameters.AddWithValue("CL_ID", Txt_Bil_CL_ID.Text)
+            cmd.ExecuteNonQuery()
+            Exit Sub
+        End If
         If frm_Bil_infrom_Lits.Visible Then frm_Bil_infrom_Lits.Get_Data_To_GridView1()
         If frm_Bil_Claim_List.Visible Then frm_Bil_Claim_List.Get_Data_To_GridView1()
         msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
@@ -315,6 +326,7 @@ Public Class frm_Bil_Claim_ad
             Exit Sub
         End If
         Insert_TB_Claim_Sub()
+        If Not sub_Saved Then Exit Sub
         If frm_Bil_Claim_List.Visible Then frm_Bil_Claim_List.Get_Data_To_GridView1()
         msg_ok("แก้ไขข้อมูล สำเร็จ", "สำเร็จ")
         Fuc_Print_CL(Txt_Bil_CL_ID.Text)
@@ -327,13 +339,17 @@ Public Class frm_Bil_Claim_ad
     ''' </summary>
     Private Sub Insert_TB_Claim_Sub()
         Cursor.Current = Cursors.WaitCursor
+        sub_Saved = False
         Sql = "select count (*) from TB_Claim_Sub Where CL_ID='" & Replace(Txt_Bil_CL_ID.Text, "'", "''") & "' AND Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "'"
         If cmd_excuteScalar() > 0 Then
             Try
                 Sql = "delete from TB_Claim_Sub Where CL_ID='" & Replace(Txt_Bil_CL_ID.Text, "'", "''") & "' AND Shop_ID='" & Replace(Frm_main.Lbl_ShopID.Text, "'", "''") & "'"
-                If cmd_excuteNonquery() = 0 Then
+                If cmd_excuteNonquery() < 0 Then
+                    Exit Sub
                 End If
             Catch ex As Exception
+                msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Claim_Sub ได้ ! " & ex.Message, "แจ้งเตือน")
+                Exit Sub
             End Try
         End If
 
@@ -342,9 +358,9 @@ Public Class frm_Bil_Claim_ad
             With DataGridView1
                 Dim numrows As Integer = .Rows.Count - 1
                 For n = 0 To numrows
-                    ' Rows are written when column 4 (material name) is non-empty. CDbl accepts
+                    ' Rows are written when column 3 (material group) is non-empty. CDbl accepts
                     ' the "#,##0.00" text left by the sum routine.
-                    If .Rows(n).Cells(4).Value <> "" Then
+                    If .Rows(n).Cells(3).Value <> "" Then
                         Sql = "insert into TB_Claim_Sub (Shop_ID,CL_ID,Prd_Group,Prd_Name,Prd_Qty,Prd_Unit,Prd_Price,Prd_PriceSV) values(@Shop_ID,@CL_ID,@Prd_Group,@Prd_Name,@Prd_Qty,@Prd_Unit,@Prd_Price,@Prd_PriceSV)"
                         If My.Settings.Swicht_ConnectionString_Control = "" Then
                             cmd = New SqlCommand(Sql, Cn)
@@ -364,6 +380,7 @@ Public Class frm_Bil_Claim_ad
                     End If
                 Next
             End With
+            sub_Saved = True
         Catch ex As Exception
             msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Claim_Sub ได้ ! " & ex.Message, "แจ้งเตือน")
             Exit Sub
