@@ -366,8 +366,13 @@ Public Class frm_Bil_Claim_ad_head
         AND BilS_Prd_ID = '{prdCode}'
         ORDER BY Shop_Name, P_GrName, P_Name ASC"
 
-        ' Rows(0) requires the product to have in/out movements at the selected shop.
+        ' A product with no in/out movements at the selected shop has zero stock.
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
+        If dt.Rows.Count = 0 Then
+            balacnQty = 0
+            claimQty = 0
+            Return 0
+        End If
         Dim stockQty As Integer = CInt(dt.Rows(0)("T_Qty_Balacn"))
         Dim transit As Integer = CInt(dt.Rows(0)("Claim_Qty"))
         Dim nextBalacn As Integer = CInt(dt.Rows(0)("T_Qty_Balacn_Next"))
@@ -408,8 +413,8 @@ Public Class frm_Bil_Claim_ad_head
                     Exit Sub
                 End If
                 ' The claim quantity must be numeric and greater than 0.
-                If IsNumeric(.Rows(Num_row).Cells(5).Value) Then
-                    Dim Qty_B As Integer = Convert.ToInt32(.Rows(Num_row).Cells(5).Value)
+                If IsNumeric(.Rows(Num_row).Cells(5).Value) AndAlso CDec(.Rows(Num_row).Cells(5).Value) = Decimal.Truncate(CDec(.Rows(Num_row).Cells(5).Value)) Then
+                    Dim Qty_B As Integer = Convert.ToInt32(CDec(.Rows(Num_row).Cells(5).Value))
                     If Qty_B > 0 Then
                     Else
                         .CurrentCell = .Rows(Num_row).Cells(5)
@@ -455,7 +460,7 @@ Public Class frm_Bil_Claim_ad_head
                         Exit Sub
                     End If
 
-                    Dim qty As Integer = Convert.ToInt32(row.Cells(5).Value)  ' แปลงเป็น Integer
+                    Dim qty As Integer = Convert.ToInt32(qtyDecimal)  ' แปลงเป็น Integer
 
                     ' Quantities are summed per product code, so split lines are checked together.
                     ' For example, lines of 3 and 2 for one product are tested as 5.
@@ -518,7 +523,13 @@ Public Class frm_Bil_Claim_ad_head
         If btn_Save.Text = "บันทึกข้อมูล" Then
             ' A new bill is renumbered just before confirming, so claims saved since the form
             ' opened are counted.
+            Dim Prev_Bil_ID As String = Txt_Bil_ID.Text
+            Txt_Bil_ID.Text = ""
             genarate_ID_Auto()
+            If Txt_Bil_ID.Text = "" Then
+                Txt_Bil_ID.Text = Prev_Bil_ID
+                Exit Sub
+            End If
             Dim MB = confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน")
             If MB = vbNo Then
                 Exit Sub
@@ -546,7 +557,7 @@ Public Class frm_Bil_Claim_ad_head
     ''' </summary>
     Private Sub insert_TB_Bil_Claim_head()
         Dim currentTime As DateTime = TimeOfDay()
-        Dim CombinedDateTime As DateTime = DateTimePicker1.Value.Add(currentTime.TimeOfDay())
+        Dim CombinedDateTime As DateTime = DateTimePicker1.Value.Date.Add(currentTime.TimeOfDay())
         connect()
         Sql = "insert into TB_Bil_Claim_head (Bil_Shop_ID,Bil_Shop_ID2,Bil_DateTime,Bil_ID,Bil_EM1,Bil_Remark) values(@Bil_Shop_ID,@Bil_Shop_ID2,@Bil_DateTime,@Bil_ID,@Bil_EM1,@Bil_Remark)"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -576,7 +587,7 @@ Public Class frm_Bil_Claim_ad_head
     End Sub
     Private Sub update_TB_Bil_Claim_head()
         Dim currentTime As DateTime = TimeOfDay()
-        Dim CombinedDateTime As DateTime = DateTimePicker1.Value.Add(currentTime.TimeOfDay())
+        Dim CombinedDateTime As DateTime = DateTimePicker1.Value.Date.Add(currentTime.TimeOfDay())
         connect()
         ' Only date, employee and remark change on the head. The lines are rewritten by
         ' insert_TB_Bil_Claim_head_sub.
