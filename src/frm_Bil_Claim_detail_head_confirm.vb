@@ -5,6 +5,7 @@ Public Class frm_Bil_Claim_detail_head_confirm
     Dim Chk_15 As String
 
     Private claimSelectionUpdating As Boolean
+    Private claimDataLoaded As Boolean
 
     Private Function CanSelectClaimRow(ByVal row As DataGridViewRow) As Boolean
 
@@ -150,7 +151,10 @@ Public Class frm_Bil_Claim_detail_head_confirm
     End Sub
 
     Private Sub frm_Tranfer_Detail_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        Call Search_Data()
+        If Not claimDataLoaded Then
+            claimDataLoaded = True
+            Call Search_Data()
+        End If
     End Sub
 
     Private Sub Txt_Shop_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Txt_Shop_Name.SelectedIndexChanged
