@@ -5,6 +5,11 @@ Public Class frm_Bil_Claim_detail_head_from
     ''' don't query half-set filters.
     ''' </summary>
     Dim historyInitializing As Boolean = True
+    ''' <summary>
+    ''' True after a search has shown its error dialog, so Activated doesn't repeat the same
+    ''' failing search when the dialog closes. Cleared by the next successful search.
+    ''' </summary>
+    Dim historySearchFailed As Boolean = False
 
     Private Sub frm_Bil_Claim_detail_head_from_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -41,6 +46,9 @@ Public Class frm_Bil_Claim_detail_head_from
     ''' Re-queries every time the form regains focus, so changes made in other forms show up.
     ''' </summary>
     Private Sub frm_Tranfer_Detail_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If Me.historySearchFailed Then
+            Return
+        End If
         Search_Data()
     End Sub
 
@@ -86,7 +94,9 @@ Public Class frm_Bil_Claim_detail_head_from
                 ComboBox_status.Text,
                 txt_Search.Text)
             Me.RenderClaimHistory(historyData)
+            Me.historySearchFailed = False
         Catch ex As Exception
+            Me.historySearchFailed = True
             M_cd.msg_confirm("ค้นหารายการเคลมไม่สำเร็จ: " & ex.Message, "แจ้งเตือน")
         Finally
             Cursor.Current = Cursors.Default
