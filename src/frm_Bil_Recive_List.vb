@@ -380,6 +380,9 @@ Public Class frm_Bil_Recive_List
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim excelApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim workSheet1 As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
@@ -390,11 +393,11 @@ Public Class frm_Bil_Recive_List
 
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
             ' Code to export items from ListView to Excel
-            Dim excelApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application()
+            excelApp = New Microsoft.Office.Interop.Excel.Application()
             excelApp.Workbooks.Add()
 
-            Dim workBook As Microsoft.Office.Interop.Excel.Workbook = excelApp.ActiveWorkbook
-            Dim workSheet1 As Microsoft.Office.Interop.Excel.Worksheet = workBook.ActiveSheet
+            workBook = excelApp.ActiveWorkbook
+            workSheet1 = workBook.ActiveSheet
 
             Dim row = 1
             Dim col = 1
@@ -429,10 +432,22 @@ Public Class frm_Bil_Recive_List
             releaseObject(workSheet1)
             releaseObject(workBook)
             releaseObject(excelApp)
+            excelApp = Nothing
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ" & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
-
+            If excelApp IsNot Nothing Then
+                Try
+                    excelApp.DisplayAlerts = False
+                    excelApp.Quit()
+                Catch
+                End Try
+                If workSheet1 IsNot Nothing Then releaseObject(workSheet1)
+                If workBook IsNot Nothing Then releaseObject(workBook)
+                releaseObject(excelApp)
+            End If
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            msg_confirm(ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
