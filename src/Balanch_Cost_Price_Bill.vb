@@ -129,7 +129,7 @@ Public Class Balanch_Cost_Price_Bill
     Private Sub Search_Total_Price_Balanch()
         Try
             ' Reset first so a failed totals query never leaves the previous range's figures.
-            ' Errors are swallowed, and fields after the failing one stay 0.00.
+            ' Errors are reported, and fields after the failing one stay 0.00.
             Txt_Total_Cost.Text = "0.00"
             Txt_Total_Price.Text = "0.00"
             Txt_Total_Discount.Text = "0.00"
@@ -153,6 +153,7 @@ Public Class Balanch_Cost_Price_Bill
             ' Only the totals carry the " %" suffix; the per-row percent column has none.
             Txt_Total_Balanch_Persen.Text = CDbl(dtTotal.Rows(0)("Balanch_Persen")).ToString("#,##0.00") & " %"
         Catch ex As Exception
+            M_cd.msg_confirm(ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
