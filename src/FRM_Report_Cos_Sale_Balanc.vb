@@ -175,9 +175,9 @@ Public Class frm_Report_Cos_Sale_Balanc
                 ' Year(Bil_date) and Month(Bil_date) are selected and grouped so ORDER BY can sort
                 ' in calendar order, since the 'MMM yyyy' text alone would sort by month name.
                 ' Only Year(Bil_date) is filtered, so rows are kept or dropped by whole years.
-                Sql = String.Format("SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_MonthTH, Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date),P_Name ASC")
+                Sql = "SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_MonthTH, Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date),P_Name ASC"
             Else
-                Sql = String.Format("SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_MonthTH, Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date),P_Name ASC")
+                Sql = "SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_MonthTH, Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date),P_Name ASC"
             End If
 
             Dim DT_Result As DataTable = cmd_excuteTeDataTable()
@@ -219,9 +219,9 @@ Public Class frm_Report_Cos_Sale_Balanc
             If Txt_Prd_Group.Text = "ทั้งหมด" Then
                 ' Only Year(Bil_date) is compared, so the day and month parts of the picker dates
                 ' have no effect in this mode.
-                Sql = String.Format("SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_YeayTH, Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),P_Name ASC")
+                Sql = "SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_YeayTH, Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),P_Name ASC"
             Else
-                Sql = String.Format("SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_YeayTH, Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),P_Name ASC")
+                Sql = "SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_YeayTH, Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date), P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),P_Name ASC"
             End If
 
             Dim DT_Result As DataTable = cmd_excuteTeDataTable()
@@ -268,7 +268,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     ' An aggregate query with no GROUP BY always returns exactly one row, so
                     ' Rows(0) exists even when nothing matches. The sums are then DBNull and CDbl
                     ' throws, and the Catch clears the totals boxes.
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
@@ -280,7 +280,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
 
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
@@ -293,7 +293,7 @@ Public Class frm_Report_Cos_Sale_Balanc
 
             ElseIf Radio_Mouth.Checked = True Then
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
@@ -302,7 +302,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
 
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
@@ -315,7 +315,7 @@ Public Class frm_Report_Cos_Sale_Balanc
 
             ElseIf Radio_Year.Checked = True Then
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
@@ -324,7 +324,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
-                    Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'")
+                    Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
                     Dim DT_Result As DataTable = cmd_excuteTeDataTable()
                     Txt_T_Qty.Text = CDbl(DT_Result.Rows(0)("P_Qtyout")).ToString("#,##0.00")
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
@@ -363,27 +363,27 @@ Public Class frm_Report_Cos_Sale_Balanc
                     ' the same field name whichever mode is chosen. Rows are ordered by period
                     ' only, unlike the grid, which also sorts by P_Name. The day format here uses
                     ' short month names.
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'dd MMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'dd MMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date ASC"
                 Else
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'dd MMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'dd MMM yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY Bil_date,P_GrName,P_ID, P_Name,P_Unit ORDER BY Bil_date ASC"
                 End If
 
             ElseIf Radio_Mouth.Checked = True Then
 
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_dateTH,Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date) ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_dateTH,Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date) ASC"
 
                 Else
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_dateTH,Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date) ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'MMM yyyy','TH')as Bil_dateTH,Year(Bil_date),Month(Bil_date), P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'MMM yyyy','TH'),Year(Bil_date),Month(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date),Month(Bil_date) ASC"
                 End If
 
 
             ElseIf Radio_Year.Checked = True Then
                 If Txt_Prd_Group.Text = "ทั้งหมด" Then
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date) ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date) ASC"
 
                 Else
-                    Sql = String.Format("SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date) ASC")
+                    Sql = "SELECT FORMAT(Bil_date,'yyyy','TH')as Bil_dateTH, P_GrName,P_ID, P_Name,P_Unit, SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%' GROUP BY FORMAT(Bil_date,'yyyy','TH'),Year(Bil_date),P_GrName,P_ID, P_Name,P_Unit ORDER BY Year(Bil_date) ASC"
                 End If
 
             End If
