@@ -59,7 +59,7 @@ Partial Public Class Ad_New_Jumnum
 
             '----Searching Dateline Start and Count over day------
 
-            M_cd.Sql = "select TOP(1) * ,DATEDIFF(DAY, Date_END , getdate()) AS Over_Qty_Day from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "' Order By Date_END DESC"
+            M_cd.Sql = "select TOP(1) * ,DATEDIFF(DAY, Date_END , getdate()) AS Over_Qty_Day from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "' Order By Date_END DESC"
             Dim dt_END As DataTable = M_cd.cmd_excuteTeDataTable
             .DateTimePicker1_Start.Value = dt_END.Rows(0)("Date_END").ToString()
             If (dt_END.Rows(0)("Over_Qty_Day") <= 0) Then
@@ -69,7 +69,7 @@ Partial Public Class Ad_New_Jumnum
             End If
 
             '----Searching Price--
-            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text & "' AND Level_ID ='" & dt_END.Rows(0)("Level_ID") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID ='" & dt_END.Rows(0)("Level_ID") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt_Price As DataTable = M_cd.cmd_excuteTeDataTable()
             .Txt_Prd_Price.Text = CDbl(dt_Price.Rows(0)("Prd_Price")).ToString("#,##0.00")
             .Txt_Qty_Day.Text = dt_Price.Rows(0)("Qty_Day").ToString()
@@ -105,14 +105,14 @@ Partial Public Class Ad_New_Jumnum
             Dim Level_ID As String = ListView1.Items(I).SubItems(1).Text
             Dim Date_Start As String = ListView1.Items(I).SubItems(2).Text
             Dim DateLine As String = ListView1.Items(I).SubItems(3).Text
-            M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             If M_cd.cmd_excuteScalar <= 1 Then
                 M_cd.msg_confirm("ไม่สามารถลบรายการงวดสุดท้ายได้ !" & vbCrLf &
                          "หากลบรายการนี้จะทำให้เลขที่สัญญาค้างอยู่โดยไม่มีรายการงวด", "แจ้งเตือน")
                 Exit Sub
             End If
 
-            Dim sql_get_last = "SELECT TOP(1) Level_ID FROM tb_Jumnum_Sub WHERE Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' ORDER BY TRY_CONVERT(int, Level_ID) DESC, DateTime_at DESC"
+            Dim sql_get_last = "SELECT TOP(1) Level_ID FROM tb_Jumnum_Sub WHERE Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' ORDER BY TRY_CONVERT(int, Level_ID) DESC, DateTime_at DESC"
             M_cd.Sql = sql_get_last
 
             Dim dt_last = M_cd.cmd_excuteTeDataTable()
@@ -131,7 +131,7 @@ Partial Public Class Ad_New_Jumnum
             If M_cd.confirm("คุณต้องการลบรายการ ครั้งที่ " & Level_ID & "  ของวันที่เริ่ม " & Date_Start & "  วันครบกำหนด " & DateLine & " " & vbCrLf &
                             " คุณต้องการดำเนินการใช่หรือไม่ ใช่หรือไม่ ? ", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
-            M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text & "' AND Level_ID='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             If M_cd.cmd_excuteScalar > 0 Then
 
                 M_cd.Sql = "delete from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID='" & Level_ID.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
@@ -158,7 +158,7 @@ Partial Public Class Ad_New_Jumnum
             Exit Sub
         End If
 
-        M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text & "' AND Status='ไถ่ถอน' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+        M_cd.Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Status='ไถ่ถอน' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
         If M_cd.cmd_excuteScalar > 0 Then
             Btn_New_Level.Enabled = False
             Btn_Ad_Level.Enabled = False
@@ -263,12 +263,12 @@ Partial Public Class Ad_New_Jumnum
             .Txt_Over_Day_Bath.Enabled = False
 
             '-----------
-            M_cd.Sql = "select count (*) as Qty_Count from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select count (*) as Qty_Count from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt_count As DataTable = M_cd.cmd_excuteTeDataTable
             Dim num As Integer = dt_count.Rows(0)("Qty_Count")
             .txt_Count_Level_ID.Text = num
 
-            M_cd.Sql = "select * ,DATEDIFF(DAY, Date_Start , getdate()) AS GO_Day from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text & "' AND Level_ID ='" & num & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select * ,DATEDIFF(DAY, Date_Start , getdate()) AS GO_Day from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID ='" & num & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
             .txt_Count_Level_ID.Text = dt.Rows(0)("Level_ID").ToString()
             .Txt_Prd_Price.Text = CDbl(dt.Rows(0)("Prd_Price")).ToString("#,##0.00")
@@ -281,7 +281,7 @@ Partial Public Class Ad_New_Jumnum
             .Txt_Prd_Alert.Text = dt.Rows(0)("Alert_Day").ToString()
 
             '----Searching Dateline Start and Count over day------
-            M_cd.Sql = "select TOP(1) * ,DATEDIFF(DAY, Date_END , getdate()) AS Over_Qty_Day from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "' Order By Date_END DESC"
+            M_cd.Sql = "select TOP(1) * ,DATEDIFF(DAY, Date_END , getdate()) AS Over_Qty_Day from tb_Jumnum_Sub where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "' Order By Date_END DESC"
             Dim dt_END As DataTable = M_cd.cmd_excuteTeDataTable
             If (dt_END.Rows(0)("Over_Qty_Day") <= 0) Then
                 .Txt_Over_Day.Text = "0"
@@ -328,7 +328,7 @@ Partial Public Class Ad_New_Jumnum
             Dim I = ListView1.FocusedItem.Index
             Dim Bil_ID As String = txt_Bil_ID.Text
             Dim Level_ID As Integer = ListView1.Items(I).SubItems(1).Text
-            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text & "' AND Level_ID ='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID ='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
             If dt.Rows(0)("Status").ToString() = "ต่อดอก" Then
                 M_bil.Print_Mini_A4(Bil_ID, Level_ID) '---Call + Mapping----
@@ -346,7 +346,7 @@ Partial Public Class Ad_New_Jumnum
             Dim I = ListView1.FocusedItem.Index
             Dim Bil_ID As String = txt_Bil_ID.Text
             Dim Level_ID As Integer = ListView1.Items(I).SubItems(1).Text
-            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text & "' AND Level_ID ='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            M_cd.Sql = "select * from tb_Jumnum_Sub Where Bil_ID ='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID ='" & Level_ID & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
             If dt.Rows(0)("Status").ToString() = "ต่อดอก" Then
                 M_bil.Print_Mini_A5(Bil_ID, Level_ID) '---Call + Mapping----
