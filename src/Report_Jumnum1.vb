@@ -22,10 +22,9 @@ Public Class Report_Jumnum1
             ' Lbl_Open tells frm_Select_Cus which form opened it, so it has to be set before
             ' ShowDialog.
             .Lbl_Open.Text = "Report_Jumnum1"
-            .ShowDialog()
-            ' ShowDialog is modal, so these two calls run only after the dialog has closed.
-            .txt_Search.Focus()
+            .ActiveControl = .txt_Search
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
     End Sub
 #Region "ลูกค้าทั้งหมด"
