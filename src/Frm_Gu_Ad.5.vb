@@ -105,7 +105,7 @@ Partial Public Class Frm_Gu_Ad
         ' Total repayment is the per-cycle payment times the number of cycles plus the net loan,
         ' e.g. 1,000 × 10 + 5,000 = 15,000.
         Dim SUMPriceTotal As Double = dt.Rows(0)("GF_Price_Cycle") * dt.Rows(0)("GF_Cycle") + dt.Rows(0)("GF_PriceS_Net")
-        Dim Msg As String = String.Format(Environment.NewLine & "**เปิดสัญาเงินกู้**" & Environment.NewLine & "เลขที่สัญญา : " & (dt.Rows(0)("GF_ID").ToString) & Environment.NewLine &
+        Dim Msg As String = String.Format("{0}", Environment.NewLine & "**เปิดสัญาเงินกู้**" & Environment.NewLine & "เลขที่สัญญา : " & (dt.Rows(0)("GF_ID").ToString) & Environment.NewLine &
                                             "วันที่ : " & (dt.Rows(0)("GF_DateTH").ToString) & Environment.NewLine &
                                             "ลูกค้า : " & (dt.Rows(0)("CS_Name").ToString) & Environment.NewLine &
                                             "เงินกู้ : " & CDbl(dt.Rows(0)("GF_PriceS_Net")).ToString("#,##0.00") & Environment.NewLine &

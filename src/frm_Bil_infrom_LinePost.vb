@@ -290,7 +290,7 @@ Public Class frm_Bil_infrom_LinePost
                                 ' A Line_Userid of 20 characters or fewer is reported as not found
                                 ' and nothing is sent.
                                 If Not String.IsNullOrEmpty(drDetails("Line_Userid").ToString()) AndAlso drDetails("Line_Userid").ToString().Length > 20 Then
-                                    Dim textSend As String = String.Format("(แจ้งวันเข้าซ่อม)" & Environment.NewLine &
+                                    Dim textSend As String = String.Format("{0}", "(แจ้งวันเข้าซ่อม)" & Environment.NewLine &
                                                                            "เรื่องที่นัด :  เข้าซ่อมบ้าน " & Environment.NewLine &
                                                                            "วันที่แจ้งซ่อม : " & drDetails("IF_DateTH").ToString() & Environment.NewLine &
                                                                            "วันที่เข้าซ่อม : " & drDetails("Repair_DateTH").ToString() & Environment.NewLine &

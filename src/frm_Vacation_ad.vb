@@ -408,7 +408,7 @@ Public Class frm_Vacation_ad
                     M_cd.Sql = "select FORMAT(V_Vacation_date,'dd MMM yy','TH')as V_Vacation_dateTH, FORMAT(V_Vacation_date_end,'dd MMM yy','TH')as V_Vacation_date_endTH, * from TB_Work_Vacation Where FORMAT(V_Vacation_date,'yyyy-MM-dd','EN')='" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND V_em_name='" & Replace(ComboBox_Em_name.Text, "'", "''") & "'"
                     Dim dt2 As DataTable = M_cd.cmd_excuteTeDataTable()
 
-                    Dim text As String = String.Format(Environment.NewLine + "(มีการขอลาหยุด)" & Environment.NewLine &
+                    Dim text As String = String.Format("{0}", Environment.NewLine + "(มีการขอลาหยุด)" & Environment.NewLine &
                             "ผู้ขอลา : " & dt2.Rows(0)("V_em_name").ToString() & Environment.NewLine &
                             "วันที่ลา : " & dt2.Rows(0)("V_Vacation_dateTH").ToString() & Environment.NewLine &
                             "ถึงวันที่ : " & dt2.Rows(0)("V_Vacation_date_endTH").ToString() & Environment.NewLine &

@@ -154,7 +154,7 @@ Public Class frm_image_link_post_toEM
                                 If Not String.IsNullOrEmpty(r.Item("Line_Userid").ToString) _
                                     AndAlso r.Item("Line_Userid").ToString.Length > 20 Then
 
-                                    Dim msgToLine = String.Format("(ลิงค์ข้อมูล)" & Environment.NewLine _
+                                    Dim msgToLine = String.Format("{0}", "(ลิงค์ข้อมูล)" & Environment.NewLine _
                                                                   & "รายละเอียดลิงค์ : " & LinkDetail & Environment.NewLine _
                                                                   & "คลิกลิงค์ดูข้อมูล : " & LinkName)
 

@@ -291,7 +291,7 @@ Public Class frm_inspection_LinePost
                                 ' ถ้าไลน์ไอดีพร้อมใช้งาน แสดงว่าใช้งานปกติ
                                 If Not String.IsNullOrEmpty(row("Line_Userid").ToString) AndAlso row("Line_Userid").ToString.Length > 20 Then
 
-                                    Dim messagePost As String = String.Format("(มีการนัดหมายสรวจสอบบ้าน)" & Environment.NewLine & "โครงการ : " & row("PJ_Name").ToString & Environment.NewLine &
+                                    Dim messagePost As String = String.Format("{0}", "(มีการนัดหมายสรวจสอบบ้าน)" & Environment.NewLine & "โครงการ : " & row("PJ_Name").ToString & Environment.NewLine &
                                     "ชื่อบ้าน : " & row("H_Name").ToString & Environment.NewLine &
                                      "วันที่นัด : " & FormatDateTH(CDate(row("appointment_date"))).ToString & Environment.NewLine &
                                     "จุดตรวจสอบ : " & row("checklist_name").ToString & Environment.NewLine &

@@ -364,7 +364,7 @@ Public Class frm_interested_Follo_LinePost
                                 Dim Line_Userid As String = rows("Line_Userid").ToString
                                 ' A Line_Userid of 20 characters or fewer is treated as missing.
                                 If String.IsNullOrEmpty(rows("Line_Userid").ToString) = False AndAlso rows("Line_Userid").ToString.Length > 20 Then
-                                    Dim message As String = String.Format("(มีการนัดหมายผู้สนใจ)" & Environment.NewLine &
+                                    Dim message As String = String.Format("{0}", "(มีการนัดหมายผู้สนใจ)" & Environment.NewLine &
                                                                           "เรื่องที่นัด : " & rows("Follo_Appointment").ToString & Environment.NewLine &
                                                                           "วันที่นัด : " & rows("Follo_Appointment_dateTH").ToString & Environment.NewLine &
                                                                           "พื้นที่สนใจ : " & rows("IR_GroupName").ToString & Environment.NewLine &

@@ -257,7 +257,7 @@ Public Class frm_interested_in_Home_ad
                         Sql = "SELECT * FROM TB_Home_Interested Where IR_Contact='" & Replace(Txt_Contac.Text, "'", "''") & "' AND IR_user_id='" & Replace(Lbl_user_id.Text, "'", "''") & "'"
                         Dim Table_tb_Home_Interested As DataTable = cmd_excuteTeDataTable()
 
-                        Dim Line_Post As String = String.Format(Environment.NewLine & "(ผู้สนใจบ้าน)" & Environment.NewLine &
+                        Dim Line_Post As String = String.Format("{0}", Environment.NewLine & "(ผู้สนใจบ้าน)" & Environment.NewLine &
                                                                             "" & Environment.NewLine &
                                                                             "พื้นที่สนใจ : " & Table_tb_Home_Interested.Rows(0).Item("IR_GroupName").ToString &
                                                                             Environment.NewLine & "วันที่ : " & Format(Table_tb_Home_Interested.Rows(0).Item("IR_Date"), "dd MMMM yy").ToString &
