@@ -102,7 +102,7 @@ Public Class SalesTests
         Dim ad = Ui.WaitFor(Of frm_interested_in_Home_ad)()
         Ui.Run(Sub()
                    ad.Txt_Project_Name.SelectedItem = "พื้นที่ " & tag
-                   ad.txt_Nic_Name.Text = "ค" & tag
+                   ad.txt_Nic_Name.Text = "ค{" & tag & "}"
                    ad.Txt_Contac.Text = "08" & tag
                    ' What the salesperson picker fills.
                    ad.Txt_user_name.Text = "ขาย" & tag & " ขาย" : ad.Lbl_user_id.Text = CStr(uid) : ad.lbl_Theme_id.Text = "3"
@@ -111,7 +111,7 @@ Public Class SalesTests
         Ui.Post(Sub() ad.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
-        Assert.Contains("ชื่อ : ค" & tag, Ui.AnswerMessage("Yes"))
+        Assert.Contains("ชื่อ : ค{" & tag & "}", Ui.AnswerMessage("Yes"))
         Ui.Run(Sub() ad.Close())
         ' The post follows the answer once the message box has returned.
         Dim sent = "", t0 = Now
