@@ -720,7 +720,7 @@ Public Class frmPipeBilling
 
     ''' <summary>
     ''' Parameters are cleared first so a reused command never carries duplicates. On update,
-    ''' created_by is overwritten with the current user, while created_at is left unchanged.
+    ''' created_by and created_at are left unchanged.
     ''' </summary>
     Private Function BuildHeaderCommand(command As SqlClient.SqlCommand, isUpdate As Boolean) As String
         command.Parameters.Clear()
@@ -747,7 +747,6 @@ Public Class frmPipeBilling
                     billing_status = @billing_status,
                     total_amount = @total_amount,
                     billing_remark = @billing_remark,
-                    created_by = @created_by,
                     updated_at = GETDATE()
                 WHERE billing_id = @billing_id
             "
