@@ -344,7 +344,7 @@ Partial Public Class frmPipeCustomerOrder
 
     ''' <summary>
     ''' customer_order_number is not in the SET list, so an order keeps its number after creation.
-    ''' created_by is rewritten with the current user, and updated_at uses the server clock.
+    ''' created_by is left unchanged, and updated_at uses the server clock.
     ''' </summary>
     Private Function GetUpdateHeaderSql() As String
         Return "
@@ -370,7 +370,6 @@ Partial Public Class frmPipeCustomerOrder
                 vat_amount = @vat_amount,
                 net_total = @net_total,
                 order_remark = @order_remark,
-                created_by = @created_by,
                 updated_at = GETDATE()
             WHERE customer_order_id = @customer_order_id
         "
