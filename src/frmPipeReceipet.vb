@@ -734,7 +734,6 @@ Public Class frmPipeReceipet
         command.Parameters.AddWithValue("@received_amount", ToDecimal(txt_received_amount.Text))
         command.Parameters.AddWithValue("@receipt_status", M_pipe_production_process.GetPipeReceiptStatusCode(Combo_receipt_status.Text))
         command.Parameters.AddWithValue("@receipt_remark", txt_receipt_remark.Text.Trim())
-        ' An update also overwrites created_by with the current user.
         command.Parameters.AddWithValue("@created_by", M_pipe_production_process.GetPipeCurrentAccountFullName())
 
         If isUpdate Then
@@ -752,7 +751,6 @@ Public Class frmPipeReceipet
                     received_amount = @received_amount,
                     receipt_status = @receipt_status,
                     receipt_remark = @receipt_remark,
-                    created_by = @created_by,
                     updated_at = GETDATE()
                 WHERE receipt_id = @receipt_id
             "
