@@ -168,6 +168,10 @@ Public Class frmPipeCategory
         With frmPipeCategory_create_update
             M_cd.Sql = String.Format("SELECT * FROM tbl_pipe_category Where category_id='" & Replace(_id, "'", "''") & "'")
             Dim dtb As DataTable = M_cd.cmd_excuteTeDataTable()
+            If dtb.Rows.Count = 0 Then
+                M_cd.msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
             ' Reached only with _id set, since the Opening handler disables Edit otherwise.
             .EditID = CInt(dtb.Rows(0)("category_id").ToString)
             .txt_code.Text = dtb.Rows(0)("category_code").ToString()
