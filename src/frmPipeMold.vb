@@ -208,6 +208,10 @@ Public Class frmPipeMold
         With frmPipeMold_create_update
             M_cd.Sql = String.Format("SELECT * FROM tbl_pipe_mold Where mold_id='" & _id.Replace("'", "''") & "'")
             Dim Dt As DataTable = M_cd.cmd_excuteTeDataTable
+            If Dt.Rows.Count = 0 Then
+                M_cd.msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
             .EditID = CInt(Dt.Rows(0)("mold_id").ToString)
             .txt_code.Text = Dt.Rows(0)("mold_code").ToString
             .LoadTypeCombo()
