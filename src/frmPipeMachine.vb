@@ -166,6 +166,10 @@ Public Class frmPipeMachine
         With frmPipeMachine_create_update
             M_cd.Sql = String.Format("SELECT * FROM tbl_pipe_machine Where machine_id='" & Replace(_id, "'", "''") & "'")
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
+            If dt.Rows.Count = 0 Then
+                M_cd.msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
             .EditID = dt.Rows(0)("machine_id").ToString()
             .txt_code.Text = dt.Rows(0)("machine_code").ToString()
             ' Types are loaded before Text is set, so the stored type can match a list item.
