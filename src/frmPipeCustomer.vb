@@ -190,7 +190,7 @@ Public Class frmPipeCustomer
             .txt_taxID.Text = dt.Rows(0)("customer_taxid").ToString()
             .txt_branch.Text = dt.Rows(0)("customer_branch").ToString()
 
-            .ToggleSwitch1.IsOn = CBool(dt.Rows(0)("is_active").ToString())
+            .ToggleSwitch1.IsOn = Not IsDBNull(dt.Rows(0)("is_active")) AndAlso CBool(dt.Rows(0)("is_active").ToString())
 
             SetToggleStatus(.ToggleSwitch1)
 
