@@ -189,7 +189,7 @@ Public Class frmPipeSuppiler
             .txt_taxID.Text = tb.Rows(0)("supplier_taxid").ToString()
             .txt_branch.Text = tb.Rows(0)("supplier_branch").ToString()
 
-            .ToggleSwitch1.IsOn = CType(tb.Rows(0)("is_active").ToString(), Boolean)
+            .ToggleSwitch1.IsOn = Not IsDBNull(tb.Rows(0)("is_active")) AndAlso CType(tb.Rows(0)("is_active").ToString(), Boolean)
             SetToggleStatus(.ToggleSwitch1)
 
             .txt_code.Enabled = False
