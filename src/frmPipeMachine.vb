@@ -7,6 +7,9 @@ Imports System.Drawing
 Public Class frmPipeMachine
     Private _id As String
     Private _name As String
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     Private Sub frmPipeMachine_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New System.Drawing.Font("Tahoma", 10, FontStyle.Regular)
@@ -43,8 +46,11 @@ Public Class frmPipeMachine
     ''' save.
     ''' </summary>
     Private Sub frmPipeMachine_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         M_pipe_global.LoadComboBox(Me.combo_type, "tbl_pipe_machine", "machine_type", "", "ทั้งหมด", True)
         Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
         With frmPipeMachine_create_update
