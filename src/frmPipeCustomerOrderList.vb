@@ -8,6 +8,9 @@ Public Class frmPipeCustomerOrderList
     Private SelectedOrderID As Integer = 0
     Private _id As String
     Private _name As String
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
 
     ''' <summary>
     ''' These indexes must match the order in which SetupDataGridView adds columns, with the button
@@ -142,7 +145,10 @@ Public Class frmPipeCustomerOrderList
     ''' order is created or edited.
     ''' </summary>
     Private Sub frmPipeCustomerOrderList_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
