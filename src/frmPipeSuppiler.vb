@@ -175,6 +175,10 @@ Public Class frmPipeSuppiler
         With frmPipeSuppiler_create_update
             Sql = String.Format("SELECT * FROM tbl_pipe_supplier Where supplier_id='" & _id & "'")
             Dim tb As DataTable = cmd_excuteTeDataTable()
+            If tb.Rows.Count = 0 Then
+                msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
 
             .EditID = CType(tb.Rows(0)("supplier_id").ToString(), Integer)
             .txt_code.Text = tb.Rows(0)("supplier_code").ToString()
