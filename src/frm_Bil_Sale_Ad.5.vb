@@ -56,6 +56,8 @@ Partial Public Class frm_Bil_Sale_Ad
         stringFormat.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black,
         xPos, yPos, stringFormat)
+        stringFormat.Dispose()
+        printFont.Dispose()
     End Sub
     Sub FormatString_fnt_Normal(ByVal g As Graphics, ByVal printString As String,
                    ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -64,6 +66,8 @@ Partial Public Class frm_Bil_Sale_Ad
         stringFormat.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black,
         xPos, yPos, stringFormat)
+        stringFormat.Dispose()
+        printFont.Dispose()
     End Sub
     Sub FormatString_fnt_mini(ByVal g As Graphics, ByVal printString As String,
                    ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -72,6 +76,8 @@ Partial Public Class frm_Bil_Sale_Ad
         stringFormat.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black,
         xPos, yPos, stringFormat)
+        stringFormat.Dispose()
+        printFont.Dispose()
     End Sub
     Sub FormatString_total(ByVal g As Graphics, ByVal printString As String,
                    ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -80,6 +86,8 @@ Partial Public Class frm_Bil_Sale_Ad
         stringFormat.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black,
         xPos, yPos, stringFormat)
+        stringFormat.Dispose()
+        printFont.Dispose()
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object,
         ByVal e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
