@@ -494,18 +494,24 @@ Public Class frm_Bil_Sale_List
         Dim sf As StringFormat = New StringFormat()
         sf.Alignment = align
         g.DrawString(printString, font, System.Drawing.Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font.Dispose()
     End Sub
     Public Sub FormatString_fnt_Normal(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim font As Font = New Font("Tahoma", 11)
         Dim sf As StringFormat = New StringFormat()
         sf.Alignment = align
         g.DrawString(printString, font, System.Drawing.Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font.Dispose()
     End Sub
     Public Sub FormatString_fnt_mini(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
         Dim font As Font = New Font("Tahoma", 10)
         Dim sf As StringFormat = New StringFormat()
         sf.Alignment = align
         g.DrawString(printString, font, System.Drawing.Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font.Dispose()
     End Sub
     '-----------------<<<<<<<<<<
     Public Sub FormatString_total(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -513,6 +519,8 @@ Public Class frm_Bil_Sale_List
         Dim sf As StringFormat = New StringFormat()
         sf.Alignment = align
         g.DrawString(printString, font, System.Drawing.Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font.Dispose()
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
