@@ -274,30 +274,40 @@ Public Class frm_Bil_Sale_List_Profits
         Dim format As New StringFormat()
         format.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black, xPos, yPos, format)
+        format.Dispose()
+        printFont.Dispose()
     End Sub
     Public Sub FormatString(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
         Dim printFont As New Font("cordia new", 14)
         Dim format As New StringFormat()
         format.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black, xPos, yPos, format)
+        format.Dispose()
+        printFont.Dispose()
     End Sub
     Public Sub FormatString_14_Bold(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
         Dim printFont As New Font("cordia new", 14, FontStyle.Bold)
         Dim format As New StringFormat()
         format.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black, xPos, yPos, format)
+        format.Dispose()
+        printFont.Dispose()
     End Sub
     Public Sub FormatString_mini_TH(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
         Dim printFont As New Font("cordia new", 14)
         Dim format As New StringFormat()
         format.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black, xPos, yPos, format)
+        format.Dispose()
+        printFont.Dispose()
     End Sub
     Public Sub FormatString_mini_EN(g As Graphics, printString As String, xPos As Integer, yPos As Integer, align As StringAlignment)
         Dim printFont As New Font("cordia new", 12)
         Dim format As New StringFormat()
         format.Alignment = align
         g.DrawString(printString, printFont, Brushes.Black, xPos, yPos, format)
+        format.Dispose()
+        printFont.Dispose()
     End Sub
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         'Total===>>>>
