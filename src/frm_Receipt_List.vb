@@ -534,6 +534,8 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         Dim reportFormat As New System.Drawing.StringFormat
         reportFormat.Alignment = align
         g.DrawString(printString, Fnt, Brushes.Black, xPos, yPos, reportFormat)
+        reportFormat.Dispose()
+        Fnt.Dispose()
     End Sub
 
     Sub FormatStringMini(ByVal g As System.Drawing.Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -541,6 +543,8 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         Dim reportFormat As New System.Drawing.StringFormat
         reportFormat.Alignment = align
         g.DrawString(printString, Fnt, Brushes.Black, xPos, yPos, reportFormat)
+        reportFormat.Dispose()
+        Fnt.Dispose()
     End Sub
 
     Sub FormatString_Normal(ByVal g As System.Drawing.Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -548,6 +552,8 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
         Dim reportFormat As New System.Drawing.StringFormat
         reportFormat.Alignment = align
         g.DrawString(printString, Fnt, Brushes.Black, xPos, yPos, reportFormat)
+        reportFormat.Dispose()
+        Fnt.Dispose()
     End Sub
 
 
