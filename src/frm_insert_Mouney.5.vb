@@ -188,6 +188,8 @@ Partial Public Class frm_insert_Mouney
         sf.Alignment = align
 
         g.DrawString(printString, font_Head16, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font_Head16.Dispose()
 
     End Sub
     Sub FormatString(ByVal g As Graphics, ByVal printString As String, ByVal xPos As Integer, ByVal yPos As Integer, ByVal align As StringAlignment)
@@ -196,6 +198,8 @@ Partial Public Class frm_insert_Mouney
         sf.Alignment = align
 
         g.DrawString(printString, font_Head16, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font_Head16.Dispose()
 
     End Sub
 
@@ -205,6 +209,8 @@ Partial Public Class frm_insert_Mouney
         sf.Alignment = align
 
         g.DrawString(printString, font_Head16, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font_Head16.Dispose()
 
     End Sub
 
@@ -213,6 +219,8 @@ Partial Public Class frm_insert_Mouney
         Dim sf As New StringFormat()
         sf.Alignment = align
         g.DrawString(printString, font_Head16, Brushes.Black, xPos, yPos, sf)
+        sf.Dispose()
+        font_Head16.Dispose()
     End Sub
 
     ''' <summary>Money received and paid per bank book between DateTimePicker2 and DateTimePicker3.</summary>
