@@ -400,6 +400,7 @@ Partial Public Class frmPipeReceive
 
     '--------------------------------------------------------- ใบเสร็จที่--------------------------------------
     Private Sub txt_bil_number_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txt_receive_number.ButtonClick
+        If FormMode = "Edit" AndAlso EditID > 0 Then Return
         Run_bil_number()
     End Sub
 
