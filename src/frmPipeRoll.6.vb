@@ -612,7 +612,7 @@ Partial Public Class frmPipeRoll
                 start_time = @start_time,
                 end_time = @end_time,
                 production_remark = @production_remark,
-                created_by = @created_by,
+                created_by = created_by,
                 updated_at = GETDATE()
             WHERE production_id = @production_id
         "
