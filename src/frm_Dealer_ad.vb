@@ -92,9 +92,7 @@ Public Class frm_Dealer_ad
         SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            ' Image.Save with only a file name writes the image's own format, not one chosen from
-            ' the extension.
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
             Call M_cd.msg_ok("OK", "สำเร็จ")
         End If
 
