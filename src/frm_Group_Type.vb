@@ -72,7 +72,7 @@ Public Class frm_Group_Type
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
 
         End If
