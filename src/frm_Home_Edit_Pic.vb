@@ -47,7 +47,7 @@ Public Class frm_Home_Edit_Pic
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
         SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG" ' บางสกุลไฟล์สามารถปรับแต่งได้
         If (SaveFileDialog1.ShowDialog = DialogResult.OK) Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
             msg_ok("OK", "สำเร็จ")
         Else
             Exit Sub
