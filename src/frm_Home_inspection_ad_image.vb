@@ -108,7 +108,7 @@ Public Class frm_Home_inspection_ad_image
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
         Me.SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
