@@ -242,7 +242,7 @@ Partial Public Class frm_em_ad
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' This relies on Check_Open_Btn_Pic, which only enables this button while PictureBox1
             ' has an image.
-            PictureBox1.Image.Save(SaveFileDialog1.FileName)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
