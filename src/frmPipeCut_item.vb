@@ -163,7 +163,7 @@ Public Class frmPipeCut_item
             End If
 
             Sql = "
-                SELECT TOP(1000)
+                SELECT
                     hdr.production_id,
                     FORMAT(hdr.production_date, 'dd MMM yy', 'TH') AS production_date_th,
                     hdr.production_number,
