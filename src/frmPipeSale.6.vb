@@ -374,6 +374,7 @@ Partial Public Class frmPipeSale
         End If
 
         Dim qty = GetGridDecimal(row, 9)
+        qty = Decimal.Round(qty, 0, MidpointRounding.AwayFromZero)
         Dim unitPrice = GetGridDecimal(row, 10)
         Dim discount = GetGridDecimal(row, 11)
         ' The line total is clamped at zero when the discount is larger than quantity × price. For
@@ -384,8 +385,8 @@ Partial Public Class frmPipeSale
         End If
 
         ' Cells are rewritten as formatted text, and later reads parse that text back.
-        row.Cells(5).Value = GetSaleRowActualWeight(row).ToString("#,##0.00")
         row.Cells(9).Value = qty.ToString("#,##0")
+        row.Cells(5).Value = GetSaleRowActualWeight(row).ToString("#,##0.00")
         row.Cells(10).Value = unitPrice.ToString("#,##0.00")
         row.Cells(11).Value = discount.ToString("#,##0.00")
         row.Cells(12).Value = total.ToString("#,##0.00")
