@@ -473,6 +473,7 @@ Partial Public Class frmPipeCustomerOrder
         End If
 
         Dim quantity As Decimal = GetGridDecimal(row, 8)
+        quantity = Decimal.Round(quantity, 0, MidpointRounding.AwayFromZero)
         Dim meter As Decimal = GetGridDecimal(row, 10)
         Dim discount As Decimal = GetGridDecimal(row, 11)
 
