@@ -182,10 +182,14 @@ Partial Public Class frmPipeSale
                 transaction.Commit()
                 transaction = Nothing
 
-                frmPipeSale_list.Search_data_to_dataGridView1()
-                M_cd.msg_ok("แก้ไขใบขาย/เบิกสินค้า สำเร็จ", "สำเร็จ")
-                M_pipe_preview_bill.Fuc_Print_preview_Delivery(EditID)
-                OpenInvoiceAfterSaleSaved(EditID)
+                Try
+                    frmPipeSale_list.Search_data_to_dataGridView1()
+                    M_cd.msg_ok("แก้ไขใบขาย/เบิกสินค้า สำเร็จ", "สำเร็จ")
+                    M_pipe_preview_bill.Fuc_Print_preview_Delivery(EditID)
+                    OpenInvoiceAfterSaleSaved(EditID)
+                Catch postSaveEx As Exception
+                    M_cd.msg_confirm(postSaveEx.Message, "แจ้งเตือน")
+                End Try
                 Close()
             End Using
         Catch ex As Exception
