@@ -207,10 +207,14 @@ Partial Public Class frmPipeCustomerOrder
 
             ' The lists are refreshed and the preview is printed only after Commit, so both read
             ' the saved rows.
-            reset_list_bil_header()
+            Try
+                reset_list_bil_header()
 
-            msg_ok("บันทึกข้อมูลสำเร็จ", "สำเร็จ")
-            Fuc_Print_preview_customer_order(newOrderId)
+                msg_ok("บันทึกข้อมูลสำเร็จ", "สำเร็จ")
+                Fuc_Print_preview_customer_order(newOrderId)
+            Catch postSaveEx As Exception
+                msg_confirm(postSaveEx.Message, "แจ้งเตือน")
+            End Try
             Clear_TextBox()
             Me.Close()
         Catch ex As Exception
@@ -258,10 +262,14 @@ Partial Public Class frmPipeCustomerOrder
                 Throw
             End Try
 
-            reset_list_bil_header()
+            Try
+                reset_list_bil_header()
 
-            msg_ok("แก้ไขข้อมูลสำเร็จ", "สำเร็จ")
-            Fuc_Print_preview_customer_order(EditID)
+                msg_ok("แก้ไขข้อมูลสำเร็จ", "สำเร็จ")
+                Fuc_Print_preview_customer_order(EditID)
+            Catch postSaveEx As Exception
+                msg_confirm(postSaveEx.Message, "แจ้งเตือน")
+            End Try
             Clear_TextBox()
             Me.Close()
         Catch ex As Exception
