@@ -694,12 +694,16 @@ Public Class frmPipeReceipet
                 EditID = newReceiptID
                 FormMode = "Edit"
 
-                frmPipeReceipet_list.Search_data_to_dataGridView1()
-                If frmPipeInvoice_list.Visible Then frmPipeInvoice_list.Search_data_to_dataGridView1()
-                If frmPipeInvoice_item.Visible Then frmPipeInvoice_item.Search_data_to_dataGridView1()
+                Try
+                    frmPipeReceipet_list.Search_data_to_dataGridView1()
+                    If frmPipeInvoice_list.Visible Then frmPipeInvoice_list.Search_data_to_dataGridView1()
+                    If frmPipeInvoice_item.Visible Then frmPipeInvoice_item.Search_data_to_dataGridView1()
 
-                M_cd.msg_ok(If(isUpdate, "แก้ไขใบเสร็จรับเงินสำเร็จ", "บันทึกใบเสร็จรับเงินสำเร็จ"), "สำเร็จ")
-                M_pipe_preview_bill.Fuc_Print_preview_Receipet(newReceiptID)
+                    M_cd.msg_ok(If(isUpdate, "แก้ไขใบเสร็จรับเงินสำเร็จ", "บันทึกใบเสร็จรับเงินสำเร็จ"), "สำเร็จ")
+                    M_pipe_preview_bill.Fuc_Print_preview_Receipet(newReceiptID)
+                Catch postSaveEx As Exception
+                    M_cd.msg_confirm(postSaveEx.Message, "แจ้งเตือน")
+                End Try
                 Me.Close()
             End Using
 
