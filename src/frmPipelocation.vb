@@ -174,7 +174,7 @@ Public Class frmPipelocation
             .txt_remark.Text = dt.Rows(0)("location_remark").ToString()
 
             '--- ใช้ ToggleStatus 
-            .ToggleSwitch1.IsOn = dt.Rows(0)("is_active").ToString()
+            .ToggleSwitch1.IsOn = Not IsDBNull(dt.Rows(0)("is_active")) AndAlso Convert.ToBoolean(dt.Rows(0)("is_active"))
             SetToggleStatus(.ToggleSwitch1)
 
             '---combo_wh
