@@ -29,9 +29,15 @@ Public Class frmPipelocation
         End With
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     Private Sub frmPipelocation_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         LoadComboBox(combo_name_wh, "tbl_pipe_warehouse", "warehouse_name", "", "ทั้งหมด", True)
         Search_data_To_DataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub btn_create_Click(sender As Object, e As EventArgs) Handles btn_create.Click
