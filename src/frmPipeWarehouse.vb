@@ -178,6 +178,10 @@ Public Class frmPipeWarehouse
         With frmPipeWarehouse_create_update
             Sql = String.Format("SELECT * FROM tbl_pipe_warehouse Where warehouse_id='" & Replace(_id, "'", "''") & "'")
             Dim da_aa As DataTable = cmd_excuteTeDataTable()
+            If da_aa.Rows.Count = 0 Then
+                msg_error("ไม่พบข้อมูล (" & _name & ") !", "ผิดพลาด")
+                Exit Sub
+            End If
 
             .EditID = CInt(da_aa.Rows(0)("warehouse_id").ToString())
             .txt_code.Text = da_aa.Rows(0)("warehouse_code").ToString()
