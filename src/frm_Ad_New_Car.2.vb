@@ -273,6 +273,17 @@ Partial Public Class frm_Ad_New_Car
     ''' </summary>
     Private Sub Update_tb_Car()
 
+        If Not IsNumeric(Txt_Persen_Sen.Text) Then
+            msg_error("กรุณกรอกข้อมูลเป็นตัวเลข !", "ผิดพลาด")
+            Txt_Persen_Sen.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(Txt_Persen_Recive.Text) Then
+            msg_error("กรุณกรอกข้อมูลเป็นตัวเลข !", "ผิดพลาด")
+            Txt_Persen_Recive.Focus()
+            Exit Sub
+        End If
+
         ' The confirmation comes first, before any command is built.
         If confirm("คุณต้องการ Update การ์ดข้อมูลรถยนต์ ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
