@@ -173,4 +173,20 @@ Public Class ServiceTests
         Assert.Equal("ดำเนินการลบ สำเร็จ", Ui.AnswerMessage())
         Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Claim_Sub where CL_ID=@p0", clId)))
     End Sub
+
+    <Fact>
+    Public Sub Claim_list_shows_only_claims_of_the_users_projects_at_the_users_shop()
+        Dim k = SeedHouse()
+        Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PX" & k, "โครงการอื่น " & k)
+        Dim claim = "insert into TB_Claim (Shop_ID, CL_ID, CL_Date, PJ_ID, Total_Price, Total_PriceSV) values (@p0, @p1, @p2, @p3, 100, 50)"
+        Behind.Scalar(claim, Behind.ShopID, "CLA" & k, Today, "PJ" & k)
+        Behind.Scalar(claim, Behind.ShopID, "CLB" & k, Today, "PX" & k)
+        Behind.Scalar(claim, "S99", "CLC" & k, Today, "PJ" & k)
+        Dim claims = Open(Of frm_Bil_Claim_List)(Function(m) m.btn_service_claim)
+        Ui.Run(Sub() claims.Btn_Search.PerformClick())
+        Dim ids = Ui.Run(Function() claims.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Tag IsNot Nothing).Select(Function(r) CType(r.Tag, Tuple(Of String, String)).Item1).ToList())
+        Assert.Contains("CLA" & k, ids)
+        Assert.DoesNotContain("CLB" & k, ids)
+        Assert.DoesNotContain("CLC" & k, ids)
+    End Sub
 End Class
