@@ -361,6 +361,10 @@ Public Class frmPipeInvoice_select_bill
         If e.RowIndex < 0 Then
             Return
         End If
+        ' The click handler has already toggled a tick-column cell.
+        If e.ColumnIndex = GridColumnIndex.SelectCheck Then
+            Return
+        End If
 
         ToggleSelection(DataGridView1.Rows(e.RowIndex))
     End Sub
