@@ -592,11 +592,12 @@ Public Class frmPipeCustomerOrder_search_select
     End Sub
 
     ''' <summary>
-    ''' A double-click on any cell selects or toggles the row, not only a click on the select
-    ''' column.
+    ''' A double-click on any other cell selects or toggles the row, as a click on the select
+    ''' column does.
     ''' </summary>
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
+        If e.ColumnIndex = GridColumnIndex.SelectCheck Then Exit Sub
 
         SelectOrderItemRow(DataGridView1.Rows(e.RowIndex))
     End Sub
