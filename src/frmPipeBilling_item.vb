@@ -112,12 +112,18 @@ Public Class frmPipeBilling_item
 
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' The grid reloads every time the form becomes active, so it reflects data changed in other
     ''' forms.
     ''' </summary>
     Private Sub frmPipeBilling_item_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click

@@ -99,12 +99,18 @@ Public Class frmPipeBilling_list
         DataGridView1.Columns.Add(column)
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' The list reloads every time the form is activated, so bills created or edited in the
     ''' frmPipeBilling dialog show up once it closes.
     ''' </summary>
     Private Sub frmPipeBilling_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click

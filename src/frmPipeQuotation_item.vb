@@ -109,12 +109,18 @@ Public Class frmPipeQuotation_item
         DataGridView1.Columns.Add(col)
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' Activated fires every time the form regains focus, including after the customer dialog
     ''' closes, so the query runs again each time.
     ''' </summary>
     Private Sub frmPipeQuotation_item_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Call Me.Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click

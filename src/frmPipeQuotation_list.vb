@@ -94,13 +94,19 @@ Public Class frmPipeQuotation_list
         DataGridView1.Columns.Add(column)
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' This runs every time the form is activated, including when a create or edit dialog shown
     ''' with ShowDialog closes. That is how the grid picks up saved changes without an explicit
     ''' refresh.
     ''' </summary>
     Private Sub frmPipeQuotation_list_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Search.Click

@@ -122,12 +122,18 @@ Public Class frmPipeReceipet_item
 
 #Region "Display"
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' The list is reloaded every time the form is activated, including when the customer dialog
     ''' closes.
     ''' </summary>
     Private Sub frmPipeReceipet_item_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Search.Click

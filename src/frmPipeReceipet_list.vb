@@ -100,12 +100,18 @@ Public Class frmPipeReceipet_list
         DataGridView1.Columns.Add(Column)
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' The list is reloaded every time the form regains focus, so receipts saved in the dialogs
     ''' opened from here show up once the dialog closes.
     ''' </summary>
     Private Sub frmPipeReceipet_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click

@@ -73,12 +73,18 @@ Public Class frmPipeReceiveList_item
         Me.Search_data_to_dataGridView1()
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' This refreshes the grid each time the form regains focus, including when the supplier dialog
     ''' closes.
     ''' </summary>
     Private Sub frmPipeReceiveList_item_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Me.Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_search.KeyPress

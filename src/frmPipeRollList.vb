@@ -113,8 +113,14 @@ Public Class frmPipeRollList
         DataGridView1.Columns.Add(col)
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     Private Sub frmPipeRollList_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click

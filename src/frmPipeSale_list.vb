@@ -141,12 +141,18 @@ Public Class frmPipeSale_list
 
     End Sub
 
+    ' Set while the Activated search runs, so the reactivation that follows closing an error
+    ' message does not query again.
+    Private _activatedSearchRunning As Boolean
     ''' <summary>
     ''' The list reloads every time the form regains focus, including after the modal create, edit
     ''' or customer dialogs close, so saved changes show without a manual search.
     ''' </summary>
     Private Sub frmPipeSale_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If _activatedSearchRunning Then Exit Sub
+        _activatedSearchRunning = True
         Search_data_to_dataGridView1()
+        _activatedSearchRunning = False
     End Sub
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
         Search_data_to_dataGridView1()
