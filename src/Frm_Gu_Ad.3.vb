@@ -116,9 +116,7 @@ Partial Public Class Frm_Gu_Ad
 
                     Cycle = CDbl(Combo_Dok_Persen.Text)
 
-                    If Cycle > 1 Then  'Sum Percent
-                        Cycle = Cycle / 100
-                    End If
+                    Cycle = Cycle / 100  'Sum Percent
 
                     ' Sum Total Dok
                     Total_Price_Dokbeed = CDbl(ComboBox2_Cycle.Text)
@@ -155,9 +153,7 @@ Partial Public Class Frm_Gu_Ad
 
                         Cycle_Per = CDbl(Combo_Dok_Persen.Text)
 
-                        If Cycle_Per > 1 Then  'Sum Percent
-                            Cycle_Per = Cycle_Per / 100
-                        End If
+                        Cycle_Per = Cycle_Per / 100  'Sum Percent
 
                         total = CDbl(Txt_PriceS_Net.Text) ' Ticket This Cal Start @ Total value
 
@@ -190,9 +186,7 @@ Partial Public Class Frm_Gu_Ad
 
                         Cycle_Per = CDbl(Combo_Dok_Persen.Text)
 
-                        If Cycle_Per > 1 Then  'Sum Percent
-                            Cycle_Per = Cycle_Per / 100
-                        End If
+                        Cycle_Per = Cycle_Per / 100  'Sum Percent
 
                         ' Number Cycle
                         Dim Sum_Pmt As Double = Pmt(Cycle_Per / 12, Total_Price_Dokbeed, -total, Date_On_M)
@@ -315,9 +309,7 @@ Partial Public Class Frm_Gu_Ad
 
                     Dok_Persent = CDbl(Combo_Dok_Persen.Text)
 
-                    If Dok_Persent > 1 Then  ' Calculater Dok
-                        Dok_Persent = Dok_Persent / 100
-                    End If
+                    Dok_Persent = Dok_Persent / 100  ' Calculater Dok
 
                     ' Calculator
                     Total_Mount = Cycle / 12
@@ -339,9 +331,7 @@ Partial Public Class Frm_Gu_Ad
 
                     Dok_Persent = CDbl(Combo_Dok_Persen.Text)
 
-                    If Dok_Persent > 1 Then  'Sum Percent
-                        Dok_Persent = Dok_Persent / 100
-                    End If
+                    Dok_Persent = Dok_Persent / 100  'Sum Percent
 
                     Dim Dok_Total As Double = CDbl(Txt_PriceS_Net.Text)
 
