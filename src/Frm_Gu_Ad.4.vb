@@ -78,7 +78,7 @@ Partial Public Class Frm_Gu_Ad
 
     End Sub
 
-    Private Sub Update_Table()
+    Private Function Update_Table() As Boolean
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -132,14 +132,15 @@ Partial Public Class Frm_Gu_Ad
         ' Zero rows means no contract with this bill ID exists for the current shop.
         If dr = 0 Then
             M_cd.msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
-            Exit Sub
+            Return False
         Else
             ' Updating also rewrites the schedule through the same delete-then-insert path.
             inser_TB_Gumoney_Sub()
-            If Not Gumoney_Sub_Saved Then Exit Sub
+            If Not Gumoney_Sub_Saved Then Return False
             M_cd.msg_ok("แก้ใขข้อมูล สำเร็จ", "สำเร็จ")
         End If
-    End Sub
+        Return True
+    End Function
 
 #End Region
 
