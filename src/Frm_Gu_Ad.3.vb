@@ -479,7 +479,7 @@ Partial Public Class Frm_Gu_Ad
             If M_cd.confirm("คุณต้องการแก้ใขข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
             ' Update Table
-            Call Update_Table()
+            If Not Update_Table() Then Exit Sub
 
             Call Print_Preview_Guarantee_Ful()
             Call Line_Message_Post()
