@@ -30,10 +30,8 @@ Public Class frm_New_Oder_Prc_Selec
             If Prd_item Is Nothing Then
                 AdNew_Prd_ID()
             Else
-                Dim New_Qy As Integer
-                ' Quantity is held as Integer, so a fractional sum is rounded: 2 plus 1.5 gives
-                ' 3.5, stored as 4.
-                Dim Old_Qty As Integer = CInt(frm_New_order_prd.ListView1.Items(Prd_item.Index).SubItems(4).Text)
+                Dim New_Qy As Double
+                Dim Old_Qty As Double = CDbl(frm_New_order_prd.ListView1.Items(Prd_item.Index).SubItems(4).Text)
                 New_Qy = Old_Qty + CDbl(txt_Prd_Qty.Text)
                 Dim New_Prc_Cos As Double = CDbl(txt_Prc_Cos.Text)
                 Dim New_Prc_Sale As Double = CDbl(txt_Prc_Sale.Text)
