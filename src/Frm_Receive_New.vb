@@ -125,11 +125,9 @@ Public Class Frm_Receive_New
     Private Sub Open_Cus()
         With frm_Select_Cus
             .Lbl_Open.Text = "Frm_Receive_New"
-            ' ShowDialog blocks, so the Focus and SelectAll calls below run only after the dialog
-            ' has closed.
-            .ShowDialog()
-            .txt_Search.Focus()
+            .ActiveControl = .txt_Search
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
     End Sub
 #End Region
