@@ -657,7 +657,7 @@ Public Class Frm_Receive_New
                             ' Prices are formatted as on the form, so 1234.5 becomes "1,234.50".
                             Dim Prd_Price_rcv As String = CDbl(dt2.Rows(0)("Prd_Price_rcv")).ToString("#,##0.00")
                             Dim Prd_Price_sale As String = CDbl(dt2.Rows(0)("Prd_Price_sale")).ToString("#,##0.00")
-                            messeges = String.Format(vbNewLine & "(เปิดใบรับซื้อ)" & vbNewLine & "เลขที่บิล : " & dt2.Rows(0)("Bil_R_ID2").ToString & vbNewLine & "วันที่ : " & dt2.Rows(0)("Date_BilTH").ToString & vbNewLine &
+                            messeges = String.Format("{0}", vbNewLine & "(เปิดใบรับซื้อ)" & vbNewLine & "เลขที่บิล : " & dt2.Rows(0)("Bil_R_ID2").ToString & vbNewLine & "วันที่ : " & dt2.Rows(0)("Date_BilTH").ToString & vbNewLine &
                                 "ลูกค้า : " & dt2.Rows(0)("Cus_Name_Last").ToString & vbNewLine & "สินค้า : " & dt2.Rows(0)("Prd_Name").ToString & vbNewLine & "เลขเครื่อง : " & dt2.Rows(0)("Prd_IMEI").ToString & vbNewLine &
                                 "รับซื้อ : " & Prd_Price_rcv & vbNewLine & "ราคาขาย : " & Prd_Price_sale & vbNewLine & "หมายเหตุ : " & dt2.Rows(0)("Prd_Remark").ToString & vbNewLine &
                                 "ผู้ทำรายการ : " & dt2.Rows(0)("EM_Name").ToString)
