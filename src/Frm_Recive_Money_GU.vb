@@ -673,7 +673,7 @@ Public Class Frm_Recive_Money_GU
             MsgCloseBill = vbCrLf & "*** ปิดบัญชี ***"
         End If
 
-        Dim Message_Text = String.Format(vbCrLf & "**ชำระค่างวดสัญาเงินกู้**" & vbCrLf & "เลขที่สัญญา : " & dt3.Rows(0).Item("GF_ID").ToString & vbCrLf & "วันชำระ : " & dt3.Rows(0).Item("Pay_DateTH").ToString & vbCrLf & "ลูกค้า : " & dt3.Rows(0).Item("CS_Name").ToString & vbCrLf & "เงินต้น : " & CDbl(dt3.Rows(0).Item("GF_PriceS_Net")).ToString("#,##0.00") & vbCrLf & "การชำระ : " & dt3.Rows(0).Item("GF_Type_Cycle").ToString & vbCrLf & "งวดที่ : " & CycleItem.ToString & vbCrLf & "ยอดชำระ : " & Sum_Rest_Bath.ToString("#,##0.00") & vbCrLf & "ยอดหนี้คงเหลือ : " & Sum_Rest.ToString("#,##0.00")) & MsgCloseBill
+        Dim Message_Text = String.Format("{0}", vbCrLf & "**ชำระค่างวดสัญาเงินกู้**" & vbCrLf & "เลขที่สัญญา : " & dt3.Rows(0).Item("GF_ID").ToString & vbCrLf & "วันชำระ : " & dt3.Rows(0).Item("Pay_DateTH").ToString & vbCrLf & "ลูกค้า : " & dt3.Rows(0).Item("CS_Name").ToString & vbCrLf & "เงินต้น : " & CDbl(dt3.Rows(0).Item("GF_PriceS_Net")).ToString("#,##0.00") & vbCrLf & "การชำระ : " & dt3.Rows(0).Item("GF_Type_Cycle").ToString & vbCrLf & "งวดที่ : " & CycleItem.ToString & vbCrLf & "ยอดชำระ : " & Sum_Rest_Bath.ToString("#,##0.00") & vbCrLf & "ยอดหนี้คงเหลือ : " & Sum_Rest.ToString("#,##0.00")) & MsgCloseBill
         Line_Message_Post_ShopToken(Message_Text)
 
     End Sub
