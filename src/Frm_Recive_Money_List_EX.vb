@@ -183,6 +183,10 @@ Public Class Frm_Recive_Money_List_EX
                 Else
                     Btn_Edit.Enabled = False
                 End If
+            Else
+                Btn_Open_Bill.Enabled = False
+                Btn_Edit.Enabled = False
+                Btn_Print_Preview.Enabled = False
             End If
         Else
             Btn_Open_Bill.Enabled = False
