@@ -495,7 +495,7 @@ Public Class Frm_Guarantee_Extran_Ad
         If CInt(cmd.ExecuteScalar()) > 0 Then
             Try
                 ' Existing rows are deleted first, so saving an edit replaces the schedule instead
-                ' of adding a second copy. Errors from the delete are ignored.
+                ' of adding a second copy. A failed delete stops the save.
                 Sql = "delete from TB_Guarantee_EX_Sub Where Shop_ID=@Shop_ID AND EXS_ID=@EXS_ID"
                 cmd = Agreement_Command(Sql)
                 cmd.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
@@ -504,6 +504,8 @@ Public Class Frm_Guarantee_Extran_Ad
                 Else
                 End If
             Catch ex As Exception
+                MessageBox.Show("เกิดความผิดพลาด delete from TB_Guarantee_EX_Sub =>" & ex.Message)
+                Exit Sub
             End Try
         End If
 
