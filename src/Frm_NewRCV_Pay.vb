@@ -201,7 +201,8 @@ Public Class Frm_NewRCV_Pay
         If cmd_excuteScalar() > 0 Then
             Try
                 Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_ID='" & Txt_Bil_ID.Text & "'"
-                If cmd_excuteNonquery() = 0 Then
+                If cmd_excuteNonquery() = -1 Then
+                    Exit Sub
                 End If
             Catch ex As Exception
             End Try
