@@ -532,7 +532,8 @@ Public Class Frm_Receive_New
             Try
                 '' delete_data
                 M_cd.Sql = "delete from tb_Receive Where Bil_R_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
-                If M_cd.cmd_excuteNonquery() = 0 Then
+                If M_cd.cmd_excuteNonquery() = -1 Then
+                    Return
                 End If
             Catch ex As Exception
                 M_cd.msg_confirm("กระบวนการ insert_into_tb_Receive ผิดพลาด !" & ex.Message, "แจ้งเตือน")
