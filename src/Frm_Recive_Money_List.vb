@@ -179,6 +179,10 @@ Public Class Frm_Recive_Money_List
                 Else
                     Btn_Edit.Enabled = False
                 End If
+            Else
+                Btn_Open_Bill.Enabled = False
+                Btn_Edit.Enabled = False
+                Btn_Print_Preview.Enabled = False
             End If
             Try
                 If CDbl(Date_CountDown) <= 3 And CDbl(Date_CountDown) >= 0 Then
