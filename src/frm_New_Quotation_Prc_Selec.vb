@@ -57,7 +57,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
         End If
 
-        Dim find_ListView As ListViewItem = frm_New_Quotation_prd.ListView1.FindItemWithText(txt_Prd_ID.Text)
+        Dim find_ListView As ListViewItem = Find_Prd_Row(txt_Prd_ID.Text)
 
         '---ยังไม่มีการเพิ่มสินค้า
         If frm_New_Quotation_prd.ListView1.Items.Count = 0 Then
@@ -136,6 +136,12 @@ Public Class frm_New_Quotation_Prc_Selec
         PlaySoundEffect_Select()
 
     End Sub
+    Private Function Find_Prd_Row(ByVal prdID As String) As ListViewItem
+        For Each item As ListViewItem In frm_New_Quotation_prd.ListView1.Items
+            If item.SubItems.Count > 1 AndAlso item.SubItems(1).Text = prdID Then Return item
+        Next
+        Return Nothing
+    End Function
     '---สินค้าที่ยังไม่พึ่งเพิ่มครั้งแรก
     Private Sub AdNew_Prd_ID()
 
@@ -223,7 +229,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
         End If
 
-        Dim find_ListView As ListViewItem = frm_New_Quotation_prd.ListView1.FindItemWithText(txt_Prd_ID.Text)
+        Dim find_ListView As ListViewItem = Find_Prd_Row(txt_Prd_ID.Text)
 
         Dim P_Qty As Integer = txt_Prd_Qty.Text
         Dim P_Sale As Double = txt_Prc_Sale.Text
