@@ -19,7 +19,7 @@ Public Class frm_New_Quotation_prd_SN
                 If cmd_excuteScalar() > 0 Then
                     ' listview1
                     Dim Item As ListViewItem
-                    Item = ListView1.FindItemWithText(Prd_ID)
+                    Item = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) String.Equals(lv.SubItems(3).Text, Prd_ID, StringComparison.OrdinalIgnoreCase))
 
                     If ListView1.Items.Count = 0 Then
                         ListView1.Items.Add(New ListViewItem(New String() {(ListView1.Items.Count + 1).ToString, Txt_Prd_Id.Text, Txt_Prd_Name.Text, Prd_ID.ToString(), Nothing}))
