@@ -26,7 +26,7 @@ Public Class frm_New_Quotation_prd_SN_Select
         ' when its status is RECIVE; single quotes are doubled to stay inside the literal.
         Sql = "Select Count (*) from tb_Product_Serieal where prd_SN='" & Replace(prd_sn, "'", "''") & "' AND Prd_ID='" & Replace(pid, "'", "''") & "' AND Prd_SN_Status='RECIVE'"
         If cmd_excuteScalar() > 0 Then
-            Dim itemx As ListViewItem = Main_frm_New_Quotation_prd_SN.ListView1.FindItemWithText(prd_sn)
+            Dim itemx As ListViewItem = Main_frm_New_Quotation_prd_SN.ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) String.Equals(lv.SubItems(3).Text, prd_sn, StringComparison.OrdinalIgnoreCase))
             If Main_frm_New_Quotation_prd_SN.ListView1.Items.Count = 0 Then
                 ''''update serial item
                 Dim item(4) As String
