@@ -45,7 +45,7 @@ Public Class frm_Create_Serialnumber
             Exit Sub
         End If
         '---------------------------------------------------------------
-        Lis = ListView1.FindItemWithText(Typ_SNS)
+        Lis = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) String.Equals(lv.SubItems(1).Text, Typ_SNS, StringComparison.OrdinalIgnoreCase))
         If ListView1.Items.Count = 0 Then
             Dim items_1() As String = {CStr(ListView1.Items.Count + 1), Typ_SNS, Nothing}
             Dim itm1 As New ListViewItem(items_1)
