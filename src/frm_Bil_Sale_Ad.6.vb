@@ -35,10 +35,9 @@ Partial Public Class frm_Bil_Sale_Ad
                     Exit Sub
                 End If
 
-                ' FindItemWithText with only a text argument does a prefix match over the item
-                ' text and every subitem, so a scanned value counts as a duplicate if any column
-                ' of any serial line starts with it.
-                Dim Find_Prd_ID = ListView2.FindItemWithText(Bil_Scan)
+                ' A scanned serial counts as a duplicate only when a listed line holds the same
+                ' serial.
+                Dim Find_Prd_ID = ListView2.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) lv.SubItems(3).Text = dt_Check_Scan_Prd_IN_SERIAL.Rows(0).Item("PSN_SN").ToString)
                 If ListView2.Items.Count = 0 Then
                     ' Five slots, indexes 0 to 4: running number, product ID, name, serial, price.
                     Dim Item_n(4) As String '<--- สมมุติ 5 ฟิลด์
