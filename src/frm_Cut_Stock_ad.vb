@@ -231,10 +231,9 @@ Public Class frm_Cut_Stock_ad
                 Return
             End If
 
-            ' FindItemWithText returns the first item whose text or any subitem begins with
-            ' P_ID_B. A match sends the scan down the merge branch below instead of adding a new
-            ' row.
-            Dim FindItem As ListViewItem = ListView1.FindItemWithText(P_ID_B)
+            ' The first row whose product column equals P_ID_B. A match sends the scan down the
+            ' merge branch below instead of adding a new row.
+            Dim FindItem As ListViewItem = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) String.Equals(lv.SubItems(1).Text, P_ID_B, StringComparison.OrdinalIgnoreCase))
 
             Dim Sum_Buffer As Double = 0.0
             Dim Qty_Add As Double
