@@ -267,9 +267,8 @@ Public Class frm_Recive_ad
                 msg_confirm("ไม่พบหมายเลขสินค้า ( " & b_cd & " ) กรุณาตรวจสอบรายการสินค้า !", "แจ้งเตือน")
                 Exit Sub
             End If
-            ' This overload of FindItemWithText returns the first row whose item or subitem text
-            ' begins with b_cd. The match is not limited to the product code column.
-            Dim foundItem As ListViewItem = ListView1.FindItemWithText(b_cd)
+            ' The first row whose product code column equals b_cd.
+            Dim foundItem As ListViewItem = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) String.Equals(lv.SubItems(1).Text, b_cd, StringComparison.OrdinalIgnoreCase))
             Dim myRowTB_In_out_Sub As Double = 0
             Dim Txt_Qty_Import_data As Double = CDbl(Txt_Qty_Scan.Text) + myRowTB_In_out_Sub
             ' Rows are ordered by QtyBalanch ascending, so Rows(0) is the product's slot with the
