@@ -338,7 +338,7 @@ Public Class frm_Prd_Link_Price_Edit
         End If
         ' The row is found again by the product ID shown in Lbl_Prd_ID_2, not by the clicked
         ' index.
-        Dim foundItem As ListViewItem = ListView1.FindItemWithText(Lbl_Prd_ID_2.Text)
+        Dim foundItem As ListViewItem = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) lv.SubItems(1).Text = Lbl_Prd_ID_2.Text)
         If foundItem Is Nothing Then
             msg_confirm("กรุณาเลือกรายการสินค้าที่ต้องการแก้ไขราคา ! ", "แจ้งเตือน")
             Exit Sub
