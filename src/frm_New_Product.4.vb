@@ -337,8 +337,8 @@ Partial Public Class frm_New_Product
             msg_confirm("กรุณากรอกข้อมูลเป็นตัวเลขเท่านั้น ! ", "แจ้งเตือน")
             Exit Sub
         End If
-        ' A match anywhere in the list blocks the add, so each linked product appears only once.
-        Dim lst As ListViewItem = ListView1.FindItemWithText(Txt_Prd_ID_Link.Text)
+        ' A line with the same linked ID blocks the add, so each linked product appears only once.
+        Dim lst As ListViewItem = ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) lv.SubItems(2).Text = Txt_Prd_ID_Link.Text)
         If ListView1.Items.Count = 0 Then
             ' The amount goes through CDbl before it becomes column text, so "2.50" is shown as
             ' "2.5". The columns are row number, main ID, linked ID, name, unit and amount, and
