@@ -196,9 +196,9 @@ Public Class frm_Product_Select_ad
             ElseIf btn_OK.Text = "แก้ใข" Then
 
                 With frm_Recive_ad
-                    ' f is the first match found for the product ID. When it is Nothing, no row
+                    ' f is the first row with this product ID. When it is Nothing, no row
                     ' changes and only the totals are recalculated.
-                    Dim f As ListViewItem = .ListView1.FindItemWithText(Txt_Prd_ID.Text)
+                    Dim f As ListViewItem = .ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) lv.SubItems(1).Text = Txt_Prd_ID.Text)
                     If .ListView1.Items.Count = 0 Then
                     ElseIf Not f Is Nothing Then
                         Dim Qty As Double = CDbl(Txt_Qty.Text)
