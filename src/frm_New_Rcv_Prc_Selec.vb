@@ -86,8 +86,8 @@ Public Class frm_New_Rcv_Prc_Selec
     ''' <summary>Adds the line, or adds its quantity to the line of the same product.</summary>
     Friend Sub Confirm()
         With frm_New_Recive_Prd.ListView1
-            Dim item As ListViewItem = .FindItemWithText(txt_Prd_ID.Text, True, 0, False)
-            If item Is Nothing OrElse item.SubItems(1).Text <> txt_Prd_ID.Text Then
+            Dim item As ListViewItem = .Items.Cast(Of ListViewItem)().FirstOrDefault(Function(lv) lv.SubItems(1).Text = txt_Prd_ID.Text)
+            If item Is Nothing Then
                 item = .Items.Add(CStr(.Items.Count + 1))
                 item.SubItems.AddRange({txt_Prd_ID.Text, Lbl_Prd_Name.Text, Lbl_Unit.Text, "", "", "", "", ""})
                 Put_Line(item, Num(Txt_New_Qty.Text))
