@@ -14,6 +14,7 @@ Public Class Frm_Recive_Money_GU
     ''' </summary>
     Dim RowsID As Integer = 0
     Dim Cycle As String
+    Dim GFS_Update_OK As Boolean = True
     Private Sub Frm_Recive_Money_GU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon '<<<ใส่ Icon ที่ตัว Form Load
@@ -295,6 +296,7 @@ Public Class Frm_Recive_Money_GU
             ' This must run before printing and the chat notice, because both select installments
             ' by GFS_BilPay_ID, which this call stamps on the rows.
             Update_Status_TB_Gumoney_Sub()
+            If Not GFS_Update_OK Then Exit Sub
 
             msg_ok("เพิ่มข้อมูล สำเร็จ", "สำเร็จ")
             Print_Preview_RECEIPT()
@@ -359,6 +361,7 @@ Public Class Frm_Recive_Money_GU
     ''' Sen_insert_to_TB_BOOK_Sub reads Txt_T_Price_Cycle before the reload replaces it.
     ''' </summary>
     Private Sub Update_Status_TB_Gumoney_Sub() '<<<<<<<<<<< Sub ปิดงวด
+        GFS_Update_OK = True
         With DataGridView1
             connect()
             Dim GF_Dt As DataTable : Dim Sum_GF As Double
@@ -390,6 +393,7 @@ Public Class Frm_Recive_Money_GU
                     ' TB_Bil_Pay row; that row stays stored.
                     If cmd.ExecuteNonQuery = 0 Then
                         msg_error("ดำเนินการ ไม่สำเร็จ !", "ผิดพลาด")
+                        GFS_Update_OK = False
                         Exit Sub
                     End If
                 End If
@@ -424,6 +428,7 @@ Public Class Frm_Recive_Money_GU
                         cmd.Parameters.AddWithValue("GFS_Cycle", GFCycle)
                         If cmd.ExecuteNonQuery = 0 Then
                             msg_error("ดำเนินการ ปิดงวด ไม่สำเร็จ !", "ผิดพลาด")
+                            GFS_Update_OK = False
                             Exit Sub
                         End If
 
