@@ -79,7 +79,7 @@ Public Class frm_New_Quotation_prd_SN
             Dim Prd_SN As String
             Prd_SN = ListView1.SelectedItems(0).SubItems(3).Text
             If confirm("   ซีเรียลนัมเบอร์  " & Prd_SN & " " & vbCrLf & vbCrLf & "คุณต้องการลบรายการซีเรียลนี้ ใช่หรือไม่ !", "ยืนยัน") = MsgBoxResult.Yes Then
-                Dim No = ListView1.FocusedItem.Index
+                Dim No = ListView1.SelectedItems(0).Index
                 Dim Prd_SN_New As String = ListView1.Items(No).SubItems(3).Text
                 Try
                     Sql = "delete from tb_Sale_Prd_SN where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
@@ -97,7 +97,7 @@ Public Class frm_New_Quotation_prd_SN
                 Catch ex As Exception
 
                 End Try
-                ListView1.Items.Remove(ListView1.FocusedItem)
+                ListView1.Items.RemoveAt(No)
                 PlaySoundEffect_Delete()
             End If
         Else
