@@ -291,7 +291,7 @@ Partial Public Class frm_New_Quotation_prd
                     End If
                 Catch ex As Exception
                 End Try
-                ListView1.Items.Remove(ListView1.FocusedItem)
+                ListView1.Items.Remove(ListView1.SelectedItems(0))
 
                 PlaySoundEffect_Delete()
             Else
