@@ -411,7 +411,7 @@ Partial Public Class frm_New_Product
                     msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
                     Exit Sub
                 End If
-                ListView1.Items.Remove(ListView1.FocusedItem)
+                ListView1.Items.Remove(ListView1.SelectedItems(0))
                 PlaySoundEffect_Delete()
                 PlaySoundEffect_Delete()
             End If
