@@ -87,31 +87,31 @@ Module M_sale
         ' PrinterSaleReceipt80mm calls these module-level helpers. The A4 and A5L classes resolve
         ' to their own Protected versions. xPos is the left edge for Near, the centre for Center
         ' and the right edge for Far.
-        Dim f As New System.Drawing.Font("Tahoma", 12, System.Drawing.FontStyle.Bold)
-        Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-        drawFormat.Alignment = align
-        g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        Using f As New System.Drawing.Font("Tahoma", 12, System.Drawing.FontStyle.Bold), drawFormat As New System.Drawing.StringFormat
+            drawFormat.Alignment = align
+            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
     Public Sub FormatString_fnt_Normal(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-        Dim f As New System.Drawing.Font("Tahoma", 10.5)
-        Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-        drawFormat.Alignment = align
-        g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        Using f As New System.Drawing.Font("Tahoma", 10.5), drawFormat As New System.Drawing.StringFormat
+            drawFormat.Alignment = align
+            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
     Public Sub FormatString_fnt_mini(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-        Dim f As New System.Drawing.Font("Tahoma", 9)
-        Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-        drawFormat.Alignment = align
-        g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        Using f As New System.Drawing.Font("Tahoma", 9), drawFormat As New System.Drawing.StringFormat
+            drawFormat.Alignment = align
+            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
     Public Sub FormatString_fnt_Normal_bold(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-        Dim f As New System.Drawing.Font("Tahoma", 10.5, System.Drawing.FontStyle.Bold)
-        Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-        drawFormat.Alignment = align
-        g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        Using f As New System.Drawing.Font("Tahoma", 10.5, System.Drawing.FontStyle.Bold), drawFormat As New System.Drawing.StringFormat
+            drawFormat.Alignment = align
+            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+        End Using
     End Sub
 
     ' ========================================================================================================================
@@ -703,10 +703,10 @@ Module M_sale
         ''' ระบบควบคุม layout GDI กระดาษ A4 สำหรับใบเสร็จรับเงิน
         ''' </summary>
         Protected Sub FormatString_12_Bold(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-            Dim f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
-            Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-            drawFormat.Alignment = align
-            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            Using f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold), drawFormat As New System.Drawing.StringFormat
+                drawFormat.Alignment = align
+                g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            End Using
         End Sub
 
         Protected Sub FormatString_fnt_Normal(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
@@ -720,25 +720,25 @@ Module M_sale
         ''' Red variant used for the warranty and account-number lines.
         ''' </summary>
         Protected Sub FormatString_fnt_Normal_Red(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-            Dim f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Regular)
-            Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-            drawFormat.Alignment = align
-            g.DrawString(printString, f, System.Drawing.Brushes.Red, xPos, yPos, drawFormat)
+            Using f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Regular), drawFormat As New System.Drawing.StringFormat
+                drawFormat.Alignment = align
+                g.DrawString(printString, f, System.Drawing.Brushes.Red, xPos, yPos, drawFormat)
+            End Using
         End Sub
 
 
         Protected Sub FormatString_fnt_mini(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-            Dim f As New System.Drawing.Font("Tahoma", 9, System.Drawing.FontStyle.Regular)
-            Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-            drawFormat.Alignment = align
-            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            Using f As New System.Drawing.Font("Tahoma", 9, System.Drawing.FontStyle.Regular), drawFormat As New System.Drawing.StringFormat
+                drawFormat.Alignment = align
+                g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            End Using
         End Sub
 
         Protected Sub FormatString_fnt_Normal_bold(g As System.Drawing.Graphics, printString As String, xPos As Integer, yPos As Integer, align As System.Drawing.StringAlignment)
-            Dim f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
-            Dim drawFormat As System.Drawing.StringFormat = New System.Drawing.StringFormat
-            drawFormat.Alignment = align
-            g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            Using f As New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold), drawFormat As New System.Drawing.StringFormat
+                drawFormat.Alignment = align
+                g.DrawString(printString, f, System.Drawing.Brushes.Black, xPos, yPos, drawFormat)
+            End Using
         End Sub
 
     End Class
