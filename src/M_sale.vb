@@ -307,10 +307,10 @@ Module M_sale
             ' Index 0 is unused. Horizontal rules end at x = 780.
             CollumX(1) = 50 : CollumX(2) = 90 : CollumX(3) = 130 : CollumX(4) = 230 : CollumX(5) = 260 : CollumX(6) = 310 : CollumX(7) = 360 : CollumX(8) = 410 : CollumX(9) = 500 : CollumX(10) = 530 : CollumX(11) = 600 : CollumX(12) = 650 : CollumX(13) = 680 : CollumX(14) = 720 : CollumX(15) = 780 : CollumX(16) = 820 : CollumX(17) = 870
 
-            Dim fntHead11Bold As New Font("Tahoma", 11, FontStyle.Bold)
-            Dim fntNormalBold As New Font("Tahoma", 10, FontStyle.Regular)
-            Dim fntNormal As New Font("Tahoma", 10)
-            Dim fntNormal2 As New Font("Tahoma", 9)
+            Using fntHead11Bold As New Font("Tahoma", 11, FontStyle.Bold),
+                  fntNormalBold As New Font("Tahoma", 10, FontStyle.Regular),
+                  fntNormal As New Font("Tahoma", 10),
+                  fntNormal2 As New Font("Tahoma", 9)
 
             ' ====== Query Data - เฉพาะใบเดียว ======
             Sql =
@@ -664,6 +664,7 @@ Module M_sale
 
             '----------------------------------------------------------------------------------------------------------
 
+            End Using
         End Sub
 
         ''' <summary>
@@ -852,10 +853,10 @@ Module M_sale
             Dim CollumX(17) As Integer
             CollumX(1) = 50 : CollumX(2) = 90 : CollumX(3) = 130 : CollumX(4) = 230 : CollumX(5) = 260 : CollumX(6) = 310 : CollumX(7) = 360 : CollumX(8) = 410 : CollumX(9) = 500 : CollumX(10) = 530 : CollumX(11) = 600 : CollumX(12) = 650 : CollumX(13) = 680 : CollumX(14) = 720 : CollumX(15) = 780 : CollumX(16) = 820 : CollumX(17) = 870
 
-            Dim fntHead11Bold As New Font("Tahoma", 11, FontStyle.Bold)
-            Dim fntNormalBold As New Font("Tahoma", 10, FontStyle.Regular)
-            Dim fntNormal As New Font("Tahoma", 10)
-            Dim fntNormal2 As New Font("Tahoma", 9)
+            Using fntHead11Bold As New Font("Tahoma", 11, FontStyle.Bold),
+                  fntNormalBold As New Font("Tahoma", 10, FontStyle.Regular),
+                  fntNormal As New Font("Tahoma", 10),
+                  fntNormal2 As New Font("Tahoma", 9)
 
             ' ====== Query Data - เฉพาะใบเดียว ======
             Sql =
@@ -1168,6 +1169,7 @@ Module M_sale
             ' preview dialog's print button runs PrintPage a second time.
             ResetPrintState()
             e.HasMorePages = False
+            End Using
         End Sub
     End Class
 
@@ -1188,9 +1190,9 @@ Module M_sale
             CollumX(1) = 5 : CollumX(2) = 20 : CollumX(3) = 95 : CollumX(4) = 150 : CollumX(5) = 200
             CollumX(6) = 230 : CollumX(7) = 260 : CollumX(8) = 300
 
-            Dim fntNormal As New Font("Tahoma", 10)
-            Dim fntHead As New Font("Tahoma", 11, FontStyle.Bold)
-            Dim fntMini As New Font("Tahoma", 9)
+            Using fntNormal As New Font("Tahoma", 10),
+                  fntHead As New Font("Tahoma", 11, FontStyle.Bold),
+                  fntMini As New Font("Tahoma", 9)
 
             ' heightLine is the standard line step. heightLine80 is the running y cursor, starting
             ' at 10. No paper size or HasMorePages is set in this class, so the slip is a single
@@ -1285,6 +1287,7 @@ Module M_sale
                 Dim rect As New RectangleF(CollumX(2), heightLine80, maxWidth, 200)
                 Dim sf As New StringFormat With {.Trimming = StringTrimming.Word, .FormatFlags = StringFormatFlags.LineLimit}
                 e.Graphics.DrawString(name, fntNormal, Brushes.Black, rect, sf)
+                sf.Dispose()
                 ' วัดความสูงที่ wrap ได้ เพื่อ cursor บรรทัดถัดไป
                 Dim usedHeight As Integer = CInt(e.Graphics.MeasureString(name, fntNormal, maxWidth).Height)
 
@@ -1333,6 +1336,7 @@ Module M_sale
             FormatString_fnt_Normal(e.Graphics, CDbl(dt.Rows(0)("SA_Ton_Money")).ToString("#,##0.00"), CollumX(8), heightLine80, StringAlignment.Far)
             heightLine80 += heightLine + 10
             FormatString_fnt_Normal(e.Graphics, "*** ขอบคุณที่ใช้บริการ ***", CollumX(4), heightLine80, StringAlignment.Center)
+            End Using
         End Sub
         ''' <summary>
         ''' Accepts the same five values as DrawA4BillHeader. Keep both lists, and the
