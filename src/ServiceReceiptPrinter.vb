@@ -127,11 +127,11 @@ Public Module ServiceReceiptPrinter
             ArrX(16) = 780
             ArrX(17) = 800
             '               Font Text
-            Dim Bil_Font As Font = New Font("cordia new", 20, FontStyle.Bold)
-            Dim Bil_Font_Topic As Font = New Font("cordia new", 16, FontStyle.Bold)
-            Dim Bil_Font_Rcv As Font = New Font("Cordia new", 14, FontStyle.Bold)
-            Dim Bil_Font_14 As Font = New Font("Cordia new", 14)
-            Dim Bil_Font_12 As Font = New Font("Cordia new", 12)
+            Using Bil_Font As Font = New Font("cordia new", 20, FontStyle.Bold),
+                  Bil_Font_Topic As Font = New Font("cordia new", 16, FontStyle.Bold),
+                  Bil_Font_Rcv As Font = New Font("Cordia new", 14, FontStyle.Bold),
+                  Bil_Font_14 As Font = New Font("Cordia new", 14),
+                  Bil_Font_12 As Font = New Font("Cordia new", 12)
             '                   พิมพ์ต้นฉบับ   
             'ข้อความบนหัว
             '                   Origins
@@ -484,6 +484,7 @@ Public Module ServiceReceiptPrinter
                 Last_S += 30
                 FormatString_total(e.Graphics, "หมายเหตุ : " & Remark, ArrX(1), Last_S, StringAlignment.Near)
             End If
+            End Using
         Else
             ' The thermal layout uses its own, narrower positions. Rules end at x 285, which is
             ' also the right edge for amounts (ArrX(8)).
@@ -499,9 +500,9 @@ Public Module ServiceReceiptPrinter
             ArrX(9) = 330
             ArrX(10) = 370
 
-            Dim Bil_Font_Rcv As Font = New Font("cordia new", 14, FontStyle.Bold)
-            Dim Bil_Font_14 As Font = New Font("Cordia new", 14)
-            Dim Bil_Font_topic As Font = New Font("Cordia new", 12)
+            Using Bil_Font_Rcv As Font = New Font("cordia new", 14, FontStyle.Bold),
+                  Bil_Font_14 As Font = New Font("Cordia new", 14),
+                  Bil_Font_topic As Font = New Font("Cordia new", 12)
             Dim PY As Integer = 10
 
             ' Center alignment centres each line on x 150.
@@ -577,6 +578,7 @@ Public Module ServiceReceiptPrinter
             End If
             ColY += 30
             FormatString_mini_TH(e.Graphics, "*** ขอบคุณที่ใช้บริการ ***", ArrX(4), ColY, StringAlignment.Center)
+            End Using
         End If
 
         ' Original and copy share this single page, so there is never a second page.
