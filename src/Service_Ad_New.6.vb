@@ -508,6 +508,9 @@ Partial Public Class Service_Ad_New
             PmsY = PmsY + 30
             ' The slip always ends with this notice, whether or not a remark was printed.
             FormatString_mini_TH(e.Graphics, "*** ไม่ใช่ใบเสร็จรับเงิน ***", X(4), PmsY, StringAlignment.Center)
+            font.Dispose()
+            font3.Dispose()
+            font12.Dispose()
         End If
 
     End Sub
