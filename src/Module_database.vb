@@ -247,8 +247,8 @@ Module Module_database
         connect()
         ' The connect call above leaves the connection open, so the connect inside
         ' cmd_excuteScalar does nothing.
-        Dim buffer() As Byte = cmd_excuteScalar()
-        Return Image.FromStream(New MemoryStream(buffer))
+        Dim buffer() As Byte = TryCast(cmd_excuteScalar(), Byte())
+        Return If(buffer Is Nothing, Nothing, Image.FromStream(New MemoryStream(buffer)))
     End Function
 
     Friend Function convert_PictureBox_toDatabase(your_pictureBox As PictureBox)
