@@ -158,6 +158,7 @@ Module M_cn
 
     Friend Sub cmd_excuteComboBoxAndListBox(your_comboBox_or_ListBox)
         connect()
+        Try
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
             DR = cmd.ExecuteReader
@@ -175,6 +176,9 @@ Module M_cn
             Loop
             DR.Close()
         End If
+        Finally
+            If DR IsNot Nothing Then DR.Close()
+        End Try
     End Sub
 
     Friend Sub cmd_excuteImageToPictureBox(Your_PictureBox As PictureBox)
