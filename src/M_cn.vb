@@ -185,20 +185,20 @@ Module M_cn
         connect()
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
-            Dim data As Byte() = CType(cmd.ExecuteScalar(), Byte())
-            Your_PictureBox.Image = Image.FromStream(New MemoryStream(data))
+            Dim data As Byte() = TryCast(cmd.ExecuteScalar(), Byte())
+            Your_PictureBox.Image = If(data Is Nothing, Nothing, Image.FromStream(New MemoryStream(data)))
         Else
             cmd = New SqlCommand(Sql, Cn2)
-            Dim data As Byte() = CType(cmd.ExecuteScalar(), Byte())
-            Your_PictureBox.Image = Image.FromStream(New MemoryStream(data))
+            Dim data As Byte() = TryCast(cmd.ExecuteScalar(), Byte())
+            Your_PictureBox.Image = If(data Is Nothing, Nothing, Image.FromStream(New MemoryStream(data)))
         End If
         CloseConnect()
     End Sub
 
     Friend Function cmd_excuteImage() As Image
         connect()
-        Dim data As Byte() = CType(cmd_excuteScalar(), Byte())
-        Return Image.FromStream(New MemoryStream(data))
+        Dim data As Byte() = TryCast(cmd_excuteScalar(), Byte())
+        Return If(data Is Nothing, Nothing, Image.FromStream(New MemoryStream(data)))
     End Function
 
     Friend Function convert_PictureBox_toDatabase(your_pictureBox As PictureBox)
