@@ -6,7 +6,7 @@ Module M_cn
 
 
     Friend Declare Function GetKeyboardLayoutName Lib "user32" Alias "GetKeyboardLayoutNameA" (ByVal pwszKLID As String) As Long
-    Friend Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Long) As Long
+    Friend Declare Function LoadKeyboardLayout Lib "user32" Alias "LoadKeyboardLayoutA" (ByVal pwszKLID As String, ByVal flags As Integer) As Long
 
     Const KLF_ACTIVATE = &H1
     Friend Const STR_LANG_ENGLISH = "00000409"
@@ -275,7 +275,7 @@ Module M_cn
             blnRet = True
         Else
             strHKL = Space(8)
-            strHKL = LoadKeyboardLayout(strLangID, KLF_ACTIVATE)
+            Call LoadKeyboardLayout(strLangID, KLF_ACTIVATE)
             Call GetKeyboardLayoutName(strHKL)
             If strHKL = strLangID Then
                 blnRet = True
