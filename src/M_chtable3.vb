@@ -11,7 +11,7 @@ Module M_chtable3
             Sql = "select * from tb_Setting"
             Dim k As DataTable = cmd_excuteTeDataTable()
             ' Only row 0 is read; an empty tb_Setting throws here and shows the connection error.
-            If k.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text Then
+            If IsDBNull(k.Rows(0)("DB_Version")) OrElse k.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text Then
                 ' The existence check lets this run again harmlessly if the version update below
                 ' did not complete.
                 Sql = "
