@@ -36,7 +36,7 @@ Module M_uptable
         ' Everything below runs only when the stored version differs from the login label
         ' text. This requires at least one row in tb_Program_Setting; only the first row is
         ' read.
-        If dtt.Rows(0).Item("DB_Version") <> frm_Login.LBL_V_Date.Text Then
+        If IsDBNull(dtt.Rows(0).Item("DB_Version")) OrElse dtt.Rows(0).Item("DB_Version") <> frm_Login.LBL_V_Date.Text Then
 
             Try
                 M_cn.Sql = "select TOP(1) * from TB_Print_Check_Waranty"
