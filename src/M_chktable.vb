@@ -15,7 +15,7 @@ Module M_chktable
             If dt.Rows.Count > 0 Then
                 ' The whole migration runs only when the stored version differs from the login
                 ' screen's version text. When tbl_setting has no row, nothing here runs.
-                If dt.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text Then
+                If IsDBNull(dt.Rows(0)("DB_Version")) OrElse dt.Rows(0)("DB_Version") <> frm_Login.LBL_V_Date.Text Then
 
                     ' --- Update Database จากที่ Featur นี้เพิ่มเติม ---
                     Dim columnsToCheck As New List(Of (TableName As String, ColumnName As String))
