@@ -47,8 +47,8 @@ Partial Module M_pipe_preview_report
             ' weight over input weight times 100, and is 0 when input weight is 0; for example, 80
             ' kg good from 100 kg in gives 80. The month and grand rows recompute yield from their
             ' sums rather than averaging run yields: 10 of 20 kg plus 90 of 100 kg gives 100/120 =
-            ' 83.3, not 70. The ORDER BY sorts on row_type first, so every detail row comes before
-            ' all month rows, and the grand total comes last. The sort_id values only order rows
+            ' 83.3, not 70. The ORDER BY keeps the grand total last and puts each month's total
+            ' after that month's detail rows. The sort_id values only order rows
             ' within one type. The grand total has no GROUP BY, so an empty range still returns
             ' that one row, with NULL sums and a yield of 0.
             Sql = $"
@@ -422,9 +422,10 @@ SELECT
 
 FROM ReportData
                 ORDER BY
-    row_type,
+    CASE WHEN row_type = 3 THEN 1 ELSE 0 END,
     sort_year DESC,
     sort_month DESC,
+    row_type,
     sort_date DESC,
     sort_id DESC;
             "
