@@ -1724,7 +1724,7 @@ Partial Class Print_Preview_Gu_RECEIPT
         styleRule5.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         styleRule5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {styleRule1, styleRule2, styleRule3, styleRule4, styleRule5})
-        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.555R)
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.0R)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
