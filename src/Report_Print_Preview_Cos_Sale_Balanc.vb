@@ -246,7 +246,7 @@ Public Class Report_Print_Preview_Cos_Sale_Balanc
         Me.TextBox24.Style.Font.Size = Unit.Point(10.0R)
         Me.TextBox24.Style.TextAlign = HorizontalAlign.Right
         Me.TextBox24.StyleName = "Data"
-        Me.TextBox24.Value = "= (SUM(Fields.Price_Balanc)*100)/ SUM(Fields.P_T_PriceS)"
+        Me.TextBox24.Value = "= IIf(SUM(Fields.P_T_PriceS) = 0, Null, (SUM(Fields.Price_Balanc)*100)/ IIf(SUM(Fields.P_T_PriceS) = 0, 1, SUM(Fields.P_T_PriceS)))"
         '
         'TextBox25
         '
@@ -618,7 +618,7 @@ Public Class Report_Print_Preview_Cos_Sale_Balanc
         Me.TextBox27.Style.Font.Size = Unit.Point(10.0R)
         Me.TextBox27.Style.TextAlign = HorizontalAlign.Right
         Me.TextBox27.StyleName = "Data"
-        Me.TextBox27.Value = "= (SUM(Fields.Price_Balanc)*100)/ SUM(Fields.P_T_PriceS)"
+        Me.TextBox27.Value = "= IIf(SUM(Fields.P_T_PriceS) = 0, Null, (SUM(Fields.Price_Balanc)*100)/ IIf(SUM(Fields.P_T_PriceS) = 0, 1, SUM(Fields.P_T_PriceS)))"
         '
         'TextBox26
         '
