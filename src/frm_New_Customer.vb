@@ -49,7 +49,9 @@ Public Class frm_New_Customer
 
     Private Sub btn_Selec_Pic_Click(sender As Object, e As EventArgs) Handles btn_Selec_Pic.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+        Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+            PictureBox1.Image = New Bitmap(img)
+        End Using
         Check_Open_Btn_Pic()
     End Sub
 
