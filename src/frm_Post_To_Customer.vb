@@ -163,10 +163,13 @@ Public Class frm_Post_To_Customer
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
-                Pic_Qrcode_Shop.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    Pic_Qrcode_Shop.Image = New Bitmap(img)
+                End Using
                 Lbl_Path.Text = OpenFileDialog1.FileName
                 Lbl_Name_pic.Text = Path.GetFileName(OpenFileDialog1.FileName)
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
             End Try
         End If
         ' This runs even if the dialog was cancelled, so the picture already shown is encoded
