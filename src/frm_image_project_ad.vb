@@ -83,8 +83,9 @@ Public Class frm_image_project_ad
                     Cursor.Current = Cursors.WaitCursor
 
                     If System.IO.File.Exists(.FileName) Then
-                        ' Image.FromFile keeps the source file open while the image is in use.
-                        PictureBox1.Image = System.Drawing.Image.FromFile(.FileName)
+                        Using img As System.Drawing.Image = System.Drawing.Image.FromFile(.FileName)
+                            PictureBox1.Image = New Bitmap(img)
+                        End Using
                     Else
                         MessageBox.Show("ไม่พบไฟล์รูปภาพ!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
@@ -118,9 +119,8 @@ Public Class frm_image_project_ad
             SaveFileDialog1.FileName = ImageName & ".jpg"
 
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-                ' A Bitmap copy is saved rather than the displayed image, so GDI+ does not write
-                ' to a file that FromFile still holds open. The output is always JPEG, whatever
-                ' the source format was.
+                ' A Bitmap copy is saved rather than the displayed image. The output is always JPEG,
+                ' whatever the source format was.
                 Using bmp As New Bitmap(PictureBox1.Image)
                     bmp.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                 End Using
