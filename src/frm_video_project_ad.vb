@@ -67,7 +67,9 @@ Public Class frm_video_project_ad
             .Title = "เลือกภาพปกวิดีโอ"
             .FileName = ""
             If .ShowDialog() = DialogResult.OK Then
-                PictureBox1.Image = Image.FromFile(.FileName)
+                Using img As Image = Image.FromFile(.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Check_Open_Btn_Video()
             End If
         End With
