@@ -74,7 +74,9 @@ Partial Public Class frm_insert_Mouney
             Dim Zis_Pic_Y As Integer = dtl.Rows(0)("Zis_Pic_Y")
             ' Width comes from Zis_Pic_Y and height from Zis_Pic_X, drawn at (50, 15) to the left
             ' of the centred header.
-            e.Graphics.DrawImage(System.Drawing.Image.FromStream(New MemoryStream(v_pic)), 50, 15, Zis_Pic_Y, Zis_Pic_X)
+            Using ms As New MemoryStream(v_pic), logo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                e.Graphics.DrawImage(logo, 50, 15, Zis_Pic_Y, Zis_Pic_X)
+            End Using
         Catch ex As Exception
 
         End Try
