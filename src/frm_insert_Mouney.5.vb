@@ -177,6 +177,10 @@ Partial Public Class frm_insert_Mouney
         FormatString(e.Graphics, "ลงชื่อ/Sign ......................................ผู้จ่ายเงิน", Tab_List(12), yAll + 0, StringAlignment.Center)
         FormatString(e.Graphics, "( " & Combo_EM_RCV.Text & " )", Tab_List(6) + 50, yAll + 16, StringAlignment.Center)
         FormatString(e.Graphics, "( " & Combo_EM_Pay.Text & " )", Tab_List(12), yAll + 16, StringAlignment.Center)
+        font_Topic.Dispose()
+        font_Head.Dispose()
+        font_Date.Dispose()
+        font_Date_mini.Dispose()
 
     End Sub
 
