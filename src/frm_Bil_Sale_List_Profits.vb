@@ -397,6 +397,9 @@ Public Class frm_Bil_Sale_List_Profits
         FormatString_14_Bold(e.Graphics, CDbl(DT.Rows(0)("Bil_T_PriceSNext_Vat")).ToString("#,##0.00").ToString & "", lr(8), y_FOOT, StringAlignment.Far)
         y_FOOT = y_FOOT + 30
         FormatString_mini_TH(e.Graphics, "*** ขอบคุณที่ใช้บริการ ***", lr(4), y_FOOT, StringAlignment.Center)
+        printFont14Bold.Dispose()
+        printFont14.Dispose()
+        printFont13.Dispose()
     End Sub
 #End Region
 #Region "Export to Excel"
