@@ -23,10 +23,12 @@ Public Class frm_BookAdnew
     Private Sub Btn_AdNew_Click(sender As Object, e As EventArgs) Handles Btn_AdNew.Click
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             Try
-                ' Image.FromFile keeps the file open while the image is held. A file that fails to
-                ' load leaves the previous picture in place.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' A file that fails to load is reported and leaves the previous picture in place.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
 
             End Try
             Check_Open_Btn_Pic()
@@ -54,7 +56,7 @@ Public Class frm_BookAdnew
     End Sub
 
     Private Sub Btn_SenOunt_Click(sender As Object, e As EventArgs) Handles Btn_SenOunt.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             msg_ok("OK", "สำเร็จ")
