@@ -68,11 +68,14 @@ Public Class frm_Dealer_ad
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
             Try
-                ' Image.FromFile keeps the file locked while the image is alive. A file that fails
-                ' to load leaves the current picture and button states unchanged.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' A file that fails to load is reported and leaves the current picture and button
+                ' states unchanged.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Call Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
 
 
             End Try
@@ -89,10 +92,10 @@ Public Class frm_Dealer_ad
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
 
 
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             Call M_cd.msg_ok("OK", "สำเร็จ")
         End If
 
