@@ -25,10 +25,13 @@ Public Class frm_Group_Type
 
             Try
 
-                ' If the file cannot be read, the previous picture stays as it was.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' If the file cannot be read, it is reported and the previous picture stays as it was.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
 
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
 
             End Try
 
@@ -68,7 +71,7 @@ Public Class frm_Group_Type
 
     Private Sub Btn_SenOunt_Click(sender As Object, e As EventArgs) Handles Btn_SenOunt.Click
 
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
 
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 
