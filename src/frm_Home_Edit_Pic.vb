@@ -28,12 +28,15 @@ Public Class frm_Home_Edit_Pic
     Private Sub btn_Selec_Pic_Click(sender As Object, e As EventArgs) Handles btn_Selec_Pic.Click
         Dim filename As String
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
-            ' If the file cannot be loaded, the error is ignored and the previous picture stays.
+            ' If the file cannot be loaded, the error is shown and the previous picture stays.
             Try
                 filename = OpenFileDialog1.FileName
-                PictureBox1.Image = Image.FromFile(filename)
+                Using img As Image = Image.FromFile(filename)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
 
             End Try
         End If
@@ -45,9 +48,9 @@ Public Class frm_Home_Edit_Pic
     End Sub
 
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG" ' บางสกุลไฟล์สามารถปรับแต่งได้
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG" ' บางสกุลไฟล์สามารถปรับแต่งได้
         If (SaveFileDialog1.ShowDialog = DialogResult.OK) Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             msg_ok("OK", "สำเร็จ")
         Else
             Exit Sub
