@@ -81,7 +81,9 @@ Public Class frm_Home_inspection_ad_image
                     Cursor.Current = Cursors.WaitCursor
                     ' ตรวจสอบความถูกต้องของไฟล์ก่อนโหลด
                     If IO.File.Exists(.FileName) Then
-                        PictureBox1.Image = Image.FromFile(.FileName)
+                        Using img As Image = Image.FromFile(.FileName)
+                            PictureBox1.Image = New Bitmap(img)
+                        End Using
 
                         ' In replace mode the name is left unchanged, so the replacement is saved
                         ' under the existing file name.
@@ -106,9 +108,9 @@ Public Class frm_Home_inspection_ad_image
         Call Check_Open_Btn_Pic()
     End Sub
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        Me.SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        Me.SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
         End If
     End Sub
