@@ -11,8 +11,11 @@ Public Class frm_ShopAdnew
             If (.ShowDialog = Windows.Forms.DialogResult.OK) Then
                 Dim testFileName As String = OpenFileDialog1.FileName
                 Try
-                    PictureBox1.Image = Image.FromFile(testFileName)
+                    Using img As Image = Image.FromFile(testFileName)
+                        PictureBox1.Image = New Bitmap(img)
+                    End Using
                 Catch ex As Exception
+                    M_cd.msg_error(ex.Message, "ผิดพลาด")
                     Exit Try
                 End Try
                 Check_Open_Btn_Pic()
@@ -37,7 +40,7 @@ Public Class frm_ShopAdnew
     End Sub
 
     Private Sub Btn_SenOunt_Click(sender As Object, e As EventArgs) Handles Btn_SenOunt.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
 
