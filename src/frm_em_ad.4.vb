@@ -221,11 +221,14 @@ Partial Public Class frm_em_ad
     Private Sub btn_Selec_Pic_Click(sender As Object, e As EventArgs) Handles btn_Selec_Pic.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                ' Image.FromFile holds the chosen file open for as long as the image is in use. If
-                ' loading fails, the previous image and the button states stay as they were.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' If loading fails, the error is shown and the previous image and the button states
+                ' stay as they were.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
 
             End Try
         End If
@@ -238,7 +241,7 @@ Partial Public Class frm_em_ad
     End Sub
 
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' This relies on Check_Open_Btn_Pic, which only enables this button while PictureBox1
             ' has an image.
