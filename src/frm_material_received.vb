@@ -39,15 +39,18 @@ Public Class frm_material_received
     Private Sub btn_Selec_Pic_Click(sender As Object, e As EventArgs) Handles btn_Selec_Pic.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
-                ' If loading fails, the exception is swallowed, so the previous picture, name and
+                ' If loading fails, the error is shown, and the previous picture, name and
                 ' button states remain.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
 
 
                 lbl_pictrue_name.Text = Path.GetFileName(OpenFileDialog1.FileName)
 
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
             End Try
         End If
     End Sub
@@ -58,7 +61,7 @@ Public Class frm_material_received
     End Sub
 
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             M_cd.msg_ok("OK", "สำเร็จ")
