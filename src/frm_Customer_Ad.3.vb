@@ -297,9 +297,12 @@ Public Class frm_Customer_Ad
     Private Sub Btn_AdNew_Click(sender As Object, e As EventArgs) Handles Btn_AdNew.Click
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Try
-                ' A file that fails to load is ignored, and the previous picture stays in place.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' A file that fails to load is reported, and the previous picture stays in place.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
             End Try
             Check_Open_Btn_Pic()
         End If
@@ -326,7 +329,7 @@ Public Class frm_Customer_Ad
     End Sub
 
     Private Sub Btn_SenOunt_Click(sender As Object, e As EventArgs) Handles Btn_SenOunt.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             msg_ok("OK", "สำเร็จ")
