@@ -66,11 +66,14 @@ Public Class frm_Customer_ad
     Private Sub btn_Selec_Pic_Click(sender As Object, e As EventArgs) Handles btn_Selec_Pic.Click
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             Try
-                ' A file that cannot be loaded as an image leaves the picture and buttons as they
-                ' were, with no message.
-                PictureBox1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' A file that cannot be loaded as an image is reported and leaves the picture and
+                ' buttons as they were.
+                Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureBox1.Image = New Bitmap(img)
+                End Using
                 Check_Open_Btn_Pic()
             Catch ex As Exception
+                M_cd.msg_error(ex.Message, "ผิดพลาด")
             End Try
         End If
     End Sub
@@ -81,9 +84,9 @@ Public Class frm_Customer_ad
     End Sub
 
     Private Sub btn_Sen_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Sen_Pic.Click
-        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg, *.jpeg, *.JPG, *.JPEG"
+        SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         If (SaveFileDialog1.ShowDialog() = DialogResult.OK) Then
-            PictureBox1.Image.Save(SaveFileDialog1.FileName, ImageFormat.Jpeg)
+            PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             msg_ok("OK", "สำเร็จ")
         End If
     End Sub
