@@ -158,6 +158,7 @@ Public Class frm_Kpi_count_follo_day
             CTE_Main AS (
                 SELECT
                     FORMAT(C.Follo_Date, 'dd MMM yy', 'TH') AS Follo_DateTH,
+                    C.Follo_Date AS Follo_Sort_Date,
                     H.IR_user_id,
                     H.FirstName, 
                     H.LastName,
@@ -202,6 +203,7 @@ Public Class frm_Kpi_count_follo_day
             CTE_Summary AS (
                 SELECT
                     NULL AS Follo_DateTH,
+                    NULL AS Follo_Sort_Date,
                     H.IR_user_id,
                     FirstName,
                     NULL AS LastName,
@@ -241,6 +243,7 @@ Public Class frm_Kpi_count_follo_day
             CTE_GrandTotal AS (
                 SELECT
                     NULL AS Follo_DateTH,
+                    NULL AS Follo_Sort_Date,
                     NULL AS IR_user_id,
                     NULL AS FirstName,
                     NULL AS LastName,
@@ -277,6 +280,7 @@ Public Class frm_Kpi_count_follo_day
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Main
@@ -293,6 +297,7 @@ Public Class frm_Kpi_count_follo_day
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Summary
@@ -309,6 +314,7 @@ Public Class frm_Kpi_count_follo_day
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_GrandTotal
@@ -317,7 +323,7 @@ Public Class frm_Kpi_count_follo_day
                 Is_Total_Row,
                 FirstName,
                 rows_order,
-                Follo_DateTH;
+                Follo_Sort_Date;
                             "
 
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
