@@ -87,6 +87,7 @@ Partial Public Class frm_kpi_sale
             CTE_Main AS (
                 SELECT
                     FORMAT(C.Follo_Date, 'dd MMM yy', 'TH') AS Follo_DateTH,
+                    C.Follo_Date AS Follo_Sort_Date,
                     H.IR_user_id,
                     H.FirstName, 
                     H.LastName,
@@ -131,6 +132,7 @@ Partial Public Class frm_kpi_sale
             CTE_Summary AS (
                 SELECT
                     NULL AS Follo_DateTH,
+                    NULL AS Follo_Sort_Date,
                     H.IR_user_id,
                     FirstName,
                     NULL AS LastName,
@@ -170,6 +172,7 @@ Partial Public Class frm_kpi_sale
             CTE_GrandTotal AS (
                 SELECT
                     NULL AS Follo_DateTH,
+                    NULL AS Follo_Sort_Date,
                     NULL AS IR_user_id,
                     NULL AS FirstName,
                     NULL AS LastName,
@@ -206,6 +209,7 @@ Partial Public Class frm_kpi_sale
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Main
@@ -222,6 +226,7 @@ Partial Public Class frm_kpi_sale
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_Summary
@@ -238,6 +243,7 @@ Partial Public Class frm_kpi_sale
                 Percent_Achieved,
                 Evaluation_Result,
                 Detail,
+                Follo_Sort_Date,
                 rows_order,
 				Is_Total_Row
             FROM CTE_GrandTotal
@@ -246,7 +252,7 @@ Partial Public Class frm_kpi_sale
                 Is_Total_Row,
                 FirstName,
                 rows_order,
-                Follo_DateTH;", Emp_User, whereClause, whereClause)
+                Follo_Sort_Date;", Emp_User, whereClause, whereClause)
 
 
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
