@@ -199,6 +199,31 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Reservation_without_extra_items_opens_for_editing()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim hid = Seed_House(tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Home_name, PJ_Name, Re_Day1, Re_Day2, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 30, @p7, @p8)", Behind.ShopID, "RN" & tag, Today, "CS" & tag, hid, "บ้าน " & tag, "โครงการ " & tag, 5000, "sale" & tag)
+        Dim list = Open_List(Of frm_Reservation_list)(Function(m) m.btn_reservation_list, "RN" & tag, "RN" & tag)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim re = Ui.WaitFor(Of frm_Reservation_ad)()
+        Assert.Equal(0, Ui.Run(Function() re.DataGridView1.Rows.Count))
+        Ui.CloseDialog(re)
+    End Sub
+
+    <Fact>
+    Public Sub Contract_opened_for_editing_shows_its_land_department_date()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim hid = Seed_House(tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price) values (@p0, @p1, @p2, @p3, @p4, 5000)", Behind.ShopID, "RD" & tag, Today, "CS" & tag, hid)
+        Behind.Scalar("insert into TB_Purchase_agreement (Shop_ID, Pu_ID, Pu_date, Re_ID, Cus_ID, Home_ID, Pu_H_Price, Pu_H_Deposit, Pu_H_Remaining_balance, Pu_Num_of_payment, Pu_instalment_Price, Pu_Within_date, Pu_Department_Date, Pu_Pay_Damager) values (@p0, @p1, @p2, @p3, @p4, @p5, 1500000, 50000, 1445000, 5, 289000, @p6, @p7, 0)", Behind.ShopID, "PD" & tag, Today, "RD" & tag, "CS" & tag, hid, Today.AddDays(90), Today.AddDays(120))
+        Dim list = Open_List(Of frm_Purchase_Agreement_List)(Function(m) m.btn_purchase_agreement, "PD" & tag, "PD" & tag)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim pu = Ui.WaitFor(Of frm_Purchase_Agreement_ad)()
+        Assert.Equal(Today.AddDays(120), Ui.Run(Function() pu.DateTime_Department_date.Value.Date))
+        Ui.CloseDialog(pu)
+    End Sub
+
+    <Fact>
     Public Sub Project_link_is_sent_to_staff_by_LINE()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Behind.Scalar("insert into TB_Project (PJ_ID, PJ_Name) values (@p0, @p1)", "PJ" & tag, "โครงการ " & tag)
