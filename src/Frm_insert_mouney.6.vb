@@ -26,7 +26,7 @@ Partial Public Class frm_insert_Mouney
                 Dim Total_ALL_Monney = T_Monney_RCV - Total_Monney_Pay
 
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.Line_Notify_Url)
-                Dim postData As String = String.Format("message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการบันทึกข้อมูล> " & Lbl_Type.Text _
+                Dim postData As String = String.Format("{0}", "message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการบันทึกข้อมูล> " & Lbl_Type.Text _
                                                        & Environment.NewLine & " ชื่อบัญชี> " & Combo_BK_Name.Text & Environment.NewLine & _
                                                        "ยอดเงิน> " & Txt_Total_Monney.Text & " บาท " & Environment.NewLine & "ผู้รับเงิน> " & Combo_EM_RCV.Text & Environment.NewLine & _
                                                        "ผู้จ่ายเงิน> " & Combo_EM_Pay.Text & Environment.NewLine & _

@@ -23,9 +23,9 @@ Public Class Jumnum_Line_Post
         Dim Shop_Name_post As String = DT_DF.Rows(0)("Shop_Name").ToString
         Txt_shop_name.Text = "จาก(" & Shop_Name_post & ")"
         'ตัดข้อความ
-        Dim Messeg_Cut_num = String.Format(Txt_Title_Messeg.Text & " วันที่ " & DateTimePicker2.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
+        Dim Messeg_Cut_num = String.Format("{0}", Txt_Title_Messeg.Text & " วันที่ " & DateTimePicker2.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
         'ไม่ตัดข้อความ
-        Dim Messeg_default = String.Format(Txt_Title_Messeg.Text & "งวดที่" & txt_Count_Level_ID.Text & Environment.NewLine & "ระหว่าง" & DateTimePicker1.Value & "ถึง" & DateTimePicker2.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
+        Dim Messeg_default = String.Format("{0}", Txt_Title_Messeg.Text & "งวดที่" & txt_Count_Level_ID.Text & Environment.NewLine & "ระหว่าง" & DateTimePicker1.Value & "ถึง" & DateTimePicker2.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
         If Check_cut_num.Checked = True Then
             Txt_Messeg_Ad.Text = Messeg_Cut_num
         Else

@@ -373,7 +373,7 @@ Public Class frm_Make_an_appointment
             Dim Msg_ty As String = Combo_Make_Detail.Text
             Dim Msg_date_end As String = Car_Regis + Environment.NewLine + Msg_de + Msg_ty
 
-            Dim message = String.Format("message=" & Shop_Name & Environment.NewLine & Msg_date_end)
+            Dim message = String.Format("{0}", "message=" & Shop_Name & Environment.NewLine & Msg_date_end)
             Dim request = DirectCast(WebRequest.Create(My.Settings.Line_Notify_Url), HttpWebRequest)
             Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes(message)
             request.Method = "POST"
@@ -470,7 +470,7 @@ Public Class frm_Make_an_appointment
             Dim rs_Cus = Query_Table("select * from tb_Customer where Cus_ID=@Cus_ID", "Cus_ID", Lbl_Cus_ID.Text)
             Dim Cus_Name_Last As String = rs_Cus.Rows(0).Item("Cus_Name_Last")
             Dim Msg_date_end As String = "เรียนคุณ : ( " + Cus_Name_Last + " ) เลขทะเบียนรถ : " + txt_Car_RegNo.Text + " เรื่อง : " + Combo_Make_Remark.Text + "  " + Combo_Make_Detail.Text
-            Dim message = String.Format("message=" & Shop_Name & " " & Msg_date_end)
+            Dim message = String.Format("{0}", "message=" & Shop_Name & " " & Msg_date_end)
             ' The preview shown here is a one-line text. Pos_Massages_Customer rebuilds the real
             ' message with line breaks.
             If M_cn.confirm(" คุณต้องการ ส่งข้อมูลทางไลน์ " & message & Environment.NewLine & " คุณต้องการส่งข้อมูลนี้ ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub

@@ -25,8 +25,8 @@ Public Class frm_SMS_Post
         Dim shop_name As String = dt.Rows(0).Item("Shop_Name").ToString
         Txt_shop_name.Text = "จาก(" & shop_name & ")"
         ' The short form leaves out the instalment number.
-        Dim MC1 As String = String.Format(Txt_Title_Messeg.Text & " วันที่ " & DateTimePicker1.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
-        Dim mc As String = String.Format(Txt_Title_Messeg.Text & "งวดที่" & txt_GFS_Cycle.Text & Environment.NewLine & "วันที่" & DateTimePicker1.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
+        Dim MC1 As String = String.Format("{0}", Txt_Title_Messeg.Text & " วันที่ " & DateTimePicker1.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
+        Dim mc As String = String.Format("{0}", Txt_Title_Messeg.Text & "งวดที่" & txt_GFS_Cycle.Text & Environment.NewLine & "วันที่" & DateTimePicker1.Value & Environment.NewLine & "ขออภัยหากชำระแล้ว")
         If Check_cut_num.Checked = True Then
             Txt_Messeg_Ad.Text = MC1
         Else

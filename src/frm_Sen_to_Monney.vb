@@ -325,7 +325,7 @@ Public Class frm_Sen_to_Monney
             Dim total_money2 As Double = RCV2 - Pay2
 
             Dim request As HttpWebRequest = HttpWebRequest.Create(My.Settings.Line_Notify_Url)
-            Dim str As String = String.Format("message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการโอนยอดเงินระหว่างบัญชี จากสมุดบัญชี> " & Comb_Book_Name1.Text & " ไปยังสมุดบัญชี> " & Comb_Book_Name2.Text & " ยอดเงินโอน> " & Txt_Money.Text & " บาท   ยอดเงิน" & Comb_Book_Name1.Text & "คงเหลือ> " & total_money.ToString("#,##0.00") & " บาท  ยอดเงิน" & Comb_Book_Name2.Text & "คงเหลือ> " & total_money2.ToString("#,##0.00") & " บาท")
+            Dim str As String = String.Format("{0}", "message=ผู้ส่ง> " & Frm_main.Lbl_User_Ful_Name.Text & " มีการโอนยอดเงินระหว่างบัญชี จากสมุดบัญชี> " & Comb_Book_Name1.Text & " ไปยังสมุดบัญชี> " & Comb_Book_Name2.Text & " ยอดเงินโอน> " & Txt_Money.Text & " บาท   ยอดเงิน" & Comb_Book_Name1.Text & "คงเหลือ> " & total_money.ToString("#,##0.00") & " บาท  ยอดเงิน" & Comb_Book_Name2.Text & "คงเหลือ> " & total_money2.ToString("#,##0.00") & " บาท")
             ' ContentLength must be the UTF-8 byte count, not the character count, because each
             ' Thai character takes 3 bytes.
             Dim byte1 As Byte() = System.Text.Encoding.UTF8.GetBytes(str)
