@@ -128,9 +128,9 @@ Partial Public Class Service_Ad_New
 
         With frm_Select_Cus
             .Lbl_Open.Text = "Service_Ad_New"
-            .ShowDialog()
-            .txt_Search.Focus()
+            .ActiveControl = .txt_Search
             .txt_Search.SelectAll()
+            .ShowDialog()
         End With
 
     End Sub
