@@ -1182,6 +1182,9 @@ SELECT
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim excelApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim worbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim sheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             With DataGridView1
 
@@ -1197,10 +1200,10 @@ SELECT
                     ' เปิด Cursor แบบโหลด
                     Cursor.Current = Cursors.WaitCursor
                     ' สร้าง Object จาก Excel Library
-                    Dim excelApp As New Microsoft.Office.Interop.Excel.Application()
+                    excelApp = New Microsoft.Office.Interop.Excel.Application()
                     excelApp.Workbooks.Add()
-                    Dim worbook As Microsoft.Office.Interop.Excel.Workbook = excelApp.ActiveWorkbook
-                    Dim sheet As Microsoft.Office.Interop.Excel.Worksheet = CType(worbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
+                    worbook = excelApp.ActiveWorkbook
+                    sheet = CType(worbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
 
                     ' วนลูปเพื่อเขียนข้อมูลจาก Data grid view ไปยัง Excel
                     For i = 0 To .Columns.Count - 1
@@ -1232,7 +1235,18 @@ SELECT
                 End If
             End With
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            If excelApp IsNot Nothing Then
+                Try
+                    If worbook IsNot Nothing Then worbook.Close(False)
+                    excelApp.Quit()
+                Catch
+                End Try
+                If sheet IsNot Nothing Then releaseObject(sheet)
+                If worbook IsNot Nothing Then releaseObject(worbook)
+                releaseObject(excelApp)
+            End If
+            M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
