@@ -668,6 +668,9 @@ Public Class frm_Bil_Sale_List
         End If
     End Sub
     Private Sub Export_To_Excel()
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlWb As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim xlWs As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
@@ -676,10 +679,10 @@ Public Class frm_Bil_Sale_List
 
             Cursor.Current = Cursors.WaitCursor
 
-            Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
+            xlApp = New Microsoft.Office.Interop.Excel.Application()
             xlApp.Workbooks.Add()
-            Dim xlWb As Microsoft.Office.Interop.Excel.Workbook = xlApp.ActiveWorkbook
-            Dim xlWs As Microsoft.Office.Interop.Excel.Worksheet = xlWb.ActiveSheet
+            xlWb = xlApp.ActiveWorkbook
+            xlWs = xlWb.ActiveSheet
             Dim rowExcel As Integer = 1
             Dim colExcel As Integer = 1 'column 1 
             For column = 0 To ListView1.Columns.Count - 1
@@ -728,6 +731,17 @@ Public Class frm_Bil_Sale_List
             msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
 
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If xlWb IsNot Nothing Then xlWb.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+                If xlWs IsNot Nothing Then releaseObject(xlWs)
+                If xlWb IsNot Nothing Then releaseObject(xlWb)
+                releaseObject(xlApp)
+            End If
             msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
