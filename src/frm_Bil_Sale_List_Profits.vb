@@ -411,6 +411,9 @@ Public Class frm_Bil_Sale_List_Profits
         End If
     End Sub
     Private Sub Export_To_Excel()
+        Dim xlsapp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlsbooksource As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim xlssheetsource As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
@@ -419,10 +422,10 @@ Public Class frm_Bil_Sale_List_Profits
             Else
                 Cursor.Current = Cursors.WaitCursor
                 'Declare Cursors Waiting
-                Dim xlsapp As New Microsoft.Office.Interop.Excel.Application
+                xlsapp = New Microsoft.Office.Interop.Excel.Application
                 xlsapp.Workbooks.Add()
-                Dim xlsbooksource As Microsoft.Office.Interop.Excel.Workbook = xlsapp.ActiveWorkbook
-                Dim xlssheetsource As Microsoft.Office.Interop.Excel.Worksheet = CType(xlsbooksource.ActiveSheet(), Microsoft.Office.Interop.Excel.Worksheet)
+                xlsbooksource = xlsapp.ActiveWorkbook
+                xlssheetsource = CType(xlsbooksource.ActiveSheet(), Microsoft.Office.Interop.Excel.Worksheet)
 
                 Dim Nrow As Integer = 1 ' declare variable row  = 1
                 Dim Ncol As Integer = 1 'declare variable column 1
@@ -463,6 +466,17 @@ Public Class frm_Bil_Sale_List_Profits
                 M_cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If xlsapp IsNot Nothing Then
+                Try
+                    If xlsbooksource IsNot Nothing Then xlsbooksource.Close(False)
+                    xlsapp.Quit()
+                Catch
+                End Try
+                If xlssheetsource IsNot Nothing Then releaseObject(xlssheetsource)
+                If xlsbooksource IsNot Nothing Then releaseObject(xlsbooksource)
+                releaseObject(xlsapp)
+            End If
             M_cd.msg_confirm("ผิดพลาด " & ex.Message.ToString, "แจ้งเตือน")
         End Try
     End Sub
