@@ -358,6 +358,9 @@ Public Class frm_Car
         Search_Data()
     End Sub
     Private Sub btn_Exprot_Excel_Click(sender As Object, e As EventArgs) Handles btn_Exprot_Excel.Click
+        Dim xlApp As Excel.Application = Nothing
+        Dim wb As Excel.Workbook = Nothing
+        Dim ws As Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
 
@@ -369,11 +372,9 @@ Public Class frm_Car
 
             ' This starts an Excel process. Quit followed by releasing ws, wb and xlApp lets that
             ' process end.
-            Dim xlApp As New Excel.Application
+            xlApp = New Excel.Application
 
             xlApp.Workbooks.Add()
-            Dim wb As Excel.Workbook
-            Dim ws As Excel.Worksheet
             wb = xlApp.ActiveWorkbook
             ws = wb.ActiveSheet
             Dim i As Integer, j As Integer
@@ -421,6 +422,18 @@ Public Class frm_Car
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
 
         Catch ex As Exception
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If wb IsNot Nothing Then wb.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+                If ws IsNot Nothing Then releaseObject(ws)
+                If wb IsNot Nothing Then releaseObject(wb)
+                releaseObject(xlApp)
+            End If
+            msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 
 
