@@ -243,6 +243,9 @@ Public Class frm_Customer
 
     Private Sub btn_Exprot_Excel_Click(sender As Object, e As EventArgs) Handles btn_Exprot_Excel.Click
         PlaySoundEffect_Click()
+        Dim xls As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim WK As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim ST As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
 
             SaveFileDialog1.Title = "Save Excel File"
@@ -256,10 +259,8 @@ Public Class frm_Customer
             End If
 
             Cursor.Current = Cursors.WaitCursor
-            Dim xls As New Microsoft.Office.Interop.Excel.Application
+            xls = New Microsoft.Office.Interop.Excel.Application
             xls.Workbooks.Add()
-            Dim WK As Microsoft.Office.Interop.Excel.Workbook
-            Dim ST As Microsoft.Office.Interop.Excel.Worksheet
             WK = xls.ActiveWorkbook
             ST = WK.ActiveSheet
             Dim column, row As Integer
@@ -298,6 +299,18 @@ Public Class frm_Customer
             Cursor.Current = Cursors.Default
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If xls IsNot Nothing Then
+                Try
+                    If WK IsNot Nothing Then WK.Close(False)
+                    xls.Quit()
+                Catch
+                End Try
+                If ST IsNot Nothing Then releaseObject(ST)
+                If WK IsNot Nothing Then releaseObject(WK)
+                releaseObject(xls)
+            End If
+            msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 
     End Sub
