@@ -499,6 +499,9 @@ Public Class frm_Cut_Stock_List
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             With DataGridView1
                 SaveFileDialog1.Title = "Save Excel File"
@@ -507,14 +510,14 @@ Public Class frm_Cut_Stock_List
                 If SaveFileDialog1.FileName = "" Then Exit Sub
                 System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                 'Creating new excel Instance  
-                Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
+                xlApp = New Microsoft.Office.Interop.Excel.Application()
 
                 'Adding New Workbook  
                 xlApp.Workbooks.Add()
-                Dim workbook = xlApp.ActiveWorkbook
+                workbook = xlApp.ActiveWorkbook
 
                 'Accessing the active worksheet in workbook  
-                Dim worksheet = CType(workbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
+                worksheet = CType(workbook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
 
                 'Setting Header Names  
                 Dim k As Integer = 1
@@ -550,7 +553,18 @@ Public Class frm_Cut_Stock_List
                 M_Cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & Chr(13) & Chr(10) & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End With
         Catch ex As Exception
-
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If workbook IsNot Nothing Then workbook.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+                If worksheet IsNot Nothing Then releaseObject(worksheet)
+                If workbook IsNot Nothing Then releaseObject(workbook)
+                releaseObject(xlApp)
+            End If
+            M_Cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
