@@ -142,6 +142,9 @@ Public Class frm_Dealer
 
     Private Sub btn_Exprot_Excel_Click(sender As Object, e As EventArgs) Handles btn_Exprot_Excel.Click
         PlaySoundEffect_Click()
+        Dim oExcel As Excel.Application = Nothing
+        Dim oBook As Excel.Workbook = Nothing
+        Dim oSheet As Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xls)|*.xls|Excel Files (*.xlsx)|*.xlsx"
@@ -150,10 +153,6 @@ Public Class frm_Dealer
             If SaveFileDialog1.FileName = "" Then Exit Sub
 
             Cursor.Current = Cursors.WaitCursor
-
-            Dim oExcel As Excel.Application
-            Dim oBook As Excel.Workbook
-            Dim oSheet As Excel.Worksheet
 
             oExcel = New Excel.Application
             oExcel.Workbooks.Add()
@@ -202,7 +201,18 @@ Public Class frm_Dealer
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
 
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            If oExcel IsNot Nothing Then
+                Try
+                    If oBook IsNot Nothing Then oBook.Close(False)
+                    oExcel.Quit()
+                Catch
+                End Try
+                If oSheet IsNot Nothing Then releaseObject(oSheet)
+                If oBook IsNot Nothing Then releaseObject(oBook)
+                releaseObject(oExcel)
+            End If
+            msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 
     End Sub
