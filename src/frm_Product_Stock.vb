@@ -256,6 +256,9 @@ Public Class frm_Product_Stock
 
     Private Sub Export_Excell()
         Call PlaySoundEffect_Click()
+        Dim excel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xls)|*.xls|Excel Files (*.xlsx)|*.xlsx"
@@ -268,10 +271,10 @@ Public Class frm_Product_Stock
                 Exit Sub
             End If
             Cursor.Current = Cursors.WaitCursor
-            Dim excel As New Microsoft.Office.Interop.Excel.Application()
+            excel = New Microsoft.Office.Interop.Excel.Application()
             excel.Workbooks.Add()
-            Dim workbook As Microsoft.Office.Interop.Excel.Workbook = excel.ActiveWorkbook
-            Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = workbook.ActiveSheet
+            workbook = excel.ActiveWorkbook
+            worksheet = workbook.ActiveSheet
             Dim row As Integer = 1
             Dim column As Integer = 1
             For j As Integer = 0 To ListView1.Columns.Count - 1
@@ -322,7 +325,18 @@ Public Class frm_Product_Stock
             Cursor.Current = Cursors.Default
             Call msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            If excel IsNot Nothing Then
+                Try
+                    If workbook IsNot Nothing Then workbook.Close(False)
+                    excel.Quit()
+                Catch
+                End Try
+                If worksheet IsNot Nothing Then releaseObject(worksheet)
+                If workbook IsNot Nothing Then releaseObject(workbook)
+                releaseObject(excel)
+            End If
+            Call msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
