@@ -471,6 +471,9 @@ Public Class frm_Product_Stock_Qty
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim excelApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             Using saveDialog As New SaveFileDialog()
                 saveDialog.Title = "Save Excel File"
@@ -493,9 +496,9 @@ Public Class frm_Product_Stock_Qty
 
                 Cursor.Current = Cursors.WaitCursor
 
-                Dim excelApp As New Microsoft.Office.Interop.Excel.Application()
-                Dim workbook As Microsoft.Office.Interop.Excel.Workbook = excelApp.Workbooks.Add()
-                Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = workbook.ActiveSheet
+                excelApp = New Microsoft.Office.Interop.Excel.Application()
+                workbook = excelApp.Workbooks.Add()
+                worksheet = workbook.ActiveSheet
                 worksheet.Name = "ExportedData"
 
                 ' ใส่ header
@@ -530,6 +533,17 @@ Public Class frm_Product_Stock_Qty
                 MessageBox.Show("Export to Excel สำเร็จ!" & vbCrLf & "( " & filePath & " )", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Using
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If excelApp IsNot Nothing Then
+                Try
+                    If workbook IsNot Nothing Then workbook.Close(False)
+                    excelApp.Quit()
+                Catch
+                End Try
+                If worksheet IsNot Nothing Then releaseObject(worksheet)
+                If workbook IsNot Nothing Then releaseObject(workbook)
+                releaseObject(excelApp)
+            End If
             MessageBox.Show("เกิดข้อผิดพลาด: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
