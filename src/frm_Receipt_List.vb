@@ -564,6 +564,9 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim ExcelAPP As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim objWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim objWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             With DataGridView1
                 SaveFileDialog1.Title = "Save Excel File"
@@ -572,10 +575,10 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
 
                 Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-                Dim ExcelAPP As New Microsoft.Office.Interop.Excel.Application
+                ExcelAPP = New Microsoft.Office.Interop.Excel.Application
                 ExcelAPP.Workbooks.Add()
-                Dim objWorkBook As Microsoft.Office.Interop.Excel.Workbook = ExcelAPP.ActiveWorkbook
-                Dim objWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = objWorkBook.ActiveSheet
+                objWorkBook = ExcelAPP.ActiveWorkbook
+                objWorkSheet = objWorkBook.ActiveSheet
 
                 Dim iRows As Integer = 1
                 Dim iCol As Integer = 1
@@ -619,6 +622,18 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
             End With
 
         Catch ex As Exception
+            Cursor.Current = System.Windows.Forms.Cursors.Default
+            If ExcelAPP IsNot Nothing Then
+                Try
+                    If objWorkBook IsNot Nothing Then objWorkBook.Close(False)
+                    ExcelAPP.Quit()
+                Catch
+                End Try
+                If objWorkSheet IsNot Nothing Then releaseObject(objWorkSheet)
+                If objWorkBook IsNot Nothing Then releaseObject(objWorkBook)
+                releaseObject(ExcelAPP)
+            End If
+            msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
