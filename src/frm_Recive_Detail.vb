@@ -208,6 +208,9 @@ Public Class frm_Recive_Detail
         End If
     End Sub
     Private Sub Export_To_Excel()
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim xlSheet1 As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
@@ -217,11 +220,11 @@ Public Class frm_Recive_Detail
             End If
             Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
-            Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+            xlApp = New Microsoft.Office.Interop.Excel.Application
             xlApp.Workbooks.Add()
 
-            Dim xlBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.ActiveWorkbook
-            Dim xlSheet1 As Microsoft.Office.Interop.Excel.Worksheet = xlBook.ActiveSheet
+            xlBook = xlApp.ActiveWorkbook
+            xlSheet1 = xlBook.ActiveSheet
 
             Dim a As Integer = 1
             Dim b As Integer = 1
@@ -258,6 +261,18 @@ Public Class frm_Recive_Detail
             Windows.Forms.Cursor.Current = Cursors.Default
             msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbNewLine & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
+            Windows.Forms.Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If xlBook IsNot Nothing Then xlBook.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+                If xlSheet1 IsNot Nothing Then releaseObject(xlSheet1)
+                If xlBook IsNot Nothing Then releaseObject(xlBook)
+                releaseObject(xlApp)
+            End If
+            msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
