@@ -598,6 +598,9 @@ Public Class frm_Recive_List
     End Sub
 
     Private Sub Export_To_Excel()
+        Dim app As Excel.Application = Nothing
+        Dim wb As Excel.Workbook = Nothing
+        Dim ws As Excel.Worksheet = Nothing
         Try
             With DataGridView1
 
@@ -611,11 +614,9 @@ Public Class frm_Recive_List
                 Cursor.Current = Cursors.WaitCursor
 
                 ' Initialize Excel application
-                Dim app As New Excel.Application()
+                app = New Excel.Application()
                 app.Workbooks.Add()
 
-                Dim wb As Excel.Workbook
-                Dim ws As Excel.Worksheet
                 wb = app.ActiveWorkbook
                 ws = wb.ActiveSheet
 
@@ -659,6 +660,18 @@ Public Class frm_Recive_List
                 M_cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End With
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If app IsNot Nothing Then
+                Try
+                    If wb IsNot Nothing Then wb.Close(False)
+                    app.Quit()
+                Catch
+                End Try
+                If ws IsNot Nothing Then releaseObject(ws)
+                If wb IsNot Nothing Then releaseObject(wb)
+                releaseObject(app)
+            End If
+            M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
