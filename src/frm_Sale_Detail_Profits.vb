@@ -231,6 +231,9 @@ Public Class frm_Sale_Detail_Profits
         End If
     End Sub
     Private Sub Export_To_Excel()
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim oBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
@@ -239,11 +242,9 @@ Public Class frm_Sale_Detail_Profits
             End If
             Cursor.Current = Cursors.WaitCursor
 
-            Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+            oExcel = New Microsoft.Office.Interop.Excel.Application
             oExcel.Workbooks.Add()
-            Dim oBook As Microsoft.Office.Interop.Excel.Workbook
             oBook = oExcel.ActiveWorkbook
-            Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
             oSheet = oBook.ActiveSheet()
 
             Dim row As Integer = 1
@@ -288,6 +289,17 @@ Public Class frm_Sale_Detail_Profits
 
             M_cd.msg_ok("ระบบได้ Export to Excel " & " ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If oExcel IsNot Nothing Then
+                Try
+                    If oBook IsNot Nothing Then oBook.Close(False)
+                    oExcel.Quit()
+                Catch
+                End Try
+                If oSheet IsNot Nothing Then releaseObject(oSheet)
+                If oBook IsNot Nothing Then releaseObject(oBook)
+                releaseObject(oExcel)
+            End If
             M_cd.msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
         End Try
 
