@@ -142,6 +142,9 @@ Public Class frm_Sale_Prd_Hits
 
     Private Sub btn_Exprot_Excel_Click(sender As Object, e As EventArgs) Handles btn_Exprot_Excel.Click
         Call PlaySoundEffect_Click()
+        Dim xApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim xSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xls)|*.xls|Excel Files (*.xlsx)|*.xlsx"
@@ -152,10 +155,10 @@ Public Class frm_Sale_Prd_Hits
             If SaveFileDialog1.FileName = "" Then Exit Sub
             Cursor.Current = Cursors.WaitCursor
 
-            Dim xApp As New Microsoft.Office.Interop.Excel.Application
+            xApp = New Microsoft.Office.Interop.Excel.Application
             xApp.Workbooks.Add()
-            Dim xBook As Microsoft.Office.Interop.Excel.Workbook = xApp.ActiveWorkbook
-            Dim xSheet As Microsoft.Office.Interop.Excel.Worksheet = xBook.ActiveSheet
+            xBook = xApp.ActiveWorkbook
+            xSheet = xBook.ActiveSheet
             Dim rowInsert As Integer = 1
             Dim x As Integer = 1
 
@@ -196,7 +199,18 @@ Public Class frm_Sale_Prd_Hits
             Cursor.Current = Cursors.Default
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            If xApp IsNot Nothing Then
+                Try
+                    If xBook IsNot Nothing Then xBook.Close(False)
+                    xApp.Quit()
+                Catch
+                End Try
+                If xSheet IsNot Nothing Then releaseObject(xSheet)
+                If xBook IsNot Nothing Then releaseObject(xBook)
+                releaseObject(xApp)
+            End If
+            msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
 
     End Sub
