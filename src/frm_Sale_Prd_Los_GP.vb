@@ -135,6 +135,9 @@ Public Class frm_Sale_Prd_Los_GP
 
     Private Sub btn_Exprot_Excel_Click(sender As Object, e As EventArgs) Handles btn_Exprot_Excel.Click
         PlaySoundEffect_Click()
+        Dim oXL As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim oWB As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             With SaveFileDialog1
                 .Title = "Save Excel File"
@@ -148,9 +151,6 @@ Public Class frm_Sale_Prd_Los_GP
                 Return
             End If
             Cursor.Current = Cursors.WaitCursor
-            Dim oXL As Microsoft.Office.Interop.Excel.Application
-            Dim oWB As Microsoft.Office.Interop.Excel.Workbook
-            Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
 
             oXL = New Microsoft.Office.Interop.Excel.Application
             oXL.Workbooks.Add()
@@ -195,6 +195,18 @@ Public Class frm_Sale_Prd_Los_GP
             Cursor.Current = Cursors.Default
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If oXL IsNot Nothing Then
+                Try
+                    If oWB IsNot Nothing Then oWB.Close(False)
+                    oXL.Quit()
+                Catch
+                End Try
+                If oSheet IsNot Nothing Then releaseObject(oSheet)
+                If oWB IsNot Nothing Then releaseObject(oWB)
+                releaseObject(oXL)
+            End If
+            msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
