@@ -333,6 +333,9 @@ Public Class frm_Sale_bill_hist
     End Sub
 
     Private Sub Export_To_Excel(filePath As String, filterIndex As Integer)
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
             Dim dgv As DataGridView = DataGridView1
 
@@ -351,9 +354,9 @@ Public Class frm_Sale_bill_hist
             ' เปลี่ยน cursor เป็นนาฬิกาทราย
             Cursor.Current = Cursors.WaitCursor
 
-            Dim xlApp As New Microsoft.Office.Interop.Excel.Application
-            Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Add()
-            Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkBook.ActiveSheet
+            xlApp = New Microsoft.Office.Interop.Excel.Application
+            xlWorkBook = xlApp.Workbooks.Add()
+            xlWorkSheet = xlWorkBook.ActiveSheet
 
             ' ส่ง Header
             For col As Integer = 0 To dgv.Columns.Count - 1
@@ -387,6 +390,17 @@ Public Class frm_Sale_bill_hist
 
             M_cn.msg_ok("ส่งออกไฟล์สำเร็จ: " & vbCrLf & filePath, "สำเร็จ")
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+                If xlWorkSheet IsNot Nothing Then releaseObject(xlWorkSheet)
+                If xlWorkBook IsNot Nothing Then releaseObject(xlWorkBook)
+                releaseObject(xlApp)
+            End If
             MsgBox("เกิดข้อผิดพลาด: " & ex.Message)
         End Try
     End Sub
