@@ -142,17 +142,20 @@ Partial Public Class frm_insert_Mouney
     End Sub
 
     Private Sub Export_To_Excell()
+        Dim xls As Excel.Application = Nothing
+        Dim w_Book As Excel.Workbook = Nothing
+        Dim w_sheet As Excel.Worksheet = Nothing
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xls)|*.xls|Excel Files (*.xlsx)|*.xlsx"
             SaveFileDialog1.ShowDialog()
             If SaveFileDialog1.FileName = "" Then Exit Sub
             Cursor.Current = Cursors.WaitCursor
-            Dim xls As New Excel.Application
+            xls = New Excel.Application
             xls.Workbooks.Add()
 
-            Dim w_Book As Excel.Workbook = xls.ActiveWorkbook
-            Dim w_sheet As Excel.Worksheet = w_Book.ActiveSheet
+            w_Book = xls.ActiveWorkbook
+            w_sheet = w_Book.ActiveSheet
             Dim Row As Integer = 1
             Dim Col As Integer = 1
             For col_H = 0 To ListView1.Columns.Count - 1 Step 1
@@ -188,6 +191,17 @@ Partial Public Class frm_insert_Mouney
             Cursor.Current = Cursors.Default
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If xls IsNot Nothing Then
+                Try
+                    If w_Book IsNot Nothing Then w_Book.Close(False)
+                    xls.Quit()
+                Catch
+                End Try
+                If w_sheet IsNot Nothing Then releaseObject(w_sheet)
+                If w_Book IsNot Nothing Then releaseObject(w_Book)
+                releaseObject(xls)
+            End If
             msg_error("เกิดความผิดพลาด ในขั้นตอน !  " & ex.Message, "ผิดพลาด")
         End Try
     End Sub
