@@ -278,6 +278,13 @@ Public Class frm_material_raw_stock_balance_by_date
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
+            If xlApp IsNot Nothing Then
+                Try
+                    If xlWorkbook IsNot Nothing Then xlWorkbook.Close(False)
+                    xlApp.Quit()
+                Catch
+                End Try
+            End If
             MsgBox("เกิดข้อผิดพลาด: " & ex.Message)
         Finally
             If xlWorksheet IsNot Nothing Then releaseObject(xlWorksheet)
