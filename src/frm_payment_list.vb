@@ -478,6 +478,9 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
     End Sub
 
     Private Sub Export_To_Excel(filePath As String, filterIndex As Integer)
+        Dim excelApp As Excel.Application = Nothing
+        Dim newWorkbook As Excel.Workbook = Nothing
+        Dim newWorksheet As Excel.Worksheet = Nothing
 
         Try
             Dim Dtg = DataGridView1
@@ -496,9 +499,9 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
             Cursor.Current = Cursors.WaitCursor
 
             'สร้างแอปพลิเคชั่น Excel
-            Dim excelApp As New Excel.Application()
-            Dim newWorkbook As Excel.Workbook = excelApp.Workbooks.Add()
-            Dim newWorksheet As Excel.Worksheet = newWorkbook.ActiveSheet
+            excelApp = New Excel.Application()
+            newWorkbook = excelApp.Workbooks.Add()
+            newWorksheet = newWorkbook.ActiveSheet
 
             ' เขียน Headers
             With Dtg
@@ -531,6 +534,17 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
             msg_ok("ส่งออกไฟล์สำเร็จ: " & vbCrLf & filePath, "สำเร็จ")
 
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            If excelApp IsNot Nothing Then
+                Try
+                    If newWorkbook IsNot Nothing Then newWorkbook.Close(False)
+                    excelApp.Quit()
+                Catch
+                End Try
+                If newWorksheet IsNot Nothing Then releaseObject(newWorksheet)
+                If newWorkbook IsNot Nothing Then releaseObject(newWorkbook)
+                releaseObject(excelApp)
+            End If
             MsgBox("เกิดข้อผิดพลาด: " & ex.Message)
         End Try
     End Sub
