@@ -389,6 +389,8 @@ Public Class Frm_Sale_List
         End If
     End Sub
     Private Sub Btn_Export_Excel_Click(sender As Object, e As EventArgs) Handles Btn_Export_Excel.Click
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             Export_To_Excel()
         End If

@@ -1176,6 +1176,8 @@ SELECT
 
 
     Private Sub Btn_Export_Excel_Click(sender As Object, e As EventArgs) Handles Btn_Export_Excel.Click
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then ' เปิดหน้าต่างเพื่อเลือกที่จัดเก็บ
             Export_To_Excel()
         End If

@@ -406,6 +406,8 @@ Public Class frm_Bil_Sale_List_Profits
     Private Sub Btn_Export_Excel_Click(sender As Object, e As EventArgs) Handles Btn_Export_Excel.Click
         ' Export_To_Excel sets Title and Filter after this dialog has closed, so they only take
         ' effect from the next showing.
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Call Export_To_Excel()
         End If

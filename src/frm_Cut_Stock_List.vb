@@ -493,6 +493,8 @@ Public Class frm_Cut_Stock_List
     End Sub
 
     Private Sub btn_Export_Excel_Click(sender As Object, e As EventArgs) Handles btn_Export_Excel.Click
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Export_To_Excel()
         End If

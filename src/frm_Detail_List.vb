@@ -627,6 +627,7 @@ Public Class frm_Detail_List
             msg_confirm("ยังไม่พบรายการ !", "แจ้งเตือน")
             Exit Sub
         End If
+        SaveFileDialog1.Filter = "Excel Documents|*.xlsx"
         If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If

@@ -558,6 +558,8 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
 
 
     Private Sub Btn_ExportExcel_Click(sender As Object, e As EventArgs) Handles Btn_ExportExcel.Click
+        SaveFileDialog1.Title = "Save Excel File"
+        SaveFileDialog1.Filter = "Excel files (*.xlsx)|*.xlsx|Excel Files (*.xls)|*.xls"
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Export_To_Excel()
         End If
