@@ -34,8 +34,7 @@ Partial Public Class frmPipeSale
         command.Parameters.AddWithValue("@vat_amount", ToDecimal(txt_vatAmount.Text))
         command.Parameters.AddWithValue("@net_total", ToDecimal(txt_total_price_Grand.Text))
         command.Parameters.AddWithValue("@sale_remark", txt_sale_remark.Text.Trim())
-        ' On update created_by is also overwritten with the current account, while created_at is
-        ' left as it was.
+        ' On update created_by and created_at are left as they were.
         command.Parameters.AddWithValue("@created_by", M_pipe_production_process.GetPipeCurrentAccountFullName())
 
         If isUpdate Then
@@ -65,7 +64,6 @@ Partial Public Class frmPipeSale
                     vat_amount = @vat_amount,
                     net_total = @net_total,
                     sale_remark = @sale_remark,
-                    created_by = @created_by,
                     updated_at = GETDATE()
                 WHERE sale_id = @sale_id
             "
