@@ -216,11 +216,15 @@ Partial Public Class frmPipeCut
         txt_customer_order_number.Enabled = True
 
         ' After this call, CustomerOrderID is 0 in stock mode and StockCustomerID is 0 in order
-        ' mode; the text boxes are cleared only when clearRows is True.
+        ' mode; the text boxes are cleared when clearRows is True or a stock customer is dropped.
         If Not useCustomerOrder Then
             CustomerOrderID = 0
             CustomerRequiredDate = DBNull.Value
         Else
+            If StockCustomerID > 0 Then
+                txt_customer_order_number.Text = ""
+                txt_customer_name.Text = ""
+            End If
             StockCustomerID = 0
         End If
 
