@@ -197,7 +197,7 @@ Partial Public Class frmPipeCut
             .Tag = New OutputRowInfo With {
                 .SourceInputRowNo = sourceRowNo,
                 .AllowAutoSourceInput = False,
-                .PipeID = CInt(orderRow("pipe_id")),
+                .PipeID = If(IsDBNull(orderRow("pipe_id")), 0, CInt(orderRow("pipe_id"))),
                 .SourceDocumentID = If(IsDBNull(orderRow("customer_order_id")), CustomerOrderID, CInt(orderRow("customer_order_id"))),
                 .SourceItemID = If(IsDBNull(orderRow("customer_order_item_id")), DBNull.Value, orderRow("customer_order_item_id")),
                 .WarehouseID = If(IsDBNull(orderRow("warehouse_id")), DBNull.Value, orderRow("warehouse_id")),
