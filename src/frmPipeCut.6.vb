@@ -44,6 +44,7 @@ Partial Public Class frmPipeCut
 
         If data.Rows.Count = 0 Then
             msg_confirm("ไม่พบข้อมูลท่อเหล็กปลายทางที่เลือก !", "แจ้งเตือน")
+            If CountOutputRows() = 0 Then AddOutputPickerRow()
             Exit Sub
         End If
 
