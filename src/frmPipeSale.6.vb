@@ -116,13 +116,29 @@ Partial Public Class frmPipeSale
     Private Sub Combo_payment_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_payment_type.SelectedIndexChanged
         If Combo_payment_type.Text = PaymentTypeCredit Then
             ' 3.1 เลือก ”เครดิต” ระบบดึงเครดิตลูกค้าเก่ามาแสดงอัตโนมัติ
-            get_data_customer(CStr(CustomerID))
+            If GetCreditDays() = 0 Then LoadCustomerCreditDays()
             CalculateAndSetDueDate()
         Else
             ' 3.2 เลือก ”เงินสด” ระบบล้าง 0
             txt_credit_days.Text = "0"
             DateTime_due_date.Value = DateTime_sale_date.Value
         End If
+    End Sub
+
+    Private Sub LoadCustomerCreditDays()
+        Dim creditDay As Object = Nothing
+        Try
+            M_cd.connect()
+            Using cmd As New SqlClient.SqlCommand("SELECT credit_day FROM tbl_pipe_customer WHERE customer_id = @customer_id", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                cmd.Parameters.AddWithValue("@customer_id", CustomerID)
+                creditDay = cmd.ExecuteScalar()
+            End Using
+        Finally
+            M_cd.CloseConnect()
+        End Try
+        If creditDay Is Nothing Then Return
+        txt_credit_days.Text = If(IsDBNull(creditDay), "0", creditDay.ToString())
+        ApplyPaymentTypeDefaultFromCreditDays()
     End Sub
 
     Private Sub ApplyPaymentTypeDefaultFromCreditDays()
