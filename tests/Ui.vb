@@ -167,18 +167,21 @@ Public Module Ui
     ''' <summary>Answers an open file dialog with the file, as a user types its name and clicks Open.</summary>
     Public Sub PickFile(file As String)
         Dim dlg = WaitFor(Function(x) x.GetType().Name = "DialogForm", "file dialog")
-        ' Mono's file view makes picture thumbnails on a thread that calls the UI thread under a lock
-        ' that closing the dialog waits for: stop it and let a call under way end first.
-        Run(Sub()
-                Dim view = AllControls(dlg).First(Function(c) c.GetType().Name = "MWFFileView")
-                Dim creator = view.GetType().GetField("thumbCreator", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view)
-                If creator IsNot Nothing Then creator.GetType().GetField("stopped", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(creator, True)
-            End Sub)
-        Threading.Thread.Sleep(300)
-        Run(Sub()
-                AllControls(dlg).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-            End Sub)
+        ' The file's folder is opened first, as Mono refuses a pick while the dialog shows a folder that is gone (a stale last folder).
+        For Each typed In {IO.Path.GetDirectoryName(file), file}
+            ' Mono's file view makes picture thumbnails on a thread that calls the UI thread under a lock
+            ' that changing the folder or closing the dialog waits for: stop it and let a call under way end first.
+            Run(Sub()
+                    Dim view = AllControls(dlg).First(Function(c) c.GetType().Name = "MWFFileView")
+                    Dim creator = view.GetType().GetField("thumbCreator", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view)
+                    If creator IsNot Nothing Then creator.GetType().GetField("stopped", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(creator, True)
+                End Sub)
+            Threading.Thread.Sleep(300)
+            Run(Sub()
+                    AllControls(dlg).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed
+                    AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                End Sub)
+        Next
         Do While Run(Function() dlg.Visible)
             Threading.Thread.Sleep(50)
         Loop
