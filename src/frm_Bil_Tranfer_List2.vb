@@ -212,6 +212,7 @@ Public Class frm_Bil_Tranfer_List2
             ' selected.
             Dim Fc As Integer = ListView1.FocusedItem.Index
             Dim Bil_ID As String = ListView1.Items(Fc).SubItems(2).Text
+            If Bil_ID.Trim = "" Then Exit Sub
             With frm_Bil_Tranfer_Ad
                 Sql = "SELECT TTF.Bil_Date, TTF.Bil_ID, TTF.Bil_T_Qty, TTF.Bil_Remark,TTF.Bil_EM1,TTF.Bil_EM2, TSH.Shop_Name AS Shop_Name1, TSH2.Shop_Name AS Shop_Name2, TTF.Bil_Shop_ID1, TTF.Bil_Shop_ID2,TTF.Bil_Status FROM dbo.TB_Bil_Tranfer AS TTF INNER JOIN dbo.tb_Shop AS TSH ON TTF.Bil_Shop_ID1 = TSH.Shop_ID INNER JOIN dbo.tb_Shop AS TSH2 ON TTF.Bil_Shop_ID2 = TSH2.Shop_ID Where TTF.Bil_ID=@Bil_ID"
                 Dim dt As DataTable = QueryTable(Sql, "@Bil_ID", Bil_ID)
