@@ -8,6 +8,7 @@ Public Class frm_Bil_Transfer_ad
     Dim saving As Boolean
     Private loadedRows As DataTable
     Private editing As Boolean
+    Private openFailed As Boolean
 
     Private Sub MoneySendLoaded(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -50,6 +51,7 @@ Public Class frm_Bil_Transfer_ad
         Catch ex As Exception
             ' Any failure while opening leaves the proceed button disabled, so nothing can be
             ' posted from a half-loaded form.
+            openFailed = True
             Btn_2.Enabled = False
             M_cd.msg_error("เปิดหน้าส่งยอดไม่สำเร็จ: " & ex.Message, "ผิดพลาด")
         Finally
@@ -147,7 +149,7 @@ Public Class frm_Bil_Transfer_ad
         NavigationFrame1.SelectedPage = NavigationPage1
         Btn_1.Text = "ยกเลิก"
         Btn_2.Text = If(editing, "ยกเลิกส่งยอดที่เลือก", "ดำเนินการต่อไป >")
-        Btn_2.Enabled = True
+        Btn_2.Enabled = Not openFailed
         Calcula()
     End Sub
 
