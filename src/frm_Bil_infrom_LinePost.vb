@@ -67,7 +67,7 @@ Public Class frm_Bil_infrom_LinePost
                 Dim conditionString As String = String.Join(" AND ", conditions)
 
                 ' The inner join on Details_CTE drops requests that have no TB_infrom_detail rows.
-                ' The LEFT JOIN to TB_Claim gives one grid row per matching claim.
+                ' The LEFT JOIN to TB_Claim adds at most one claim per request.
                 Sql = "
                     WITH Details_CTE AS (
                         SELECT 
@@ -104,7 +104,7 @@ Public Class frm_Bil_infrom_LinePost
                     INNER JOIN 
                         tb_User_Project T7 ON T1.PJ_ID = T7.PJ_ID
                     LEFT JOIN 
-                        TB_Claim T8 ON T1.IF_ID = T8.IF_ID
+                        (SELECT IF_ID, MIN(CL_ID) AS CL_ID FROM TB_Claim GROUP BY IF_ID) T8 ON T1.IF_ID = T8.IF_ID
                     INNER JOIN 
                         Details_CTE ON T1.IF_ID = Details_CTE.IF_ID
                     WHERE 
@@ -116,6 +116,7 @@ Public Class frm_Bil_infrom_LinePost
 
                 ' รีเซ็ต DataGridView
                 .Rows.Clear()
+                CheckBox_all = 0
 
                 For i As Integer = 0 To DtAll.Rows.Count - 1
                     .Rows.Add()
