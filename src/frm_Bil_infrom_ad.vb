@@ -127,7 +127,7 @@ Public Class frm_Bil_infrom_ad
 
     End Sub
     Private Sub Combo_EM_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_EM_Name.SelectedIndexChanged
-        If Combo_EM_Name.Focus = True Then
+        If Combo_EM_Name.Focused = True Then
             ' The combo shows a full name, but the stored User_EM is the matching Username.
             ' CONCAT_WS joins first and last name with one space and skips NULL parts.
             Dim cmd_User As SqlClient.SqlCommand = New_Command("select Username from tb_User_Account where CONCAT_WS(' ', FirstName, LastName)=@FullName")
@@ -232,7 +232,8 @@ Public Class frm_Bil_infrom_ad
             ' A count above zero requires at least one stored detail row for this number. A header
             ' with no detail lines is reported as a failure even though the header row was
             ' written.
-            Dim cmd_Count As SqlClient.SqlCommand = New_Command("select count (*) from TB_infrom T1 inner join TB_infrom_Detail T2 ON T1.IF_ID=T2.IF_ID where T1.IF_ID=@IF_ID")
+            Dim cmd_Count As SqlClient.SqlCommand = New_Command("select count (*) from TB_infrom T1 inner join TB_infrom_Detail T2 ON T1.IF_ID=T2.IF_ID AND T1.Shop_ID=T2.Shop_ID where T1.Shop_ID=@Shop_ID AND T1.IF_ID=@IF_ID")
+            cmd_Count.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd_Count.Parameters.AddWithValue("IF_ID", Txt_Bil_IF_ID.Text)
             If CInt(cmd_Count.ExecuteScalar) > 0 Then
 
@@ -301,7 +302,8 @@ Public Class frm_Bil_infrom_ad
             ' On edit, existing detail rows are deleted and reinserted from the grid, so the grid
             ' is the full replacement list.
             Call Insert_TB_infrom_Detail()
-            Dim cmd_Count As SqlClient.SqlCommand = New_Command("select count (*) from TB_infrom T1 inner join TB_infrom_Detail T2 ON T1.IF_ID=T2.IF_ID where T1.IF_ID=@IF_ID")
+            Dim cmd_Count As SqlClient.SqlCommand = New_Command("select count (*) from TB_infrom T1 inner join TB_infrom_Detail T2 ON T1.IF_ID=T2.IF_ID AND T1.Shop_ID=T2.Shop_ID where T1.Shop_ID=@Shop_ID AND T1.IF_ID=@IF_ID")
+            cmd_Count.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
             cmd_Count.Parameters.AddWithValue("IF_ID", Txt_Bil_IF_ID.Text)
             If CInt(cmd_Count.ExecuteScalar) > 0 Then
 
@@ -421,7 +423,8 @@ Public Class frm_Bil_infrom_ad
                         ' The inner join on tb_User_Project returns rows only when the logged-in
                         ' user is linked to the request's project. With no rows, the Rows(0) reads
                         ' below throw into the catch and nothing is sent.
-                        Dim cmd_Detail As SqlClient.SqlCommand = New_Command("SELECT T1.* , T2.CS_Name, T2.CS_Phone , (T3.FirstName+' '+T3.LastName)as EM_NameLast, (T4.FirstName+' '+T4.LastName)as EM_NameLast_SV, T5.PJ_Name, T6.H_Name, T8.IF_Detail FROM TB_infrom T1 Left join TB_Customer T2 ON T1.Cus_ID=T2.CS_ID  Left join tb_User_Account T3 ON T1.User_EM=T3.Username Left join tb_User_Account T4 ON T1.User_SV=T4.Username Left join TB_Project T5 ON T1.PJ_ID=T5.PJ_ID Left join TB_Home T6 ON T1.Home_ID=T6.H_ID inner join tb_User_Project T7 ON T1.PJ_ID=T7.PJ_ID Left join TB_infrom_detail T8 ON T1.IF_ID=T8.IF_ID Where T1.IF_ID=@IF_ID AND T7.Username=@Username ORDER BY T1.IF_Date, T1.IF_ID, T8.IF_Detail ASC")
+                        Dim cmd_Detail As SqlClient.SqlCommand = New_Command("SELECT T1.* , T2.CS_Name, T2.CS_Phone , (T3.FirstName+' '+T3.LastName)as EM_NameLast, (T4.FirstName+' '+T4.LastName)as EM_NameLast_SV, T5.PJ_Name, T6.H_Name, T8.IF_Detail FROM TB_infrom T1 Left join TB_Customer T2 ON T1.Cus_ID=T2.CS_ID  Left join tb_User_Account T3 ON T1.User_EM=T3.Username Left join tb_User_Account T4 ON T1.User_SV=T4.Username Left join TB_Project T5 ON T1.PJ_ID=T5.PJ_ID Left join TB_Home T6 ON T1.Home_ID=T6.H_ID inner join tb_User_Project T7 ON T1.PJ_ID=T7.PJ_ID Left join TB_infrom_detail T8 ON T1.IF_ID=T8.IF_ID AND T1.Shop_ID=T8.Shop_ID Where T1.Shop_ID=@Shop_ID AND T1.IF_ID=@IF_ID AND T7.Username=@Username ORDER BY T1.IF_Date, T1.IF_ID, T8.IF_Detail ASC")
+                        cmd_Detail.Parameters.AddWithValue("Shop_ID", Frm_main.Lbl_ShopID.Text)
                         cmd_Detail.Parameters.AddWithValue("IF_ID", Txt_Bil_IF_ID.Text)
                         cmd_Detail.Parameters.AddWithValue("Username", Frm_main.Lbl_Username.Text)
                         Dim dts As DataTable = Fill_Table(cmd_Detail)
@@ -443,7 +446,7 @@ Public Class frm_Bil_infrom_ad
                         End If
 
                         Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(My.Settings.Line_Notify_Url)
-                        Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes("message=" & Message)
+                        Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes("message=" & System.Net.WebUtility.UrlEncode(Message))
                         request.Method = "POST"
                         request.ContentType = "application/x-www-form-urlencoded"
                         request.ContentLength = postData.Length
@@ -454,8 +457,11 @@ Public Class frm_Bil_infrom_ad
                         Using stream As System.IO.Stream = request.GetRequestStream()
                             stream.Write(postData, 0, postData.Length)
                         End Using
-                        Dim responseObj As System.Net.HttpWebResponse = request.GetResponse()
-                        Dim responseContent As String = New System.IO.StreamReader(responseObj.GetResponseStream()).ReadToEnd()
+                        Using responseObj As System.Net.HttpWebResponse = request.GetResponse()
+                            Using reader As New System.IO.StreamReader(responseObj.GetResponseStream())
+                                Dim responseContent As String = reader.ReadToEnd()
+                            End Using
+                        End Using
                     Catch ex As Exception
 
                         ' The wait cursor is reset only on this error path.
