@@ -24,6 +24,7 @@ Public Class frm_Book_Bank_Lis
         'ComboBox ประเภท
         Sql = "SELECT Distinct Book_Type from TB_Book_Bank Tb
                 INNER JOIN TB_Book_Bank_Permiss Tbp ON Tb.Book_ID=Tbp.Book_ID
+                WHERE Tbp.User_Permiss='" & Replace(Login_username, "'", "''") & "'
                 Order by Book_Type ASC"
         ' Sql is a shared field read by the helper, so it must be set immediately before each
         ' call. The "ทั้งหมด" entry is added after the query results and means no type filter.
@@ -48,7 +49,7 @@ Public Class frm_Book_Bank_Lis
             .Combo_Book_Status.Items.Clear() 'เพื่อล้างข้อมูล
             .Combo_Book_Status.Items.Add("เปิดใช้")
             .Combo_Book_Status.Items.Add("หยุดใช้")
-            .Combo_Book_Status.Text = "ใช้งาน"
+            .Combo_Book_Status.Text = "เปิดใช้"
             .Clear_TextBox() 'ล้างค่า
             .ShowDialog()
         End With
