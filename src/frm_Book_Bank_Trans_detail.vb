@@ -17,12 +17,13 @@ Public Class frm_Book_Bank_Trans_detail
     End Sub
     ''' <summary>
     ''' Each key press restarts a 2000 ms delay keyed by the form name, so the grid reloads once
-    ''' after typing stops. Emptying the box with keys cancels the pending reload.
+    ''' after typing stops. Emptying the box with keys cancels the pending reload and reloads at once.
     ''' </summary>
     Private Sub SearchControl1_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles SearchControl1.KeyUp
         If String.IsNullOrWhiteSpace(SearchControl1.Text) Then
             'หากไม่มีการพิมพ์อะไร หรือล้างข้อความในช่อง
             M_gn.StopTimer(Me.Name)
+            Get_datagridview()
         Else
             'เริ่มต้นการนับเวลาใหม่ทุกครั้งที่มีการพิมพ์
             M_gn.StartDelayedAction(Me.Name, 2000, Sub() Get_datagridview())
@@ -169,11 +170,11 @@ Public Class frm_Book_Bank_Trans_detail
         Btn_Delete.Enabled = False
 
         If M_permiss.HasPermission("chk_64") Then
-            Btn_Edit.Text = "2. แก้ไขข้อมูล"
+            Btn_Edit.Text = "1. แก้ไขข้อมูล"
             Btn_Edit.Enabled = True
         End If
         If M_permiss.HasPermission("chk_65") Then
-            Btn_Delete.Text = "3. ลบข้อมูล"
+            Btn_Delete.Text = "2. ลบข้อมูล"
             Btn_Delete.Enabled = True
         End If
     End Sub
