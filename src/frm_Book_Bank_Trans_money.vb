@@ -63,7 +63,7 @@ Public Class frm_Book_Bank_Trans_money
         ' TransID is "yyMM-NNN". The prefix comes from the server clock in Thai culture, and the
         ' counter is the highest existing suffix plus one, so it does not reset each month. For
         ' example, a MaxID ending "-012" gives the current year-month plus "-013".
-        Sql = "SELECT Max(TransID) AS MaxID, FORMAT(GETDATE(),'yyMM','TH') AS YearMonth FROM TB_Book_Bank_Transaction"
+        Sql = "SELECT (SELECT TOP 1 TransID FROM TB_Book_Bank_Transaction ORDER BY LEN(TransID) DESC, TransID DESC) AS MaxID, FORMAT(GETDATE(),'yyMM','TH') AS YearMonth"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         If dt.Rows.Count > 0 Then
             Dim maxID As String = If(IsDBNull(dt.Rows(0)("MaxID")), "", dt.Rows(0)("MaxID").ToString())
@@ -125,8 +125,8 @@ Public Class frm_Book_Bank_Trans_money
     Private Sub Update_table()
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         connect()
-        ' Each row is matched by TransID plus its own book ID. If a book ID was changed in the
-        ' form, that update matches no row.
+        ' The expense row is matched by TransID plus the source book ID. The income row is matched
+        ' by TransID and the other book ID, and is moved to the chosen destination book.
         Sql = "UPDATE TB_Book_Bank_Transaction SET Trans_Date=@Trans_Date, Memmo=@Memmo, Expense=@Expense WHERE TransID=@TransID AND Trans_book_id=@Trans_book_id"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlClient.SqlCommand(Sql, Cn)
@@ -141,7 +141,7 @@ Public Class frm_Book_Bank_Trans_money
         cmd.Parameters.AddWithValue("Expense", CDbl(Txt_Money_Trans.Text))
         If cmd.ExecuteNonQuery() > 0 Then
             connect()
-            Sql = "UPDATE TB_Book_Bank_Transaction SET Trans_Date=@Trans_Date, Memmo=@Memmo, Income=@Income WHERE TransID=@TransID AND Trans_book_id=@Trans_book_id"
+            Sql = "UPDATE TB_Book_Bank_Transaction SET Trans_Date=@Trans_Date, Memmo=@Memmo, Income=@Income, Trans_book_id=@Trans_book_id WHERE TransID=@TransID AND Trans_book_id<>@Src_book_id"
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlClient.SqlCommand(Sql, Cn)
             Else
@@ -151,6 +151,7 @@ Public Class frm_Book_Bank_Trans_money
             cmd.Parameters.AddWithValue("TransID", Lbl_TransID.Text)
             cmd.Parameters.AddWithValue("Trans_Date", GetdateStart(DateTimePicker1.Value))
             cmd.Parameters.AddWithValue("Trans_book_id", Txt_Book_ID_2.Text)
+            cmd.Parameters.AddWithValue("Src_book_id", Txt_Book_ID_1.Text)
             cmd.Parameters.AddWithValue("Memmo", Txt_Memmo.Text)
             cmd.Parameters.AddWithValue("Income", CDbl(Txt_Money_Trans.Text))
             If cmd.ExecuteNonQuery() > 0 Then
