@@ -53,7 +53,7 @@ Public Class frm_Book_Bank_ad
         Txt_Loca.Text = ""
         Combo_Type_Book.Text = ""
         Combo_Book_Status.Text = "เปิดใช้"
-        Txt_Bank_Name.Text = ""
+        Txt_Remark.Text = ""
         btn_Save.Text = "บันทึกข้อมูล"
         btn_Save.ForeColor = Color.Blue
     End Sub
