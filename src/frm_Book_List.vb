@@ -313,8 +313,8 @@ Public Class frm_Book_List
                     Else
                         Try
                             ' Dependent rows are removed before tb_Book_ACC and tb_Token_Line.
-                            ' Only the row count of the last delete decides the message. Deletes
-                            ' that already ran stay done when it returns 0.
+                            ' The message fails only when both the tb_Book_ACC and tb_Token_Line
+                            ' deletes remove no rows. Deletes that already ran stay done.
                             M_cd.Sql = "delete from Tb_Pic_Book where Book_Number='" & Replace(ID, "'", "''") & "'"
                             If M_cd.cmd_excuteNonquery() = 0 Then
                             End If
@@ -322,17 +322,16 @@ Public Class frm_Book_List
                             If M_cd.cmd_excuteNonquery() = 0 Then
                             End If
                             M_cd.Sql = "delete from tb_Book_ACC where Book_Number='" & Replace(ID, "'", "''") & "'"
-                            If M_cd.cmd_excuteNonquery() = 0 Then
-                            End If
+                            Dim Book_Rows = M_cd.cmd_excuteNonquery()
                             M_cd.Sql = "delete from tb_Token_Line where Book_Number='" & Replace(ID, "'", "''") & "'"
-                            If M_cd.cmd_excuteNonquery() = 0 Then
+                            If M_cd.cmd_excuteNonquery() = 0 AndAlso Book_Rows = 0 Then
                                 M_cd.msg_confirm("ไม่สามารถลบได้ !", "แจ้งเตือน")
                                 Exit Sub
                             Else
                                 M_cd.msg_ok("ลบรายการสำเร็จ", "สำเร็จ")
-                                ' This refreshes only the grid. The chart keeps its old points
-                                ' until the next chart refresh.
+                                ' This refreshes the grid and then the chart.
                                 Search_Data()
+                                Chart1_Shows()
                             End If
                         Catch ex As Exception
                             M_cd.msg_confirm("กระบวนการผิดพลาด !" & ex.Message, "แจ้งเตือน")
