@@ -98,6 +98,14 @@ Public Class frm_Calendar_Follo
     Private Sub AddLabelDayToFlDay(startDayAtFlNumber As Integer, totalDaysInMonth As Integer)
         'reset
         For Each flDay As FlowLayoutPanel In listFlDay
+            For j = flDay.Controls.Count - 1 To 0 Step -1
+                Dim oldCtrl As Control = flDay.Controls(j)
+                Dim oldFont As Font = oldCtrl.Font
+                Dim oldImage As Image = oldCtrl.BackgroundImage
+                oldCtrl.Dispose()
+                oldFont.Dispose()
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+            Next
             flDay.Controls.Clear()
             ' Tag 0 marks a panel outside the shown month, and DayPanel_Clik ignores clicks on it.
             flDay.Tag = 0
@@ -158,6 +166,8 @@ Public Class frm_Calendar_Follo
                 panel.BackgroundImage = New Bitmap(panel.Width, panel.Height)
                 Dim graphic As Drawing.Graphics = Graphics.FromImage(panel.BackgroundImage)
                 graphic.FillRectangle(lb, panel.DisplayRectangle)
+                graphic.Dispose()
+                lb.Dispose()
                 panel.ForeColor = Color.Black
 
                 ' The name holds the follow-up date as text, which Get_date_label turns back into
@@ -179,6 +189,7 @@ Public Class frm_Calendar_Follo
 
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
