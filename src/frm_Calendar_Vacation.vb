@@ -9,6 +9,7 @@ Public Class frm_Calendar_Vacation
     Private lbl1_Date As DateTime
 
     Dim CountDow_CloseContextMenuStrip1 As Integer
+    Private dayToolTip As New ToolTip
 
     Friend Sub DisplayCurrentDate()           'show data on running leave
         lblMonthAndYear.Text = currentDate.ToString("MMMM, yyyy") 'display "month, year"
@@ -156,7 +157,16 @@ Public Class frm_Calendar_Vacation
     Private Sub AddLabelDayToFlDay(ByVal startDayAtFlNumber As Integer, ByVal totalDaysInMonth As Integer)
         ' Every cell is cleared, including those outside the month, so nothing from the previous
         ' month remains.
+        dayToolTip.RemoveAll()
         For Each item In listFlDay
+            For k = item.Controls.Count - 1 To 0 Step -1
+                Dim c As Control = item.Controls(k)
+                Dim f As Font = c.Font
+                Dim img As Image = c.BackgroundImage
+                c.Dispose()
+                If img IsNot Nothing Then img.Dispose()
+                f.Dispose()
+            Next
             item.Controls.Clear()       'clear prvious month data from flday
             ' Tag 0 marks a cell outside the current month. DayPanel_Clik ignores clicks on such
             ' cells.
@@ -168,7 +178,7 @@ Public Class frm_Calendar_Vacation
             For i = 1 To totalDaysInMonth
 
                 Dim txt As New Label
-                Dim t As New ToolTip
+                Dim t As ToolTip = dayToolTip
 
                 txt.AutoSize = False
                 txt.TextAlign = ContentAlignment.MiddleLeft
@@ -265,6 +275,8 @@ Public Class frm_Calendar_Vacation
                 txt_lv.BackgroundImage = New Bitmap(txt_lv.Width, txt_lv.Height)
                 g = Graphics.FromImage(txt_lv.BackgroundImage)
                 g.FillRectangle(lg, txt_lv.DisplayRectangle)
+                g.Dispose()
+                lg.Dispose()
 
             ElseIf dt.Rows(R).Item("V_Status").ToString = "รออนุมัติ" Then
 
@@ -272,6 +284,8 @@ Public Class frm_Calendar_Vacation
                 txt_lv.BackgroundImage = New Bitmap(txt_lv.Width, txt_lv.Height)
                 g = Graphics.FromImage(txt_lv.BackgroundImage)
                 g.FillRectangle(lg, txt_lv.DisplayRectangle)
+                g.Dispose()
+                lg.Dispose()
 
             ElseIf dt.Rows(R).Item("V_Status").ToString = "อนุมัติ" Then
 
@@ -279,6 +293,8 @@ Public Class frm_Calendar_Vacation
                 txt_lv.BackgroundImage = New Bitmap(txt_lv.Width, txt_lv.Height)
                 g = Graphics.FromImage(txt_lv.BackgroundImage)
                 g.FillRectangle(lg, txt_lv.DisplayRectangle)
+                g.Dispose()
+                lg.Dispose()
 
             End If
 
