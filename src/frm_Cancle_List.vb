@@ -5,6 +5,7 @@ Public Class frm_Cancle_List
     '--อ้างอิงฟอร์ม
     Dim CL_ID As String
     Dim Cus_name As String
+    Dim Skip_Next_Activated As Boolean = False
     Private Sub frm_Cancle_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         With DataGridView1
@@ -34,10 +35,14 @@ Public Class frm_Cancle_List
 
 
     ''' <summary>
-    ''' This reloads every time the form gains focus, so the list refreshes after the approval
-    ''' dialog closes.
+    ''' This reloads every time the form gains focus, except once when the error box of a failed
+    ''' load closes, so the list refreshes after the approval dialog closes.
     ''' </summary>
     Private Sub frm_Cancle_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If Skip_Next_Activated Then
+            Skip_Next_Activated = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -127,7 +132,9 @@ Public Class frm_Cancle_List
 
             End With
         Catch ex As Exception
+            Skip_Next_Activated = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
+            Skip_Next_Activated = False
         End Try
 
         ' The wait cursor set by callers is reset here, whether or not the load failed.
