@@ -84,10 +84,11 @@ Public Class frm_Car_Brand
             ListView1.Items(i + 1).BackColor = Color.LightYellow
         Next
         ' All three name boxes are cleared here, so callers must read them before calling this.
-        ' txt_Line_ID is not cleared.
+        ' txt_Line_ID is cleared as well.
         txt_Ad_Car_Bran.Clear()
         txt_Edit_Car_Bran.Clear()
         txt_Delete_Car_Bran.Clear()
+        txt_Line_ID.Clear()
     End Sub
     Private Sub txt_Ad_Car_Brand_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Ad_Car_Bran.KeyPress
         ' Enter moves focus to the button instead of being typed into the box.
@@ -114,6 +115,20 @@ Public Class frm_Car_Brand
         End If
 
         M_cn.connect()
+        M_cn.Sql = "select count (*) from tb_Car_Bran where Car_Bran=@Car_Bran and LineID<>@ID"
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
+            M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
+        Else
+            M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn2)
+        End If
+        M_cn.cmd.Parameters.AddWithValue("Car_Bran", txt_Edit_Car_Bran.Text)
+        M_cn.cmd.Parameters.AddWithValue("ID", txt_Line_ID.Text)
+        If M_cn.cmd.ExecuteScalar > 0 Then
+            M_cn.msg_error(" รายการนี้มีแล้ว Car_Bran ซ้ำ !", "ผิดพลาด")
+            txt_Edit_Car_Bran.Select()
+            Exit Sub
+        End If
+
         M_cn.Sql = "Update tb_Car_Bran Set Car_Bran=@Car_Bran where LineID=@ID"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
