@@ -158,8 +158,8 @@ Public Class frm_Car_Color
     Private Sub ListView1_Click(sender As Object, e As EventArgs) Handles ListView1.Click
         Call M_gn.PlaySoundEffect_Click()
         Try
-            ' FocusedItem is Nothing when the click lands on no row, and the exception is
-            ' swallowed, so the edit and delete fields keep their previous values.
+            ' FocusedItem is Nothing when the click lands on no row; any exception here
+            ' clears the edit, delete and ID fields.
             Dim Focus_row1 As Integer = ListView1.FocusedItem.Index
             ' LineID comes from the fourth column, which is hidden with width 0, so it must stay
             ' at index 3 when loading rows.
@@ -174,7 +174,9 @@ Public Class frm_Car_Color
             txt_Edit_Car_Color.Select()
 
         Catch ex As Exception
-
+            txt_Edit_Car_Color.Text = ""
+            txt_Delete_Car_Color.Text = ""
+            txt_Line_ID.Text = ""
         End Try
         ListView1.Focus()
     End Sub
@@ -187,6 +189,7 @@ Public Class frm_Car_Color
         txt_Edit_Car_Color.Text = ""
         txt_Ad_Car_Color.Text = ""
         txt_Delete_Car_Color.Text = ""
+        txt_Line_ID.Text = ""
         txt_Search.Focus()
     End Sub
 
