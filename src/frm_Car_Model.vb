@@ -112,6 +112,19 @@ Public Class frm_Car_Model
             txt_Edit_Car_Model.Focus()
         Else
             M_cn.connect()
+            M_cn.Sql = "select count (*) from tb_Car_Model where Car_Model=@Car_Model and LineID<>@ID"
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
+                M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn)
+            Else
+                M_cn.cmd = New SqlCommand(M_cn.Sql, M_cn.Cn2)
+            End If
+            M_cn.cmd.Parameters.AddWithValue("Car_Model", txt_Edit_Car_Model.Text)
+            M_cn.cmd.Parameters.AddWithValue("ID", txt_Line_ID.Text)
+            If M_cn.cmd.ExecuteScalar > 0 Then
+                M_cn.msg_error(" รายการรถรุ่นนี้มีอยู่แล้ว Model ซ้ำ !", "ผิดพลาด")
+                txt_Edit_Car_Model.Select()
+                Exit Sub
+            End If
             ' Only the model name changes. The brand of the row is kept.
             M_cn.Sql = "Update tb_Car_Model Set Car_Model=@Car_Model where LineID=@ID"
             If My.Settings.Swicht_ConnectionString_Control = "" Then
