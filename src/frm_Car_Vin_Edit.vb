@@ -39,16 +39,14 @@ Public Class frm_Car_Vin_Edit
 
         ' อัพเดท tb_Car ก่อน
         Sql = "Update tb_Car Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-        cmd_excuteNonquery()
-        If cmd.ExecuteNonQuery > 0 Then
+        If cmd_excuteNonquery() <= 0 Then
             msg_error("แก้ไขข้อมูล tb_Car ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
 
         ' ถัดมาอัพเดท tb_Sale 
         Sql = "Update tb_Sale Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-        cmd_excuteNonquery()
-        If cmd.ExecuteNonQuery > 0 Then
+        If cmd_excuteNonquery() < 0 Then
             msg_error("แก้ไขข้อมูล tb_Sale ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
@@ -57,43 +55,38 @@ Public Class frm_Car_Vin_Edit
         Try
             ' tb_Car_Insurance
             Sql = "Update tb_Car_Insurance Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
             ' tb_Car_InsuranceP
             Sql = "Update tb_Car_InsuranceP Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
             ' tb_Car_LinceneNO
             Sql = "Update tb_Car_LinceneNO Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
             ' tb_Car_Is_Clame
             Sql = "Update tb_Car_Is_Clame Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
             ' tb_Car_Record_insurance
             Sql = "Update tb_Car_Record_insurance Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
             ' tb_Car_Fuel
             Sql = "Update tb_Car_Fuel Set Car_Vin='" & SqlText(txt_Vin_New.Text) & "' where Car_Vin='" & SqlText(txt_Vin_OLD.Text) & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery > 0 Then
+            If cmd_excuteNonquery() < 0 Then
                 Exit Sub
             End If
 
         Catch ex As Exception
-
+            msg_error(ex.Message, "ผิดพลาด")
+            Exit Sub
         End Try
         ' สำเร็จแล้ว แจ้ง ok
         msg_ok("เปลี่ยนแปลงหมายเลขตัวถังสำเร็จ", "สำเร็จ")
