@@ -156,7 +156,7 @@ Public Class frm_Check_Prd_in_Home
                 ' material. It relies on the H_ID in cell 2 and the P_ID in cell 4.
                 Sql = "select H_ID , HS_P_ID , Sum(HS_P_Qty)as HS_P_Qty from tbl_home_budget Where H_ID='" & DataGridView1.Rows(j).Cells(2).Value.ToString.Replace("'", "''") & "' AND HS_P_ID='" & DataGridView1.Rows(j).Cells(4).Value.ToString.Replace("'", "''") & "' Group by H_ID , HS_P_ID"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
-                DataGridView1.Rows(j).Cells(8).Value = CDbl(dt.Rows(0).Item("HS_P_Qty")).ToString("#,##0.00") '--คงเหลือ
+                DataGridView1.Rows(j).Cells(8).Value = If(dt.Rows.Count > 0, CDbl(dt.Rows(0).Item("HS_P_Qty")), 0.0).ToString("#,##0.00") '--คงเหลือ
 
                 ' Only a draw strictly greater than the budget turns red, so drawn 12.00 against
                 ' budget 10.00 is marked but 10.00 against 10.00 is not. Both cells hold text
