@@ -70,7 +70,7 @@ Public Class frm_Clear_data_newStart
             FROM sys.tables t
             INNER JOIN sys.schemas s ON t.schema_id = s.schema_id
             INNER JOIN sys.partitions p ON t.object_id = p.object_id
-            WHERE p.index_id IN (0,1)
+            WHERE p.index_id IN (0,1) AND s.name = 'dbo'
             GROUP BY s.name, t.name
             ORDER BY t.name;
         "
@@ -183,7 +183,7 @@ Public Class frm_Clear_data_newStart
 
         For Each tableName In tablesToClear
             ' Brackets quote the name and any "]" inside is doubled, so a]b becomes [a]]b]; the
-            ' schema is always dbo, whatever schema the grid listed.
+            ' schema is always dbo, the only schema get_table lists.
             Dim quotedName As String = "[" & tableName.Replace("]", "]]") & "]"
 
             ' ตรวจสอบก่อนว่าตารางนี้มีข้อมูลหรือไม่
