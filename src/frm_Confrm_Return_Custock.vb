@@ -35,7 +35,7 @@ Public Class frm_Confrm_Return_Custock
                     For x2 = 0 To .ListView1.Items.Count - 2 Step 2
                         .ListView1.Items(x2).BackColor = Color.White
                         .ListView1.Items(x2 + 1).BackColor = Color.LightYellow
-                        .ListView1.Items(x2 + 2).BackColor = Color.White
+                        If x2 + 2 < .ListView1.Items.Count Then .ListView1.Items(x2 + 2).BackColor = Color.White
                     Next
                 Next
                 For i = 0 To .ListView1.Items.Count - 1
@@ -43,7 +43,7 @@ Public Class frm_Confrm_Return_Custock
                     For x2 = 0 To .ListView1.Items.Count - 2 Step 2
                         .ListView1.Items(x2).BackColor = Color.White
                         .ListView1.Items(x2 + 1).BackColor = Color.LightYellow
-                        .ListView1.Items(x2 + 2).BackColor = Color.White
+                        If x2 + 2 < .ListView1.Items.Count Then .ListView1.Items(x2 + 2).BackColor = Color.White
                     Next
                 Next
             Catch ex As Exception
