@@ -1,6 +1,10 @@
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
 Public Class frm_Customer_Group
+    ' Group name of the row last clicked, kept in step with Lbl_Edit_Grp_iD.
+    Private _Edit_Old_Grp_Name As String = ""
+    Private _Grp_Cus_Update_Failed As Boolean = False
+
     Private Sub frm_Customer_Group_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'load ขึ้น Listview น่ะ
         Reset_Listview()
@@ -26,7 +30,8 @@ Public Class frm_Customer_Group
             ' A 1-based running number, taken before the item is added.
             Dim _lvi As New ListViewItem(New String() {ListView1.Items.Count + 1 _
                                                         , dt.Rows(i)("Grp_Cus_Name") _
-                                                        , Nothing, Nothing, Nothing})
+                                                        , dt.Rows(i)("Grp_Cus_Persen") & " %" & "" _
+                                                        , Nothing, Nothing})
             ListView1.Items.Add(_lvi)
         Next
 
@@ -75,8 +80,13 @@ Public Class frm_Customer_Group
 
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("Grp_Cus_Name", txt_Ad_Grp_Name.Text)
-                ' CDbl throws on text that is not a number, including an empty box, and nothing
-                ' here catches it.
+                ' CDbl only sees text that IsNumeric accepts; an empty box or other text is
+                ' reported instead.
+                If Not IsNumeric(Combo_Discount_Persen.Text) Then
+                    msg_error("กรุณา ใส่ข้อมูล ส่วนลด เป็นตัวเลข !", "ผิดพลาด")
+                    Combo_Discount_Persen.Focus()
+                    Exit Sub
+                End If
                 cmd.Parameters.AddWithValue("Grp_Cus_Persen", CDbl(Combo_Discount_Persen.Text))
 
                 If cmd.ExecuteNonQuery = Nothing Then
@@ -147,6 +157,11 @@ Public Class frm_Customer_Group
             End If
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("Grp_Cus_Name", txt_Edit_Grp_Name.Text)
+            If Not IsNumeric(Combo_Edit_Discount_Persen.Text) Then
+                msg_error("กรุณา ใส่ข้อมูล ส่วนลด เป็นตัวเลข !", "ผิดพลาด")
+                Combo_Edit_Discount_Persen.Focus()
+                Exit Sub
+            End If
             cmd.Parameters.AddWithValue("Grp_Cus_Persen", CDbl(Combo_Edit_Discount_Persen.Text))
             ' LineID of the row last clicked in the list. Editing expects a row to have been
             ' clicked first.
@@ -159,7 +174,7 @@ Public Class frm_Customer_Group
             Else
                 '---------- แก้ไข ชื่อกลุ่มลูกค้าใน tb_customer
                 Update_NameGroup_Tb_Customer()
-                msg_ok("เพิ่มข้อมูล สำเร็จ", "สำเร็จ")
+                If Not _Grp_Cus_Update_Failed Then msg_ok("เพิ่มข้อมูล สำเร็จ", "สำเร็จ")
                 txt_Edit_Grp_Name.Text = ""
                 Combo_Edit_Discount_Persen.Text = "0.00"
                 txt_Edit_Grp_Name.Focus()
@@ -169,12 +184,13 @@ Public Class frm_Customer_Group
     End Sub
     ''' <summary>
     ''' This reads the new name from txt_Edit_Grp_Name, so it must run before btn_Edit_Click clears
-    ''' that box. Exceptions are swallowed, so a failure here still ends in the success message.
+    ''' that box. An exception is reported and sets _Grp_Cus_Update_Failed, so no success message follows.
     ''' </summary>
     Private Sub Update_NameGroup_Tb_Customer()
+        _Grp_Cus_Update_Failed = False
         connect()
         Try
-            Sql = "Update tb_Customer Set Grp_Cus_Name=@Grp_Cus_Name"
+            Sql = "Update tb_Customer Set Grp_Cus_Name=@Grp_Cus_Name where Grp_Cus_Name=@Old_Grp_Cus_Name"
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 cmd = New SqlCommand(Sql, Cn)
             Else
@@ -182,12 +198,14 @@ Public Class frm_Customer_Group
             End If
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("Grp_Cus_Name", txt_Edit_Grp_Name.Text)
-            If cmd.ExecuteNonQuery = Nothing Then
-                msg_error("เพิ่มข้อมูล ไม่สำเร็จ ชื่อกลุ่มลูกค้าอาจไม่มีในระบบ !", "ผิดพลาด")
-            End If
+            cmd.Parameters.AddWithValue("Old_Grp_Cus_Name", _Edit_Old_Grp_Name)
+            ' A group that no customer uses yet updates no row here, which is no failure.
+            cmd.ExecuteNonQuery()
+            _Edit_Old_Grp_Name = txt_Edit_Grp_Name.Text
 
         Catch ex As Exception
-
+            _Grp_Cus_Update_Failed = True
+            msg_error(ex.Message, "ผิดพลาด")
         End Try
     End Sub
 
@@ -208,6 +226,7 @@ Public Class frm_Customer_Group
             ' For example, 5 becomes "5.00" and 1234.5 becomes "1,234.50".
             Combo_Edit_Discount_Persen.Text = CDbl(dt.Rows(0)("Grp_Cus_Persen")).ToString("#,##0.00")
             Lbl_Edit_Grp_iD.Text = dt.Rows(0)("LineID").ToString
+            _Edit_Old_Grp_Name = dt.Rows(0)("Grp_Cus_Name").ToString
             txt_Edit_Grp_Name.Select()
 
         Catch ex As Exception
