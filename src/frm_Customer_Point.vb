@@ -178,9 +178,14 @@ Public Class frm_Customer_Point
             ' loop stops at that row, and rows already sent are not rolled back here.
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Dim cus_ID As String = DataGridView1.Rows(i).Cells(1).Value
-                ' The implicit conversion from text throws InvalidCastException for empty or
-                ' non-numeric input such as "abc", so nothing is written for that row.
-                Dim point_change As Double = Txt_AdPoint.Text
+                ' Empty or non-numeric input such as "abc" is reported and the loop stops, so
+                ' nothing is written for that row.
+                Dim point_change As Double
+                If Not Double.TryParse(Txt_AdPoint.Text, point_change) Then
+                    Cursor.Current = Cursors.Default
+                    msg_error("กรุณาใส่จำนวนเป็นตัวเลข !", "ผิดพลาด")
+                    Exit Sub
+                End If
                 ' Moving the current cell and repainting shows which row is being written while
                 ' the loop runs on the UI thread.
                 DataGridView1.CurrentCell = DataGridView1.Item(0, i)
@@ -203,7 +208,9 @@ Public Class frm_Customer_Point
             Next
             Search_Customer()
             Dim _AllRowPosition As Integer = DataGridView1.Rows.Count - 1
-            DataGridView1.CurrentCell = DataGridView1.Item(0, _AllRowPosition)
+            If _AllRowPosition >= 0 Then
+                DataGridView1.CurrentCell = DataGridView1.Item(0, _AllRowPosition)
+            End If
             msg_ok("ระบบดำเนการเปลี่ยน จำนวนแต้ม สำเร็จ ", "สำเร็จ")
 
         ElseIf Chk_PointVaLue_ALL.Checked = True Then
@@ -212,7 +219,12 @@ Public Class frm_Customer_Point
             End If
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Dim cus_ID As String = DataGridView1.Rows(i).Cells(1).Value
-                Dim point_value_change As Double = Txt_AdPoint.Text
+                Dim point_value_change As Double
+                If Not Double.TryParse(Txt_AdPoint.Text, point_value_change) Then
+                    Cursor.Current = Cursors.Default
+                    msg_error("กรุณาใส่จำนวนเป็นตัวเลข !", "ผิดพลาด")
+                    Exit Sub
+                End If
                 DataGridView1.CurrentCell = DataGridView1.Item(0, i)
                 DataGridView1.Refresh()
                 sql = "update tb_customer set Cus_Point_Value=@Cus_Point_Value where Cus_id=@Cus_id"
@@ -246,7 +258,7 @@ Public Class frm_Customer_Point
 
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Dim cus_ID As String = DataGridView1.Rows(i).Cells(1).Value
-                Dim point_change As Double = Txt_AdPoint.Text
+                Dim point_change As Double = Val(Txt_AdPoint.Text)
                 DataGridView1.CurrentCell = DataGridView1.Item(0, i)
                 DataGridView1.Refresh()
                 ' Chk_ON_OFF_Line decides the stored flag: checked writes Cus_Open_Post=1 and
