@@ -47,8 +47,8 @@ Public Class frm_Cut_Stock_List
 
     ''' <summary>
     ''' This handler fires when the form is first shown and again whenever it regains focus, such as
-    ''' after the edit, invoice or receipt dialogs close. The list therefore reloads and shows
-    ''' changes made in those dialogs.
+    ''' after the edit, invoice or receipt dialogs close. The list therefore reloads, on the same
+    ''' page, and shows changes made in those dialogs.
     ''' </summary>
     Private Sub frm_Cut_Stock_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         Search_Data()
@@ -128,7 +128,8 @@ Public Class frm_Cut_Stock_List
 
         ' The end date is exclusive and one day past DateTimePicker2, so bills at any time on the
         ' last day are included. For example, picking 31 gives "< day 1 of the next month".
-        PagedQuerySql = String.Format("SELECT" & vbLf &
+        Dim Old_PagedQuerySql As String = PagedQuerySql
+        PagedQuerySql = ("SELECT" & vbLf &
             "    FORMAT(out_hdr.Bil_date, 'dd MMM yy', 'th-TH') AS Bil_dateTH," & vbCrLf &
             vbCrLf &
             "    -- ข้อมูลบิล" & vbCrLf &
@@ -202,8 +203,8 @@ Public Class frm_Cut_Stock_List
         TotalRecords = CInt(dt_count.Rows(0)("TotalRecords"))
         FilteredTotalPrice = CDbl(dt_count.Rows(0)("TotalPrice"))
 
-        ' A new filter always starts again at page 1.
-        CurrentPage = 1
+        ' A new filter starts again at page 1; a reload of the same filter keeps the page.
+        If PagedQuerySql <> Old_PagedQuerySql Then CurrentPage = 1
         ShowCurrentPage()
     End Sub
 
@@ -406,6 +407,9 @@ Public Class frm_Cut_Stock_List
                 Next
                 .Calcultor_Total()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                .Clear_Textbox()
+                Exit Sub
             End Try
 
             .btn_Save.Text = "แก้ใขข้อมูล"
