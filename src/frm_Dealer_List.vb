@@ -194,7 +194,7 @@ Public Class frm_Dealer_List
             .Rows(sumRow).Cells(13).Style.ForeColor = Color.Blue
         End With
 
-        If DataGridView1.Rows.Count > 0 Then
+        If sumRow > 0 Then
             Btn_Print_Report.Enabled = True
         Else
             Btn_Print_Report.Enabled = False
@@ -211,7 +211,7 @@ Public Class frm_Dealer_List
                 DL_ID = .Rows(e.RowIndex).Cells(3).Value
                 DL_Name = .Rows(e.RowIndex).Cells(4).Value
             End If
-            If String.IsNullOrEmpty(DL_ID) Then
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse String.IsNullOrEmpty(DL_ID) Then
             Else
                 ' The match is on header text, so renaming the "..." header stops the menu from
                 ' opening.
