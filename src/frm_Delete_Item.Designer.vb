@@ -164,7 +164,7 @@ Partial Class frm_Delete_Item
         Me.txt_password_confirm.BackColor = System.Drawing.Color.White
         Me.txt_password_confirm.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.txt_password_confirm.Location = New System.Drawing.Point(127, 238)
-        Me.txt_password_confirm.Multiline = True
+        Me.txt_password_confirm.Multiline = False
         Me.txt_password_confirm.Name = "txt_password_confirm"
         Me.txt_password_confirm.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txt_password_confirm.Size = New System.Drawing.Size(267, 25)
