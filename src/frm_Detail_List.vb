@@ -641,6 +641,7 @@ Public Class frm_Detail_List
 
         ' Excel is created through late binding, so Excel must be installed on the machine.
         excelApp = CreateObject("Excel.Application")
+        Try
         excelBook = excelApp.workbooks.add
 
         For Col As Integer = 0 To DataGridView1.Columns.Count - 1
@@ -669,10 +670,12 @@ Public Class frm_Detail_List
         excelRange.Value2 = GeneralArray
         excelSheets = Nothing
         excelBook.SaveAs(SaveFileDialog1.FileName) ' FileName
-        excelBook.Close(True)
-        excelBook = Nothing
-        excelApp.Quit()
-        excelApp = Nothing
+        Finally
+            If excelBook IsNot Nothing Then excelBook.Close(False)
+            excelBook = Nothing
+            excelApp.Quit()
+            excelApp = Nothing
+        End Try
 
         ' References are cleared and a collection is forced so the runtime releases its COM
         ' wrappers and the Excel process can exit.
