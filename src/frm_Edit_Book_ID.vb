@@ -44,9 +44,8 @@ Public Class frm_Edit_Book_ID
         ' If the tb_Shop update throws, the method exits before tb_Book_Bank is touched.
         Try
             Sql = "Update tb_Shop Set BK_Number='" & Replace(Txt_Book_ID_New.Text, "'", "''") & "' where BK_Number='" & Replace(Txt_Book_ID_Old.Text, "'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim rowresult As Integer = cmd.ExecuteNonQuery()
-            If rowresult > 0 Then
+            Dim rowresult As Integer = cmd_excuteNonquery()
+            If rowresult <= 0 Then
                 msg_error("แก้ไขข้อมูล tb_Shop ไม่สำเร็จ !", "ผิดพลาด")
                 Exit Sub
             End If
@@ -55,10 +54,9 @@ Public Class frm_Edit_Book_ID
             Exit Sub
         End Try
 
-        Sql = "update tb_Book_Bank set Book_ID='" & Replace(Txt_Book_ID_New.Text, "'", "''") & "' where Book_ID='" & Replace(Txt_Book_ID_Old.Text, "'", "''") & "'"
-        cmd_excuteNonquery()
-        Dim rowresult1 As Integer = cmd.ExecuteNonQuery()
-        If rowresult1 <> 0 Then
+        Sql = "update tb_Book_Bank set Book_ID='" & Replace(Txt_Book_ID_New.Text, "'", "''") & "' where Shop_ID='" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "' AND Book_ID='" & Replace(Txt_Book_ID_Old.Text, "'", "''") & "'"
+        Dim rowresult1 As Integer = cmd_excuteNonquery()
+        If rowresult1 <= 0 Then
             msg_error("แก้ไขข้อมูล ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         Else
