@@ -6,7 +6,7 @@ Public Class frm_Edit_Cus_ID
             Exit Sub
         End If
 
-        Sql = "select count (*) from tb_Customer where Cus_ID='" & txt_Cus_ID_New.Text & "'"
+        Sql = "select count (*) from tb_Customer where Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "'"
         If cmd_excuteScalar() > 0 Then
             msg_confirm("หมายเลขนี้มีอยู่แล้ว ไม่ควรไปช้ำกันกัน  !", "แจ้งเตือน")
             txt_Cus_ID_New.Focus()
@@ -23,7 +23,7 @@ Public Class frm_Edit_Cus_ID
 
         '''''''' BilLing '''''''''''''
         Try
-            Sql = "Update tb_BilLing Set Bil_Cus_ID='" & txt_Cus_ID_New.Text & "' where Bil_Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_BilLing Set Bil_Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Bil_Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -35,7 +35,7 @@ Public Class frm_Edit_Cus_ID
 
         '''''''' Book_Bank '''''''''''''
         Try
-            Sql = "Update tb_Book_Bank Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Book_Bank Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -47,7 +47,7 @@ Public Class frm_Edit_Cus_ID
 
         '''''''''Customer''''''''''''''''''''
         Try
-            Sql = "Update tb_Customer Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Customer Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -58,7 +58,7 @@ Public Class frm_Edit_Cus_ID
 
         ''''''''' Delivery_Note '''''''''''''''
         Try
-            Sql = "Update tb_Delivery_Note Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Delivery_Note Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -69,7 +69,7 @@ Public Class frm_Edit_Cus_ID
 
         ''''''' Jumnum ''''''''''''''
         Try
-            Sql = "Update tb_Jumnum Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Jumnum Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -81,7 +81,7 @@ Public Class frm_Edit_Cus_ID
 
         ''''''''''''''''''' Quotation '''''''''''''''
         Try
-            Sql = "Update tb_Quotation Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Quotation Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
@@ -93,7 +93,7 @@ Public Class frm_Edit_Cus_ID
 
         ''''''''''''''''' Sale '''''''''''
         Try
-            Sql = "Update tb_Sale Set Cus_ID='" & txt_Cus_ID_New.Text & "' where Cus_ID='" & txt_Cus_ID_OLD.Text & "'"
+            Sql = "Update tb_Sale Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
             cmd_excuteNonquery()
             Dim cmd_count = cmd.ExecuteNonQuery
             If cmd_count > 0 Then
