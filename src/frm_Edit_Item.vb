@@ -13,7 +13,7 @@ Public Class frm_Edit_Item
             Exit Sub
         End If
 
-        If Not IsNumeric(Txt_Money.Text) Or Txt_Money.Text = "" Or Txt_Money.Text = "0" Then
+        If Not IsNumeric(Txt_Money.Text) OrElse Txt_Money.Text = "" OrElse CDbl(Txt_Money.Text) = 0 Then
             Txt_Money.Focus()
             Txt_Money.SelectAll()
             Call msg_confirm("กรุณากรอกข้อมูลราคาให้ถูกต้อง หรือเป็นตัวเลขเท่านั้น ! ", "แจ้งเตือน")
