@@ -4,6 +4,7 @@ Imports DevExpress.XtraEditors
 
 Public Class frm_Emproyee_ad_score
     Private Maxid As Integer
+    Private Sub_Failed As Boolean
 
     Private Sub frm_Emproyee_ad_score_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -192,6 +193,7 @@ Public Class frm_Emproyee_ad_score
             ' Detail rows are written only after the header insert reports at least one affected
             ' row.
             TB_Emproyee_Query_sub()
+            If Sub_Failed Then Exit Sub
             '*** ถ้าเปิดฟอม1 ไว้... มัน get ข้อมูลได้ เพราะมีค่า ไม่ใช่เปล่า....แสดงว่าฟอม ไม่ได้เปิด อยู่...กรณี ฟอ่ม 1 เปิดอยู่
             If frm_em_query_bil.Visible = True Then
                 ' The list form is refreshed only while it is showing, so the new bill appears
@@ -218,6 +220,7 @@ Public Class frm_Emproyee_ad_score
             End Try
         End If
 
+        Sub_Failed = False
         Try
             M_cd.connect()
             With DataGridView1
@@ -248,6 +251,7 @@ Public Class frm_Emproyee_ad_score
                 Next
             End With
         Catch ex As Exception
+            Sub_Failed = True
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Emproyee_Query_sub ได้ ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
