@@ -10,6 +10,7 @@ Public Class frm_GRN_Create_bill
     Private tbleName As String = "tbl_GRN_Header"
     Private docType As String = "ใบรับเข้า"
     Private prefix As String = "GRN"
+    Private detail_saved As Boolean = False
     Public header_id As Integer
     Public division_id As String
     Public supplier_id As String
@@ -285,6 +286,15 @@ Public Class frm_GRN_Create_bill
         Else
             Dim Last_GRN_header_id As Integer = Convert.ToInt32(insertedId)
             Insert_into_detail(Last_GRN_header_id)
+            If Not detail_saved Then
+                ' The header already holds this number, so it is used up. The form switches to
+                ' editing that header, and saving again rewrites its items.
+                M_bill_running_number.UpdateBillRunning(tbleName, docType, prefix, Txt_bill_Number.Text)
+                header_id = Last_GRN_header_id
+                btn_Save.Text = "แก้ไขข้อมูล"
+                btn_Save.ForeColor = Color.Red
+                Exit Sub
+            End If
             If frm_GRN_bill_list.Visible Then
                 frm_GRN_bill_list.Search_Data_To_DataGridView1()
             End If
@@ -332,6 +342,7 @@ Public Class frm_GRN_Create_bill
 
         ' The item rows are rewritten in full from the grid.
         Insert_into_detail(header_id)
+        If Not detail_saved Then Exit Sub
         If frm_GRN_bill_list.Visible Then
             frm_GRN_bill_list.Search_Data_To_DataGridView1()
         End If
@@ -354,6 +365,7 @@ Public Class frm_GRN_Create_bill
             M_cd.cmd_excuteNonquery()
         End If
 
+        detail_saved = False
         Try
             M_cd.connect()
             With DataGridView1_insertGRN
@@ -404,6 +416,7 @@ Public Class frm_GRN_Create_bill
                     M_cd.cmd.ExecuteNonQuery()
                 Next
             End With
+            detail_saved = True
         Catch ex As Exception
             ' An error on any row ends the loop with this message. Rows inserted before it, and
             ' the earlier delete, stay in place.
