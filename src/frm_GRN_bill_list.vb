@@ -306,7 +306,7 @@ Public Class frm_GRN_bill_list
                         NULL AS invoice_number,
                         3 AS Rows_order
                     FROM BillMainWithSummary
-                    WHERE Rows_order = 1
+                    WHERE Rows_order = 2
                 )
 
             SELECT * FROM (
@@ -322,7 +322,7 @@ Public Class frm_GRN_bill_list
             ' last, months newest first, and within a month the notes (by grn_number descending)
             ' before that month's subtotal. For example, notes in March and February give: March
             ' notes, March subtotal, February notes, February subtotal, grand total. The grand
-            ' total sums only Rows_order 1, so the subtotals are not counted twice. A note linked
+            ' total sums only the Rows_order 2 subtotals, so no note is counted twice. A note linked
             ' to two different invoice numbers comes back as two note rows.
             Dim DtSerch As DataTable = cmd_excuteTeDataTable()
 
@@ -607,7 +607,7 @@ Public Class frm_GRN_bill_list
                             .Rows(i).Cells(3).Value = dt_items.Rows(i)("item_name").ToString()
                             .Rows(i).Cells(4).Value = dt_items.Rows(i)("item_unit").ToString()
                             .Rows(i).Cells(5).Value = CDbl(dt_items.Rows(i)("qty_ordered")).ToString("#,##0.000")
-                            .Rows(i).Cells(6).Value = CDbl(dt_items.Rows(i)("qty_ordered")).ToString("#,##0.000")
+                            .Rows(i).Cells(6).Value = CDbl(dt_items.Rows(i)("qty_received")).ToString("#,##0.000")
                             .Rows(i).Cells(7).Value = SafeToDoubleString(dt_items.Rows(i)("unit_price"), "#,##0.00")
                             .Rows(i).Cells(8).Value = SafeToDoubleString(dt_items.Rows(i)("unit_service_cost"), "#,##0.00")
                             .Rows(i).Cells(9).Value = SafeToDoubleString(dt_items.Rows(i)("discount_amount"), "#,##0.00")
