@@ -2,6 +2,8 @@ Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraEditors.Controls
 
 Public Class frm_GRN_detail
+    Private skipNextActivatedSearch As Boolean = False
+
     Private Sub frm_GRN_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -64,9 +66,13 @@ Public Class frm_GRN_detail
     End Sub
     ''' <summary>
     ''' The search reruns every time the form is activated, including when it regains focus after
-    ''' the supplier dialog closes.
+    ''' the supplier dialog closes, except right after a search error message closes.
     ''' </summary>
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skipNextActivatedSearch Then
+            skipNextActivatedSearch = False
+            Exit Sub
+        End If
         Call Search_Data_To_DataGridView1()
     End Sub
 
@@ -136,8 +142,8 @@ Public Class frm_GRN_detail
             Cursor.Current = Cursors.WaitCursor
             '----------------------------------------
             Dim txt_sch As String = Replace(GetSearchText(txt_search, "ค้นหา"), "'", "''")
-            Dim monStartDate As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
-            Dim monEndDate As Date = Date.Today
+            Dim monStartDate As Date = DateTimePicker1.Value.Date
+            Dim monEndDate As Date = DateTimePicker2.Value.Date
 
             ' ใช้ GetdateStart() เพื่อแปลงค่าวันที่เป็นรูปแบบ SQL String
             ' สร้าง SQL Query ด้วยรูปแบบที่สมเหตุสมผล
@@ -390,6 +396,7 @@ Public Class frm_GRN_detail
                 End If
             End With
         Catch ex As Exception
+            skipNextActivatedSearch = True
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' The cursor is restored whether or not the search failed.
