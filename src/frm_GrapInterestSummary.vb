@@ -173,7 +173,7 @@ Public Class frm_GrapInterestSummary
         LEFT JOIN 
             RedemptionSummary R ON D.Date_Service = R.Date_Service AND D.Shop_ID = R.Shop_ID
         WHERE 
-            D.Date_Service BETWEEN '{Date1}' AND '{Date2}' AND D.Shop_ID = '{Shop_ID}' "
+            D.Date_Service BETWEEN '{Date1}' AND '{Date2}' AND D.Shop_ID = '{Shop_ID}' ORDER BY D.Date_Service "
 
         ElseIf ComboBox_Report_Type.Text = "รายเดือน" Then
 
@@ -316,7 +316,7 @@ Public Class frm_GrapInterestSummary
             RedemptionSummary R 
             ON D.YearMonth_Service = R.YearMonth_Service  AND D.Shop_ID = R.Shop_ID
         WHERE 
-            D.YearMonth_Service BETWEEN '{Date3}' AND '{Date4}' AND D.Shop_ID = '{Shop_ID}' "
+            D.YearMonth_Service BETWEEN '{Date3}' AND '{Date4}' AND D.Shop_ID = '{Shop_ID}' ORDER BY D.YearMonth_Service "
 
         End If
 
@@ -562,7 +562,7 @@ Public Class frm_GrapInterestSummary
         LEFT JOIN 
             RedemptionSummary R ON D.Date_Service = R.Date_Service AND D.Shop_ID = R.Shop_ID
         WHERE 
-            D.Date_Service BETWEEN '{Date1}' AND '{Date2}' AND D.Shop_ID = '{Shop_ID}' "
+            D.Date_Service BETWEEN '{Date1}' AND '{Date2}' AND D.Shop_ID = '{Shop_ID}' ORDER BY D.Date_Service "
 
         ElseIf ComboBox_Report_Type.Text = "รายเดือน" Then
 
@@ -700,7 +700,7 @@ Public Class frm_GrapInterestSummary
             RedemptionSummary R 
             ON D.YearMonth_Service = R.YearMonth_Service  AND D.Shop_ID = R.Shop_ID
         WHERE 
-            D.YearMonth_Service BETWEEN '{Date3}' AND '{Date4}' AND D.Shop_ID = '{Shop_ID}' "
+            D.YearMonth_Service BETWEEN '{Date3}' AND '{Date4}' AND D.Shop_ID = '{Shop_ID}' ORDER BY D.YearMonth_Service "
 
         End If
 
