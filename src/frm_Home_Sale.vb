@@ -104,10 +104,14 @@ Public Class frm_Home_Sale
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("H_ID", Me.Txt_Home_ID.Text)
         M_cd.cmd.Parameters.AddWithValue("H_Status", "ปิดการขาย")
-        ' Zero rows here means no house matched H_ID. The sale row is already stored, but the
-        ' success message, the running-number update, the receipt and the form close are all
-        ' skipped.
+        ' Zero rows here means no house matched H_ID. The sale row is already stored, so the
+        ' running number is still advanced and the form closed, but the success message and the
+        ' receipt are skipped.
         If M_cd.cmd.ExecuteNonQuery = 0 Then
+            M_cd.msg_confirm("ปรับปรุงสถานะบ้าน ไม่สำเร็จ !", "แจ้งเตือน")
+            M_bill_running_number.UpdateBillRunning(tbleName, docType, prefix, Me.Txt_Bil_SID.Text)
+            Clear_TextBox()
+            Me.Close()
             Exit Sub
         Else
             ' The sale list is refreshed only when it is open, so its house statuses match the
