@@ -8,6 +8,7 @@ Public Class frm_Home_Sale_List
     Dim Not_Money As Integer
     Dim S_Bil_ID As String
     Dim Cus_name As String
+    Dim Skip_Reload As Boolean
     Private Sub frm_Home_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -36,9 +37,13 @@ Public Class frm_Home_Sale_List
 
     ''' <summary>
     ''' Reloads whenever the form regains focus, including after the print preview dialog closes or
-    ''' a cancel finishes.
+    ''' a cancel finishes, but not when it regains focus from a load error message.
     ''' </summary>
     Private Sub frm_Home_Sale_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If Skip_Reload Then
+            Skip_Reload = False
+            Exit Sub
+        End If
 
         Get_Data_To_GridView1()
     End Sub
@@ -143,6 +148,7 @@ Public Class frm_Home_Sale_List
                 .Rows(rn).Cells(11).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)
             End With
         Catch ex As Exception
+            Skip_Reload = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' Placed after the Try block so the cursor is also reset when loading fails.
