@@ -255,6 +255,7 @@ Public Class frm_Home_budget
             End With
             '--------------ชื่อ Columns-----------'
             ' ปิดบางคอลัมน์
+            RemoveHandler ListView_D.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler ListView_D.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             ListView_D.Columns("PJ_ID").Visible = False
             ListView_D.Columns("H_ID").Visible = False       ' สมมุติไม่ต้องแสดง
@@ -311,6 +312,7 @@ Public Class frm_Home_budget
                 Next
             End If
 
+            RemoveHandler ListView_D.RowClick, AddressOf GridView_RowClick
             AddHandler ListView_D.RowClick, AddressOf GridView_RowClick
         End If
         Cursor.Current = Cursors.Default
