@@ -7,7 +7,8 @@ Public Class frm_Home_cost_edit_qty
     Private Sub Btn_Save_Click(sender As Object, e As EventArgs) Handles Btn_Save.Click
 
         '========================================= เช็คค่าว่าง ===========================================
-        If Not (IsNumeric(txt_new_qty.Text)) Then
+        Dim qty As Integer
+        If Not Integer.TryParse(txt_new_qty.Text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, qty) Then
 
             '<========= ข้อความแจ้งเตือน =========>
             Call msg_confirm("กรุณาระบุเป็นตัวเลข !", "แจ้งเตือน")
@@ -45,9 +46,8 @@ Public Class frm_Home_cost_edit_qty
         ' before showing the form.
         cmd.Parameters.AddWithValue("@H_ID", Lbl_H_ID.Text)
         cmd.Parameters.AddWithValue("@HS_P_ID", txt_prd_id.Text)
-        ' IsNumeric also accepts decimals, which CInt rounds to the nearest even whole number,
-        ' e.g. 2.5 becomes 2 and 3.5 becomes 4.
-        cmd.Parameters.AddWithValue("@HS_P_Qty", CInt(txt_new_qty.Text))
+        ' The quantity was parsed above as a whole number within Integer range.
+        cmd.Parameters.AddWithValue("@HS_P_Qty", qty)
         ' Only the quantity is checked; the prices are sent as text.
         cmd.Parameters.AddWithValue("@HS_P_Price", txt_price.Text)
         cmd.Parameters.AddWithValue("@HS_P_PriceS", txt_priceS.Text)
