@@ -174,6 +174,7 @@ Public Class frm_Home_cost_form_home
             End Using
         Catch ex As Exception
             dt = Nothing
+            M_cd.msg_confirm("พบปัญหาระหว่างโหลดข้อมูล ! " & ex.Message, "แจ้งเตือน")
         End Try
 
         If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
@@ -217,6 +218,7 @@ Public Class frm_Home_cost_form_home
             End With
 
 
+            RemoveHandler view.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler view.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
             view.Columns("PJ_ID").Visible = False
