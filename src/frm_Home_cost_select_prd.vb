@@ -137,6 +137,7 @@ Public Class frm_Home_cost_select_prd
                 Next
                 Cursor.Current = Cursors.Default
             End If
+            .ResumeLayout()
         End With
     End Sub
 
