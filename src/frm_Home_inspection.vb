@@ -122,7 +122,7 @@ Public Class frm_Home_inspection
         Combo_checklist_status.Text = ""
         txt_checklist_description.Text = ""
         txt_remarks.Text = ""
-        FlowLayoutPanel1.Controls.Clear()
+        ClearImageButtons()
         Btn_Save.Text = "บันทึกข้อมูล"
         Btn_Save.ForeColor = Color.Blue
         Txt_inspection_id.Enabled = True
@@ -181,7 +181,7 @@ Public Class frm_Home_inspection
         baseUrl = get_baseUrl()
 
         ' ล้าง FlowLayoutPanel ก่อนเพิ่ม Button ใหม่
-        FlowLayoutPanel1.Controls.Clear()
+        ClearImageButtons()
 
         ' ดึงขนาดที่ตั้งไว้จาก NumericUpDown
         Dim desiredWidth As Integer = Convert.ToInt32(NumericUpDown_image_Width.Value)
@@ -228,8 +228,9 @@ Public Class frm_Home_inspection
                         Dim fullPath As String = "D:\" & imagePath.Replace("/", "\")
                         If File.Exists(fullPath) Then
                             Using fs As New FileStream(fullPath, FileMode.Open, FileAccess.Read)
-                                Dim imageFromFile As Image = Image.FromStream(fs)
-                                btn.BackgroundImage = imageFromFile ' ตั้งค่า Property PictureBoxภาพใน Button
+                                Using imageFromFile As Image = Image.FromStream(fs)
+                                    btn.BackgroundImage = New Bitmap(imageFromFile) ' ตั้งค่า Property PictureBoxภาพใน Button
+                                End Using
                             End Using
                         End If
                     Else
@@ -240,14 +241,16 @@ Public Class frm_Home_inspection
                         ' HEAD checks the file before the full download. A missing file makes
                         ' GetResponse throw, which the Catch below turns into a message.
                         request.Method = "HEAD" ' ใช้เพื่อตรวจสอบว่าไฟล์มีอยู่หรือไม่
-                        Dim response As HttpWebResponse = request.GetResponse()
-                        If response.StatusCode = HttpStatusCode.OK Then
-                            Using ms As New MemoryStream(New System.Net.WebClient().DownloadData(imageUrl))
-                                Dim imageFromFile As Image = Image.FromStream(ms)
-                                btn.BackgroundImage = imageFromFile ' ตั้งค่ารูปภาพ
-                            End Using
-                        End If
-                        response.Close()
+                        Using response As HttpWebResponse = request.GetResponse()
+                            If response.StatusCode = HttpStatusCode.OK Then
+                                Using ms As New MemoryStream(New System.Net.WebClient().DownloadData(imageUrl))
+                                    Using imageFromFile As Image = Image.FromStream(ms)
+                                        btn.BackgroundImage = New Bitmap(imageFromFile) ' ตั้งค่ารูปภาพ
+                                    End Using
+                                End Using
+                            End If
+                            response.Close()
+                        End Using
                     End If
                 Catch ex As Exception
                     ' The message appears once per failing photo. The button is still added, just
@@ -264,6 +267,19 @@ Public Class frm_Home_inspection
             Next
         End If
 
+    End Sub
+
+    Private Sub ClearImageButtons()
+        For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            Dim ctl As Control = FlowLayoutPanel1.Controls(i)
+            Dim img As Image = ctl.BackgroundImage
+            Dim fnt As Font = ctl.Font
+            Dim ownFont As Boolean = fnt IsNot FlowLayoutPanel1.Font
+            ctl.Dispose()
+            If img IsNot Nothing Then img.Dispose()
+            If ownFont Then fnt.Dispose()
+        Next
+        FlowLayoutPanel1.Controls.Clear()
     End Sub
 
     Private Sub Button_MouseEnter(sender As Object, e As EventArgs)
@@ -377,9 +393,8 @@ Public Class frm_Home_inspection
     ''' counter is padded to the same four digits.
     ''' </summary>
     Friend Sub Gen_inspection_id()
-        ' The prefix here comes from the server's Thai-culture FORMAT, while the empty-month
-        ' branch uses the client's current culture. Both give the same yyMM only when they format
-        ' years the same way.
+        ' The prefix here comes from the server's Thai-culture FORMAT, and the empty-month
+        ' branch formats with the Thai culture too, so both give the same yyMM.
         Sql = "SELECT TOP 1 inspection_id, FORMAT(GETDATE(),'yyMM','TH') AS YearMonth " &
                     "FROM TB_Home_inspection " &
                     "WHERE inspection_id LIKE 'IS-' + FORMAT(GETDATE(),'yyMM','TH') + '-%' " &
@@ -407,7 +422,7 @@ Public Class frm_Home_inspection
             Txt_inspection_id.Text = "IS-" & yearMonth & "-" & nextId.ToString("D4")
         Else
             ' ถ้าไม่มีใบตรวจสอบในงวดปัจจุบัน
-            yearMonth = DateTime.Now.ToString("yyMM")
+            yearMonth = DateTime.Now.ToString("yyMM", New Globalization.CultureInfo("th-TH"))
             Txt_inspection_id.Text = "IS-" & yearMonth & "-0001" ' ใบแรกของงวด
         End If
 
