@@ -8,6 +8,11 @@ Public Class frm_Home_inspection_List
     ''' items act on the row last clicked.
     ''' </summary>
     Dim inspection_id As String
+    ''' <summary>
+    ''' Set before the load error message is shown, so the activation that follows its closing
+    ''' does not reload the grid again.
+    ''' </summary>
+    Dim skip_next_activation As Boolean
 
     Private Sub frm_Home_inspection_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range runs from the first day of the month one year back to the last day of
@@ -107,6 +112,10 @@ Public Class frm_Home_inspection_List
     ''' edit and message dialogs. This is what refreshes the grid after those dialogs close.
     ''' </summary>
     Private Sub frm_Home_inspection_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skip_next_activation Then
+            skip_next_activation = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -174,7 +183,14 @@ Public Class frm_Home_inspection_List
                 thumbnailHeight As Integer = 100
 
             With DataGridView1
+                Dim oldImages As New List(Of Image)
+                For Each r As DataGridViewRow In .Rows
+                    If TypeOf r.Cells(9).Value Is Image Then oldImages.Add(DirectCast(r.Cells(9).Value, Image))
+                Next
                 .Rows.Clear()
+                For Each oldImage As Image In oldImages
+                    oldImage.Dispose()
+                Next
 
                 ' The grid is rebuilt row by row. The index row lines up grid rows with tb1 rows,
                 ' and the "..." button text comes from the column itself.
@@ -203,11 +219,12 @@ Public Class frm_Home_inspection_List
                                 ' stays valid after this stream closes. It must be created inside
                                 ' the Using.
                                 Using fs As New IO.FileStream(fullPath, IO.FileMode.Open, IO.FileAccess.Read)
-                                    Dim original As Image = Image.FromStream(fs)
-                                    ' Every photo is stretched to 180 by 100, whatever its aspect
-                                    ' ratio.
-                                    Dim thumb As New Bitmap(original, New Size(thumbnailWidth, thumbnailHeight))
-                                    .Rows(row).Cells(9).Value = thumb
+                                    Using original As Image = Image.FromStream(fs)
+                                        ' Every photo is stretched to 180 by 100, whatever its aspect
+                                        ' ratio.
+                                        Dim thumb As New Bitmap(original, New Size(thumbnailWidth, thumbnailHeight))
+                                        .Rows(row).Cells(9).Value = thumb
+                                    End Using
                                 End Using
                             Else
                                 .Rows(row).Cells(9).Value = Nothing
@@ -231,10 +248,11 @@ Public Class frm_Home_inspection_List
                                 Using response As System.Net.HttpWebResponse = request.GetResponse()
                                     If response.StatusCode = System.Net.HttpStatusCode.OK Then
                                         ' ถ้ามีรูปภาพให้ดาวน์โหลด
-                                        Using ms As New IO.MemoryStream(New Net.WebClient().DownloadData(urlImage))
-                                            Dim original As Image = Image.FromStream(ms)
-                                            Dim thumb As New Bitmap(original, New Size(thumbnailWidth, thumbnailHeight))
-                                            .Rows(row).Cells(9).Value = thumb
+                                        Using wc As New Net.WebClient(), ms As New IO.MemoryStream(wc.DownloadData(urlImage))
+                                            Using original As Image = Image.FromStream(ms)
+                                                Dim thumb As New Bitmap(original, New Size(thumbnailWidth, thumbnailHeight))
+                                                .Rows(row).Cells(9).Value = thumb
+                                            End Using
                                         End Using
                                     Else
                                         ' ถ้าไม่มีไฟล์ให้เว้นว่างหรือแสดงภาพเริ่มต้น
@@ -291,6 +309,7 @@ Public Class frm_Home_inspection_List
 
 
         Catch ex As Exception
+            skip_next_activation = True
             msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
