@@ -434,8 +434,8 @@ Public Class frm_Loan_create
             Return False
         End If
 
-        ' CInt rounds, so an amount that rounds to 0 is rejected here.
-        If CInt(Txt_Loan_Amount.Text) <= 0 Then
+        ' The amount is rounded, so an amount that rounds to 0 is rejected here.
+        If Math.Round(CDbl(Txt_Loan_Amount.Text)) <= 0 Then
             M_cd.msg_confirm("กรุณาระบุยอดเงินกู้ !", "แจ้งเตือน")
             Txt_Loan_Amount.Focus()
             Return False
@@ -460,6 +460,9 @@ Public Class frm_Loan_create
             ' The number is drawn again just before saving, so any number shown earlier through
             ' the button is replaced.
             txt_contract_no.Text = Generate_Autonumber_No()
+            If txt_contract_no.Text = "" Then
+                Exit Sub
+            End If
             If M_cd.confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
                 Return
             End If
