@@ -33,6 +33,9 @@ Public Class frm_Loan_creditor
         txt_creditor_code.Text = ""
         txt_creditor_name.Text = ""
         txt_creditor_add.Text = ""
+        txt_creditor_phone.Text = ""
+        txt_creditor_remark.Text = ""
+        txt_interest_rate.Text = "0.00"
         CheckEdit_on_off.Checked = True
     End Sub
 
@@ -75,8 +78,8 @@ Public Class frm_Loan_creditor
         genarate_ID_Auto()
     End Sub
     ''' <summary>
-    ''' Builds the next code as "CR" plus a three-digit suffix one higher than the largest stored
-    ''' suffix, so "007" gives "CR008".
+    ''' Builds the next code as "CR" plus a suffix of at least three digits one higher than the
+    ''' largest stored suffix, so "007" gives "CR008".
     ''' </summary>
     Friend Sub genarate_ID_Auto()
         Try
@@ -85,9 +88,9 @@ Public Class frm_Loan_creditor
             Sql = "select count(*) from tbl_loan_creditor"
 
             If cmd_excuteScalar() > 0 Then
-                ' The suffix is ordered as text, which matches numeric order while every stored
-                ' code ends in three zero-padded digits.
-                Sql = "select TOP(1) Right(creditor_code,3)as MaxID from tbl_loan_creditor Order by MaxID DESC"
+                ' Longer codes sort first and codes of equal length are ordered as text, which
+                ' matches numeric order for zero-padded suffixes.
+                Sql = "select TOP(1) SUBSTRING(creditor_code,3,LEN(creditor_code))as MaxID from tbl_loan_creditor Order by LEN(creditor_code) DESC, MaxID DESC"
 
                 Dim dt As DataTable = cmd_excuteTeDataTable()
 
