@@ -11,6 +11,7 @@ Public Class frm_Loan_creditor_list
 
     Dim creditor_id As String
     Dim creditor_name As String
+    Dim skip_next_reload As Boolean
     Private Sub frm_Loan_creditor_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
@@ -41,6 +42,7 @@ Public Class frm_Loan_creditor_list
     ''' create or edit dialog closes. That reload is what makes saved changes show up in the list.
     ''' </summary>
     Private Sub frm_Loan_creditor_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skip_next_reload Then skip_next_reload = False : Return
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -199,6 +201,8 @@ Public Class frm_Loan_creditor_list
 
             End With
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            skip_next_reload = True
             msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
@@ -282,6 +286,10 @@ Public Class frm_Loan_creditor_list
                 Sql = $"SELECT  creditor_id, creditor_code, creditor_name, address, phone, remark, is_active, interest_rate
 FROM  dbo.tbl_loan_creditor WHERE {SqlWhere}"
                 Dim dt As DataTable = cmd_excuteTeDataTable()
+                If dt Is Nothing OrElse dt.Rows.Count = 0 Then
+                    msg_confirm("ไม่พบข้อมูลเจ้าหนี้ !", "แจ้งเตือน")
+                    Exit Sub
+                End If
 
                 .creditor_id = dt.Rows(0).Item("creditor_id").ToString
                 .creditor_code = dt.Rows(0).Item("creditor_code").ToString
