@@ -4,6 +4,7 @@ Public Class frm_Loan_list
     Dim contract_id As String
     Dim contract_no As String
     Dim status As String
+    Dim skip_activated_reload As Boolean
     Private Sub frm_Loan_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range runs from the first day of the month one year back to the last day of
         ' the current month, so about thirteen months of contracts show on first load.
@@ -31,6 +32,10 @@ Public Class frm_Loan_list
     ''' edit and payment dialogs close.
     ''' </summary>
     Private Sub frm_Loan_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skip_activated_reload Then
+            skip_activated_reload = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
@@ -223,6 +228,7 @@ Public Class frm_Loan_list
             End With
         Catch ex As Exception
             ' The exception text is appended so the user can report the actual database error.
+            skip_activated_reload = True
             msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
