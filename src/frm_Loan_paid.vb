@@ -396,7 +396,7 @@ Public Class frm_Loan_paid
             Return False
         End If
 
-        If CInt(txt_payment_amount.Text) <= 0 Then
+        If CDbl(txt_payment_amount.Text) <= 0 Then
             M_cd.msg_confirm("กรุณาระบุยอดเงิน !", "แจ้งเตือน")
             txt_payment_amount.Focus()
             Return False
@@ -404,7 +404,7 @@ Public Class frm_Loan_paid
 
         ' The overpayment check applies only in add mode. Edit mode skips it.
         If btn_Confrim.Text = "บันทึกข้อมูล" Then 'กรณีเพิ่มข้อมูล หรือยอดเงิน < ยอดคงค้าง
-            If CInt(txt_balance_amount_net.Text) < 0 Then 'ให้เตือนแจ้งลูกค้าว่า ยอดเงิน เกิน
+            If CDbl(txt_balance_amount_net.Text) < 0 Then 'ให้เตือนแจ้งลูกค้าว่า ยอดเงิน เกิน
                 M_cd.msg_confirm("คุณไม่ควรชำระเกินกว่ายอดคงค้าง !", "แจ้งเตือน")
                 txt_payment_amount.Focus()
                 Return False
@@ -424,6 +424,7 @@ Public Class frm_Loan_paid
                 ' In add mode the number is generated again at save time, so a number shown
                 ' earlier can be replaced by a newer one.
                 txt_payment_no.Text = Generate_Autonumber_No()
+                If txt_payment_no.Text = "" Then Exit Sub
                 If M_cd.confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then Exit Sub
                 Insert_loan_type()
             Else
