@@ -2,6 +2,7 @@ Imports System.ComponentModel
 
 Public Class frm_Loan_paid_list
     Dim contract_id, payment_id, payment_no, payment_amount As String
+    Private skip_next_activated As Boolean = False
 
     Private Sub frm_Loan_paid_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = GetFirstDayOfMonth(Today.AddMonths(-1))
@@ -23,6 +24,10 @@ Public Class frm_Loan_paid_list
     End Sub
 
     Private Sub frm_Loan_paid_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skip_next_activated Then
+            skip_next_activated = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
     '-----Effect ปุ่ม-----
@@ -139,6 +144,7 @@ Public Class frm_Loan_paid_list
             End With
 
         Catch ex As Exception
+            skip_next_activated = True
             msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
