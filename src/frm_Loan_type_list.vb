@@ -7,6 +7,7 @@ Imports Telerik.Reporting
 Public Class frm_Loan_type_list
     Dim loan_type_id As String
     Dim loan_type_name As String
+    Dim skip_reload_on_activate As Boolean
     Private Sub frm_Loan_type_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -29,6 +30,10 @@ Public Class frm_Loan_type_list
     ''' list and totals reload after every change.
     ''' </summary>
     Private Sub frm_Loan_Contract_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skip_reload_on_activate Then
+            skip_reload_on_activate = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -167,6 +172,7 @@ ORDER BY lt.loan_type_id;
                 Next
             End With
         Catch ex As Exception
+            skip_reload_on_activate = True
             M_cd.msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
