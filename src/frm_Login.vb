@@ -153,6 +153,7 @@ Public Class frm_Login
                 Catch ex As Exception
                     MsgBox("การติดตั้งผิดพลาด: SqlLocalDB64.MSI", MsgBoxStyle.Critical)
                 End Try
+                Exit Sub
             Else
             End If
             Await Task.Run(Function() M_gn.de(M_gn.cmb))
@@ -532,6 +533,12 @@ Public Class frm_Login
                 Me.Hide()
                 Frm_main.ShowDialog()
             Catch ex As Exception
+                Try
+                    SplashScreenManager1.CloseWaitForm()
+                Catch
+                End Try
+                Cursor.Current = Cursors.Default
+                M_cd.msg_error("เกิดข้อผิดพลาดในการเข้าสู่ระบบ ! =>" & ex.Message, "ผิดพลาด")
             End Try
         Finally
             If Not Me.IsDisposed Then
