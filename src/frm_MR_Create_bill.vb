@@ -12,6 +12,7 @@ Public Class frm_MR_Create_bill
     Dim Total_price_net As Double = 0
     Dim selectedRowIndex As Integer = -1
     Dim PrdIdSelect, PrdNameSelect As String
+    Dim detail_saved As Boolean = False
 
     Private Sub frm_Purchase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -92,9 +93,8 @@ Public Class frm_MR_Create_bill
             Dim subtotal As Double = (Qty * Cost_per_unit) + (Qty * Service_cost_R)
 
             ' Cells get formatted text back, not the Double, so later reads convert strings such
-            ' as "1,250.00". Qty is shown with no decimals, so a later recompute reads the rounded
-            ' whole number.
-            DataGridView1.Rows(R).Cells(4).Value = Qty.ToString("#,##0")
+            ' as "1,250.00". Qty keeps up to two decimals, so a later recompute reads the fraction.
+            DataGridView1.Rows(R).Cells(4).Value = Qty.ToString("#,##0.##")
             DataGridView1.Rows(R).Cells(6).Value = Cost_per_unit.ToString("#,##0.00")
             DataGridView1.Rows(R).Cells(7).Value = Service_cost_R.ToString("#,##0.00")
             DataGridView1.Rows(R).Cells(8).Value = subtotal.ToString("#,##0.00")
@@ -453,6 +453,11 @@ Public Class frm_MR_Create_bill
 
             ' 2) บันทึกรายละเอียดการเบิกวัสดุ (Detail) ลงตาราง tbl_MR_item
             Insert_into_detail(newHeaderID)
+            ' The saved header holds this number, so the numbering moves on even when its lines fail.
+            If Not detail_saved Then
+                M_bill_running_number.UpdateBillRunning(tbleName, docType, prefix, Txt_bill_number.Text)
+                Exit Sub
+            End If
 
             Call M_cd.msg_ok("บันทึกข้อมูลสำเร็จ", "สำเร็จ")
 
@@ -518,6 +523,7 @@ Public Class frm_MR_Create_bill
             ' Detail rows are replaced through Insert_into_detail, which deletes all existing
             ' lines for this header first.
             Insert_into_detail(header_id)
+            If Not detail_saved Then Exit Sub
 
             ' 2) Save_data ให้กับ ListView ในหน้า billlist
             If frm_MR_bill_list.Visible = True Then
@@ -545,6 +551,7 @@ Public Class frm_MR_Create_bill
         End If
 
         ' จากนั้นใส่รายการใหม่เข้าไป
+        detail_saved = False
         Try
             Call M_cd.connect()
             With DataGridView1
@@ -589,9 +596,10 @@ Public Class frm_MR_Create_bill
                     End With
                 Next
             End With
+            detail_saved = True
         Catch ex As Exception
-            ' A failure on any line is only reported here. Lines already inserted stay, and the
-            ' caller still continues to its success message.
+            ' A failure on any line is reported here. Lines already inserted stay, and the
+            ' caller stops before its success message.
             Call M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล tbl_MR_item ได้ ! " & ex.Message, "แจ้งเตือน")
         End Try
 
