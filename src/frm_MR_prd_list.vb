@@ -133,7 +133,7 @@ Public Class frm_MR_prd_list
             End If
 
             If combo_Status.Text <> "ทั้งหมด" Then
-                whereClause &= " AND status = '" & combo_Status.Text.Replace("'", "''") & "'"
+                whereClause &= " AND m.mr_status = '" & combo_Status.Text.Replace("'", "''") & "'"
             End If
 
             If Combo_category.Text <> "ทั้งหมด" Then
