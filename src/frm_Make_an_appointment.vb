@@ -173,9 +173,12 @@ Public Class frm_Make_an_appointment
                 Dim Year As String = DateTime.Now.Year + 543
                 Dim Two_Year As String = Mid(Year, 3, 2)
                 Dim Auto_Fix_ID As Integer = M_cn.cmd_excuteScalar + 1
-                ' The sequence is the shop's row count plus one, padded to six digits, and it does
-                ' not restart each year. For example, shop "S1" with 41 rows gives "S1-AP43000042"
-                ' in that year.
+                Do While SA_ID_Exists(Frm_main.StatusLbl_Shop_ID.Text & "-AP" & Two_Year + Auto_Fix_ID.ToString.PadLeft(6, "0"))
+                    Auto_Fix_ID += 1
+                Loop
+                ' The sequence starts at the shop's row count plus one and moves past any ID already
+                ' in use. It is padded to six digits, and it does not restart each year. For example,
+                ' shop "S1" with 41 rows gives "S1-AP43000042" in that year.
                 txt_SA_ID.Text = Frm_main.StatusLbl_Shop_ID.Text & "-AP" & Two_Year + Auto_Fix_ID.ToString.PadLeft(6, "0")
             Else
                 Dim Year As String = DateTime.Now.Year + 543
@@ -252,8 +255,8 @@ Public Class frm_Make_an_appointment
             Try
                 ' Failures here are ignored, and success is reported once the appointment row
                 ' itself is deleted.
-                If Execute_Command("delete from tb_Make_Detail_Call where Shop_ID=@Shop_ID AND SA_ID=@SA_ID",
-                                   "Shop_ID", Frm_main.StatusLbl_Shop_ID.Text, "SA_ID", txt_SA_ID.Text) = 0 Then
+                If Execute_Command("delete from tb_Make_Detail_Call where SA_ID=@SA_ID",
+                                   "SA_ID", txt_SA_ID.Text) = 0 Then
                 End If
             Catch ex As Exception
             End Try
@@ -390,8 +393,9 @@ Public Class frm_Make_an_appointment
             End Using
             ' GetResponse throws on a non-success HTTP status. The Catch then shows the error, and
             ' no log row is written for a failed send.
-            Dim response = DirectCast(request.GetResponse(), HttpWebResponse)
-            Dim responseString = (New StreamReader(response.GetResponseStream())).ReadToEnd()
+            Using response = DirectCast(request.GetResponse(), HttpWebResponse), reader As New StreamReader(response.GetResponseStream())
+                Dim responseString = reader.ReadToEnd()
+            End Using
             M_cn.Sql = "insert into tb_Make_Detail_Call values(@SA_ID,@Call_Date,@Detail)"
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 M_cn.cmd = New SqlClient.SqlCommand(M_cn.Sql, M_cn.Cn)
@@ -524,6 +528,13 @@ Public Class frm_Make_an_appointment
     Private Function Execute_Command(sql As String, ParamArray values() As Object) As Integer
         Using cmd = Make_Command(sql, values)
             Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Private Function SA_ID_Exists(id As String) As Boolean
+        Using cmd = Make_Command("select count(SA_ID) from tb_Make_an_appointment where Shop_ID=@Shop_ID AND SA_ID=@SA_ID",
+                                 "Shop_ID", Frm_main.StatusLbl_Shop_ID.Text, "SA_ID", id)
+            Return Convert.ToInt32(cmd.ExecuteScalar()) > 0
         End Using
     End Function
 
