@@ -111,7 +111,7 @@ Public Class frm_Make_an_appointment_Day
             Dim SqlExport As String = "select Count(SA_ID)as SA_Bill_ID from tb_Make_an_appointment where FT_Date between '" & M_gn.GetdateStart(dateStart) & "' AND '" & M_gn.GetdateStart(dateEnd) & "'"
             Dim DT_Date As DataTable = M_cn.QueryAsDataTable(SqlExport)
             ' If the query fails or the count cannot be read, the total shows 0.
-            Dim QQ As Double = DT_Date(0)("SA_Bill_ID")
+            Dim QQ As Double = DT_Date.Rows(0)("SA_Bill_ID")
             Lbl_Total_QTY.Text = QQ.ToString("#,##0")
         Catch ex As Exception
             Lbl_Total_QTY.Text = "0"
@@ -152,6 +152,12 @@ Public Class frm_Make_an_appointment_Day
     Private Sub AddLabelDayToFlDay(startDayAtFlNumber As Integer,
                                    totalDaysInMonth As Integer)
         For Each fl As FlowLayoutPanel In listFlDay
+            For i As Integer = fl.Controls.Count - 1 To 0 Step -1
+                Dim c As Control = fl.Controls(i)
+                Dim f As Font = c.Font
+                c.Dispose()
+                If f IsNot fl.Font Then f.Dispose()
+            Next
             fl.Controls.Clear()
             ' Tag 0 marks a cell as not belonging to the month until the loop below gives it a day
             ' number.
