@@ -12,7 +12,11 @@ Public Class frm_Menu_Service_Claim
     ''' closes.
     ''' </summary>
     Private Sub frm_Project_Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim Sel_PJ_ID As String = Lbl_PJ_ID.Text
+        Dim Sel_PJ_Name As String = Lbl_PJ_Name.Text
         Project_Name()
+        Lbl_PJ_ID.Text = Sel_PJ_ID
+        Lbl_PJ_Name.Text = Sel_PJ_Name
         Home_Name()
     End Sub
 
@@ -25,7 +29,7 @@ Public Class frm_Menu_Service_Claim
 
 
     Private Sub Btn_Search_Project_Click(sender As Object, e As EventArgs) Handles Btn_Search_Project.Click
-        FlowLayoutPanel2.Controls.Clear()
+        Clear_Home_Panel()
         GroupControl_Home.Text = ""
         Project_Name()
     End Sub
@@ -40,7 +44,7 @@ Public Class frm_Menu_Service_Claim
         Cursor.Current = Cursors.WaitCursor
         Lbl_PJ_ID.Text = ""
         Lbl_PJ_Name.Text = ""
-        FlowLayoutPanel1.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel1)
         Sql = M_home_sale.GetProjectSummarySQL(Login_username, Txt_Search_Project.Text)
         Dim DT_Proj = cmd_excutedatatable()
         For i = 0 To DT_Proj.Rows.Count - 1
@@ -125,6 +129,40 @@ Public Class frm_Menu_Service_Claim
         End If
     End Sub
 
+    Dim Home_ToolTips As New System.Collections.Generic.List(Of ToolTip)
+
+    Private Sub Clear_Home_Panel()
+        For Each tip As ToolTip In Home_ToolTips
+            tip.Dispose()
+        Next
+        Home_ToolTips.Clear()
+        Clear_Panel(FlowLayoutPanel2)
+    End Sub
+
+    Private Sub Clear_Panel(panel As Control)
+        Dim old_controls(panel.Controls.Count - 1) As Control
+        panel.Controls.CopyTo(old_controls, 0)
+        panel.Controls.Clear()
+        For Each c As Control In old_controls
+            Dispose_Control_Tree(c)
+        Next
+    End Sub
+
+    Private Sub Dispose_Control_Tree(c As Control)
+        Dim children(c.Controls.Count - 1) As Control
+        c.Controls.CopyTo(children, 0)
+        For Each child As Control In children
+            Dispose_Control_Tree(child)
+        Next
+        Dim fnt As Font = c.Font
+        Dim own_font As Boolean = c.Parent Is Nothing OrElse fnt IsNot c.Parent.Font
+        Dim img As Image = Nothing
+        If TypeOf c Is ButtonBase Then img = DirectCast(c, ButtonBase).Image
+        c.Dispose()
+        If own_font Then fnt.Dispose()
+        If img IsNot Nothing Then img.Dispose()
+    End Sub
+
     Friend Sub Home_Name()
         If RadioButton1_Left_Ligth.Checked = True Then
             FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.LeftToRight
@@ -133,7 +171,7 @@ Public Class frm_Menu_Service_Claim
         Else
             FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.BottomUp
         End If
-        FlowLayoutPanel2.Controls.Clear()
+        Clear_Home_Panel()
         ' Passes whatever Lbl_PJ_ID holds, including an empty string before a project has been
         ' picked.
         Sql = M_home_sale.GetHomeSummarySQL(Login_username, Lbl_PJ_ID.Text, "", "")
@@ -152,9 +190,9 @@ Public Class frm_Menu_Service_Claim
                 Try
                     Dim byte_array = CType(DT_Home.Rows(i)("H_Pic"), Byte())
                     If byte_array.Length > 0 Then
-                        Dim img As Image
-                        img = Image.FromStream(New IO.MemoryStream(byte_array))
-                        Bq_name.Image = ResizeImage(img, 150, 100)
+                        Using img As Image = Image.FromStream(New IO.MemoryStream(byte_array))
+                            Bq_name.Image = ResizeImage(img, 150, 100)
+                        End Using
                     Else
                         Bq_name.Image = ResizeImage(Preview, 150, 100)
                     End If
@@ -222,6 +260,7 @@ Public Class frm_Menu_Service_Claim
 
                 ' Each booked house gets its own ToolTip, titled with the customer name and phone.
                 Dim info As New ToolTip
+                Home_ToolTips.Add(info)
                 info.ToolTipTitle = "ลูกค้า " & vbNewLine & DT_Home.Rows(i)("CS_Name").ToString & " " & DT_Home.Rows(i)("CS_Phone").ToString
                 info.UseFading = True
                 info.UseAnimation = True
