@@ -132,9 +132,8 @@ Public Class frm_Money_Total_Project
         Dim sumProfit As Double = Sum_Column_DataGridView(DataGridView1, 15)
 
         ' This is recomputed from the totals because row percentages cannot be added. Example:
-        ' profit 150,000 on net income 1,000,000 gives 15.00 %. Zero net income yields infinity or
-        ' NaN, not an exception.
-        Dim sumProfitPercent As Double = (sumProfit * 100) / sumNetIncome
+        ' profit 150,000 on net income 1,000,000 gives 15.00 %. Zero net income shows 0.00 %.
+        Dim sumProfitPercent As Double = If(sumNetIncome <> 0, (sumProfit * 100) / sumNetIncome, 0)
 
         Dim Fm As String = "###,###,##0.00"
 
