@@ -15,7 +15,7 @@ Public Class frm_New_Billing_Note_Select_Cus
             ' The count is read before the add, so numbering starts at 1.
             item_list(0) = ListView1.Items.Count + 1
             item_list(1) = dt.Rows(i)("Cus_ID")
-            item_list(2) = dt.Rows(i)("Cus_Name")
+            item_list(2) = dt.Rows(i)("Cus_Name").ToString
             Dim item As New ListViewItem(item_list)
             ListView1.Items.Add(item)
         Next
@@ -31,7 +31,7 @@ Public Class frm_New_Billing_Note_Select_Cus
         Next
     End Sub
     Private Sub txt_Search_TextChanged(sender As Object, e As EventArgs) Handles txt_Search.TextChanged
-        Sql = String.Format("select Cus_ID,Cus_Name from tb_Sale where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND Cus_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' AND SA_Status='DELIVERY NOTE' GROUP BY Cus_ID,Cus_Name")
+        Sql = "select Cus_ID,Cus_Name from tb_Sale where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND Cus_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' AND SA_Status='DELIVERY NOTE' GROUP BY Cus_ID,Cus_Name"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         ListView1.Items.Clear()
         For i As Integer = 0 To dt.Rows.Count - 1
