@@ -7,6 +7,11 @@ Imports System.Data.SqlClient
 Public Class frm_New_Prd_Cal_Cos
 
     ''' <summary>
+    ''' True when the last Cal_Total_Cos parsed all six parts.
+    ''' </summary>
+    Private Cos_Valid As Boolean
+
+    ''' <summary>
     ''' ------------------------------------------------------------------------------------------------------------------------
     ''' คำนวน Total Cos - Enter
     ''' </summary>
@@ -98,9 +103,11 @@ Public Class frm_New_Prd_Cal_Cos
             txt_Cos_4.Text = cos_4.ToString("#,##0.00")
             txt_Cos_5.Text = cos_5.ToString("#,##0.00")
             txt_Cos_6.Text = cos_6.ToString("#,##0.00")
+            Cos_Valid = True
 
 
         Catch ex As Exception
+            Cos_Valid = False
             msg_error("ใส่ข้อมูลผิดพลาด", "ผิดพลาด")
         End Try
     End Sub
@@ -146,6 +153,7 @@ Public Class frm_New_Prd_Cal_Cos
     Private Sub btn_Ad_Save_Click(sender As Object, e As EventArgs) Handles btn_Ad_Save_Prd.Click
         ' Re-total first so the confirmed and saved total matches what is on screen.
         Cal_Total_Cos()
+        If Not Cos_Valid Then Exit Sub
         ' Without a product ID nothing is saved and the form just closes.
         If txt_Prd_ID.Text = "" Then
             msg_error("รายการสินค้านี้ ยังไม่เคยถูกสร้างหรือยังไม่มีข้อมูล !", "ผิดพลาด")
@@ -220,6 +228,7 @@ Public Class frm_New_Prd_Cal_Cos
         ''' Play Sound
         M_gn.PlaySoundEffect_Click()
         Cal_Total_Cos()
+        If Not Cos_Valid Then Exit Sub
         If txt_Prd_ID.Text = "" Then
             msg_error("รายการสินค้านี้ ยังไม่เคยถูกสร้างหรือยังไม่มีข้อมูล !", "ผิดพลาด")
             Me.Close()
