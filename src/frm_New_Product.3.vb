@@ -29,12 +29,12 @@ Partial Public Class frm_New_Product
 
         ' Cost must be zero or more. Sale may equal cost but not be lower: with cost 10, a sale
         ' price of 10 passes and 9.99 is refused.
-        If txt_Price_Cos.Text = "" OrElse CDbl(txt_Price_Cos.Text) < 0 Then
+        If txt_Price_Cos.Text = "" OrElse IsNumeric(txt_Price_Cos.Text) = False OrElse CDbl(txt_Price_Cos.Text) < 0 Then
             msg_error("กรุณกรอกข้อมูล" & " ราคาต้นทุน" & " !", "ผิดพลาด")
             txt_Price_Cos.Focus()
             Exit Sub
         End If
-        If txt_Price_Sale.Text = "" OrElse CDbl(txt_Price_Sale.Text) < CDbl(txt_Price_Cos.Text) Then
+        If txt_Price_Sale.Text = "" OrElse IsNumeric(txt_Price_Sale.Text) = False OrElse CDbl(txt_Price_Sale.Text) < CDbl(txt_Price_Cos.Text) Then
             msg_error("กรุณกรอกข้อมูล" & " ราคาขาย" & " หรือ" & " ต้องมากกว่าราคาต้นทุน" & " !", "ผิดพลาด")
             txt_Price_Sale.Focus()
             Exit Sub
@@ -225,6 +225,10 @@ Partial Public Class frm_New_Product
             newBitMap.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
 
             Dim arrImage() As Byte = ms.ToArray()
+            gr.Dispose()
+            newBitMap.Dispose()
+            bm.Dispose()
+            ms.Dispose()
 
             cmd.Parameters.AddWithValue("Prd_Pic", arrImage)
         End If
@@ -389,12 +393,12 @@ Partial Public Class frm_New_Product
             Exit Sub
         End If
 
-        If txt_Price_Cos.Text = "" OrElse CDbl(txt_Price_Cos.Text) < 0 Then
+        If txt_Price_Cos.Text = "" OrElse IsNumeric(txt_Price_Cos.Text) = False OrElse CDbl(txt_Price_Cos.Text) < 0 Then
             msg_error("กรุณกรอกข้อมูล" & " ราคาต้นทุน" & " !", "ผิดพลาด")
             txt_Price_Cos.Focus()
             Exit Sub
         End If
-        If txt_Price_Sale.Text = "" OrElse CDbl(txt_Price_Sale.Text) < CDbl(txt_Price_Cos.Text) Then
+        If txt_Price_Sale.Text = "" OrElse IsNumeric(txt_Price_Sale.Text) = False OrElse CDbl(txt_Price_Sale.Text) < CDbl(txt_Price_Cos.Text) Then
             msg_error("กรุณกรอกข้อมูล" & " ราคาขาย" & " หรือ" & " ต้องมากกว่าราคาต้นทุน" & " !", "ผิดพลาด")
             txt_Price_Sale.Focus()
             Exit Sub
