@@ -47,7 +47,16 @@ Partial Public Class frm_New_Product
 
         Module_database.Sql = "select Prd_Qty from tb_Product Where Shop_ID=N'" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "'" & " AND Prd_ID=N'" & Replace(txt_Prd_ID.Text, "'", "''") & "'"
         Dim dt0 As DataTable = Module_database.cmd_excuteTeDataTable
+        If dt0.Rows.Count = 0 Then
+            Module_database.msg_error("ไม่พบรหัสสินค้านี้ในหน้าร้านที่เลือก !", "ผิดพลาด")
+            Return
+        End If
         Dim Qty_Update_Befor As String = dt0.Rows(0)("Prd_Qty").ToString
+        If Not IsNumeric(Txt_New_Qty.Text) Then
+            Module_database.msg_error("กรุณากรอกจำนวนสินค้าเป็นตัวเลข !", "ผิดพลาด")
+            Return
+        End If
+        Dim Qty_New As Double = CDbl(Txt_New_Qty.Text)
         If Module_database.confirm("คุณต้องการแก้ไขจำนวนสินค้าจาก " & Qty_Update_Befor & " เป็น " & Txt_New_Qty.Text & " ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Return
         Cursor.Current = Cursors.WaitCursor
 
@@ -60,9 +69,8 @@ Partial Public Class frm_New_Product
         dt0 = Module_database.cmd_excuteTeDataTable
         Txt_New_Qty.Text = dt0.Rows(0)("Prd_Qty").ToString
 
-        ' Success is judged only by the quantity changing. Entering the same number as before,
-        ' such as 10 to 10, is reported as a failure.
-        If CDbl(Qty_Update_Befor) <> CDbl(Txt_New_Qty.Text) Then
+        ' Success is judged by the stored quantity matching the value entered.
+        If Qty_New = CDbl(Txt_New_Qty.Text) Then
             frm_Product.Search_Product()
             msg_ok("แก้ไขจำนวนสินค้าสำเร็จ ", "สำเร็จ")
         Else
