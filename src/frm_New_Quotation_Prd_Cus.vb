@@ -85,7 +85,7 @@ Public Class frm_New_Quotation_Prd_Cus
 
 
                 .Chk_Credit.Checked = dt.Rows(0).Item("Cus_Credit")
-                .Lbl_CusTaxID.Text = dt.Rows(0).Item("Cus_Tax_ID")
+                .Lbl_CusTaxID.Text = dt.Rows(0).Item("Cus_Tax_ID").ToString
 
 
             End With
