@@ -16,7 +16,7 @@ Public Class frm_New_Quotation_Selec_Prc_Sale
             data(0) = ListView1.Items.Count + 1
             data(1) = dt.Rows(x)("Price_Sale_Detail")
             data(2) = dt.Rows(x)("Price_Sale")
-            data(2) = FormatNumber(data(2), 0, TriState.True, TriState.True, TriState.True)
+            data(2) = FormatNumber(data(2), 2, TriState.True, TriState.True, TriState.True)
             data(3) = dt.Rows(x)("LineID")
             Dim ListItem As ListViewItem
             ListItem = New ListViewItem(data)
@@ -48,8 +48,8 @@ Public Class frm_New_Quotation_Selec_Prc_Sale
         ' With no focused row nothing is copied and the window stays open.
         If ListView1.FocusedItem Is Nothing Then Exit Sub
         Dim Xitem As Integer = ListView1.FocusedItem.Index
-        ' Column 2 holds the price rounded to whole units, so "1,234" parses back as 1234 and any
-        ' fraction is lost.
+        ' Column 2 holds the price with two decimals, so "1,234.56" parses back as 1234.56 and the
+        ' fraction is kept.
         Dim Prc_sale As Double = ListView1.Items(Xitem).SubItems(2).Text
         frm_New_Quotation_Prc_Selec.txt_Prc_Sale.Text = Prc_sale.ToString("#,##0.00")
 
