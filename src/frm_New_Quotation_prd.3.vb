@@ -33,9 +33,11 @@ Partial Public Class frm_New_Quotation_prd
                 If My.Settings.Swicht_ConnectionString_Control = "" Then
                     Dim db0 As New SqlConnection("Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=" & My.Settings.CN_Parth & ";Integrated Security=True;Connect Timeout=30")
                     If db0.State = ConnectionState.Closed Then db0.Open()
+                    db0.Dispose()
                 Else
                     Dim db As New SqlConnection("Data Source=" & My.Settings.ServerName_Cn_Control & ";Initial Catalog=" & My.Settings.Databass_Cn_Control & ";user id=" & My.Settings.UserName_Cn_Control & ";password=" & My.Settings.Password_Cn_Control)
                     If db.State = ConnectionState.Closed Then db.Open()
+                    db.Dispose()
                 End If
 
             Catch ex As Exception
@@ -190,7 +192,7 @@ Partial Public Class frm_New_Quotation_prd
             cmd.Parameters.AddWithValue("Shop_ID", Shop_ID)
             cmd.Parameters.AddWithValue("Prd_SN", Prd_SN)
             ' If the serial is already recorded for this shop under any issue, that row is deleted
-            ' and no new row is written. Only serials not yet recorded are inserted.
+            ' first. Every listed serial is then inserted.
             If CInt(cmd.ExecuteScalar()) > 0 Then
                 'ลบก่อน
                 Sql = "delete from tb_Quotation_Prd_Serieal where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
@@ -199,7 +201,7 @@ Partial Public Class frm_New_Quotation_prd
                 cmd.Parameters.AddWithValue("Prd_SN", Prd_SN)
                 If cmd.ExecuteNonQuery() = 0 Then
                 End If
-            Else
+            End If
                 Sql = "insert into tb_Quotation_Prd_Serieal (QT_ID,Prd_ID,prd_Name,Prd_SN,FT_Date,Shop_ID) values (@QT_ID,@Prd_ID,@prd_Name,@Prd_SN,@FT_Date,@Shop_ID)"
                 If My.Settings.Swicht_ConnectionString_Control = "" Then
                     cmd = New SqlCommand(Sql, Cn)
@@ -216,7 +218,6 @@ Partial Public Class frm_New_Quotation_prd
                     msg_error("ไม่สามารถบันทึกรายการได้ tb_Quotation_Prd_Serieal !", "ผิดพลาด")
                     Exit Sub
                 End If
-            End If
         Next
         '==========================================================================
         '=== update ข้อมูล เบิกสินค้า
@@ -228,7 +229,7 @@ Partial Public Class frm_New_Quotation_prd
                 cmd = New SqlCommand(Sql, Cn2)
             End If
             cmd.Parameters.Clear()
-            ' Every listed serial gets this status, whether the branch above deleted or inserted.
+            ' Every listed serial gets this status.
             ' The value is stored exactly as spelled.
             cmd.Parameters.AddWithValue("Prd_SN_Status", "ORTHER")
             cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
