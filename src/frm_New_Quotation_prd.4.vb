@@ -17,6 +17,19 @@ Partial Public Class frm_New_Quotation_prd
             Exit Sub
         End If
 
+        ' เช็คว่ามีสินค้าทุกรายการในสต็อก ก่อนเริ่มคืนจำนวน
+        For i = 0 To ListView1.Items.Count - 1
+            Call connect()
+            Sql = "select count(*) from tb_Product where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
+            cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+            cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+            cmd.Parameters.AddWithValue("Prd_ID", ListView1.Items(i).SubItems(1).Text)
+            If CInt(cmd.ExecuteScalar()) = 0 Then
+                msg_error("Update_Cus_Stock_tb_Product สินค้าไม่สำเร็จ", "ผิดพลาด")
+                Exit Sub
+            End If
+        Next
+
         ' คืนจำนวนสินค้า ระบบจะย้อนค่าให้ จำนวนสินค้า แบ่งเป็น ระบบขายของตัวเอง และ ขายอุปกรณ์ 
         For i = 0 To ListView1.Items.Count - 1
             Call connect()     ' ต้อง connection ก่อนค่อยเช็ค 
