@@ -177,7 +177,7 @@ Partial Public Class frm_New_Recive_Prd
     Public Sub Select_to_Data_ListView2()
         Cursor.Current = Cursors.WaitCursor
         Dim Search_Text As String = txt_Search.Text.Replace("'", "''")
-        Sql = String.Format("select TOP(200) * from tb_Recive_Detail INNER JOIN tb_Product ON tb_Recive_Detail.Prd_ID = tb_Product.Prd_ID where tb_Recive_Detail.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND tb_Recive_Detail.Prd_ID like N'%" & Search_Text & "%' OR tb_Recive_Detail.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND tb_Recive_Detail.Prd_Name like N'%" & Search_Text & "%' ORDER By tb_Recive_Detail.Rcv_ID ASC")
+        Sql = "select TOP(200) * from tb_Recive_Detail INNER JOIN tb_Product ON tb_Recive_Detail.Prd_ID = tb_Product.Prd_ID where tb_Recive_Detail.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND tb_Recive_Detail.Prd_ID like N'%" & Search_Text & "%' OR tb_Recive_Detail.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND tb_Recive_Detail.Prd_Name like N'%" & Search_Text & "%' ORDER By tb_Recive_Detail.Rcv_ID ASC"
         Dim dt As DataTable = cmd_excuteTeDataTable()
         ListView2.Items.Clear()
         For i As Integer = 0 To dt.Rows.Count - 1
@@ -265,9 +265,9 @@ Partial Public Class frm_New_Recive_Prd
         Dim Search_Text As String = txt_Search.Text.Replace("'", "''")
         Dim Grp_Text As String = Comb_grp.Text.Replace("'", "''")
         If Comb_grp.Text = "" Then
-            Sql = String.Format("select TOP 100 prd_id,prd_name,Prd_Qty,prd_unit,prd_cos,prd_Sale,Prd_Detail from tb_product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_ID like N'%" & Search_Text & "%' OR Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_Name like N'%" & Search_Text & "%'")
+            Sql = "select TOP 100 prd_id,prd_name,Prd_Qty,prd_unit,prd_cos,prd_Sale,Prd_Detail from tb_product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_ID like N'%" & Search_Text & "%' OR Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND prd_Name like N'%" & Search_Text & "%'"
         Else
-            Sql = String.Format("select TOP 100 prd_id,prd_name,Prd_Qty,prd_unit,prd_cos,prd_Sale,Prd_Detail from tb_product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_Grp_Name like N'%" & Grp_Text & "%' AND prd_ID like N'%" & Search_Text & "%' OR Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_Grp_Name like N'%" & Grp_Text & "%' AND prd_Name like N'%" & Search_Text & "%'")
+            Sql = "select TOP 100 prd_id,prd_name,Prd_Qty,prd_unit,prd_cos,prd_Sale,Prd_Detail from tb_product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_Grp_Name like N'%" & Grp_Text & "%' AND prd_ID like N'%" & Search_Text & "%' OR Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_Grp_Name like N'%" & Grp_Text & "%' AND prd_Name like N'%" & Search_Text & "%'"
         End If
 
         Dim dt As DataTable = cmd_excuteTeDataTable()
