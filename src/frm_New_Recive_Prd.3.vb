@@ -54,6 +54,8 @@ Partial Public Class frm_New_Recive_Prd
 
                 End With
             Catch ex As Exception
+                MessageBox.Show("เกิดความผิดพลาด Get_to_frm_New_Rcv_Prc_Selec_Add() =>" & ex.Message)
+                Exit Sub
             End Try
 
 
@@ -73,8 +75,8 @@ Partial Public Class frm_New_Recive_Prd
 
                 Dim DtT As DataTable = executeSql("select SUM (Prd_Qty)as Total_Prd_Qty,SUM (Total_Prd_Cos)as Total_Prd_Cos from tb_Recive_Detail Where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_ID='" & Prd_ID & "'")
 
-                Dim Total_Prd_Qty As Double = DtT(0).Item("Total_Prd_Qty")
-                Dim Total_Prd_Cos As Double = DtT(0).Item("Total_Prd_Cos")
+                Dim Total_Prd_Qty As Double = DtT.Rows(0).Item("Total_Prd_Qty")
+                Dim Total_Prd_Cos As Double = DtT.Rows(0).Item("Total_Prd_Cos")
                 With frm_New_Rcv_Prc_Selec
                     Sql = "select prd_ID, prd_Name, prd_Unit, prd_Sale, Prd_Cos from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_ID='" & Prd_ID & "'"
                     Dim dt As DataTable
@@ -167,7 +169,7 @@ Partial Public Class frm_New_Recive_Prd
             txt_Total_Cos_Vat.Text = Cal_C_Vat.ToString("#,##0.00")
         ElseIf Vat_Type.Text = "in vat" Then
 
-            Dim Cal_Cos_Ex_Vat As Double = Ex_Vat / 1.07
+            Dim Cal_Cos_Ex_Vat As Double = Ex_Vat / (1 + Vat_Per / 100)
             Txt_Cos_Ex_Vat.Text = Cal_Cos_Ex_Vat.ToString("#,##0.00")
             Dim Caltax As Double = Ex_Vat - Cal_Cos_Ex_Vat
             Txt_Vat.Text = Caltax.ToString("#,##0.00")
@@ -391,7 +393,7 @@ Partial Public Class frm_New_Recive_Prd
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MessageBox.Show("เกิดความผิดพลาด Delete_tb_Recive_Detail() =>" & ex.Message)
         End Try
 
     End Sub
@@ -412,7 +414,7 @@ Partial Public Class frm_New_Recive_Prd
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MessageBox.Show("เกิดความผิดพลาด Delete_tb_Recive() =>" & ex.Message)
         End Try
 
     End Sub
