@@ -13,6 +13,14 @@ Partial Public Class frm_New_Recive_Prd
         Dim i As Integer
         For i = 0 To (ListView1.Items.Count - 1)
             connect()
+            Sql = "select prd_ID from tb_Product where Shop_ID=@p0 AND prd_ID=@p1"
+            If Get_Table(Sql, Frm_main.StatusLbl_Shop_ID.Text, ListView1.Items(i).SubItems(1).Text).Rows.Count = 0 Then
+                msg_error("เพิ่ม Update_Stock_tb_Product สินค้าไม่สำเร็จ", "ผิดพลาด")
+                Exit Sub
+            End If
+        Next
+        For i = 0 To (ListView1.Items.Count - 1)
+            connect()
             ' The update adds to the current stock rather than replacing it, so running this twice
             ' for one receipt counts the goods twice.
             Sql = "update tb_product set Prd_Qty+=@Prd_Qty where Shop_ID=@Shop_ID AND prd_id=@Prd_ID"
