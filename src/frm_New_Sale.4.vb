@@ -50,7 +50,7 @@ Partial Public Class frm_New_Sale
             txt_SA_ID.Text = dt_b.Rows(0)("SA_ID").ToString
             Combo_Remark.Text = dt_b.Rows(0)("SA_Remark").ToString
             Discount_Bill_Sale = CDbl(dt_b.Rows(0)("SA_Discou_Bill"))
-            ' Only this loader reapplies the stored bill discount. The ListView4 loader does not.
+            ' Both loaders reapply the stored bill discount.
             Call SetManualBillDiscount(Discount_Bill_Sale, 0)
             ' The stored date goes through its string form and is parsed back with the current
             ' culture.
@@ -176,8 +176,7 @@ Partial Public Class frm_New_Sale
     Private Sub Get_Data_ID_Sale_To_Duble_click_Listview4()
         Dim IndexOfData As Integer = ListView4.FocusedItem.Index
         ' This list keeps the sale ID in sub-item 5 and the customer ID in sub-item 6. Unlike
-        ' Get_Data_ID_Sale, this path does not reapply the bill discount, reset ListView4 or
-        ' switch tabs.
+        ' Get_Data_ID_Sale, this path does not reset ListView4 or switch tabs.
         Dim IOD_Sa_ID As String = ListView4.Items(IndexOfData).SubItems(5).Text
         Dim IOD_Cus_ID As String = ListView4.Items(IndexOfData).SubItems(6).Text
         Cursor.Current = Cursors.WaitCursor
@@ -215,6 +214,7 @@ Partial Public Class frm_New_Sale
             Dim dt_b As DataTable = cmd_excuteTeDataTable()
             txt_SA_ID.Text = dt_b.Rows(0)("SA_ID").ToString
             Combo_Remark.Text = dt_b.Rows(0)("SA_Remark").ToString
+            Call SetManualBillDiscount(CDbl(dt_b.Rows(0)("SA_Discou_Bill")), 0)
 
             DateTimePicker1_Sale.Value = dt_b.Rows(0)("SA_Date").ToString
             DateTimePicker2_Receipet.Value = dt_b.Rows(0)("Receipet_Date").ToString
