@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Public Class frm_New_Sale_Confirm_Adcredit
+    Private Mouney_Card As Double
 
 
     Private Sub txt_Cus_ID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Cus_ID.KeyPress
@@ -21,11 +22,13 @@ Public Class frm_New_Sale_Confirm_Adcredit
                 Dim Cus_Credit As Integer = dt.Rows(0)("Cus_Credit")
                 ' Only Cus_Credit = 1 fills the amounts; other customers leave them unchanged.
                 If Cus_Credit = 1 Then
+                    Mouney_Card = CDbl(dt.Rows(0)("Cus_Mouney"))
                     txt_Mouney_Credit.Text = CDbl(dt.Rows(0)("Cus_Mouney")).ToString("#,##0.00")
                     txt_Mouney_Credit_Pay.Text = CDbl(dt.Rows(0)("Cus_Mouney")).ToString("#,##0.00")
                     txt_Mouney_Credit.Select()
                 Else
                     msg_confirm("ไม่ใช่ลูกค้าเครดิต !", "แจ้งเตือน")
+                    txt_Cus_ID.Text = ""
                 End If
             End If
         End If
@@ -50,6 +53,11 @@ Public Class frm_New_Sale_Confirm_Adcredit
         End If
     End Sub
     Private Sub ConfirmSave_Mouney()
+        If CDbl(txt_Mouney_Credit_Pay.Text) > Mouney_Card Then
+            msg_confirm("ยอดเงินที่ใช้เกินวงเงินคงเหลือ !", "แจ้งเตือน")
+            Exit Sub
+        End If
+        txt_Mouney_Credit.Text = Mouney_Card - CDbl(txt_Mouney_Credit_Pay.Text)
         ' Answering No exits before any database write.
         If confirm("ระบบจะทำการอัพเดท ยอดวงเงินลูกค้า  " & txt_Cus_Name.Text & " เป็นวงเงิน " & txt_Mouney_Credit.Text & "  บาท แล้วจะนำยอดเงิน " & txt_Mouney_Credit_Pay.Text & " ไปใช้งาน  คุณต้องการดำเนินการต่อ ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
             Exit Sub
@@ -72,6 +80,7 @@ Public Class frm_New_Sale_Confirm_Adcredit
         If cmd.ExecuteNonQuery = 0 Then
             Exit Sub
         End If
+        Mouney_Card = CDbl(txt_Mouney_Credit.Text)
 
         Update_Cus_Credit_Adcredit()
     End Sub
@@ -111,13 +120,13 @@ Public Class frm_New_Sale_Confirm_Adcredit
     Private Sub txt_Mouney_Credit_Pay_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Mouney_Credit_Pay.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
-            Dim Mouney_all As Double = txt_Mouney_Credit.Text
+            Dim Mouney_all As Double = Mouney_Card
             ' Card remainder = remaining minus amount to use, e.g. 1,500.00 − 400 = 1100, which
             ' ConfirmSave_Mouney then writes as the card balance.
             txt_Mouney_Credit.Text = Mouney_all - txt_Mouney_Credit_Pay.Text
             ConfirmSave_Mouney()
+            btn_Ad_Save.Focus()
         End If
-        btn_Ad_Save.Focus()
     End Sub
 
     Private Sub txt_Mouney_Credit_Click(sender As Object, e As EventArgs) Handles txt_Mouney_Credit.Click
