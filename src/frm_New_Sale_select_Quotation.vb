@@ -54,7 +54,7 @@ Public Class frm_New_Sale_select_Quotation
         If Chk_ShowAll_Status.Checked = True Then
             Sql = String.Format("select * from tb_Quotation where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND (Qt_ID like '%{0}%' or Cus_ID like '%{0}%' or Cus_Name like '%{0}%')", txt_Search.Text.Replace("'", "''"))
         Else
-            Sql = String.Format("select * from tb_Quotation where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Cus_Name like '%" & txt_Search.Text.Replace("'", "''") & "%' and Qt_Status like '%New Quotation%'")
+            Sql = String.Format("select * from tb_Quotation where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Cus_Name like '%{0}%' and Qt_Status like '%New Quotation%'", txt_Search.Text.Replace("'", "''"))
         End If
 
         Dim dt As DataTable = cmd_excuteTeDataTable()
