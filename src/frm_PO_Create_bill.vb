@@ -1,4 +1,5 @@
 Imports System.ComponentModel
+Imports System.Linq
 Imports DevExpress.Skins
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Filtering.Templates
@@ -153,6 +154,7 @@ Public Class frm_PO_Create_bill
     Public ref_mr_id As String
     Public quotaion_number_memo As String = "เก็บค่าเดิม"
     Dim Mybook_id As String
+    Dim detail_saved As Boolean
 
 
     ''' <summary>
@@ -221,6 +223,11 @@ Public Class frm_PO_Create_bill
 
 
                 Dim qty As Double
+                If Not Double.TryParse(qtyStr, qty) Then
+                    row.Cells(GridColumnIndex.Qty).Value = "0.00"
+                    qty = 0
+                    M_cd.msg_confirm("กรุณาระบุจำนวน เป็นตัวเลข !", "แจ้งเตือน")
+                End If
                 Dim total As Double = qty * price + qty * priceService - DisAmount
 
 
@@ -307,7 +314,7 @@ Public Class frm_PO_Create_bill
 
                 ' The bill-end discount is a fixed amount, not a percentage. That is why it is
                 ' saved with discount_type "Amount".
-                Dim discountAmount As Decimal = Val(txt_discountAmount.Text)
+                Dim discountAmount As Decimal = Val(txt_discountAmount.Text.Replace(",", ""))
 
                 Dim vatPercentStr As String = txt_vat_percent.Text.Replace("%", "").Trim()
                 Dim vatPercent As Decimal = Val(vatPercentStr)
@@ -385,7 +392,7 @@ Public Class frm_PO_Create_bill
             End If
         End If
 
-        If DataGridView1_insertPO.Rows.Count = 0 Then
+        If Not DataGridView1_insertPO.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Not String.IsNullOrEmpty(r.Cells(0).Value?.ToString())) Then
             M_cd.msg_confirm("กรุณา ไม่พบรายการสินค้าวัสดุ !", "แจ้งเตือน")
             Return False
         End If
@@ -561,9 +568,9 @@ Public Class frm_PO_Create_bill
 
         '---------------------------------------------------------------------
         M_cd.cmd.Parameters.AddWithValue("@discount_type", "Amount")
-        ' This text box starts at "0.00", and its TextChanged handler resets non-numeric input, so
-        ' CDbl gets a number here.
-        M_cd.cmd.Parameters.AddWithValue("@discount_amount", CDbl(txt_discountAmount.Text))
+        ' This text box starts at "0.00", and its TextChanged handler resets non-numeric input. An
+        ' empty box is saved as 0.
+        M_cd.cmd.Parameters.AddWithValue("@discount_amount", CDbl(If(txt_discountAmount.Text.Trim() = "", "0", txt_discountAmount.Text)))
 
         Dim vatPercentStr As String = txt_vat_percent.Text.Replace("%", "").Trim()
         M_cd.cmd.Parameters.AddWithValue("@vat_percent", CDbl(vatPercentStr))
@@ -587,6 +594,14 @@ Public Class frm_PO_Create_bill
         Else
             headerId = Convert.ToInt32(result)
             Insert_into_detail(headerId)
+            If Not detail_saved Then
+                M_cd.Sql = "delete from tbl_PO_item Where po_id=@po_id; delete from tbl_PO_Header Where po_id=@po_id"
+                Using cmd As SqlClient.SqlCommand = Create_Command()
+                    cmd.Parameters.AddWithValue("@po_id", headerId)
+                    cmd.ExecuteNonQuery()
+                End Using
+                Exit Sub
+            End If
 
             If frm_PO_bill_list.Visible Then
                 frm_PO_bill_list.Search_Data_To_DataGridView1()
@@ -660,7 +675,7 @@ Public Class frm_PO_Create_bill
 
         '---------------------------------------------------------------------
         M_cd.cmd.Parameters.AddWithValue("@discount_type", "Amount")
-        M_cd.cmd.Parameters.AddWithValue("@discount_amount", CDbl(txt_discountAmount.Text))
+        M_cd.cmd.Parameters.AddWithValue("@discount_amount", CDbl(If(txt_discountAmount.Text.Trim() = "", "0", txt_discountAmount.Text)))
 
         Dim vatPercentStr As String = txt_vat_percent.Text.Replace("%", "").Trim()
         M_cd.cmd.Parameters.AddWithValue("@vat_percent", CDbl(vatPercentStr))
@@ -679,6 +694,7 @@ Public Class frm_PO_Create_bill
         Else
 
             Insert_into_detail(header_id)
+            If Not detail_saved Then Exit Sub
             If frm_PO_bill_list.Visible Then
                 frm_PO_bill_list.Search_Data_To_DataGridView1()
             End If
@@ -708,6 +724,7 @@ Public Class frm_PO_Create_bill
         End If
 
 
+        detail_saved = False
         Try
             M_cd.connect()
             With DataGridView1_insertPO
@@ -754,6 +771,7 @@ Public Class frm_PO_Create_bill
 
                 Next
             End With
+            detail_saved = True
 
         Catch ex As Exception
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
