@@ -132,9 +132,9 @@ Public Class frm_PO_bill_credit
                     .Columns(16).Visible = False
                 End If
 
-                ' "1=1" lets every filter start with AND. The filters form one WHERE on the union
-                ' of detail and summary rows, so any column named here must exist in all three
-                ' CTEs. Keep the CTE column lists in the same order too, because UNION ALL matches
+                ' "1=1" lets every filter start with AND. The filters form one WHERE on the BillMain
+                ' rows, before the daily and grand sums are taken, so any column named here must
+                ' exist in BillMain. Keep the CTE column lists in the same order, because UNION ALL matches
                 ' columns by position and takes its names from BillMain.
                 Dim Sql_search As String = "1=1"
                 ' กรองวันที่
@@ -167,11 +167,15 @@ Public Class frm_PO_bill_credit
                     WITH 
                     invoice_header AS (
                         SELECT 
-							invoice_id,
-                            po_id,
-                            MIN(invoice_number) AS invoice_number 
-                        FROM tbl_invoice_Header_ap
-                        GROUP BY invoice_id,po_id
+                            ih.po_id,
+                            MIN(ih.invoice_number) AS invoice_number,
+                            MIN(pmi.payment_id) AS payment_id,
+                            CASE WHEN SUM(CASE WHEN pmh.payment_status = N'ชำระแล้ว' THEN 0 ELSE 1 END) = 0 THEN N'ชำระแล้ว'
+                                ELSE MIN(CASE WHEN pmh.payment_status <> N'ชำระแล้ว' THEN pmh.payment_status END) END AS payment_status
+                        FROM tbl_invoice_Header_ap ih
+                        LEFT JOIN tbl_payment_item pmi ON ih.invoice_id=pmi.invoice_id
+                        LEFT JOIN tbl_payment_header pmh ON pmi.payment_id=pmh.payment_id
+                        GROUP BY ih.po_id
                     ),
                     BillItemTotal AS ( 
 	                    SELECT 
@@ -229,8 +233,8 @@ Public Class frm_PO_bill_credit
 							-- ราคารวมสุทธิหลัง VAT
 							(po.total_amount) AS grand_total,
                             iv.invoice_number,
-							pmi.payment_id,
-							ISNULL(pmh.payment_status, N'ค้างชำระ') AS payment_status,
+							iv.payment_id,
+							ISNULL(iv.payment_status, N'ค้างชำระ') AS payment_status,
 		                    1 AS Rows_order
 	                    FROM tbl_PO_Header po
 	                    LEFT JOIN TB_Dealer dl ON po.po_supplier_id = dl.DL_ID
@@ -238,9 +242,11 @@ Public Class frm_PO_bill_credit
 	                    LEFT JOIN TB_Project pj ON po.pj_id = pj.PJ_ID
 	                    LEFT JOIN TB_Home h ON po.h_id = h.H_ID
                         LEFT JOIN invoice_header iv ON po.po_id=iv.po_id
-						LEFT JOIN tbl_payment_item pmi ON iv.invoice_id=pmi.invoice_id
-						LEFT JOIN tbl_payment_header pmh ON pmi.payment_id=pmh.payment_id
                
+                    ),
+
+                    BillFiltered AS (
+                        SELECT * FROM BillMain WHERE {0}
                     ),
 
                     DailySummary AS (
@@ -278,7 +284,7 @@ Public Class frm_PO_bill_credit
 							NULL AS payment_id,
 							NULL AS payment_status,
 		                    2 AS Rows_order
-	                    FROM BillMain
+	                    FROM BillFiltered
 	                    GROUP BY po_date
                     ),
 
@@ -317,19 +323,17 @@ Public Class frm_PO_bill_credit
 							NULL AS payment_id,
 							NULL AS payment_status,
 		                    3 AS Rows_order
-	                    FROM BillMain
+	                    FROM BillFiltered
                     )
 
                     -- รวมทั้งหมด
                     SELECT * FROM (
-	                    SELECT * FROM BillMain
+	                    SELECT * FROM BillFiltered
 	                    UNION ALL
 	                    SELECT * FROM DailySummary
 	                    UNION ALL
 	                    SELECT * FROM TotalSummary
                     ) AS AllRows
-
-                    WHERE {0}
 
                     ORDER BY
 	                    ISNULL(CONVERT(INT, FORMAT(po_date, 'yyyyMMdd')), 99999999),
