@@ -266,7 +266,7 @@ cte_po_number AS (
                 .Rows(i).Cells(6).Value = dtPoh.Rows(i)("product_id").ToString
                 .Rows(i).Cells(7).Value = dtPoh.Rows(i)("P_Name").ToString
                 .Rows(i).Cells(8).Value = dtPoh.Rows(i)("P_Unit").ToString
-                .Rows(i).Cells(9).Value = CDbl(dtPoh.Rows(i)("quantity")).ToString("#,##0")
+                .Rows(i).Cells(9).Value = CDbl(dtPoh.Rows(i)("quantity")).ToString("#,##0.##")
                 .Rows(i).Cells(10).Value = dtPoh.Rows(i)("request_dateTH").ToString
                 .Rows(i).Cells(11).Value = dtPoh.Rows(i)("mr_status").ToString
                 .Rows(i).Cells(12).Value = dtPoh.Rows(i)("po_number").ToString
@@ -363,9 +363,9 @@ cte_po_number AS (
                         Dim prd_id = DataGridView1_Select.Rows(i).Cells(6).Value?.ToString()
                         Dim prd_Name = DataGridView1_Select.Rows(i).Cells(7).Value?.ToString()
                         Dim prd_unit = DataGridView1_Select.Rows(i).Cells(8).Value?.ToString()
-                        ' Quantity is read back from the displayed text, which was formatted
-                        ' without decimals, not from the data row.
-                        Dim prd_quantity = CInt(DataGridView1_Select.Rows(i).Cells(9).Value)
+                        ' Quantity is read back from the displayed text, which keeps up to
+                        ' two decimals, not from the data row.
+                        Dim prd_quantity = CDbl(DataGridView1_Select.Rows(i).Cells(9).Value)
 
                         ' The reference MR, project and house are set only while the PO form has
                         ' no pj_id yet, so the first ticked row supplies them and later rows leave
@@ -400,7 +400,7 @@ cte_po_number AS (
                         .DataGridView1_insertPO.Rows(addrowIndex).Cells(3).Value = prd_id
                         .DataGridView1_insertPO.Rows(addrowIndex).Cells(4).Value = prd_Name
                         .DataGridView1_insertPO.Rows(addrowIndex).Cells(5).Value = prd_unit
-                        .DataGridView1_insertPO.Rows(addrowIndex).Cells(6).Value = prd_quantity.ToString("#,##0")
+                        .DataGridView1_insertPO.Rows(addrowIndex).Cells(6).Value = prd_quantity.ToString("#,##0.##")
 
                         '-----------------Unit_Price-----------------
                         .DataGridView1_insertPO.Rows(addrowIndex).Cells(7).Value = M_gn.SafeToDoubleString(rw.Unit_Price, "#,##0.00")
