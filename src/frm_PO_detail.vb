@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Public Class frm_PO_detail
+    Private lastSearchFailed As Boolean = False
     Private Sub frm_PO_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -53,11 +54,15 @@ Public Class frm_PO_detail
 
     End Sub
     ''' <summary>
-    ''' The search runs again whenever the form is activated. This includes returning from the
-    ''' supplier dialog.
+    ''' The search runs again whenever the form is activated, except the activation right after the
+    ''' error box of a failed search. This includes returning from the supplier dialog.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        Call Search_Data_To_DataGridView1()
+        If lastSearchFailed Then
+            lastSearchFailed = False
+        Else
+            Call Search_Data_To_DataGridView1()
+        End If
 
     End Sub
 
@@ -360,8 +365,10 @@ Public Class frm_PO_detail
                 End If
 
             End With
+            lastSearchFailed = False
 
         Catch ex As Exception
+            lastSearchFailed = True
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' This runs after the catch as well, so the cursor is restored even when the query fails.
