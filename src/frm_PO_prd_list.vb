@@ -41,7 +41,9 @@ Public Class frm_PO_prd_list
 
     End Sub
     Private Sub frm_PR_prd_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim selHome As String = combo_H_Home.Text
         get_combo_homeName()
+        If combo_H_Home.Items.Contains(selHome) Then combo_H_Home.Text = selHome
         Get_Data_To_GridView1()
     End Sub
 
