@@ -377,11 +377,11 @@ Public Class frm_PR_category_item_select
         If M_permiss.HasPermission("Chk_21") = True Then
 
             btn_create_item.Enabled = True
-            btn_edit_item.Enabled = True
+            btn_edit_item.Enabled = False
             btn_create_item.Text = "1.เพิ่มรายการ"
             btn_edit_item.Text = "2.แก้ไขรายการ"
 
-            If Not String.IsNullOrEmpty(category_id) Then
+            If Not String.IsNullOrEmpty(item_id) Then
                 btn_edit_item.Enabled = True
             End If
 
