@@ -116,13 +116,13 @@ Public Class frm_PR_detail
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
                 Dim startDate As String = GetdateStart(DateTimePicker1.Value)
-                Dim endDate As String = GetdateStart(DateTimePicker2.Value)
+                Dim endDate As String = GetdateStart(DateTimePicker2.Value.Date.AddDays(1))
                 ' Quotes are doubled because the text is pasted into a quoted LIKE literal in the
                 ' SQL.
                 Dim searchText As String = Replace(GetSearchText(Me.txt_search, "ค้นหา"), "'", "''")
 
                 ' ตัวกรองพื้นฐาน
-                Dim filter As String = $"pr_date BETWEEN '{startDate}' AND '{endDate}' AND " &
+                Dim filter As String = $"pr_date >= '{startDate}' AND pr_date < '{endDate}' AND " &
                                        $"(division_name LIKE '%{searchText}%' OR " &
                                        $"category_name LIKE '%{searchText}%' OR " &
                                        $"item_code LIKE '%{searchText}%' OR " &
