@@ -11,6 +11,7 @@ Public Class frm_PR_select_prd_fromMR
         Public Property h_id As String
         Public Property Unit_Price As Double
         Public Property Unit_ServiceCost As Double
+        Public Property quantity As Double
 
     End Class
 
@@ -267,6 +268,7 @@ cte_po_number AS (
                     ' on missing prices.
                     data.Unit_Price = If(IsDBNull(dt.Rows(i)("unit_price")), 0, dt.Rows(i)("unit_price"))
                     data.Unit_ServiceCost = If(IsDBNull(dt.Rows(i)("unit_service_cost")), 0, dt.Rows(i)("unit_service_cost"))
+                    data.quantity = CDbl(dt.Rows(i)("quantity"))
 
                     ' เก็บใน Tag
                     .Tag = data
@@ -412,6 +414,8 @@ cte_po_number AS (
             With frm_PO_Create_bill
 
                 Dim dgv = DataGridView1_Select
+                ' A PO without item rows takes the project and house of the rows picked here.
+                Dim po_empty As Boolean = Not .DataGridView1_insertPO.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Not String.IsNullOrEmpty(r.Cells(0).Value?.ToString()))
 
                 For i = 0 To dgv.Rows.Count - 1
                     Dim value = dgv.Rows(i).Cells(CheckBox).Value
@@ -425,13 +429,12 @@ cte_po_number AS (
                         Dim product_id As String = dgv.Rows(i).Cells(6).Value?.ToString()
                         Dim P_Name As String = dgv.Rows(i).Cells(7).Value?.ToString()
                         Dim P_Unit As String = dgv.Rows(i).Cells(8).Value?.ToString()
-                        ' The quantity is read back from the text shown in column 9, which was
-                        ' formatted "#,##0", so the PO gets the rounded display value rather than
-                        ' the stored quantity. For example, 2.5 is shown as "3".
-                        Dim quantity As Integer = CInt(dgv.Rows(i).Cells(9).Value)
+                        ' The quantity is taken from the stored value kept in the row's Tag, not
+                        ' from the rounded text shown in column 9.
+                        Dim quantity As Double = data.quantity
 
                         ' ********************** ส่งค่า projectname/home ************************
-                        If String.IsNullOrEmpty(.pj_id) And String.IsNullOrEmpty(.pj_id) Then
+                        If po_empty OrElse String.IsNullOrEmpty(.pj_id) OrElse String.IsNullOrEmpty(.h_id) Then
                             .ref_mr_id = data.mr_id
                             .pj_id = data.pj_id
                             .h_id = data.h_id
@@ -467,7 +470,7 @@ cte_po_number AS (
                         .DataGridView1_insertPO.Rows(ix).Cells(3).Value = product_id
                         .DataGridView1_insertPO.Rows(ix).Cells(4).Value = P_Name
                         .DataGridView1_insertPO.Rows(ix).Cells(5).Value = P_Unit
-                        .DataGridView1_insertPO.Rows(ix).Cells(6).Value = quantity.ToString("#,##0")
+                        .DataGridView1_insertPO.Rows(ix).Cells(6).Value = quantity.ToString("#,##0.##")
 
                         ' ราคาสินค้า
                         .DataGridView1_insertPO.Rows(ix).Cells(7).Value = M_gn.SafeToDoubleString(data.Unit_Price, "#,##0.00") 'จาก MR
