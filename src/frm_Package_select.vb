@@ -43,9 +43,9 @@ Public Class frm_Package_select
                 Dim Total_Include_VaT_Value = Total_Before_Dis + Total_Vat
                 item(10) = Total_Include_VaT_Value.ToString("#,##0.00")
             Else ' Vat อยู่ในราคา inc Vate
-                ' VAT still shows 7% of the net here, but the total stays at the net, e.g. 66.50
-                ' and 950.00.
-                Dim Total_Vat = Total_Before_Dis * 7 / 100
+                ' VAT shows the included 7/107 share of the net here, and the total stays at the
+                ' net, e.g. 62.15 and 950.00.
+                Dim Total_Vat = Total_Before_Dis * 7 / 107
                 item(9) = Total_Vat.ToString("#,##0.00")
                 Dim Total_Include_VaT_Value = CDbl(Total_Before_Dis)
                 item(10) = Total_Include_VaT_Value.ToString("#,##0.00")
@@ -137,7 +137,7 @@ Public Class frm_Package_select
                 Dim Total_Include_VaT_Value = Total_Before_Dis + Total_Vat
                 item(10) = Total_Include_VaT_Value.ToString("#,##0.00")
             Else ' Vat อยู่ในราคา inc Vate
-                Dim Total_Vat = Total_Before_Dis * 7 / 100
+                Dim Total_Vat = Total_Before_Dis * 7 / 107
                 item(9) = Total_Vat.ToString("#,##0.00")
                 Dim Total_Include_VaT_Value = CDbl(Total_Before_Dis)
                 item(10) = Total_Include_VaT_Value.ToString("#,##0.00")
