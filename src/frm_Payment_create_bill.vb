@@ -41,6 +41,7 @@ Public Class frm_Payment_create_bill
     Dim Mybook_id As String
     Public payment_ref_memo As String = "เก็บค่าเดิม"
     Dim total_Amount As Double
+    Dim detail_saved As Boolean
     ''' <summary>
     ''' Resets the values a caller sets before showing the form, so ids and the memo marker do not
     ''' carry into the next opening.
@@ -349,6 +350,13 @@ Public Class frm_Payment_create_bill
         Dim Generated_Payment_id As Integer = Convert.ToInt32(Payment_id)
 
         Insert_into_detail(Generated_Payment_id)
+        If Not detail_saved Then
+            M_cd.Sql = "delete from tbl_payment_item Where payment_id=@payment_id; delete from tbl_payment_header Where payment_id=@payment_id"
+            M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+            M_cd.cmd.Parameters.AddWithValue("@payment_id", Generated_Payment_id)
+            M_cd.cmd.ExecuteNonQuery()
+            Exit Sub
+        End If
 
         ' Open list screens are refreshed so they show the new voucher without reopening.
         If (frm_Payment_bill_list.Visible = True) Then
@@ -417,6 +425,7 @@ Public Class frm_Payment_create_bill
             Exit Sub
         Else
             Insert_into_detail(header_id)
+            If Not detail_saved Then Exit Sub
             If (frm_Payment_bill_list.Visible = True) Then
                 frm_Payment_bill_list.Search_Data_To_DataGridView1()
             End If
@@ -444,6 +453,7 @@ Public Class frm_Payment_create_bill
             M_cd.cmd_excuteNonquery()
         End If
 
+        detail_saved = False
         Try
             M_cd.connect()
 
@@ -498,6 +508,7 @@ Public Class frm_Payment_create_bill
                 Next
 
             End With
+            detail_saved = True
         Catch ex As Exception
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
         End Try
