@@ -1,4 +1,6 @@
 Public Class frm_Payment_credit_detail
+    Private skip_next_activated As Boolean = False
+
     Private Sub frm_Payment_credit_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -61,6 +63,10 @@ Public Class frm_Payment_credit_detail
     ''' modal supplier picker closes. The grid reloads with whatever filters are set at that moment.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skip_next_activated Then
+            skip_next_activated = False
+            Exit Sub
+        End If
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -440,6 +446,7 @@ Public Class frm_Payment_credit_detail
 
         Catch ex As Exception
             ' An exception partway through leaves the rows added so far in the grid.
+            skip_next_activated = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
