@@ -61,8 +61,8 @@ Public Class frm_Bil_Sale_List_Profits
         Cursor.Current = Cursors.WaitCursor
         ' Doubling quotes keeps the text inside the SQL literal. % and _ typed by the user still
         ' act as LIKE wildcards.
-        Dim Search_Text As String = txt_Search.Text.Replace("'", "''")
-        Dim Shop_Name_Text As String = Txt_Shop_Name.Text.Replace("'", "''")
+        Dim Search_Text As String = txt_Search.Text.Replace("'", "''").Replace("{", "{{").Replace("}", "}}")
+        Dim Shop_Name_Text As String = Txt_Shop_Name.Text.Replace("'", "''").Replace("{", "{{").Replace("}", "}}")
         If Txt_Shop_Name.Text = "ทั้งหมด" Then
             ' One row per bill: the TB_BilS_in_Out lines are summed into quantity and cost, and
             ' Profits is the net total minus that cost. The date range is repeated in both OR
@@ -175,7 +175,7 @@ Public Class frm_Bil_Sale_List_Profits
         Dim Sum_Tranfer As Double = CDbl(M_listview.Sum_Column_Currency(ListView1, 16))
         ' The overall percent comes from the summed columns, not from averaging the row percents.
         ' E.g. a profit of 30 on a cost of 120 gives 25 %.
-        Dim Sum_Profits_Percent As Double = (Sum_Profits / Sum_PriceC) * 100
+        Dim Sum_Profits_Percent As Double = If(Sum_PriceC = 0, 0, (Sum_Profits / Sum_PriceC) * 100)
         '
         Dim lvTotal As String()
         ' Slots left unset stay Nothing and show empty. Column 2 being empty is what 693 uses to
@@ -454,6 +454,11 @@ Public Class frm_Bil_Sale_List_Profits
                         xlssheetsource.Cells(Row + 2, 11) = ListView1.Items(Row).SubItems(10).Text
                         xlssheetsource.Cells(Row + 2, 12) = ListView1.Items(Row).SubItems(11).Text
                         xlssheetsource.Cells(Row + 2, 13) = ListView1.Items(Row).SubItems(12).Text
+                        xlssheetsource.Cells(Row + 2, 14) = ListView1.Items(Row).SubItems(13).Text
+                        xlssheetsource.Cells(Row + 2, 15) = ListView1.Items(Row).SubItems(14).Text
+                        xlssheetsource.Cells(Row + 2, 16) = ListView1.Items(Row).SubItems(15).Text
+                        xlssheetsource.Cells(Row + 2, 17) = ListView1.Items(Row).SubItems(16).Text
+                        xlssheetsource.Cells(Row + 2, 18) = ListView1.Items(Row).SubItems(17).Text
                     Catch ex As Exception
                     End Try
                 Next
