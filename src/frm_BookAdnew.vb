@@ -12,12 +12,11 @@ Public Class frm_BookAdnew
     End Sub
     Private Sub Combo_Shop_Select_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Shop_Select.SelectedIndexChanged
         ' Single quotes are doubled so a shop name containing an apostrophe still reads as one
-        ' string literal. This relies on the name existing in tb_Shop, because Rows(0) is read
-        ' without a count check.
+        ' string literal. Rows(0) is read only when the name exists in tb_Shop.
         Sql = "select Shop_ID from tb_Shop where Shop_Name='" + Replace(Combo_Shop_Select.Text, "'", "''") + "'"
         Dim dt As DataTable
         dt = cmd_excuteTeDataTable()
-        Lbl_Shop_ID.Text = dt.Rows(0)("Shop_ID").ToString
+        If dt.Rows.Count > 0 Then Lbl_Shop_ID.Text = dt.Rows(0)("Shop_ID").ToString
     End Sub
 
     Private Sub Btn_AdNew_Click(sender As Object, e As EventArgs) Handles Btn_AdNew.Click
@@ -313,6 +312,7 @@ Public Class frm_BookAdnew
         Txt_Access_Token_Line.Text = ""
         Btn_Save.Text = "บันทึกข้อมูล" : Btn_Save.ForeColor = Color.Blue
         Btn_Delete.Enabled = False
+        Btn_SenOunt.Enabled = False
         Txt_Book_ID.Enabled = True
         PictureBox1.Image = Nothing
         Btn_Edit_Book_ID.Enabled = False
@@ -365,6 +365,7 @@ Public Class frm_BookAdnew
                 ' The stored bytes are BMP-encoded, whatever the pictype value says.
                 newImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp) '.Bmp
                 Dim arrImage() As Byte = ms.ToArray()
+                g.Dispose() : newImage.Dispose() : bm.Dispose() : ms.Dispose()
                 cmd.Parameters.AddWithValue("Pic_Book", arrImage)
             End If
             If cmd.ExecuteNonQuery = 0 Then
@@ -404,6 +405,7 @@ Public Class frm_BookAdnew
                 Dim ms As New MemoryStream()
                 newImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp) '.Bmp
                 Dim arrImage() As Byte = ms.ToArray()
+                g.Dispose() : newImage.Dispose() : bm.Dispose() : ms.Dispose()
                 cmd.Parameters.AddWithValue("Pic_Book", arrImage)
             End If
             If cmd.ExecuteNonQuery = 0 Then
