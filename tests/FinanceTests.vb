@@ -91,6 +91,47 @@ Public Class FinanceTests
         Assert.Equal("3,800.00", Ui.Run(Function() GetTotal_Money_Balanse(a)))
     End Sub
 
+    <Fact>
+    Public Sub Transfer_after_number_999_gets_its_own_number_and_its_edit_moves_the_income_to_the_new_book()
+        Dim a = NewBook("กระแสรายวัน"), b = NewBook("กระแสรายวัน"), c = NewBook("กระแสรายวัน")
+        Dim p = CStr(Behind.Scalar("select FORMAT(GETDATE(),'yyMM','TH')"))
+        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,5000)", p & "-999", a)
+        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,0)", p & "-1000", a)
+        Dim list = Open(Of frm_Book_Bank_Lis)(Function(m) m.btn_book_bank, Nothing)
+        Ui.Run(Sub() list.Get_Data_To_GridView1())
+        ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, a))
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Trans_monney.PerformClick())
+        Dim tr = Ui.WaitFor(Of frm_Book_Bank_Trans_money)()
+        Ui.Post(Sub() tr.Txt_Book_ID_2.PerformClick(Nothing))
+        ClickCell(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 5, RowOf(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 2, b))
+        Ui.WaitFor(Function(f) f Is tr AndAlso Ui.Run(Function() tr.Txt_Book_ID_2.Text) = b, "destination")
+        Ui.Run(Sub() tr.Txt_Money_Trans.Text = "1200")
+        Ui.Post(Sub() tr.btn_confrim.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("โอนยอดเงิน สำเร็จ", Ui.AnswerMessage())
+        Dim id = CStr(Behind.Scalar("select TransID from TB_Book_Bank_Transaction where Trans_book_id=@p0", b))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Book_Bank_Transaction where TransID=@p0", id)))
+
+        ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, a))
+        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() list.Btn_Trans_monney_detail.PerformClick())
+        Dim det = Ui.WaitFor(Of frm_Book_Bank_Trans_detail)()
+        ClickCell(det.DataGridView1, ColOf(det.DataGridView1, "..."), RowOf(det.DataGridView1, 3, id))
+        Ui.WaitFor(Function(f) Ui.Run(Function() det.ContextMenuStrip1.Visible), "menu")
+        Ui.Post(Sub() det.Btn_Edit.PerformClick())
+        tr = Ui.WaitFor(Of frm_Book_Bank_Trans_money)()
+        Ui.Post(Sub() tr.Txt_Book_ID_2.PerformClick(Nothing))
+        ClickCell(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 5, RowOf(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 2, c))
+        Ui.WaitFor(Function(f) f Is tr AndAlso Ui.Run(Function() tr.Txt_Book_ID_2.Text) = c, "destination")
+        Ui.Post(Sub() tr.btn_confrim.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขโอนยอดเงิน สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() det.Close())
+        Assert.Equal(1200D, CDec(Behind.Scalar("select Income from TB_Book_Bank_Transaction where TransID=@p0 and Trans_book_id=@p1", id, c)))
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Book_Bank_Transaction where Trans_book_id=@p0", b)))
+    End Sub
+
     Private Shared Function ColOf(grid As DataGridView, header As String) As Integer
         Return Ui.Run(Function() grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = header).Index)
     End Function
