@@ -364,6 +364,10 @@ Public Class frm_Customer
 
     'คำสั่งเรียกเปลี่ยนรหัสลูกค้า
     Private Sub EditToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditToolStripMenuItem.Click
+        If Me.ListView1.FocusedItem Is Nothing Then
+            msg_error("กรุณาเลือก รายการ !", "ผิดพลาด")
+            Exit Sub
+        End If
         Dim indx6 As Integer = Me.ListView1.FocusedItem.Index
         Dim CusID As String = ListView1.Items(indx6).SubItems(3).Text
         Dim Cusname As String = ListView1.Items(indx6).SubItems(4).Text
