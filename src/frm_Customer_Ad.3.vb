@@ -170,10 +170,15 @@ Public Class frm_Customer_Ad
         cmd.Parameters.AddWithValue("Cus_Print_TH_EN", Combo_Print_TH_EN.Text)
 
         If PictureBox1.Image IsNot Nothing Then
+            If Not IsNumeric(Combo_pic_X.Text) OrElse Not IsNumeric(Combo_pic_Y.Text) Then
+                Combo_pic_X.Focus()
+                msg_confirm("กรุณากรอกข้อมูล !", "แจ้งเตือน")
+                Exit Sub
+            End If
             Cursor.Current = Cursors.WaitCursor
             Dim cropImage As Image = PictureBox1.Image
             Dim bm1 As New Bitmap(cropImage)
-            ' The size combos are editable, so their text must convert to an integer here. The
+            ' The size combos are editable; their text was checked as a number above. The
             ' designer default of 150 gives a 150x150 image.
             Dim ResizewidthX As Integer = Combo_pic_X.Text
             Dim ResizeheightY As Integer = Combo_pic_Y.Text
@@ -195,6 +200,10 @@ Public Class frm_Customer_Ad
             ' height.
             bm2.Save(ImageStream, Imaging.ImageFormat.Bmp)
             Dim pic() = ImageStream.ToArray
+            ImageStream.Dispose()
+            grDest.Dispose()
+            bm2.Dispose()
+            bm1.Dispose()
 
             cmd.Parameters.AddWithValue("Cus_Pic", pic)
         End If
@@ -243,6 +252,11 @@ Public Class frm_Customer_Ad
         cmd.Parameters.AddWithValue("Cus_BankName", Txt_Cus_BankName.Text)
         cmd.Parameters.AddWithValue("Cus_Print_TH_EN", Combo_Print_TH_EN.Text)
         If PictureBox1.Image IsNot Nothing Then
+            If Not IsNumeric(Combo_pic_X.Text) OrElse Not IsNumeric(Combo_pic_Y.Text) Then
+                Combo_pic_X.Focus()
+                msg_confirm("กรุณากรอกข้อมูล !", "แจ้งเตือน")
+                Exit Sub
+            End If
             Cursor.Current = Cursors.WaitCursor
             Dim cropImage As Image = PictureBox1.Image
             Dim bm1 As New Bitmap(cropImage)
@@ -262,6 +276,10 @@ Public Class frm_Customer_Ad
             Dim ImageStream As New MemoryStream
             bm2.Save(ImageStream, Imaging.ImageFormat.Bmp)
             Dim pic() = ImageStream.ToArray
+            ImageStream.Dispose()
+            grDest.Dispose()
+            bm2.Dispose()
+            bm1.Dispose()
             cmd.Parameters.AddWithValue("Cus_Pic", pic)
         End If
 
@@ -288,7 +306,9 @@ Public Class frm_Customer_Ad
         Txt_Cus_BankName.Text = ""
         ' Combo_Print_TH_EN is a DropDownList, so this text selects the "TH" item.
         Combo_Print_TH_EN.Text = "TH"
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         ' The picture is cleared first so the button states are recomputed for an empty picture.
         Check_Open_Btn_Pic()
         txt_Cus_Name_Last.Focus()
@@ -299,7 +319,9 @@ Public Class frm_Customer_Ad
             Try
                 ' A file that fails to load is reported, and the previous picture stays in place.
                 Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    Dim oldImage As Image = PictureBox1.Image
                     PictureBox1.Image = New Bitmap(img)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End Using
             Catch ex As Exception
                 M_cd.msg_error(ex.Message, "ผิดพลาด")
@@ -309,7 +331,9 @@ Public Class frm_Customer_Ad
     End Sub
 
     Private Sub Btn_Delete_Click(sender As Object, e As EventArgs) Handles Btn_Delete.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
     ''' <summary>
