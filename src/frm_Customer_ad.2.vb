@@ -231,6 +231,10 @@ Public Class frm_Customer_ad
             Dim arrayImage() As Byte =
             mSM6.ToArray()
             cmd.Parameters.AddWithValue("CS_Pic", arrayImage)
+            GraphicImage6.Dispose()
+            SquareImage6.Dispose()
+            newImage6.Dispose()
+            mSM6.Dispose()
 
         End If
 
@@ -309,6 +313,10 @@ Public Class frm_Customer_ad
             Dim arrayImage() As Byte =
             mSM6.ToArray()
             cmd.Parameters.AddWithValue("CS_Pic", arrayImage)
+            GraphicImage6.Dispose()
+            SquareImage6.Dispose()
+            newImage6.Dispose()
+            mSM6.Dispose()
 
         End If
         cmd.Parameters.AddWithValue("CS_Smart_ID", Txt_SmartCard_ID.Text)
