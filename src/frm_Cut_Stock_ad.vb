@@ -3,8 +3,8 @@ Imports System.Data
 Imports System.Data.SqlClient
 Public Class frm_Cut_Stock_ad
     ''' <summary>
-    ''' Set by the save-menu handlers before Clik_OK. It is stored as Bil_Status on the header and
-    ''' P_Status on every detail row. It is empty until one of those handlers runs.
+    ''' Set by the save-menu handlers before Clik_OK, or read from the stored bill on the edit path.
+    ''' It is stored as Bil_Status on the header and P_Status on every detail row.
     ''' </summary>
     Dim Status_Bill As String = ""
     ''' <summary>
@@ -575,14 +575,13 @@ Public Class frm_Cut_Stock_ad
             ' Quantities are summed per product and slot before checking stock, so two rows for
             ' the same slot are tested together. For example, rows of 3 and 4 give a key total of
             ' 7. Slot "0" rows are not checked. The key relies on neither ID containing "|".
-            Dim productQuantitiesPerLocation As New Dictionary(Of String, Integer)
+            Dim productQuantitiesPerLocation As New Dictionary(Of String, Decimal)
 
             For i As Integer = 0 To ListView1.Items.Count - 1
                 Dim P_ID As String = ListView1.Items(i).SubItems(1).Text
                 Dim P_LT_ID As String = ListView1.Items(i).SubItems(3).Text
-                ' CInt rounds halves to even, so "2.50" counts as 2 and "3.50" as 4. This check
-                ' works in whole numbers while the list holds two decimals.
-                Dim Qty_out As Integer = CInt(ListView1.Items(i).SubItems(5).Text)
+                ' CDec keeps the two decimals the list holds, so "2.50" counts as 2.5.
+                Dim Qty_out As Decimal = CDec(ListView1.Items(i).SubItems(5).Text)
 
                 If P_LT_ID <> "0" Then
                     Dim key As String = P_ID & "|" & P_LT_ID
@@ -598,14 +597,14 @@ Public Class frm_Cut_Stock_ad
                 Dim parts() As String = key.Split("|"c)
                 Dim P_ID As String = parts(0)
                 Dim P_LT_ID As String = parts(1)
-                Dim totalOutQuantity As Integer = productQuantitiesPerLocation(key)
+                Dim totalOutQuantity As Decimal = productQuantitiesPerLocation(key)
 
                 Sql = "SELECT P_LT_ID, P_ID, SUM(ROUND(QtyBalanch, 2)) as QtyBalanch FROM View1_TBLS_TBIO_TBP_Group WHERE P_LT_ID='" & Sql_Text(P_LT_ID) & "' AND P_ID='" & Sql_Text(P_ID) & "' GROUP BY P_LT_ID, P_ID"
                 Dim dtCheck As DataTable = cmd_excuteTeDataTable()
                 If dtCheck.Rows.Count > 0 Then
                     ' The view balance is rounded to 2 decimals per row, summed, then converted
-                    ' with CInt. A fractional balance is therefore compared as a whole number.
-                    Dim availableQuantity As Integer = CInt(dtCheck.Rows(0)("QtyBalanch"))
+                    ' with CDec, so a fractional balance keeps its decimals.
+                    Dim availableQuantity As Decimal = CDec(dtCheck.Rows(0)("QtyBalanch"))
 
                     If totalOutQuantity > availableQuantity Then
                         msg_confirm("จำนวนคงเหลือภายในช่องเก็บ ( " & P_LT_ID & " ) ไม่เพียงพอ ! " & vbCrLf & vbCrLf & " กรุณาตรวจสอบจำนวนสินค้าภายในช่องเก็บ ", "แจ้งเตือน")
@@ -642,11 +641,21 @@ Public Class frm_Cut_Stock_ad
                 ContextMenuStrip2.Show(btn_Save, 0, btn_Save.Height)
 
             Else
-                ' The edit path saves straight away without the menu. Status_Bill keeps whatever
-                ' value it last had in this form instance.
+                ' The edit path saves straight away without the menu. Status_Bill is taken from
+                ' the bill's stored status.
                 If (confirm("คุณต้องการแก้ไขข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No) Then
                     Return
                 Else
+                    connect()
+                    Sql = "select Bil_Status from TB_Out where Bil_ID=@Bil_ID"
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
+                        cmd = New SqlCommand(Sql, Cn)
+                    Else
+                        cmd = New SqlCommand(Sql, Cn2)
+                    End If
+                    cmd.Parameters.AddWithValue("Bil_ID", Txt_Bil_ID.Text)
+                    Dim Stored_Status = cmd.ExecuteScalar()
+                    If Stored_Status IsNot Nothing Then Status_Bill = Stored_Status.ToString
                     Clik_OK()
                 End If
 
