@@ -245,6 +245,10 @@ Public Class frm_Dealer_ad
             ' width × height: 300 x 300 is 90,000 pixels.
             val_TargetBitmap.Save(memstream, ImageFormat.Bmp)
             val_TargetBitmap_Img = memstream.ToArray()
+            memstream.Dispose()
+            val_SourceGraphic.Dispose()
+            val_TargetBitmap.Dispose()
+            SourceBitmap.Dispose()
 
             cmd.Parameters.AddWithValue("DL_Pic", val_TargetBitmap_Img)
         End If
@@ -349,6 +353,10 @@ Public Class frm_Dealer_ad
             Dim memstream As New MemoryStream
             val_TargetBitmap.Save(memstream, ImageFormat.Bmp)
             val_TargetBitmap_Img = memstream.ToArray()
+            memstream.Dispose()
+            val_SourceGraphic.Dispose()
+            val_TargetBitmap.Dispose()
+            SourceBitmap.Dispose()
 
             cmd.Parameters.AddWithValue("DL_Pic", val_TargetBitmap_Img)
         End If
