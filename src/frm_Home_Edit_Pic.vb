@@ -31,9 +31,11 @@ Public Class frm_Home_Edit_Pic
             ' If the file cannot be loaded, the error is shown and the previous picture stays.
             Try
                 filename = OpenFileDialog1.FileName
+                Dim oldImage As Image = PictureBox1.Image
                 Using img As Image = Image.FromFile(filename)
                     PictureBox1.Image = New Bitmap(img)
                 End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
                 M_cd.msg_error(ex.Message, "ผิดพลาด")
@@ -43,7 +45,9 @@ Public Class frm_Home_Edit_Pic
     End Sub
 
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
 
@@ -114,6 +118,10 @@ Public Class frm_Home_Edit_Pic
                 ' The bytes stored in H_Pic are always BMP-encoded.
                 newBmp.Save(myStream, Drawing.Imaging.ImageFormat.Bmp)
                 Dim imgBit() As Byte = myStream.ToArray()
+                myStream.Dispose()
+                newG.Dispose()
+                newBmp.Dispose()
+                Bmp.Dispose()
                 cmd.Parameters.AddWithValue("H_Pic", imgBit)
 
             End If
