@@ -28,9 +28,11 @@ Public Class frm_Home_ad
             ' If loading fails, the error is shown and the previous picture and button
             ' states stay as they were.
             Try
+                Dim oldImg As Image = PictureBox1.Image
                 Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
                     PictureBox1.Image = New Bitmap(img)
                 End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
                 M_cd.msg_error(ex.Message, "ผิดพลาด")
@@ -43,7 +45,9 @@ Public Class frm_Home_ad
     End Sub
 
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImg As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
         Check_Open_Btn_Pic()
     End Sub
@@ -356,6 +360,10 @@ Public Class frm_Home_ad
             ' The stored bytes are always BMP.
             bm.Save(ms, Imaging.ImageFormat.Bmp)
             Dim byteImage() As Byte = ms.ToArray
+            ms.Dispose()
+            grap.Dispose()
+            bm.Dispose()
+            myPicmap.Dispose()
             cmd.Parameters.AddWithValue("@H_Pic", byteImage)
         End If
         cmd.Parameters.AddWithValue("@H_Date_Start", GetdateStart(DateTimePicker1_Start.Value))
@@ -437,6 +445,10 @@ Public Class frm_Home_ad
             Dim ms As New System.IO.MemoryStream
             bm.Save(ms, Imaging.ImageFormat.Bmp)
             Dim byteImage() As Byte = ms.ToArray
+            ms.Dispose()
+            grap.Dispose()
+            bm.Dispose()
+            myPicmap.Dispose()
             cmd.Parameters.AddWithValue("@H_Pic", byteImage)
         End If
         cmd.Parameters.AddWithValue("@H_Date_Start", GetdateStart(DateTimePicker1_Start.Value))
