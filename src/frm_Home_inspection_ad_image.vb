@@ -84,6 +84,7 @@ Public Class frm_Home_inspection_ad_image
                         Using img As Image = Image.FromFile(.FileName)
                             PictureBox1.Image = New Bitmap(img)
                         End Using
+                        Call Check_Open_Btn_Pic()
 
                         ' In replace mode the name is left unchanged, so the replacement is saved
                         ' under the existing file name.
@@ -204,8 +205,15 @@ Public Class frm_Home_inspection_ad_image
     Private Sub Save_image()
         Dim inspection_id As String = Lbl_inspection_id.Text
         ' The file name is the inspection id, an underscore and the image name. For example, id
-        ' 125 and name "front" give "125_front".
+        ' 125 and name "front" give "125_front". A new picture whose name is already stored for
+        ' this inspection gets a time stamp, so it does not overwrite the other file.
         Dim fileName As String = Lbl_inspection_id.Text & "_" & Lbl_image_name.Text
+        If Btn_Save.Text = "บันทึกรูปภาพ" Then
+            M_cd.connect()
+            M_cd.cmd = New SqlClient.SqlCommand("SELECT COUNT(*) FROM TB_Home_inspection_images WHERE image_path=@image_path", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+            M_cd.cmd.Parameters.AddWithValue("image_path", folderOut & "/" & folderIn & "/" & fileName & ".jpg")
+            If CInt(M_cd.cmd.ExecuteScalar()) > 0 Then fileName &= "_" & DateTime.Now.ToString("yyyyMMddHHmmssfff")
+        End If
         Dim img As Image = PictureBox1.Image
 
 
