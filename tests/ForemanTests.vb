@@ -240,6 +240,27 @@ Public Class ForemanTests
     End Sub
 
     <Fact>
+    Public Sub Inspection_saved_from_the_dashboard_leaves_the_next_number_for_the_next_one()
+        Dim k = MakeHouse()
+        Dim dash = OpenHouse(k)
+        Ui.Post(Sub() dash.btn_Home_inspection.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Home_inspection)()
+        Dim id = Ui.Run(Function()
+                            f.Combo_checklist_name.Text = "ระบบไฟฟ้า"
+                            f.Combo_inspector_name.Text = "หัวหน้า ช่าง"
+                            f.Combo_checklist_status.Text = "รอแก้ไข"
+                            Return f.Txt_inspection_id.Text
+                        End Function)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        ' The form is cleared for the next inspection with a new number, not the one just stored.
+        Assert.NotEqual(id, Ui.Run(Function() f.Txt_inspection_id.Text))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
     Public Sub Inspection_is_sent_to_the_inspector_by_LINE()
         Dim k = MakeHouse()
         Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ช่าง', '1', @p3, @p4)", "ins" & k, Behind.ShopID, "ตรวจ" & k, "tok" & k, "U" & k & "0123456789abcdef")
