@@ -116,6 +116,10 @@ Partial Public Class frm_New_Product
             resized_Img.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
 
             Dim arrImage() As Byte = ms.ToArray()
+            gh.Dispose()
+            resized_Img.Dispose()
+            sorce_Img.Dispose()
+            ms.Dispose()
             cmd.Parameters.AddWithValue("Prd_Pic", arrImage)
         End If
         Dim n As Integer
@@ -321,7 +325,7 @@ Partial Public Class frm_New_Product
 
         End If
         ' A product cannot be linked to itself, so the entry boxes are cleared.
-        If Txt_Prd_ID_Link.Text = txt_Prd_ID.Text Then
+        If e.KeyChar = Chr(13) AndAlso Txt_Prd_ID_Link.Text = txt_Prd_ID.Text Then
             msg_confirm("หมายเลขสินค้าที่จะมาเชื่อมโยง ไม่สามารใช้หมายเลขเดียวกันกับ หมายเลขสินค้าหลัก !", "แจ้งเตือน")
             Call Cear_Txtbox_Prd_Link()
             Exit Sub
