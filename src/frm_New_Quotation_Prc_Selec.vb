@@ -27,7 +27,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
             Exit Sub
 
-        ElseIf txt_Prd_Qty.Text = "" Then
+        ElseIf CDbl(txt_Prd_Qty.Text) <= 0 Then
 
             msg_error("ตัวเลขต้องมากกว่า 0 เท่านั้น !", "ผิดพลาด")
             txt_Prd_Qty.Select()
@@ -48,7 +48,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
             Exit Sub
 
-        ElseIf txt_Prc_Sale.Text = "" Then
+        ElseIf IsNumeric(txt_Prc_Sale.Text) = False Then
 
             msg_error("ใส่ราคาขาย  !", "ผิดพลาด")
             txt_Prc_Sale.Select()
@@ -199,7 +199,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
             Exit Sub
 
-        ElseIf txt_Prd_Qty.Text = "" Then
+        ElseIf CDbl(txt_Prd_Qty.Text) <= 0 Then
 
             msg_error("ตัวเลขต้องมากกว่า 0 เท่านั้น !", "ผิดพลาด")
             txt_Prd_Qty.Select()
@@ -220,7 +220,7 @@ Public Class frm_New_Quotation_Prc_Selec
 
             Exit Sub
 
-        ElseIf txt_Prc_Sale.Text = "" Then
+        ElseIf IsNumeric(txt_Prc_Sale.Text) = False Then
 
             msg_error("ใส่ราคาขาย  !", "ผิดพลาด")
             txt_Prc_Sale.Select()
