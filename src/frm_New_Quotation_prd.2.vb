@@ -285,7 +285,7 @@ Partial Public Class frm_New_Quotation_prd
                 Try
                     ' Errors and zero deleted rows are ignored. The line is still removed from the
                     ' list.
-                    Sql = "delete from tb_Quotation_Prd_SN where Shop_ID='" & Sql_Text(Frm_main.StatusLbl_Shop_ID.Text) & "' AND Prd_ID='" & Sql_Text(prd_id) & "'"
+                    Sql = "delete from tb_Quotation_Prd_SN where Shop_ID='" & Sql_Text(Frm_main.StatusLbl_Shop_ID.Text) & "' AND QT_ID='" & Sql_Text(txt_Qt_ID.Text) & "' AND Prd_ID='" & Sql_Text(prd_id) & "'"
                     If cmd_excuteNonquery() = 0 Then
                     Else
                     End If
@@ -448,9 +448,9 @@ Partial Public Class frm_New_Quotation_prd
             Dim _Dt As DataTable
 
             Try
-                ' Preloads serial rows for this shop and product. On failure the picker shows the
-                ' list as cleared.
-                Sql = "select * from tb_Quotation_Prd_SN where Shop_ID='" & Sql_Text(Frm_main.StatusLbl_Shop_ID.Text) & "' AND Prd_ID='" & Sql_Text(Prd_ID) & "'"
+                ' Preloads serial rows for this shop, quotation and product. On failure the picker
+                ' shows the list as cleared.
+                Sql = "select * from tb_Quotation_Prd_SN where Shop_ID='" & Sql_Text(Frm_main.StatusLbl_Shop_ID.Text) & "' AND QT_ID='" & Sql_Text(txt_Qt_ID.Text) & "' AND Prd_ID='" & Sql_Text(Prd_ID) & "'"
                 _Dt = cmd_excuteTeDataTable()
                 With frm_New_Quotation_prd_SN
                     .ListView1.Items.Clear()
@@ -468,7 +468,9 @@ Partial Public Class frm_New_Quotation_prd
                 End With
 
             Catch ex As Exception
-
+                frm_New_Quotation_prd_SN.ListView1.Items.Clear()
+                frm_New_Quotation_prd_SN.Color_Listview1()
+                msg_error("ไม่สามารถเชื่อมต่อฐานข้อมูลได้ ! " & ex.Message, "ผิดพลาด")
             End Try
 
             With frm_New_Quotation_prd_SN
