@@ -60,7 +60,7 @@ Public Class frm_New_Quotation_prd_SN
         End If
         Dim Quotation_ID As String = Txt_Prd_Id.Text
         Try
-            Sql = "delete from tb_Sale_Prd_SN where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_ID='" & Quotation_ID & "'"
+            Sql = "delete from tb_Quotation_Prd_SN where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND QT_ID='" & LbL_QT_ID.Text & "' AND Prd_ID='" & Quotation_ID & "'"
             If cmd_excuteNonquery() = 0 Then
             Else
 
@@ -82,7 +82,7 @@ Public Class frm_New_Quotation_prd_SN
                 Dim No = ListView1.SelectedItems(0).Index
                 Dim Prd_SN_New As String = ListView1.Items(No).SubItems(3).Text
                 Try
-                    Sql = "delete from tb_Sale_Prd_SN where Shop_ID=@Shop_ID AND Prd_SN=@Prd_SN"
+                    Sql = "delete from tb_Quotation_Prd_SN where Shop_ID=@Shop_ID AND QT_ID=@QT_ID AND Prd_SN=@Prd_SN"
                     If My.Settings.Swicht_ConnectionString_Control = "" Then
                         cmd = New SqlCommand(Sql, Cn)
                     Else
@@ -90,6 +90,7 @@ Public Class frm_New_Quotation_prd_SN
                     End If
                     cmd.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
                     cmd.Parameters.AddWithValue("@Prd_SN", Prd_SN_New)
+                    cmd.Parameters.AddWithValue("@QT_ID", LbL_QT_ID.Text)
                     If cmd.ExecuteNonQuery() = 0 Then
                     Else
 
@@ -121,9 +122,10 @@ Public Class frm_New_Quotation_prd_SN
         Dim Quotation_prd_Name As String = Txt_Prd_Name.Text
         Dim Quotation_Prd_Qty As String = Lbl_Row.Text
         Try 'clear ค่าเก่าออกก่อน
-            Sql = "delete from tb_Quotation_Prd_SN where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND Prd_ID='" & Quotation_Prd_Id & "'"
-            If cmd_excuteNonquery() = 0 Then
-            Else
+            Sql = "delete from tb_Quotation_Prd_SN where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "' AND QT_ID='" & Quotation_ID & "' AND Prd_ID='" & Quotation_Prd_Id & "'"
+            If cmd_excuteNonquery() = -1 Then
+                Cursor.Current = Cursors.Default
+                Exit Sub
             End If
         Catch ex As Exception
         End Try
