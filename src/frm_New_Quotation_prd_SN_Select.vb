@@ -70,7 +70,7 @@ Public Class frm_New_Quotation_prd_SN_Select
     Private Sub txt_Scan_Barcode_TextChanged(sender As Object, e As EventArgs) Handles txt_Search.TextChanged
         ' This runs on every keystroke, and an empty search lists every serial of this product in
         ' the current shop.
-        Sql = String.Format("select * from tb_Product_Serieal where Shop_ID='" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "' AND Prd_ID='" & Replace(Lbl_Prd_ID.Text, "'", "''") & "' AND prd_SN like '%" & Replace(txt_Search.Text, "'", "''") & "%'")
+        Sql = "select * from tb_Product_Serieal where Shop_ID='" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "' AND Prd_ID='" & Replace(Lbl_Prd_ID.Text, "'", "''") & "' AND prd_SN like '%" & Replace(txt_Search.Text, "'", "''") & "%'"
         Dim ds As DataTable = cmd_excuteTeDataTable()
         ' The list is cleared before refilling, so the running number in column 0 starts again at
         ' 1.
