@@ -314,4 +314,24 @@ Public Class PosTests
         Assert.Equal(8D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
         Assert.Equal(2D, CDec(Behind.Scalar("select Prd_Qty from tb_Quotation_Detail where Qt_ID=@p0 and Prd_ID=@p1", qt, pid)))
     End Sub
+
+    <Fact>
+    Public Sub Quotation_serials_cleared_keep_the_sale_serials()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Behind.Scalar("insert into tb_Sale_Prd_SN (Prd_ID, Prd_SN, Shop_ID) values (@p0, @p1, @p2)", pid, "SN" & tag, Behind.ShopID)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Quotation_prd_SN)
+        Ui.Run(Sub()
+                   f.Txt_Prd_Id.Text = pid
+                   f.LbL_QT_ID.Text = "Q" & tag
+                   f.ListView1.Items.Add(New ListViewItem({"1", pid, "สินค้า", "SQ" & tag}))
+               End Sub)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_Quotation_prd_SN)()
+        Ui.Post(Sub() f.btn_Del_All.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal(0, Eventually(Function() Ui.Run(Function() f.ListView1.Items.Count), 0))
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_Sale_Prd_SN where Prd_SN=@p0", "SN" & tag)))
+    End Sub
 End Class
