@@ -206,6 +206,31 @@ Public Class PurchasingTests
     End Sub
 
     <Fact>
+    Public Sub Order_emptied_of_its_lines_takes_the_project_of_the_new_lines()
+        Dim list = Open(Of frm_PO_bill_list)(Function(m) m.btn_PO_bill_header)
+        Ui.Post(Sub() list.Btn_Open_OR.PerformClick())
+        Dim po = Ui.WaitFor(Of frm_PO_Create_bill)()
+        For Each s In {SeedRequisition(1, 10D), SeedRequisition(2, 20D)}
+            If Ui.Run(Function() po.pj_id) <> "" Then
+                ' The first project's line is deleted before the second project's line is picked.
+                Ui.ClickCell(po.DataGridView1_insertPO, 1, 0).WaitOne()
+                Ui.Post(Sub() po.Btn_Delete.PerformClick())
+                Ui.AnswerMessage("Yes")
+            End If
+            Ui.Post(Sub() po.Btn_Open_ad.PerformClick())
+            Dim sel = Ui.WaitFor(Of frm_PR_select_prd_fromMR)()
+            Pick(sel.combo_PJ_Name, s.pj)
+            Pick(sel.combo_H_Home, s.h)
+            Ui.Run(Sub() sel.DataGridView1_Select.Rows(Column(sel.DataGridView1_Select, 4).IndexOf(s.mr)).Cells(13).Value = True)
+            Ui.Post(Sub() sel.Btn_Confirm.PerformClick())
+            Ui.AnswerMessage("Yes")
+            Ui.WaitFor(Function(f) f Is po AndAlso Not sel.Visible, "PO lines")
+            Assert.Equal(s.pj & " " & s.h, Ui.Run(Function() po.pj_id & " " & po.h_id))
+        Next
+        Ui.CloseDialog(po)
+    End Sub
+
+    <Fact>
     Public Sub Ordered_lines_are_listed_and_their_order_printed()
         Dim s = SeedRequisition(1, 1D)
         SeedOrder(s.prd, s.dl, 80D, s.pj, s.h)
