@@ -322,6 +322,7 @@ Public Class frm_Kpi_count_follo_day
             ORDER BY 
                 Is_Total_Row,
                 FirstName,
+                IR_user_id,
                 rows_order,
                 Follo_Sort_Date;
                             "
