@@ -48,7 +48,7 @@ Public Class PlanningTests
                End Sub)
         Ui.ClickElement(main, main.btn_loan_creditor)
         Dim list = Ui.WaitFor(Of frm_Loan_creditor_list)()
-        Dim last = Behind.Scalar("select max(right(creditor_code,3)) from tbl_loan_creditor")
+        Dim last = Behind.Scalar("select max(cast(substring(creditor_code,3,20) as int)) from tbl_loan_creditor")
         Ui.Post(Sub() list.btn_create.PerformClick())
         Dim f = Ui.WaitFor(Of frm_Loan_creditor)()
         Dim code = Ui.Run(Function()
@@ -98,7 +98,7 @@ Public Class PlanningTests
     Public Sub Loan_contract_takes_the_picked_lender_and_type_and_needs_a_lender()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into tbl_loan_type (loan_type_code,loan_type_name) values(@p0,@p1)", "LC" & u, "ประเภท " & u)
-        Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate) values(@p0,@p1,12)", "CC" & u, "ผู้ให้กู้ " & u)
+        Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate) values(@p0,@p1,12)", "CR" & CInt("&H" & u), "ผู้ให้กู้ " & u)
         Behind.Scalar("insert into TB_Book_Bank (Book_ID,Book_Name,Book_Status,Activate8) values(@p0,@p1,N'เปิดใช้','1')", "BK" & u, "บัญชี " & u)
         Dim main = Behind.OpenMain()
         Ui.Run(Sub()
@@ -122,7 +122,7 @@ Public Class PlanningTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
         Ui.ClosePreview()
-        Assert.Equal("LC" & u & "|12000.00|12.00|2", CStr(Behind.Scalar("select lt.loan_type_code+'|'+format(c.loan_amount,'0.00')+'|'+format(c.interest_rate,'0.00')+'|'+cast(c.year_count as nvarchar(9)) from tbl_loan_contract c join tbl_loan_type lt on lt.loan_type_id=c.loan_type_id join tbl_loan_creditor cr on cr.creditor_id=c.creditor_id where cr.creditor_code=@p0", "CC" & u)))
+        Assert.Equal("LC" & u & "|12000.00|12.00|2", CStr(Behind.Scalar("select lt.loan_type_code+'|'+format(c.loan_amount,'0.00')+'|'+format(c.interest_rate,'0.00')+'|'+cast(c.year_count as nvarchar(9)) from tbl_loan_contract c join tbl_loan_type lt on lt.loan_type_id=c.loan_type_id join tbl_loan_creditor cr on cr.creditor_id=c.creditor_id where cr.creditor_code=@p0", "CR" & CInt("&H" & u))))
     End Sub
 
     ''' <summary>Opens a pick-up dialog with the given action, finds the row holding the word and clicks its "เลือก" cell.</summary>
@@ -143,9 +143,9 @@ Public Class PlanningTests
     Public Sub Loan_repayment_refuses_an_overpayment_closes_a_paid_off_contract_and_is_edited()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Behind.Scalar("insert into tbl_loan_type (loan_type_code,loan_type_name) values(@p0,@p1)", "LP" & u, "ประเภท " & u)
-        Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate) values(@p0,@p1,5)", "CP" & u, "ผู้ให้กู้ " & u)
+        Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate) values(@p0,@p1,5)", "CR" & CInt("&H" & u), "ผู้ให้กู้ " & u)
         Behind.Scalar("insert into TB_Book_Bank (Book_ID,Book_Name,Book_Status,Activate8) values(@p0,@p1,N'เปิดใช้','1')", "BP" & u, "บัญชี " & u)
-        Behind.Scalar("insert into tbl_loan_contract (contract_no,creditor_id,loan_type_id,contract_date,loan_amount,loan_mode,interest_rate,Interest_type,year_count,Interest_Amount,total_amount,Monthly_amount) select @p0,(select creditor_id from tbl_loan_creditor where creditor_code=@p1),(select loan_type_id from tbl_loan_type where loan_type_code=@p2),cast(getdate() as date),1000,N'รายเดือน',5,'Flat',2,50,1050,525", "LN-T-" & u, "CP" & u, "LP" & u)
+        Behind.Scalar("insert into tbl_loan_contract (contract_no,creditor_id,loan_type_id,contract_date,loan_amount,loan_mode,interest_rate,Interest_type,year_count,Interest_Amount,total_amount,Monthly_amount) select @p0,(select creditor_id from tbl_loan_creditor where creditor_code=@p1),(select loan_type_id from tbl_loan_type where loan_type_code=@p2),cast(getdate() as date),1000,N'รายเดือน',5,'Flat',2,50,1050,525", "LN-T-" & u, "CR" & CInt("&H" & u), "LP" & u)
         Dim main = Behind.OpenMain()
         Ui.Run(Sub()
                    main.group_menu_loan_contract.Expanded = True

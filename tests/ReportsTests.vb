@@ -58,7 +58,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Loan_lists_print_the_lenders_types_contracts_and_payments_made()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim cr = Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,phone,interest_rate) values (@p0,@p1,'0812345678',6); select SCOPE_IDENTITY()", "CC" & u, "ผู้ให้กู้ " & u)
+        Dim cr = Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,phone,interest_rate) values (@p0,@p1,'0812345678',6); select SCOPE_IDENTITY()", "CR" & CInt("&H" & u), "ผู้ให้กู้ " & u)
         Dim lt = Behind.Scalar("insert into tbl_loan_type (loan_type_code,loan_type_name) values (@p0,@p1); select SCOPE_IDENTITY()", "LT" & u, "เงินกู้ " & u)
         Dim lc = Behind.Scalar("insert into tbl_loan_contract (contract_no,contract_date,creditor_id,loan_type_id,loan_amount,Interest_Amount,total_amount,interest_rate,year_count) values (@p0,GETDATE(),@p1,@p2,12000,720,12720,6,1); select SCOPE_IDENTITY()", "LC" & u, cr, lt)
         Behind.Scalar("insert into tbl_loan_payment (contract_id,payment_no,payment_date,payment_amount) values (@p0,@p1,GETDATE(),1060)", lc, "LP" & u)
