@@ -245,15 +245,13 @@ Module M_home_sale
 			bookings_home AS (
 				select 
 					h.H_ID,
-					cus.CS_ID,
-					cus.CS_Name,
-					cus.CS_Phone,
+					MAX(cus.CS_ID) AS CS_ID,
 					 SUM(tiv.Bil_Tax_PriceSNext_Vat) AS Total_bookings
 				from TB_Reservation rs
 				LEFT JOIN TB_Customer cus ON rs.Cus_ID=cus.CS_ID
 				INNER JOIN TB_Home h ON rs.Home_ID=h.H_ID
 				INNER JOIN tbl_receipt tiv ON rs.Re_ID=tiv.Bil_Tax_SaleID
-				GROUP BY h.H_ID,cus.CS_ID,cus.CS_Name,cus.CS_Phone
+				GROUP BY h.H_ID
 			),
 			--รายรับ-การทำสัญญาชื้อขาย
 			Contract_Income AS (
@@ -295,8 +293,8 @@ Module M_home_sale
 					pja.H_Detail,
 					pja.H_Pic,
 					pja.H_Status,
-					bh.CS_Name,
-					bh.CS_Phone,
+					bcus.CS_Name,
+					bcus.CS_Phone,
 					Username,
 					--ราคาตัวบ้าน
                     ISNULL(pja.H_Price_Sale,0) AS Home_price_sale,
@@ -381,6 +379,7 @@ Module M_home_sale
 				LEFT JOIN Installment_Payment ilp ON pja.H_ID = ilp.H_ID
 				LEFT JOIN Claim_Expenses cl ON pja.H_ID = cl.Home_ID
 				LEFT JOIN bookings_home bh ON pja.H_ID = bh.H_ID
+				LEFT JOIN TB_Customer bcus ON bh.CS_ID = bcus.CS_ID
 				LEFT JOIN Contract_Income cnt ON pja.H_ID = cnt.H_ID
         ")
 
