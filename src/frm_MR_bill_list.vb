@@ -537,7 +537,7 @@ Public Class frm_MR_bill_list
                     .Rows(i).Cells(1).Value = i + 1
                     .Rows(i).Cells(2).Value = dt1.Rows(i)("product_id").ToString()
                     .Rows(i).Cells(3).Value = dt1.Rows(i)("P_Name").ToString()
-                    .Rows(i).Cells(4).Value = CDbl(dt1.Rows(i)("quantity")).ToString("#,##0")
+                    .Rows(i).Cells(4).Value = CDbl(dt1.Rows(i)("quantity")).ToString("#,##0.##")
                     .Rows(i).Cells(5).Value = dt1.Rows(i)("P_Unit").ToString()
                     .Rows(i).Cells(6).Value = CDbl(dt1.Rows(i)("unit_price")).ToString("#,##0.00")
                     .Rows(i).Cells(7).Value = CDbl(dt1.Rows(i)("unit_service_cost")).ToString("#,##0.00")
