@@ -302,7 +302,7 @@ Public Class frm_MR_Select_prd
                             .DataGridView1.Rows(rvRowIndex).Cells(1).Value = rvRowIndex + 1   'ลำดับ
                             .DataGridView1.Rows(rvRowIndex).Cells(2).Value = M_prd_id.ToString 'รหัสวัสดุ
                             .DataGridView1.Rows(rvRowIndex).Cells(3).Value = M_prd_name.ToString 'ชื่อวัสดุ
-                            .DataGridView1.Rows(rvRowIndex).Cells(4).Value = M_prd_unit.ToString("#,##0") 'จน.เบิก 
+                            .DataGridView1.Rows(rvRowIndex).Cells(4).Value = M_prd_unit.ToString("#,##0.##") 'จน.เบิก 
                             .DataGridView1.Rows(rvRowIndex).Cells(5).Value = M_prd_num.ToString   'หน่วยนับ
                             .DataGridView1.Rows(rvRowIndex).Cells(6).Value = M_prd_price_u.ToString("#,##0.00") '/หน่วย
                             .DataGridView1.Rows(rvRowIndex).Cells(7).Value = M_prd_cost_u.ToString("#,##0.00") 'ค่าแรง/หน่วย
