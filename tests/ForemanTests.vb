@@ -75,14 +75,17 @@ Public Class ForemanTests
         Dim sel = Ui.WaitFor(Of frm_MR_Select_prd)()
         Ui.Run(Sub()
                    For Each r As DataGridViewRow In sel.DataGridView1.Rows
-                       r.Cells(10).Value = "3"
+                       r.Cells(10).Value = If(r.Index = 0, "1.5", "3")
                        r.Cells(11).Value = True
                    Next
                End Sub)
         Ui.Post(Sub() sel.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Closed(sel)
+        ' Half a unit is typed into the second line's quantity, and the cell is left.
         Ui.Run(Sub()
+                   mr.DataGridView1.Rows(1).Cells(4).Value = "2.5"
+                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mr.DataGridView1, {New DataGridViewCellEventArgs(4, 1)})
                    mr.combo_approved_by.Text = "หัวหน้า ช่าง"
                    mr.DateTimePicker2_request_date.Value = Today.AddDays(1)
                End Sub)
@@ -91,39 +94,7 @@ Public Class ForemanTests
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", Ui.ClosePreview())
         Dim id = Behind.Scalar("select mr_id from tbl_MR_Header where h_id=@p0", "H" & k)
-        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from tbl_MR_item where mr_id=@p0 and quantity=3", id)))
-    End Sub
-
-    <Fact>
-    Public Sub Requisition_saves_a_fractional_quantity_typed_into_a_line()
-        Dim k = MakeHouse()
-        Dim dash = OpenHouse(k)
-        Ui.Post(Sub() dash.Btn_Open1.PerformClick())
-        Dim mr = Ui.WaitFor(Of frm_MR_Create_bill)()
-        Ui.Post(Sub() mr.btn_open_ad.PerformClick())
-        Dim sel = Ui.WaitFor(Of frm_MR_Select_prd)()
-        Ui.Run(Sub()
-                   For Each r As DataGridViewRow In sel.DataGridView1.Rows
-                       r.Cells(10).Value = "3"
-                       r.Cells(11).Value = True
-                   Next
-               End Sub)
-        Ui.Post(Sub() sel.Btn_Save.PerformClick())
-        Ui.AnswerMessage("Yes")
-        Closed(sel)
-        ' Half a unit is typed into the first line's quantity, and the cell is left.
-        Ui.Run(Sub()
-                   mr.DataGridView1.Rows(0).Cells(4).Value = "1.5"
-                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mr.DataGridView1, {New DataGridViewCellEventArgs(4, 0)})
-                   mr.combo_approved_by.Text = "หัวหน้า ช่าง"
-                   mr.DateTimePicker2_request_date.Value = Today.AddDays(1)
-               End Sub)
-        Ui.Post(Sub() mr.btn_Save.PerformClick())
-        Ui.AnswerMessage("Yes")
-        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("Pages: 1", Ui.ClosePreview())
-        Dim id = Behind.Scalar("select mr_id from tbl_MR_Header where h_id=@p0", "H" & k)
-        Assert.Equal("1.50|3.00", CStr(Behind.Scalar("select format(min(quantity),'0.00')+'|'+format(max(quantity),'0.00') from tbl_MR_item where mr_id=@p0", id)))
+        Assert.Equal("1.50|2.50", CStr(Behind.Scalar("select format(min(quantity),'0.00')+'|'+format(max(quantity),'0.00') from tbl_MR_item where mr_id=@p0", id)))
     End Sub
 
     <Fact>
