@@ -67,8 +67,11 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Money_is_transferred_between_two_books_and_more_than_the_balance_is_refused()
-        Dim a = NewBook("กระแสรายวัน"), b = NewBook("กระแสรายวัน")
-        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values ('seed-0',@p0,5000)", a)
+        Dim a = NewBook("กระแสรายวัน"), b = NewBook("กระแสรายวัน"), c = NewBook("กระแสรายวัน")
+        ' The transfer numbers of this month have passed 999.
+        Dim p = CStr(Behind.Scalar("select FORMAT(GETDATE(),'yyMM','TH')"))
+        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,5000)", p & "-999", a)
+        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,0)", p & "-1000", a)
         Dim list = Open(Of frm_Book_Bank_Lis)(Function(m) m.btn_book_bank, Nothing)
         Ui.Run(Sub() list.Get_Data_To_GridView1())
         ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, a))
@@ -89,27 +92,7 @@ Public Class FinanceTests
         Assert.Equal("โอนยอดเงิน สำเร็จ", Ui.AnswerMessage())
         Assert.Equal(1200D, CDec(Behind.Scalar("select Income from TB_Book_Bank_Transaction where Trans_book_id=@p0", b)))
         Assert.Equal("3,800.00", Ui.Run(Function() GetTotal_Money_Balanse(a)))
-    End Sub
-
-    <Fact>
-    Public Sub Transfer_after_number_999_gets_its_own_number_and_its_edit_moves_the_income_to_the_new_book()
-        Dim a = NewBook("กระแสรายวัน"), b = NewBook("กระแสรายวัน"), c = NewBook("กระแสรายวัน")
-        Dim p = CStr(Behind.Scalar("select FORMAT(GETDATE(),'yyMM','TH')"))
-        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,5000)", p & "-999", a)
-        Behind.Scalar("insert into TB_Book_Bank_Transaction (TransID,Trans_book_id,Income) values (@p0,@p1,0)", p & "-1000", a)
-        Dim list = Open(Of frm_Book_Bank_Lis)(Function(m) m.btn_book_bank, Nothing)
-        Ui.Run(Sub() list.Get_Data_To_GridView1())
-        ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 3, a))
-        Ui.WaitFor(Function(f) Ui.Run(Function() list.ContextMenuStrip1.Visible), "menu")
-        Ui.Post(Sub() list.Btn_Trans_monney.PerformClick())
-        Dim tr = Ui.WaitFor(Of frm_Book_Bank_Trans_money)()
-        Ui.Post(Sub() tr.Txt_Book_ID_2.PerformClick(Nothing))
-        ClickCell(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 5, RowOf(Ui.WaitFor(Of frm_Book_Bank_select)().DataGridView1, 2, b))
-        Ui.WaitFor(Function(f) f Is tr AndAlso Ui.Run(Function() tr.Txt_Book_ID_2.Text) = b, "destination")
-        Ui.Run(Sub() tr.Txt_Money_Trans.Text = "1200")
-        Ui.Post(Sub() tr.btn_confrim.PerformClick())
-        Ui.AnswerMessage("Yes")
-        Assert.Equal("โอนยอดเงิน สำเร็จ", Ui.AnswerMessage())
+        ' The transfer has a number of its own, and its edit moves the income to another book.
         Dim id = CStr(Behind.Scalar("select TransID from TB_Book_Bank_Transaction where Trans_book_id=@p0", b))
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Book_Bank_Transaction where TransID=@p0", id)))
 
