@@ -410,16 +410,7 @@ Public Class Frm_Receive_List
                 M_cd.msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
             End With
         Catch ex As Exception
-            If ExcelApp IsNot Nothing Then
-                Try
-                    ExcelApp.DisplayAlerts = False
-                    ExcelApp.Quit()
-                Catch
-                End Try
-                If xlWs IsNot Nothing Then releaseObject(xlWs)
-                If xlWb IsNot Nothing Then releaseObject(xlWb)
-                releaseObject(ExcelApp)
-            End If
+            Quit_Excel(ExcelApp, xlWb, xlWs, AddressOf releaseObject)
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try

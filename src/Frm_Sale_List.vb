@@ -492,16 +492,7 @@ Public Class Frm_Sale_List
             End With
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If excel IsNot Nothing Then
-                Try
-                    If workbook IsNot Nothing Then workbook.Close(False)
-                    excel.Quit()
-                Catch
-                End Try
-                If worksheet IsNot Nothing Then releaseObject(worksheet)
-                If workbook IsNot Nothing Then releaseObject(workbook)
-                releaseObject(excel)
-            End If
+            Quit_Excel(excel, workbook, worksheet, AddressOf releaseObject)
             M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

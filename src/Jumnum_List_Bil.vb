@@ -1238,16 +1238,7 @@ SELECT
             End With
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If excelApp IsNot Nothing Then
-                Try
-                    If worbook IsNot Nothing Then worbook.Close(False)
-                    excelApp.Quit()
-                Catch
-                End Try
-                If sheet IsNot Nothing Then releaseObject(sheet)
-                If worbook IsNot Nothing Then releaseObject(worbook)
-                releaseObject(excelApp)
-            End If
+            Quit_Excel(excelApp, worbook, sheet, AddressOf releaseObject)
             M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

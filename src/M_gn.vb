@@ -1259,4 +1259,19 @@ NextIteration:
     Friend Sub Load_Sale_item_frm_Sale(Img As ImageList, Lv As ListView, Dt As DataTable, NoPic As Image, PicCol As String, ParamArray TextCols() As String)
         Load_item(Img, Lv, Dt, NoPic, PicCol, TextCols)
     End Sub
+    ''' <summary>
+    ''' Ends the Excel of an export that failed: the workbook is closed unsaved, Excel quits, and
+    ''' the sheet, workbook and application are released with the form's own release method.
+    ''' </summary>
+    Friend Sub Quit_Excel(app As Object, wb As Object, ws As Object, release As Action(Of Object))
+        If app Is Nothing Then Exit Sub
+        Try
+            If wb IsNot Nothing Then wb.Close(False)
+            app.Quit()
+        Catch
+        End Try
+        If ws IsNot Nothing Then release(ws)
+        If wb IsNot Nothing Then release(wb)
+        release(app)
+    End Sub
 End Module

@@ -438,16 +438,7 @@ Public Class frm_Bil_Recive_List
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ" & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
-            If excelApp IsNot Nothing Then
-                Try
-                    excelApp.DisplayAlerts = False
-                    excelApp.Quit()
-                Catch
-                End Try
-                If workSheet1 IsNot Nothing Then releaseObject(workSheet1)
-                If workBook IsNot Nothing Then releaseObject(workBook)
-                releaseObject(excelApp)
-            End If
+            Quit_Excel(excelApp, workBook, workSheet1, AddressOf releaseObject)
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             msg_confirm(ex.Message, "แจ้งเตือน")
         End Try

@@ -734,16 +734,7 @@ Public Class frm_Bil_Sale_List
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xlApp IsNot Nothing Then
-                Try
-                    If xlWb IsNot Nothing Then xlWb.Close(False)
-                    xlApp.Quit()
-                Catch
-                End Try
-                If xlWs IsNot Nothing Then releaseObject(xlWs)
-                If xlWb IsNot Nothing Then releaseObject(xlWb)
-                releaseObject(xlApp)
-            End If
+            Quit_Excel(xlApp, xlWb, xlWs, AddressOf releaseObject)
             msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

@@ -474,16 +474,7 @@ Public Class frm_Bil_Sale_List_Profits
             End If
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xlsapp IsNot Nothing Then
-                Try
-                    If xlsbooksource IsNot Nothing Then xlsbooksource.Close(False)
-                    xlsapp.Quit()
-                Catch
-                End Try
-                If xlssheetsource IsNot Nothing Then releaseObject(xlssheetsource)
-                If xlsbooksource IsNot Nothing Then releaseObject(xlsbooksource)
-                releaseObject(xlsapp)
-            End If
+            Quit_Excel(xlsapp, xlsbooksource, xlssheetsource, AddressOf releaseObject)
             M_cd.msg_confirm("ผิดพลาด " & ex.Message.ToString, "แจ้งเตือน")
         End Try
     End Sub

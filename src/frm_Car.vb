@@ -423,16 +423,7 @@ Public Class frm_Car
 
         Catch ex As Exception
             System.Windows.Forms.Cursor.Current = Cursors.Default
-            If xlApp IsNot Nothing Then
-                Try
-                    If wb IsNot Nothing Then wb.Close(False)
-                    xlApp.Quit()
-                Catch
-                End Try
-                If ws IsNot Nothing Then releaseObject(ws)
-                If wb IsNot Nothing Then releaseObject(wb)
-                releaseObject(xlApp)
-            End If
+            Quit_Excel(xlApp, wb, ws, AddressOf releaseObject)
             msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 

@@ -300,16 +300,7 @@ Public Class frm_Customer
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xls IsNot Nothing Then
-                Try
-                    If WK IsNot Nothing Then WK.Close(False)
-                    xls.Quit()
-                Catch
-                End Try
-                If ST IsNot Nothing Then releaseObject(ST)
-                If WK IsNot Nothing Then releaseObject(WK)
-                releaseObject(xls)
-            End If
+            Quit_Excel(xls, WK, ST, AddressOf releaseObject)
             msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 

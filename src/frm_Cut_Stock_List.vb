@@ -560,16 +560,7 @@ Public Class frm_Cut_Stock_List
             End With
         Catch ex As Exception
             System.Windows.Forms.Cursor.Current = Cursors.Default
-            If xlApp IsNot Nothing Then
-                Try
-                    If workbook IsNot Nothing Then workbook.Close(False)
-                    xlApp.Quit()
-                Catch
-                End Try
-                If worksheet IsNot Nothing Then releaseObject(worksheet)
-                If workbook IsNot Nothing Then releaseObject(workbook)
-                releaseObject(xlApp)
-            End If
+            Quit_Excel(xlApp, workbook, worksheet, AddressOf releaseObject)
             M_Cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

@@ -202,16 +202,7 @@ Public Class frm_Dealer
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If oExcel IsNot Nothing Then
-                Try
-                    If oBook IsNot Nothing Then oBook.Close(False)
-                    oExcel.Quit()
-                Catch
-                End Try
-                If oSheet IsNot Nothing Then releaseObject(oSheet)
-                If oBook IsNot Nothing Then releaseObject(oBook)
-                releaseObject(oExcel)
-            End If
+            Quit_Excel(oExcel, oBook, oSheet, AddressOf releaseObject)
             msg_error("ผิดพลาด ! " & ex.Message, "ผิดพลาด")
         End Try
 

@@ -326,16 +326,7 @@ Public Class frm_Product_Stock
             Call msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If excel IsNot Nothing Then
-                Try
-                    If workbook IsNot Nothing Then workbook.Close(False)
-                    excel.Quit()
-                Catch
-                End Try
-                If worksheet IsNot Nothing Then releaseObject(worksheet)
-                If workbook IsNot Nothing Then releaseObject(workbook)
-                releaseObject(excel)
-            End If
+            Quit_Excel(excel, workbook, worksheet, AddressOf releaseObject)
             Call msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

@@ -534,16 +534,7 @@ Public Class frm_Product_Stock_Qty
             End Using
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If excelApp IsNot Nothing Then
-                Try
-                    If workbook IsNot Nothing Then workbook.Close(False)
-                    excelApp.Quit()
-                Catch
-                End Try
-                If worksheet IsNot Nothing Then releaseObject(worksheet)
-                If workbook IsNot Nothing Then releaseObject(workbook)
-                releaseObject(excelApp)
-            End If
+            Quit_Excel(excelApp, workbook, worksheet, AddressOf releaseObject)
             MessageBox.Show("เกิดข้อผิดพลาด: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -625,16 +625,7 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
 
         Catch ex As Exception
             Cursor.Current = System.Windows.Forms.Cursors.Default
-            If ExcelAPP IsNot Nothing Then
-                Try
-                    If objWorkBook IsNot Nothing Then objWorkBook.Close(False)
-                    ExcelAPP.Quit()
-                Catch
-                End Try
-                If objWorkSheet IsNot Nothing Then releaseObject(objWorkSheet)
-                If objWorkBook IsNot Nothing Then releaseObject(objWorkBook)
-                releaseObject(ExcelAPP)
-            End If
+            Quit_Excel(ExcelAPP, objWorkBook, objWorkSheet, AddressOf releaseObject)
             msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

@@ -264,16 +264,7 @@ Public Class frm_Recive_Detail
             msg_ok("ระบบได้ Export to Excel  ส่งออกสำเร็จ " & vbNewLine & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
             Windows.Forms.Cursor.Current = Cursors.Default
-            If xlApp IsNot Nothing Then
-                Try
-                    If xlBook IsNot Nothing Then xlBook.Close(False)
-                    xlApp.Quit()
-                Catch
-                End Try
-                If xlSheet1 IsNot Nothing Then releaseObject(xlSheet1)
-                If xlBook IsNot Nothing Then releaseObject(xlBook)
-                releaseObject(xlApp)
-            End If
+            Quit_Excel(xlApp, xlBook, xlSheet1, AddressOf releaseObject)
             msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

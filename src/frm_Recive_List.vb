@@ -663,16 +663,7 @@ Public Class frm_Recive_List
             End With
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If app IsNot Nothing Then
-                Try
-                    If wb IsNot Nothing Then wb.Close(False)
-                    app.Quit()
-                Catch
-                End Try
-                If ws IsNot Nothing Then releaseObject(ws)
-                If wb IsNot Nothing Then releaseObject(wb)
-                releaseObject(app)
-            End If
+            Quit_Excel(app, wb, ws, AddressOf releaseObject)
             M_cd.msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

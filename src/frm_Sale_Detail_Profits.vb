@@ -292,16 +292,7 @@ Public Class frm_Sale_Detail_Profits
             M_cd.msg_ok("ระบบได้ Export to Excel " & " ส่งออกสำเร็จ " & vbCrLf & "( " & SaveFileDialog1.FileName & " )", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If oExcel IsNot Nothing Then
-                Try
-                    If oBook IsNot Nothing Then oBook.Close(False)
-                    oExcel.Quit()
-                Catch
-                End Try
-                If oSheet IsNot Nothing Then releaseObject(oSheet)
-                If oBook IsNot Nothing Then releaseObject(oBook)
-                releaseObject(oExcel)
-            End If
+            Quit_Excel(oExcel, oBook, oSheet, AddressOf releaseObject)
             M_cd.msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
         End Try
 

@@ -200,16 +200,7 @@ Public Class frm_Sale_Prd_Hits
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xApp IsNot Nothing Then
-                Try
-                    If xBook IsNot Nothing Then xBook.Close(False)
-                    xApp.Quit()
-                Catch
-                End Try
-                If xSheet IsNot Nothing Then releaseObject(xSheet)
-                If xBook IsNot Nothing Then releaseObject(xBook)
-                releaseObject(xApp)
-            End If
+            Quit_Excel(xApp, xBook, xSheet, AddressOf releaseObject)
             msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
 

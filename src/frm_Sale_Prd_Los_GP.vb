@@ -196,16 +196,7 @@ Public Class frm_Sale_Prd_Los_GP
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If oXL IsNot Nothing Then
-                Try
-                    If oWB IsNot Nothing Then oWB.Close(False)
-                    oXL.Quit()
-                Catch
-                End Try
-                If oSheet IsNot Nothing Then releaseObject(oSheet)
-                If oWB IsNot Nothing Then releaseObject(oWB)
-                releaseObject(oXL)
-            End If
+            Quit_Excel(oXL, oWB, oSheet, AddressOf releaseObject)
             msg_confirm("ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub

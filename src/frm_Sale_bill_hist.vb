@@ -391,16 +391,7 @@ Public Class frm_Sale_bill_hist
             M_cn.msg_ok("ส่งออกไฟล์สำเร็จ: " & vbCrLf & filePath, "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xlApp IsNot Nothing Then
-                Try
-                    If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
-                    xlApp.Quit()
-                Catch
-                End Try
-                If xlWorkSheet IsNot Nothing Then releaseObject(xlWorkSheet)
-                If xlWorkBook IsNot Nothing Then releaseObject(xlWorkBook)
-                releaseObject(xlApp)
-            End If
+            Quit_Excel(xlApp, xlWorkBook, xlWorkSheet, AddressOf releaseObject)
             MsgBox("เกิดข้อผิดพลาด: " & ex.Message)
         End Try
     End Sub

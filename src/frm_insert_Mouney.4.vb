@@ -192,16 +192,7 @@ Partial Public Class frm_insert_Mouney
             msg_ok("ระบบได้ Export to Excel ส่งออกสำเร็จ", "สำเร็จ")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If xls IsNot Nothing Then
-                Try
-                    If w_Book IsNot Nothing Then w_Book.Close(False)
-                    xls.Quit()
-                Catch
-                End Try
-                If w_sheet IsNot Nothing Then releaseObject(w_sheet)
-                If w_Book IsNot Nothing Then releaseObject(w_Book)
-                releaseObject(xls)
-            End If
+            Quit_Excel(xls, w_Book, w_sheet, AddressOf releaseObject)
             msg_error("เกิดความผิดพลาด ในขั้นตอน !  " & ex.Message, "ผิดพลาด")
         End Try
     End Sub

@@ -535,16 +535,7 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
-            If excelApp IsNot Nothing Then
-                Try
-                    If newWorkbook IsNot Nothing Then newWorkbook.Close(False)
-                    excelApp.Quit()
-                Catch
-                End Try
-                If newWorksheet IsNot Nothing Then releaseObject(newWorksheet)
-                If newWorkbook IsNot Nothing Then releaseObject(newWorkbook)
-                releaseObject(excelApp)
-            End If
+            Quit_Excel(excelApp, newWorkbook, newWorksheet, AddressOf releaseObject)
             MsgBox("เกิดข้อผิดพลาด: " & ex.Message)
         End Try
     End Sub
