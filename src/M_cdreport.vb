@@ -22,15 +22,13 @@ Module M_cdreport
             Dim da As SqlClient.SqlDataAdapter
             Dim Rs_Report As New DataTable
             Cn_Ads.ConnectionString = Cn_Report
-            Try
+            Using Cn_Ads
                 Cn_Ads.Open()
                 da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
-                da.Fill(Rs_Report)
-            Finally
-                If da IsNot Nothing Then da.Dispose()
-                Cn_Ads.Close()
-                Cn_Ads.Dispose()
-            End Try
+                Using da
+                    da.Fill(Rs_Report)
+                End Using
+            End Using
             Cn_Ads = Nothing
             Return Rs_Report
         Else
@@ -38,15 +36,13 @@ Module M_cdreport
             Dim da As SqlClient.SqlDataAdapter
             Dim Rs_Report As New DataTable
             Cn_Ads.ConnectionString = Cn_Report2
-            Try
+            Using Cn_Ads
                 Cn_Ads.Open()
                 da = New SqlClient.SqlDataAdapter(Sql, Cn_Ads)
-                da.Fill(Rs_Report)
-            Finally
-                If da IsNot Nothing Then da.Dispose()
-                Cn_Ads.Close()
-                Cn_Ads.Dispose()
-            End Try
+                Using da
+                    da.Fill(Rs_Report)
+                End Using
+            End Using
             Cn_Ads = Nothing
             Return Rs_Report
         End If
