@@ -269,17 +269,21 @@ Public Class frm_Payment_select_bill_invoice
                                         ' added earlier in this pass, and leaves this form open.
                                         If .supplier_id <> tb.Rows(0)("supplier_id").ToString Then
                                             .DataGridView1_payment.Rows.Clear()
+                                            .supplier_id = ""
                                             msg_confirm("คุณสามารถเลือชำระตามชื่อเจ้าหนี้ได้ 1 ชื่อ ต่อ 1 ใบชำระหนี้ !", "แจ้งเตือน")
                                             Exit Sub
                                         End If
                                     End If
 
                                     ' An invoice already in the voucher stops the whole
-                                    ' confirmation here, before the totals refresh and Me.Close
-                                    ' run.
+                                    ' confirmation here, after the voucher details are refreshed
+                                    ' and before Me.Close runs.
                                     For i As Integer = .DataGridView1_payment.Rows.Count - 1 To 0 Step -1
                                         Dim existingInvoiceID As String = .DataGridView1_payment.Rows(i).Cells(0).Value?.ToString()
                                         If existingInvoiceID = txt_invoice_id Then
+                                            .Show_supplierName()
+                                            .Show_supplierBookbank()
+                                            .CalculateTotal()
                                             msg_confirm("รายการ ( " & txt_invoice_no & " ) คุณได้เลือกใว้แล้ว !", "แจ้งเตือน")
                                             Exit Sub
                                         End If
