@@ -221,9 +221,9 @@ Public Class frm_Prd_Claim
         ' This entry means no group filter. An empty search text still matches every name through
         ' Like '%%'.
         If Combo_Group_Prd_Search.Text = "ทั้งหมด" Then
-            M_cd.Sql = String.Format("SELECT * FROM TB_Claim_Prd Where Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name")
+            M_cd.Sql = "SELECT * FROM TB_Claim_Prd Where Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name"
         Else
-            M_cd.Sql = String.Format("SELECT * FROM TB_Claim_Prd Where Prd_Group='" & Replace(Combo_Group_Prd_Search.Text, "'", "''") & "' AND Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name")
+            M_cd.Sql = "SELECT * FROM TB_Claim_Prd Where Prd_Group='" & Replace(Combo_Group_Prd_Search.Text, "'", "''") & "' AND Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name"
         End If
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
         With DataGridView1
