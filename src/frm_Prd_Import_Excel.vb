@@ -78,7 +78,7 @@ Public Class frm_Prd_Import_Excel
                     ' Single quotes in the code are doubled so the value stays inside the SQL
                     ' string literal.
                     M_cd.Sql = "select count (*) from TB_Product where P_ID='" & Replace(Convert.ToString(.Rows(X).Cells(1).Value), "'", "''") & "'"
-                    If M_cd.cmd_excuteScalar() > 0 Then
+                    If M_cd.cmd_excuteScalar() > 0 OrElse CodeSeenBefore(X) Then
                         Dup = Dup + 1
                         .Rows(X).Cells(1).Style.ForeColor = Color.Red
                         .CurrentCell = .Rows(X).Cells(1)
@@ -98,8 +98,12 @@ Public Class frm_Prd_Import_Excel
                     Dim dt_Shor As DataTable = M_cd.cmd_excuteTeDataTable()
                     ' Row i gets the next number after the highest existing Line_ID plus i. For
                     ' example, if the top Line_ID is 120, three rows get 121, 122 and 123.
-                    ' TB_Product must already hold at least one row for Rows(0) to exist.
-                    Line_ID = dt_Shor.Rows(0)("Line_ID") + 1
+                    ' When TB_Product holds no rows yet, numbering starts at 1.
+                    If dt_Shor.Rows.Count = 0 Then
+                        Line_ID = 1
+                    Else
+                        Line_ID = dt_Shor.Rows(0)("Line_ID") + 1
+                    End If
 
                     Dim I_Ok As Integer = 0
                     Dim P_ID_ As String
@@ -157,6 +161,14 @@ Public Class frm_Prd_Import_Excel
             End If
         End With
     End Sub
+
+    Private Function CodeSeenBefore(X As Integer) As Boolean
+        Dim code As String = Convert.ToString(DataGridView1.Rows(X).Cells(1).Value)
+        For k = 0 To X - 1
+            If Convert.ToString(DataGridView1.Rows(k).Cells(1).Value) = code Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub frm_Prd_Import_Excel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         DataGridView1.DataSource = Nothing
