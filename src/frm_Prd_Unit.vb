@@ -98,6 +98,12 @@ Public Class frm_Prd_Unit
             txt_Edit_Unit.Focus()
             Exit Sub
         End If
+        Sql = "select count (*) from tb_Unit where Unit=N'" & txt_Edit_Unit.Text.Replace("'", "''") & "' and LineID<>'" & txt_Line_ID.Text.Replace("'", "''") & "'"
+        If cmd_excuteScalar() > 0 Then
+            module_database.msg_error(" รายการนี้มีแล้ว Unit ซ้ำ !", "ผิดพลาด")
+            txt_Edit_Unit.Select()
+            Exit Sub
+        End If
         module_database.connect()
         Sql = ("Update tb_Unit Set Unit=@Unit where LineID=@ID")
         If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -151,7 +157,7 @@ Public Class frm_Prd_Unit
             Exit Sub
         End If
         ' The delete matches by name, so every row with that name is removed.
-        Sql = "delete from tb_Unit where Unit = '" & txt_Delete_Unit.Text.Replace("'", "''") & "'"
+        Sql = "delete from tb_Unit where Unit = N'" & txt_Delete_Unit.Text.Replace("'", "''") & "'"
         If cmd_excuteNonquery() = 0 Then
             module_database.msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
         Else
