@@ -423,6 +423,7 @@ Public Class frm_PrintBarcode_prd
             If dt.Rows.Count = 0 Then
                 txtName.Text = ""
                 txtPrice.Text = ""
+                RefreshPreview()
                 UpdateStatus("ไม่พบข้อมูลรหัส " & currentCode)
                 Exit Sub
             End If
@@ -1157,6 +1158,8 @@ Public Class frm_PrintBarcode_prd
             numGapX.Value = 0D
             numGapY.Value = 0D
         Else
+            ApplySettingToNumeric(numPaperWidth, sectionName, "PaperWidth")
+            ApplySettingToNumeric(numPaperHeight, sectionName, "PaperHeight")
             ApplySettingToNumeric(numLabelWidth, sectionName, "LabelWidth")
             ApplySettingToNumeric(numLabelHeight, sectionName, "LabelHeight")
             ApplySettingToNumeric(numColumns, sectionName, "Columns")
