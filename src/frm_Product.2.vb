@@ -92,6 +92,7 @@ Partial Public Class frm_Product
 
         Catch ex As Exception
             msg_confirm(" กรุณาเลือกรายการ " & ex.Message, "แจ้งเตือน")
+            e.Cancel = True
             Exit Sub
         End Try
 
