@@ -174,9 +174,9 @@ Public Class frm_Product_Edit_Prd_ID
     Private Sub GenerateAutoId()
         Try
             ' The code is the yyMMdd prefix plus a 4-digit counter, 10 characters. Only today's
-            ' 10-character codes for this shop with a numeric tail count; a highest tail of 7
+            ' 10-character codes of every shop with a numeric tail count; a highest tail of 7
             ' gives counter 0008. Past 9999 the counter grows to 5 digits, still within 13.
-            Sql = "select format(Getdate(),'yyMMdd') as YYmmdd, isnull(max(cast(right(Prd_ID,4) as int)),0) as Maxid from tb_Product Where Shop_ID=N'" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND left(Prd_ID,6)=format(Getdate(),'yyMMdd') AND len(Prd_ID)=10 AND isnumeric(right(Prd_ID,4))=1"
+            Sql = "select format(Getdate(),'yyMMdd') as YYmmdd, isnull(max(cast(right(Prd_ID,4) as int)),0) as Maxid from tb_Product Where left(Prd_ID,6)=format(Getdate(),'yyMMdd') AND len(Prd_ID)=10 AND isnumeric(right(Prd_ID,4))=1"
             Dim ds As DataTable = cmd_excuteTeDataTable()
             Dim datePrefix As String = ds.Rows(0)("YYmmdd")
             Dim maxNumber As Integer = ds.Rows(0)("Maxid") + 1
@@ -186,7 +186,7 @@ Public Class frm_Product_Edit_Prd_ID
             Sql = "select format(Getdate(),'yyMMdd') as YYmmdd"
             Dim ds As DataTable = cmd_excuteTeDataTable()
             Dim datePrefix As String = ds.Rows(0)("YYmmdd")
-            Sql = "select isnull(max(cast(right(Prd_ID,4) as int)),0) from tb_Product Where Shop_ID=N'" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND left(Prd_ID,6)=format(Getdate(),'yyMMdd') AND len(Prd_ID)=10 AND isnumeric(right(Prd_ID,4))=1"
+            Sql = "select isnull(max(cast(right(Prd_ID,4) as int)),0) from tb_Product Where left(Prd_ID,6)=format(Getdate(),'yyMMdd') AND len(Prd_ID)=10 AND isnumeric(right(Prd_ID,4))=1"
             Dim maxNumber As Integer = cmd_excuteScalar() + 1
             Dim productId As String = datePrefix & maxNumber.ToString.PadLeft(4, "0"c)
             txt_Prd_ID_New.Text = LimitProductIdLength(productId)
