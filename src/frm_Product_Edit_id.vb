@@ -19,12 +19,13 @@ Public Class frm_Product_Edit_id
         Cursor.Current = Cursors.WaitCursor : connect()
         'ปรับปรุง ในตาราง ใบสั่ง
         Try
-            ' Errors here and in the next block are caught and ignored, so the TB_Product update
-            ' below still runs even if a related table fails.
+            ' Errors here and in the next block are reported and end the save, so the TB_Product update
+            ' below runs only when the related tables were updated.
             Sql = "Update tbl_PR_item Set product_id='" & Me.Txt_New_id.Text.Replace("'", "''") & "' where product_id='" & Me.Txt_Old_id.Text.Replace("'", "''") & "'"
             If cmd.ExecuteNonQuery > 0 Then
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default : msg_error(ex.Message, "ผิดพลาด") : Exit Sub
         End Try
         'ปรับปรุง ในตาราง ประวัติงบบ้าน
         Try
@@ -32,6 +33,7 @@ Public Class frm_Product_Edit_id
             If cmd.ExecuteNonQuery > 0 Then
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default : msg_error(ex.Message, "ผิดพลาด") : Exit Sub
         End Try
 
         '******************************************************************************************
