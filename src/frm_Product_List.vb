@@ -142,6 +142,7 @@ Public Class frm_Product_List
     ''' </summary>
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
             If (e.RowIndex >= 0) AndAlso (e.ColumnIndex >= 0) Then
                 P_ID_Select = DataGridView1.Rows(e.RowIndex).Cells(2).Value
                 P_Name_Select = DataGridView1.Rows(e.RowIndex).Cells(3).Value
@@ -157,6 +158,7 @@ Public Class frm_Product_List
                 Call Btn_Delete_Items()
             End If
         Catch ex As Exception
+            M_cd.msg_error(ex.Message, "ผิดพลาด")
 
         End Try
     End Sub
