@@ -29,6 +29,8 @@ Public Class frm_Product_Lot
                 M_cn.Sql = "select prd_pic from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND prd_ID='" & frm_New_Rcv_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "'"
             ElseIf frm_New_Sale_Prc_Selec.Visible Then
                 M_cn.Sql = "select prd_pic from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND prd_ID='" & frm_New_Sale_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "'"
+            ElseIf frm_New_Quotation_Prc_Selec.Visible Then
+                M_cn.Sql = "select prd_pic from tb_Product where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND prd_ID='" & frm_New_Quotation_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "'"
             End If
             Dim dtPic As DataTable = M_cn.cmd_excuteTeDataTable
             ' The picture comes from the first row only.
@@ -55,30 +57,30 @@ Public Class frm_Product_Lot
             ' button means descending by Lot_id, and a visible AZ button means ascending.
             If Btn_ZA.Visible = True Then
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Rcv_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Rcv_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 End If
 
             Else
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Rcv_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Rcv_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 End If
             End If
 
@@ -86,30 +88,30 @@ Public Class frm_Product_Lot
         ElseIf frm_New_Sale_Prc_Selec.Visible Then
             If Btn_ZA.Visible = True Then
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Sale_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Sale_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 End If
 
             Else
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Sale_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Sale_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 End If
             End If
             'Quotation---------------------------------------------------------------------------------------->
@@ -117,30 +119,30 @@ Public Class frm_Product_Lot
         ElseIf frm_New_Quotation_Prc_Selec.Visible Then
             If Btn_ZA.Visible = True Then
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Quotation_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Quotation_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id DESC"
                 End If
 
             Else
                 If Chk_Show_Lot_0.Checked = True Then
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Quotation_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 Else
-                    M_cn.Sql = String.Format("SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
+                    M_cn.Sql = "SELECT R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id, SUM(Lot_RCV_QTY)as Lot_RCV_QTY, SUM(Lot_Sale_QTY)as Lot_Sale_QTY " &
                  "FROM tb_Lot_Recive_Sale R inner join tb_Product P ON  R.Lot_Prd_id=P.Prd_ID " &
                  "Where R.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND R.Lot_Prd_id='" & frm_New_Quotation_Prc_Selec.txt_Prd_ID.Text.Replace("'", "''") & "' " &
                  "AND R.Lot_id not in('0')  " &
-                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC")
+                 "AND R.Lot_id Like '%" & txt_Search.Text.Replace("'", "''") & "%' group by R.Lot_Prd_id, p.Prd_Name, p.Prd_Detail, P.Prd_Grp_Name, P.Prd_Unit,R.Lot_id Order By R.Lot_id ASC"
                 End If
             End If
 
