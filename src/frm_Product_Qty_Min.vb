@@ -111,8 +111,8 @@ Public Class frm_Product_Qty_Min
 
         For i As Integer = 0 To ListView1.Items.Count - 1
 
-            Dim Qty_B As Integer = CInt(ListView1.Items(i).SubItems(6).Text)
-            Dim Qty_M As Integer = CInt(ListView1.Items(i).SubItems(8).Text)
+            Dim Qty_B As Double = CDbl(ListView1.Items(i).SubItems(6).Text)
+            Dim Qty_M As Double = CDbl(ListView1.Items(i).SubItems(8).Text)
             If Qty_B <= Qty_M Then
                 ListView1.Items(i).UseItemStyleForSubItems = False
                 ListView1.Items(i).SubItems(6).BackColor = Color.Yellow
