@@ -251,7 +251,7 @@ Public Class frm_Product_Qty_Min_Cange
         With DataGridView2
             ' The button column is recognised by its header text "..."; renaming that header stops
             ' the menu from opening.
-            If .Columns(e.ColumnIndex).HeaderText = "..." Then
+            If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "..." Then
                 ' Captures the clicked row's id, location and quantity for the menu actions that
                 ' follow.
                 Rows_ID = .Rows(e.RowIndex).Cells(1).Value
@@ -269,7 +269,7 @@ Public Class frm_Product_Qty_Min_Cange
 
     Private Sub DataGridView3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         With DataGridView3
-            If .Columns(e.ColumnIndex).HeaderText = "..." Then
+            If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "..." Then
                 Rows_ID = .Rows(e.RowIndex).Cells(1).Value
                 P_LT_ID = .Rows(e.RowIndex).Cells(3).Value
                 Qty = CDbl(.Rows(e.RowIndex).Cells(6).Value)
@@ -363,6 +363,7 @@ Public Class frm_Product_Qty_Min_Cange
         If cmd.ExecuteNonQuery = 0 Then
             msg_confirm("แก้ไขไม่สำเร็จ !", "แจ้งเตือน")
         Else
+            Get_Data_To_GridView1()
             Get_Data_To_GridView2()
             Get_Data_To_GridView3()
             msg_ok("แก้ไขสำเร็จ", "สำเร็จ")
