@@ -105,8 +105,8 @@ Public Class frm_Product_Select
 
     Private Sub Btn_Reset_Click(sender As Object, e As EventArgs) Handles Btn_Reset.Click
         Cursor.Current = Cursors.WaitCursor
-        Txt_Prd_Group.Text = "ทั้งหมด"
         txt_Search.Text = ""
+        Txt_Prd_Group.Text = "ทั้งหมด"
         Call Get_Combobox()
         currentPage = 1
         Call Get_Data_To_GridView1()
@@ -241,9 +241,9 @@ Public Class frm_Product_Select
 
         ' เงื่อนไข
         Dim Chk As Integer = 0
-        ' Integer total, so each addition rounds: adding 1.5 twice gives 2, then 4. It is used
-        ' only in the alert text.
-        Dim qty_add As Integer = 0
+        ' Running total of the ticked quantities, fractions included. It is used only in the
+        ' alert text.
+        Dim qty_add As Double = 0
 
         ' This is reset per click. The fade alert only shows while it stays empty.
         OpenFade_in_Fade_Out = ""
@@ -361,21 +361,23 @@ Public Class frm_Product_Select
                                 ' A serial-numbered row opens its own dialog and then leaves the
                                 ' whole handler. Non-serial rows above it were already added and
                                 ' unticked. Rows below it stay ticked for the next click.
-                                ' Calcultor_Total and the fade alert are skipped.
+                                ' The bill total is recalculated first, and the fade alert is skipped.
+                                .Calcultor_Total()
                                 Exit Sub
                             Else
 
                                 Dim foundItem As Boolean = False
                                 For Each row As DataGridViewRow In .DataGridView1.Rows
                                     ' Merging matches on product ID in bill column 2. The new
-                                    ' total uses this row's price for the whole quantity while the
-                                    ' bill's unit price stays unchanged. For example, 2 @ 100.00
+                                    ' total uses this row's price for the whole quantity and the
+                                    ' bill's unit price is updated to match. For example, 2 @ 100.00
                                     ' plus 1 @ 120.00 gives qty 3.00 and total 360.00, with the
-                                    ' unit price still showing 100.00.
+                                    ' unit price showing 120.00.
                                     If row.Cells(2).Value.ToString() = Add_ID Then
                                         Dim newQty As Double = Convert.ToDouble(row.Cells(4).Value) + Add_Qty
                                         Dim Allpriceim2 As Double = newQty * Add_Price
                                         row.Cells(4).Value = newQty.ToString("#,##0.00")
+                                        row.Cells(6).Value = Add_Price.ToString("#,##0.00")
                                         row.Cells(7).Value = Allpriceim2.ToString("#,##0.00")
                                         ' The bill grid is a different grid, so ColSelected here
                                         ' is only the index 11 of its line-total cell, and
@@ -479,6 +481,7 @@ Public Class frm_Product_Select
                                     End If
                                 End With
 
+                                .Calcultor_Total()
                                 Exit Sub
                             Else
 
