@@ -305,7 +305,7 @@ Public Class frm_Product_Select_AdNew_Qty
 
         '  ตรวจสอบการติ๊กเลือก checkbox ในตาราง
         Dim chk As Integer = 0
-        Dim Row As Integer = 0
+        Dim Row As Double = 0
         '
         For Each R As DataGridViewRow In DataGridView1.Rows
             If R.Cells(0).Value = True Then chk += 1
@@ -324,8 +324,8 @@ Public Class frm_Product_Select_AdNew_Qty
             If DataGridView1.Rows(i).Cells(0).Value = True Then
                 ' Row adds up the ticked quantities, not the number of rows. The fade alert shows
                 ' this total.
-                Row = Row + CDbl(DataGridView1.Rows(i).Cells(6).Value)
                 Try
+                    Row = Row + CDbl(DataGridView1.Rows(i).Cells(6).Value)
                     ' Non-numeric text fails the conversion here, and the Catch stops before
                     ' anything reaches the bill. A zero quantity is refused only for general
                     ' stock.
