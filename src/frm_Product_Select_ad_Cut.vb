@@ -96,6 +96,8 @@ Public Class frm_Product_Select_ad_Cut
             Dim DT_xx As DataTable = M_cd.cmd_excuteTeDataTable()
             Dim _Qty As Double = DT_xx.Rows(0)("QtyBalanch")
             Dim _Qty_chk As Double = Txt_Qty.Text
+            Dim x_chk As ListViewItem = Find_Listed_Row()
+            If btn_OK.Text = "ตกลง" AndAlso x_chk IsNot Nothing Then _Qty_chk += CDbl(x_chk.SubItems(5).Text)
             ' Taking exactly the remaining balance is allowed; only a larger quantity is refused.
             If _Qty_chk > _Qty Then
                 M_cd.msg_confirm("ช่องเก็บมีจำนวนคงเหลือ " & _Qty.ToString("#,##0") & vbCrLf & vbCrLf & "คุณไม่สามารถตัดเบิกเกินจำนวนที่มีอยู่ได้ ! ", "แจ้งเตือน")
@@ -112,9 +114,9 @@ Public Class frm_Product_Select_ad_Cut
             ' The button text picks the mode. ตกลง adds a row or merges into an existing one, and
             ' แก้ใข overwrites the matching row.
             With frm_Cut_Stock_ad
-                ' List rows are matched by slot name. x is the row already holding this slot, or
-                ' Nothing.
-                Dim x As ListViewItem = .ListView1.FindItemWithText(Txt_P_LT_Name.Text)
+                ' List rows are matched by product and slot name. x is the row already holding
+                ' this product in this slot, or Nothing.
+                Dim x As ListViewItem = Find_Listed_Row()
                 If .ListView1.Items.Count = 0 Then
                     M_cd.Sql = "select * from TB_Product Where P_ID='" & Txt_Prd_ID.Text.Replace("'", "''") & "'"
                     Dim DT As DataTable = M_cd.cmd_excuteTeDataTable()
@@ -248,4 +250,11 @@ Public Class frm_Product_Select_ad_Cut
         End Try
 
     End Sub
+
+    Private Function Find_Listed_Row() As ListViewItem
+        For Each itm As ListViewItem In frm_Cut_Stock_ad.ListView1.Items
+            If itm.SubItems(1).Text = Txt_Prd_ID.Text AndAlso itm.SubItems(4).Text = Txt_P_LT_Name.Text Then Return itm
+        Next
+        Return Nothing
+    End Function
 End Class
