@@ -549,7 +549,7 @@ Public Class frm_Product_Serial_Check
                 "Serial: " & serial & vbCrLf &
                 "สินค้า: " & product & " · " & TextOf(selectedSerial, "Product_Name") & vbCrLf &
                 "สาขาที่เกี่ยวข้อง: " & LocationText(selectedSerial) & vbCrLf &
-                "ใบขาย: " & If(TextOf(selectedSerial, "Sale_Bill") = "", If(TextOf(selectedSerial, "Claim_Sale_Bill") = "", "-", TextOf(selectedSerial, "Claim_Sale_Bill")) & " (อ้างอิงใบเคลม)", TextOf(selectedSerial, "Sale_Bill")) & " · วันขาย: " & DateText(selectedSerial("Sale_Date")) & vbCrLf &
+                "ใบขาย: " & If(TextOf(selectedSerial, "Sale_Bill") = "", If(TextOf(selectedSerial, "Claim_Sale_Bill") = "", "-", TextOf(selectedSerial, "Claim_Sale_Bill") & " (อ้างอิงใบเคลม)"), TextOf(selectedSerial, "Sale_Bill")) & " · วันขาย: " & DateText(selectedSerial("Sale_Date")) & vbCrLf &
                 "ประเภทขาย: " & If(TextOf(selectedSerial, "Audience") = "CONSUMER", "ผู้บริโภค", If(TextOf(selectedSerial, "Audience") = "RESELLER", "ร้านค้า / ขายต่อ", "ไม่ระบุ")) & vbCrLf &
                 "วันเริ่มประกัน: " & DateText(selectedSerial("ActivatedAt")) & vbCrLf &
                 "วันสิ้นสุดประกัน: " & DateText(selectedSerial("ExpiresAt")) & " · เหลือประมาณ " & remaining & " วัน" & vbCrLf &
