@@ -267,10 +267,9 @@ Public Class frm_Product_ad
 
     Private Sub Update_Table()
         connect()
-        ' Every update also writes P_Qty and P_Qty_Min as 0 and sets P_Pic to null, whatever they
-        ' held before.
-        Sql = "Update TB_Product Set P_Name=@P_Name,P_Detail=@P_Detail,P_GrName=@P_GrName,P_Unit=@P_Unit,P_Bran=@P_Bran,P_ON_OFF=@P_ON_OFF,P_Qty=@P_Qty,P_Qty_Min=@P_Qty_Min,P_Price=@P_Price," &
-            "P_Price_max=@P_Price_max,P_Pic=null,P_Type=@P_Type,P_PriceS=@P_PriceS Where P_ID=@P_ID"
+        ' Every update leaves P_Qty, P_Qty_Min and P_Pic as they were stored.
+        Sql = "Update TB_Product Set P_Name=@P_Name,P_Detail=@P_Detail,P_GrName=@P_GrName,P_Unit=@P_Unit,P_Bran=@P_Bran,P_ON_OFF=@P_ON_OFF,P_Price=@P_Price," &
+            "P_Price_max=@P_Price_max,P_Type=@P_Type,P_PriceS=@P_PriceS Where P_ID=@P_ID"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
@@ -286,8 +285,6 @@ Public Class frm_Product_ad
         cmd.Parameters.AddWithValue("P_Unit", Txt_Prd_Unit.Text)
         cmd.Parameters.AddWithValue("P_Bran", Txt_Prd_Bran.Text)
         cmd.Parameters.AddWithValue("P_ON_OFF", Txt_Prd_ON_OFF.Text)
-        cmd.Parameters.AddWithValue("P_Qty", 0)
-        cmd.Parameters.AddWithValue("P_Qty_Min", 0)
         cmd.Parameters.AddWithValue("P_Price", CDbl(Txt_Prd_Price_Cos.Text))
         cmd.Parameters.AddWithValue("P_Price_max", CDbl(Txt_Prd_Price_Cos_max.Text))
         cmd.Parameters.AddWithValue("P_Type", Txt_Prd_Type.Text)
