@@ -40,9 +40,10 @@ Public Class frm_Product_ad_Location_Storage
         M_cd.Sql = "select Distinct PST6 from TB_Location_Store Order by PST6 ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Txt_PST6)
 
+        Txt_Store_Name.Items.Clear()
         'TB_Location_Store
         M_cd.Sql = "select Distinct PST7 from TB_Location_Store Order by PST7 ASC"
-        ' The slot-name list is filled without being cleared first.
+        ' The slot-name list is cleared before being filled.
         M_cd.cmd_excuteComboBoxAndListBox(Txt_Store_Name)
     End Sub
 
@@ -122,6 +123,17 @@ Public Class frm_Product_ad_Location_Storage
         Add_Location_Parameters(cmd)
         ' count(*) always returns one row, so the scalar is never empty.
         Return CInt(cmd.ExecuteScalar())
+    End Function
+
+    Private Function Slot_Name_Exists(Se As Integer) As Boolean
+        Dim cmd As SqlClient.SqlCommand = Location_Command("select count (*) from TB_Location_Store Where PST1=@PST1 AND PST2=@PST2 AND PST3=@PST3 AND PST4=@PST4 AND PST5=@PST5 AND PST6=@PST6 AND PST7=@PST7")
+        Add_Location_Parameters(cmd)
+        If Txt_Store_Name.Text = "" Then
+            cmd.Parameters.AddWithValue("PST7", Txt_PST3.Text & Txt_PST4.Text & Txt_PST5.Text & Txt_PST6.Text & Se)
+        Else
+            cmd.Parameters.AddWithValue("PST7", Txt_Store_Name.Text & Se)
+        End If
+        Return CInt(cmd.ExecuteScalar()) > 0
     End Function
 
     Private Function Fill_Table(cmd As SqlClient.SqlCommand) As DataTable
@@ -293,8 +305,8 @@ Public Class frm_Product_ad_Location_Storage
             Else
                 ' Numbering continues from the number of rows already at this exact location. For
                 ' example, with PST3 A, PST4 1, PST5 2, PST6 3, two existing rows and a count of
-                ' 3, the new names are A1233, A1234 and A1235. This counts rows; it does not look
-                ' at the largest existing suffix.
+                ' 3, the new names are A1233, A1234 and A1235. Any name that still exists at this
+                ' location is skipped.
                 Dim Old_number As Integer = Count_Location()
                 ' The Double sum is converted to Integer, so a fractional count is rounded here.
                 ' The first branch instead loops on the Double, so 2.5 gives two rows there.
@@ -302,7 +314,12 @@ Public Class frm_Product_ad_Location_Storage
 
                 M_cd.connect()
 
-                For Se As Integer = Old_number + 1 To ToInsert_Count_Boxnumber
+                Dim Se As Integer = Old_number
+                For Added As Integer = 1 To ToInsert_Count_Boxnumber - Old_number
+                    Se += 1
+                    Do While Slot_Name_Exists(Se)
+                        Se += 1
+                    Loop
                     M_cd.Sql = "insert into TB_Location_Store (PST1,PST2,PST3,PST4,PST5,PST6,PST7,PSTLimit,PrdN) values(@PST1,@PST2,@PST3,@PST4,@PST5,@PST6,@PST7,@PSTLimit,@PrdN)"
 
                     If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -476,11 +493,11 @@ Public Class frm_Product_ad_Location_Storage
                 M_cd.msg_confirm("รายการรหัส ( " & A_Num & " )  ชื่อช่องเก็บ ( " & Pname & " ) ได้ถูกนำเอาไปใช้งานเก็บสินค้าแล้ว !" & vbCrLf & vbCrLf & "รายการนี้ คุณไม่สารถดำเนินการลบได้ ", "แจ้งเตือน")
             Else
                 If M_cd.confirm("คุณต้องการลบข้อมูล ( " & A_Num & " )  ชื่อช่องเก็บ ( " & Pname & " )  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
-                    ' Answering No ends the whole pass, so later rows are not offered and the list
-                    ' is not refreshed.
-                    Exit Sub
+                    ' Answering No ends the whole pass, so later rows are not offered; the list
+                    ' is then refreshed.
+                    Exit For
                 Else
-                    ' An exception from the delete is caught and ignored, and the loop continues.
+                    ' An exception from the delete is caught and reported, and the loop continues.
                     Try
                         Dim deleteCmd As SqlClient.SqlCommand = Location_Command("delete from TB_Location_Store Where P_LT_ID=@P_LT_ID")
                         deleteCmd.Parameters.AddWithValue("P_LT_ID", A_Num)
@@ -488,7 +505,7 @@ Public Class frm_Product_ad_Location_Storage
                             M_cd.msg_confirm("ดำเนินการ ลบ ผิดพลาด !", "แจ้งเตือน")
                         End If
                     Catch ex As Exception
-
+                        M_cd.msg_confirm("ดำเนินการ ลบ ผิดพลาด !", "แจ้งเตือน")
                     End Try
 
                 End If
