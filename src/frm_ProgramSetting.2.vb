@@ -77,6 +77,9 @@ Public Class frm_ProgramSetting
         ' Only the first row of tb_Setting is read. The text is converted to Boolean, so the
         ' column must hold something that converts, such as True, False or a number.
         Check_Print_Bil_Remark.Checked = Dt.Rows(0)("Pring_Bil_Remark").ToString
+        If Combo_Print_Bil_RCV.Text <> "Label80mm" Then
+            Check_Print_Bil_Remark.Checked = False
+        End If
         Txt_InvoiceID.Text = Dt.Rows(0)("InvoiceID").ToString
 
     End Sub
@@ -195,7 +198,10 @@ Public Class frm_ProgramSetting
             If M_cd.cmd_excuteScalar > 0 Then
                 Try
                     M_cd.Sql = "delete from TB_Print_Bil_Remark where Type_Bil='รายรับ'"
-                    M_cd.cmd_excuteNonquery()
+                    If M_cd.cmd_excuteNonquery() = -1 Then
+                        M_cd.msg_confirm("ตั้งค่าไม่สำเร็จ !", "แจ้งเตือน")
+                        Exit Sub
+                    End If
                 Catch ex As Exception
                 End Try
             End If
@@ -229,7 +235,10 @@ Public Class frm_ProgramSetting
             If M_cd.cmd_excuteScalar > 0 Then
                 Try
                     M_cd.Sql = "delete from TB_Print_Bil_Remark where Type_Bil='รายจ่าย'"
-                    M_cd.cmd_excuteNonquery()
+                    If M_cd.cmd_excuteNonquery() = -1 Then
+                        M_cd.msg_confirm("ตั้งค่าไม่สำเร็จ !", "แจ้งเตือน")
+                        Exit Sub
+                    End If
                 Catch ex As Exception
                 End Try
             End If
@@ -259,7 +268,10 @@ Public Class frm_ProgramSetting
             If M_cd.cmd_excuteScalar > 0 Then
                 Try
                     M_cd.Sql = "delete from TB_Print_Bil_RemarkEN where Type_Bil='รายรับ'"
-                    M_cd.cmd_excuteNonquery()
+                    If M_cd.cmd_excuteNonquery() = -1 Then
+                        M_cd.msg_confirm("ตั้งค่าไม่สำเร็จ !", "แจ้งเตือน")
+                        Exit Sub
+                    End If
                 Catch ex As Exception
                 End Try
             End If
@@ -287,7 +299,10 @@ Public Class frm_ProgramSetting
             If M_cd.cmd_excuteScalar > 0 Then
                 Try
                     M_cd.Sql = "delete from TB_Print_Bil_RemarkEN where Type_Bil='รายจ่าย'"
-                    M_cd.cmd_excuteNonquery()
+                    If M_cd.cmd_excuteNonquery() = -1 Then
+                        M_cd.msg_confirm("ตั้งค่าไม่สำเร็จ !", "แจ้งเตือน")
+                        Exit Sub
+                    End If
                 Catch ex As Exception
                 End Try
             End If
@@ -383,12 +398,14 @@ Public Class frm_ProgramSetting
                 Exit Sub
             End If
 
+            Dim Failed_Delete As Boolean = False
             '================Table tb_Book_ACC=================
             Try
                 ' Each delete has its own Try, so a failure in one table does not stop the deletes
                 ' that follow.
                 M_cd.Sql = "delete from tb_Book_ACC"
-                If M_cd.cmd_excuteNonquery() = 0 Then
+                If M_cd.cmd_excuteNonquery() = -1 Then
+                    Failed_Delete = True
                 End If
             Catch ex As Exception
             End Try
@@ -396,7 +413,8 @@ Public Class frm_ProgramSetting
 
             Try
                 M_cd.Sql = "delete from Tb_Permission_Book"
-                If M_cd.cmd_excuteNonquery() = 0 Then
+                If M_cd.cmd_excuteNonquery() = -1 Then
+                    Failed_Delete = True
                 End If
             Catch ex As Exception
             End Try
@@ -404,7 +422,8 @@ Public Class frm_ProgramSetting
             '================ลบ รายชื่อ สมุด ================
             Try
                 M_cd.Sql = "delete from Tb_Pic_Book"
-                If M_cd.cmd_excuteNonquery() = 0 Then
+                If M_cd.cmd_excuteNonquery() = -1 Then
+                    Failed_Delete = True
                 End If
             Catch ex As Exception
             End Try
@@ -412,12 +431,17 @@ Public Class frm_ProgramSetting
             '================ลบ สิทธิ์ Token Line ================
             Try
                 M_cd.Sql = "delete from tb_Token_Line"
-                If M_cd.cmd_excuteNonquery() = 0 Then
+                If M_cd.cmd_excuteNonquery() = -1 Then
+                    Failed_Delete = True
                 End If
             Catch ex As Exception
             End Try
 
-            M_cd.msg_ok("ลบรายการ สมุดบัญชี รายการบันทึกรายรับ-รายจ่าย เรียบร้อยแล้ว", "สำเร็จ")
+            If Failed_Delete Then
+                M_cd.msg_confirm("ลบข้อมูลไม่สำเร็จ !", "แจ้งเตือน")
+            Else
+                M_cd.msg_ok("ลบรายการ สมุดบัญชี รายการบันทึกรายรับ-รายจ่าย เรียบร้อยแล้ว", "สำเร็จ")
+            End If
         End If
 
         If CheckEdit3.Checked = True Then
@@ -628,7 +652,7 @@ Public Class frm_ProgramSetting
     End Sub
 
     Private Sub Btn_Delete2_Click(sender As Object, e As EventArgs) Handles Btn_Delete2.Click
-        ContextMenuStrip1.Close()
+        ContextMenuStrip2.Close()
         If M_cd.confirm("ลบรายการที่ (" + Rows_id + ") รายการ ( " + Detail + " ) ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
             Exit Sub
         End If
@@ -645,7 +669,7 @@ Public Class frm_ProgramSetting
     End Sub
 
     Private Sub Btn_Delete3_Click(sender As Object, e As EventArgs) Handles Btn_Delete3.Click
-        ContextMenuStrip1.Close()
+        ContextMenuStrip3.Close()
         If M_cd.confirm("ลบรายการที่ (" + Rows_id + ") รายการ ( " + Detail + " ) ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
             Exit Sub
         End If
@@ -662,7 +686,7 @@ Public Class frm_ProgramSetting
     End Sub
 
     Private Sub Btn_Delete4_Click(sender As Object, e As EventArgs) Handles Btn_Delete4.Click
-        ContextMenuStrip1.Close()
+        ContextMenuStrip4.Close()
         If M_cd.confirm("ลบรายการที่ (" + Rows_id + ") รายการ ( " + Detail + " ) ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
             Exit Sub
         End If
