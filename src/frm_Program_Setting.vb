@@ -54,22 +54,22 @@ Public Class frm_Program_Setting
             Combo_Menu_Skin.SelectedIndex = 0
 
             ' Quotes are doubled so the shop ID cannot end the SQL literal. Only the first row is
-            ' read. A missing row or a DBNull column throws into the Catch below, and every later
-            ' control keeps its designer value.
+            ' read. A DBNull column loads as blank. A missing row throws into the Catch below, and
+            ' every later control keeps its designer value.
             Sql = "select * from Tb_Program_Setting Where Shop_ID='" & Replace(Frm_main.StatusLbl_Shop_ID.Text, "'", "''") & "'"
             Dim dt As DataTable = cmd_excuteTeDataTable()
-            Txt_Number_Order.Text = dt.Rows(0)("OD")
-            Txt_Number_Recive.Text = dt.Rows(0)("RV")
-            Txt_Number_Billng.Text = dt.Rows(0)("BL")
-            Txt_Number_Bill.Text = dt.Rows(0)("IV")
+            Txt_Number_Order.Text = dt.Rows(0)("OD").ToString
+            Txt_Number_Recive.Text = dt.Rows(0)("RV").ToString
+            Txt_Number_Billng.Text = dt.Rows(0)("BL").ToString
+            Txt_Number_Bill.Text = dt.Rows(0)("IV").ToString
             ' Setting Text raises Combo_Vat_Type_SelectedIndexChanged, which resets the rate to
             ' "7". The stored rate must be applied after this line.
-            Vat_Type.Text = dt.Rows(0)("Vat_Ount")
-            Txt_Vat_Persen.Text = dt.Rows(0)("Vat_Per")
-            Chk_Integer_Mount.Checked = dt.Rows(0)("Non_T")
-            Txt_Token_Line.Text = dt.Rows(0)("Token")
-            txt_Userid_line.Text = dt.Rows(0)("Userid_line")
-            Txt_InvoiceID.Text = dt.Rows(0)("InvoiceID")
+            Vat_Type.Text = dt.Rows(0)("Vat_Ount").ToString
+            Txt_Vat_Persen.Text = dt.Rows(0)("Vat_Per").ToString
+            Chk_Integer_Mount.Checked = dt.Rows(0)("Non_T").ToString = "True"
+            Txt_Token_Line.Text = dt.Rows(0)("Token").ToString
+            txt_Userid_line.Text = dt.Rows(0)("Userid_line").ToString
+            Txt_InvoiceID.Text = dt.Rows(0)("InvoiceID").ToString
 
             ' Setting Checked raises the CheckedChanged handlers below, which write and save
             ' My.Settings.
@@ -83,7 +83,7 @@ Public Class frm_Program_Setting
             Else
                 Chk_Delete.Checked = False
             End If
-            If My.Settings.Sounds_Complete = "ON" Then
+            If My.Settings.Sounds_Select = "ON" Then
                 Chk_Select.Checked = True
             Else
                 Chk_Select.Checked = False
@@ -121,7 +121,7 @@ Public Class frm_Program_Setting
 
             Combo_Print_qty.Text = My.Settings.Print_qty_Receipe
         Catch ex As Exception
-
+            msg_error("โหลดการตั้งค่าไม่สำเร็จ: " & ex.Message, "ผิดพลาด")
         End Try
         ' This runs outside the Try, so the warranty editor still loads when the settings query
         ' fails.
