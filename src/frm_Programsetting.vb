@@ -437,6 +437,7 @@ Public Class frm_Programsetting
             Dim deletedBalanceCount As Integer = ExecuteNonQueryInTransaction("DELETE FROM tbl_pipe_stock_balance", sqlCn, trans)
             Dim deletedItemCount As Integer = ExecuteNonQueryInTransaction("DELETE FROM tbl_pipe_receive_item", sqlCn, trans)
             Dim deletedHeaderCount As Integer = ExecuteNonQueryInTransaction("DELETE FROM tbl_pipe_receive_header", sqlCn, trans)
+            RebuildPipeStockBalanceFromMovement(sqlCn, trans)
             ResetPipeReceiveIdentity(sqlCn, trans)
 
             trans.Commit()
