@@ -225,7 +225,8 @@ Public Class frm_Project_List
              Where T1.PJ_ID='" & Replace(PJ_ID, "'", "''") & "'"
 
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
-            ' Expects the project to still exist; an empty result throws at Rows(0).
+            ' Nothing to edit when no row was selected or the project no longer exists.
+            If dt.Rows.Count = 0 Then Exit Sub
             .Txt_Project_ID.Text = dt.Rows(0)("PJ_ID").ToString
             .Txt_Project_Name.Text = dt.Rows(0)("PJ_Name").ToString
             .Txt_Project_Address.Text = dt.Rows(0)("PJ_Add").ToString
