@@ -19,7 +19,11 @@ Public Class frm_Project_Main
     ''' opened from here show on return.
     ''' </summary>
     Private Sub frm_Project_Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim pjId As String = Lbl_PJ_ID.Text
+        Dim pjName As String = Lbl_PJ_Name.Text
         Project_Name()
+        Lbl_PJ_ID.Text = pjId
+        Lbl_PJ_Name.Text = pjName
         Home_Name()
     End Sub
 
@@ -33,7 +37,7 @@ Public Class frm_Project_Main
     Private Sub Btn_Search_Project_Click(sender As Object, e As EventArgs) Handles Btn_Search_Project.Click
         ' The house panel and caption are cleared, since the project selection is reset by
         ' Project_Name.
-        Call FlowLayoutPanel2.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel2)
         GroupControl_Home.Text = ""
         Project_Name()
     End Sub
@@ -50,7 +54,7 @@ Public Class frm_Project_Main
         Lbl_PJ_ID.Text = ""
         Lbl_PJ_Name.Text = ""
 
-        FlowLayoutPanel1.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel1)
         Sql = GetProjectSummarySQL(Login_username, Txt_Search_Project.Text)
         Dim dtp As DataTable = cmd_excutedatatable()
         For i = 0 To dtp.Rows.Count - 1
@@ -147,7 +151,7 @@ Public Class frm_Project_Main
             FlowLayoutPanel2.FlowDirection = FlowDirection.BottomUp
         End If
 
-        FlowLayoutPanel2.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel2)
         Sql = GetHomeSummarySQL(Login_username, Lbl_PJ_ID.Text, "", "")
         Dim dth As DataTable = cmd_excutedatatable()
         ' The default picture is fetched once and reused for every house without a photo.
@@ -167,9 +171,10 @@ Public Class frm_Project_Main
 
                     If imageData.Length > 0 Then
                         ' Image.FromStream needs its stream to stay open for the image's lifetime,
-                        ' so the MemoryStream is not disposed here.
-                        Dim img As Image = Image.FromStream(New IO.MemoryStream(imageData))
-                        Btb.Image = ResizeImage(img, 150, 100)
+                        ' so both are kept only while the image is resized.
+                        Using ms As New IO.MemoryStream(imageData), img As Image = Image.FromStream(ms)
+                            Btb.Image = ResizeImage(img, 150, 100)
+                        End Using
                     Else
                         Btb.Image = ResizeImage(Pic_Home, 150, 100)
                     End If
@@ -230,6 +235,7 @@ Public Class frm_Project_Main
                 Lbl_Show_Status.Text = "จองแล้ว"
                 Lbl_Show_Status.ForeColor = Color.Red
                 Dim toolTip1 As New ToolTip()
+                Lbl_Show_Status.Tag = toolTip1
 
                 ' The tooltip title carries the customer name and phone from the joined row.
                 toolTip1.ToolTipTitle = "ลูกค้า " & vbCr & vbLf & dth.Rows(i)("CS_Name").ToString & " " & dth.Rows(i)("CS_Phone").ToString
@@ -274,6 +280,26 @@ Public Class frm_Project_Main
         Next
         cn.Close()
     End Sub
+    Private Sub Clear_Panel(panel As FlowLayoutPanel)
+        Dim old As Control() = panel.Controls.Cast(Of Control)().ToArray()
+        panel.Controls.Clear()
+        For Each c As Control In old
+            Dispose_Control_Tree(c)
+        Next
+    End Sub
+    Private Sub Dispose_Control_Tree(c As Control)
+        For Each child As Control In c.Controls.Cast(Of Control)().ToArray()
+            Dispose_Control_Tree(child)
+        Next
+        Dim tt As ToolTip = TryCast(c.Tag, ToolTip)
+        If tt IsNot Nothing Then tt.Dispose()
+        Dim f As Font = c.Font
+        Dim b As Button = TryCast(c, Button)
+        Dim img As Image = If(b IsNot Nothing, b.Image, Nothing)
+        c.Dispose()
+        f.Dispose()
+        If img IsNot Nothing Then img.Dispose()
+    End Sub
     ''' <summary>
     ''' The house ID and name are stored before Show, because Show raises Opening, which reads them
     ''' to label and enable the items.
@@ -300,6 +326,7 @@ Public Class frm_Project_Main
         Btn_Open3_Edit_Status.Text = "3. เปลี่ยนสถานะบ้าน ( " & Btn_H_Name & " )(จำกัดสิทธิ์ผู้ดูแลตัวบ้าน-ยอดจ่าย-งบประมาณ)"
         btn_Home_inspection.Text = "5. การตรวจสอบก่อนส่งมอบบ้าน(จำกัดสิทธิ์)"
         btn_Home_inspection.Enabled = False
+        Btn_Edit_Pic.Enabled = False
         Btn_Open1.Enabled = False
         Btn_Open2.Enabled = False
         Btn_Open3_Edit_Status.Enabled = False
