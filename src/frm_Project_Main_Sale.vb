@@ -9,6 +9,7 @@ Public Class frm_Project_Main_Sale
 
     Dim Btn_H_ID As String
     Dim Btn_H_Name As String
+    Dim Home_ToolTips As New List(Of ToolTip)
 #Region "Project Panel และ Home Layve"
 
     Private Sub frm_Project_Main_Sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -22,7 +23,7 @@ Public Class frm_Project_Main_Sale
         ' house panel is emptied because the project list is about to be rebuilt.
         If e.KeyChar = Chr(13) Then
             e.Handled = True
-            FlowLayoutPanel2.Controls.Clear()
+            Dispose_Panel_Controls(FlowLayoutPanel2)
             GroupControl_Home.Text = ""
 
             Project_Name()
@@ -30,7 +31,7 @@ Public Class frm_Project_Main_Sale
     End Sub
 
     Private Sub Btn_Search_Project_Click(sender As Object, e As EventArgs) Handles Btn_Search_Project.Click
-        FlowLayoutPanel2.Controls.Clear()
+        Dispose_Panel_Controls(FlowLayoutPanel2)
         GroupControl_Home.Text = ""
 
         Project_Name()
@@ -53,7 +54,7 @@ Public Class frm_Project_Main_Sale
 
         Lbl_PJ_ID.Text = ""
         Lbl_PJ_Name.Text = ""
-        FlowLayoutPanel1.Controls.Clear()
+        Dispose_Panel_Controls(FlowLayoutPanel1)
 
         Sql = M_home_sale.GetProjectSummarySQL(Login_username, Txt_Search_Project.Text)
         Dim tbp As DataTable = cmd_excutedatatable()
@@ -125,6 +126,20 @@ Public Class frm_Project_Main_Sale
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Sub
 
+    Private Sub Dispose_Panel_Controls(pnl As Control)
+        For i As Integer = pnl.Controls.Count - 1 To 0 Step -1
+            Dim ctl As Control = pnl.Controls(i)
+            Dispose_Panel_Controls(ctl)
+            Dim fnt As Font = ctl.Font
+            Dim ownFont As Boolean = fnt IsNot pnl.Font
+            Dim img As Image = Nothing
+            If TypeOf ctl Is ButtonBase Then img = DirectCast(ctl, ButtonBase).Image
+            ctl.Dispose()
+            If ownFont Then fnt.Dispose()
+            If img IsNot Nothing Then img.Dispose()
+        Next
+    End Sub
+
     Sub Get_Btn_Project(sender As Object, e As EventArgs)
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -178,7 +193,11 @@ Public Class frm_Project_Main_Sale
             FlowLayoutPanel2.FlowDirection = FlowDirection.BottomUp
         End If
 
-        FlowLayoutPanel2.Controls.Clear()
+        For Each tt As ToolTip In Home_ToolTips
+            tt.Dispose()
+        Next
+        Home_ToolTips.Clear()
+        Dispose_Panel_Controls(FlowLayoutPanel2)
 
         Sql = M_home_sale.GetHomeSummarySQL(Login_username, Lbl_PJ_ID.Text, "", "")
         Dim Tb As DataTable = cmd_excutedatatable()
@@ -202,9 +221,11 @@ Public Class frm_Project_Main_Sale
                         ' IMG is read from ms, so the stream must stay open until ResizeImage has
                         ' finished with the image. GDI+ needs the source stream for the lifetime
                         ' of a stream-loaded image.
-                        Dim ms As New MemoryStream(image_data_bytes)
-                        Dim IMG As Image = Image.FromStream(ms)
-                        Btn_new.Image = ResizeImage(IMG, 150, 100)
+                        Using ms As New MemoryStream(image_data_bytes)
+                            Using IMG As Image = Image.FromStream(ms)
+                                Btn_new.Image = ResizeImage(IMG, 150, 100)
+                            End Using
+                        End Using
                     Else
                         Btn_new.Image = ResizeImage(IMG_No_Pic, 150, 100)
                     End If
@@ -276,6 +297,7 @@ Public Class frm_Project_Main_Sale
                 Lbl_Sale_Total_Home.Text = "จองแล้ว"
                 Lbl_Sale_Total_Home.ForeColor = Color.Red
                 Dim AddToolTip As New ToolTip()
+                Home_ToolTips.Add(AddToolTip)
                 AddToolTip.ToolTipTitle = "ลูกค้า " + vbCrLf + CStr(Tb.Rows(i)("CS_Name").ToString) & " " & CStr(Tb.Rows(i)("CS_Phone").ToString)
                 Dim CreateText = "รับค่าจอง " & SafeToDoubleString(Tb.Rows(i)("Total_bookings"), "#,##0.00") & vbCrLf & "รับค่าทำสัญญา " & SafeToDoubleString(Tb.Rows(i)("Total_Contract"), "#,##0.00") & vbCrLf & "รวมรับชำระประจำงวด " & SafeToDoubleString(Tb.Rows(i)("Total_Installment_Payment"), "#,##0.00") & vbCrLf & "ปิดยอดใบขาย " & SafeToDoubleString(Tb.Rows(i)("Sales_Closing"), "#,##0.00") & vbCrLf & "รวมรับสุทธิ " & SafeToDoubleString(Tb.Rows(i)("Total_net_income"), "#,##0.00") & vbCrLf & ""
                 AddToolTip.UseFading = True
@@ -358,6 +380,8 @@ Public Class frm_Project_Main_Sale
         Btn_Purchase_agreement.Text = "2. ทำสัญญา ซื้อขาย"
         Btn_Open_Num_instalment.Text = "3. รับชำระเงินผ่อนดาวน์"
         Btn_Sale.Text = "4. ปิดการขายบ้าน"
+        Btn_Pu_Edit.Text = "2.3 แก้ไขใบสัญญา ซื้อขาย"
+        Btn_Pu_Delete.Text = "2.4 ลบ/ยกเลิกสัญญา ซื้อขาย"
 
 
         Sql = "select TH.H_ID, TH.H_Status, isnull(TRe.Re_ID,'')as Re_ID, " _
@@ -580,7 +604,11 @@ Public Class frm_Project_Main_Sale
     ''' opened from the context menu closes, so statuses and totals reflect what that dialog saved.
     ''' </summary>
     Private Sub frm_Project_Main_Sale_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim Sel_PJ_ID As String = Lbl_PJ_ID.Text
+        Dim Sel_PJ_Name As String = Lbl_PJ_Name.Text
         Project_Name()
+        Lbl_PJ_ID.Text = Sel_PJ_ID
+        Lbl_PJ_Name.Text = Sel_PJ_Name
         Home_Name()
     End Sub
 
