@@ -128,9 +128,9 @@ Public Class frm_Project_Select
                 .Rows(i).Cells(1).Value = dt.Rows(i)("PJ_ID").ToString()
                 .Rows(i).Cells(2).Value = dt.Rows(i)("PJ_Name").ToString()
                 .Rows(i).Cells(3).Value = dt.Rows(i)("PJ_Add").ToString()
-                ' A NULL PJ_Money1 makes CDbl throw. For example, 1234567.5 is shown as
+                ' A NULL PJ_Money1 is shown as an empty cell. For example, 1234567.5 is shown as
                 ' "1,234,567.50".
-                .Rows(i).Cells(4).Value = CDbl(dt.Rows(i)("PJ_Money1")).ToString("#,##0.00")
+                .Rows(i).Cells(4).Value = If(IsDBNull(dt.Rows(i)("PJ_Money1")), "", CDbl(dt.Rows(i)("PJ_Money1")).ToString("#,##0.00"))
                 .Rows(i).Cells(5).Value = dt.Rows(i)("PJ_FM_Name").ToString()
             Next
         End With
