@@ -129,9 +129,8 @@ Public Class frm_Purchase_Agreement_List
                     Dim Contace As String = dt.Rows(i).Item("CS_Phone").ToString & " " & dt.Rows(i).Item("CS_Email").ToString
                     .Rows(i).Cells(10).Value = Contace
 
-                    ' A null deposit makes CDbl throw. The load then ends in the Catch with only
-                    ' the rows added so far.
-                    .Rows(i).Cells(11).Value = CDbl(dt.Rows(i).Item("Pu_H_Deposit")).ToString("#,##0.00")
+                    ' A null deposit is shown as zero.
+                    .Rows(i).Cells(11).Value = If(IsDBNull(dt.Rows(i).Item("Pu_H_Deposit")), 0, CDbl(dt.Rows(i).Item("Pu_H_Deposit"))).ToString("#,##0.00")
 
                     .Rows(i).Cells(12).Value = dt.Rows(i).Item("Bil_Tax_ID").ToString()
                     .Rows(i).Cells(13).Value = dt.Rows(i).Item("Pu_Remark").ToString()
