@@ -280,13 +280,13 @@ Public Class frm_Query_List
                 ' least one detail row was deleted.
                 M_cd.Sql = "delete from TB_Satisfaction_Query Where QR_ID='" & Replace(QR_ID, "'", "''") & "'"
                 Dim a As Integer = M_cd.cmd_excuteNonquery
-                If a = 0 Then
+                If a <= 0 Then
                     msg_confirm("ดำเนินการลบ TB_Satisfaction_Query ไม่สำเร็จ", "แจ้งเตือน")
                     Exit Sub
                 Else
                     M_cd.Sql = "delete from TB_Satisfaction Where QR_ID='" & Replace(QR_ID, "'", "''") & "'"
                     Dim a0 As Integer = M_cd.cmd_excuteNonquery
-                    If a0 = 0 Then
+                    If a0 <= 0 Then
                         msg_confirm("ดำเนินการไม่สำเร็จ", "แจ้งเตือน")
                         Exit Sub
                     End If
