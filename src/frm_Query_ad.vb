@@ -4,6 +4,7 @@ Public Class frm_Query_ad
     Dim Division, User_Classified As String
     Dim Maxid As Integer
     Dim Rows_ID, QR_Detail As String
+    Dim Query_Failed As Boolean
 
 
     Private Sub frm_Query_ad_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -171,11 +172,13 @@ Public Class frm_Query_ad
 
 
     Private Sub ContextMenuStrip1_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
-        ' Every time the menu opens, the item ends up enabled with the plain label.
+        ' The item is enabled only for the users who see the group for adding items.
         Btn_Delete.Text = "1. ลบออก(จำกัดสิทธิ์)"
         Btn_Delete.Enabled = False
-        Btn_Delete.Enabled = True
-        Btn_Delete.Text = "1. ลบออก"
+        If Division = "ผู้จัดการ" Or User_Classified = "หัวหน้าควบคุมงาน" Then
+            Btn_Delete.Enabled = True
+            Btn_Delete.Text = "1. ลบออก"
+        End If
     End Sub
 
     Private Sub Btn_Delete_Click(sender As Object, e As EventArgs) Handles Btn_Delete.Click
@@ -249,9 +252,16 @@ Public Class frm_Query_ad
             Exit Sub
         Else
             ' Answer rows are written only after the header row succeeds. If they fail, this
-            ' method reports its own error, the header row stays, and the success message below
-            ' still shows.
+            ' method reports its own error, the header row is removed, and the form stays open.
+            Query_Failed = False
             Insert_TB_Satisfaction_Query()
+            If Query_Failed Then
+                M_cd.connect()
+                M_cd.cmd = New SqlCommand("delete from TB_Satisfaction where QR_ID=@QR_ID", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                M_cd.cmd.Parameters.AddWithValue("QR_ID", Txt_Bil_QR_ID.Text)
+                M_cd.cmd.ExecuteNonQuery()
+                Exit Sub
+            End If
 
             ' The list form is refreshed only when it is open.
             If frm_Query_List.Visible Then
@@ -319,6 +329,7 @@ Public Class frm_Query_ad
                 Next
             End With
         Catch ex As Exception
+            Query_Failed = True
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Satisfaction_Query ได้ ! " + ex.Message, "แจ้งเตือน")
 
         End Try
