@@ -106,7 +106,7 @@ Public Class frm_Re_Extra_Free
 
     Friend Sub Get_datagridview()
         ' An empty search gives '%%', which lists every item.
-        Sql = String.Format("SELECT * FROM TB_Re_Extra_Free Where Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name")
+        Sql = "SELECT * FROM TB_Re_Extra_Free Where Prd_Name Like '%" & Replace(SearchControl1.Text, "'", "''") & "%' Order by Prd_Name"
         Dim _Dt As DataTable = cmd_excuteTeDataTable()
         With DataGridView1
             ' Clearing the rows also drops every tick in column 5, so each search keystroke resets
