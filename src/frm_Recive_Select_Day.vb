@@ -211,8 +211,8 @@ Public Class frm_Recive_Select_Day
             Lbl_Total_cos_net.Text = "0 ฿"
         End Try
         Try
-            ' This count does not filter on Shop_ID, unlike the other two queries.
-            Sql = "select Count(LineID) from tb_Recive where FT_Date between '" & GetdateStart(Sta_date) & "' AND '" & GetdateStart(endDate) & "' AND Rcv_Status='" & "RECIVE" & "'"
+            ' This count filters on Shop_ID, like the other two queries.
+            Sql = "select Count(LineID) from tb_Recive where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "' AND FT_Date between '" & GetdateStart(Sta_date) & "' AND '" & GetdateStart(endDate) & "' AND Rcv_Status='" & "RECIVE" & "'"
 
             Dim TotalCos As Integer = cmd_excuteScalar()
             Lbl_Total_Bill.Text = TotalCos.ToString("#,##0") & "  บิล"
@@ -268,6 +268,15 @@ Public Class frm_Recive_Select_Day
         For Each dayPanel As FlowLayoutPanel In listFlDay
             ' Resets every cell so that the previous month's labels, day numbers and highlight do
             ' not carry over into padding cells.
+            For idx As Integer = dayPanel.Controls.Count - 1 To 0 Step -1
+                Dim oldLabel As Control = dayPanel.Controls(idx)
+                Dim oldFont As Font = oldLabel.Font
+                Dim sharedFont As Font = dayPanel.Font
+                oldLabel.Dispose()
+                If oldFont IsNot sharedFont Then
+                    oldFont.Dispose()
+                End If
+            Next
             dayPanel.Controls.Clear()
             dayPanel.Tag = 0
             dayPanel.BackColor = Color.White
