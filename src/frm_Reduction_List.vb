@@ -289,6 +289,8 @@ WHERE T2.Bil_ID_Re = '" & Bil_ID & "'
                     .ExecuteNonQuery()
                 End With
             Catch ex As Exception
+                M_cd.msg_confirm("กระบวนการ ลบข้อมูล ผิดพลาด ! " & ex.Message, "แจ้งเตือน")
+                Exit Sub
             End Try
 
             M_cd.Sql = "delete from tb_Reduction Where Bil_ID='" & M_gn.real_escape_string(Lbl_Bil_id.Text) & "' AND Bil_ID_Re='" & M_gn.real_escape_string(Bil_ID_Re) & "' AND Re_Level_id='" & CType(Re_Level_id, Integer) & "' AND Shop_ID ='" & M_gn.real_escape_string(Frm_main.StatusLbl_Shop_ID.Text) & "'"
