@@ -122,11 +122,12 @@ Public Class frm_Reguration
     Private Sub SearchControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles SearchControl1.KeyUp
         If String.IsNullOrWhiteSpace(SearchControl1.Text) Then
             M_gn.StopTimer(Me.Name)
+            Get_datagridview()
             Exit Sub
         End If
 
         ' Each key press restarts a 2000 ms delay, so the query runs once typing pauses. Empty
-        ' text cancels any pending run.
+        ' text cancels any pending run and reloads the grid at once.
         M_gn.StartDelayedAction(Me.Name, 2000, AddressOf Get_datagridview)
     End Sub
 
@@ -157,6 +158,7 @@ Public Class frm_Reguration
 
         With DataGridView1
             .Rows.Clear()
+            rowOrders.Clear()
 
             For i = 0 To dt.Rows.Count - 1
                 .Rows.Add()
@@ -168,11 +170,13 @@ Public Class frm_Reguration
                 .Rows(i).Cells(2).Value = dt.Rows(i)("Rows_id").ToString
                 .Rows(i).Cells(3).Value = dt.Rows(i)("Division").ToString
                 .Rows(i).Cells(4).Value = dt.Rows(i)("Detail").ToString
+                rowOrders.Add(dt.Rows(i)("Row_Order"))
             Next
 
         End With
     End Sub
 
+    Private rowOrders As New List(Of Object)
     Private fromIndex As Integer = -1
     Private isDragging As Boolean = False
     Private mouseDownPoint As Point
@@ -224,9 +228,9 @@ Public Class frm_Reguration
             M_cd.connect()
 
             For i = 0 To .Rows.Count - 1
-                ' Cells(2) is the hidden id column. Row_Order is rewritten as 1..n over the rows
-                ' currently shown, so with a filter active only those rows are renumbered,
-                ' starting at 1.
+                ' Cells(2) is the hidden id column. Without a search text, Row_Order is rewritten
+                ' as 1..n over the rows currently shown; with a search text, the shown rows take
+                ' the orders they were loaded with, in the new sequence.
                 Dim ID As Integer = Convert.ToInt32(.Rows(i).Cells(2).Value)
 
                 M_cd.Sql = "UPDATE TB_Emproyee_Reguration SET Row_Order = @Order WHERE Rows_id = @ID"
@@ -236,7 +240,7 @@ Public Class frm_Reguration
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
                 M_cd.cmd.Parameters.Clear()
-                M_cd.cmd.Parameters.AddWithValue("@Order", i + 1)
+                M_cd.cmd.Parameters.AddWithValue("@Order", If(String.IsNullOrEmpty(SearchControl1.Text), i + 1, rowOrders(i)))
                 M_cd.cmd.Parameters.AddWithValue("@ID", ID)
                 M_cd.cmd.ExecuteNonQuery()
             Next
