@@ -123,9 +123,8 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     Dim Balanc As Double = CDbl(dt_x.Rows(i)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(i)("P_T_PriceS"))
                     ' The row profit percent is profit over sale, e.g. Balanc 250 and Sale 1000
-                    ' give 25.00 %. This is Double division, so a zero sale puts Infinity or NaN
-                    ' in the cell instead of raising an exception.
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    ' give 25.00 %. A zero sale shows 0.00 % instead of Infinity or NaN.
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     .Rows(i).Cells(8).Value = (Per_Balanc.ToString("#,##0.00") & " %")
 
                     'สีเท็กซ์.
@@ -171,7 +170,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     'คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(i)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(i)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
 
                     .Rows(i).Cells(8).Value = (Per_Balanc.ToString("#,##0.00") & " %")
 
@@ -212,7 +211,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     'คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(i)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(i)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
 
                     .Rows(i).Cells(8).Value = (Per_Balanc.ToString("#,##0.00") & " %")
 
@@ -226,8 +225,8 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
         End With
 
         ' A SUM without GROUP BY always returns exactly one row, so Rows(0) exists even when
-        ' nothing matches. In that case the sums are NULL, CDbl throws, and the empty Catch leaves
-        ' the totals boxes showing the previous search. Only the totals are inside this Try; the
+        ' nothing matches. In that case the sums are NULL, CDbl throws, and the Catch clears
+        ' the totals boxes. Only the totals are inside this Try; the
         ' grid loops above are not.
         Try
             'ผลรวม ราคาทุน-ขาย ผลกำไร
@@ -249,7 +248,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     ' The total percent is total profit over total sale, so it is weighted by
                     ' sales and is not the average of the row percents. For example, rows 100/1000
                     ' (10 %) and 50/100 (50 %) give 150/1100 = 13.64 %, not 30 %.
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 Else
                     Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND DL_Name= '" & Txt_DL_Name.Text.Replace("'", "''") & "'")
@@ -262,7 +261,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     '**คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(0)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(0)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 End If
             ElseIf Radio_Mouth.Checked Then
@@ -277,7 +276,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     '**คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(0)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(0)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 Else
                     Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & FromDay & "' AND '" & Today & "' AND DL_Name= '" & Txt_DL_Name.Text.Replace("'", "''") & "'")
@@ -290,7 +289,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     '**คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(0)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(0)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 End If
             ElseIf Radio_Year.Checked Then
@@ -305,7 +304,7 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     '**คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(0)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(0)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 Else
                     Sql = String.Format("SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & FromDay & "' AND '" & Today & "' AND DL_Name= '" & Txt_DL_Name.Text.Replace("'", "''") & "'")
@@ -318,11 +317,16 @@ Public Class frm_Report_Cos_Sale_Balanc_Bil
                     '**คำนวณ %
                     Dim Balanc As Double = CDbl(dt_x.Rows(0)("Price_Balanc"))
                     Dim Sale As Double = CDbl(dt_x.Rows(0)("P_T_PriceS"))
-                    Dim Per_Balanc As Double = (Balanc * 100) / Sale
+                    Dim Per_Balanc As Double = If(Sale = 0, 0, (Balanc * 100) / Sale)
                     Txt_T_Persen.Text = Per_Balanc.ToString("#,##0.00") & " %"
                 End If
             End If
         Catch ex As Exception
+            Txt_T_Qty.Text = ""
+            Txt_T_PriceCos.Text = ""
+            Txt_T_PriceSale.Text = ""
+            Txt_T_Balanc.Text = ""
+            Txt_T_Persen.Text = ""
         End Try
     End Sub
 
