@@ -5,6 +5,7 @@ Public Class frm_Reservation_list
     Dim Re_ID As String 'จอง
     Dim bill_receipt_id As String 'ใบเสร็จ
     Dim Pu_ID As String 'ใบสัญญา
+    Dim Skip_Activated_Reload As Boolean
 
     Private Sub frm_Reservation_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -48,7 +49,11 @@ Public Class frm_Reservation_list
 
     Private Sub frm_Reservation_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' The grid reloads on every activation, so changes made in forms opened from the menu
-        ' appear on return.
+        ' appear on return. The activation that follows the load error dialog does not reload.
+        If Skip_Activated_Reload Then
+            Skip_Activated_Reload = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -111,9 +116,8 @@ Public Class frm_Reservation_list
 
                 If Combo_EM_Name.Text <> "ทั้งหมด" Then
                     ' This must build the name the same way as the combo list. CONCAT_WS skips a
-                    ' NULL part, but + gives NULL, so a user with a NULL first or last name never
-                    ' matches.
-                    condition &= " AND (FirstName+' '+LastName) = '" & Combo_EM_Name.Text.Replace("'", "''") & "'"
+                    ' NULL part, so a user with a NULL first or last name still matches.
+                    condition &= " AND CONCAT_WS(' ', FirstName, LastName) = '" & Combo_EM_Name.Text.Replace("'", "''") & "'"
                 End If
 
                 Sql = GetSqlQuery(condition)
@@ -186,6 +190,7 @@ Public Class frm_Reservation_list
                 Next
             End With
         Catch ex As Exception
+            Skip_Activated_Reload = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' This runs after both success and failure, because it is outside the Try.
