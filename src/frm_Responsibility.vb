@@ -87,8 +87,8 @@ Public Class frm_Responsibility
         End If
 
         Call Get_datagridview()
-        ' The grid is reloaded first so the new row is in it. The save then renumbers whatever the
-        ' grid now shows.
+        ' The grid is reloaded first so the new row is in it. The save then renumbers the rows of
+        ' the filtered position, following the grid's order.
         Call SaveRowOrderToDatabase()
         Txt_Detail.Focus()
         Txt_Detail.SelectAll()
@@ -235,14 +235,47 @@ Public Class frm_Responsibility
         isDragging = False
     End Sub
     Private Sub SaveRowOrderToDatabase()
-        ' Only rows now in the grid are renumbered, 1 to N in on-screen order. Rows hidden by the
-        ' position filter or the search keep the Row_Order they already had.
+        ' All rows of the filtered position are renumbered 1 to N. Rows in the grid fill, in
+        ' on-screen order, the places they held; rows hidden by the search keep their place.
+        ' Rows hidden by the position filter keep the Row_Order they already had.
         With DataGridView1
             M_cd.connect()
-            For i As Integer = 0 To .Rows.Count - 1
+            Dim filter As String = ""
+            If Combo_Division_filter.Text <> "ทั้งหมด" Then
+                filter = "WHERE Division = @Division"
+            End If
+            M_cd.Sql = "SELECT Rows_id FROM TB_Emproyee_Responsi " & filter & " ORDER BY Division,Row_Order ASC"
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
+                M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
+            Else
+                M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
+            End If
+            M_cd.cmd.Parameters.Clear()
+            If filter <> "" Then
+                M_cd.cmd.Parameters.AddWithValue("@Division", Combo_Division_filter.Text)
+            End If
+            Dim dt As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(M_cd.cmd)
+                da.Fill(dt)
+            End Using
+            Dim gridIds As New List(Of Integer)
+            For r As Integer = 0 To .Rows.Count - 1
                 ' Cells(2) is the hidden Rows_id column. Cells are read by index, which follows
                 ' the designer's column order and not the display order users can drag.
-                Dim Rows_ID As Integer = Convert.ToInt32(.Rows(i).Cells(2).Value)
+                gridIds.Add(Convert.ToInt32(.Rows(r).Cells(2).Value))
+            Next
+            Dim orderedIds As New List(Of Integer)
+            Dim k As Integer = 0
+            For Each dr As DataRow In dt.Rows
+                Dim id As Integer = Convert.ToInt32(dr("Rows_id"))
+                If gridIds.Contains(id) AndAlso k < gridIds.Count Then
+                    id = gridIds(k)
+                    k += 1
+                End If
+                orderedIds.Add(id)
+            Next
+            For i As Integer = 0 To orderedIds.Count - 1
+                Dim Rows_ID As Integer = orderedIds(i)
 
                 M_cd.Sql = "UPDATE TB_Emproyee_Responsi SET Row_Order = @Order WHERE Rows_id = @ID"
                 If My.Settings.Swicht_ConnectionString_Control = "" Then
