@@ -71,7 +71,7 @@ Public Class frm_SMS_Post
                 ' check.
                 message = LTrim(RTrim(Txt_shop_name.Text & vbCrLf & Txt_Messeg_Ad.Text))
                 Lbl_num.Text = Len(message)
-                Dim result = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS=" + message))
+                Dim result = M_gn.PostToWeb(RequtstUrld, "POST_MS=" + message)
                 If IsNumeric(result) Then
                     Lbl_credit.Text = result
                 Else
@@ -104,7 +104,7 @@ Public Class frm_SMS_Post
                 Exit Sub
             End If
             'Check & Get Credit
-            Dim result = M_gn.PostToWeb(RequtstUrld, String.Format("POST_MS=" + message))
+            Dim result = M_gn.PostToWeb(RequtstUrld, "POST_MS=" + message)
             If Not IsNumeric(result) Then
                 M_cd.msg_confirm(result, "แจ้งเตือน")
                 Exit Sub
