@@ -157,7 +157,7 @@ Class frm_SMS_adcredit
         '---------------------------------
         SqlR = "select format(T2.date_time,'dd MMM yyyy HH:mm','TH')as date_time ,T2.cr_in,T2.status,DATEDIFF(DAY, getdate(), date_end) AS day_end
 from tb_Register T1 left join tb_sms T2 ON T1.Cpu_Mb COLLATE SQL_Latin1_General_CP1_CI_AS =T2.cpu_mb COLLATE SQL_Latin1_General_CP1_CI_AS AND T1.Project_Name COLLATE SQL_Latin1_General_CP1_CI_AS = T2.pj_name COLLATE SQL_Latin1_General_CP1_CI_AS 
-where T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Replace(pjname, "'", "''") & "' AND cr_in>0 order by date_time"
+where T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Replace(pjname, "'", "''") & "' AND cr_in>0 order by T2.date_time"
         Dim dt As DataTable = cmd_excuteTeDataTableR()
         With DataGridView1
             .Rows.Clear()
@@ -290,7 +290,7 @@ where T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Repl
         '--------------------------------
         SqlR = "select format(T2.date_time,'dd MMM yyyy HH:mm','TH')as date_time,T2.phone ,T2.cr_out
 From tb_Register T1 left Join tb_sms T2 ON T1.Cpu_Mb COLLATE SQL_Latin1_General_CP1_CI_AS =T2.cpu_mb COLLATE SQL_Latin1_General_CP1_CI_AS And T1.Project_Name COLLATE SQL_Latin1_General_CP1_CI_AS = T2.pj_name COLLATE SQL_Latin1_General_CP1_CI_AS 
-Where T2.date_time Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Replace(pjname, "'", "''") & "' AND cr_out>0 order by date_time"
+Where T2.date_time >= '" & GetdateStart(DateTimePicker1.Value) & "' AND T2.date_time < '" & GetdateStart(DateTimePicker2.Value.AddDays(1)) & "' AND T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Replace(pjname, "'", "''") & "' AND cr_out>0 order by T2.date_time"
         Dim dt As DataTable = cmd_excuteTeDataTableR()
         With DataGridView2
             .Rows.Clear()
@@ -350,7 +350,7 @@ where T1.Cpu_Mb= '" & Replace(cmb, "'", "''") & "' and T1.Project_Name='" & Repl
                     .Rows(i).Cells(2).Style.ForeColor = Color.Blue
                 Next
             Else
-                For i = 0 To 1
+                For i = 0 To 0
                     .Rows.Add()
                     .Rows(i).Height = 30
                     .Rows(i).Cells(0).Value = CDbl(0).ToString("#,##0.00")
