@@ -253,6 +253,7 @@ Partial Public Class frm_Sale
     End Sub
 
     Private Sub เปลยนสถานะบลขายสนคาToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStrip_Return_Status.Click
+        Try
         Dim selectionIndex As Integer = Me.ListView1.FocusedItem.Index
         Dim Status As String = ListView1.Items(selectionIndex).SubItems(11).Text
         ' Only these four statuses may be switched for return. DELIVERY NOTE and RETURN are
@@ -269,6 +270,8 @@ Partial Public Class frm_Sale
             msg_error("รายการนี้ไม่สามารถ ดำเนินการได้ !", "ผิดพลาด")
             Exit Sub
         End If
+        Catch ex As Exception
+        End Try
     End Sub
     Private Sub Getdata_frm_Confrim_Retun_Bil_Sale()
         Try
