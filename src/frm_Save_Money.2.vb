@@ -266,6 +266,10 @@ Partial Public Class frm_Save_Money
                     ElseIf Btn_Save.Text = "แก้ใขข้อมูล(รายรับ)" Then
                         ' A quotation in edit mode replaces the stored rows the same way as an
                         ' edit: delete by number, then insert again.
+                        If Chk_10 = "0" Then
+                            msg_confirm("คุณไม่ได้รับสิทธิ์ในการแก้ใขข้อมูล !", "แจ้งเตือน")
+                            Exit Sub
+                        End If
                         Sql = "delete from tb_Book_ACC where Number='" & Txt_Bil_ID.Text.Replace("'", "''") & "'"
                         Call cmd_excuteNonquery()
                         Insert_Data_RCV()
