@@ -116,9 +116,8 @@ Partial Public Class frm_Save_Money
                         Reports.Txt_Shop_Name.Value = Dt_P.Rows(0)("Shop_NameEN").ToString
                         Reports.Txt_Shop_Add.Value = Dt_P.Rows(0)("Shop_AddressEN").ToString & " " & Dt_P.Rows(0)("Shop_Address2EN").ToString & " " & Dt_P.Rows(0)("Shop_Phone").ToString & " " & Dt_P.Rows(0)("Shop_Tax_ID").ToString
 
-                        ' This replaces the Thai title chosen above for both Receipt and
-                        ' Quotation.
-                        Reports.Lbl_Title_Bil.Value = "RECEIPT"
+                        ' This replaces the Thai title chosen above with its English form.
+                        Reports.Lbl_Title_Bil.Value = If(Bil_Status = "Quotation", "QUOTATION", "RECEIPT")
 
                         Reports.Lbl_Bil_number.Value = "INVOICE NUMBER"
                         Reports.Lbl_Date.Value = "DATE"
