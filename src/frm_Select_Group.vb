@@ -34,7 +34,7 @@ Public Class frm_Select_Group
     Friend Sub Search_Data()
         Try
             Dim Txt_Sea1 As String = M_gn.CleanTextinput(Txt_Search.Text)
-            M_cd.Sql = String.Format("select * from tb_Gruoup_Type Where GroupType Like '%" & Txt_Sea1 & "%'  Order By GroupType ASC")
+            M_cd.Sql = "select * from tb_Gruoup_Type Where GroupType Like '%" & Txt_Sea1 & "%'  Order By GroupType ASC"
             Dim dtb As DataTable = M_cd.cmd_excuteTeDataTable()
 
             With Me.DataGridView1
@@ -72,13 +72,16 @@ Public Class frm_Select_Group
                         Dim imageBytes() As Byte = DirectCast(dtb.Rows(i)("GroupPic"), Byte())
 
                         ' แปลง ByteArray เป็น Image
-                        Dim pic As Image = Image.FromStream(New MemoryStream(imageBytes))
+                        Using ms As New MemoryStream(imageBytes)
+                            Using pic As Image = Image.FromStream(ms)
 
-                        ' ปรับปรุงขนาดรูปในคอลัมน์ "รูป" เพื่อให้สอดคล้องกับขนาดในกริด
-                        Dim resizedPic As Image = ResizeImage(pic, 50, 40)
+                                ' ปรับปรุงขนาดรูปในคอลัมน์ "รูป" เพื่อให้สอดคล้องกับขนาดในกริด
+                                Dim resizedPic As Image = ResizeImage(pic, 50, 40)
 
-                        ' กำหนดค่ารูปภาพใน DataGridView
-                        .Rows(i).Cells(1).Value = resizedPic
+                                ' กำหนดค่ารูปภาพใน DataGridView
+                                .Rows(i).Cells(1).Value = resizedPic
+                            End Using
+                        End Using
                     Catch ex As Exception
                         Dim nopic As Image = My.Resources.icon_nopicture
                         Dim resizedPic As Image = ResizeImage(nopic, 50, 40)
@@ -91,6 +94,7 @@ Public Class frm_Select_Group
 
             End With
         Catch ex As Exception
+            M_cd.msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
@@ -144,15 +148,15 @@ Public Class frm_Select_Group
 
             If Chk_Price_Shows.Checked Then
                 If frm_Save_Money.Txt_Type_M.Text = "บันทึกรายรับ" Then
-                    M_cd.Sql = String.Format("SELECT DISTINCT Detail, Unit, Type_M, Money_RCV, Money_Pay FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายรับ' ORDER BY Detail ASC")
+                    M_cd.Sql = "SELECT DISTINCT Detail, Unit, Type_M, Money_RCV, Money_Pay FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายรับ' ORDER BY Detail ASC"
                 ElseIf frm_Save_Money.Txt_Type_M.Text = "บันทึกรายจ่าย" Then
-                    M_cd.Sql = String.Format("SELECT DISTINCT Detail, Unit, Type_M, Money_RCV, Money_Pay FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายจ่าย' ORDER BY Detail ASC")
+                    M_cd.Sql = "SELECT DISTINCT Detail, Unit, Type_M, Money_RCV, Money_Pay FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายจ่าย' ORDER BY Detail ASC"
                 End If
             Else
                 If frm_Save_Money.Txt_Type_M.Text = "บันทึกรายรับ" Then
-                    M_cd.Sql = String.Format("SELECT DISTINCT Detail, Unit, Type_M FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายรับ' ORDER BY Detail ASC")
+                    M_cd.Sql = "SELECT DISTINCT Detail, Unit, Type_M FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายรับ' ORDER BY Detail ASC"
                 ElseIf frm_Save_Money.Txt_Type_M.Text = "บันทึกรายจ่าย" Then
-                    M_cd.Sql = String.Format("SELECT DISTINCT Detail, Unit, Type_M FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายจ่าย' ORDER BY Detail ASC")
+                    M_cd.Sql = "SELECT DISTINCT Detail, Unit, Type_M FROM tb_Book_ACC Where Detail Like '%" & Txt_Sea2 & "%' AND Group_Detail='" & Group_Sea & "' AND Type_M='รายจ่าย' ORDER BY Detail ASC"
                 End If
             End If
 
