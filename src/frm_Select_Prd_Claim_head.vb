@@ -191,9 +191,9 @@ Public Class frm_Select_Prd_Claim_head
             Dim Prd_Name As String = ListView1.Items(iRow).SubItems(2).Text
             If Prd_ID <> "" Then
                 With frm_Bil_Claim_ad_head
-                    For i As Integer = 0 To .DataGridView1.Rows.Count - 1
+                    For i As Integer = .DataGridView1.Rows.Count - 1 To 0 Step -1
                         If .DataGridView1.Rows(i).Cells(3).Value = "" Then
-                            .DataGridView1.Rows.RemoveAt(.DataGridView1.CurrentRow.Index)
+                            .DataGridView1.Rows.RemoveAt(i)
                         End If
                     Next
                     With .DataGridView1
