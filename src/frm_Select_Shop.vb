@@ -74,8 +74,8 @@ Public Class frm_Select_Shop
             ' matches every row with a non-null name or address, and TOP(100) caps the list at 100
             ' rows in name order.
             Dim Search_Text As String = Txt_Search.Text.Replace("'", "''")
-            Sql = String.Format("SELECT TOP(100) Shop_ID,Shop_Name,Shop_Address,Shop_Address2 from tb_Shop " &
-                "Where Shop_Name Like '%" & Search_Text & "%' OR Shop_Address Like '%" & Search_Text & "%' OR Shop_Address2 Like '%" & Search_Text & "%' ORDER BY Shop_Name ASC")
+            Sql = "SELECT TOP(100) Shop_ID,Shop_Name,Shop_Address,Shop_Address2 from tb_Shop " &
+                "Where Shop_Name Like '%" & Search_Text & "%' OR Shop_Address Like '%" & Search_Text & "%' OR Shop_Address2 Like '%" & Search_Text & "%' ORDER BY Shop_Name ASC"
 
             ds = cmd_excuteTeDataTable()
             ' Rows are cleared before the refill so that row i lines up with ds.Rows(i).
