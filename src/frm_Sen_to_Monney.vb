@@ -22,8 +22,9 @@ Public Class frm_Sen_to_Monney
             Txt_Book_S1.Text = DT_Book.Rows(0).Item("Book_S").ToString
         Catch ex As Exception
             msg_confirm("เลือกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
+            Exit Sub
         End Try
-        ' This runs after the Try even when the lookup failed, using whatever ID is left in the
+        ' This runs after the Try only when the lookup succeeded, using the ID it put in the
         ' text box.
         Dim dt = executeSql("select sum(T_M_RCV)as Total_RCV,sum(T_M_Pay)as Total_Pay from tb_Book_Bank Where Book_ID='" & Txt_Book_ID1.Text.Replace("'", "''") & "'")
         Dim RCV As Double = dt(0)("Total_RCV")
@@ -50,6 +51,7 @@ Public Class frm_Sen_to_Monney
             Txt_Book_S2.Text = DT_Book.Rows(0).Item("Book_S").ToString
         Catch ex As Exception
             msg_confirm("เลือกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
+            Exit Sub
         End Try
         Dim dt = executeSql("select sum(T_M_RCV)as Total_RCV,sum(T_M_Pay)as Total_Pay from tb_Book_Bank Where Book_ID='" & Txt_Book_ID2.Text.Replace("'", "''") & "'")
         Dim RCV As Double = dt(0)("Total_RCV")
@@ -117,8 +119,9 @@ Public Class frm_Sen_to_Monney
         Dim dt = executeSql("select sum(T_M_RCV)as Total_RCV,sum(T_M_Pay)as Total_Pay,sum(M_Total_Next)as Money_Total from tb_Book_Bank Where Book_ID ='" & Txt_Book_ID1.Text.Replace("'", "''") & "'")
         Dim Total_Money As Double = dt(0)("Money_Total")
         ' The text may hold thousands separators put there by Txt_Money_Leave, such as "1,234.00".
-        ' It is converted using the current culture, and text that is not a number throws here.
-        Dim Money_insert As Double = Txt_Money.Text
+        ' It is converted using the current culture, and text that is not a number counts as 0.
+        Dim Money_insert As Double
+        Double.TryParse(Txt_Money.Text, Money_insert)
         If Money_insert > Total_Money Then
             msg_confirm("ยอดเงินในสมุดบัญชี ไม่เพียงพอต่อการโอน กรุณาใส่ยอดใหม่อีกครั้ง !", "แจ้งเตือน")
             Txt_Money.Focus()
@@ -126,8 +129,8 @@ Public Class frm_Sen_to_Monney
             Exit Sub
         End If
 
-        ' Txt_Money.Text is compared as a number, so values under 1 are refused.
-        If Txt_Money.Text < 1 Then
+        ' The amount is compared as a number, so values under 1 (or no number) are refused.
+        If Money_insert < 1 Then
             msg_confirm("ยอดเงินไม่ควรน้อยกว่า 1 บาท กรุณาใส่ยอดใหม่อีกครั้ง !", "แจ้งเตือน")
             Txt_Money.Focus()
             Txt_Money.SelectAll()
@@ -291,8 +294,11 @@ Public Class frm_Sen_to_Monney
 
     Private Sub Txt_Money_Leave(sender As Object, e As EventArgs) Handles Txt_Money.Leave
         ' The value is reformatted with separators and two decimals, for example 1234.5 becomes
-        ' "1,234.50". Text that is not a number throws here.
-        Txt_Money.Text = CDbl(Txt_Money.Text).ToString("#,##0.00")
+        ' "1,234.50". Text that is not a number is left as it is.
+        Dim value As Double
+        If Double.TryParse(Txt_Money.Text, value) Then
+            Txt_Money.Text = value.ToString("#,##0.00")
+        End If
     End Sub
 
     Private Sub Txt_Money_GotFocus(sender As Object, e As EventArgs) Handles Txt_Money.GotFocus
@@ -338,10 +344,12 @@ Public Class frm_Sen_to_Monney
             Using requestStream As Stream = request.GetRequestStream()
                 requestStream.Write(byte1, 0, byte1.Length)
             End Using
-            Dim response As WebResponse = request.GetResponse()
-            Dim stream2 As Stream = response.GetResponseStream()
-            Dim reader As StreamReader = New StreamReader(stream2)
-            Dim frame As String = reader.ReadToEnd()
+            Using response As WebResponse = request.GetResponse()
+                Dim stream2 As Stream = response.GetResponseStream()
+                Using reader As StreamReader = New StreamReader(stream2)
+                    Dim frame As String = reader.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             ' The wait cursor set before the inserts is reset here when sending fails.
             Cursor.Current = Cursors.Default
