@@ -67,7 +67,7 @@ Public Class frm_Shop
             Chk_Logo_to_Bill.Checked = False
         End If
 
-        btn_Save.Enabled = True
+        btn_Save.Enabled = False
     End Sub
     Private Sub txt_Shop_ID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_Shop_ID.KeyPress
         ' Enter (character 13) moves focus through the fields in entry order.
@@ -141,12 +141,11 @@ Public Class frm_Shop
         connect()
 
         If PictureBox1.Image Is Nothing Then
-            Sql = "insert into tb_Shop (Shop_Date,Shop_ID,Shop_Name,Shop_Detail,Shop_Address,Shop_Address2,Shop_Phone,Shop_Email,Shop_Email_Password,Facebook,Zis_Pic_X,Zis_Pic_Y,BookName,BookID,BankName) values (@Shop_Date,@Shop_ID,@Shop_Name,@Shop_Detail,@Shop_Address,@Shop_Address2,@Shop_Phone,@Shop_Email,@Shop_Email_Password,@Facebook,@Zis_Pic_X,@Zis_Pic_Y,@BookName,@BookID,@BankName)"
+            Sql = "insert into tb_Shop (Shop_Date,Shop_ID,Shop_Name,Shop_Detail,Shop_Address,Shop_Address2,Shop_Phone,Shop_Email,Shop_Email_Password,Facebook,Zis_Pic_X,Zis_Pic_Y,BookName,BookID,BankName,Shop_Taxid) values (@Shop_Date,@Shop_ID,@Shop_Name,@Shop_Detail,@Shop_Address,@Shop_Address2,@Shop_Phone,@Shop_Email,@Shop_Email_Password,@Facebook,@Zis_Pic_X,@Zis_Pic_Y,@BookName,@BookID,@BankName,@Shop_Taxid)"
         Else
-            ' This insert has no column list, so the values must match the table's column count
-            ' and order exactly. Adding or reordering a column in tb_Shop breaks this statement
-            ' but not the one above.
-            Sql = "insert into tb_Shop values(@Shop_Date,@Shop_ID,@Shop_Name,@Shop_Detail,@Shop_Address,@Shop_Address2,@Shop_Phone,@Shop_Email,@Shop_Email_Password,@Facebook,@Pic,@Zis_Pic_X,@Zis_Pic_Y,@BookName,@BookID,@BankName)"
+            ' This insert names its columns like the one above, so the values follow that list
+            ' rather than the table's column order.
+            Sql = "insert into tb_Shop (Shop_Date,Shop_ID,Shop_Name,Shop_Detail,Shop_Address,Shop_Address2,Shop_Phone,Shop_Email,Shop_Email_Password,Facebook,Pic,Zis_Pic_X,Zis_Pic_Y,BookName,BookID,BankName,Shop_Taxid) values(@Shop_Date,@Shop_ID,@Shop_Name,@Shop_Detail,@Shop_Address,@Shop_Address2,@Shop_Phone,@Shop_Email,@Shop_Email_Password,@Facebook,@Pic,@Zis_Pic_X,@Zis_Pic_Y,@BookName,@BookID,@BankName,@Shop_Taxid)"
         End If
         ' An empty setting selects Cn and any other value selects Cn2. Update makes the same
         ' choice, so keep the two in step.
@@ -196,6 +195,9 @@ Public Class frm_Shop
             ' about 250,000 bytes of pixel data.
             scaledImage.Save(x, Imaging.ImageFormat.Bmp)
             Dim arrImage As Byte() = x.ToArray
+            g.Dispose()
+            scaledImage.Dispose()
+            bmp.Dispose()
 
             cmd.Parameters.AddWithValue("Pic", arrImage)
         End If
@@ -207,6 +209,7 @@ Public Class frm_Shop
         cmd.Parameters.AddWithValue("BookName", Txt_Shop_BookName.Text)
         cmd.Parameters.AddWithValue("BookID", Txt_Shop_BookID.Text)
         cmd.Parameters.AddWithValue("BankName", Txt_Shop_BankName.Text)
+        cmd.Parameters.AddWithValue("Shop_Taxid", Txt_Shop_Taxid.Text)
 
         If cmd.ExecuteNonQuery = 0 Then
             msg_error("เพิ่มข้อมูล ไม่สำเร็จ !", "ผิดพลาด")
@@ -315,6 +318,9 @@ Public Class frm_Shop
             Dim x As New MemoryStream
             scaledImage.Save(x, Imaging.ImageFormat.Bmp)
             Dim arrImage As Byte() = x.ToArray
+            g.Dispose()
+            scaledImage.Dispose()
+            bmp.Dispose()
 
             cmd.Parameters.AddWithValue("Pic", arrImage)
         End If
