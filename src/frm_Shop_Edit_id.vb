@@ -30,8 +30,7 @@ Public Class frm_Shop_Edit_id
         'update tb_User_Account
         Try
             Sql = "Update tb_User_Account Set Shop_ID='" & Replace(txt_ID_New.Text, "'", "''") & "' where Shop_ID='" & Replace(txt_ID_OLD.Text, "'", "''") & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery() > 0 Then
+            If cmd_excuteNonquery() = -1 Then
                 msg_error("แก้ไขข้อมูล tb_User_Account ไม่สำเร็จ !", "ผิดพลาด")
                 Exit Sub
             End If
@@ -41,29 +40,32 @@ Public Class frm_Shop_Edit_id
         End Try
         'update TB_In
         Try
-            ' Errors from the TB_In and TB_Out updates are swallowed, and the rename goes on to
+            ' Errors from the TB_In and TB_Out updates are reported and stop the rename before
             ' tb_Shop.
             Sql = "Update TB_In Set Shop_ID='" & Replace(txt_ID_New.Text, "'", "''") & "' where Shop_ID='" & Replace(txt_ID_OLD.Text, "'", "''") & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery() > 0 Then
+            If cmd_excuteNonquery() = -1 Then
+                Exit Sub
             End If
         Catch ex As Exception
-
+            msg_error("แก้ไขข้อมูล TB_In ไม่สำเร็จ !" & ex.Message, "ผิดพลาด")
+            Exit Sub
         End Try
         'update TB_Out
         Try
             Sql = "Update TB_Out Set Shop_ID='" & Replace(txt_ID_New.Text, "'", "''") & "' where Shop_ID='" & Replace(txt_ID_OLD.Text, "'", "''") & "'"
-            cmd_excuteNonquery()
-            If cmd.ExecuteNonQuery() > 0 Then
+            If cmd_excuteNonquery() = -1 Then
+                Exit Sub
             End If
         Catch ex As Exception
-
+            msg_error("แก้ไขข้อมูล TB_Out ไม่สำเร็จ !" & ex.Message, "ผิดพลาด")
+            Exit Sub
         End Try
 
         'update tb_Shop
         Sql = "Update tb_Shop Set  Shop_ID='" & Replace(txt_ID_New.Text, "'", "''") & "' where Shop_ID='" & Replace(txt_ID_OLD.Text, "'", "''") & "'"
         cmd_excuteNonquery()
-        If cmd.ExecuteNonQuery() > 0 Then
+        Sql = "select count (*) from tb_Shop where Shop_ID='" & Replace(txt_ID_New.Text, "'", "''") & "'"
+        If cmd_excuteScalar() = 0 Then
             msg_error("แก้ไขข้อมูล tb_Shop ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
