@@ -24,6 +24,10 @@ Partial Public Class frm_Storage_Panal
         Dim DT As DataTable
         DT = cmd_excuteTeDataTable()
 
+        If DT.Rows.Count = 0 Then
+            e.Cancel = True
+            Exit Sub
+        End If
         Btn_Hist_RCV.Text = "1. สินค้า(รับเข้า) ( " & DT.Rows(0)("PST7").ToString & " ) " & DT.Rows(0)("PrdN").ToString
         Btn_Hist_Cut.Text = "2. สินค้า(ตัดเบิก) ( " & DT.Rows(0)("PST7").ToString & " ) " & DT.Rows(0)("PrdN").ToString
         Btn_Open_Prd_in_Store.Text = "3. สินค้าคงเหลือภายใน ( " & DT.Rows(0)("PST7").ToString & " ) " & DT.Rows(0)("PrdN").ToString
@@ -257,6 +261,9 @@ Partial Public Class frm_Storage_Panal
     Private Sub ListView3_Click(sender As Object, e As EventArgs) Handles ListView3.Click
         If ListView3.SelectedItems.Count > 0 Then
             Dim seq = ListView3.FocusedItem.Index
+            Txt_PST5.Text = "ทั้งหมด"
+            Txt_PST6.Text = "ทั้งหมด"
+            ListView5.Items.Clear()
             Txt_PST4.Text = ListView3.Items(seq).SubItems(1).Text
             ' PST1, PST2 and the clicked PST4 together narrow the PST5 totals.
             Sql = "select PST5,SUM(P_Qtyin)as P_Qtyin , SUM(P_Qtyout)as P_Qtyout , SUM(QtyBalanch)as QtyBalanch from View1_TBLS_TBIO_TBP_Group Where PST1='" & Replace(Txt_PST1.Text, "'", "''") & "' AND PST2='" & Replace(Txt_PST2.Text, "'", "''") & "' AND PST4='" & Replace(ListView3.Items(seq).SubItems(1).Text, "'", "''") & "' GROUP BY PST5 ORDER BY PST5 ASC"
