@@ -131,7 +131,7 @@ Public Class frm_Storage_Panal_Ad_Cut
             If dtE.Rows(E)("PST3").ToString = "A" Then
                 ' Old buttons are removed before new ones are added, so repeated searches do not
                 ' stack duplicates.
-                FlowLayoutPanel1.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel1)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ1.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -221,11 +221,12 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel1.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
             ElseIf dtE.Rows(E)("PST3").ToString = "B" Then
-                FlowLayoutPanel2.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel2)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ2.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -298,11 +299,12 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel2.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
             ElseIf dtE.Rows(E)("PST3").ToString = "C" Then
-                FlowLayoutPanel3.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel3)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ3.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -374,12 +376,13 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel3.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
 
             ElseIf dtE.Rows(E)("PST3").ToString = "D" Then
-                FlowLayoutPanel4.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel4)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ4.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -451,11 +454,12 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel4.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
             ElseIf dtE.Rows(E)("PST3").ToString = "E" Then
-                FlowLayoutPanel5.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel5)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ5.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -527,11 +531,12 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel5.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
             ElseIf dtE.Rows(E)("PST3").ToString = "F" Then
-                FlowLayoutPanel6.Controls.Clear()
+                Dispose_Slot_Buttons(FlowLayoutPanel6)
                 Cursor.Current = Cursors.WaitCursor
                 GroupZ6.Text = "โซน " & dtE.Rows(E)("PST3").ToString
                 If CheckEdit1_Shows_Number.Checked = True Then
@@ -603,6 +608,7 @@ Public Class frm_Storage_Panal_Ad_Cut
                     buttonN.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
                     buttonN.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
                     FlowLayoutPanel6.Controls.Add(buttonN)
+                    AddHandler buttonN.Disposed, Sub(s As Object, a As EventArgs) ToolTip1.Dispose()
                     buttonN.Cursor = Cursors.Hand
                     AddHandler buttonN.Click, AddressOf Getbutton
                 Next
@@ -705,6 +711,15 @@ Public Class frm_Storage_Panal_Ad_Cut
             End With
         End If
 
+    End Sub
+    Private Sub Dispose_Slot_Buttons(panel As Control)
+        While panel.Controls.Count > 0
+            Dim ctl As Control = panel.Controls(0)
+            Dim btn As DevExpress.XtraEditors.SimpleButton = TryCast(ctl, DevExpress.XtraEditors.SimpleButton)
+            Dim fnt As Font = If(btn IsNot Nothing AndAlso btn.Appearance.Options.UseFont, btn.Appearance.Font, Nothing)
+            ctl.Dispose()
+            If fnt IsNot Nothing Then fnt.Dispose()
+        End While
     End Sub
     Private Sub Btn_Setting_Click(sender As Object, e As EventArgs) Handles Btn_Setting.Click
         ' Opens the menu just below the button's bottom edge.
