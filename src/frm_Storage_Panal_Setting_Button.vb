@@ -10,6 +10,7 @@ Public Class frm_Storage_Panal_Setting_Button
             NumericUpDown1_Btn_Width.Value = My.Settings.Button_Width
             NumericUpDown2_Btn_Heigth.Value = My.Settings.Button_Heigth
             NumericUpDown3_Font_Siz.Value = My.Settings.Button_Font_Size
+            Chk_Button_Color_PST6.Checked = (My.Settings.Button_Color_PST6 = "ON")
         Else
             NumericUpDown1_Btn_Width.Value = My.Settings.Button_Width2
             NumericUpDown2_Btn_Heigth.Value = My.Settings.Button_Heigth2
@@ -29,6 +30,16 @@ Public Class frm_Storage_Panal_Setting_Button
     ''' </summary>
     Private Sub Create_Button_New()
         Cursor.Current = Cursors.WaitCursor
+        For j As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+            Dim old As Control = FlowLayoutPanel1.Controls(j)
+            Dim oldBt As DevExpress.XtraEditors.SimpleButton = TryCast(old, DevExpress.XtraEditors.SimpleButton)
+            Dim oldFont As Font = Nothing
+            If oldBt IsNot Nothing AndAlso oldBt.Appearance.Options.UseFont Then
+                oldFont = oldBt.Appearance.Font
+            End If
+            old.Dispose()
+            If oldFont IsNot Nothing Then oldFont.Dispose()
+        Next
         FlowLayoutPanel1.Controls.Clear()
         Try
             For i As Integer = 1 To 6
