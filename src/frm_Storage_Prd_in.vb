@@ -126,6 +126,9 @@ Public Class frm_Storage_Prd_in
 
             ' Rows(i) is the row just added only because the grid is emptied first and
             ' AllowUserToAddRows is False, so there is no placeholder new row.
+            For Each oldRow As DataGridViewRow In .Rows
+                If TypeOf oldRow.Cells(3).Value Is Image Then DirectCast(oldRow.Cells(3).Value, Image).Dispose()
+            Next
             .Rows.Clear()
             For i As Integer = 0 To dt.Rows.Count - 1
 
@@ -139,19 +142,23 @@ Public Class frm_Storage_Prd_in
                 ' Both images are sized 50 x 40 to fit the 40 px row.
                 Try
                     Dim P_Pic() As Byte = dt.Rows(i).Item("P_Pic")
-                    Dim p As Image = ResizeImage(Image.FromStream(New IO.MemoryStream(P_Pic)), 50, 40)
-                    .Rows(i).Cells(3).Value = p
+                    Using ms As New IO.MemoryStream(P_Pic), src As Image = Image.FromStream(ms)
+                        Dim p As Image = ResizeImage(src, 50, 40)
+                        .Rows(i).Cells(3).Value = p
+                    End Using
                 Catch ex As Exception
-                    Dim P_Pic As Image = My.Resources.icon_nopicture
-                    Dim p As Image = ResizeImage(P_Pic, 50, 40)
-                    .Rows(i).Cells(3).Value = p
+                    Using P_Pic As Image = My.Resources.icon_nopicture
+                        Dim p As Image = ResizeImage(P_Pic, 50, 40)
+                        .Rows(i).Cells(3).Value = p
+                    End Using
                 End Try
 
                 .Rows(i).Cells(4).Value = dt.Rows(i).Item("P_ID").ToString
                 .Rows(i).Cells(5).Value = dt.Rows(i).Item("P_Name").ToString
                 ' The balance is shown rounded to whole units, e.g. 1234.6 appears as "1,235".
-                ' btn_OK_Click checks against this displayed figure, not the stored one.
+                ' btn_OK_Click checks against the stored figure kept in the cell's Tag.
                 .Rows(i).Cells(6).Value = CDbl(dt.Rows(i).Item("QtyBalanch")).ToString("#,##0")
+                .Rows(i).Cells(6).Tag = CDbl(dt.Rows(i).Item("QtyBalanch"))
                 .Rows(i).Cells(7).Value = dt.Rows(i).Item("P_Unit").ToString
                 ' Starts at zero, so a row that is ticked but not edited fails the Qty <= 0 check
                 ' in btn_OK_Click.
@@ -212,7 +219,7 @@ Public Class frm_Storage_Prd_in
 
         For i As Integer = 0 To DataGridView1.Rows.Count - 1 Step 1
             If DataGridView1.Rows(i).Cells(0).Value = True Then
-                Dim QtyBalanch As Double = DataGridView1.Rows(i).Cells(6).Value
+                Dim QtyBalanch As Double = DataGridView1.Rows(i).Cells(6).Tag
                 Dim Qty As Double = DataGridView1.Rows(i).Cells(8).Value
                 ' Rejects a quantity over the balance or at or below zero. With a balance of 10,
                 ' entering 12 or 0 stops here.
@@ -221,6 +228,9 @@ Public Class frm_Storage_Prd_in
                     Exit Sub
                 ElseIf Qty <= 0 Then
                     msg_confirm("รายการ " & DataGridView1.Rows(i).Cells(5).Value & " กรุณาใส่จำนวนตัดเบิก !", "แจ้งเตือน")
+                    Exit Sub
+                ElseIf Not IsNumeric(DataGridView1.Rows(i).Cells(9).Value) Then
+                    msg_confirm("รายการ " & DataGridView1.Rows(i).Cells(5).Value & " กรุณาใส่ราคา/หน่วย เป็นตัวเลข !", "แจ้งเตือน")
                     Exit Sub
                 End If
             End If
@@ -246,9 +256,8 @@ Public Class frm_Storage_Prd_in
                     Dim Pst_all As String = PST1 & PST2 & "-" & PST7
 
                     Dim _FindItem As ListViewItem
-                    ' Returns the first item with any column that starts with Pst_all. Only that
-                    ' one item is compared by lot below.
-                    _FindItem = frm_Cut_Stock_ad.ListView1.FindItemWithText(Pst_all)
+                    ' Returns the item with the same slot, product and lot, or Nothing.
+                    _FindItem = Find_Slot_Item(Pst_all, P_ID, P_Lotid)
                     If frm_Cut_Stock_ad.ListView1.Items.Count = 0 Then
 
                         ' New String(10) holds 11 entries (0 to 10). Index 10 is left Nothing.
@@ -346,4 +355,13 @@ Public Class frm_Storage_Prd_in
         End If
         Me.Close()
     End Sub
+
+    Private Function Find_Slot_Item(Pst_all As String, P_ID As String, P_Lotid As String) As ListViewItem
+        For Each item As ListViewItem In frm_Cut_Stock_ad.ListView1.Items
+            If item.SubItems(4).Text = Pst_all AndAlso item.SubItems(1).Text = P_ID AndAlso CDbl(item.SubItems(7).Text) = CDbl(P_Lotid) Then
+                Return item
+            End If
+        Next
+        Return Nothing
+    End Function
 End Class
