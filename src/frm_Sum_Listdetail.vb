@@ -60,15 +60,14 @@ Public Class frm_Sum_Listdetail
             End If
         Else
             If Combo_Type.Text = "ทั้งหมด" Then
-                ' The book is matched with LIKE '%name%', so a name that is part of another book's
-                ' name also returns that book's rows.
-                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
+                ' The book is matched by exact name, so only the chosen book's rows are returned.
+                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "รายรับ" Then
-                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
+                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "รายจ่าย" Then
-                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
+                Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' OR FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Type='" & Sql_Text(Combo_Type.Text) & "' AND Remark like '%" & Sql_Text(txt_Search.Text) & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "ผลรวมรายการ" Then
-                Sql = String.Format("select Book_Name,Type,Detail,sum(Qty)as Total_Qty,sum(T_M_RCV)as TotalRCV,sum(T_M_pay)as TotalPay from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name like '%" & Sql_Text(Combo_Book_Name_Search.Text) & "%' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' Group By Book_Name,Detail,Type Order By Book_Name ASC")
+                Sql = String.Format("select Book_Name,Type,Detail,sum(Qty)as Total_Qty,sum(T_M_RCV)as TotalRCV,sum(T_M_pay)as TotalPay from tb_Book_Bank Where FT_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Book_Name='" & Sql_Text(Combo_Book_Name_Search.Text) & "' AND Detail like '%" & Sql_Text(txt_Search.Text) & "%' Group By Book_Name,Detail,Type Order By Book_Name ASC")
             End If
         End If
 
@@ -396,6 +395,7 @@ Public Class frm_Sum_Listdetail
     Private Sub Get_Pic()
         Cursor.Current = Cursors.WaitCursor
         Dim C_File As String
+        Try
         With frm_Show_Full_Pic
 
             C_File = ListView_Pic.FocusedItem.Text
@@ -409,13 +409,16 @@ Public Class frm_Sum_Listdetail
             namepic = stringSplit(0)
             Sql = "select * from Tb_Pic where NamePic ='" & Sql_Text(namepic) & "'"
             Dim dta As DataTable = cmd_excuteTeDataTable()
-            ' This needs a focused picture item and at least one matching Tb_Pic row, since there
-            ' is no handler here.
+            ' This needs a focused picture item and at least one matching Tb_Pic row; otherwise
+            ' the handler below shows a message.
             Dim bytes() As Byte = dta.Rows(0).Item("pic")
             .PictureBox1.Image = Image.FromStream(New IO.MemoryStream(bytes))
 
             .ShowDialog()
         End With
+        Catch ex As Exception
+            msg_error("กรุณาเลือก รายการ ! " & ex.Message, "ผิดพลาด")
+        End Try
 
     End Sub
     Private Sub Chk_Show_Pic_CheckedChanged(sender As Object, e As EventArgs) Handles Chk_Show_Pic.CheckedChanged
