@@ -1,6 +1,7 @@
 Imports DevExpress.Utils
 Public Class frm_Throw_away_ad
     Dim Maxid As String
+    Dim Sub_Saved As Boolean
     Private Sub frm_Throw_away_ad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         ' Earlier remarks fill the combo so that typing autocompletes from them.
@@ -114,21 +115,26 @@ Public Class frm_Throw_away_ad
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
             Insert_into_Table_Sub()
+            If Not Sub_Saved Then Exit Sub
             Clear_Textbox()
             msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
         End If
     End Sub
 
     Private Sub Insert_into_Table_Sub()
+        Sub_Saved = False
         ' Existing lines for this bill are deleted first so that saving an edited bill replaces
         ' its lines instead of adding them a second time.
         Sql = "select count (*) from TB_In_Out_Sub where Bil_ID='" & Replace(Txt_Thr_Bil_ID.Text, "'", "''") & "'"
         If cmd_excuteScalar() > 0 Then
             Try
                 Sql = "delete from TB_In_Out_Sub where Bil_ID = '" & Replace(Txt_Thr_Bil_ID.Text, "'", "''") & "'"
-                If cmd_excuteNonquery() = 0 Then
+                If cmd_excuteNonquery() = -1 Then
+                    Exit Sub
                 End If
             Catch ex As Exception
+                msg_confirm("การบันทึกข้อมูลผิดพลาด ! " & ex.Message, "แจ้งเตือน")
+                Exit Sub
             End Try
         End If
         Try
@@ -183,6 +189,7 @@ Public Class frm_Throw_away_ad
                     Exit Sub
                 End If
             Next
+            Sub_Saved = True
 
         Catch ex As Exception
             msg_confirm("การบันทึกข้อมูลผิดพลาด ! " & ex.Message, "แจ้งเตือน")
@@ -206,6 +213,7 @@ Public Class frm_Throw_away_ad
             msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
             Insert_into_Table_Sub()
+            If Not Sub_Saved Then Exit Sub
             msg_ok("แก้ใขข้อมูล สำเร็จ", "สำเร็จ")
             Clear_Textbox()
             Me.Close()
