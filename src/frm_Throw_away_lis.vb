@@ -115,10 +115,10 @@ Public Class frm_Throw_away_lis
 
     Private Sub Btn_Delete_Click(sender As Object, e As EventArgs) Handles Btn_Delete.Click
         If confirm("คุณต้องการลบบิล (" & Throw_id & ") " & vbNewLine & vbNewLine & "   ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
-        ' Detail rows are deleted before the bill itself. If no detail rows are deleted, the bill
-        ' row is left in place.
+        ' Detail rows are deleted before the bill itself. If deleting them fails, the bill row is
+        ' left in place; a bill with no detail rows is deleted too.
         Sql = "delete from TB_In_Out_Sub where Bil_ID = '" & Replace(Throw_id, "'", "''") & "'"
-        If cmd_excuteNonquery() = 0 Then
+        If cmd_excuteNonquery() = -1 Then
             msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
             Exit Sub
         End If
@@ -170,6 +170,10 @@ Public Class frm_Throw_away_lis
                 Next
                 .Calcultor_Total()
             Catch ex As Exception
+                msg_error("โหลดข้อมูลผิดพลาด ! " & ex.Message, "ผิดพลาด")
+                .Clear_Textbox()
+                Cursor.Current = Cursors.Default
+                Exit Sub
             End Try
             .btn_Save.Text = "แก้ใขข้อมูล"
             .btn_Save.ForeColor = Color.Red
