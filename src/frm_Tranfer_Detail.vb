@@ -124,7 +124,6 @@ Public Class frm_Tranfer_Detail
         T3.P_Unit,
         T1.Bil_ID,
         T2.BilS_Prd_ID,
-        T2.BilS_Qty,
         T2.BilS_PriceC,
         T1.Bil_Status
     ORDER BY 
@@ -157,9 +156,8 @@ Public Class frm_Tranfer_Detail
             itm(3) = Dt.Rows(i).Item("Bil_ID").ToString
             itm(4) = Dt.Rows(i).Item("BilS_Prd_ID").ToString
             itm(5) = Dt.Rows(i).Item("P_Name").ToString
-            ' The GROUP BY also includes BilS_Qty, so sub-lines are merged only when their
-            ' quantity is equal. For example, 2 and 2 become one row of 4, but 2 and 3 stay as two
-            ' rows.
+            ' Sub-lines of the same product on one bill are merged whatever their quantity.
+            ' For example, 2 and 3 become one row of 5.
             itm(6) = CDbl(Dt.Rows(i).Item("T_BilS_Qty")).ToString("#,##0")
             itm(7) = Dt.Rows(i).Item("P_Unit").ToString
             'ต้นทุน
@@ -271,7 +269,9 @@ Public Class frm_Tranfer_Detail
                     Cursor.Current = Cursors.Default
                 End If
             Catch ex As Exception
-
+                ListView2.Items.Clear()
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
