@@ -76,7 +76,7 @@ Public Class frm_UserList
                 .Rows(i).Height = 25
                 .Rows(i).Cells(0).Value = i + 1
                 .Rows(i).Cells(1).Value = MyTable.Rows(i)("username").ToString
-                .Rows(i).Cells(2).Value = MyTable.Rows(i)("Password").ToString
+                .Rows(i).Cells(2).Value = "********"
                 .Rows(i).Cells(3).Value = MyTable.Rows(i)("FirstName").ToString & " " & MyTable.Rows(i)("LastName").ToString
                 .Rows(i).Cells(4).Value = MyTable.Rows(i)("Shop_Name").ToString
                 .Rows(i).Cells(5).Value = MyTable.Rows(i)("Remark").ToString
@@ -85,6 +85,7 @@ Public Class frm_UserList
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
+            If e.RowIndex < 0 Then Exit Sub
             Dim Id As String = DataGridView1.Rows(e.RowIndex).Cells(1).Value
             If DataGridView1.Columns(e.ColumnIndex).HeaderText = "แก้ใขรายการ" Then
                 System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -125,6 +126,7 @@ Public Class frm_UserList
                 End Try
             End If
         Catch ex As Exception
+            M_cd.msg_confirm("กระบวนการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
