@@ -170,10 +170,11 @@ Public Class frm_Post_To_Customer
                 Lbl_Name_pic.Text = Path.GetFileName(OpenFileDialog1.FileName)
             Catch ex As Exception
                 M_cd.msg_error(ex.Message, "ผิดพลาด")
+                Exit Sub
             End Try
+        Else
+            Exit Sub
         End If
-        ' This runs even if the dialog was cancelled, so the picture already shown is encoded
-        ' again and saved.
         If Pic_Qrcode_Shop.Image IsNot Nothing Then
             ' The old value is saved as empty first, so if the JPEG encoding throws, no stale
             ' picture is left in the settings.
