@@ -296,6 +296,35 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Payment_voucher_total_is_refreshed_when_an_invoice_picked_again_is_refused()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit,DL_BankName,DL_BookNumber,DL_BookName) values (@p0,@p1,'30','ออมสิน','123-4','ร้าน')", dealer, "ร้าน " & dealer)
+        Dim ids = {1000, 2500}.Select(Function(amount, n) CStr(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,supplier_id,invoice_no,amount_due,due_date,total_amount) values (@p0,GETDATE(),@p1,@p0,@p2,DATEADD(day,30,GETDATE()),@p2); select SCOPE_IDENTITY()", "AP" & n & dealer, dealer, amount))).ToList()
+        Dim list = Open(Of frm_Payment_bill_list)(Function(m) m.btn_Payment, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.Post(Sub() list.Btn_Open_create.PerformClick())
+        Dim pm = Ui.WaitFor(Of frm_Payment_create_bill)()
+        ' First the second invoice alone, then both: the first is added, the second is refused as already chosen.
+        For Each picked In {ids.Skip(1), ids}
+            Ui.Post(Sub() pm.txt_supplier_id.PerformClick(Nothing))
+            Dim sel = Ui.WaitFor(Of frm_Payment_select_bill_invoice)()
+            Ui.Run(Sub()
+                       sel.combo_dealer_Name.Focus()
+                       sel.combo_dealer_Name.SelectedIndex = sel.combo_dealer_Name.Items.IndexOf("ร้าน " & dealer)
+                       For Each id In picked
+                           sel.DataGridView1.Rows(RowOf(sel.DataGridView1, 0, id)).Cells(11).Value = True
+                       Next
+                   End Sub)
+            Ui.Post(Sub() sel.Btn_confirm.PerformClick())
+            Ui.AnswerMessage("Yes")
+            If picked Is ids Then Assert.Contains("คุณได้เลือกใว้แล้ว", Ui.AnswerMessage()) : Ui.CloseDialog(sel)
+            Ui.WaitUntil(Function() Not Ui.Run(Function() sel.Modal))
+        Next
+        Dim total = Ui.Run(Function() pm.DataGridView1_payment.Rows(pm.DataGridView1_payment.Rows.Count - 1))
+        Assert.Equal({"ยอดรวม", "3,500.00"}, Ui.Run(Function() {CStr(total.Cells(7).Value), CStr(total.Cells(8).Value)}))
+        Ui.CloseDialog(pm)
+    End Sub
+
+    <Fact>
     Public Sub Credit_POs_show_whether_they_are_paid_and_one_is_printed()
         Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim paid = NewCreditPO(dealer)
