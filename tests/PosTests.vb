@@ -88,6 +88,27 @@ Public Class PosTests
         Ui.Run(Sub() f.Close())
     End Sub
     <Fact>
+    Public Sub Product_code_made_for_a_rename_is_not_one_another_shop_made_today()
+        Dim pid = Seed_Product(DateTime.Now.Ticks.ToString().Substring(8))
+        Dim day = CStr(Behind.Scalar("select format(getdate(),'yyMMdd')"))
+        Dim own = CInt(Behind.Scalar("select isnull(max(cast(right(Prd_ID,4) as int)),0) from tb_Product where Shop_ID=@p0 and left(Prd_ID,6)=@p1 and len(Prd_ID)=10", Behind.ShopID, day))
+        Behind.Scalar("insert into tb_Product (Prd_Date, Prd_ID, Prd_Name, Shop_ID) values (@p0, @p1, N'ร้านอื่น', 'S99')", Today, day & (own + 1).ToString("0000"))
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Product_Edit_Prd_ID)
+        Ui.Run(Sub() f.txt_Prd_ID_OLD.Text = pid)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Product_Edit_Prd_ID)()
+        Ui.Run(Sub() f.Btn_CreateID.PerformClick())
+        Dim made = Ui.Run(Function() f.txt_Prd_ID_New.Text)
+        Ui.Post(Sub() f.Btn_Chang_prd_ID.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("เปลี่ยนแปลงหมายเลขสินค้าสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_Product where Prd_ID=@p0 and Shop_ID=@p1", made, Behind.ShopID)))
+        ' Closed, it is disposed here: left to the finalizer after the run, Mono fails on its owner.
+        Ui.WaitUntil(Function() Not Ui.Run(Function() f.Modal))
+        Ui.Run(Sub() f.Dispose())
+    End Sub
+
+    <Fact>
     Public Sub New_product_is_added_with_its_prices()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Seed_Product(tag)
