@@ -109,6 +109,24 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Unit_is_not_renamed_to_the_name_of_another_unit()
+        Dim k = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into tb_Unit (Unit) values (@p0)", "กล่อง" & k)
+        Dim id = CStr(Behind.Scalar("insert into tb_Unit (Unit) values (@p0); select SCOPE_IDENTITY()", "ลัง" & k))
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Prd_Unit)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Prd_Unit)()
+        Ui.Run(Sub()
+                   f.txt_Line_ID.Text = id
+                   f.txt_Edit_Unit.Text = "กล่อง" & k
+               End Sub)
+        Ui.Post(Sub() f.btn_Edit.PerformClick())
+        Assert.Equal(" รายการนี้มีแล้ว Unit ซ้ำ !", Ui.AnswerMessage())
+        Ui.CloseDialog(f)
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_Unit where Unit=@p0", "กล่อง" & k)))
+    End Sub
+
+    <Fact>
     Public Sub New_product_is_added_with_its_prices()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Seed_Product(tag)
