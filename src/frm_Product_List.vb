@@ -106,13 +106,13 @@ Public Class frm_Product_List
             If Txt_Prd_Group.Text = "ทั้งหมด" Then
                 ' Returns at most 500 rows; row_number numbers them in P_Name order for the first
                 ' column. Quotes are doubled so the search text stays inside the SQL literal.
-                M_cd.Sql = String.Format("SELECT TOP(500) ROW_NUMBER()OVER (ORDER BY P_Name) AS row_number, P_ID,P_Name,P_Detail,P_Qty,P_Unit,P_Price,P_PriceS,P_GrName,P_Bran,P_ON_OFF,P_Qty_Min,P_Type " &
-                            "FROM TB_Product Where P_ID Like '%" & Replace(txt_Search.Text, "'", "''") & "%' OR P_Name Like '%" & Replace(txt_Search.Text, "'", "''") & "%' ORDER BY P_Name ASC")
+                M_cd.Sql = "SELECT TOP(500) ROW_NUMBER()OVER (ORDER BY P_Name) AS row_number, P_ID,P_Name,P_Detail,P_Qty,P_Unit,P_Price,P_PriceS,P_GrName,P_Bran,P_ON_OFF,P_Qty_Min,P_Type " &
+                            "FROM TB_Product Where P_ID Like '%" & Replace(txt_Search.Text, "'", "''") & "%' OR P_Name Like '%" & Replace(txt_Search.Text, "'", "''") & "%' ORDER BY P_Name ASC"
             Else
                 ' AND binds tighter than OR, so the group condition is repeated on both sides;
                 ' with it on one side only, name matches from other groups would show.
-                M_cd.Sql = String.Format("SELECT TOP(500) ROW_NUMBER()OVER (ORDER BY P_Name) AS row_number, P_ID,P_Name,P_Detail,P_Qty,P_Unit,P_Price,P_PriceS,P_GrName,P_Bran,P_ON_OFF,P_Qty_Min,P_Type " &
-                            "FROM TB_Product Where P_GrName='" & Replace(Txt_Prd_Group.Text, "'", "''") & "' AND P_ID Like '%" & Replace(txt_Search.Text, "'", "''") & "%' OR P_GrName='" & Replace(Txt_Prd_Group.Text, "'", "''") & "' AND P_Name Like '%" & Replace(txt_Search.Text, "'", "''") & "%' ORDER BY P_Name ASC")
+                M_cd.Sql = "SELECT TOP(500) ROW_NUMBER()OVER (ORDER BY P_Name) AS row_number, P_ID,P_Name,P_Detail,P_Qty,P_Unit,P_Price,P_PriceS,P_GrName,P_Bran,P_ON_OFF,P_Qty_Min,P_Type " &
+                            "FROM TB_Product Where P_GrName='" & Replace(Txt_Prd_Group.Text, "'", "''") & "' AND P_ID Like '%" & Replace(txt_Search.Text, "'", "''") & "%' OR P_GrName='" & Replace(Txt_Prd_Group.Text, "'", "''") & "' AND P_Name Like '%" & Replace(txt_Search.Text, "'", "''") & "%' ORDER BY P_Name ASC"
             End If
 
             Dim M_dt As DataTable
