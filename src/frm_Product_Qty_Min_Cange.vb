@@ -85,7 +85,7 @@ Public Class frm_Product_Qty_Min_Cange
                 ' Received and issued totals are both summed per product from TB_In_Out_Sub. The
                 ' LEFT JOINs with COALESCE keep products that have no lines, at 0. Example: in 10,
                 ' out 3 gives a balance of "7.00".
-                Sql = String.Format("WITH Prd_Balance AS (
+                Sql = "WITH Prd_Balance AS (
                     -- รายการสินค้า
                     SELECT P_ID, P_Name FROM TB_Product
                 ),
@@ -110,7 +110,7 @@ Public Class frm_Product_Qty_Min_Cange
                 FROM Prd_Balance Tprd
                 LEFT JOIN Recive ON Tprd.P_ID = Recive.P_ID
                 LEFT JOIN Sale ON Tprd.P_ID = Sale.P_ID
-                WHERE Tprd.P_Name Like'%" & Replace(Txt_Search.Text, "'", "''") & "%' ORDER BY Tprd.P_Name")
+                WHERE Tprd.P_Name Like'%" & Replace(Txt_Search.Text, "'", "''") & "%' ORDER BY Tprd.P_Name"
                 Dim tb As DataTable = cmd_excuteTeDataTable()
                 ' Rows must be cleared first so that row i is always the row just added in the
                 ' loop.
@@ -171,7 +171,7 @@ Public Class frm_Product_Qty_Min_Cange
         With DataGridView2
             ' The 'รับเข้า' status selects receipt lines, and grid 3 takes every other status, so
             ' each line appears in exactly one of the two grids.
-            Sql = String.Format("select T1.*, T2.P_Name from TB_In_Out_Sub T1 Left join TB_Product T2 ON T1.P_ID=T2.P_ID  Where T1.P_Status='รับเข้า' AND T1.P_ID= '" & Replace(Prd_ID, "'", "''") & "' ORDER BY Bil_ID")
+            Sql = "select T1.*, T2.P_Name from TB_In_Out_Sub T1 Left join TB_Product T2 ON T1.P_ID=T2.P_ID  Where T1.P_Status='รับเข้า' AND T1.P_ID= '" & Replace(Prd_ID, "'", "''") & "' ORDER BY Bil_ID"
             Dim tb As DataTable = cmd_excuteTeDataTable()
             .Rows.Clear()
             For i As Integer = 0 To tb.Rows.Count - 1
@@ -214,7 +214,7 @@ Public Class frm_Product_Qty_Min_Cange
         With DataGridView3
             ' Every status other than 'รับเข้า' is treated as an issue line and shown with
             ' P_Qtyout.
-            Sql = String.Format("select T1.*, T2.P_Name from TB_In_Out_Sub T1 Left join TB_Product T2 ON T1.P_ID=T2.P_ID  Where T1.P_Status<>'รับเข้า' AND T1.P_ID= '" & Replace(Prd_ID, "'", "''") & "' ORDER BY Bil_ID")
+            Sql = "select T1.*, T2.P_Name from TB_In_Out_Sub T1 Left join TB_Product T2 ON T1.P_ID=T2.P_ID  Where T1.P_Status<>'รับเข้า' AND T1.P_ID= '" & Replace(Prd_ID, "'", "''") & "' ORDER BY Bil_ID"
             Dim tb As DataTable = cmd_excuteTeDataTable()
             .Rows.Clear()
             For i As Integer = 0 To tb.Rows.Count - 1
@@ -286,7 +286,7 @@ Public Class frm_Product_Qty_Min_Cange
         If confirm("คุณต้องการแก้ไขรหัสช่องเก็บ บันทัด Rows_ID ( " & Rows_ID & " ) ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Return
         ' The location must already exist in TB_Location_Store. When no row matches, a message is
         ' shown and nothing is updated.
-        Sql = String.Format("select * from TB_Location_Store Where P_LT_ID= '" & Replace(P_LT_ID, "'", "''") & "'")
+        Sql = "select * from TB_Location_Store Where P_LT_ID= '" & Replace(P_LT_ID, "'", "''") & "'"
         Dim tb As DataTable = cmd_excuteTeDataTable()
         If tb.Rows.Count > 0 Then   'มีรหัสใหม่ในระบบ ให้ทำการบันทึก
             connect()
@@ -387,7 +387,7 @@ Public Class frm_Product_Qty_Min_Cange
     Private Sub btn_set_sale_local_Ner_id_Click(sender As Object, e As EventArgs) Handles btn_set_sale_local_Ner_id.Click
         If confirm("คุณต้องการแก้ไขรหัสช่องเก็บ บันทัด Rows_ID ( " & Rows_ID & " ) ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Return
         ' Same existence check as for receipt lines, applied to an issue line.
-        Sql = String.Format("select * from TB_Location_Store Where P_LT_ID= '" & Replace(P_LT_ID, "'", "''") & "'")
+        Sql = "select * from TB_Location_Store Where P_LT_ID= '" & Replace(P_LT_ID, "'", "''") & "'"
         Dim tb As DataTable = cmd_excuteTeDataTable()
         If tb.Rows.Count > 0 Then   'มีรหัสใหม่ในระบบ ให้ทำการบันทึก
             connect()
