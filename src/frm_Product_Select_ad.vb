@@ -128,11 +128,12 @@ Public Class frm_Product_Select_ad
                 End If
             Else
                 ' This query is reached only when the grouped query above returned no rows for the
-                ' slot, and it uses the same filter.
+                ' slot, and it uses the same filter, so an empty slot finds no row here either.
                 Sql = "Select P_LT_ID, P_ID,PSTLimit, SUM(QtyBalanch)as QtyBalanch from View1_TBLS_TBIO_TBP_Group Where P_LT_ID=@P_LT_ID GROUP BY P_LT_ID,PSTLimit, P_ID ORDER BY QtyBalanch ASC"
                 cmd = CreateCommand()
                 cmd.Parameters.AddWithValue("@P_LT_ID", Txt_P_LT_ID.Text)
                 Dim DT2 As Data.DataTable = ExecuteTable(cmd)
+                If DT2.Rows.Count > 0 Then
                 Dim PSTLimit As Double = DT2.Rows(0)("PSTLimit")
                 Dim Current As Double = DT2.Rows(0)("Qtybalanch")
                 Dim Sum As Double = Current + CDbl(Txt_Qty.Text)
@@ -140,6 +141,7 @@ Public Class frm_Product_Select_ad
                     Txt_Qty.Focus() : Txt_Qty.SelectAll()
                     msg_confirm("ช่องเก็บจำกัดสูงสุดไม่เกิน " & PSTLimit & vbNewLine & vbNewLine & "มีจำนวนอยู่แล้ว " & Current & vbNewLine & vbNewLine & "คุณสามารถจุดเพิ่มอีกได้ไม่เกิน " & PSTLimit - Current, "แจ้งเตือน")
                     Exit Sub
+                End If
                 End If
             End If
 
