@@ -192,7 +192,7 @@ Public Class frm_Product_Select_ad_Cut
         ElseIf btn_OK.Text.ToString = "แก้ใข" Then
             With frm_Cut_Stock_ad
 
-                Dim x As ListViewItem = .ListView1.FindItemWithText(Txt_P_LT_Name.Text)
+                Dim x As ListViewItem = Find_Listed_Row()
                 If .ListView1.Items.Count = 0 Then
 
                 ElseIf x Is Nothing = True Then
