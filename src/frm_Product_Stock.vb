@@ -509,7 +509,7 @@ Public Class frm_Product_Stock
                         ' and the Catch writes 0. A product with no receipts therefore shows 0
                         ' rather than an error.
                         Dim Get_TB_Acount_Recive_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Recive_Detail Where Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Recive_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Recive_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(21).Text = Prd_Qty.ToString("#,##0.00")
 
                     Catch ex As Exception
@@ -520,7 +520,7 @@ Public Class frm_Product_Stock
                         ' Sales still in status 'NEW' are left out, so only sales past that state
                         ' count as stock going out.
                         Dim Get_TB_Acount_Sale_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Sale INNER JOIN tb_Sale_Detail ON tb_Sale.SA_ID = tb_Sale_Detail.SA_ID Where tb_Sale.Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID AND tb_Sale.SA_Status<>'NEW'", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Sale_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Sale_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(22).Text = Prd_Qty.ToString("#,##0.00")
 
                     Catch ex As Exception
@@ -529,21 +529,21 @@ Public Class frm_Product_Stock
                     ' จำนวนตัดใบเสนอราคา
                     Try
                         Dim Get_TB_Acount_Quotation_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Quotation_Detail Where Shop_ID=@Shop_ID AND Prd_ID=@Prd_ID", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Quotation_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Quotation_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(23).Text = Prd_Qty.ToString("#,##0.00")
                     Catch ex As Exception
                         ListView1.Items(i).SubItems(23).Text = 0
                     End Try
                     ' Calculated remainder = received − (sold + quoted). Example: received 100,
                     ' sold 60, quoted 5 gives 35; with 40 stored, column 25 shows 40 − 35 = 5.
-                    Dim TotalAll_Send As Integer = CDbl(ListView1.Items(i).SubItems(22).Text) + CDbl(ListView1.Items(i).SubItems(23).Text)
-                    Dim AS_Qty As Integer = ListView1.Items(i).SubItems(21).Text - TotalAll_Send
+                    Dim TotalAll_Send As Double = CDbl(ListView1.Items(i).SubItems(22).Text) + CDbl(ListView1.Items(i).SubItems(23).Text)
+                    Dim AS_Qty As Double = ListView1.Items(i).SubItems(21).Text - TotalAll_Send
                     ' จำนวนคงเหลือ (คำนวน) จากการเข้าและออก
                     ListView1.Items(i).SubItems(24).Text = AS_Qty.ToString("#,##0.00")
                     ' ผลต่าง
                     ListView1.Items(i).SubItems(25).Text = CDbl(ListView1.Items(i).SubItems(5).Text) - CDbl(ListView1.Items(i).SubItems(24).Text)
 
-                    Dim Prd_amount As Integer = CDbl(ListView1.Items(i).SubItems(5).Text)
+                    Dim Prd_amount As Double = CDbl(ListView1.Items(i).SubItems(5).Text)
                     ' Only mismatching rows are highlighted. The yellow on column 5 overrides the
                     ' low-stock shading from Check_Amount_Low_Stock_Color.
                     If AS_Qty <> Prd_amount Then
@@ -575,7 +575,7 @@ Public Class frm_Product_Stock
                     ' จำนวนที่มีการรับเข้า
                     Try
                         Dim Get_TB_Acount_Recive_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Recive_Detail Where Shop_ID=@Shop_ID AND FT_Date Between '2018-01-01' AND '" & GetdateStart(DateTimePicker1.Value) & "' AND Prd_ID=@Prd_ID", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Recive_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Recive_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(21).Text = Prd_Qty.ToString("#,##0.00")
                     Catch ex As Exception
                         ListView1.Items(i).SubItems(21).Text = 0
@@ -583,7 +583,7 @@ Public Class frm_Product_Stock
                     ' จำนวนตัดยอดขาย
                     Try
                         Dim Get_TB_Acount_Sale_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Sale INNER JOIN tb_Sale_Detail ON tb_Sale.SA_ID = tb_Sale_Detail.SA_ID Where tb_Sale.Shop_ID=@Shop_ID AND tb_Sale_Detail.FT_Date Between '2018-01-01' AND '" & GetdateStart(DateTimePicker1.Value) & "' AND tb_Sale_Detail.Prd_ID=@Prd_ID AND tb_Sale.SA_Status<>'" & "NEW" & "'", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Sale_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Sale_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(22).Text = Prd_Qty.ToString("#,##0.00")
 
                     Catch ex As Exception
@@ -592,14 +592,14 @@ Public Class frm_Product_Stock
                     ' จำนวนตัดใบเสนอราคา
                     Try
                         Dim Get_TB_Acount_Quotation_ID_Detail As DataTable = Query_Product_Table("select SUM (Prd_Qty)as Total_Prd_Qty from tb_Quotation_Detail Where Shop_ID=@Shop_ID AND FT_Date Between '2018-01-01' AND '" & GetdateStart(DateTimePicker1.Value) & "' AND Prd_ID=@Prd_ID", ID_STOCK_Current_NeedToChk)
-                        Dim Prd_Qty As Integer = Get_TB_Acount_Quotation_ID_Detail.Rows(0)("Total_Prd_Qty")
+                        Dim Prd_Qty As Double = Get_TB_Acount_Quotation_ID_Detail.Rows(0)("Total_Prd_Qty")
                         ListView1.Items(i).SubItems(23).Text = Prd_Qty.ToString("#,##0.00")
 
                     Catch ex As Exception
                         ListView1.Items(i).SubItems(23).Text = 0
                     End Try
-                    Dim TotalAll_Send As Integer = CDbl(ListView1.Items(i).SubItems(22).Text) + CDbl(ListView1.Items(i).SubItems(23).Text)
-                    Dim AS_Qty As Integer = ListView1.Items(i).SubItems(21).Text - TotalAll_Send
+                    Dim TotalAll_Send As Double = CDbl(ListView1.Items(i).SubItems(22).Text) + CDbl(ListView1.Items(i).SubItems(23).Text)
+                    Dim AS_Qty As Double = ListView1.Items(i).SubItems(21).Text - TotalAll_Send
                     ' จำนวนคงเหลือ (คำนวน) จากการเข้าและออก
                     ListView1.Items(i).SubItems(24).Text = AS_Qty.ToString("#,##0.00")
                     ' ผลต่าง
