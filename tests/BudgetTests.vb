@@ -362,4 +362,30 @@ Public Class BudgetTests
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Product where P_ID=@p0", p1)))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tbl_home_budget where H_ID=@p0", homes(0))))
     End Sub
+
+    <Fact>
+    Public Sub Withdrawal_of_a_material_from_a_slot_listed_for_another_adds_its_own_line()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim lt = CStr(Behind.Scalar("insert into TB_Location_Store (PST1, PST7, PSTLimit) values ('A', @p0, 100); select SCOPE_IDENTITY()", tag))
+        For Each p In {"M1-" & tag, "M2-" & tag}
+            Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_Price, P_PriceS, P_Price_max) values (0, @p0, @p0, 'ถุง', 0, 0, 0)", p)
+            Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
+        Next
+        Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
+        Ui.Run(Sub() cut.ListView1.Items.Add(New ListViewItem({"1", "M1-" & tag, "M1-" & tag, lt, "A-" & tag, "3.00", "ถุง", "L1", "5.00", "15.00"})))
+        Ui.Post(Sub() ElvoVio._0._0.My.MyProject.Forms.frm_Product_Select_ad_Cut.ShowDialog())
+        Dim pick = Ui.WaitFor(Of frm_Product_Select_ad_Cut)()
+        Ui.Run(Sub()
+                   pick.Txt_Prd_ID.Text = "M2-" & tag
+                   pick.Txt_Lot_ID.Text = "L1"
+                   pick.Txt_P_LT_ID.Text = lt
+                   pick.Txt_P_LT_Name.Text = "A-" & tag
+                   pick.Txt_Qty.Text = "2"
+                   pick.Txt_Price.Text = "5"
+               End Sub)
+        ' The slot already holds the other material's line: no merge question, a line of its own.
+        Click(pick.btn_OK)
+        Assert.Equal({"M1-" & tag & " 3.00", "M2-" & tag & " 2.00"}, Ui.Run(Function() cut.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(5).Text).ToArray()))
+        Ui.Run(Sub() cut.ListView1.Items.Clear())
+    End Sub
 End Class
