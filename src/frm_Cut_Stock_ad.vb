@@ -740,7 +740,7 @@ Public Class frm_Cut_Stock_ad
                 Dim P_ID As String = ListView1.Items(x).SubItems(1).Text
                 Dim F_LT_ID As String = ListView1.Items(x).SubItems(7).Text
                 Dim P_LT_ID As String = ListView1.Items(x).SubItems(3).Text
-                Dim Qty As Integer = ListView1.Items(x).SubItems(5).Text
+                Dim Qty As Double = ListView1.Items(x).SubItems(5).Text
 
 
                 If Not P_LT_ID = "0" Then
@@ -748,7 +748,7 @@ Public Class frm_Cut_Stock_ad
 
                     Dim dt As DataTable = cmd_excuteTeDataTable()
                     If dt.Rows.Count > 0 Then
-                        Dim QtyBa As Integer = dt.Rows(0)("QtyBalanch").ToString
+                        Dim QtyBa As Double = dt.Rows(0)("QtyBalanch").ToString
 
                         If Qty > QtyBa Then
                             ListView1.Items(x).UseItemStyleForSubItems = False
