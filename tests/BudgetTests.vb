@@ -164,7 +164,8 @@ Public Class BudgetTests
         Ui.CloseDialog(ad)
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Product where P_GrName=@p0", "หมวด " & tag)))
 
-        ' Edit the first from the list's edit column.
+        ' Edit the first from the list's edit column; its stored minimum stays.
+        Behind.Scalar("update TB_Product set P_Qty_Min=5 where P_ID=@p0", ids(0))
         Ui.Run(Sub() list.Btn_Search.PerformClick())
         Ui.ClickCell(list.DataGridView1, 9, RowOf(list.DataGridView1, 2, ids(0)))
         ad = Ui.WaitFor(Of frm_Product_ad)()
@@ -172,6 +173,7 @@ Public Class BudgetTests
         Ui.Run(Sub() ad.Txt_Prd_Price_Cos.Text = "99")
         Assert.Equal({"คุณต้องการแก้ไขข้อมูล  ใช่หรือไม่ ?", "แก้ไขข้อมูล สำเร็จ"}, Click(ad.btn_Save, "Yes", "OK"))
         Assert.Equal(99D, CDec(Behind.Scalar("select P_Price from TB_Product where P_ID=@p0", ids(0))))
+        Assert.Equal(5, CInt(Behind.Scalar("select P_Qty_Min from TB_Product where P_ID=@p0", ids(0))))
         Assert.Equal("99.00", Ui.Run(Function() CStr(list.DataGridView1.Rows(RowOf(list.DataGridView1, 2, ids(0))).Cells(6).Value)))
 
         ' Delete the second from the delete column.
