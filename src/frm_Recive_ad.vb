@@ -398,15 +398,15 @@ Public Class frm_Recive_ad
     End Sub
 
     ''' <summary>
-    ''' Precondition: Txt_Scan still holds the scanned text and that text is an existing P_ID,
-    ''' otherwise Rows(0) fails. The scan box is cleared only after a successful add.
+    ''' Precondition: Txt_Scan still holds the scanned text and its mapped text is an existing
+    ''' P_ID, otherwise Rows(0) fails. The scan box is cleared only after a successful add.
     ''' </summary>
     Private Sub Open_frm_Storage_Panal_Ad_Cut()
         With frm_Storage_Panal_Ad_Cut
-            Sql = "select * from TB_Product Where P_ID='" & Txt_Scan.Text.Replace("'", "''") & "'"
+            Sql = "select * from TB_Product Where P_ID='" & Change_Barcode(Txt_Scan.Text).Replace("'", "''") & "'"
             Dim dtp As DataTable = cmd_excuteTeDataTable()
             .Text = "เลือกตำแหน่งช่องเก็บสินค้า(รับเข้า)"
-            .Lbl_Prd_ID.Text = Txt_Scan.Text
+            .Lbl_Prd_ID.Text = Change_Barcode(Txt_Scan.Text)
             .Lbl_Prd_Name.Text = dtp.Rows(0)("P_Name").ToString
             .Search_Data_Store()
             .ShowDialog()
@@ -629,6 +629,7 @@ Public Class frm_Recive_ad
             ' Detail rows and product stock are written before the bill header. The header step
             ' then prints and resets the form.
             Insert_into_Table_Sub()
+            If Not Table_Sub_Saved Then Exit Sub
             Call Insert_into()
             Exit Sub
         End If
@@ -638,6 +639,7 @@ Public Class frm_Recive_ad
                 Exit Sub
             End If
             Insert_into_Table_Sub()
+            If Not Table_Sub_Saved Then Exit Sub
             Call Update_Table()
             Exit Sub
         End If
@@ -677,7 +679,10 @@ Public Class frm_Recive_ad
         End If 'View2'
     End Sub
 
+    Private Table_Sub_Saved As Boolean
+
     Private Sub Insert_into_Table_Sub()
+        Table_Sub_Saved = False
         Sql = "select count (*) from TB_In_Out_Sub where Bil_ID='" & Txt_Bil_ID.Text.Replace("'", "''") & "' AND P_Status='NEW'"
         If cmd_excuteScalar() > 0 Then
             Try
@@ -774,6 +779,7 @@ Public Class frm_Recive_ad
             msg_confirm("มีบางขั้นตอนทำงานผิดพลาด ! ( กรุณา Format วันที่ของเครื่องเป็น พ.ศ.) " & ex.Message, "แจ้งเตือน")
             Exit Sub
         End Try
+        Table_Sub_Saved = True
 
     End Sub
 
