@@ -214,7 +214,8 @@ Public Class frm_Reduction
 
 
                 If M_cd.cmd.ExecuteNonQuery() = 0 Then
-
+                    M_cd.msg_error("ไม่สามารถทำรายการได้ !", "ผิดพลาด")
+                    Exit Sub
                 Else
 
                     Jumnum_List_Bil.Select_List_OK(txt_Bil_ID.Text, Frm_main.StatusLbl_Shop_ID.Text)
@@ -242,7 +243,8 @@ Public Class frm_Reduction
 
 
             Catch ex As Exception
-
+                M_cd.msg_error("ไม่สามารถทำรายการได้ ! " & ex.Message, "ผิดพลาด")
+                Exit Sub
             End Try
 
 
@@ -276,14 +278,14 @@ Public Class frm_Reduction
             End If
 
             Try
-                M_cd.Sql = "SELECT format(T2.Re_Date, 'dd MMM yy', 'TH') AS Re_DateTH, T2.Bil_ID_Re,T1.Bil_ID2, COALESCE(NULLIF(T1.Bil_ID3, N''), T1.Bil_ID2) AS Contract_Number, T2.Re_Date, T2.Re_Datetime, T2.Re_Level_id, T2.Re_Price_befor, T2.Re_Price_after, T2.Re_Remark, T2.Re_EM_Name, T3.Shop_Name, T3.Shop_Address, T3.Shop_Address2, T3.Shop_Phone, T3.Shop_Tax_ID, T4.Cus_Name_Last, T4.Cus_Address, T4.Cus_Address2, T4.Cus_Phone, T1.Bil_ID, T1.Shop_ID, T1.Prd_IMEI, T1.Prd_Name, T2.Re_Balanch FROM dbo.tb_Jumnum AS T1 INNER JOIN
+                M_cd.Sql = "SELECT format(T2.Re_Date, 'dd MMM yy', 'TH') AS Re_DateTH, T2.Bil_ID_Re,T1.Bil_ID2, COALESCE(NULLIF(T1.Bil_ID3, N''), T1.Bil_ID2) AS Contract_Number, T2.Re_Date, T2.Re_Datetime, T2.Re_Level_id, T2.Re_Price_befor, T2.Re_Price_after, T2.Re_Price_after_ad, T2.Re_Remark, T2.Re_EM_Name, T3.Shop_Name, T3.Shop_Address, T3.Shop_Address2, T3.Shop_Phone, T3.Shop_Tax_ID, T4.Cus_Name_Last, T4.Cus_Address, T4.Cus_Address2, T4.Cus_Phone, T1.Bil_ID, T1.Shop_ID, T1.Prd_IMEI, T1.Prd_Name, T2.Re_Balanch FROM dbo.tb_Jumnum AS T1 INNER JOIN
                          dbo.tb_Reduction AS T2 ON T1.Bil_ID = T2.Bil_ID INNER JOIN
                          dbo.tb_Shop AS T3 ON T1.Shop_ID = T3.Shop_ID INNER JOIN
                          dbo.tb_Customer AS T4 ON T1.Cus_ID = T4.Cus_ID Where T2.Bil_ID_Re='" & txt_Bil_ID_Re.Text & "' AND T1.Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
                 Dim DA3 As DataTable = M_cd.cmd_excuteTeDataTable()
                 Dim T_Re_Level_id As String = DA3.Rows(0).Item("Re_Level_id").ToString
                 Dim T_Re_Price_befor As String = CDbl(DA3.Rows(0).Item("Re_Price_befor")).ToString("#,##0.00")
-                Dim T_Re_Price_after As String = CDbl(DA3.Rows(0).Item("Re_Price_after")).ToString("#,##0.00")
+                Dim T_Re_Price_after As String = CDbl(DA3.Rows(0).Item(If(Combo_Type.Text = "ปรับลด", "Re_Price_after", "Re_Price_after_ad"))).ToString("#,##0.00")
                 Dim T_Re_Price_Balanch As String = CDbl(DA3.Rows(0).Item("Re_Balanch")).ToString("#,##0.00")
                 Dim TL As String = String.Format("{0}", Environment.NewLine & "(" & Combo_Type.Text & "เงินต้น)" & Environment.NewLine & "ใบสัญญา : " & DA3.Rows(0).Item("Contract_Number").ToString() & Environment.NewLine & "วันที่ : " & DA3.Rows(0).Item("Re_DateTH").ToString() & Environment.NewLine & "ลูกค้า : " & DA3.Rows(0).Item("Cus_Name_Last").ToString() & Environment.NewLine & "สินค้า : " & DA3.Rows(0).Item("Prd_Name").ToString() & Environment.NewLine & "เลขเครื่อง : " & DA3.Rows(0).Item("Prd_IMEI").ToString() & Environment.NewLine & "ชำระงวดที่ : " & T_Re_Level_id & Environment.NewLine & "เงินต้น : " & T_Re_Price_befor & Environment.NewLine & "ยอดปรับ : " & T_Re_Price_after & Environment.NewLine & "เงินต้นคงเหลือ : " & T_Re_Price_Balanch & Environment.NewLine & "หมายเหตุ : " & DA3.Rows(0).Item("Re_Remark").ToString())
 
