@@ -211,6 +211,20 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Extra_free_items_are_searched_by_a_name_with_braces()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.OpenMain()
+        Behind.Scalar("insert into TB_Re_Extra_Free (Prd_Name, Prd_Price) values (@p0, 100)", "แอร์ {" & tag & "}")
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Re_Extra_Free)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Re_Extra_Free)()
+        Ui.Run(Sub() f.SearchControl1.Text = "{" & tag)
+        Ui.Run(Sub() f.Get_datagridview())
+        Assert.Equal("แอร์ {" & tag & "}", Ui.Run(Function() f.DataGridView1.Rows(0).Cells(3).Value))
+        Ui.CloseDialog(f)
+    End Sub
+
+    <Fact>
     Public Sub Contract_opened_for_editing_shows_its_land_department_date()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim hid = Seed_House(tag)
