@@ -123,12 +123,12 @@ Public Class frm_Sale_Detail_Profits
             ' Widths are set per row, so with no rows they keep whatever they had before.
             If Chk_15 = "1" Then
                 ListView1.Columns(8).Width = 120
-                ListView1.Columns(10).Width = 120
+                ListView1.Columns(9).Width = 120
                 arr(8) = CDbl(dt.Rows(i)("BilS_PriceC")).ToString("#,##0.00")
                 arr(9) = CDbl(dt.Rows(i)("Total_PriceC")).ToString("#,##0.00")
             Else
                 ListView1.Columns(8).Width = 0
-                ListView1.Columns(10).Width = 0
+                ListView1.Columns(9).Width = 0
                 arr(8) = "0.00"
                 arr(9) = "0.00"
             End If
@@ -177,17 +177,20 @@ Public Class frm_Sale_Detail_Profits
             Next
         Next
 
-        ' Totals are read from the list cells, not from dt. When Chk_15 is not "1", column 9 holds
-        ' only the 0.00 placeholders.
+        ' Totals are read from the list cells, except the cost total, which is read from dt
+        ' because column 9 holds only the 0.00 placeholders when Chk_15 is not "1".
         Dim Sum_Qty As Double = M_listview.Sum_Column_Currency(ListView1, 6)
-        Dim Sum_total_PriceC As Double = M_listview.Sum_Column_Currency(ListView1, 9)
+        Dim Sum_total_PriceC As Double = 0
+        For Each dr As DataRow In dt.Rows
+            Sum_total_PriceC += CDbl(dr("Total_PriceC"))
+        Next
         Dim Sum_PriceS_unit As Double = M_listview.Sum_Column_Currency(ListView1, 11)
         Dim Sum_BilS_Dis_Bath As Double = M_listview.Sum_Column_Currency(ListView1, 14)
         Dim Sum_total_PriceS As Double = M_listview.Sum_Column_Currency(ListView1, 16)
         Dim SumProfits As Double = M_listview.Sum_Column_Currency(ListView1, 17)
         ' This is the ratio of the totals, not the average of the row percents. E.g. 45 + 5 profit
         ' on 240 + 60 cost gives 16.67 %.
-        Dim Sum_percen As Double = SumProfits / Sum_total_PriceC * 100
+        Dim Sum_percen As Double = If(Sum_total_PriceC = 0, 0, SumProfits / Sum_total_PriceC * 100)
 
         ' Unset cells stay Nothing and show empty.
         Dim arrBilPayment(19) As String
@@ -259,7 +262,7 @@ Public Class frm_Sale_Detail_Profits
                 col = col + 1
             Next
             For r = 0 To ListView1.Items.Count - 1
-                ' Only the first 14 columns (0 to 13) are written. A row that throws is left
+                ' All 20 columns (0 to 19) are written. A row that throws is left
                 ' partly filled, and the loop goes on. The totals row is exported as the last row.
                 Try
                     oSheet.Cells(r + 2, 1) = ListView1.Items(r).Text.ToString()
@@ -276,6 +279,12 @@ Public Class frm_Sale_Detail_Profits
                     oSheet.Cells(r + 2, 12) = ListView1.Items(r).SubItems(11).Text
                     oSheet.Cells(r + 2, 13) = ListView1.Items(r).SubItems(12).Text
                     oSheet.Cells(r + 2, 14) = ListView1.Items(r).SubItems(13).Text
+                    oSheet.Cells(r + 2, 15) = ListView1.Items(r).SubItems(14).Text
+                    oSheet.Cells(r + 2, 16) = ListView1.Items(r).SubItems(15).Text
+                    oSheet.Cells(r + 2, 17) = ListView1.Items(r).SubItems(16).Text
+                    oSheet.Cells(r + 2, 18) = ListView1.Items(r).SubItems(17).Text
+                    oSheet.Cells(r + 2, 19) = ListView1.Items(r).SubItems(18).Text
+                    oSheet.Cells(r + 2, 20) = ListView1.Items(r).SubItems(19).Text
                 Catch ex As Exception
                 End Try
             Next
