@@ -30,7 +30,6 @@ Public Class frm_Sale_Prd_Hits
         Combox_Status.Text = "ทั้งหมด"
         txt_Search.Text = ""
         Call Fillter_Date()
-        Call Call_Total()
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
@@ -162,8 +161,8 @@ Public Class frm_Sale_Prd_Hits
             Dim rowInsert As Integer = 1
             Dim x As Integer = 1
 
-            ' Row 1 holds all 15 header texts. Data starts at row 2, and only the first 14 columns
-            ' get values.
+            ' Row 1 holds all 15 header texts. Data starts at row 2, and all 15 columns get
+            ' values.
             For k As Integer = 0 To ListView1.Columns.Count - 1
                 xSheet.Cells(1, x) = ListView1.Columns.Item(k).Text.ToString
                 x += 1
@@ -185,6 +184,7 @@ Public Class frm_Sale_Prd_Hits
                 xSheet.Cells(i + 2, 12) = ListView1.Items(i).SubItems(11).Text
                 xSheet.Cells(i + 2, 13) = ListView1.Items(i).SubItems(12).Text
                 xSheet.Cells(i + 2, 14) = ListView1.Items(i).SubItems(13).Text
+                xSheet.Cells(i + 2, 15) = ListView1.Items(i).SubItems(14).Text
 
             Next
 
@@ -314,11 +314,10 @@ Public Class frm_Sale_Prd_Hits
     End Sub
 
     ''' <summary>
-    ''' This goes ahead only when the combo text is exactly "NEW/เปิดบิลหรือออกใบส่งของ". That
-    ''' string is not one of the items added in Load.
+    ''' This goes ahead only when the combo text is exactly "NEW", one of the items added in Load.
     ''' </summary>
     Private Sub CheckBillIDตรวจสอบหมายเลขบลทยงไมผานกาอกใบเสรจรบเงนแลวลบรายการนนออกทนทToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckBillIDตรวจสอบหมายเลขบลทยงไมผานการออกใบเสรจรบเงนแลวลบรายการนนออกทนทToolStripMenuItem.Click
-        If Combox_Status.Text <> "NEW/เปิดบิลหรือออกใบส่งของ" Then
+        If Combox_Status.Text <> "NEW" Then
             msg_error("การตรวจสอบรายการสินค้าที่ยังไม่ผ่านกาอกใบเสร็จรับเงิน แล้วลบ จะกระทำได้เฉพาะ สถานะบิล NEW/เปิดบิลหรือออกใบส่งของ เท่านั้น !", "ผิดพลาด")
             Exit Sub
         Else
