@@ -160,8 +160,8 @@ Public Class frm_Sale_Prd_Los_GP
             Dim ColIndex As Integer : ColIndex = 1
             Dim RowIndex As Integer : RowIndex = 1
 
-            ' Every column is written, including 7 and 9 even when their width is 0. The totals
-            ' row is written as the last data row.
+            ' Every column is written, but 7 and 9 (the costs) stay empty when CHK_15 is not "1".
+            ' The totals row is written as the last data row.
             For i As Integer = 0 To ListView1.Columns.Count - 1
                 oSheet.Cells(1, ColIndex) = ListView1.Columns(i).Text.ToString
                 ColIndex = ColIndex + 1
@@ -175,9 +175,9 @@ Public Class frm_Sale_Prd_Los_GP
                 oSheet.Cells(i + 2, 5) = ListView1.Items(i).SubItems(4).Text
                 oSheet.Cells(i + 2, 6) = ListView1.Items(i).SubItems(5).Text
                 oSheet.Cells(i + 2, 7) = ListView1.Items(i).SubItems(6).Text
-                oSheet.Cells(i + 2, 8) = ListView1.Items(i).SubItems(7).Text
+                oSheet.Cells(i + 2, 8) = If(Chk_15 = "1", ListView1.Items(i).SubItems(7).Text, "")
                 oSheet.Cells(i + 2, 9) = ListView1.Items(i).SubItems(8).Text
-                oSheet.Cells(i + 2, 10) = ListView1.Items(i).SubItems(9).Text
+                oSheet.Cells(i + 2, 10) = If(Chk_15 = "1", ListView1.Items(i).SubItems(9).Text, "")
                 oSheet.Cells(i + 2, 11) = ListView1.Items(i).SubItems(10).Text
                 oSheet.Cells(i + 2, 12) = ListView1.Items(i).SubItems(11).Text
                 oSheet.Cells(i + 2, 13) = ListView1.Items(i).SubItems(12).Text
