@@ -17,6 +17,7 @@ Public Class frm_Book_Bank_select
     Private Sub SearchControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles SearchControl1.KeyUp
         If String.IsNullOrWhiteSpace(SearchControl1.Text) Then
             M_gn.StopTimer(Me.Name)
+            Call Get_datagridview()
         Else
 
             M_gn.StartDelayedAction(Me.Name, 2000, Sub()
