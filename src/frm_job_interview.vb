@@ -133,6 +133,7 @@ Public Class frm_job_interview
         If String.IsNullOrWhiteSpace(SearchControl1.Text) Then
             ' ถ้าช่อง SearchControl1 ว่าง ให้ยกเลิก Timer
             M_gn.StopTimer(Me.Name)
+            Get_datagridview()
         Else
             ' ถ้ายังมีข้อความ → ใช้ StartDelayedAction เรียกอัปเดตข้อมูลหลัง 2 วินาที
             M_gn.StartDelayedAction(Me.Name, 2000, Sub()
