@@ -131,10 +131,10 @@ Public Class frm_compensation
     Private Sub SearchControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles SearchControl1.KeyUp
 
         If String.IsNullOrWhiteSpace(SearchControl1.Text) Then
+            ' Blank text cancels a pending search and reloads the grid at once.
             StopTimer(Me.Name)
+            Get_datagridview()
         Else
-            ' Blank text only cancels a pending search; the grid keeps its last results until a
-            ' button press reloads it.
             StartDelayedAction(Me.Name, 2000, Sub()
                                                   Get_datagridview()
                                               End Sub)
