@@ -95,9 +95,9 @@ Public Class frm_Work_Plan_List
 
         'เพื่อค่อยๆแสดงข้อมูลค้น หาอัตโนมันติ
         If String.IsNullOrWhiteSpace(Txt_Search.Text) Then
-            ' Clearing the box cancels a pending delayed search without reloading. The full list
-            ' returns on the next search or activation.
+            ' Clearing the box cancels a pending delayed search and reloads the full list.
             M_gn.StopTimer(Me.Name)
+            Get_dt_Datagridview()
             Exit Sub
         End If
         'redic เวลา กด ค้นหา แบบเร็ว
