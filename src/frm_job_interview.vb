@@ -168,6 +168,7 @@ Public Class frm_job_interview
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
         With DataGridView1
             .Rows.Clear()
+            rowOrders.Clear()
             For i = 0 To dt.Rows.Count - 1
                 .Rows.Add()
                 .Rows(i).Height = 28
@@ -176,6 +177,7 @@ Public Class frm_job_interview
                 .Rows(i).Cells(2).Value = dt.Rows(i)("Rows_id").ToString
                 .Rows(i).Cells(3).Value = dt.Rows(i)("Division").ToString
                 .Rows(i).Cells(4).Value = dt.Rows(i)("Detail").ToString
+                rowOrders.Add(dt.Rows(i)("Row_Order"))
             Next
         End With
     End Sub
@@ -227,9 +229,11 @@ Public Class frm_job_interview
         isDragging = False
     End Sub
 
+    Private rowOrders As New List(Of Object)
     ''' <summary>
     ''' Sets Row_Order to 1..n in the grid's current order, covering only the rows shown. Rows
-    ''' hidden by the filter or search keep their values. Example: three visible rows get 1, 2, 3.
+    ''' hidden by the filter keep their values. Example: three visible rows get 1, 2, 3. With a
+    ''' search text, the shown rows take the orders they were loaded with, in the new order.
     ''' </summary>
     Private Sub SaveRowOrderToDatabase()
         With DataGridView1
@@ -244,7 +248,7 @@ Public Class frm_job_interview
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
                 M_cd.cmd.Parameters.Clear()
-                M_cd.cmd.Parameters.AddWithValue("@Order", i + 1)
+                M_cd.cmd.Parameters.AddWithValue("@Order", If(String.IsNullOrEmpty(SearchControl1.Text), i + 1, rowOrders(i)))
                 M_cd.cmd.Parameters.AddWithValue("@ID", id)
                 M_cd.cmd.ExecuteNonQuery()
             Next
