@@ -165,13 +165,14 @@ Public Class frm_compensation
 
         ' Division sorts first, so in the all-positions view each position's rows stay grouped.
         ' Rows whose Detail is NULL never match the LIKE.
-        Sql = String.Format("SELECT Compensation_ID,Division,Detail FROM TB_Emproyee_compensation 
+        Sql = String.Format("SELECT Compensation_ID,Division,Detail,Row_Order FROM TB_Emproyee_compensation 
             WHERE {0} {1} 
             ORDER BY Division,Row_Order ASC", byDetail, byDivision)
 
         Dim dt As DataTable = cmd_excuteTeDataTable()
         With DataGridView1
             .Rows.Clear()
+            rowOrders.Clear()
             For i As Integer = 0 To dt.Rows.Count - 1
                 .Rows.Add()
                 .Rows(i).Height = 28
@@ -181,6 +182,7 @@ Public Class frm_compensation
                 .Rows(i).Cells(2).Value = dt.Rows(i)("Compensation_ID").ToString
                 .Rows(i).Cells(3).Value = dt.Rows(i)("Division").ToString
                 .Rows(i).Cells(4).Value = dt.Rows(i)("Detail").ToString
+                rowOrders.Add(dt.Rows(i)("Row_Order"))
             Next
         End With
     End Sub
@@ -231,9 +233,11 @@ Public Class frm_compensation
         isDragging = False
     End Sub
 
+    Private rowOrders As New List(Of Object)
     ''' <summary>
     ''' Writes Row_Order 1..n in grid order. Only rows currently shown are renumbered; rows hidden
-    ''' by the filter or search keep their old value.
+    ''' by the filter keep their old value. With a search text, the shown rows take the orders they
+    ''' were loaded with, in the new grid order, so rows hidden by the search keep their place.
     ''' </summary>
     Private Sub SaveRowOrderToDatabase()
         With DataGridView1
@@ -250,7 +254,7 @@ Public Class frm_compensation
                 End If
 
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@Order", i + 1)
+                cmd.Parameters.AddWithValue("@Order", If(String.IsNullOrEmpty(SearchControl1.Text), i + 1, rowOrders(i)))
                 cmd.Parameters.AddWithValue("@ID", id)
                 cmd.ExecuteNonQuery()
             Next
