@@ -122,7 +122,7 @@ Public Class frm_em_query_default
         If Combo_Division_filter.Text <> "ทั้งหมด" Then
             filterText = "AND QR_Group = @QR_Group"
         End If
-        M_cd.Sql = $"SELECT QR_ID,QR_Group,QR_Detail FROM TB_Emproyee_Query_default 
+        M_cd.Sql = $"SELECT QR_ID,QR_Group,QR_Detail,Row_Order FROM TB_Emproyee_Query_default 
             WHERE {searchfilter} {filterText} 
             ORDER BY QR_Group,Row_Order ASC"
         M_cd.connect()
@@ -143,6 +143,7 @@ Public Class frm_em_query_default
         End Using
         With DataGridView1
             .Rows.Clear()
+            rowOrders.Clear()
             For x As Integer = 0 To dt.Rows.Count - 1
                 .Rows.Add()
                 .Rows(x).Height = 28
@@ -150,6 +151,7 @@ Public Class frm_em_query_default
                 .Rows(x).Cells(2).Value = dt.Rows(x)("QR_ID").ToString()
                 .Rows(x).Cells(3).Value = dt.Rows(x)("QR_Group").ToString()
                 .Rows(x).Cells(4).Value = dt.Rows(x)("QR_Detail").ToString()
+                rowOrders.Add(dt.Rows(x)("Row_Order"))
 
             Next
         End With
@@ -204,13 +206,15 @@ Public Class frm_em_query_default
         isDragging = False
     End Sub
 
+    Private rowOrders As New List(Of Object)
     Private Sub SaveRowOrderToDatabase()
         With DataGridView1
             M_cd.connect()
             For i As Integer = 0 To .Rows.Count - 1
                 ' Row_Order is written as grid position plus one, so only the rows currently shown
                 ' are renumbered. With three rows shown they get 1, 2 and 3, whatever values they
-                ' had before.
+                ' had before. With a search text, the shown rows take the orders they were loaded
+                ' with, in the new grid order, so rows hidden by the search keep their place.
                 Dim qrID As Integer = Convert.ToInt32(.Rows(i).Cells(2).Value) ' cell index 2 เก็บ QR_ID
 
                 M_cd.Sql = "UPDATE TB_Emproyee_Query_default SET Row_Order = @Order WHERE QR_ID = @ID"
@@ -220,7 +224,7 @@ Public Class frm_em_query_default
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
                 M_cd.cmd.Parameters.Clear()
-                M_cd.cmd.Parameters.AddWithValue("@Order", i + 1)
+                M_cd.cmd.Parameters.AddWithValue("@Order", If(String.IsNullOrEmpty(SearchControl1.Text), i + 1, rowOrders(i)))
                 M_cd.cmd.Parameters.AddWithValue("@ID", qrID)
                 M_cd.cmd.ExecuteNonQuery()
             Next
