@@ -149,9 +149,8 @@ Public Class frm_Report_Cos_Sale_Balanc
                 DataGridView1.Rows(i).Cells(8).Value = CDbl(DT_Result.Rows(i)("P_T_PriceS")).ToString("#,##0.00")
                 DataGridView1.Rows(i).Cells(9).Value = CDbl(DT_Result.Rows(i)("Price_Balanc")).ToString("#,##0.00")
                 ' Profit is a percent of sales, not of cost. Profit 25 on sales 200 gives 12.5,
-                ' shown as "12.50 %". With sales of 0 the Double division raises no exception and
-                ' yields Infinity, or NaN when profit is also 0.
-                Dim PerCos As Double = ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS"))))
+                ' shown as "12.50 %". Sales of 0 show 0.00 % instead of Infinity or NaN.
+                Dim PerCos As Double = If(CDbl(DT_Result.Rows(i)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS")))))
                 DataGridView1.Rows(i).Cells(10).Value = PerCos.ToString("#,##0.00") & " %"
 
                 DataGridView1.Rows(i).Cells(9).Style.ForeColor = Color.Blue
@@ -201,7 +200,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                 DataGridView1.Rows(i).Cells(8).Value = CDbl(DT_Result.Rows(i)("P_T_PriceS")).ToString("#,##0.00")
                 DataGridView1.Rows(i).Cells(9).Value = CDbl(DT_Result.Rows(i)("Price_Balanc")).ToString("#,##0.00")
 
-                Dim PerCos As Double = ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS"))))
+                Dim PerCos As Double = If(CDbl(DT_Result.Rows(i)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS")))))
                 DataGridView1.Rows(i).Cells(10).Value = PerCos.ToString("#,##0.00") & " %"
 
                 DataGridView1.Rows(i).Cells(9).Style.ForeColor = Color.Blue
@@ -245,7 +244,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                 DataGridView1.Rows(i).Cells(8).Value = CDbl(DT_Result.Rows(i)("P_T_PriceS")).ToString("#,##0.00")
                 DataGridView1.Rows(i).Cells(9).Value = CDbl(DT_Result.Rows(i)("Price_Balanc")).ToString("#,##0.00")
 
-                Dim PerCos As Double = ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS"))))
+                Dim PerCos As Double = If(CDbl(DT_Result.Rows(i)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(i)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(i)("P_T_PriceS")))))
                 DataGridView1.Rows(i).Cells(10).Value = PerCos.ToString("#,##0.00") & " %"
 
                 DataGridView1.Rows(i).Cells(9).Style.ForeColor = Color.Blue
@@ -277,7 +276,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     ' This is the same formula as the grid rows, applied to the summed profit and
                     ' sales, so it is not the average of the row percentages. Rows of 10 on 50 (20
                     ' %) and 10 on 200 (5 %) give 20 on 250, which is 8 %, not 12.5 %.
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
                     Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Bil_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
@@ -287,7 +286,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
                     Txt_T_PriceSale.Text = CDbl(DT_Result.Rows(0)("P_T_PriceS")).ToString("#,##0.00")
                     Txt_T_Balanc.Text = CDbl(DT_Result.Rows(0)("Price_Balanc")).ToString("#,##0.00")
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 End If
 
@@ -299,7 +298,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
                     Txt_T_PriceSale.Text = CDbl(DT_Result.Rows(0)("P_T_PriceS")).ToString("#,##0.00")
                     Txt_T_Balanc.Text = CDbl(DT_Result.Rows(0)("Price_Balanc")).ToString("#,##0.00")
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
                     Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
@@ -309,7 +308,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
                     Txt_T_PriceSale.Text = CDbl(DT_Result.Rows(0)("P_T_PriceS")).ToString("#,##0.00")
                     Txt_T_Balanc.Text = CDbl(DT_Result.Rows(0)("Price_Balanc")).ToString("#,##0.00")
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 End If
 
@@ -321,7 +320,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
                     Txt_T_PriceSale.Text = CDbl(DT_Result.Rows(0)("P_T_PriceS")).ToString("#,##0.00")
                     Txt_T_Balanc.Text = CDbl(DT_Result.Rows(0)("Price_Balanc")).ToString("#,##0.00")
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 Else
                     Sql = "SELECT SUM(P_Qtyout)as P_Qtyout,SUM(P_T_Price)as P_T_Price,SUM(P_T_PriceS)as P_T_PriceS,SUM(Price_Balanc)as Price_Balanc from View_1_Cos_Sale_Blach Where Year(Bil_date) Between '" & StartDate & "' AND '" & EndDate & "' AND P_GrName= '" & EscapeSql(Txt_Prd_Group.Text) & "' AND P_Name Like '%" & EscapeSql(txt_Search.Text) & "%'"
@@ -330,7 +329,7 @@ Public Class frm_Report_Cos_Sale_Balanc
                     Txt_T_PriceCos.Text = CDbl(DT_Result.Rows(0)("P_T_Price")).ToString("#,##0.00")
                     Txt_T_PriceSale.Text = CDbl(DT_Result.Rows(0)("P_T_PriceS")).ToString("#,##0.00")
                     Txt_T_Balanc.Text = CDbl(DT_Result.Rows(0)("Price_Balanc")).ToString("#,##0.00")
-                    Dim TotalPersen As Double = ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS"))))
+                    Dim TotalPersen As Double = If(CDbl(DT_Result.Rows(0)("P_T_PriceS")) = 0, 0, ((CDbl(DT_Result.Rows(0)("Price_Balanc")) * 100) / (CDbl(DT_Result.Rows(0)("P_T_PriceS")))))
                     Txt_T_Persen.Text = TotalPersen.ToString("#,##0.00") & " %"
                 End If
             End If
