@@ -35,6 +35,19 @@ Public Class HrInfoTests
         Ui.Post(Sub() save.PerformClick())
         Assert.Equal("ชื่อรายการนี้มีแล้ว !", Ui.AnswerMessage())
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from " & table & " where Division=@p0", cat)))
+        ' Topic 2 dragged above topic 1 while the search hides a topic between them: that one keeps its place.
+        Behind.Scalar("insert into " & table & " (Division, Detail, Row_Order) values (@p0, @p1, '2')", cat, cat & " อื่น")
+        Behind.Scalar("update " & table & " set Row_Order = case when Detail = @p0 then '1' else '3' end where Detail like @p1", cat & " ข้อ 1", cat & " ข้อ%")
+        Dim g = DirectCast(c(4), DataGridView)
+        Ui.Run(Sub()
+                   c(3).Text = cat & " ข้อ"
+                   f.GetType().GetMethod("Get_datagridview", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                   For Each m In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                       Dim r = g.GetCellDisplayRectangle(3, If(m = "OnMouseDown", 1, 0), False)
+                       GetType(DataGridView).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + r.Height \ 2, 0)})
+                   Next
+               End Sub)
+        Assert.Equal({"1", "2", "3"}, {" ข้อ 2", " อื่น", " ข้อ 1"}.Select(Function(d) CStr(Behind.Scalar("select Row_Order from " & table & " where Detail=@p0", cat & d))))
         Ui.Run(Sub() f.Close())
 
         PopupItem(Function(m) m.Btn_imformation, print)
@@ -48,13 +61,13 @@ Public Class HrInfoTests
     <Fact>
     Public Sub Interview_topics_are_recorded_and_printed()
         RecordAndPrint(Of frm_job_interview)("TB_Emproyee_interview", Function(m) m.Btn_job_inter_ad, Function(m) m.Btn_job_inter_print,
-                                           Function(f) {f.Combo_Division, f.Txt_Detail, f.btn_Save})
+                                           Function(f) {f.Combo_Division, f.Txt_Detail, f.btn_Save, f.SearchControl1, f.DataGridView1})
     End Sub
 
     <Fact>
     Public Sub Company_rules_are_recorded_and_printed()
         RecordAndPrint(Of frm_Reguration)("TB_Emproyee_Reguration", Function(m) m.Btn_regu_ad, Function(m) m.Btn_regu_print,
-                                       Function(f) {f.Combo_Division, f.Txt_Detail, f.btn_Save})
+                                       Function(f) {f.Combo_Division, f.Txt_Detail, f.btn_Save, f.SearchControl1, f.DataGridView1})
     End Sub
     <Fact>
     Public Sub Organisation_chart_takes_a_position_name_and_prints()
