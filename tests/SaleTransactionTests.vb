@@ -225,6 +225,23 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Reservations_of_a_salesperson_without_a_last_name_are_listed()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim hid = Seed_House(tag)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, Division) values (@p0, @p1, @p2, 'ขาย')", "sn" & tag, Behind.ShopID, "นก" & tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, 5000, @p5)", Behind.ShopID, "RS" & tag, Today, "CS" & tag, hid, "sn" & tag)
+        ' The list is opened anew, so its salesperson combo holds the new user.
+        Ui.Run(Sub() ElvoVio._0._0.My.MyProject.Forms.frm_Reservation_list.Close())
+        Dim list = Open_List(Of frm_Reservation_list)(Function(m) m.btn_reservation_list, "RS" & tag, "RS" & tag)
+        Dim ids = Ui.Run(Function()
+                             list.Combo_EM_Name.Text = "นก" & tag
+                             list.Btn_Search.PerformClick()
+                             Return list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(6).Value)).ToList()
+                         End Function)
+        Assert.Contains("RS" & tag, ids)
+    End Sub
+
+    <Fact>
     Public Sub Contract_opened_for_editing_shows_its_land_department_date()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim hid = Seed_House(tag)
