@@ -236,8 +236,8 @@ Public Class frm_Sale_Prd_Los_GP
 
         Dim _Los_GP_Precent As Double
         ' The total percent is taken from the summed profit and cost, not averaged from the row
-        ' percents.
-        _Los_GP_Precent = (_Los_GP / _cost) * 100
+        ' percents. A zero cost total (no rows) gives 0.00 % instead of NaN.
+        _Los_GP_Precent = If(_cost = 0, 0, (_Los_GP / _cost) * 100)
 
         Dim ListItem(15) As String
         ListItem(5) = "ยอดรวม "
