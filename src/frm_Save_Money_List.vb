@@ -788,7 +788,7 @@ Public Class frm_Save_Money_List
                         End If
                         report1.Txt_Shop_Name.Value = dt1.Rows(0).Item("Shop_NameEN").ToString
                         report1.Txt_Shop_Add.Value = dt1.Rows(0).Item("Shop_AddressEN").ToString & " " & dt1.Rows(0).Item("Shop_Address2EN").ToString & " " & dt1.Rows(0).Item("Shop_Phone").ToString & " " & dt1.Rows(0).Item("Shop_Tax_ID").ToString
-                        report1.Lbl_Title_Bil.Value = "RECEIPT"
+                        report1.Lbl_Title_Bil.Value = If(Bil_status = "เสนอราคา", "QUOTATION", "RECEIPT")
                         report1.Lbl_Bil_number.Value = "INVOICE NUMBER"
                         report1.Lbl_Date.Value = "DATE"
                         report1.Txt_Date.Value = dt1.Rows(0).Item("Date_MOlnEN").ToString
