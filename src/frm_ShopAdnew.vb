@@ -12,7 +12,9 @@ Public Class frm_ShopAdnew
                 Dim testFileName As String = OpenFileDialog1.FileName
                 Try
                     Using img As Image = Image.FromFile(testFileName)
+                        Dim oldImage As Image = PictureBox1.Image
                         PictureBox1.Image = New Bitmap(img)
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
                     End Using
                 Catch ex As Exception
                     M_cd.msg_error(ex.Message, "ผิดพลาด")
@@ -24,7 +26,9 @@ Public Class frm_ShopAdnew
     End Sub
 
     Private Sub Btn_Delete_Click(sender As Object, e As EventArgs) Handles Btn_Delete.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
     Friend Sub Check_Open_Btn_Pic()
@@ -149,6 +153,7 @@ Public Class frm_ShopAdnew
             Dim memory As New MemoryStream()
             ResizeImage.Save(memory, Imaging.ImageFormat.Bmp)
             Dim bytes As Byte() = memory.ToArray
+            memory.Dispose() : graphic.Dispose() : ResizeImage.Dispose() : OriginalImage.Dispose()
             cmd.Parameters.AddWithValue("Shop_Pic", bytes)
         End If
 
@@ -227,6 +232,7 @@ Public Class frm_ShopAdnew
             Dim memory As New MemoryStream()
             ResizeImage.Save(memory, Imaging.ImageFormat.Bmp)
             Dim bytes As Byte() = memory.ToArray
+            memory.Dispose() : graphic.Dispose() : ResizeImage.Dispose() : OriginalImage.Dispose()
             cmd.Parameters.AddWithValue("Shop_Pic", bytes)
         End If
 
