@@ -96,6 +96,23 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Shop_picker_finds_a_shop_name_with_braces()
+        Dim id = "B" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into tb_Shop (Shop_ID, Shop_Name) values (@p0, @p1)", id, "ร้าน {" & id & "}")
+        Dim f = Ui.Run(Function()
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_Select_Shop
+                           x.Show()
+                           x.Txt_Search.Text = "{" & id & "}"
+                           x.Btn_Search.PerformClick()
+                           Return x
+                       End Function)
+        Dim names = Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToList())
+        Ui.Run(Sub() f.Close())
+        Behind.Scalar("delete from tb_Shop where Shop_ID = @p0", id)
+        Assert.Equal({"ร้าน {" & id & "}"}, names)
+    End Sub
+
+    <Fact>
     Public Sub User_is_created_for_an_employee_with_permissions()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายขาย" & tag)
