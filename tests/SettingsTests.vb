@@ -113,6 +113,35 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Shop_id_is_renamed_in_the_shop_its_users_and_receipts()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into tb_Shop (Shop_ID, Shop_Name) values (@p0, @p1)", "O" & tag, "ร้าน " & tag)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID) values (@p0, @p1)", "u" & tag, "O" & tag)
+        Behind.Scalar("insert into TB_In (Bil_ID, Shop_ID) values (@p0, @p1)", "B" & tag, "O" & tag)
+        Dim status = Ui.Run(Function() main.StatusLbl_Shop_ID.Text)
+        Open(main.group_menu_config, main.Btn_OpenShop)
+        Dim shop = Ui.WaitFor(Of frm_Shop)()
+        Ui.Post(Sub() shop.Btn_Edit_item.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Shop_Edit_id)()
+        Ui.Run(Sub()
+                   f.txt_ID_OLD.Text = "O" & tag
+                   f.txt_ID_New.Text = "N" & tag
+               End Sub)
+        Ui.Post(Sub() f.Btn_Chang.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("เปลี่ยนแปลงหมายเลขสำเร็จ", Ui.AnswerMessage())
+        Ui.AnswerMessage("No")
+        Ui.Run(Sub()
+                   shop.txt_Shop_ID.Text = Behind.ShopID
+                   main.StatusLbl_Shop_ID.Text = status
+               End Sub)
+        Ui.CloseDialog(shop)
+        Assert.Equal("ร้าน " & tag, CStr(Behind.Scalar("select Shop_Name from tb_Shop where Shop_ID = @p0", "N" & tag)))
+        Assert.Equal("N" & tag, CStr(Behind.Scalar("select Shop_ID from tb_User_Account where Username = @p0", "u" & tag)))
+        Assert.Equal("N" & tag, CStr(Behind.Scalar("select Shop_ID from TB_In where Bil_ID = @p0", "B" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub User_is_created_for_an_employee_with_permissions()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายขาย" & tag)
