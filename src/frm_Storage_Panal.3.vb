@@ -339,6 +339,9 @@ Partial Public Class frm_Storage_Panal
         Dim Panels() As FlowLayoutPanel = {FlowLayoutPanel1, FlowLayoutPanel2, FlowLayoutPanel3, FlowLayoutPanel4, FlowLayoutPanel5, FlowLayoutPanel6}
         Dim Groups() As Control = {GroupZ1, GroupZ2, GroupZ3, GroupZ4, GroupZ5, GroupZ6}
         For Each P In Panels
+            For j = P.Controls.Count - 1 To 0 Step -1
+                P.Controls(j).Dispose()
+            Next
             P.Controls.Clear()
             P.FlowDirection = If(RadioButton2_Top_Dow.Checked, FlowDirection.TopDown, If(RadioButton3_BottomUp.Checked, FlowDirection.BottomUp, FlowDirection.LeftToRight))
         Next
