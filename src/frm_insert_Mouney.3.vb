@@ -41,19 +41,19 @@ Partial Public Class frm_insert_Mouney
         Else
             If Combo_Type.Text = "ทั้งหมด" Then
                 Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                     & "' AND Book_Name like '%" & _Book & "%' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                     & "' AND Book_Name like '%" & _Book & "%' AND Remark like '%" & _Search & "%' Order By Date ASC")
+                                     & "' AND Book_Name='" & _Book & "' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
+                                     & "' AND Book_Name='" & _Book & "' AND Remark like '%" & _Search & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "รายรับ" Then
                 Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                    & "' AND Book_Name like '%" & _Book & "%' AND Type='" & Me.Combo_Type.Text & "' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                    & "' AND Book_Name like '%" & _Book & "%' AND Type='" & Me.Combo_Type.Text & "' AND Remark like '%" & _Search & "%' Order By Date ASC")
+                                    & "' AND Book_Name='" & _Book & "' AND Type='" & Me.Combo_Type.Text & "' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
+                                    & "' AND Book_Name='" & _Book & "' AND Type='" & Me.Combo_Type.Text & "' AND Remark like '%" & _Search & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "รายจ่าย" Then
                 Sql = String.Format("select * from tb_Book_Bank Where FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                   & "' AND Book_Name like '%" & _Book & "%' AND Type='" & Me.Combo_Type.Text & "' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                   & "' AND Book_Name like '%" & _Book & "%' AND Type='" & Me.Combo_Type.Text & "' AND Remark like '%" & _Search & "%' Order By Date ASC")
+                                   & "' AND Book_Name='" & _Book & "' AND Type='" & Me.Combo_Type.Text & "' AND Detail like '%" & _Search & "%' OR FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
+                                   & "' AND Book_Name='" & _Book & "' AND Type='" & Me.Combo_Type.Text & "' AND Remark like '%" & _Search & "%' Order By Date ASC")
             ElseIf Combo_Type.Text = "ผลรวมรายการ" Then
                 Sql = String.Format("select Book_Name,Type,Detail,sum(Qty)as Total_Qty,sum(T_M_RCV)as TotalRCV,sum(T_M_Pay)as TotalPay from tb_Book_Bank Where FT_Date Between '" & GetdateStart(Me.DateTimePicker2.Value) & "' AND '" & GetdateStart(Me.DateTimePicker3.Value) _
-                                    & "' AND Book_Name like '%" & _Book & "%' AND Detail like '%" & _Search & "%' Group By Book_Name,Detail,Type Order By Book_Name ASC")
+                                    & "' AND Book_Name='" & _Book & "' AND Detail like '%" & _Search & "%' Group By Book_Name,Detail,Type Order By Book_Name ASC")
             End If
 
         End If
