@@ -24,9 +24,8 @@ Public Class frm_Edit_Cus_ID
         '''''''' BilLing '''''''''''''
         Try
             Sql = "Update tb_BilLing Set Bil_Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Bil_Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_BilLing ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -36,9 +35,8 @@ Public Class frm_Edit_Cus_ID
         '''''''' Book_Bank '''''''''''''
         Try
             Sql = "Update tb_Book_Bank Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Book_Bank ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -48,9 +46,8 @@ Public Class frm_Edit_Cus_ID
         '''''''''Customer''''''''''''''''''''
         Try
             Sql = "Update tb_Customer Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Customer ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -59,9 +56,8 @@ Public Class frm_Edit_Cus_ID
         ''''''''' Delivery_Note '''''''''''''''
         Try
             Sql = "Update tb_Delivery_Note Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Delivery_Note ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -70,9 +66,8 @@ Public Class frm_Edit_Cus_ID
         ''''''' Jumnum ''''''''''''''
         Try
             Sql = "Update tb_Jumnum Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Jumnum ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -82,9 +77,8 @@ Public Class frm_Edit_Cus_ID
         ''''''''''''''''''' Quotation '''''''''''''''
         Try
             Sql = "Update tb_Quotation Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Quotation ไม่สำเร็จ !", "ผิดพลาด")
             End If
         Catch ex As Exception
@@ -94,9 +88,8 @@ Public Class frm_Edit_Cus_ID
         ''''''''''''''''' Sale '''''''''''
         Try
             Sql = "Update tb_Sale Set Cus_ID='" & txt_Cus_ID_New.Text.Replace("'", "''") & "' where Cus_ID='" & txt_Cus_ID_OLD.Text.Replace("'", "''") & "'"
-            cmd_excuteNonquery()
-            Dim cmd_count = cmd.ExecuteNonQuery
-            If cmd_count > 0 Then
+            Dim cmd_count = cmd_excuteNonquery()
+            If cmd_count = -1 Then
                 msg_error("แก้ไขข้อมูล tb_Sale ไม่สำเร็จ !", "ผิดพลาด")
             Else
                 frm_Customer.Search_Data()
