@@ -785,8 +785,8 @@ Public Class frm_Cut_Stock_ad
 
             Try
                 Sql = "delete from TB_In_Out_Sub where Bil_ID = '" & Sql_Text(Txt_Bil_ID.Text) & "'"
-                If cmd_excuteNonquery() = 0 Then
-
+                If cmd_excuteNonquery() = -1 Then
+                    Exit Sub
                 End If
             Catch ex As Exception
             End Try
