@@ -2215,14 +2215,14 @@ CREATE TABLE [dbo].[TB_Emproyee_Query_default] (
     [QR_Detail] nvarchar(255) NULL,
     [QR_Group] nvarchar(255) NULL DEFAULT (N''),
     [QR_ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [Row_Order] nvarchar(255) NULL
+    [Row_Order] int NULL
 );
 GO
 
 CREATE TABLE [dbo].[TB_Emproyee_Responsi] (
     [Detail] nvarchar(255) NULL,
     [Division] nvarchar(255) NULL,
-    [Row_Order] nvarchar(255) NULL,
+    [Row_Order] int NULL,
     [Rows_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
 GO
@@ -2316,7 +2316,7 @@ CREATE TABLE [dbo].[TB_Emproyee_compensation] (
     [Compensation_ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Detail] nvarchar(255) NULL,
     [Division] nvarchar(255) NULL,
-    [Row_Order] nvarchar(255) NULL
+    [Row_Order] int NULL
 );
 GO
 
@@ -2615,7 +2615,7 @@ GO
 CREATE TABLE [dbo].[TB_Emproyee_interview] (
     [Detail] nvarchar(255) NULL,
     [Division] nvarchar(255) NULL,
-    [Row_Order] nvarchar(255) NULL,
+    [Row_Order] int NULL,
     [Rows_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
 GO
@@ -2764,7 +2764,7 @@ GO
 CREATE TABLE [dbo].[TB_Emproyee_Reguration] (
     [Detail] nvarchar(255) NULL,
     [Division] nvarchar(255) NULL,
-    [Row_Order] nvarchar(255) NULL,
+    [Row_Order] int NULL,
     [Rows_id] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 );
 GO
