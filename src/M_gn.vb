@@ -1274,4 +1274,24 @@ NextIteration:
         If wb IsNot Nothing Then release(wb)
         release(app)
     End Sub
+    ''' <summary>
+    ''' Empties a panel that a screen fills with built controls, and frees each control with what
+    ''' it was given: its own font (not one inherited from the panel), its pictures (a button's
+    ''' and the background) and a ToolTip kept in its Tag. Controls inside a control are freed the same way.
+    ''' </summary>
+    Friend Sub Clear_Panel(panel As Control)
+        For Each c As Control In panel.Controls.Cast(Of Control)().ToArray()
+            Clear_Panel(c)
+            Dim fnt As Font = c.Font
+            Dim own_font As Boolean = fnt IsNot panel.Font
+            Dim img As Image = If(TypeOf c Is ButtonBase, DirectCast(c, ButtonBase).Image, Nothing)
+            Dim back As Image = c.BackgroundImage
+            Dim tip As ToolTip = TryCast(c.Tag, ToolTip)
+            c.Dispose()
+            If own_font Then fnt.Dispose()
+            If img IsNot Nothing Then img.Dispose()
+            If back IsNot Nothing Then back.Dispose()
+            If tip IsNot Nothing Then tip.Dispose()
+        Next
+    End Sub
 End Module

@@ -98,15 +98,7 @@ Public Class frm_Calendar_Follo
     Private Sub AddLabelDayToFlDay(startDayAtFlNumber As Integer, totalDaysInMonth As Integer)
         'reset
         For Each flDay As FlowLayoutPanel In listFlDay
-            For j = flDay.Controls.Count - 1 To 0 Step -1
-                Dim oldCtrl As Control = flDay.Controls(j)
-                Dim oldFont As Font = oldCtrl.Font
-                Dim oldImage As Image = oldCtrl.BackgroundImage
-                oldCtrl.Dispose()
-                oldFont.Dispose()
-                If oldImage IsNot Nothing Then oldImage.Dispose()
-            Next
-            flDay.Controls.Clear()
+            Clear_Panel(flDay)
             ' Tag 0 marks a panel outside the shown month, and DayPanel_Clik ignores clicks on it.
             flDay.Tag = 0
             flDay.BackColor = Color.White

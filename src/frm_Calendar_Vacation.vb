@@ -159,15 +159,7 @@ Public Class frm_Calendar_Vacation
         ' month remains.
         dayToolTip.RemoveAll()
         For Each item In listFlDay
-            For k = item.Controls.Count - 1 To 0 Step -1
-                Dim c As Control = item.Controls(k)
-                Dim f As Font = c.Font
-                Dim img As Image = c.BackgroundImage
-                c.Dispose()
-                If img IsNot Nothing Then img.Dispose()
-                f.Dispose()
-            Next
-            item.Controls.Clear()       'clear prvious month data from flday
+            Clear_Panel(item)       'clear prvious month data from flday
             ' Tag 0 marks a cell outside the current month. DayPanel_Clik ignores clicks on such
             ' cells.
             item.Tag = 0               'reset to tag day

@@ -137,13 +137,7 @@ Public Class frm_Calendar_Work
         For i As Integer = 0 To listFlDay.Count - 1
             Dim flDay As FlowLayoutPanel = listFlDay(i)
 
-            For j As Integer = flDay.Controls.Count - 1 To 0 Step -1
-                Dim oldCtrl As Control = flDay.Controls(j)
-                Dim oldFont As Font = oldCtrl.Font
-                oldCtrl.Dispose()
-                oldFont.Dispose()
-            Next
-            flDay.Controls.Clear()
+            Clear_Panel(flDay)
             ' Tag 0 marks a blank cell, which DayPanel_Clik ignores. Filled cells carry their day
             ' number.
             flDay.Tag = 0

@@ -122,7 +122,7 @@ Public Class frm_Home_inspection
         Combo_checklist_status.Text = ""
         txt_checklist_description.Text = ""
         txt_remarks.Text = ""
-        ClearImageButtons()
+        Clear_Panel(FlowLayoutPanel1)
         Btn_Save.Text = "บันทึกข้อมูล"
         Btn_Save.ForeColor = Color.Blue
         Txt_inspection_id.Enabled = True
@@ -181,7 +181,7 @@ Public Class frm_Home_inspection
         baseUrl = get_baseUrl()
 
         ' ล้าง FlowLayoutPanel ก่อนเพิ่ม Button ใหม่
-        ClearImageButtons()
+        Clear_Panel(FlowLayoutPanel1)
 
         ' ดึงขนาดที่ตั้งไว้จาก NumericUpDown
         Dim desiredWidth As Integer = Convert.ToInt32(NumericUpDown_image_Width.Value)
@@ -267,19 +267,6 @@ Public Class frm_Home_inspection
             Next
         End If
 
-    End Sub
-
-    Private Sub ClearImageButtons()
-        For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
-            Dim ctl As Control = FlowLayoutPanel1.Controls(i)
-            Dim img As Image = ctl.BackgroundImage
-            Dim fnt As Font = ctl.Font
-            Dim ownFont As Boolean = fnt IsNot FlowLayoutPanel1.Font
-            ctl.Dispose()
-            If img IsNot Nothing Then img.Dispose()
-            If ownFont Then fnt.Dispose()
-        Next
-        FlowLayoutPanel1.Controls.Clear()
     End Sub
 
     Private Sub Button_MouseEnter(sender As Object, e As EventArgs)

@@ -152,13 +152,7 @@ Public Class frm_Make_an_appointment_Day
     Private Sub AddLabelDayToFlDay(startDayAtFlNumber As Integer,
                                    totalDaysInMonth As Integer)
         For Each fl As FlowLayoutPanel In listFlDay
-            For i As Integer = fl.Controls.Count - 1 To 0 Step -1
-                Dim c As Control = fl.Controls(i)
-                Dim f As Font = c.Font
-                c.Dispose()
-                If f IsNot fl.Font Then f.Dispose()
-            Next
-            fl.Controls.Clear()
+            Clear_Panel(fl)
             ' Tag 0 marks a cell as not belonging to the month until the loop below gives it a day
             ' number.
             fl.Tag = 0

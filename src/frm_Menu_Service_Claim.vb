@@ -29,7 +29,7 @@ Public Class frm_Menu_Service_Claim
 
 
     Private Sub Btn_Search_Project_Click(sender As Object, e As EventArgs) Handles Btn_Search_Project.Click
-        Clear_Home_Panel()
+        Clear_Panel(FlowLayoutPanel2)
         GroupControl_Home.Text = ""
         Project_Name()
     End Sub
@@ -129,40 +129,6 @@ Public Class frm_Menu_Service_Claim
         End If
     End Sub
 
-    Dim Home_ToolTips As New System.Collections.Generic.List(Of ToolTip)
-
-    Private Sub Clear_Home_Panel()
-        For Each tip As ToolTip In Home_ToolTips
-            tip.Dispose()
-        Next
-        Home_ToolTips.Clear()
-        Clear_Panel(FlowLayoutPanel2)
-    End Sub
-
-    Private Sub Clear_Panel(panel As Control)
-        Dim old_controls(panel.Controls.Count - 1) As Control
-        panel.Controls.CopyTo(old_controls, 0)
-        panel.Controls.Clear()
-        For Each c As Control In old_controls
-            Dispose_Control_Tree(c)
-        Next
-    End Sub
-
-    Private Sub Dispose_Control_Tree(c As Control)
-        Dim children(c.Controls.Count - 1) As Control
-        c.Controls.CopyTo(children, 0)
-        For Each child As Control In children
-            Dispose_Control_Tree(child)
-        Next
-        Dim fnt As Font = c.Font
-        Dim own_font As Boolean = c.Parent Is Nothing OrElse fnt IsNot c.Parent.Font
-        Dim img As Image = Nothing
-        If TypeOf c Is ButtonBase Then img = DirectCast(c, ButtonBase).Image
-        c.Dispose()
-        If own_font Then fnt.Dispose()
-        If img IsNot Nothing Then img.Dispose()
-    End Sub
-
     Friend Sub Home_Name()
         If RadioButton1_Left_Ligth.Checked = True Then
             FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.LeftToRight
@@ -171,7 +137,7 @@ Public Class frm_Menu_Service_Claim
         Else
             FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.BottomUp
         End If
-        Clear_Home_Panel()
+        Clear_Panel(FlowLayoutPanel2)
         ' Passes whatever Lbl_PJ_ID holds, including an empty string before a project has been
         ' picked.
         Sql = M_home_sale.GetHomeSummarySQL(Login_username, Lbl_PJ_ID.Text, "", "")
@@ -260,7 +226,7 @@ Public Class frm_Menu_Service_Claim
 
                 ' Each booked house gets its own ToolTip, titled with the customer name and phone.
                 Dim info As New ToolTip
-                Home_ToolTips.Add(info)
+                Lbl_1.Tag = info
                 info.ToolTipTitle = "ลูกค้า " & vbNewLine & DT_Home.Rows(i)("CS_Name").ToString & " " & DT_Home.Rows(i)("CS_Phone").ToString
                 info.UseFading = True
                 info.UseAnimation = True

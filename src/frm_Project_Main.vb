@@ -280,26 +280,6 @@ Public Class frm_Project_Main
         Next
         cn.Close()
     End Sub
-    Private Sub Clear_Panel(panel As FlowLayoutPanel)
-        Dim old As Control() = panel.Controls.Cast(Of Control)().ToArray()
-        panel.Controls.Clear()
-        For Each c As Control In old
-            Dispose_Control_Tree(c)
-        Next
-    End Sub
-    Private Sub Dispose_Control_Tree(c As Control)
-        For Each child As Control In c.Controls.Cast(Of Control)().ToArray()
-            Dispose_Control_Tree(child)
-        Next
-        Dim tt As ToolTip = TryCast(c.Tag, ToolTip)
-        If tt IsNot Nothing Then tt.Dispose()
-        Dim f As Font = c.Font
-        Dim b As Button = TryCast(c, Button)
-        Dim img As Image = If(b IsNot Nothing, b.Image, Nothing)
-        c.Dispose()
-        f.Dispose()
-        If img IsNot Nothing Then img.Dispose()
-    End Sub
     ''' <summary>
     ''' The house ID and name are stored before Show, because Show raises Opening, which reads them
     ''' to label and enable the items.

@@ -9,7 +9,6 @@ Public Class frm_Project_Main_Sale
 
     Dim Btn_H_ID As String
     Dim Btn_H_Name As String
-    Dim Home_ToolTips As New List(Of ToolTip)
 #Region "Project Panel และ Home Layve"
 
     Private Sub frm_Project_Main_Sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -23,7 +22,7 @@ Public Class frm_Project_Main_Sale
         ' house panel is emptied because the project list is about to be rebuilt.
         If e.KeyChar = Chr(13) Then
             e.Handled = True
-            Dispose_Panel_Controls(FlowLayoutPanel2)
+            Clear_Panel(FlowLayoutPanel2)
             GroupControl_Home.Text = ""
 
             Project_Name()
@@ -31,7 +30,7 @@ Public Class frm_Project_Main_Sale
     End Sub
 
     Private Sub Btn_Search_Project_Click(sender As Object, e As EventArgs) Handles Btn_Search_Project.Click
-        Dispose_Panel_Controls(FlowLayoutPanel2)
+        Clear_Panel(FlowLayoutPanel2)
         GroupControl_Home.Text = ""
 
         Project_Name()
@@ -54,7 +53,7 @@ Public Class frm_Project_Main_Sale
 
         Lbl_PJ_ID.Text = ""
         Lbl_PJ_Name.Text = ""
-        Dispose_Panel_Controls(FlowLayoutPanel1)
+        Clear_Panel(FlowLayoutPanel1)
 
         Sql = M_home_sale.GetProjectSummarySQL(Login_username, Txt_Search_Project.Text)
         Dim tbp As DataTable = cmd_excutedatatable()
@@ -126,20 +125,6 @@ Public Class frm_Project_Main_Sale
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub Dispose_Panel_Controls(pnl As Control)
-        For i As Integer = pnl.Controls.Count - 1 To 0 Step -1
-            Dim ctl As Control = pnl.Controls(i)
-            Dispose_Panel_Controls(ctl)
-            Dim fnt As Font = ctl.Font
-            Dim ownFont As Boolean = fnt IsNot pnl.Font
-            Dim img As Image = Nothing
-            If TypeOf ctl Is ButtonBase Then img = DirectCast(ctl, ButtonBase).Image
-            ctl.Dispose()
-            If ownFont Then fnt.Dispose()
-            If img IsNot Nothing Then img.Dispose()
-        Next
-    End Sub
-
     Sub Get_Btn_Project(sender As Object, e As EventArgs)
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -193,11 +178,7 @@ Public Class frm_Project_Main_Sale
             FlowLayoutPanel2.FlowDirection = FlowDirection.BottomUp
         End If
 
-        For Each tt As ToolTip In Home_ToolTips
-            tt.Dispose()
-        Next
-        Home_ToolTips.Clear()
-        Dispose_Panel_Controls(FlowLayoutPanel2)
+        Clear_Panel(FlowLayoutPanel2)
 
         Sql = M_home_sale.GetHomeSummarySQL(Login_username, Lbl_PJ_ID.Text, "", "")
         Dim Tb As DataTable = cmd_excutedatatable()
@@ -297,7 +278,7 @@ Public Class frm_Project_Main_Sale
                 Lbl_Sale_Total_Home.Text = "จองแล้ว"
                 Lbl_Sale_Total_Home.ForeColor = Color.Red
                 Dim AddToolTip As New ToolTip()
-                Home_ToolTips.Add(AddToolTip)
+                Lbl_Sale_Total_Home.Tag = AddToolTip
                 AddToolTip.ToolTipTitle = "ลูกค้า " + vbCrLf + CStr(Tb.Rows(i)("CS_Name").ToString) & " " & CStr(Tb.Rows(i)("CS_Phone").ToString)
                 Dim CreateText = "รับค่าจอง " & SafeToDoubleString(Tb.Rows(i)("Total_bookings"), "#,##0.00") & vbCrLf & "รับค่าทำสัญญา " & SafeToDoubleString(Tb.Rows(i)("Total_Contract"), "#,##0.00") & vbCrLf & "รวมรับชำระประจำงวด " & SafeToDoubleString(Tb.Rows(i)("Total_Installment_Payment"), "#,##0.00") & vbCrLf & "ปิดยอดใบขาย " & SafeToDoubleString(Tb.Rows(i)("Sales_Closing"), "#,##0.00") & vbCrLf & "รวมรับสุทธิ " & SafeToDoubleString(Tb.Rows(i)("Total_net_income"), "#,##0.00") & vbCrLf & ""
                 AddToolTip.UseFading = True

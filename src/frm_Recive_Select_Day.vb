@@ -268,16 +268,7 @@ Public Class frm_Recive_Select_Day
         For Each dayPanel As FlowLayoutPanel In listFlDay
             ' Resets every cell so that the previous month's labels, day numbers and highlight do
             ' not carry over into padding cells.
-            For idx As Integer = dayPanel.Controls.Count - 1 To 0 Step -1
-                Dim oldLabel As Control = dayPanel.Controls(idx)
-                Dim oldFont As Font = oldLabel.Font
-                Dim sharedFont As Font = dayPanel.Font
-                oldLabel.Dispose()
-                If oldFont IsNot sharedFont Then
-                    oldFont.Dispose()
-                End If
-            Next
-            dayPanel.Controls.Clear()
+            Clear_Panel(dayPanel)
             dayPanel.Tag = 0
             dayPanel.BackColor = Color.White
         Next

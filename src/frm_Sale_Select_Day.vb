@@ -315,14 +315,7 @@ Public Class frm_Sale_Select_Day
         For Each fLayout As FlowLayoutPanel In listFlDay
             ' Every cell is cleared, given Tag 0 and set back to white before the month is drawn.
             ' This removes the old labels and the old today mark.
-            For i As Integer = fLayout.Controls.Count - 1 To 0 Step -1
-                Dim c As Control = fLayout.Controls(i)
-                Dim f As Font = c.Font
-                c.Dispose()
-                If f IsNot fLayout.Font Then
-                    f.Dispose()
-                End If
-            Next
+            Clear_Panel(fLayout)
             fLayout.Tag = 0
             fLayout.BackColor = Color.White
         Next

@@ -302,13 +302,7 @@ Public Class frm_Select_Day_Book_Bank
 
     Private Sub AddLabelDayToFlDay(ByVal startDayAtFlNumber As Integer, ByVal totalDaysInMonth As Integer)
         For Each fl In listFlDay
-            For i As Integer = fl.Controls.Count - 1 To 0 Step -1
-                Dim c As Control = fl.Controls(i)
-                Dim f As Font = c.Font
-                c.Dispose()
-                If f IsNot fl.Font Then f.Dispose()
-            Next
-            fl.Controls.Clear()
+            Clear_Panel(fl)
             ' Resets every cell, including the blank ones before and after the month. This drops
             ' the old day numbers, amounts and the earlier today highlight.
             fl.Tag = 0
