@@ -22,7 +22,7 @@ Public Class frm_User_Account
             str(0) = Listview1.Items.Count + 1
             str(1) = dt.Rows(i).Item("FirstName").ToString & " " & dt.Rows(i).Item("LastName").ToString
             str(2) = dt.Rows(i).Item("username").ToString
-            str(3) = dt.Rows(i).Item("password").ToString
+            str(3) = New String("*"c, 8)
             str(4) = dt.Rows(i).Item("Status").ToString
             str(5) = dt.Rows(i).Item("Remark").ToString
             Dim lsv As New ListViewItem(str)
@@ -147,11 +147,25 @@ Public Class frm_User_Account
                     Exit Sub
                 End If
 
-                sql = "DELETE FROM tbl_account_permiss_access WHERE user_id = " & userId.ToString
-                cmd_excuteNonquery()
-
-                sql = "delete from tbl_account where user_id = " & userId.ToString
-                If cmd_excuteNonquery() = 0 Then
+                sql = "
+                    DECLARE @n INT
+                    SET @n = 0
+                    BEGIN TRY
+                        BEGIN TRAN
+                        DELETE FROM tbl_account_permiss_access WHERE user_id = " & userId.ToString & "
+                        delete from tbl_account where user_id = " & userId.ToString & "
+                        SET @n = @@ROWCOUNT
+                        IF @n = 0 ROLLBACK TRAN ELSE COMMIT TRAN
+                    END TRY
+                    BEGIN CATCH
+                        SET @n = 0
+                        IF @@TRANCOUNT > 0 ROLLBACK TRAN
+                    END CATCH
+                    SELECT @n
+                "
+                Dim deletedCount As Integer = 0
+                Integer.TryParse(cmd_excuteScalar().ToString(), deletedCount)
+                If deletedCount = 0 Then
                     msg_error("ไม่สามารถลบข้อมูลได้ !", "ผิดพลาด")
                 Else
                     PlaySoundEffect_Delete()
