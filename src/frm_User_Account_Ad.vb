@@ -253,7 +253,7 @@ Public Class frm_User_Account_Ad
     End Sub
 
     Private Sub Btn_save_permission_Click(sender As Object, e As EventArgs) Handles Btn_save_permission.Click
-        If String.IsNullOrEmpty(user_id) Then
+        If user_id = 0 Then
             msg_confirm("ยังไม่พร้องการตั้งค่า กรุณาบันทึกยูเชอร์ผู้ใช้งานก่อน !", "แจ้งเตือน") : Exit Sub
         Else
             If confirm("คุณต้องการบันทึกสิทธิ์การใชงาน ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
