@@ -239,15 +239,15 @@ Public Class frm_Work_Plan_List
                     .Rows(R_Pars).Cells(8).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     .Rows(R_Pars).Cells(9).Value = Format(AVG, "#,##0.00")
 
-                    ' The average uses its own bands, tested in order: 4 and up, 2 to 3, 1 to 2,
-                    ' 0.01 to 0.99, then below 0. The 0.67 from the example reads "มาก".
+                    ' The average uses its own bands, tested in order: 4 and up, 2 up to 4, 1 up to 2,
+                    ' 0 up to 1, then below 0. The 0.67 from the example reads "มาก".
                     If AVG >= 4 Then ' +++++
                         .Rows(R_Pars).Cells(10).Value = "น้อยที่สุด"
-                    ElseIf AVG >= 2 And AVG <= 3 Then
+                    ElseIf AVG >= 2 And AVG < 4 Then
                         .Rows(R_Pars).Cells(10).Value = "น้อย"
                     ElseIf AVG >= 1 And AVG <= 2 Then
                         .Rows(R_Pars).Cells(10).Value = "ปานกลาง"
-                    ElseIf AVG >= 0.01 And AVG <= 0.99 Then
+                    ElseIf AVG >= 0 And AVG < 1 Then
                         .Rows(R_Pars).Cells(10).Value = "มาก"
                     ElseIf AVG < 0 And AVG < 0 Then ' -----
                         .Rows(R_Pars).Cells(10).Value = "มากที่สุด"
@@ -333,7 +333,7 @@ Public Class frm_Work_Plan_List
             fv.DateTimePicker1.Value = CDate(dt.Rows(0)("W_date").ToString)
             fv.DateTimePicker2.Value = CDate(dt.Rows(0)("W_Perform_date").ToString)
             fv.DateTimePicker3.Value = CDate(dt.Rows(0)("W_Closing_date").ToString)
-            fv.DateTimePicker4.Value = CDate(dt.Rows(0)("W_success_date").ToString)
+            If Not IsDBNull(dt.Rows(0)("W_success_date")) Then fv.DateTimePicker4.Value = CDate(dt.Rows(0)("W_success_date").ToString) Else fv.DateTimePicker4.Value = Today
             fv.ComboBox_Detail.Text = dt.Rows(0)("W_detail").ToString
             ' fv is the shared default instance and keeps its list between openings, so the items
             ' are cleared first. The status Text is set only after the items exist.
@@ -524,7 +524,7 @@ Public Class frm_Work_Plan_List
                       "* , 1 AS Rowcount_cal " &
                       "from TB_Work_Plan Where FORMAT(W_Perform_date,'yyyy-MM-dd','EN') " &
                       "Between'" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' " &
-                      "AND W_Status='" & Sql_Text(Combo_Status.Text) & "' ORDER BY W_Perform_date ASC"
+                      "AND W_detail Like '%" & Sql_Text(Txt_Search.Text) & "%' AND W_Status='" & Sql_Text(Combo_Status.Text) & "' ORDER BY W_Perform_date ASC"
         End If
 
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
@@ -535,7 +535,7 @@ Public Class frm_Work_Plan_List
         If dt.Rows.Count > 0 Then
             ' The report's average is computed again from its own query, not taken from the grid.
             For Row As Integer = 0 To dt.Rows.Count - 1
-                Sum_Column_DataGridView += CDbl(dt.Rows(Row)("over_day"))
+                If Not IsDBNull(dt.Rows(Row)("over_day")) Then Sum_Column_DataGridView += CDbl(dt.Rows(Row)("over_day"))
             Next
         End If
         ' With no rows this is 0 / 0 in Double, which gives NaN rather than an error, and the
