@@ -156,11 +156,12 @@ Public Class frm_best_selling
                     FORMAT(sl.Last_Sale_Date, 'dd MMM yy', 'TH') AS Last_Sale_DateTH,
                     ISNULL(sl.Qty_Out, 0) AS Qty_Out
                 FROM product p
-                LEFT JOIN sum_amount_receive rv ON p.P_ID = rv.BilS_Prd_ID
-                LEFT JOIN sum_amount_sale sl 
-                    ON p.P_ID = sl.BilS_Prd_ID 
-                    AND rv.BilS_Shop_ID = sl.BilS_Shop_ID 
-                    AND rv.YearMonth = sl.YearMonth
+                LEFT JOIN (sum_amount_receive rv
+                    FULL OUTER JOIN sum_amount_sale sl 
+                        ON rv.BilS_Prd_ID = sl.BilS_Prd_ID 
+                        AND rv.BilS_Shop_ID = sl.BilS_Shop_ID 
+                        AND rv.YearMonth = sl.YearMonth)
+                    ON p.P_ID = COALESCE(rv.BilS_Prd_ID, sl.BilS_Prd_ID)
                 LEFT JOIN tb_Shop sh ON sh.Shop_ID = COALESCE(rv.BilS_Shop_ID, sl.BilS_Shop_ID)
                 WHERE (rv.Qty_in > 0 OR sl.Qty_Out > 0) {Shop_Name}
             ),
