@@ -2,6 +2,7 @@ Public Class frm_cash_balance_history
     Dim document_id As String
     Dim document_number As String
     Dim transaction_type As String
+    Dim searchFailed As Boolean
 
     Private Sub frm_cash_balance_history_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -36,8 +37,14 @@ Public Class frm_cash_balance_history
     End Sub
 
     Private Sub frm_cash_balance_history_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If searchFailed Then
+            searchFailed = False
+            Exit Sub
+        End If
         'เติมชื่อบ้านจากข้อมูลก่อนหน้านี้ เพื่อให้ข้อมูลไม่หายเมื่อกด "โครงการ" อีกครั้ง
+        Dim selectedHome As String = combo_H_Home.Text
         get_combo_homeName()
+        If combo_H_Home.FindStringExact(selectedHome) >= 0 Then combo_H_Home.Text = selectedHome
         'เรียกใช้งาน
         Search_Data_To_DataGridView1()
     End Sub
@@ -102,12 +109,13 @@ Public Class frm_cash_balance_history
     Friend Sub Search_Data_To_DataGridView1()
         Try
             Cursor.Current = Cursors.WaitCursor
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
 
             With DataGridView1
                 Dim str As String = M_gn.CleanTextinput(txt_search.Text)
 
                 Dim where As String =
-                    "transaction_date BETWEEN '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND 
+                    "transaction_date <= '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND 
                     (document_number Like '%" & str & "%' OR 
                     document_PJ_Name Like '%" & str & "%' OR 
                     document_H_Name Like '%" & str & "%' OR 
@@ -120,10 +128,11 @@ Public Class frm_cash_balance_history
                     where &= " AND document_H_Name = '" & combo_H_Home.Text.Replace("'", "''") & "'"
                 End If
                 If combo_dealer_Name.Text <> "ทั้งหมด" Then
-                    where &= " AND document_DL_Name Like '" & combo_dealer_Name.Text.Replace("'", "''") & "%'"
+                    where &= " AND document_DL_Name = '" & combo_dealer_Name.Text.Replace("'", "''") & "'"
                 End If
 
                 Sql = $"
+                SELECT * FROM (
                         SELECT 
                     transaction_date,
 	                transaction_dateTH,
@@ -138,6 +147,7 @@ Public Class frm_cash_balance_history
 	                document_updated_at,
                     income_amount,
                     expense_amount,
+                    sort_order,
                     SUM(income_amount - expense_amount) OVER (ORDER BY transaction_date, sort_order ROWS UNBOUNDED PRECEDING) AS balance
                 FROM (
                     -- รายการรายรับ
@@ -182,6 +192,8 @@ Public Class frm_cash_balance_history
 	                LEFT JOIN TB_Dealer dl ON ch.supplier_id=dl.DL_ID
                 ) AS CombinedCashFlow
                 WHERE {where}
+                ) AS FilteredCashFlow
+                WHERE transaction_date >= '{M_gn.GetdateStart(DateTimePicker1.Value)}'
                 ORDER BY transaction_date, sort_order;
                         "
 
@@ -225,7 +237,7 @@ Public Class frm_cash_balance_history
                         'เปลี่ยนสีตัวอักษร
                         For k As Integer = 0 To .Columns.Count - 1
 
-                            If k >= 1 OrElse k <= 9 Then
+                            If k >= 1 AndAlso k <= 9 Then
                                 If Dt.Rows(j)("transaction_type").ToString() = "รายรับ" Then
                                     .Rows(j).Cells(k).Style.ForeColor = Color.Green
                                 Else
@@ -245,7 +257,9 @@ Public Class frm_cash_balance_history
             End With
 
 
+            searchFailed = False
         Catch ex As Exception
+            searchFailed = True
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
