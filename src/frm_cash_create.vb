@@ -38,6 +38,7 @@ Public Class frm_cash_create
     End Class
 
     Dim itemid As String
+    Private detailSaveFailed As Boolean
     Private Sub frm_cash_create_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.Home_icon
@@ -231,7 +232,7 @@ Public Class frm_cash_create
             Dim selectedRowIndex As Integer = .CurrentRow.Index
 
             ' ยืนยันการลบ
-            If confirm("คุณต้องการลบรายการ '" + ProductName + "' ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.Yes Then
+            If confirm("คุณต้องการลบรายการ '" + .Rows(selectedRowIndex).Cells(GridColumnIndex.prdName).Value?.ToString + "' ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.Yes Then
 
                 ' After the removal, sequence numbers are rebuilt and totals recomputed. A
                 ' placeholder row is added again if the grid became empty.
@@ -348,6 +349,11 @@ Public Class frm_cash_create
                 Dim discountStr = row.Cells(GridColumnIndex.discountAmount).Value?.ToString().Replace(",", "").Trim()
 
                 Dim quantity As Double
+                If Not Double.TryParse(qtyStr, quantity) Then
+                    row.Cells(GridColumnIndex.Qty).Value = "0"
+                    quantity = 0
+                    msg_confirm("กรุณาระบุจำนวน เป็นตัวเลข !", "แจ้งเตือน")
+                End If
 
                 Dim unitPrice As Double
                 ' An invalid price or discount is replaced by 0.00 after the warning, so the row
@@ -498,7 +504,7 @@ Public Class frm_cash_create
 
 
                 ' ส่วนลดท้ายบิล
-                Dim discounAmount As Decimal = Val(txt_discountAmount.Text)
+                Dim discounAmount As Decimal = Val(txt_discountAmount.Text.Replace(",", ""))
 
                 ' ดึงเปอร์เซ็นต์ภาษี และเช็คมูลค่า
                 Dim vatPercentStr As String = txt_vat_percent.Text.Replace("%", "").Trim()
@@ -522,7 +528,8 @@ Public Class frm_cash_create
                 ' Withholding is a percentage of the discounted amount before VAT, in either VAT
                 ' mode. For example, 1,000.00 at 3 % withholds 30.00 and leaves 970.00.
                 If withholdingChecked Then
-                    withholdingAmount = totalPriceNext * (withholdingPercent / 100)
+                    Dim withholdingBase As Decimal = If(vatincluded, totalPriceNext / (1 + (vatPercentValue / 100)), totalPriceNext)
+                    withholdingAmount = withholdingBase * (withholdingPercent / 100)
                     totalAfterWithholding = totalPriceNext - withholdingAmount
                 End If
                 ' แสดงเปนตัวเลข
@@ -729,7 +736,7 @@ Public Class frm_cash_create
             cmd.Parameters.AddWithValue("@remark", .Txt_Remark.Text)
             ' Amounts are taken from the footer textboxes as CalculateTotal last formatted them,
             ' not recomputed here. CDbl parses the thousands separators that FormatNumber added.
-            cmd.Parameters.AddWithValue("@discount_amount", CDbl(.txt_discountAmount.Text))
+            cmd.Parameters.AddWithValue("@discount_amount", CDbl(If(String.IsNullOrWhiteSpace(.txt_discountAmount.Text), "0", .txt_discountAmount.Text)))
             cmd.Parameters.AddWithValue("@vat_type", .chk_vatType_include.Checked)
 
             Dim vatPercentStr As String = .txt_vat_percent.Text.Replace("%", "").Trim()
@@ -763,6 +770,14 @@ Public Class frm_cash_create
 
                 ' บันทึก รายการชำระเงิน,
                 Call Insert_into_detail(cash_id)
+                If detailSaveFailed Then
+                    ' The new header is removed again, so no bill is left without its lines.
+                    connect()
+                    cmd = New SqlClient.SqlCommand("delete from tbl_cash_Header where cash_id=@cash_id", If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+                    cmd.Parameters.AddWithValue("@cash_id", cash_id)
+                    cmd.ExecuteNonQuery()
+                    Exit Sub
+                End If
 
 
                 If frm_cash_bill_list.Visible Then
@@ -819,7 +834,7 @@ Public Class frm_cash_create
         cmd.Parameters.AddWithValue("@division_id", division_id)
         cmd.Parameters.AddWithValue("@supplier_id", supplier_id)
         cmd.Parameters.AddWithValue("@remark", Txt_Remark.Text)
-        cmd.Parameters.AddWithValue("@discount_amount", CDbl(txt_discountAmount.Text))
+        cmd.Parameters.AddWithValue("@discount_amount", CDbl(If(String.IsNullOrWhiteSpace(txt_discountAmount.Text), "0", txt_discountAmount.Text)))
         cmd.Parameters.AddWithValue("@vat_type", chk_vatType_include.Checked)
 
         Dim vatPercentStr As String = txt_vat_percent.Text.Replace("%", "").Trim()
@@ -845,6 +860,7 @@ Public Class frm_cash_create
         Else
 
             Call Insert_into_detail(header_id)
+            If detailSaveFailed Then Exit Sub
 
             If frm_cash_bill_list.Visible Then
                 frm_cash_bill_list.Search_Data_To_DataGridView1()
@@ -867,21 +883,26 @@ Public Class frm_cash_create
     ''' inserted for each grid row that has a category id.
     ''' </summary>
     Private Sub Insert_into_detail(ByVal cash_id As Integer)
+        detailSaveFailed = False
 
         Sql = "select count (*) from tbl_cash_item Where cash_id='" & cash_id & "'"
         Dim result = cmd_excuteScalar()
+        Dim tran As SqlClient.SqlTransaction = Nothing
 
-        If result > 0 Then
-
-            Sql = "delete from tbl_cash_item Where cash_id='" & cash_id & "'"
-            cmd_excuteNonquery()
-
-        End If
-
-        ' The Try wraps the whole loop, so an exception stops at that row. Rows already inserted,
-        ' and the delete above, stay in place.
+        ' The Try wraps the delete and the whole loop in one transaction, so an exception at any
+        ' row rolls them all back and the saved lines stay as they were.
         Try
             Call connect()
+            Dim conn = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2)
+            tran = conn.BeginTransaction()
+
+            If result > 0 Then
+
+                Sql = "delete from tbl_cash_item Where cash_id='" & cash_id & "'"
+                cmd = New SqlClient.SqlCommand(Sql, conn, tran)
+                cmd.ExecuteNonQuery()
+
+            End If
             With DataGridView1_insert_cash
 
                 ' บันทึก รายละเอียดสินค้า
@@ -924,7 +945,7 @@ Public Class frm_cash_create
                         @remark
                     )"
 
-                    cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+                    cmd = New SqlClient.SqlCommand(Sql, conn, tran)
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@cash_id", cash_id)
                     cmd.Parameters.AddWithValue("@category_id", categoryID)
@@ -938,8 +959,16 @@ Public Class frm_cash_create
                 Next
 
             End With
+            tran.Commit()
 
         Catch ex As Exception
+            If tran IsNot Nothing Then
+                Try
+                    tran.Rollback()
+                Catch
+                End Try
+            End If
+            detailSaveFailed = True
             msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
         End Try
 
