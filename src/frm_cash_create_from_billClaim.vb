@@ -1,6 +1,7 @@
 Public Class frm_cash_create_from_billClaim
     Private CL_ID As String
     Private ref_number As String
+    Private skip_reload_on_activate As Boolean
     Private Sub frm_Bil_Claim_List_CheckPay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         With Me.DataGridView1
@@ -17,8 +18,8 @@ Public Class frm_cash_create_from_billClaim
             .Columns(1).Frozen = True
         End With
 
-        ' The list opens on the current calendar month. The end date goes through the same
-        ' GetdateStart as the start date when the query is built.
+        ' The list opens on the current calendar month. The query takes the end bound from
+        ' GetdateStart of the day after the end date, so the whole last day is included.
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
         DateTimePicker2.Value = GetLastDayOfMonth(Today)
         '---เรียกข้อมูลลง ComboBox----
@@ -45,6 +46,11 @@ Public Class frm_cash_create_from_billClaim
     ''' then Activated both load the grid.
     ''' </summary>
     Private Sub frm_Bil_Claim_List_CheckPay_Load_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' The activation that follows the load error message does not start another load.
+        If skip_reload_on_activate Then
+            skip_reload_on_activate = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -83,12 +89,13 @@ Public Class frm_cash_create_from_billClaim
     Friend Sub Get_Data_To_GridView1()
 
         Try
+            skip_reload_on_activate = True ' Set until the search ends without an error, so an activation from an error message does not search again.
 
             Cursor.Current = Cursors.WaitCursor
             With Me.DataGridView1
                 'ค้นหาข้อมูล
                 Dim TxtSearch As String = CleanTextinput(Me.Txt_Search.Text).Replace("'", "''")
-                Dim Sql_var As String = "CL_Date BETWEEN '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND 
+                Dim Sql_var As String = "CL_Date >= '" & GetdateStart(DateTimePicker1.Value) & "' AND CL_Date < '" & GetdateStart(DateTimePicker2.Value.AddDays(1)) & "' AND 
                 (CS_Name Like '%" & TxtSearch & "%' OR 
                 CS_Phone Like '%" & TxtSearch & "%' OR 
                 CS_Email Like '%" & TxtSearch & "%'  OR 
@@ -198,7 +205,9 @@ Public Class frm_cash_create_from_billClaim
                 Next
             End With
 
+            skip_reload_on_activate = False
         Catch ex As Exception
+            skip_reload_on_activate = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
@@ -374,7 +383,7 @@ Public Class frm_cash_create_from_billClaim
 
             Dim conditions As New List(Of String)()
             ' เพิ่มเงื่อนไขวันที่
-            conditions.Add("T1.CL_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "'")
+            conditions.Add("T1.CL_Date >= '" & GetdateStart(DateTimePicker1.Value) & "' AND T1.CL_Date < '" & GetdateStart(DateTimePicker2.Value.AddDays(1)) & "'")
 
             ' เพิ่มเงื่อนไขคำค้น
             If Not String.IsNullOrEmpty(Txt_Search.Text) Then
