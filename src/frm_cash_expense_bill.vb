@@ -141,9 +141,8 @@ Public Class frm_cash_expense_bill
                 End If
 
                 If combo_dealer_Name.Text <> "ทั้งหมด" Then
-                    ' The supplier filter matches by prefix, unlike the exact match used for
-                    ' project and house.
-                    condition &= " AND DL_Name Like '" & combo_dealer_Name.Text.Replace("'", "''") & "%'"
+                    ' The supplier filter uses an exact match, like project and house.
+                    condition &= " AND DL_Name = '" & combo_dealer_Name.Text.Replace("'", "''") & "'"
                 End If
 
 
