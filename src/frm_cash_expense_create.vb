@@ -12,6 +12,7 @@ Public Class frm_cash_expense_create
     Public h_id As String
     Private Mybook_id As String
     Public ref_number As String
+    Private detailSaved As Boolean
     Private Sub Bill_AutoNumber()
         Dim newBillNumber As String = M_bill_running_number.GenerateNewBillNumber(docType, prefix)
         Txt_bill_Number.Text = newBillNumber
@@ -436,6 +437,14 @@ Public Class frm_cash_expense_create
         Dim expenseID As Integer = Convert.ToInt32(result)
 
         Insert_into_detail(expenseID)
+        If Not detailSaved Then
+            ' The new header is removed again, so no voucher is left without its lines.
+            M_cd.connect()
+            M_cd.cmd = New SqlClient.SqlCommand("delete from tbl_cash_expense_header where expense_id=@expense_id", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+            M_cd.cmd.Parameters.AddWithValue("@expense_id", expenseID)
+            M_cd.cmd.ExecuteNonQuery()
+            Return
+        End If
 
         ' Only open list forms are refreshed. The update path refreshes frm_cash_expense_bill
         ' alone.
@@ -497,6 +506,7 @@ Public Class frm_cash_expense_create
             Return
         End If
         Insert_into_detail(header_id)
+        If Not detailSaved Then Return
 
         If frm_cash_expense_bill.Visible Then frm_cash_expense_bill.Search_Data_To_DataGridView1()
 
@@ -514,13 +524,19 @@ Public Class frm_cash_expense_create
         ' every grid row is inserted again. Updates depend on this to drop lines removed in the
         ' grid.
         M_cd.Sql = "select count (*) from tbl_cash_expense_detail Where expense_id='" & expense_id & "'"
-        If M_cd.cmd_excuteScalar() > 0 Then
-            M_cd.Sql = "delete from tbl_cash_expense_detail Where expense_id='" & expense_id & "'"
-            M_cd.cmd_excuteNonquery()
-        End If
+        Dim hasOldRows As Boolean = M_cd.cmd_excuteScalar() > 0
+        detailSaved = False
+        Dim tran As SqlClient.SqlTransaction = Nothing
 
         Try
             M_cd.connect()
+            Dim conn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
+            tran = conn.BeginTransaction()
+            If hasOldRows Then
+                M_cd.Sql = "delete from tbl_cash_expense_detail Where expense_id='" & expense_id & "'"
+                M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, conn, tran)
+                M_cd.cmd.ExecuteNonQuery()
+            End If
 
             With DataGridView1
 
@@ -548,7 +564,7 @@ Public Class frm_cash_expense_create
                             @unit_price
                         )"
 
-                        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                        M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, conn, tran)
                         M_cd.cmd.Parameters.Clear()
 
                         M_cd.cmd.Parameters.AddWithValue("@expense_id", expense_id)
@@ -563,9 +579,19 @@ Public Class frm_cash_expense_create
                 Next
             End With
 
+            tran.Commit()
+            detailSaved = True
+
         Catch ex As Exception
 
-            ' A failure here shows a message and returns normally to the caller.
+            ' A failure here rolls back the detail changes, shows a message and leaves detailSaved
+            ' False for the caller.
+            If tran IsNot Nothing Then
+                Try
+                    tran.Rollback()
+                Catch
+                End Try
+            End If
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
 
         End Try
