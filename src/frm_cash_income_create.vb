@@ -14,6 +14,7 @@ Public Class frm_cash_income_create
     Dim tbleName As String = "tbl_cash_income_header"
     Dim docType As String = "ใบรับงบเงินสด"
     Dim prefix As String = "CR"
+    Dim detailSaved As Boolean = False
     Public header_id As Integer
     Private Sub Bill_AutoNumber()
         ' The number is only displayed here. The counter moves in UpdateBillRunning after a
@@ -246,6 +247,14 @@ Public Class frm_cash_income_create
         End If
         Dim getid As Integer = Convert.ToInt32(result)
         Call Insert_into_detail(getid)
+        If Not detailSaved Then
+            ' The new header is removed again, so no receipt is left without its lines.
+            M_cd.connect()
+            M_cd.cmd = New SqlClient.SqlCommand("delete from tbl_cash_income_header where income_id=@income_id", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+            M_cd.cmd.Parameters.AddWithValue("@income_id", getid)
+            M_cd.cmd.ExecuteNonQuery()
+            Exit Sub
+        End If
         ' The receipt list is refreshed only when that form is open.
         If frm_cash_income_bill.Visible Then frm_cash_income_bill.Search_Data_To_DataGridView1()
         M_cd.msg_ok("บันทึกข้อมูลสำเร็จ", "สำเร็จ")
@@ -280,6 +289,7 @@ Public Class frm_cash_income_create
             Exit Sub
         End If
         Call Insert_into_detail(header_id)
+        If Not detailSaved Then Exit Sub
         If frm_cash_income_bill.Visible Then frm_cash_income_bill.Search_Data_To_DataGridView1()
         M_cd.msg_ok("แก้ไขข้อมูลสำเร็จ", "สำเร็จ")
         M_bill_document.Fuc_Print_Preview_cash_income(header_id)
@@ -287,15 +297,21 @@ Public Class frm_cash_income_create
         Me.Close()
     End Sub
     Private Sub Insert_into_detail(income_id As Integer) ' Detail
+        detailSaved = False
         ' Existing detail lines are deleted and every grid row is inserted again, so an edit
         ' replaces all lines rather than merging with them.
         M_cd.Sql = "select count (*) from tbl_cash_income_detail Where income_id='" & income_id & "'"
-        If M_cd.cmd_excuteScalar() > 0 Then
-            M_cd.Sql = "delete from tbl_cash_income_detail Where income_id='" & income_id & "'"
-            Call M_cd.cmd_excuteNonquery()
-        End If
+        Dim hasOldRows As Boolean = M_cd.cmd_excuteScalar() > 0
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             M_cd.connect()
+            Dim conn = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2)
+            tran = conn.BeginTransaction()
+            If hasOldRows Then
+                M_cd.Sql = "delete from tbl_cash_income_detail Where income_id='" & income_id & "'"
+                M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, conn, tran)
+                M_cd.cmd.ExecuteNonQuery()
+            End If
             With DataGridView1
                 For i As Integer = 0 To .Rows.Count - 1
                     Dim item = .Rows(i).Cells(3).Value
@@ -314,7 +330,7 @@ Public Class frm_cash_income_create
                             @amount,
                             @description
                         )"
-                    M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                    M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, conn, tran)
                     M_cd.cmd.Parameters.Clear()
                     M_cd.cmd.Parameters.AddWithValue("@income_id", income_id)
                     M_cd.cmd.Parameters.AddWithValue("@amount", amount)
@@ -322,7 +338,16 @@ Public Class frm_cash_income_create
                     M_cd.cmd.ExecuteNonQuery()
                 Next
             End With
+            tran.Commit()
+            detailSaved = True
         Catch ex As Exception
+            ' The delete and the inserts are rolled back together, so the saved lines stay as they were.
+            If tran IsNot Nothing Then
+                Try
+                    tran.Rollback()
+                Catch
+                End Try
+            End If
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
