@@ -4,6 +4,7 @@ Public Class frm_categories_list
     Dim categorie_name As String
     Dim item_id As String
     Dim item_name As String
+    Dim skip_activated_search As Boolean = False
 
     Private Sub frm_categories_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '................................
@@ -52,6 +53,10 @@ Public Class frm_categories_list
         End With
     End Sub
     Private Sub frm_categories_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a search runs or after one failed, so closing its error box does not search
+        ' again; the next search that succeeds turns it back on.
+        If skip_activated_search Then Exit Sub
+        skip_activated_search = True
         Call Search_Data_To_DataGridView1()
     End Sub
     Private Sub addNew_row(ByRef dgv As DataGridView)
@@ -114,7 +119,9 @@ Public Class frm_categories_list
                     Call addNew_row(DataGridView1)
                 End If
             End With
+            skip_activated_search = False
         Catch ex As Exception
+            skip_activated_search = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         Cursor.Current = Cursors.Default
