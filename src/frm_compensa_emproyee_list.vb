@@ -226,11 +226,10 @@ Public Class frm_compensa_emproyee_list
                         em.Em_ad7,
                         em.Em_Post_ID
                 FROM TB_Emproyee em 
-	            INNER JOIN TB_Emproyee_Category cat ON em.category_id=cat.category_id
+	            LEFT JOIN TB_Emproyee_Category cat ON em.category_id=cat.category_id
                 WHERE Em_ID = '{SqlText(EM_id_select)}'"
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
-            ' When no row comes back, which includes an employee without a category because this
-            ' join is INNER, the dialog still opens without these fields filled.
+            ' When no row comes back, the dialog still opens without these fields filled.
             If dt.Rows.Count > 0 Then
                 .lbl_em_id.Text = dt.Rows(0)("Em_ID").ToString()
                 .txt_Name_Last.Text = dt.Rows(0)("Em_Name").ToString()
@@ -288,8 +287,8 @@ Public Class frm_compensa_emproyee_list
 
             With DataGridView2
                 .Rows.Clear()
+                txt_em_name_shows.Text = "ชื่อพนง. " & Em_Name_select
                 If dt.Rows.Count > 0 Then
-                    txt_em_name_shows.Text = "ชื่อพนง. " & dt.Rows(0)("Em_Name").ToString()
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Rows.Add()
                         .Rows(i).Height = 25
