@@ -2,6 +2,8 @@ Imports DevExpress.XtraEditors.Controls
 
 Public Class frm_contac_ad_score
     Dim Maxid As Integer
+    Private Generated_QR_ID As String = ""
+    Private Sub_Save_OK As Boolean
     Private Sub frm_contac_ad_score_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         With DataGridView1
@@ -20,7 +22,7 @@ Public Class frm_contac_ad_score
     Private Sub frm_Query_ad_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only the header fields are cleared on close; the grid rows stay as they are.
         Txt_Bil_QR_ID.Text = "" : txt_Name_Last.Text = "" : Txt_add.Text = ""
-        Txt_Phone.Text = "" : txt_Remark.Text = "" : lbl_ct_id.Text = ""
+        Txt_Phone.Text = "" : txt_Remark.Text = "" : lbl_ct_id.Text = "" : Generated_QR_ID = ""
     End Sub
     Private Sub Txt_Bil_QR_ID_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles Txt_Bil_QR_ID.ButtonClick
         Call genarate_ID_Auto()
@@ -48,6 +50,7 @@ Public Class frm_contac_ad_score
                     Txt_Bil_QR_ID.Text = .Rows(0)!yyMMdd.ToString + "-QR000001"
                 End If
             End With
+            Generated_QR_ID = Txt_Bil_QR_ID.Text
         Catch ex As Exception
             M_cd.msg_confirm(" รันหมายเลขผิดพลาด !" & ex.Message, "แจ้งเตือน")
             Exit Sub
@@ -114,6 +117,9 @@ Public Class frm_contac_ad_score
         If IsNumeric(lbl_ct_id.Text) = False OrElse txt_Name_Last.Text = "" Then
             M_cd.msg_confirm("ไม่พบข้อมูล กรูณาเลือกรายชื่อ !", "แจ้งเตือน") : Exit Sub
         End If
+        If Txt_Bil_QR_ID.Text.Trim = "" Then
+            M_cd.msg_confirm("ไม่พบเลขที่ กรุณาสร้างเลขที่ !", "แจ้งเตือน") : Exit Sub
+        End If
 
         If M_cd.confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
             Exit Sub
@@ -121,9 +127,14 @@ Public Class frm_contac_ad_score
         Cursor.Current = Cursors.WaitCursor
         '------< ลบข้อมูลหากพบข้อมูลเลขที่บิล >
         M_cd.Sql = "select count (*) from TB_contac_bil Where QR_ID='" & Replace(Txt_Bil_QR_ID.Text, "'", "''") & "'"
-        ' An existing header with the same number is deleted, so saving again replaces it. Delete
+        ' An existing header with the same number is deleted, so saving again replaces it, unless
+        ' the number was just generated here and is already taken; then a new number is generated. Delete
         ' errors are swallowed, and no transaction spans the delete and the inserts.
         If M_cd.cmd_excuteScalar > 0 Then
+            If Txt_Bil_QR_ID.Text = Generated_QR_ID Then
+                Call genarate_ID_Auto()
+                M_cd.msg_confirm("เลขที่นี้ถูกใช้แล้ว สร้างเลขที่ใหม่แล้ว กรุณาบันทึกอีกครั้ง !", "แจ้งเตือน") : Exit Sub
+            End If
             Try
                 M_cd.Sql = "delete from TB_contac_bil Where QR_ID='" & Replace(Txt_Bil_QR_ID.Text, "'", "''") & "'"
                 If M_cd.cmd_excuteNonquery = 0 Then
@@ -152,9 +163,11 @@ Public Class frm_contac_ad_score
         If M_cd.cmd.ExecuteNonQuery = 0 Then
             M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน") : Exit Sub
         Else
+            Generated_QR_ID = ""
             ' Detail rows are written only after the header insert reports a row. Failures inside
-            ' are shown there and not returned, so the success message below still appears.
+            ' are shown there and stop the success message below.
             TB_contac_Query_sub()
+            If Not Sub_Save_OK Then Exit Sub
             ' The list is refreshed only when that form is already visible.
             If frm_Query_List.Visible Then
                 frm_Query_List.Get_Data_To_GridView1()
@@ -164,6 +177,7 @@ Public Class frm_contac_ad_score
         End If
     End Sub
     Private Sub TB_contac_Query_sub()
+        Sub_Save_OK = False
         Cursor.Current = Cursors.WaitCursor
         '------< ลบข้อมูลหากพบข้อมูลเลขที่บิล >
         M_cd.Sql = "select count (*) from TB_contac_Query_sub Where QR_ID='" & Replace(Txt_Bil_QR_ID.Text, "'", "''") & "'"
@@ -207,6 +221,7 @@ Public Class frm_contac_ad_score
                     End If
                 Next
             End With
+            Sub_Save_OK = True
         Catch ex As Exception
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล TB_contac_Query_sub ได้ ! " & ex.Message, "แจ้งเตือน") : Exit Sub
         End Try
