@@ -26,6 +26,12 @@ Public Class frm_contac_bil_score
     ''' </summary>
     Private QR_id As String
 
+    ''' <summary>
+    ''' Set when a list reload shows its error message, so the activation that follows the message
+    ''' does not start the same reload again.
+    ''' </summary>
+    Private skip_activated_reload As Boolean
+
     Private Sub frm_contac_bil_score_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = My.Resources.Home_icon
 
@@ -112,6 +118,10 @@ Public Class frm_contac_bil_score
     ''' so the list always reloads after a change.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skip_activated_reload Then
+            skip_activated_reload = False
+            Return
+        End If
         Get_Data_To_GridView1()
 
     End Sub
@@ -242,6 +252,7 @@ Public Class frm_contac_bil_score
             End With
 
         Catch ex As Exception
+            skip_activated_reload = True
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' Placed after the Try block so the cursor is reset on both success and error.
@@ -470,10 +481,11 @@ Public Class frm_contac_bil_score
             )
 
             SELECT * FROM all_rows
-            ORDER BY QR_ID,SF_Detail,
+            ORDER BY QR_ID,
                 CASE 
                     WHEN SF_Detail = 'รวมผลประเมิน' THEN 999 ELSE 0
                 END,
+                SF_Detail,
                 Total_AVG DESC;")
 
                 Dim dt_data As DataTable = M_cd.cmd_excuteTeDataTable()
@@ -500,7 +512,7 @@ Public Class frm_contac_bil_score
                                 c.Value = dt_data.Rows(i)(scoreFields(j)).ToString()
                                 .Rows(i).Cells(2 + j) = c : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(2 + j + 1)
                             Next
-                            .Rows(i).Cells(7).Value = CDbl(dt_data.Rows(i)("Total_AVG")).ToString("#,##0.00")
+                            .Rows(i).Cells(7).Value = If(IsDBNull(dt_data.Rows(i)("Total_AVG")), 0.0, CDbl(dt_data.Rows(i)("Total_AVG"))).ToString("#,##0.00")
 
                             ' Bold on a grey background across every column marks the summary row.
                             For j As Integer = 0 To .Columns.Count - 1
@@ -652,11 +664,11 @@ Public Class frm_contac_bil_score
                 .Rows(i).Cells(1).Value = dt_data.Rows(i)("SF_Detail").ToString()
 
                 'Set value to CheckBox
-                .Rows(i).Cells(2).Value = Convert.ToInt32(dt_data.Rows(i)("Score1")) > 0
-                .Rows(i).Cells(3).Value = Convert.ToInt32(dt_data.Rows(i)("Score2")) > 0
-                .Rows(i).Cells(4).Value = Convert.ToInt32(dt_data.Rows(i)("Score3")) > 0
-                .Rows(i).Cells(5).Value = Convert.ToInt32(dt_data.Rows(i)("Score4")) > 0
-                .Rows(i).Cells(6).Value = Convert.ToInt32(dt_data.Rows(i)("Score5")) > 0
+                .Rows(i).Cells(2).Value = Not IsDBNull(dt_data.Rows(i)("Score1")) AndAlso Convert.ToInt32(dt_data.Rows(i)("Score1")) > 0
+                .Rows(i).Cells(3).Value = Not IsDBNull(dt_data.Rows(i)("Score2")) AndAlso Convert.ToInt32(dt_data.Rows(i)("Score2")) > 0
+                .Rows(i).Cells(4).Value = Not IsDBNull(dt_data.Rows(i)("Score3")) AndAlso Convert.ToInt32(dt_data.Rows(i)("Score3")) > 0
+                .Rows(i).Cells(5).Value = Not IsDBNull(dt_data.Rows(i)("Score4")) AndAlso Convert.ToInt32(dt_data.Rows(i)("Score4")) > 0
+                .Rows(i).Cells(6).Value = Not IsDBNull(dt_data.Rows(i)("Score5")) AndAlso Convert.ToInt32(dt_data.Rows(i)("Score5")) > 0
 
             Next
         End With
