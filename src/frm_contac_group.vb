@@ -76,7 +76,7 @@ Public Class frm_contac_group
             Exit Sub
         End If
 
-        Dim Group_ad As String = real_escape_string(txt_group_ad.Text)
+        Dim Group_ad As String = txt_group_ad.Text
 
         If Execute_Scalar_Param("select count (*) from TB_contac_group where ct_group = @p0", txt_group_ad.Text) > 0 Then
             msg_confirm("ชื่อกลู่มหรือหมวดหมู่นี้มีอยู่แล้ว !", "แจ้งเตือน")
