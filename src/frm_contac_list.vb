@@ -144,11 +144,11 @@ Public Class frm_contac_list
                         tc.ct_detail,
                         ROUND(ISNULL(ctid.Total_AVG, 0),2) AS Total_AVG,
                         CASE
-                            WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                            WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                            WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                            WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                            WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                            WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                            WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                            WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                            WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                            WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                             ELSE N''
                         END AS Evaluation_Result
                     FROM TB_contac tc
@@ -374,11 +374,11 @@ Public Class frm_contac_list
                     '" & SqlText(ct_id) & "' AS ct_id,
                     N'รวมผลประเมิน' AS SF_Detail,
                     CASE
-                        WHEN ISNULL(AVG(Total_AVG), 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                        WHEN ISNULL(AVG(Total_AVG), 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                        WHEN ISNULL(AVG(Total_AVG), 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                        WHEN ISNULL(AVG(Total_AVG), 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                        WHEN ISNULL(AVG(Total_AVG), 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                        WHEN ROUND(ISNULL(AVG(Total_AVG), 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                        WHEN ROUND(ISNULL(AVG(Total_AVG), 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                        WHEN ROUND(ISNULL(AVG(Total_AVG), 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                        WHEN ROUND(ISNULL(AVG(Total_AVG), 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                        WHEN ROUND(ISNULL(AVG(Total_AVG), 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                         ELSE N'ไม่สามารถประเมินได้'
                     END AS Evaluation_Result
                 FROM calculat
@@ -388,13 +388,13 @@ Public Class frm_contac_list
             all_rows AS (
                 SELECT 
                     ct_id, Score1, Score2, Score3, Score4, Score5, Total_score,
-                    ROUND(Total_AVG, 2) AS Total_AVG,
+                    ROUND(ISNULL(Total_AVG, 0), 2) AS Total_AVG,
                     CASE
-                        WHEN ISNULL(Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                        WHEN ISNULL(Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                        WHEN ISNULL(Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                        WHEN ISNULL(Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                        WHEN ISNULL(Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                        WHEN ROUND(ISNULL(Total_AVG, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                        WHEN ROUND(ISNULL(Total_AVG, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                        WHEN ROUND(ISNULL(Total_AVG, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                        WHEN ROUND(ISNULL(Total_AVG, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                        WHEN ROUND(ISNULL(Total_AVG, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                         ELSE N'ไม่สามารถประเมินได้'
                     END AS Evaluation_Result,
                     SF_Detail
@@ -410,8 +410,8 @@ Public Class frm_contac_list
             )
 
             SELECT * FROM all_rows
-            ORDER BY SF_Detail,
-                CASE WHEN SF_Detail = N'รวมผลประเมิน' THEN 1 ELSE 0 END,
+            ORDER BY CASE WHEN SF_Detail = N'รวมผลประเมิน' THEN 1 ELSE 0 END,
+                SF_Detail,
                 Total_AVG DESC;")
 
 
@@ -583,11 +583,11 @@ Public Class frm_contac_list
                 tc.ct_detail,
                 ROUND(ISNULL(ctid.Total_AVG, 0),2) AS Total_AVG,
                 CASE
-                    WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                    WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                    WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                    WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                    WHEN ISNULL(ctid.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                    WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                    WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                    WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                    WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                    WHEN ROUND(ISNULL(ctid.Total_AVG, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                     ELSE N''
                 END AS Evaluation_Result
             FROM TB_contac tc
@@ -682,11 +682,11 @@ Public Class frm_contac_list
             bil.QR_User,
             ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) AS Total_AVG_ctid,
             CASE
-                WHEN ISNULL(ctid.Total_AVG_ctid, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                WHEN ISNULL(ctid.Total_AVG_ctid, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                WHEN ISNULL(ctid.Total_AVG_ctid, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                WHEN ISNULL(ctid.Total_AVG_ctid, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                WHEN ISNULL(ctid.Total_AVG_ctid, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                WHEN ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                WHEN ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                WHEN ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                WHEN ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                WHEN ROUND(ISNULL(ctid.Total_AVG_ctid, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                 ELSE N'ไม่สามารถประเมินได้'
             END AS Evaluation_Result_ctid,
             ISNULL(us.FirstName, 'ยูเชอร์ถูกลบ') AS FirstName,
@@ -704,11 +704,11 @@ Public Class frm_contac_list
             cl_d.Total_score_detail,
             ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) AS Total_AVG_detail,
             CASE
-                WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                 ELSE N'ไม่สามารถประเมินได้'
             END AS Evaluation_Result_detail,
             SF_Detail
@@ -716,7 +716,7 @@ Public Class frm_contac_list
         LEFT JOIN TB_contac AS cnt ON cnt.Rowsid = bil.ct_id
         INNER JOIN calculat_ctid AS ctid ON bil.ct_id = ctid.ct_id
         INNER JOIN calculat_detail AS cl_d ON bil.ct_id = cl_d.ct_id
-        INNER JOIN tb_User_Account AS us ON bil.QR_User = us.Username
+        LEFT JOIN tb_User_Account AS us ON bil.QR_User = us.Username
         WHERE {0}
         ORDER BY cnt.ct_name, SF_Detail ASC
     ", condition)
