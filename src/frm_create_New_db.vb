@@ -49,8 +49,8 @@ Public Class frm_create_New_db
 
             Cursor.Current = Cursors.WaitCursor
 
-            ' Each step runs only if the previous one returned True. A later failure leaves the
-            ' already created database on the server.
+            ' Each step runs only if the previous one returned True. A later failure removes the
+            ' already created database from the server.
             If Create_new_database(oldDbName, newDbName) Then
                 If copy_tables_with_check(oldDbName, newDbName) Then
                     If set_data_default(newDbName) Then
@@ -62,7 +62,11 @@ Public Class frm_create_New_db
                             .Combo_Database_Name.Text = My.Settings.Databass_Cn_Control
                         End With
                         Me.Close()
+                    Else
+                        Drop_new_database(newDbName)
                     End If
+                Else
+                    Drop_new_database(newDbName)
                 End If
             End If
         End If
@@ -84,6 +88,14 @@ Public Class frm_create_New_db
         End If
         Return flag
     End Function
+    Private Sub Drop_new_database(newDbName As String)
+        Try
+            Sql = $"USE master; IF DB_ID(N'{Replace(newDbName, "'", "''")}') IS NOT NULL DROP DATABASE [{Replace(newDbName, "]", "]]")}];"
+            cmd_excuteNonquery()
+        Catch ex As Exception
+            M_cn.msg_error(ex.Message, "ผิดพลาด")
+        End Try
+    End Sub
     ''' <summary>
     ''' Creates the database with the Thai_CI_AS collation. It then copies every table in
     ''' INFORMATION_SCHEMA.TABLES as an empty copy using SELECT TOP 0 INTO. Views are listed there
@@ -123,12 +135,17 @@ Public Class frm_create_New_db
         CLOSE TableCursor;
         DEALLOCATE TableCursor;
     "
-                ' Its result is not checked. If the copy throws, the error is shown and the
-                ' function still returns True at the end.
-                cmd_excuteNonquery()
+                ' cmd_excuteNonquery shows any error itself and returns -1; the new database is then
+                ' removed and the function returns False.
+                If cmd_excuteNonquery() = -1 Then
+                    Drop_new_database(newDbName)
+                    Return False
+                End If
 
             Catch ex As Exception
                 M_cn.msg_error("คัดลอกโครงสร้างตารางไม่สำเร็จ" & ex.Message, "ผิดพลาด")
+                Drop_new_database(newDbName)
+                Return False
             End Try
         End If
         Return True
@@ -157,9 +174,11 @@ Public Class frm_create_New_db
                 FROM [{oldName}].dbo.[{tableName}];
             "
 
-                ' Zero rows is treated as a failure. A source table with no rows is still created
-                ' by SELECT INTO, but it is reported as not copied.
-                If cmd_excuteNonquery() > 0 Then
+                ' A source table with no rows is still created by SELECT INTO, so the new table
+                ' is looked up when no rows were copied.
+                Dim copiedRows = cmd_excuteNonquery()
+                Sql = $"SELECT CASE WHEN OBJECT_ID('[{Replace(newName, "'", "''")}].dbo.[{tableName}]', 'U') IS NULL THEN 0 ELSE 1 END"
+                If copiedRows > 0 OrElse cmd_excuteScalar() > 0 Then
                     copiedTables.Add(tableName)
                 Else
                     M_cn.msg_error("คัดลอกตาราง " & tableName & " ไม่สำเร็จ", "ผิดพลาด")
@@ -335,9 +354,10 @@ Public Class frm_create_New_db
             --ชุดที่2
             UPDATE tb_Product SET Prd_Qty=0;"
 
-                ' A tb_Product with no rows updates nothing and is reported as a failure, even
-                ' though the defaults were already added.
-                If cmd_excuteNonquery() > 0 Then
+                ' A tb_Product with no rows updates nothing, which is not a failure.
+                Dim updatedRows = cmd_excuteNonquery()
+                Sql = $"USE [{Replace(newDbName, "]", "]]")}]; SELECT COUNT(*) FROM tb_Product"
+                If updatedRows > 0 OrElse cmd_excuteScalar() = 0 Then
                     Return True
                 Else
                     M_cn.msg_error("ตั้งค่าจำนวนสต็อกไม่สำเร็จ", "ผิดพลาด")
