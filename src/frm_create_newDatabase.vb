@@ -47,10 +47,14 @@ Public Class frm_create_newDatabase
             Dim i2 As Boolean = insert_data_default(newdatabaseName)
             If i2 Then
                 msg_ok("ดำเนินการสร้างฐานข้อมูลและใส่ค่าพื้นฐานเรียบร้อยแล้ว", "สำเร็จ")
+            Else
+                Exit Sub
             End If
+        Else
+            Exit Sub
         End If
-        ' Runs whatever Create_new_database and insert_data_default returned, because it sits
-        ' outside their If blocks.
+        ' Runs only when Create_new_database and insert_data_default both returned True; the
+        ' click has already ended otherwise.
         Dim i3 As Boolean = copy_tables_with_check(databaseName, newdatabaseName)
         If i3 Then
             ' Refills the database list so the new database shows up. The server name is fixed to
@@ -126,11 +130,12 @@ Public Class frm_create_newDatabase
         CLOSE TableCursor;
         DEALLOCATE TableCursor;
     ", Replace(oldDbName, "]", "]]"), Replace(Replace(newDbName, "]", "]]"), "'", "''"), Replace(Replace(oldDbName, "]", "]]"), "'", "''"))
-            ' Any error is only shown here; the function still returns True, so seeding goes ahead
-            ' on whatever tables were made.
-            cmd_excuteNonquery()
+            ' cmd_excuteNonquery shows any error itself and returns -1; the function then returns
+            ' False, so seeding does not run.
+            If cmd_excuteNonquery() = -1 Then Return False
         Catch ex As Exception
             msg_error("คัดลอกโครงสร้างตารางไม่สำเร็จ" & ex.Message, "ผิดพลาด")
+            Return False
         End Try
         Return True
     End Function
@@ -477,9 +482,9 @@ ALTER TABLE [dbo].[tbl_loan_type] ADD  CONSTRAINT [DF__tbl_loan___creat__54EC5BF
             Try
                 ' ตรวจสอบว่าตารางมีอยู่แล้วใน DB ใหม่หรือไม่
                 Sql = String.Format("
-                IF OBJECT_ID('{0}.dbo.{1}', 'U') IS NOT NULL
+                IF OBJECT_ID('[{0}].dbo.[{1}]', 'U') IS NOT NULL
                 DROP TABLE [{2}].dbo.[{3}];
-            ", Replace(newDbName, "'", "''"), tableName, Replace(newDbName, "]", "]]"), tableName)
+            ", Replace(Replace(newDbName, "]", "]]"), "'", "''"), tableName, Replace(newDbName, "]", "]]"), tableName)
                 cmd_excuteNonquery()
                 ' สร้าง Command คัดลอกตาราง
                 Sql = String.Format("
@@ -487,9 +492,10 @@ ALTER TABLE [dbo].[tbl_loan_type] ADD  CONSTRAINT [DF__tbl_loan___creat__54EC5BF
                 FROM [{2}].dbo.[{3}];
             ", Replace(newDbName, "]", "]]"), tableName, Replace(oldDbName, "]", "]]"), tableName)
                 Dim rowAffect = cmd_excuteNonquery()
-                ' A source table with zero rows counts as a failure here, even though SELECT INTO
-                ' has already created it in the new database.
-                If rowAffect > 0 Then
+                ' A source table with zero rows returns 0 here, so the new table's existence is
+                ' checked before counting it as a failure.
+                Sql = String.Format("SELECT CASE WHEN OBJECT_ID('[{0}].dbo.[{1}]', 'U') IS NULL THEN 0 ELSE 1 END", Replace(Replace(newDbName, "]", "]]"), "'", "''"), tableName)
+                If rowAffect > 0 OrElse cmd_excuteScalar() > 0 Then
                     copiedTables.Add(tableName)
                 Else
                     msg_error("คัดลอกตาราง " & tableName & " ไม่สำเร็จ", "ผิดพลาด")
