@@ -107,6 +107,7 @@ Public Class frm_customer
         cmd.Parameters.AddWithValue("customer_phone", txt_phone.Text)
         cmd.Parameters.AddWithValue("customer_taxid", txt_taxid.Text)
         cmd.Parameters.AddWithValue("customer_remark", txt_remark.Text)
+        Try
         If cmd.ExecuteNonQuery() = 0 Then
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
@@ -119,6 +120,9 @@ Public Class frm_customer
             ' edit closes it.
             Call Clear_TextBox()
         End If
+        Catch ex As Exception
+            msg_error("บันทึกข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+        End Try
     End Sub
 
     Private Sub Update_Table()
@@ -144,6 +148,7 @@ Public Class frm_customer
         cmd.Parameters.AddWithValue("customer_taxid", txt_taxid.Text)
         cmd.Parameters.AddWithValue("customer_remark", txt_remark.Text)
 
+        Try
         If cmd.ExecuteNonQuery() = 0 Then
             msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
@@ -154,5 +159,8 @@ Public Class frm_customer
             Call Clear_TextBox()
             Me.Close()
         End If
+        Catch ex As Exception
+            msg_error("แก้ไขข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+        End Try
     End Sub
 End Class
