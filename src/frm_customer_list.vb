@@ -49,7 +49,7 @@ Public Class frm_customer_list
             ' 'yyyy-MM-dd' text and compared as text, so both bounds from GetdateStart must use
             ' the same format. Between includes both end days. Single quotes in the search text
             ' are doubled so they stay inside the SQL string literal.
-            M_cd.Sql = String.Format("select TOP(200) * from TB_Customer where Format(CS_date_time_ad,'yyyy-MM-dd','EN') Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND CS_Search like '%" & Replace(Txt_Search.Text, "'", "''") & "%'")
+            M_cd.Sql = "select TOP(200) * from TB_Customer where Format(CS_date_time_ad,'yyyy-MM-dd','EN') Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND CS_Search like '%" & Replace(Txt_Search.Text, "'", "''") & "%'"
             Dim table As DataTable = M_cd.cmd_excuteTeDataTable()
 
             .Rows.Clear()
