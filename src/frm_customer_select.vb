@@ -32,7 +32,7 @@ Public Class frm_customer_select
         With DataGridView1
             ' Apostrophes are doubled to keep the search text inside the literal. An empty search
             ' matches every row with a non-null CS_Search, capped at 50.
-            Sql = String.Format("select TOP(50) * from TB_Customer where CS_Search like '%" & Txt_Search.Text.Replace("'", "''") & "%'")
+            Sql = String.Format("select TOP(50) * from TB_Customer where CS_Search like '%{0}%'", Txt_Search.Text.Replace("'", "''"))
             Dim DT As DataTable = cmd_excuteTeDataTable()
             .Rows.Clear()
             For i As Integer = 0 To DT.Rows.Count - 1
@@ -56,7 +56,7 @@ Public Class frm_customer_select
                 ' ignored. Renaming that header stops picking altogether.
                 If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
                     ' The customer is re-read by the ID in column 1. If no row comes back,
-                    ' DT.Rows(0) throws, the Catch swallows it and the window stays open.
+                    ' DT.Rows(0) throws, the Catch reports it and the window stays open.
                     Sql = "select * from TB_Customer Where CS_ID='" & Replace(CStr(.Rows(e.RowIndex).Cells(1).Value), "'", "''") & "'"
                     Dim DT As DataTable = cmd_excuteTeDataTable()
                     ' The caller chooses the target form by setting this window's title before
@@ -76,12 +76,12 @@ Public Class frm_customer_select
                         End With
                     ElseIf Me.Text = "เลือกรายชื่อลูกค้าใบชำระงวด" Then
                         With frm_instalment_NumOfpay
-                            ' This lookup matches on CS_Name, not CS_ID, so houses of every
-                            ' customer sharing that name are listed.
+                            ' This lookup matches on CS_ID, so only houses of the picked
+                            ' customer are listed.
                             Sql = "SELECT Distinct T5.H_Name " &
                             " FROM TB_Purchase_agreement T1 inner join TB_Customer T2 ON T1.Cus_ID=T2.CS_ID inner join TB_Purchase_numofpay T3 ON T1.Pu_ID=T3.Pu_ID " &
                             "Left join tbl_receipt T4 ON (T3.Pu_ID+'-'+ T3.Num_of_Pay)=T4.Bil_Tax_SaleID inner join TB_Home T5 ON T1.Home_ID=T5.H_ID " &
-                            "Where T2.CS_Name='" & DT.Rows(0)("CS_Name").ToString.Replace("'", "''") & "' ORDER BY T5.H_Name ASC"
+                            "Where T2.CS_ID='" & DT.Rows(0)("CS_ID").ToString.Replace("'", "''") & "' ORDER BY T5.H_Name ASC"
                             cmd_excuteComboBoxAndListBox(.Combo_Home_Name)
                             ' Added after the query fills the list, so the all-houses entry comes
                             ' last. It is selected before the grid reloads below.
@@ -101,6 +101,7 @@ Public Class frm_customer_select
                 End If
             End With
         Catch ex As Exception
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
