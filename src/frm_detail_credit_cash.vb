@@ -1,4 +1,5 @@
 Public Class frm_detail_credit_cash
+    Private searchFailed As Boolean = False
     Private Sub frm_detail_credit_cash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -57,6 +58,10 @@ Public Class frm_detail_credit_cash
     ''' new supplier choice is applied without a further click.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If searchFailed Then
+            searchFailed = False
+            Return
+        End If
         Search_Data_To_DataGridView1()
     End Sub
     Private Sub CheckEdit1_show_bil_number_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1_show_bil_number.CheckedChanged
@@ -115,6 +120,7 @@ Public Class frm_detail_credit_cash
     End Sub
     Friend Sub Search_Data_To_DataGridView1()
         Try
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
 
             Cursor.Current = Cursors.WaitCursor
 
@@ -201,8 +207,13 @@ Public Class frm_detail_credit_cash
             LEFT JOIN tbl_expense_category_item ci ON i.item_id = ci.item_id
             LEFT JOIN tbl_expense_category cat ON ci.category_id = cat.category_id
             LEFT JOIN tbl_division di ON i.division_id = di.division_id
-            LEFT JOIN tbl_payment_item pmi ON iv.invoice_id = pmi.invoice_id
-	        LEFT JOIN tbl_payment_header pm ON pmi.payment_id = pm.payment_id
+            OUTER APPLY (
+                SELECT TOP (1) ph.payment_status
+                FROM tbl_payment_item pmi
+                INNER JOIN tbl_payment_header ph ON pmi.payment_id = ph.payment_id
+                WHERE pmi.invoice_id = iv.invoice_id
+                ORDER BY ph.payment_id DESC
+            ) pm
         ),
         -- ต่อด้วย data_rows, division_totals, grand_total ตามเดิม
 
@@ -401,7 +412,9 @@ Public Class frm_detail_credit_cash
 
             End With
 
+            searchFailed = False
         Catch ex As Exception
+            searchFailed = True
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
