@@ -293,6 +293,8 @@ Public Class frm_em_Responsibility
                     M_cd.msg_confirm("ลบ หน้าที่..ไม่สำเร็จ", "แจ้งเตือน")
                 End If
             Catch ex As Exception
+                ' Only the reload throws here: the delete helper reports its own errors.
+                M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
             End Try
         End If
     End Sub
