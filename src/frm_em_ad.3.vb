@@ -110,9 +110,8 @@ Partial Public Class frm_em_ad
 
         Try
             ' The birthday is rebuilt in the current year. For a 29 February birth in a non-leap
-            ' year the DateTime constructor throws, and the Catch below reports it as a birth date
-            ' error.
-            Dim dateOfBirth As New DateTime(DateTime.Today.Year, DateTime_Date_Of_Bridth.Value.Month, DateTime_Date_Of_Bridth.Value.Day)
+            ' year it falls on 28 February.
+            Dim dateOfBirth As DateTime = DateTime_Date_Of_Bridth.Value.Date.AddYears(DateTime.Today.Year - DateTime_Date_Of_Bridth.Value.Year)
             ' These raw year, month and day differences only feed the message text. For someone
             ' born on the 3rd of October and checked on the 5th of March, the values are year 24,
             ' month -7, day 2. The adjustment below turns them into 23, 5 and 2.
@@ -127,10 +126,8 @@ Partial Public Class frm_em_ad
             End If
             Dim _alai = $"อายุ {year.ToString()} ปี {month.ToString()} เดือน {day.ToString()} วัน"
 
-            ' DateDiff with DateInterval.Year counts calendar-year boundaries only, ignoring month
-            ' and day. The 18 gate therefore compares the difference of the year numbers, not the
-            ' completed years shown in _alai.
-            Dim age As Integer = DateDiff(DateInterval.Year, DateTime_Date_Of_Bridth.Value, Today())
+            ' The 18 gate compares the completed years shown in _alai.
+            Dim age As Integer = year
             If age < 18 Then
                 M_cd.msg_confirm(_alai & vbCrLf & vbCrLf & "อายุต้องไม่ต่ำกว่า 18 ปี !", "แจ้งเตือน")
                 Exit Sub
@@ -156,7 +153,7 @@ Partial Public Class frm_em_ad
                 M_cd.Sql = "select count (*) from TB_Emproyee where Em_Name='" & txt_Name_Last.Text.Replace("'", "''") & "'"
                 If M_cd.cmd_excuteScalar() > 0 Then
                     M_cd.msg_confirm("ชื่อซ้ำ ชื่อนี้เคยมีการสร้างใว้แล้ว !", "แจ้งเตือน")
-                    txt_Em_ID.Select()
+                    txt_Name_Last.Select()
                 Else
                     ' The user is asked to confirm only after both duplicate checks pass, so
                     ' answering No leaves nothing written.
