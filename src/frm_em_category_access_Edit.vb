@@ -42,7 +42,7 @@ Public Class frm_em_category_access_Edit
         cmd.Parameters.Clear()
         ' The hidden lbl_category_id label supplies the id, so it must be set before saving.
         cmd.Parameters.AddWithValue("@category_id", lbl_category_id.Text)
-        cmd.Parameters.AddWithValue("@category_name", txt_group_New.Text)
+        cmd.Parameters.AddWithValue("@category_name", category_name_up)
 
         Dim ii As Integer = cmd.ExecuteNonQuery
         ' Zero rows means no category has the id in lbl_category_id; the dialog stays open with
