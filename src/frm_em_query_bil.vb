@@ -290,7 +290,7 @@ Public Class frm_em_query_bil
                 FROM cte_final
                 ORDER BY 
                     CASE WHEN QR_dateTH = 'รวมทั้งหมด' THEN 1 ELSE 0 END,  -- ให้รวมทั้งหมดไปท้ายสุด
-                    QR_dateTH,
+                    QR_date,
                     QR_bill;", whereClause)
                 Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
                 .Rows.Clear()
