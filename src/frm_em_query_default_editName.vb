@@ -45,7 +45,7 @@ Public Class frm_em_query_default_editName
         ' The record key is read from the hidden lbl_QR_id label, so it must hold the preset's ID
         ' before the dialog is used.
         cmd.Parameters.AddWithValue("@QR_ID", lbl_QR_id.Text)
-        cmd.Parameters.AddWithValue("@QR_Detail", txt_Name_New.Text)
+        cmd.Parameters.AddWithValue("@QR_Detail", TextBot)
         ' Zero rows means no preset has that ID; the dialog stays open.
         If cmd.ExecuteNonQuery = 0 Then
             Call M_cd.msg_confirm("แก้ไข TB_Emproyee_Query_default ไม่สำเร็จ", "แจ้งเตือน")
