@@ -225,14 +225,14 @@ Public Class frm_em_salary_bil
                         .Rows(i).Cells(9).Value = DT.Rows(i)("Em_Phone").ToString & " " & DT.Rows(i)("Em_Email").ToString
                         .Rows(i).Cells(10).Value = DT.Rows(i)("sr_remark").ToString
 
-                        ' A bill with no sub lines gets a null M_income from the left join. CDbl
-                        ' then throws, and the catch shows the error message.
-                        .Rows(i).Cells(11).Value = CDbl(DT.Rows(i)("M_income")).ToString("#,##0.00")
+                        ' A bill with no sub lines gets a null M_income from the left join. Such
+                        ' nulls are shown as 0.00.
+                        .Rows(i).Cells(11).Value = CDbl(If(IsDBNull(DT.Rows(i)("M_income")), 0, DT.Rows(i)("M_income"))).ToString("#,##0.00")
                         .Rows(i).Cells(12).Value = CDbl(DT.Rows(i)("M_paid_social")).ToString("#,##0.00")
                         .Rows(i).Cells(13).Value = CDbl(DT.Rows(i)("M_paid_vat")).ToString("#,##0.00")
                         .Rows(i).Cells(14).Value = CDbl(DT.Rows(i)("M_paid_Other")).ToString("#,##0.00")
-                        .Rows(i).Cells(15).Value = CDbl(DT.Rows(i)("M_paid")).ToString("#,##0.00")
-                        .Rows(i).Cells(16).Value = CDbl(DT.Rows(i)("M_balance")).ToString("#,##0.00")
+                        .Rows(i).Cells(15).Value = CDbl(If(IsDBNull(DT.Rows(i)("M_paid")), 0, DT.Rows(i)("M_paid"))).ToString("#,##0.00")
+                        .Rows(i).Cells(16).Value = CDbl(If(IsDBNull(DT.Rows(i)("M_balance")), 0, DT.Rows(i)("M_balance"))).ToString("#,##0.00")
 
                         ' เปลี่ยนสี
                         .Rows(i).Cells(11).Style.ForeColor = Color.Green
@@ -634,6 +634,7 @@ Public Class frm_em_salary_bil
                     frm_em_salary_slip_ad.Datagridview_Sum_Price()
                 Else
                     frm_em_salary_slip_ad.Gridview2_adnew_rows()
+                    frm_em_salary_slip_ad.Datagridview_Sum_Price()
 
                 End If
             End With
