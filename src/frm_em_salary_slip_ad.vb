@@ -4,6 +4,7 @@ Imports DevExpress.XtraEditors.Controls
 
 Public Class frm_em_salary_slip_ad
     Dim MaxID As Integer = 0
+    Dim Sub_saved As Boolean = False
     ''' <summary>
     ''' tbleName, docType and prefix are passed to the running-number module, so they must match the
     ''' values it stores for this document.
@@ -234,6 +235,7 @@ Public Class frm_em_salary_slip_ad
                     For i = 0 To dgv1.Rows.Count - 1
                         dgv1.Rows(i).Cells(2).Value = i + 1
                     Next
+                    Call Datagridview_Sum_Price()
 
                 End If
 
@@ -263,6 +265,7 @@ Public Class frm_em_salary_slip_ad
                     For i = 0 To dgv1.Rows.Count - 1
                         dgv1.Rows(i).Cells(2).Value = i + 1
                     Next
+                    Call Datagridview_Sum_Price()
 
                 End If
 
@@ -453,6 +456,14 @@ Public Class frm_em_salary_slip_ad
         Else
             ' ตาราง รายการย่อย
             Call insert_salary_sub()
+            If Not Sub_saved Then
+                ' Nothing of the slip stays stored, so saving again adds it under the same number.
+                Sql = "delete from TB_Emproyee_salary_sub where bil_id=@bil_id; delete from TB_Emproyee_salary_bil where bil_id=@bil_id"
+                cmd = CreateCommand(Sql)
+                cmd.Parameters.AddWithValue("bil_id", Txt_slip_id.Text)
+                cmd.ExecuteNonQuery()
+                Exit Sub
+            End If
             msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
             ' The running number is advanced only after the header insert affected a row. An ID
             ' that is generated but never saved is not passed to UpdateBillRunning.
@@ -497,6 +508,7 @@ Public Class frm_em_salary_slip_ad
             msg_error("ไม่สามารถบันทึกข้อมูลได้ !", "ผิดพลาด")
         Else
             Call insert_salary_sub()
+            If Not Sub_saved Then Exit Sub
             msg_ok("แก้ไขข้อมูล สำเร็จ", "สำเร็จ")
 
             ' Unlike insert, the running number is not touched on update.
@@ -514,6 +526,7 @@ Public Class frm_em_salary_slip_ad
     ''' edited one.
     ''' </summary>
     Private Sub insert_salary_sub()
+        Sub_saved = False
         Cursor.Current = Cursors.WaitCursor ' เปลี่ยน Mouse icon⌛
         ' The delete runs only when the count is above zero. An edit that finds no stored lines
         ' goes straight to inserting.
@@ -607,6 +620,7 @@ Public Class frm_em_salary_slip_ad
                     End If
                 Next
             End With
+            Sub_saved = True
 
         Catch ex As Exception
             msg_confirm("ไม่สามารถบันทึกข้อมูล (รายการเงินหัก) ได้ ! " & ex.Message, "แจ้งเตือน")
@@ -627,6 +641,7 @@ Public Class frm_em_salary_slip_ad
         txt_remark.Text = ""
         Txt_Em_Book_number.Text = ""
         Lbl_Book_ID.Text = "-"
+        Combo_Book_Name.SelectedIndex = -1
         PictureBox1.Image = Nothing
 
         ' GridView1
