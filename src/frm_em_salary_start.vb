@@ -50,7 +50,7 @@ Public Class frm_em_salary_start
                 ' The sum is taken before the total row is added, so that row is not yet in the
                 ' grid.
                 Dim xsum_r As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView1, 4))
-                Dim frmat_r As String = "###,###,##0"
+                Dim frmat_r As String = "###,###,##0.00"
                 'รวม --------------------
                 Dim CurrentRow As Integer = .Rows.Count
                 ' The total row leaves cell 2 empty, so clicking its button leaves the row id
@@ -59,8 +59,8 @@ Public Class frm_em_salary_start
                 .Rows(CurrentRow).Height = 25
                 .Rows(CurrentRow).Cells(3).Value = "รวมรายได้"
                 .Rows(CurrentRow).Cells(3).Style.Alignment = DataGridViewContentAlignment.MiddleRight
-                ' This format drops the decimals, so items of 1,000.50 and 499.25 show a total of
-                ' "1,500" rather than "1,499.75".
+                ' This format keeps two decimals, so items of 1,000.50 and 499.25 show a total of
+                ' "1,499.75".
                 .Rows(CurrentRow).Cells(4).Value = Format(xsum_r, frmat_r)
                 .Rows(CurrentRow).Cells(4).Style.ForeColor = Color.Green
                 ' Starts at column 1 so the button column keeps its own font.
@@ -91,7 +91,7 @@ Public Class frm_em_salary_start
                 Next
 
                 Dim xsum_r As Double = CDbl(M_listview.Sum_Column_DataGridView(DataGridView2, 4))
-                Dim frmat_r As String = "###,###,##0"
+                Dim frmat_r As String = "###,###,##0.00"
                 'รวม --------------------
                 Dim CurrentRow As Integer = .Rows.Count
                 .Rows.Add(1)

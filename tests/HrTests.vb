@@ -342,7 +342,7 @@ Public Class HrTests
             Ui.Run(Sub() f.Close())
             While Ui.Run(Function() f.Visible OrElse f.Modal) : Threading.Thread.Sleep(100) : End While
         Next
-        Assert.Equal("17,000", Ui.Run(Function() CStr(s.DataGridView1.Rows(2).Cells(4).Value)))
+        Assert.Equal("17,000.00", Ui.Run(Function() CStr(s.DataGridView1.Rows(2).Cells(4).Value)))
         Assert.Equal("750.00", Ui.Run(Function() CStr(s.DataGridView2.Rows(0).Cells(4).Value)))
         Ui.Run(Sub()
                    s.Close()
