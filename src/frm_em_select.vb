@@ -2,6 +2,7 @@ Imports System.Security.Cryptography
 Imports DevExpress.XtraEditors
 
 Public Class frm_em_select
+    Private skipNextActivated As Boolean = False
     Private Sub frm_em_select_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
@@ -37,9 +38,13 @@ Public Class frm_em_select
     End Sub
     ''' <summary>
     ''' This runs on every activation, not just the first, so the grid is rebuilt whenever the form
-    ''' regains focus.
+    ''' regains focus, except for the one activation that follows a load error message.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skipNextActivated Then
+            skipNextActivated = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Division.SelectedIndexChanged
@@ -133,6 +138,7 @@ Public Class frm_em_select
 
             End With
         Catch ex As Exception
+            skipNextActivated = True
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' This sits outside the Try, so the cursor is reset after an error too.
