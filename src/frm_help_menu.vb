@@ -238,7 +238,11 @@ Public Class frm_help_menu
         M_cd.Sql = GetSqlQuery(w_condition)
         Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
 
-        ' Assumes the row still exists. An empty result makes Rows(0) throw.
+        ' The row may have been deleted since the grid was loaded, so an empty result shows an error.
+        If dt Is Nothing OrElse dt.Rows.Count = 0 Then
+            M_cd.msg_error("ไม่พบข้อมูลรายการนี้ !", "ผิดพลาด")
+            Exit Sub
+        End If
         Dim linkText As String = dt.Rows(0)("youtube_link").ToString.Trim()
         Dim linkUri As Uri = Nothing
         ' Only absolute http or https addresses are handed to the shell. Anything else shows an
