@@ -218,7 +218,7 @@ Public Class frm_image_project
             WHERE {pj_WHERE} {WHERE_teg} ORDER BY category_image, image_name"
         Dim dt As DataTable = cmd_excutedatatable()
 
-        FlowLayoutPanel2.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel2)
 
         Dim Width As Integer = CInt(NumericUpDown_image_Width.Value)
         Dim Height As Integer = CInt(NumericUpDown_image_Height.Value)
@@ -282,8 +282,9 @@ Public Class frm_image_project
                     ' A missing local file leaves the tile without a picture and shows no message.
                     If File.Exists(imagePath) Then
                         Using stream As New FileStream(imagePath, FileMode.Open, FileAccess.Read)
-                            Dim img As Image = Image.FromStream(stream)
-                            flatBtn.BackgroundImage = img
+                            Using img As Image = Image.FromStream(stream)
+                                flatBtn.BackgroundImage = New Bitmap(img)
+                            End Using
                         End Using
                     End If
                 Else
@@ -293,14 +294,14 @@ Public Class frm_image_project
                     ' WebException on error statuses such as 404, so those cases go to the Catch.
                     request.Method = "HEAD"
 
-                    Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
+                    Using response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                     If response.StatusCode = HttpStatusCode.OK Then
                         Using ms As New MemoryStream(New WebClient().DownloadData(imageUrl))
                             Dim img As Image = Image.FromStream(ms)
                             flatBtn.BackgroundImage = img
                         End Using
                     End If
-                    response.Close()
+                    End Using
                 End If
 
             Catch ex As Exception
@@ -343,6 +344,8 @@ Public Class frm_image_project
         g.DrawString(paintText, paintFont, borderBrush, x, y + 1)
         ' ตัวอักษรสีขาว
         g.DrawString(paintText, paintFont, brush, x, y)
+        brush.Dispose()
+        borderBrush.Dispose()
 
     End Sub
 
