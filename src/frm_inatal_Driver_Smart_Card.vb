@@ -1,4 +1,6 @@
 Public Class frm_inatal_Driver_Smart_Card
+    Dim Devmgmt As System.Diagnostics.Process
+
     Private Sub frm_inatal_Driver_Smart_Card_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
     End Sub
@@ -6,7 +8,7 @@ Public Class frm_inatal_Driver_Smart_Card
     Private Sub Btn_install_Driver_Click(sender As Object, e As EventArgs) Handles Btn_install_Driver.Click
         Try
             ' A failure to open Device Manager is ignored so the installer below still runs.
-            Dim Devmgmt As System.Diagnostics.Process = System.Diagnostics.Process.Start("devmgmt.msc")
+            Devmgmt = System.Diagnostics.Process.Start("devmgmt.msc")
         Catch ex As Exception
         End Try
 
@@ -28,14 +30,11 @@ Public Class frm_inatal_Driver_Smart_Card
     Private Sub frm_inatal_Driver_Smart_Card_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
-            ' Loops until no process named "devmgmt" remains, so the form does not finish closing
-            ' until then. CloseMainWindow only asks each window to close.
-            While Process.GetProcessesByName("devmgmt").Count >= 1
-                For Each DevmgmtP As Process In Process.GetProcessesByName("devmgmt")
-                    DevmgmtP.CloseMainWindow() ' ปิด Process ตาม มีบางโปรแกรมใช้คำสั่งนี้ไม่ได้ หากไม่ปิดให้ใช้ Kill() ยิงทิ้งไปเลย
-                Next
-
-            End While
+            ' Closes only the Device Manager that the install button opened; other consoles the
+            ' user has open stay. CloseMainWindow only asks its window to close.
+            If Devmgmt IsNot Nothing AndAlso Not Devmgmt.HasExited Then
+                Devmgmt.CloseMainWindow() ' ปิด Process ตาม มีบางโปรแกรมใช้คำสั่งนี้ไม่ได้ หากไม่ปิดให้ใช้ Kill() ยิงทิ้งไปเลย
+            End If
         Catch a As Exception
         End Try
     End Sub
