@@ -166,6 +166,14 @@ Partial Public Class frm_insert_Mouney
 
         connect()
 
+        Dim Trans As SqlClient.SqlTransaction
+        If My.Settings.Swicht_ConnectionString_Control = "" Then
+            Trans = Cn.BeginTransaction()
+        Else
+            Trans = Cn2.BeginTransaction()
+        End If
+        Try
+
         Sql = "delete from tb_Book_Bank where Bills=@Bills"
 
         If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -175,6 +183,7 @@ Partial Public Class frm_insert_Mouney
         End If
 
         cmd.Parameters.AddWithValue("@Bills", Txt_Bills.Text)
+        cmd.Transaction = Trans
 
         If cmd.ExecuteNonQuery() = 0 Then
 
@@ -233,7 +242,9 @@ Partial Public Class frm_insert_Mouney
                     .AddWithValue("@Cus_id", Cus_id)
                 End With
 
+                cmd.Transaction = Trans
                 If cmd.ExecuteNonQuery() = 0 Then
+                    Trans.Rollback()
                     msg_error("ไม่สามารถบันทึกรายรับได้ !", "ผิดพลาด")
                     Exit Sub
                 Else
@@ -292,7 +303,9 @@ Partial Public Class frm_insert_Mouney
                     .AddWithValue("@Cus_id", Cus_id)
                 End With
 
+                cmd.Transaction = Trans
                 If cmd.ExecuteNonQuery() = 0 Then
+                    Trans.Rollback()
                     msg_error("ไม่สามารถบันทึกรายจ่ายได้ !", "ผิดพลาด")
                     Exit Sub
                 Else
@@ -300,6 +313,11 @@ Partial Public Class frm_insert_Mouney
                 End If
             Next
         End If
+        Catch ex As Exception
+            Trans.Rollback()
+            Throw
+        End Try
+        Trans.Commit()
 
         Call Print_Preview_Bill_Money()
 
