@@ -102,11 +102,11 @@ Partial Public Class frm_insert_Mouney
                 items(7) = CDbl(dt.Rows(i)("M_RCV")).ToString("#,##0.00")
                 items(8) = CDbl(dt.Rows(i)("M_Pay")).ToString("#,##0.00")
 
-                ' The multiplication parses the formatted text back with CDbl, so it uses the
-                ' rounded values. A Qty of 2 and an M_RCV of 1,500.00 give 3,000.00. A fractional
-                ' Qty is rounded to a whole number before it is multiplied.
-                Dim _1 As Double = CDbl(items(6)) * CDbl(items(7))
-                Dim _2 As Double = CDbl(items(6)) * CDbl(items(8))
+                ' The multiplication takes Qty from the row and parses the price text back with
+                ' CDbl, so it uses the rounded price. A Qty of 2 and an M_RCV of 1,500.00 give
+                ' 3,000.00. A fractional Qty is multiplied as stored.
+                Dim _1 As Double = CDbl(dt.Rows(i)("Qty")) * CDbl(items(7))
+                Dim _2 As Double = CDbl(dt.Rows(i)("Qty")) * CDbl(items(8))
 
                 items(9) = _1.ToString("#,##0.00")
                 items(10) = _2.ToString("#,##0.00")
