@@ -148,7 +148,7 @@ Partial Public Class frm_insert_Mouney
         Try
             SaveFileDialog1.Title = "Save Excel File"
             SaveFileDialog1.Filter = "Excel files (*.xls)|*.xls|Excel Files (*.xlsx)|*.xlsx"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             If SaveFileDialog1.FileName = "" Then Exit Sub
             Cursor.Current = Cursors.WaitCursor
             xls = New Excel.Application
