@@ -80,8 +80,8 @@ Public Class frm_inspection_LinePost
 
             Dim QW As String = DateStart & Qh_Name & Qem_Name
 
-            ' The LEFT JOIN to images returns one row per image, so an inspection with several
-            ' images fills several grid rows.
+            ' The OUTER APPLY takes at most one image per inspection, so each inspection fills
+            ' one grid row.
             Sql = String.Format("SELECT Ti.inspection_id, Ti.H_ID, Ti.owner_name, 
                 Ti.location, Ti.inspector_name, Ti.inspection_date,Ti.appointment_date,
                 Ti.remarks, Ti.checklist_name,Ti.line_post, 
@@ -90,7 +90,10 @@ Public Class frm_inspection_LinePost
                 Th.H_Name,Th.H_Detail,Tpj.PJ_Name,
 				DATEDIFF(DAY, GETDATE(), Ti.appointment_date) AS DaysUntilAppointment
                 FROM dbo.TB_Home_inspection AS Ti 
-                LEFT OUTER JOIN dbo.TB_Home_inspection_images AS Timg ON Ti.inspection_id = Timg.inspection_id
+                OUTER APPLY (SELECT TOP 1 Tim.image_id, Tim.image_path, Tim.uploaded_at
+                    FROM dbo.TB_Home_inspection_images AS Tim
+                    WHERE Tim.inspection_id = Ti.inspection_id
+                    ORDER BY Tim.image_id) AS Timg
                 INNER JOIN TB_Home Th ON Ti.H_ID=Th.H_ID
                 INNER JOIN TB_Project Tpj ON Th.PJ_ID=Tpj.PJ_ID
                 WHERE {0}", QW)
