@@ -22,9 +22,15 @@ Public Class frm_instalment_NumOfpay
         End With
     End Sub
 
+    Private Skip_Next_Activated_Reload As Boolean
     Private Sub frm_instalment_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' The grid reloads every time the form is activated, including when a dialog opened from
-        ' here closes. This is how new receipts and the chosen customer show up.
+        ' here closes, except the activation that follows a load error message. This is how new
+        ' receipts and the chosen customer show up.
+        If Skip_Next_Activated_Reload Then
+            Skip_Next_Activated_Reload = False
+            Exit Sub
+        End If
         Get_Data_To_GridView1()
     End Sub
 
@@ -60,6 +66,7 @@ Public Class frm_instalment_NumOfpay
     End Sub
     Friend Sub Get_Data_To_GridView1()
         Try
+            Skip_Next_Activated_Reload = True ' Set until the search ends without an error, so an activation from an error message does not search again.
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
                 ' "ทั้งหมด" is the value that means no house filter. Any other text is matched
@@ -176,9 +183,11 @@ Public Class frm_instalment_NumOfpay
                 .Rows(iRow).Cells(10).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)
             End With
             '##################################################################################
+            Skip_Next_Activated_Reload = False
         Catch ex As Exception
             ' A failure in the query, the fill or the total ends up here, and the grid may be left
             ' partly filled.
+            Skip_Next_Activated_Reload = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' The cursor is restored outside the Try so it is reset after an error as well.
