@@ -70,7 +70,7 @@ Public Class frm_interested_Follo
 
         ' Adds an empty entry so the appointment can be left blank. Save treats blank text as no
         ' appointment and skips the date check.
-        Combo_Appointment.Items.Add("")
+        If Not Combo_Appointment.Items.Contains("") Then Combo_Appointment.Items.Add("")
         Combo_Appointment.Text = ""
 
         DateTimePicker1.Value = Today
