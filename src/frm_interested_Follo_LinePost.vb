@@ -161,6 +161,7 @@ Public Class frm_interested_Follo_LinePost
             With DataGridView1
                 ' Clearing the grid also drops any ticked selections.
                 .Rows.Clear()
+                CheckBox_all = 0
                 Dim idx_dtg, idx As Integer
 
                 For i = 0 To DatatableRows.Rows.Count - 1
