@@ -175,7 +175,7 @@ Public Class frm_interested_Transfer_EM
 
                 ' Leads with no follow-up at all pass regardless of the chosen dates, because of
                 ' the IS NULL branch.
-                Dim Date_Where As String = "AND (D.Follo_Date BETWEEN '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' OR D.Follo_Date IS NULL)"
+                Dim Date_Where As String = "AND ((D.Follo_Date >= '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND D.Follo_Date < '" & M_gn.GetdateStart(DateTimePicker2.Value.AddDays(1)) & "') OR D.Follo_Date IS NULL)"
 
                 Dim Status_Where As String = If(Combo_Status.Text <> "ทั้งหมด", "AND Follo_Status = '" & Combo_Status.Text.Replace("'", "''") & "'", "")
                 ' Whether this clause is added depends on the raw text, but @Search carries the
@@ -325,7 +325,7 @@ Public Class frm_interested_Transfer_EM
                     ' Display number, starting at 1.
                     .Rows(i).Cells(3).Value = (i + 1)
                     .Rows(i).Cells(4).Value = dt.Rows(i)("Follo_DateTH").ToString
-                    .Rows(i).Cells(5).Value = dt.Rows(i)("ThemeName").ToString & " " & dt.Rows(i)("LastName").ToString
+                    .Rows(i).Cells(5).Value = dt.Rows(i)("ThemeName").ToString & " " & dt.Rows(i)("FirstName").ToString & " " & dt.Rows(i)("LastName").ToString
                     .Rows(i).Cells(6).Value = dt.Rows(i)("IR_GroupName").ToString & " " & dt.Rows(i)("IR_Home_Type").ToString
                     .Rows(i).Cells(7).Value = dt.Rows(i)("IR_Nic_Name").ToString & " " & dt.Rows(i)("IR_Contact").ToString
                     ' Income is shown with two decimals here, while the filter list uses whole
