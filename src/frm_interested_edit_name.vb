@@ -39,7 +39,7 @@ Public Class frm_interested_edit_name
         ' The theme ID comes from the hidden lbl_theme_id label, so the caller must set its text
         ' before showing this form. Zero rows updated means no theme has that ID.
         cmd.Parameters.AddWithValue("@ThemeID", lbl_theme_id.Text)
-        cmd.Parameters.AddWithValue("@ThemeName", txt_Name_New.Text)
+        cmd.Parameters.AddWithValue("@ThemeName", CL)
         If cmd.ExecuteNonQuery = 0 Then
             msg_confirm("แก้ไข tb_Home_Interested_Tracking_Theme ไม่สำเร็จ", "แจ้งเตือน")
         Else
