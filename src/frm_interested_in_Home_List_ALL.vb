@@ -355,7 +355,7 @@ Public Class frm_interested_in_Home_List_ALL
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
-        If DataGridView1.Rows.Count > 0 Then
+        If DataGridView1.Rows.Count > 0 AndAlso DataGridView1.Rows(0).Cells(1).Value IsNot Nothing Then
             Btn_Print.Enabled = True
         Else
             Btn_Print.Enabled = False
@@ -618,7 +618,7 @@ Public Class frm_interested_in_Home_List_ALL
             .Txt_Contac.Text = dt.Rows(0).Item("IR_Contact").ToString
             .Txt_Age.Text = dt.Rows(0).Item("IR_Age").ToString
             .Combo_Occupation.Text = dt.Rows(0).Item("IR_Occupation").ToString
-            .Txt_Income.Text = CDbl(dt.Rows(0).Item("IR_Income")).ToString("#,##0.00")
+            .Txt_Income.Text = SafeToDoubleString(dt.Rows(0).Item("IR_Income"), "#,##0.00")
             'ตั้งค่าวันที่ติดตาม
             .DateTimePicker1.Value = Today
             .Lbl_IR_ID.Text = dt.Rows(0).Item("Rows_ID").ToString
