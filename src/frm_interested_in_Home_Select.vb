@@ -84,13 +84,13 @@ Public Class frm_interested_in_Home_Select
                     ' AND binds tighter than OR, so each side repeats the date range (and
                     ' group/status filters in the other branches) to keep name and nickname
                     ' matches inside the same filters.
-                    Sql = String.Format("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
+                    Sql = ("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
                 ElseIf Txt_Group.Text <> "ทั้งหมด" And Txt_Status.Text = "ทั้งหมด" Then
-                    Sql = String.Format("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
+                    Sql = ("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
                 ElseIf Txt_Group.Text <> "ทั้งหมด" And Txt_Status.Text <> "ทั้งหมด" Then
-                    Sql = String.Format("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
+                    Sql = ("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_GroupName='" & Txt_Group.Text.Replace("'", "''") & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
                 ElseIf Txt_Group.Text = "ทั้งหมด" And Txt_Status.Text <> "ทั้งหมด" Then
-                    Sql = String.Format("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
+                    Sql = ("SELECT Format(IR_Date,'dd MMMM yy','TH')as IR_DateTH, * FROM TB_Home_Interested " & "Where IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Name_Lastname Like '%" & Txt_Search.Text.Replace("'", "''") & "%' " & "OR IR_Date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND IR_Status='" & Txt_Status.Text.Replace("'", "''") & "' AND IR_Nic_Name Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY IR_Date, IR_Name_Lastname,IR_Nic_Name ASC")
                 End If
 
                 Dim dtt = CType(cmd_excuteTeDataTable(), DataTable)
@@ -124,8 +124,8 @@ Public Class frm_interested_in_Home_Select
     End Sub
     Private Sub DataGridView1_CellClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
-            ' A header click gives RowIndex -1, and the exception it raises ends in the empty
-            ' Catch, so nothing happens.
+            ' A header click gives RowIndex -1, and the exception it raises ends in the
+            ' Catch, which shows no message for it, so nothing happens.
             Dim Rows_ID As String = DataGridView1.Rows(e.RowIndex).Cells(7).Value
 
             Dim HeaderText As String = DataGridView1.Columns(e.ColumnIndex).HeaderText
@@ -149,6 +149,7 @@ Public Class frm_interested_in_Home_Select
             End If
 
         Catch ex As Exception
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then msg_confirm("เลือกรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     ''' <summary>
