@@ -5,6 +5,7 @@ Public Class frm_invoice_AP_bill_list
     Private invoice_id As String
     Private invoice_number As String
     Private payment_number As String
+    Private skipActivatedReload As Boolean = False
     Private Sub frm_invoice_AP_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         combo_Status.Items.Clear()
@@ -56,9 +57,11 @@ Public Class frm_invoice_AP_bill_list
     ''' <summary>
     ''' Activated fires each time the form regains focus, including after the create, edit and
     ''' payment dialogs close, so the list reloads then. get_combo_homeName always resets the house
-    ''' filter to 'ทั้งหมด', so a chosen house is lost on each reactivation.
+    ''' filter to 'ทั้งหมด', so a chosen house is lost on each reactivation. The reactivations while
+    ''' Btn_confirm_Click reads the ticked rows are skipped, so its ticks and filters stay.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skipActivatedReload Then Return
         get_combo_homeName()
         Search_Data_To_DataGridView1()
 
@@ -725,7 +728,9 @@ Public Class frm_invoice_AP_bill_list
                 Return
             End If
 
+            skipActivatedReload = True
             If confirm("คุณต้องการยืนยันรายการ ( " & beatList & " ) ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then
+                skipActivatedReload = False
                 Return
             End If
 
@@ -779,6 +784,7 @@ Public Class frm_invoice_AP_bill_list
                                             .DataGridView1_payment.Rows.Clear()
 
                                             msg_confirm("คุณสามารถเลือชำระตามชื่อเจ้าหนี้ได้ 1 ชื่อ ต่อ 1 ใบชำระหนี้ !", "แจ้งเตือน")
+                                            skipActivatedReload = False
                                             Return
                                         End If
                                     End If
@@ -789,6 +795,7 @@ Public Class frm_invoice_AP_bill_list
                                         ' ใส่รายการเช็คซ้ำ
                                         If .DataGridView1_payment.Rows(a).Cells(0).Value?.ToString = rowTagInvoice_id Then
                                             msg_confirm("รายการ ( " & rowTagInvoice_number & " ) คุณได้เลือกใว้แล้ว !", "แจ้งเตือน")
+                                            skipActivatedReload = False
                                             Return
 
                                         End If
@@ -869,6 +876,7 @@ Public Class frm_invoice_AP_bill_list
                 .txt_supplier_id.Enabled = True
 
                 ' แสดงฟอร์ม
+                skipActivatedReload = False
                 .ShowDialog()
 
             End With
