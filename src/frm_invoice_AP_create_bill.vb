@@ -277,7 +277,7 @@ M_gn.SafeToDoubleString(sumuPrice, "#,##0.00")
             '-----------------------------------------------------------------
             ' 1) wrap txt_discount in Decimal
             Dim discountAmount =
-    New Decimal(Val(txt_discountAmount.Text))
+    New Decimal(Val(txt_discountAmount.Text.Replace(",", "")))
 
             ' 2) parse percent text into “7” then into Decimal
             Dim pctRaw =
@@ -495,7 +495,7 @@ FormatNumber(priceTotalWithVAT, 2)
         cmd.Parameters.AddWithValue("@amount_due", CDbl(txt_amount_due.Text))
         cmd.Parameters.AddWithValue("@due_date", M_gn.GetdateStart(DateTimePicker2_due_date.Value))
         cmd.Parameters.AddWithValue("@remark", Txt_Remark.Text)
-        cmd.Parameters.AddWithValue("@discount_amount", CDbl(txt_discountAmount.Text))
+        cmd.Parameters.AddWithValue("@discount_amount", If(txt_discountAmount.Text.Trim() = "", 0.0, CDbl(txt_discountAmount.Text)))
         cmd.Parameters.AddWithValue("@vat_type", chk_vatType_include.Checked)
         Dim s = txt_vat_percent.Text.Replace("%", "").Trim()
         Dim vat_percent As Double = CDbl(s)
@@ -576,7 +576,7 @@ FormatNumber(priceTotalWithVAT, 2)
         cmd.Parameters.AddWithValue("@amount_due", CDbl(txt_amount_due.Text))
         cmd.Parameters.AddWithValue("@due_date", M_gn.GetdateStart(DateTimePicker2_due_date.Value))
         cmd.Parameters.AddWithValue("@remark", Txt_Remark.Text)
-        cmd.Parameters.AddWithValue("@discount_amount", CDbl(txt_discountAmount.Text))
+        cmd.Parameters.AddWithValue("@discount_amount", If(txt_discountAmount.Text.Trim() = "", 0.0, CDbl(txt_discountAmount.Text)))
         cmd.Parameters.AddWithValue("@vat_type", chk_vatType_include.Checked)
         Dim s = txt_vat_percent.Text.Replace("%", "").Trim()
         Dim vat_percent As Double = CDbl(s)
