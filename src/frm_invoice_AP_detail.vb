@@ -3,6 +3,9 @@ Imports DevExpress.XtraEditors.Controls
 
 Public Class frm_invoice_AP_detail
 
+    Private skipNextActivatedSearch As Boolean = False
+    Private italicCellFont As Font
+
     Private Sub frm_invoice_AP_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Cursor.Current = Cursors.WaitCursor
@@ -45,9 +48,12 @@ Public Class frm_invoice_AP_detail
     End Sub
     ''' <summary>
     ''' Activated fires whenever the form regains focus, including after the supplier dialog closes.
-    ''' Each return reruns the full query with the current filters.
+    ''' Each return reruns the full query with the current filters, except after a query that failed
+    ''' (its message box also activates the form), until a search succeeds.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skipNextActivatedSearch Then Exit Sub
+        skipNextActivatedSearch = True
         Search_Data_To_DataGridView1()
     End Sub
     '===========================================================================================================
@@ -174,8 +180,13 @@ Public Class frm_invoice_AP_detail
 	                    LEFT JOIN tbl_expense_category_item ci ON i.item_id=ci.item_id
 	                    LEFT JOIN tbl_expense_category cat ON ci.category_id=cat.category_id
 	                    LEFT JOIN tbl_division di ON i.division_id = di.division_id
-	                    LEFT JOIN tbl_payment_item pmi ON iv.invoice_id = pmi.invoice_id
-	                    LEFT JOIN tbl_payment_header pm ON pmi.payment_id = pm.payment_id
+	                    OUTER APPLY (
+		                    SELECT TOP 1 ph.payment_number, ph.payment_status
+		                    FROM tbl_payment_item pmi
+		                    INNER JOIN tbl_payment_header ph ON pmi.payment_id = ph.payment_id
+		                    WHERE pmi.invoice_id = iv.invoice_id
+		                    ORDER BY CASE WHEN ph.payment_status = N'ชำระแล้ว' THEN 0 ELSE 1 END, ph.payment_id DESC
+	                    ) pm
 	                    WHERE {0}
                     ),
 
@@ -281,7 +292,8 @@ Public Class frm_invoice_AP_detail
                             .Rows(r).Cells(5).Value = DT.Rows(r).Item("invoice_number").ToString
 
                             .Rows(r).Cells(6).Value = DT.Rows(r).Item("invoice_no").ToString
-                            .Rows(r).Cells(6).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                            If italicCellFont Is Nothing Then italicCellFont = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                            .Rows(r).Cells(6).Style.Font = italicCellFont
                             .Rows(r).Cells(7).Value = DT.Rows(r).Item("due_dateTH").ToString
                             .Rows(r).Cells(5).Style.ForeColor = Color.Red
                             .Rows(r).Cells(8).Style.ForeColor = Color.Red
@@ -306,9 +318,8 @@ Public Class frm_invoice_AP_detail
                                 ' days_remaining counts midnights from now to the due date. Due
                                 ' tomorrow gives 1, due today gives 0 and overdue is negative, so
                                 ' the red mark covers tomorrow, today and past dates. A null due
-                                ' date reaches CInt as DBNull, which throws, and the Catch below
-                                ' stops the fill.
-                                Dim daysRemaining As Integer = CInt(DT.Rows(r).Item("days_remaining"))
+                                ' date gets no red mark.
+                                Dim daysRemaining As Integer = If(IsDBNull(DT.Rows(r).Item("days_remaining")), Integer.MaxValue, CInt(DT.Rows(r).Item("days_remaining")))
                                 If daysRemaining <= 1 Then
                                     .Rows(r).Cells(7).Style.ForeColor = Color.Red
                                 End If
@@ -365,6 +376,7 @@ Public Class frm_invoice_AP_detail
                     .Rows(.Rows.Count - 1).Selected = True
                 End If
             End With
+            skipNextActivatedSearch = False
         Catch ex As Exception
             ' Rows added before the error stay in the grid. The cursor reset below runs either way
             ' because the Catch does not rethrow.
