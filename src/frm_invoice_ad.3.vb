@@ -26,8 +26,13 @@ Partial Public Class frm_invoice_ad
 
         Dim Money_Ex As New MoneyExt
         Dim DT_iv As DataTable = cmd_excuteTeDataTable()
-        ' Rows(0) needs at least one row, so an unknown bill ID throws here before the preview
+        ' Rows(0) needs at least one row, so an unknown bill ID ends here before the preview
         ' opens.
+        If DT_iv Is Nothing OrElse DT_iv.Rows.Count = 0 Then
+            Cursor.Current = Cursors.Default
+            msg_error("ไม่พบเลขบิล " & Txt_Bil_ID.Text & " !", "ผิดพลาด")
+            Exit Sub
+        End If
         Dim Bil_Tax_PriceSNext_Vat As Double = DT_iv.Rows(0)("Bil_Tax_PriceSNext_Vat")
         Rp.Txt_Money_TH.Value = "( " & Money_Ex.NumberToThaiWord(Bil_Tax_PriceSNext_Vat) & " )"
 
