@@ -23,6 +23,7 @@ Public Class frm_invoice_list
     Dim PagedQuerySql As String = String.Empty
     Dim TotalRecords As Integer = 0
     Dim FilteredTotalPrice As Double = 0.0
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_invoice_list_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
@@ -57,6 +58,10 @@ Public Class frm_invoice_list
     ''' drops out. It also resets to page 1.
     ''' </summary>
     Private Sub frm_invoice_list_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing its error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -170,7 +175,7 @@ LEFT JOIN dbo.TB_Receipt AS receipt
 Where ISNULL(receipt.Re_id,'')=''
 AND inv.IV_date >= '" & GetdateStart(DateTimePicker1.Value) & "'
 AND inv.IV_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
-" & SearchCriteria & "ORDER BY inv.iv_id DESC")
+{0}ORDER BY inv.iv_id DESC", SearchCriteria)
 
             ' Keep this FROM/WHERE identical to the paged query, or the page count and grand total
             ' will not match the rows shown.
@@ -190,7 +195,9 @@ AND inv.IV_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
             ' Any new search starts again at page 1.
             CurrentPage = 1
             ShowCurrentPage()
+            LoadErrorShown = False
         Catch ex As Exception
+            LoadErrorShown = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         Finally
             Cursor.Current = Cursors.Default
