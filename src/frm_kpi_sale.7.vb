@@ -17,8 +17,8 @@ Partial Public Class frm_kpi_sale
     Private Sub print_report_Agreement()
         Cursor.Current = Cursors.WaitCursor
 
-        Dim P1_date As String = "TA.Pu_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) &
-            "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "'"
+        Dim P1_date As String = "TA.Pu_date >= '" & M_gn.GetdateStart(DateTimePicker1.Value) &
+            "' AND TA.Pu_date < '" & M_gn.GetdateStart(DateTimePicker2.Value.AddDays(1)) & "'"
         Dim Q1_EM As String = ""
 
         ' Any other entry adds a filter on the salesperson's full name. The sentinel entry leaves
