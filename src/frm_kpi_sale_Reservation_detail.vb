@@ -21,14 +21,14 @@ Public Class frm_kpi_sale_Reservation_detail
         Try
             Cursor.Current = Cursors.WaitCursor
             With Me.DataGridView1
-                ' Each reservation appears once per matching receipt row. The salesperson filter
+                ' Each reservation appears once, with at most one matching receipt row. The salesperson filter
                 ' must equal FirstName + " " + LastName exactly, and single quotes are doubled.
                 Sql = String.Format("SELECT Format(T1.Re_date,'dd MMMM yy','TH')as Re_DateTH, T1.*, T2.* , isnull(T3.Bil_Tax_ID,'')as Bil_Tax_ID, T4.FirstName,T4.LastName " &
                     "FROM TB_Reservation T1 " &
                     "inner join TB_Customer T2 ON T1.Cus_ID=T2.CS_ID " &
-                    "Left join tbl_receipt T3 ON T1.Re_ID=T3.Bil_Tax_SaleID " &
+                    "OUTER APPLY (SELECT TOP 1 R.Bil_Tax_ID FROM tbl_receipt R WHERE R.Bil_Tax_SaleID=T1.Re_ID ORDER BY R.Bil_Tax_ID) T3 " &
                     "Left join tb_User_Account T4 ON T1.User_EM=T4.Username " &
-                    "Where T1.Re_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' " &
+                    "Where T1.Re_date >= '" & GetdateStart(DateTimePicker1.Value) & "' AND T1.Re_date < '" & GetdateStart(DateTimePicker2.Value.AddDays(1)) & "' " &
                     "AND (T4.FirstName+' '+T4.LastName)='" & Replace(Txt_EM_Name.Text, "'", "''") & "' " &
                     "ORDER BY T1.Re_Date, T1.PJ_Name,T1.Home_name ASC")
                 Dim dt As DataTable = cmd_excuteTeDataTable()
