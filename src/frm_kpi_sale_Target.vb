@@ -134,14 +134,13 @@ Public Class frm_kpi_sale_Target
         With DataGridView1_Interested
             If .Rows.Count > 0 Then
                 For x As Integer = 0 To .Rows.Count - 1
-                    ' Only rows switched on are checked for a number; a row switched off skips
-                    ' this check.
+                    ' Every row with a status is checked for a number, whether switched on or off.
                     If .Rows(x).Cells(4).Value = True Then
                         count_on += 1
-                        If IsNumeric(.Rows(x).Cells(3).Value) = False Then
-                            M_cd.msg_confirm("ค่าของเป้าหมายต้องใส่เป็นตัวเลข !", "แจ้งเตือน")
-                            Return
-                        End If
+                    End If
+                    If Not String.IsNullOrEmpty(.Rows(x).Cells(1).Value) AndAlso IsNumeric(.Rows(x).Cells(3).Value) = False Then
+                        M_cd.msg_confirm("ค่าของเป้าหมายต้องใส่เป็นตัวเลข !", "แจ้งเตือน")
+                        Return
                     End If
                 Next
                 ' At least one status must be switched on, or nothing is saved.
@@ -153,6 +152,15 @@ Public Class frm_kpi_sale_Target
                 M_cd.msg_confirm("ไม่มีรายการ !", "แจ้งเตือน")
                 Return
             End If
+        End With
+
+        With DataGridView2_Reservation
+            For x As Integer = 0 To .Rows.Count - 1
+                If Not String.IsNullOrEmpty(.Rows(x).Cells(1).Value) AndAlso IsNumeric(.Rows(x).Cells(3).Value) = False Then
+                    M_cd.msg_confirm("ค่าของเป้าหมายต้องใส่เป็นตัวเลข !", "แจ้งเตือน")
+                    Return
+                End If
+            Next
         End With
 
         ' The count shown is the rows switched on, not the rows about to be written.
