@@ -256,6 +256,10 @@ Public Class frm_making_goasl
     End Sub
     '-------------------------------------------------------------------ส่วนของเนื้อหา
     Private Sub Btn_Save_meet_detail_Click(sender As Object, e As EventArgs) Handles Btn_Save_meet_detail.Click
+        If String.IsNullOrEmpty(Meet_id) Then
+            msg_confirm("กรุณาเลือกหัวข้อการประชุม ! ", "แจ้งเตือน")
+            Exit Sub
+        End If
         If confirm("คุณต้องการบันทึกเนื้อหาการประชุม ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         Sql = "select count (*) from TB_Meeting_sub Where Meet_id='" & Meet_id & "'"
