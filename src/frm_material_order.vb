@@ -87,11 +87,11 @@ Public Class frm_material_order
             With DataGridView1
                 If .Columns(e.ColumnIndex).HeaderText = "..." Then
 
-                    ' Cells 1 to 3 are kept for the context menu, and material_name is shown in
+                    ' Cells 1, 2 and 4 are kept for the context menu, and material_name is shown in
                     ' the delete confirmation.
                     rows_id = .Rows(e.RowIndex).Cells(1).Value
                     material_id = .Rows(e.RowIndex).Cells(2).Value
-                    material_name = .Rows(e.RowIndex).Cells(3).Value
+                    material_name = .Rows(e.RowIndex).Cells(4).Value
                     Dim pos As New Point(MousePosition.X, MousePosition.Y) ' แสดง แป้นที่ mouse
                     ContextMenuStrip1.Show(pos)
 
@@ -268,6 +268,13 @@ Public Class frm_material_order
                     Clear_TextBox()
                     Me.Close()
                 Else
+                    ' Remove the rows this save wrote so the bill number can be saved again.
+                    M_cd.connect()
+                    For Each target As String In {"tbl_material_stock_processed where bill_number", "tbl_material_stock where bill_receiv_order_number", "tbl_material_order where bill_number"}
+                        M_cd.cmd = New SqlClient.SqlCommand("delete from " & target & "=@bill_number", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                        M_cd.cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
+                        M_cd.cmd.ExecuteNonQuery()
+                    Next
                     M_cd.msg_confirm(" not success บันทึกข้อมูลไม่สำเร็จ ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
                     Exit Sub
                 End If
