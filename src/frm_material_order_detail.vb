@@ -32,11 +32,13 @@ Public Class frm_material_order_detail
     ''' reloaded every time.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        Dim selLocation As String = Me.Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         Call cmd_excuteComboBoxAndListBox(Me.Combo_location) 'เรียกใช้ sub cmd_excuteComboBox
         Me.Combo_location.Items.Add("ทั้งหมด")
         ' Selecting the all-locations item means no location filter is applied.
-        Me.Combo_location.Text = "ทั้งหมด"
+        If Not Me.Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Me.Combo_location.Text = selLocation
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -85,7 +87,7 @@ Public Class frm_material_order_detail
                 End If
                 '---------------------------------------------------------------------------------
                 Sql = String.Format("WITH bii_order AS (
-                    SELECT 
+                    SELECT DISTINCT 
                         MOR.bill_order_id, 
                         MOR.bill_number, 
                         MOR.bill_date, 
@@ -141,12 +143,11 @@ Public Class frm_material_order_detail
                         .Rows(i).Cells(8).Value = dt.Rows(i).Item("processed_spec").ToString
                         .Rows(i).Cells(9).Value = dt.Rows(i).Item("processed_size").ToString
 
-                        ' A bill with no processed row gives DBNull here. CDbl then throws, and
-                        ' the catch shows the message with only the rows filled so far.
-                        .Rows(i).Cells(10).Value = CDbl(dt.Rows(i).Item("processed_tap_qty")).ToString("#,##0")
+                        ' A bill with no processed row gives DBNull here, which is shown as 0.
+                        .Rows(i).Cells(10).Value = CDbl(If(IsDBNull(dt.Rows(i).Item("processed_tap_qty")), 0, dt.Rows(i).Item("processed_tap_qty"))).ToString("#,##0")
                         ' "#,##0" rounds to a whole number, so 1234.6 shows as "1,235".
-                        .Rows(i).Cells(11).Value = CDbl(dt.Rows(i).Item("processed_weight_unit")).ToString("#,##0")
-                        .Rows(i).Cells(12).Value = CDbl(dt.Rows(i).Item("quantity_in")).ToString("#,##0")
+                        .Rows(i).Cells(11).Value = CDbl(If(IsDBNull(dt.Rows(i).Item("processed_weight_unit")), 0, dt.Rows(i).Item("processed_weight_unit"))).ToString("#,##0")
+                        .Rows(i).Cells(12).Value = CDbl(If(IsDBNull(dt.Rows(i).Item("quantity_in")), 0, dt.Rows(i).Item("quantity_in"))).ToString("#,##0")
                         .Rows(i).Cells(13).Value = dt.Rows(i).Item("processed_remark").ToString
 
                         .Rows(i).Cells(2).Style.ForeColor = Color.Blue
