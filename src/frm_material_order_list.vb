@@ -163,7 +163,7 @@ Public Class frm_material_order_list
                         .Rows(z).Cells(11).Value = dt.Rows(z)("material_width_mm").ToString()
                         ' The quantity is shown as a whole number with separators, for example
                         ' 1234.6 shows as "1,235".
-                        .Rows(z).Cells(12).Value = CDbl(dt.Rows(z)("quantity_out")).ToString("#,##0")
+                        .Rows(z).Cells(12).Value = If(IsDBNull(dt.Rows(z)("quantity_out")), 0.0, CDbl(dt.Rows(z)("quantity_out"))).ToString("#,##0")
                         .Rows(z).Cells(13).Value = dt.Rows(z)("material_unit").ToString()
                         .Rows(z).Cells(14).Value = dt.Rows(z)("bill_remark").ToString()
                         .Rows(z).Cells(15).Value = dt.Rows(z)("bill_user").ToString()
