@@ -106,13 +106,21 @@ Public Class frm_material_raw
         cmd.Parameters.AddWithValue("material_spec", txt_spec_mat.Text)
         cmd.Parameters.AddWithValue("material_size", txt_size.Text)
         cmd.Parameters.AddWithValue("material_width_mm", txt_width_mm.Text)
-        cmd.Parameters.AddWithValue("material_weight_kg", txt_weight_kg.Text)
+        cmd.Parameters.AddWithValue("material_weight_kg", CDbl(txt_weight_kg.Text))
         cmd.Parameters.AddWithValue("material_unit", txt_unit.Text)
         cmd.Parameters.AddWithValue("material_source", txt_mat_source.Text)
         cmd.Parameters.AddWithValue("material_supplier", txt_mat_supplier.Text)
         cmd.Parameters.AddWithValue("material_remark", txt_material_remark.Text)
         ' When no row is affected, the inputs stay in place so the user can retry.
-        If cmd.ExecuteNonQuery = 0 Then
+        Dim rows_affected As Integer
+        Try
+            rows_affected = cmd.ExecuteNonQuery
+        Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            msg_error("บันทึกข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+            Exit Sub
+        End Try
+        If rows_affected = 0 Then
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         Else
@@ -140,12 +148,20 @@ Public Class frm_material_raw
         cmd.Parameters.AddWithValue("material_spec", txt_spec_mat.Text)
         cmd.Parameters.AddWithValue("material_size", txt_size.Text)
         cmd.Parameters.AddWithValue("material_width_mm", txt_width_mm.Text)
-        cmd.Parameters.AddWithValue("material_weight_kg", txt_weight_kg.Text)
+        cmd.Parameters.AddWithValue("material_weight_kg", CDbl(txt_weight_kg.Text))
         cmd.Parameters.AddWithValue("material_unit", txt_unit.Text)
         cmd.Parameters.AddWithValue("material_source", txt_mat_source.Text)
         cmd.Parameters.AddWithValue("material_supplier", txt_mat_supplier.Text)
         cmd.Parameters.AddWithValue("material_remark", txt_material_remark.Text)
-        If cmd.ExecuteNonQuery = 0 Then
+        Dim rows_affected As Integer
+        Try
+            rows_affected = cmd.ExecuteNonQuery
+        Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            msg_error("แก้ไขข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+            Exit Sub
+        End Try
+        If rows_affected = 0 Then
             msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         Else
