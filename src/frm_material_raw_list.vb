@@ -3,6 +3,7 @@ Public Class frm_material_raw_list
     Dim material_id As String
     Dim currentPage As Integer = 1
     Dim totalRows As Integer = 0
+    Dim loadingGrid As Boolean = False
 
     Private Sub frm_material_raw_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
@@ -52,6 +53,9 @@ Public Class frm_material_raw_list
     ''' reloads after an add or edit. It keeps the current page rather than going back to page 1.
     ''' </summary>
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown while the list loads re-activates the form; that activation
+        ' does not reload.
+        If loadingGrid Then Return
         Get_Data_To_GridView1()
     End Sub
 
@@ -151,6 +155,7 @@ Public Class frm_material_raw_list
     End Sub
 
     Friend Sub Get_Data_To_GridView1(Optional resetPage As Boolean = False)
+        loadingGrid = True
         Try
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
@@ -227,6 +232,7 @@ Public Class frm_material_raw_list
             totalRows = 0
             UpdatePaginationStatus()
         End Try
+        loadingGrid = False
         ' This sits outside the Try block, so the cursor is restored on both the success and the
         ' error path.
         Cursor.Current = Cursors.Default
