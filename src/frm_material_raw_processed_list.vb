@@ -181,7 +181,7 @@ Public Class frm_material_raw_processed_list
                         .Rows(i).Cells(6).Value = dt.Rows(i)("processed_spec").ToString
                         .Rows(i).Cells(7).Value = dt.Rows(i)("processed_size").ToString
                         .Rows(i).Cells(8).Value = CDbl(dt.Rows(i)("processed_width_mm")).ToString("#,##0")
-                        .Rows(i).Cells(9).Value = CDbl(dt.Rows(i)("processed_thickness_mm")).ToString("#,##0")
+                        .Rows(i).Cells(9).Value = CDbl(dt.Rows(i)("processed_thickness_mm")).ToString("#,##0.###")
                         .Rows(i).Cells(10).Value = CDbl(dt.Rows(i)("processed_weight_kg")).ToString("#,##0")
                         .Rows(i).Cells(11).Value = dt.Rows(i)("processed_unit").ToString
                         .Rows(i).Cells(12).Value = dt.Rows(i)("processed_remark").ToString
