@@ -4,6 +4,7 @@
 ''' </summary>
 Public Class frm_material_raw_processed_select
     Dim processed_id As String
+    Dim loading_grid As Boolean = False
     Private Sub frm_material_raw_processed_select_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         With DataGridView1
@@ -36,6 +37,9 @@ Public Class frm_material_raw_processed_select
     ''' and scroll position are lost.
     ''' </summary>
     Private Sub frm_material_raw_select_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown while the grid loads re-activates the form; that activation
+        ' does not reload.
+        If loading_grid Then Exit Sub
         Get_Data_To_GridView1()
     End Sub
 
@@ -51,6 +55,7 @@ Public Class frm_material_raw_processed_select
         Get_Data_To_GridView1()
     End Sub
     Friend Sub Get_Data_To_GridView1()
+        loading_grid = True
         Try
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
@@ -96,6 +101,7 @@ Public Class frm_material_raw_processed_select
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" + ex.Message, "แจ้งเตือน")
         End Try
+        loading_grid = False
         ' Outside the Try so the cursor is reset after an error too.
         Cursor.Current = Cursors.Default
     End Sub
