@@ -264,7 +264,7 @@ Public Class frm_material_raw_processed_stock_balance
                 ' The upper bound is built from the day after the chosen end date, so movements
                 ' made during the end date itself fall inside the range.
                 Dim timeEnd As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
-                where = "processed_date Between '" & timeStart & "' AND '" & timeEnd & "' 
+                where = "processed_date >= '" & timeStart & "' AND processed_date < '" & timeEnd & "' 
                     AND MSTP.processed_id= '" & Replace(processed_id, "'", "''") & "' 
                     AND processed_location='" & Replace(processed_location, "'", "''") & "'"
                 ' The running balances add movements in ascending date and bill order, but rows
@@ -282,16 +282,16 @@ Public Class frm_material_raw_processed_stock_balance
                     processed_tap_qty, 
                     processed_tap_qty_out, 
                     SUM(MSTP.processed_tap_qty - MSTP.processed_tap_qty_out) 
-                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number) AS total_balance_tab,
+                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number ROWS BETWEEN UNBOUNDED PRECEDING AND CURRENT ROW) AS total_balance_tab,
                     processed_weight_unit, 
                     quantity_in, 
                     quantity_out,
                     SUM(MSTP.quantity_in - MSTP.quantity_out) 
-                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number) AS total_balance
+                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number ROWS BETWEEN UNBOUNDED PRECEDING AND CURRENT ROW) AS total_balance
                 FROM 
                     dbo.tbl_material_stock_processed AS MSTP  
                 WHERE {where} 
-                     ORDER BY MSTP.processed_date DESC"
+                     ORDER BY MSTP.processed_date DESC, MSTP.bill_number DESC"
                 tb = cmd_excuteTeDataTable()
                 .Rows.Clear()
                 If tb.Rows.Count > 0 Then
@@ -460,7 +460,7 @@ Public Class frm_material_raw_processed_stock_balance
         Dim timeEnd As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
         ' This uses the item from the last grid click and the current date pickers, the same rule
         ' as get_date_story.
-        where = "processed_date Between '" & timeStart & "' AND '" & timeEnd & "' 
+        where = "processed_date >= '" & timeStart & "' AND processed_date < '" & timeEnd & "' 
                     AND MSTP.processed_id= '" & Replace(processed_id, "'", "''") & "' 
                     AND processed_location='" & Replace(processed_location, "'", "''") & "'"
         ' This uses the same window ordering as the screen query so the printed running balances
@@ -479,17 +479,17 @@ Public Class frm_material_raw_processed_stock_balance
 					processed_tap_qty, 
                     processed_tap_qty_out, 
                     SUM(MSTP.processed_tap_qty - MSTP.processed_tap_qty_out) 
-                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number) AS total_balance_tab,
+                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number ROWS BETWEEN UNBOUNDED PRECEDING AND CURRENT ROW) AS total_balance_tab,
                     processed_weight_unit, 
                     quantity_in, 
                     quantity_out,
                     SUM(MSTP.quantity_in - MSTP.quantity_out) 
-                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number) AS total_balance
+                        OVER (ORDER BY MSTP.processed_date, MSTP.bill_number ROWS BETWEEN UNBOUNDED PRECEDING AND CURRENT ROW) AS total_balance
                 FROM 
                     dbo.tbl_material_stock_processed AS MSTP
 				INNER JOIN tbl_material_raw_processed MRP ON MSTP.processed_id=MRP.processed_id  
                 WHERE {where} 
-                     ORDER BY MSTP.processed_date DESC"
+                     ORDER BY MSTP.processed_date DESC, MSTP.bill_number DESC"
         Dim report1 As New Report_proces_stock_story
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
 
