@@ -314,7 +314,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
 					MRP.processed_spec,
 					MRP.processed_size,
                     status               
-                     ORDER BY processed_date DESC", ConWhere)
+                     ORDER BY processed_date DESC, bill_number DESC", ConWhere)
                 Dim Dt As DataTable = cmd_excuteTeDataTable()
                 .Rows.Clear()
                 If Dt.Rows.Count > 0 Then
@@ -529,7 +529,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
 					MRP.processed_spec,
 					MRP.processed_size,
                     status               
-                     ORDER BY processed_date DESC", ConWhere)
+                     ORDER BY processed_date DESC, bill_number DESC", ConWhere)
 
             Dim report As New Report_proces_stock_coil_story
             Dim sqlDataSource1 = New Telerik.Reporting.SqlDataSource()
