@@ -1,5 +1,6 @@
 Public Class frm_material_raw_select
     Dim material_id As String
+    Dim data_loaded As Boolean = False
     Private Sub frm_material_raw_select_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         With DataGridView1
@@ -27,7 +28,13 @@ Public Class frm_material_raw_select
         End If
     End Sub
     Private Sub frm_material_raw_select_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If data_loaded Then Return
+        data_loaded = True
         Get_Data_To_GridView1()
+    End Sub
+    Private Sub frm_material_raw_select_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The dialog is shown again on the same instance; the next showing loads the grid anew.
+        data_loaded = False
     End Sub
 
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
