@@ -261,7 +261,7 @@ Public Class frm_material_raw_stock_balance
                 ' chosen day are still inside the range.
                 Dim date_end As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
                 Dim Str As String
-                Str = "bill_date Between '" & date_start & "' AND '" & date_end & "' 
+                Str = "bill_date >= '" & date_start & "' AND bill_date < '" & date_end & "' 
                     AND material_id= '" & Replace(material_id, "'", "''") & "' AND location= '" & Replace(material_location, "'", "''") & "'"
                 ' The running balances are summed in ascending date and bill number order, but the
                 ' rows come back newest first, so the top row carries the latest balance. For
@@ -457,7 +457,7 @@ Public Class frm_material_raw_stock_balance
             Dim date_start As String = GetdateStart(DateTimePicker1.Value)
             Dim date_end As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
             Dim Str As String
-            Str = "bill_date Between '" & date_start & "' AND '" & date_end & "' 
+            Str = "bill_date >= '" & date_start & "' AND bill_date < '" & date_end & "' 
                     AND MR.material_id= '" & Replace(material_id, "'", "''") & "' AND location= '" & Replace(material_location, "'", "''") & "'"
 
             ' MR.material_id is qualified because both joined tables have material_id. Here the
