@@ -4,6 +4,7 @@ Public Class frm_material_raw_stock_balance_coil
     Private material_size As String
     Private material_location As String
     Private coil_number As String
+    Private data_loaded As Boolean
     Private Sub frm_material_raw_stock_balance_coil_Load(sender As Object, e As EventArgs) Handles Me.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -37,9 +38,10 @@ Public Class frm_material_raw_stock_balance_coil
         End If
     End Sub
     Private Sub frm_material_raw_stock_balance_coil_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' This runs on every activation, including a return from the print preview. It refills the
-        ' locations, appends the "all" entry last, selects it, and reloads the grid, so any
-        ' earlier location choice is reset.
+        ' This runs on the first activation only. It fills the locations, appends the "all" entry
+        ' last, selects it, and loads the grid.
+        If data_loaded Then Exit Sub
+        data_loaded = True
         Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         Combo_location.Items.Add("ทั้งหมด")
@@ -252,7 +254,7 @@ Public Class frm_material_raw_stock_balance_coil
                         OVER (ORDER BY MST.bill_date, MST.bill_receiv_order_number) AS total_balance
                 FROM 
                     tbl_material_stock MST 
-                WHERE {0}  Order by MST.bill_date DESC", where)
+                WHERE {0}  Order by MST.bill_date DESC, MST.bill_receiv_order_number DESC", where)
 
                 Dim item As DataTable = cmd_excuteTeDataTable()
                 .Rows.Clear()
@@ -330,9 +332,9 @@ Public Class frm_material_raw_stock_balance_coil
     Private Sub btn_print_stock_Click(sender As Object, e As EventArgs) Handles btn_print_stock.Click
         Dim pm As frm_Repot_Print_Preview = frm_Repot_Print_Preview
         Dim txt_search As String = real_escape_string(Me.Txt_Search.Text)
-        ' The print search matches spec, size and coil number but not material_source, so the
-        ' printed list can hold fewer rows than the grid for the same search text.
-        Dim where As String = "(MR.material_spec Like '%" & txt_search & "%'
+        ' The print search matches the same columns as the grid search.
+        Dim where As String = "(MR.material_source Like '%" & txt_search & "%'
+                    OR MR.material_spec Like '%" & txt_search & "%'
                     OR MR.material_size Like '%" & txt_search & "%'
                     OR total_st.coil_number Like '%" & txt_search & "%')"
         If Combo_location.Text <> "ทั้งหมด" Then
@@ -434,7 +436,7 @@ Public Class frm_material_raw_stock_balance_coil
                 FROM 
                     tbl_material_stock MST 
 					LEFT JOIN tbl_material_raw MR ON MST.material_id=MR.material_id
-                       WHERE {0}  ORDER BY MST.bill_date DESC", where)
+                       WHERE {0}  ORDER BY MST.bill_date DESC, MST.bill_receiv_order_number DESC", where)
 
         Dim newReport As New Report_mat_stock_coil_story
         Dim sqlDataSource As New Telerik.Reporting.SqlDataSource()
