@@ -424,7 +424,7 @@ Public Class frm_meeting_lis
         With DataGridView2
             M_cd.connect()
             For i = 0 To .Rows.Count - 1
-                If Not String.IsNullOrEmpty(DataGridView2.Rows(i).Cells(4).Value) Then
+                If Not String.IsNullOrEmpty(DataGridView2.Rows(i).Cells(2).Value) Then
                     M_cd.Sql = "insert into TB_Meeting_sub (Meet_id,Meet_1,Meet_2,Meet_3,Meet_4) values(@Meet_id,@Meet_1,@Meet_2,@Meet_3,@Meet_4)"
                     If My.Settings.Swicht_ConnectionString_Control = "" Then
                         M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn)
