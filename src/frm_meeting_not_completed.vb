@@ -60,9 +60,9 @@ Public Class frm_meeting_not_completed
             ' the same strings the grid combo offers.
             If ComboBox_status.Text = "ทั้งหมด" Then
                 ' Single quotes in the topic are doubled so the text stays inside the SQL literal.
-                Sql = String.Format("select *, DATEDIFF(DAY, getdate(), Meet_2) AS day_count from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC ")
+                Sql = ("select *, DATEDIFF(DAY, getdate(), Meet_2) AS day_count from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC ")
             Else
-                Sql = String.Format("select *, DATEDIFF(DAY, getdate(), Meet_2) AS day_count from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.Meet_4 = '" & ComboBox_status.Text.Replace("'", "''") & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC ")
+                Sql = ("select *, DATEDIFF(DAY, getdate(), Meet_2) AS day_count from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.Meet_4 = '" & ComboBox_status.Text.Replace("'", "''") & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC ")
             End If
 
             ' This runs the query held in Sql, so Sql must be set just before the call.
@@ -191,9 +191,9 @@ Public Class frm_meeting_not_completed
         With frm_Repot_Print_Preview
 
             If ComboBox_status.Text = "ทั้งหมด" Then
-                Sql = String.Format("Select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
+                Sql = ("Select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
             Else
-                Sql = String.Format("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.Meet_4 = '" & ComboBox_status.Text.Replace("'", "''") & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
+                Sql = ("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T2.Meet_4 = '" & ComboBox_status.Text.Replace("'", "''") & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
             End If
 
             Dim report1 = New Roport_Meeting()
