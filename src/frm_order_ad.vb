@@ -108,13 +108,13 @@ Public Class frm_order_ad
             Sql = "Select customer_order_bill_number, format(Getdate(),'yyMM','EN') as yyMM, format(Getdate(),'MM','EN') as MM from tbl_setting"
             Dim dt As DataTable = cmd_excuteTeDataTable()
             Dim CYYMM As String = dt.Rows(0)("yyMM")
-            Sql = "select count(order_number) from tbl_order_processing where format(order_date, 'yyMM') = @yyMM"
+            Sql = "select count(order_number) from tbl_order_processing where format(order_date, 'yyMM', 'EN') = @yyMM"
             cmd = Create_command(Sql)
             cmd.Parameters.AddWithValue("yyMM", CYYMM)
             ' With no order yet this month the sequence starts at 001. Otherwise it continues from
             ' the highest existing number.
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                Sql = "select TOP(1) (order_number) as Max_ID from tbl_order_processing where format(order_date, 'yyMM') = @yyMM ORDER BY order_number DESC"
+                Sql = "select TOP(1) (order_number) as Max_ID from tbl_order_processing where format(order_date, 'yyMM', 'EN') = @yyMM ORDER BY order_number DESC"
                 cmd = Create_command(Sql)
                 cmd.Parameters.AddWithValue("yyMM", CYYMM)
                 Dim dt3 As DataTable = Fill_command(cmd)
@@ -263,6 +263,7 @@ Public Class frm_order_ad
                         DataGridView2.Rows.RemoveAt(i)
                     End If
                 Next i
+                level_rows_DataGridView2()
                 Sum_total_DataGridView()
             End If
         End With
@@ -619,6 +620,7 @@ Public Class frm_order_ad
             End With
         Catch ex As Exception
             msg_confirm("อัพเดทจำนวนสต็อกผิดพลาด ! (tbl_order_processing_prd)" & ex.Message, "แจ้งเตือน")
+            Throw
         End Try
     End Sub
 
