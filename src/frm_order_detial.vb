@@ -1,5 +1,7 @@
 Public Class frm_order_detial
 
+    Private skip_next_activated_reload As Boolean = False
+
     Private Sub frm_order_detial_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
         DateTimePicker2.Value = GetLastDayOfMonth(Today)
@@ -28,6 +30,9 @@ Public Class frm_order_detial
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' A load that fails (its message box also activates the form) stops these reloads until one succeeds.
+        If skip_next_activated_reload Then Exit Sub
+        skip_next_activated_reload = True
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -245,7 +250,7 @@ Public Class frm_order_detial
 
             End With
 
-
+            skip_next_activated_reload = False
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
             GoTo line2
