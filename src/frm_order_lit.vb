@@ -258,6 +258,10 @@ Public Class frm_order_lit
         Dim order_id_q As String = M_gn.real_escape_string(order_id)
         M_cd.Sql = String.Format("select * from tbl_order_processing Where order_id='" & order_id_q & "'")
         Dim dt_Bl As DataTable = M_cd.cmd_excuteTeDataTable
+        If dt_Bl.Rows.Count = 0 Then
+            M_cd.msg_confirm("ไม่พบรายการที่เรียก !", "แจ้งเตือน")
+            Exit Sub
+        End If
         If M_cd.confirm("คุณต้องการลบรายการ ( " & dt_Bl.Rows(0)("order_number").ToString & " ) 
 
    ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
