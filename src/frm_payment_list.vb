@@ -343,6 +343,10 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
             Dim TotalPaid_amount As Double = 0
             Dim TotalBalance_amount As Double = 0
 
+            For colIndex As Integer = 4 To 10
+                DataGridView1.Columns(colIndex).Visible = Check_columEx.Checked
+            Next
+
             If DtStart.Rows.Count > 0 Then
                 For i = 0 To DtStart.Rows.Count - 1
                     .Rows.Add()
@@ -596,7 +600,7 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
             Pay_ID, 
             Receipt_No, 
             FORMAT(Pay_Date,'dd MMM yy','TH') AS Pay_DateTH,
-            Pay_Amount, 
+            ISNULL(Pay_Amount, 0) AS Pay_Amount, 
             Remark,
             Due_Day,
 
@@ -629,6 +633,7 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
         LEFT JOIN tb_Sale_Installment_Payment tbi 
     ON tbh.Install_ID = tbi.Install_ID
             WHERE {0}
+            ORDER BY tbi.Pay_ID
             ", wheree)
 
         Dim table1 As DataTable = cmd_excuteTeDataTable()
