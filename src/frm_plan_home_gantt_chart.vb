@@ -202,6 +202,7 @@ Public Class frm_plan_home_gantt_chart
             End If
 
             ' เพิ่ม Event RowClick
+            RemoveHandler gridView.RowClick, AddressOf GridView_RowClick
             AddHandler gridView.RowClick, AddressOf GridView_RowClick
 
             ' ไม่ให้ Sort คอลัมน์ใน GridView
@@ -257,6 +258,7 @@ Public Class frm_plan_home_gantt_chart
             buttonColumn_edit.ColumnEdit = btnRepositoryItem
 
             'ระบายสี ชื่อคอลัมน์
+            RemoveHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
             AddHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
         End If
 
@@ -363,7 +365,7 @@ Public Class frm_plan_home_gantt_chart
     End Sub
 
     Private Sub SearchControl2_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SearchControl2.ButtonClick
-        Getdata_home_task(homeid)
+        Getdata_home_task(homeid, CleanTextinput(SearchControl2.Text))
     End Sub
 
     'ดึงข้อมูลกิจกรรม
@@ -489,7 +491,7 @@ Public Class frm_plan_home_gantt_chart
                 If tsk_star_date.Month = tsk_end_date.Month Then
                     ' ถ้าเริ่มต้นและสิ้นสุดอยู่ในเดือนเดียวกัน
                     While currentDate <= tsk_end_date
-                        Dim columnIndex As Integer = currentDate.Day + columnIndex_color - 1
+                        Dim columnIndex As Integer = (currentDate.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
                         If columnIndex >= columnIndex_color And columnIndex < .Columns.Count Then
 
                             ' สร้าง cell แบบ link เเละใส่ข้อมูล color
@@ -522,15 +524,15 @@ Public Class frm_plan_home_gantt_chart
 
                     ' ใส่สีบ้านที่เสร็จเเล้ว วันเสร็จ
                     If dt.Rows(i)("status").ToString() = "ดำเนินการสำเร็จ" Then
-                        Dim columnIndex_date_success As Integer = tsk_date_success.Day + columnIndex_color - 1
-                        If columnIndex_date_success >= columnIndex_color And columnIndex_date_success <= 34 Then
+                        Dim columnIndex_date_success As Integer = (tsk_date_success.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
+                        If columnIndex_date_success >= columnIndex_color And columnIndex_date_success < .Columns.Count Then
                             .Rows(i).Cells(columnIndex_date_success).Style.BackColor = Color.FromArgb(0, 230, 0)
                         End If
                     End If
                 Else
                     ' ถ้าเริ่มต้นและสิ้นสุดอยู่ต่างเดือนกัน
                     While currentDate.Month = tsk_star_date.Month AndAlso currentDate <= tsk_end_date
-                        Dim columnIndex As Integer = currentDate.Day + columnIndex_color - 1
+                        Dim columnIndex As Integer = (currentDate.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
                         If columnIndex >= columnIndex_color And columnIndex < .Columns.Count Then
                             ' สร้าง cell แบบ link เเละใส่ข้อมูล color
                             Dim linkCell As New DataGridViewLinkCell()
@@ -587,7 +589,7 @@ Public Class frm_plan_home_gantt_chart
                         Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
 
                         ' Create a DateTime object for the first day of the current month
-                        Dim firstDayOfMonth As New DateTime(Today.Year, monthIndex, 1)
+                        Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
 
                         ' Create a DateTime object for the last day of the current month
                         Dim lastDayOfMonth As DateTime = firstDayOfMonth.AddMonths(1).AddDays(-1)
@@ -606,7 +608,7 @@ Public Class frm_plan_home_gantt_chart
                             Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
 
                             ' Create a DateTime object for the first day of the current month
-                            Dim firstDayOfMonth As New DateTime(Today.Year, monthIndex, 1)
+                            Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
 
                             ' Create a DateTime object for the last day of the current month
                             Dim lastDayOfMonth As DateTime = firstDayOfMonth.AddMonths(1).AddDays(-1)
@@ -661,7 +663,7 @@ Public Class frm_plan_home_gantt_chart
                             Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
 
                             ' Create a DateTime object for the first day of the current month
-                            Dim firstDayOfMonth As New DateTime(Today.Year, monthIndex, 1)
+                            Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
 
                             ' Create a DateTime object for the last day of the current month
                             Dim lastDayOfMonth As DateTime = firstDayOfMonth.AddMonths(1).AddDays(-1)
@@ -1040,9 +1042,9 @@ Public Class frm_plan_home_gantt_chart
     Private Sub Btn_Delete_home_Click(sender As Object, e As EventArgs) Handles Btn_Delete_home.Click
 
         Sql = String.Format("SELECT 
-	        home_id,
-	        home_name
-        from tbl_plan_home WHERE home_id = '" & Replace(homeid, "'", "''") & "'")
+	        H_ID AS home_id,
+	        H_Name AS home_name
+        from tb_home WHERE H_ID = '" & Replace(homeid, "'", "''") & "'")
 
         Dim dt As DataTable = cmd_excutedatatable()
 
@@ -1067,10 +1069,9 @@ Public Class frm_plan_home_gantt_chart
 
             'delete tbl_plan_home
             Sql = "delete from tbl_plan_home WHERE home_id = '" & Replace(home_id, "'", "''") & "'"
-            If cmd_excuteNonquery() > 0 Then
-                msg_ok("ดำเนินการลบ (" & home_name & ") สำเร็จ", "สำเร็จ")
-                getdata_GridControl1()
-            End If
+            cmd_excuteNonquery()
+            msg_ok("ดำเนินการลบ (" & home_name & ") สำเร็จ", "สำเร็จ")
+            getdata_GridControl1()
         Else
             msg_confirm("ไม่พบข้อมูล !", "แจ้งเตือน")
         End If
@@ -1115,6 +1116,7 @@ Public Class frm_plan_home_gantt_chart
                 End If
             End With
         Catch ex As Exception
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then msg_confirm(ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
