@@ -51,7 +51,7 @@ Public Class frm_plan_project_ad
             ' The duplicate check runs only when the name has changed, so the plan's own current
             ' name is not counted as a duplicate.
             If pname <> Txt_project_name.Text Then
-                Sql = "SELECT COUNT(*) FROM TB_Project WHERE PJ_Name='" & Txt_project_name.Text.Replace("'", "''") & "'"
+                Sql = "SELECT COUNT(*) FROM TB_Project WHERE PJ_Name='" & Txt_project_name.Text.Replace("'", "''") & "' AND pj_Id<>'" & lbl_project_id.Text.Replace("'", "''") & "'"
                 If cmd_excuteScalar() > 0 Then
                     msg_confirm("ชื่อแผนโครงการนี้มีแล้วในระบบ ไม่ควรตั้งชื่อที่ซ้ำกัน !", "แจ้งเตือน")
                     Txt_project_name.Focus()
