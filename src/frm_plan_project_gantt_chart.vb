@@ -183,6 +183,7 @@ Public Class frm_plan_project_gantt_chart
                 gridView.Columns.Insert(0, colNumber)
             End If
 
+            RemoveHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
             ' ✅ ตั้งค่า Column Header Text
@@ -215,6 +216,7 @@ Public Class frm_plan_project_gantt_chart
                 gridView.ExpandAllGroups() ' ✅ แสดงผลทั้งหมดตอนเริ่มต้น
             End If
 
+            RemoveHandler gridView.RowClick, AddressOf GridView_RowClick
             AddHandler gridView.RowClick, AddressOf GridView_RowClick
 
             ' ตั้งค่าการเรียงข้อมูล 
@@ -270,6 +272,7 @@ Public Class frm_plan_project_gantt_chart
             GridControl1.RepositoryItems.Add(repoBtn)
 
             gridColBtn.ColumnEdit = repoBtn
+            RemoveHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
             AddHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
 
             ' กำหนดความกว้าง Column ชื่อโครงการให้แสดง 
@@ -504,10 +507,11 @@ Public Class frm_plan_project_gantt_chart
                 dgv.Rows(i).Cells(dayIndex).Value = dayIndex - columnIndex_color + 1
                 dgv.Rows(i).Cells(dayIndex).Style.ForeColor = Color.Gray
             Next
-            ' Only the same-month case draws the whole span. A phase that crosses a month end
-            ' falls to the Else branch, which stops at the end of the start month, matching the
-            ' single month of day columns.
-            If startDate.Month = endDate.Month Then
+            ' Only the same-month case inside the shown month draws the whole span. Any other
+            ' phase falls to the Else branch, which draws only its days inside the single month
+            ' of day columns.
+            Dim shownMonth As Integer = Convert.ToDateTime(dt.Rows(i)("min_start_date")).Month
+            If startDate.Month = shownMonth AndAlso startDate.Month = endDate.Month Then
                 ' Each day in the span is replaced with a DataGridViewLinkCell.
                 ' DataGridView1_CellClick opens the phase editor only for link cells, so these are
                 ' the clickable part of the bar.
@@ -570,7 +574,7 @@ Public Class frm_plan_project_gantt_chart
                     End If
                 End If
             Else
-                While currentDate.Month = startDate.Month AndAlso currentDate <= endDate
+                While currentDate.Month = shownMonth AndAlso currentDate <= endDate
                     ' คำนวณ index ของคอลัมน์สำหรับวันที่ปัจจุบัน
                     Dim dateColumnIndex As Integer = currentDate.Day + columnIndex_color - 1
 
@@ -629,10 +633,10 @@ Public Class frm_plan_project_gantt_chart
                     Dim colMonth As Integer = Integer.Parse(col.Name.Replace("Month", ""))
 
                     ' 🎯 แปลงเลขเดือน "02" เป็นวันสุดท้ายของเดือน
-                    Dim year As Integer = Today.Year
+                    Dim year As Integer = Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year + (col.Index - columnIndex_color) \ 12
                     Dim MonthDayEnd = New DateTime(year, colMonth, 1).AddMonths(1).AddDays(-1)
                     ' The gray placeholder is the month's last day, e.g. February shows 29 when
-                    ' today's year is 2024.
+                    ' the column's year is 2024.
                     Me.DataGridView1.Rows(i).Cells(col.Index).Value = MonthDayEnd.ToString("dd")
                     Me.DataGridView1.Rows(i).Cells(col.Index).Style.ForeColor = Color.Gray
                 End If
@@ -650,7 +654,7 @@ Public Class frm_plan_project_gantt_chart
                         Dim colMonth As Integer = Integer.Parse(col.Name.Replace("Month", ""))
 
                         ' 🎯 แปลงเลขเดือน "02" เป็นวันสุดท้ายของเดือน
-                        Dim year As Integer = Today.Year
+                        Dim year As Integer = Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year + (col.Index - columnIndex_color) \ 12
                         Dim firstDay = New DateTime(year, colMonth, 1) ' วันแรก "01"
                         Dim lastDay = firstDay.AddMonths(1).AddDays(-1)
 
@@ -718,7 +722,7 @@ Public Class frm_plan_project_gantt_chart
                     If col.Index >= columnIndex_color Then
                         ' เช็คค่า column ชื่อ Month02 → ดึงเลข 02
                         Dim colMonth As Integer = Integer.Parse(col.Name.Replace("Month", ""))
-                        Dim year As Integer = Today.Year
+                        Dim year As Integer = Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year + (col.Index - columnIndex_color) \ 12
 
                         ' 🎯 วันแรกของเดือน
                         Dim firstDay = New DateTime(year, colMonth, 1)
