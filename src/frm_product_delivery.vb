@@ -63,16 +63,16 @@ Public Class frm_product_delivery
 
             Dim yyMM As String = DT.Rows(0).Item("yyMM")
             Dim MM As String = DT.Rows(0).Item("MM")
+            Dim prefix As String = DT.Rows(0).Item("product_delivery_bill_number").ToString & yyMM & "-"
 
-
-            Sql = "select count(bill_number) from tbl_product_delivery where format(bill_date, 'yyMM') = '" & Replace(yyMM, "'", "''") & "'"
+            Sql = "select count(bill_number) from tbl_product_delivery where left(bill_number, " & prefix.Length & ") = '" & Replace(prefix, "'", "''") & "'"
             ' The count is checked first because DT_Max.Rows(0) would throw when no bill exists
             ' for this month.
             If cmd_excuteScalar() > 0 Then
                 ' The order is textual. It matches numeric order only while the counter stays at
                 ' three digits. For example, if the newest bill of the month ends in "-007", the
                 ' next one ends in "-008".
-                Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_delivery where format(bill_date, 'yyMM') = '" & Replace(yyMM, "'", "''") & "' ORDER BY bill_number DESC"
+                Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_delivery where left(bill_number, " & prefix.Length & ") = '" & Replace(prefix, "'", "''") & "' ORDER BY bill_number DESC"
                 Dim DT_Max As DataTable = cmd_excuteTeDataTable()
                 Dim Max As String = DT_Max.Rows(0).Item("Max_ID")
                 txt_bill_number.Text = DT.Rows(0).Item("product_delivery_bill_number").ToString & yyMM & "-" & (CInt(Max.Substring(Max.Length - 3)) + 1).ToString.PadLeft(3, "0")
@@ -223,7 +223,12 @@ Public Class frm_product_delivery
                 Dim product_location As String = .Rows(i).Cells(3).Value
                 Dim coil_number As String = .Rows(i).Cells(4).Value
                 Dim product_id As String = .Rows(i).Cells(1).Value
-                Dim quantity As Double = .Rows(i).Cells(11).Value
+                Dim quantity As Double = 0
+                For j As Integer = 0 To .Rows.Count - 1
+                    If CStr(.Rows(j).Cells(3).Value) = product_location AndAlso CStr(.Rows(j).Cells(4).Value) = coil_number AndAlso CStr(.Rows(j).Cells(1).Value) = product_id Then
+                        quantity += CDbl(.Rows(j).Cells(11).Value)
+                    End If
+                Next
 
                 Sql = String.Format("WITH total_balance AS (
                     SELECT
@@ -251,8 +256,8 @@ Public Class frm_product_delivery
                 ' With no matching stock row, Rows(0) throws. This handler has no Try, so the
                 ' check must find a row for every line.
                 Dim quantity_balance As Double = DT_Stock.Rows(0).Item("quantity_balance").ToString
-                ' Each grid row is compared on its own. Two rows for the same coil, product and
-                ' location are each checked against the full balance, not against their sum.
+                ' Rows for the same coil, product and location are summed and the sum is
+                ' checked against the full balance.
                 If quantity > quantity_balance Then
                     msg_confirm("จำนวนสินค้าคงเหลือไม่เพียงพอต่อการเบิก ! " & vbCrLf & vbCrLf & "จำนวนคงเหลือ " & quantity_balance & vbCrLf & vbCrLf & "กรุณาใส่จำนวนให้น้อยกว่าหรือเท่ากับจำนวนคงเหลือ", "แจ้งเตือน")
                     Exit Sub
@@ -316,9 +321,8 @@ Public Class frm_product_delivery
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
             Else
-                ' This runs only after the header row is saved. An error inside it is caught
-                ' there, so the success message and the print below still follow even if the stock
-                ' rows were not all written.
+                ' This runs only after the header row is saved. An error inside it is shown
+                ' there and passed on, so the success message and the print below are skipped.
                 Insert_update_stock_product()
                 If frm_product_delivery_list.Visible Then
                     frm_product_delivery_list.Get_Data_To_GridView1()
@@ -423,7 +427,7 @@ Public Class frm_product_delivery
             End With
         Catch ex As Exception
             msg_confirm("อัพเดทจำนวนสต็อกผิดพลาด ! (tbl_product_stock)" & ex.Message, "แจ้งเตือน")
-            Exit Sub
+            Throw
         End Try
     End Sub
 End Class
