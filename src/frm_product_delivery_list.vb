@@ -118,8 +118,8 @@ Public Class frm_product_delivery_list
                         .Rows(i).Cells(6).Value = Dt.Rows(i)("bill_refereceNo").ToString
                         .Rows(i).Cells(7).Value = Dt.Rows(i)("customer_code").ToString() 'customer code
                         .Rows(i).Cells(8).Value = Dt.Rows(i)("customer_name").ToString & "  " & Dt.Rows(i)("customer_phone").ToString() 'customer name
-                        .Rows(i).Cells(9).Value = CDbl(Dt.Rows(i)("total_quantity_out")).ToString("#,##0") '"total_quantity_out
-                        .Rows(i).Cells(10).Value = CDbl(Dt.Rows(i)("total_weight_out")).ToString("#,##0") '"total_weight_out
+                        .Rows(i).Cells(9).Value = If(IsDBNull(Dt.Rows(i)("total_quantity_out")), 0.0, CDbl(Dt.Rows(i)("total_quantity_out"))).ToString("#,##0") '"total_quantity_out
+                        .Rows(i).Cells(10).Value = If(IsDBNull(Dt.Rows(i)("total_weight_out")), 0.0, CDbl(Dt.Rows(i)("total_weight_out"))).ToString("#,##0") '"total_weight_out
                         .Rows(i).Cells(11).Value = Dt.Rows(i)("bill_remark").ToString() 'remark
                         .Rows(i).Cells(12).Value = Dt.Rows(i)("bill_user").ToString() 'user
                         '=============set forecolor
