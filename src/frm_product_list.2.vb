@@ -48,7 +48,7 @@ Public Class frm_product_list
         Get_Data_To_GridView1(False)
     End Sub
     Private Sub Combo_group_name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_group_name.SelectedIndexChanged
-        If Combo_group_name.Focus() = True Then
+        If Combo_group_name.Focused Then
             Get_Data_To_GridView1(True)
         End If
     End Sub
