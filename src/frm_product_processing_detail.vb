@@ -82,9 +82,9 @@ Public Class frm_product_processing_detail
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
                 Dim dateStart As String = GetdateStart(DateTimePicker1.Value)
-                Dim dateEnd As String = GetdateStart(DateTimePicker2.Value)
+                Dim dateEnd As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
                 Dim key As String = real_escape_string(Txt_Search.Text)
-                Dim sql_where As String = "POR.bill_date Between '" & dateStart & "' AND '" & dateEnd & "' 
+                Dim sql_where As String = "POR.bill_date >= '" & dateStart & "' AND POR.bill_date < '" & dateEnd & "' 
                     AND (POR.bill_number Like '%" & key & "%'
                     OR product_code Like '%" & key & "%'
                     OR product_name Like '%" & key & "%'
@@ -144,11 +144,10 @@ Public Class frm_product_processing_detail
                         .Rows(i).Cells(9).Value = dtt.Rows(i).Item("product_unit").ToString
                         .Rows(i).Cells(10).Value = dtt.Rows(i).Item("product_size").ToString
                         ' "#,##0" rounds to whole numbers with separators, so 1234.6 shows as
-                        ' "1,235". A DBNull value makes CDbl throw, and the Catch below reports
-                        ' it.
-                        .Rows(i).Cells(11).Value = CDbl(dtt.Rows(i).Item("quantity_in")).ToString("#,##0")
-                        .Rows(i).Cells(12).Value = CDbl(dtt.Rows(i).Item("product_weight_unit")).ToString("#,##0")
-                        .Rows(i).Cells(13).Value = CDbl(dtt.Rows(i).Item("total_weight")).ToString("#,##0")
+                        ' "1,235". A DBNull value is shown as 0.
+                        .Rows(i).Cells(11).Value = If(IsDBNull(dtt.Rows(i).Item("quantity_in")), 0.0, CDbl(dtt.Rows(i).Item("quantity_in"))).ToString("#,##0")
+                        .Rows(i).Cells(12).Value = If(IsDBNull(dtt.Rows(i).Item("product_weight_unit")), 0.0, CDbl(dtt.Rows(i).Item("product_weight_unit"))).ToString("#,##0")
+                        .Rows(i).Cells(13).Value = If(IsDBNull(dtt.Rows(i).Item("total_weight")), 0.0, CDbl(dtt.Rows(i).Item("total_weight"))).ToString("#,##0")
                         .Rows(i).Cells(2).Style.ForeColor = Color.Blue
                         .Rows(i).Cells(3).Style.ForeColor = Color.Blue
                         .Rows(i).Cells(5).Style.ForeColor = Color.Blue
