@@ -194,13 +194,12 @@ Public Class frm_product_processing_list
                         .Rows(i).Cells(10).Value = Dtb1.Rows(i).Item("processed_name").ToString
                         .Rows(i).Cells(11).Value = Dtb1.Rows(i).Item("processed_spec").ToString
                         .Rows(i).Cells(12).Value = Dtb1.Rows(i).Item("processed_size").ToString
-                        ' CDbl throws on DBNull. A bill with no matching processed or stock rows
-                        ' makes these columns NULL through the left joins. The Catch then shows
-                        ' the message, and the grid keeps the rows added so far with no totals
-                        ' row. "#,##0" renders 12345.6 as "12,346".
-                        .Rows(i).Cells(13).Value = CDbl(Dtb1.Rows(i).Item("processed_tap_qty_out")).ToString("#,##0")
-                        .Rows(i).Cells(14).Value = CDbl(Dtb1.Rows(i).Item("Total_quantity_in")).ToString("#,##0")
-                        .Rows(i).Cells(15).Value = CDbl(Dtb1.Rows(i).Item("Total_weight_balance")).ToString("#,##0")
+                        ' A bill with no matching processed or stock rows makes these columns
+                        ' NULL through the left joins, and they are shown as 0.
+                        ' "#,##0" renders 12345.6 as "12,346".
+                        .Rows(i).Cells(13).Value = If(IsDBNull(Dtb1.Rows(i).Item("processed_tap_qty_out")), 0, CDbl(Dtb1.Rows(i).Item("processed_tap_qty_out"))).ToString("#,##0")
+                        .Rows(i).Cells(14).Value = If(IsDBNull(Dtb1.Rows(i).Item("Total_quantity_in")), 0, CDbl(Dtb1.Rows(i).Item("Total_quantity_in"))).ToString("#,##0")
+                        .Rows(i).Cells(15).Value = If(IsDBNull(Dtb1.Rows(i).Item("Total_weight_balance")), 0, CDbl(Dtb1.Rows(i).Item("Total_weight_balance"))).ToString("#,##0")
                         .Rows(i).Cells(16).Value = Dtb1.Rows(i).Item("bill_remark").ToString
                         .Rows(i).Cells(17).Value = Dtb1.Rows(i).Item("bill_user").ToString
 
@@ -218,8 +217,14 @@ Public Class frm_product_processing_list
                 Dim sum_2 As Double
                 Dim sum_3 As Double
                 sum_1 = Sum_Column_DataGridView(DataGridView1, 13)
-                sum_2 = Sum_Column_DataGridView(DataGridView1, 14)
-                sum_3 = Sum_Column_DataGridView(DataGridView1, 15)
+                ' Per-bill totals repeat on every row of a bill, so each bill is counted once.
+                Dim Counted_Bills As New System.Collections.Generic.HashSet(Of String)
+                For Each r As DataRow In Dtb1.Rows
+                    If Counted_Bills.Add(r.Item("bill_number").ToString) Then
+                        sum_2 += If(IsDBNull(r.Item("Total_quantity_in")), 0, CDbl(r.Item("Total_quantity_in")))
+                        sum_3 += If(IsDBNull(r.Item("Total_weight_balance")), 0, CDbl(r.Item("Total_weight_balance")))
+                    End If
+                Next
                 Dim Style1 As String = "###,###,##0"
                 ' With AllowUserToAddRows off there is no placeholder row, so Rows.Count is the
                 ' index of the row added next.
