@@ -252,6 +252,13 @@ Public Class frm_product_select_delivery
                             End If
                         Next
                     End With
+                    For r3 = 0 To r - 1
+                        If TypeOf .Rows(r3).Cells(11).Value Is Boolean AndAlso CBool(.Rows(r3).Cells(11).Value) AndAlso Convert.ToString(.Rows(r3).Cells(0).Value) = product_id_input Then
+                            .CurrentCell = .Rows(r).Cells(10)
+                            M_cd.msg_confirm("รายการ (" & product_name_input & ") คุณได้เลือกใว้แล้ว !", "แจ้งเตือน")
+                            Exit Sub
+                        End If
+                    Next
                 End If
             Next
         End With
