@@ -37,7 +37,7 @@ Public Class frm_product_select_order
         End If
     End Sub
 
-    Private Sub frm_product_select_order_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub frm_product_select_order_Activated(sender As Object, e As EventArgs) Handles MyBase.Shown
         Get_Data_To_GridView1()
     End Sub
 
