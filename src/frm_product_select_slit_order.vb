@@ -1,6 +1,7 @@
 Public Class frm_product_select_slit_order
     Dim processed_id As String
     Dim coil_number As String ' เพิ่มตัวแปร coil_number
+    Private loading_query As Boolean = False
 
     Private Sub frm_product_select_order_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -53,10 +54,11 @@ Public Class frm_product_select_slit_order
     End Sub
 
     ''' <summary>
-    ''' The grid is queried again every time the window gets focus, including after a message box
-    ''' closes.
+    ''' The grid is queried again every time the window gets focus, except when a message box
+    ''' shown during the query closes.
     ''' </summary>
     Private Sub frm_processed_raw_select_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If loading_query Then Exit Sub
         Get_Data_To_GridView1()
     End Sub
 
@@ -81,6 +83,7 @@ Public Class frm_product_select_slit_order
     End Sub
 
     Friend Sub Get_Data_To_GridView1()
+        loading_query = True
         Try
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
             With DataGridView1
@@ -211,6 +214,7 @@ Public Class frm_product_select_slit_order
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
+        loading_query = False
         ' The cursor is reset after the Try block, so it returns to normal on both success and
         ' error.
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -314,7 +318,7 @@ Public Class frm_product_select_slit_order
                 Dim adjustedQty As Double = DtSent.Rows(0)("processed_tap_qty_balance")
 
                 ' Divide quantity_balance by adjustedQty and format the result
-                Dim temp_quantity As String = FormatQuantity(CDbl(DtSent.Rows(0)("quantity_balance") / adjustedQty))
+                Dim temp_quantity As String = If(adjustedQty <> 0, FormatQuantity(CDbl(DtSent.Rows(0)("quantity_balance") / adjustedQty)), "0")
 
 
                 ' Initialize row index for adding new rows in DataGridView
@@ -436,7 +440,7 @@ Public Class frm_product_select_slit_order
                     .txt_size.Text = DtSent.Rows(0)("processed_size").ToString() ' Size   
                     .txt_width_mm.Text = DtSent.Rows(0)("processed_width_mm").ToString() ' Width  
                     ' Weight per strip is shown as a whole number, e.g. 1,000 / 3 gives "333".
-                    .txt_processed_weight_unit.Text = (CDbl(DtSent.Rows(0)("quantity_balance") / DtSent.Rows(0)("processed_tap_qty_balance"))).ToString("#,##0")
+                    .txt_processed_weight_unit.Text = If(CDbl(DtSent.Rows(0)("processed_tap_qty_balance")) <> 0, (CDbl(DtSent.Rows(0)("quantity_balance") / DtSent.Rows(0)("processed_tap_qty_balance"))).ToString("#,##0"), "0")
                     .txt_processed_tap_qty.Text = CDbl(DtSent.Rows(0)("processed_tap_qty_balance")).ToString("#,##0") ' processed_tap_qty
 
                     .txt_processed_tap_qty.Tag = CDbl(DtSent.Rows(0)("processed_tap_qty_balance")).ToString("#,##0")
