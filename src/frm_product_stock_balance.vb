@@ -3,6 +3,7 @@ Public Class frm_product_stock_balance
     Dim product_id As String
     Dim product_name As String
     Dim product_size As String
+    Dim skip_next_activation As Boolean = False
 
     Private Sub frm_product_stock_balance_Load(sender As Object, e As EventArgs) Handles Me.Load
         With DataGridView1
@@ -43,10 +44,13 @@ Public Class frm_product_stock_balance
     End Sub
 
     ''' <summary>
-    ''' This runs every time the form is activated. It reloads both lists, resets both filters to
-    ''' all, and requeries the grid.
+    ''' This runs every time the form is activated, except after a grid query that failed (its
+    ''' message box also activates the form), until one succeeds. It reloads both lists, resets both
+    ''' filters to all, and requeries the grid.
     ''' </summary>
     Private Sub rm_product_stock_balance_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If skip_next_activation Then Exit Sub
+        skip_next_activation = True
         ' Sql is a shared variable that the helper runs, so it must be set just before each call.
         Sql = "select Distinct product_location from tbl_product_stock  Order by product_location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
@@ -199,6 +203,7 @@ Public Class frm_product_stock_balance
                 ' new list.
                 clear_material_story()
             End With
+            skip_next_activation = False
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
@@ -256,7 +261,11 @@ Public Class frm_product_stock_balance
     End Sub
 
     Private Sub btn_reset_story_Click(sender As Object, e As EventArgs) Handles btn_reset_story.Click
-        get_date_story()
+        If product_id <> "" Then
+            get_date_story()
+        Else
+            clear_material_story()
+        End If
 
     End Sub
 
@@ -269,9 +278,9 @@ Public Class frm_product_stock_balance
             With DataGridView2
                 Dim Str_Start As String = GetdateStart(DateTimePicker1.Value)
                 ' The end date is moved one day forward so that movements made later on the last
-                ' chosen day still fall inside Between.
+                ' chosen day still fall before the exclusive end.
                 Dim Str_End As String = GetdateStart(DateTimePicker2.Value.AddDays(+1))
-                Dim Str As String = "STP.product_date Between '" & Str_Start & "' AND '" & Str_End & "' 
+                Dim Str As String = "STP.product_date >= '" & Str_Start & "' AND STP.product_date < '" & Str_End & "' 
                AND STP.product_id= '" & product_id.Replace("'", "''") & "' AND product_location ='" & product_location.Replace("'", "''") & "'"
                 ' The running balance is summed oldest first over the rows that pass this WHERE,
                 ' so it covers only the chosen period. The rows are then shown newest first, which
