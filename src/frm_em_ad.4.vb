@@ -6,14 +6,15 @@ Partial Public Class frm_em_ad
 
     ''' <summary>
     ''' Saves the three detail grids by clearing each employee's old rows in TB_Emproyee_G1, G2 and
-    ''' G3, then inserting the rows now in the grids. Errors from the deletes are swallowed, so the
-    ''' inserts still run after a failed delete.
+    ''' G3, then inserting the rows now in the grids. A table whose delete fails (the helper shows
+    ''' the error and returns -1) gets no inserts, so its old rows are not duplicated.
     ''' </summary>
     Private Sub Gridview_insert_update()
+        Dim g1_ok, g2_ok, g3_ok As Boolean
         Try
             '*ลบข้อมูลก่อน
             M_cd.Sql = "delete from TB_Emproyee_G1 where Em_ID = '" & Me.txt_Em_ID.Text.Replace("'", "''") & "'"
-            M_cd.cmd_excuteNonquery()
+            g1_ok = M_cd.cmd_excuteNonquery() >= 0
         Catch ex As Exception
 
         End Try
@@ -21,28 +22,27 @@ Partial Public Class frm_em_ad
         Try
             '*ลบข้อมูลก่อน
             M_cd.Sql = "delete from TB_Emproyee_G2 where Em_ID = '" & Me.txt_Em_ID.Text.Replace("'", "''") & "'"
-            M_cd.cmd_excuteNonquery()
+            g2_ok = M_cd.cmd_excuteNonquery() >= 0
         Catch ex As Exception
 
         End Try
         Try
             '*ลบข้อมูลก่อน
             M_cd.Sql = "delete from TB_Emproyee_G3 where Em_ID = '" & Me.txt_Em_ID.Text.Replace("'", "''") & "'"
-            M_cd.cmd_excuteNonquery()
+            g3_ok = M_cd.cmd_excuteNonquery() >= 0
         Catch ex As Exception
 
         End Try
 
         'อัพเดท TB_Emproyee_G1
         Try
-            ' If an insert for G1 fails, the method returns here, so G2 and G3 get no inserts even
-            ' though their old rows were already deleted above.
+            ' If an insert for G1 fails, the error is shown and G2 and G3 are still saved.
             M_cd.connect()
             With DataGridView1
                 For R = 0 To .Rows.Count - 1
                     ' Rows with a blank column 3 are skipped. A Nothing cell compares equal to "",
                     ' so the grid's empty new-row line is never inserted.
-                    If .Rows(R).Cells(3).Value <> "" Then
+                    If g1_ok AndAlso .Rows(R).Cells(3).Value <> "" Then
                         M_cd.Sql = "insert into TB_Emproyee_G1 (Em_ID,Em_1,Em_2,Em_3,Em_4,Em_5) " &
                         "values(@Em_ID,@Em_1,@Em_2,@Em_3,@Em_4,@Em_5)"
                         ' The setting chooses the connection. An empty value uses Cn and anything
@@ -72,7 +72,6 @@ Partial Public Class frm_em_ad
             End With
         Catch ex As Exception
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Emproyee_G1 ได้ ! " & ex.Message, "แจ้งเตือน")
-            Return
         End Try
 
         'อัพเดท TB_Emproyee_G2
@@ -80,7 +79,7 @@ Partial Public Class frm_em_ad
             M_cd.connect()
             With DataGridView2
                 For R = 0 To .Rows.Count - 1
-                    If .Rows(R).Cells(3).Value <> "" Then
+                    If g2_ok AndAlso .Rows(R).Cells(3).Value <> "" Then
                         M_cd.Sql = "insert into TB_Emproyee_G2 (Em_ID,Em_1,Em_2,Em_3,Em_4,Em_5) " &
                         "values(@Em_ID,@Em_1,@Em_2,@Em_3,@Em_4,@Em_5)"
                         If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -103,7 +102,6 @@ Partial Public Class frm_em_ad
             End With
         Catch ex As Exception
             M_cd.msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Emproyee_G2 ได้ ! " & ex.Message, "แจ้งเตือน")
-            Return
         End Try
 
         'อัพเดท TB_Emproyee_G3
@@ -111,7 +109,7 @@ Partial Public Class frm_em_ad
             ' The third grid stores only one value per row, so only column 3 goes to Em_1.
             With DataGridView3
                 For R = 0 To .Rows.Count - 1
-                    If .Rows(R).Cells(3).Value <> "" Then
+                    If g3_ok AndAlso .Rows(R).Cells(3).Value <> "" Then
                         M_cd.Sql = "insert into TB_Emproyee_G3 (Em_ID,Em_1) " &
                         "values(@Em_ID,@Em_1)"
                         If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -223,9 +221,11 @@ Partial Public Class frm_em_ad
             Try
                 ' If loading fails, the error is shown and the previous image and the button states
                 ' stay as they were.
+                Dim oldImage As Image = PictureBox1.Image
                 Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
                     PictureBox1.Image = New Bitmap(img)
                 End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 Check_Open_Btn_Pic()
             Catch ex As Exception
                 M_cd.msg_error(ex.Message, "ผิดพลาด")
@@ -236,7 +236,9 @@ Partial Public Class frm_em_ad
     End Sub
 
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
 
@@ -259,7 +261,8 @@ Partial Public Class frm_em_ad
         Try
             '*ลบข้อมูลก่อน
             M_cd.Sql = "delete from TB_Emproyee_pic where Em_ID = '" & Me.txt_Em_ID.Text.Replace("'", "''") & "'"
-            M_cd.cmd_excuteNonquery()
+            ' A failed delete (the helper shows the error and returns -1) inserts no second row.
+            If M_cd.cmd_excuteNonquery() < 0 Then Exit Sub
         Catch ex As Exception
 
         End Try
@@ -297,12 +300,16 @@ Partial Public Class frm_em_ad
             ' For example, 800x600 drawn into 200x200 is squeezed more horizontally than
             ' vertically.
             grp.DrawImage(pictureBitMap, New Rectangle(0, 0, with_ic, hight_ic), New Rectangle(0, 0, pictureBitMap.Width, pictureBitMap.Height), GraphicsUnit.Pixel)
+            grp.Dispose()
+            pictureBitMap.Dispose()
 
             Dim mstream As New System.IO.MemoryStream
             ' The photo is always stored as BMP. A 200x200 picture at the Bitmap default of 32
             ' bits per pixel is about 160,000 bytes of pixel data plus the header.
             pic.Save(mstream, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim arrImage() As Byte = mstream.ToArray
+            mstream.Dispose()
+            pic.Dispose()
 
             M_cd.cmd.Parameters.AddWithValue("Em_pic", arrImage)
             Dim cou As Integer = M_cd.cmd.ExecuteNonQuery
