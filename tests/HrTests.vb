@@ -106,8 +106,12 @@ Public Class HrTests
                    f.Combo_category_Division.Focus()
                    f.Combo_category_Division.SelectedItem = cat
                    f.Combo_status.Text = "ทำงาน"
-                   f.DateTime_Date_Of_Bridth.Value = New Date(1990, 5, 1)
+                   f.DateTime_Date_Of_Bridth.Value = Date.Today.AddYears(-18).AddDays(1)
                End Sub)
+        ' Born in the year eighteen years back but not yet eighteen.
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.EndsWith("อายุต้องไม่ต่ำกว่า 18 ปี !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.DateTime_Date_Of_Bridth.Value = New Date(1990, 5, 1))
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("เพิ่มข้อมูล สำเร็จ", Ui.AnswerMessage())
@@ -122,36 +126,61 @@ Public Class HrTests
         Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายบัญชี" & tag)
         Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "ES" & tag, "พนักงาน" & tag, catId)
         Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Book_Loca, Book_Status, Activate7) values (@p0, @p1, @p2, @p3, '1')", "B" & tag, "บัญชี" & tag, "สาขา1", "เปิดใช้")
+        ' A slip whose lines were never written (an edit whose lines failed) lists with zero amounts.
+        Behind.Scalar("insert into TB_Emproyee_salary_bil (bil_id, Em_id, Book_ID, sr_date, sr_dateF_cycle, sr_dateT_cycle, sr_payment_date) values (@p0, @p1, @p2, @p3, @p3, @p3, @p3)", "SN" & tag, "ES" & tag, "B" & tag, Date.Today)
         ClickItem(main.btn_salary_bil)
         Dim bil = Ui.WaitFor(Of frm_em_salary_bil)()
+        Ui.Post(Sub() bil.Btn_Search.PerformClick())
+        Dim listed = Function() Ui.Run(Function() bil.DataGridView1.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CStr(r.Cells(2).Value) = "SN" & tag))
+        Ui.WaitUntil(Function() listed() IsNot Nothing)
+        Assert.Equal("0.00", Ui.Run(Function() CStr(listed().Cells(11).Value)))
         Ui.Post(Sub() bil.Btn_ad_bil.PerformClick())
         Dim f = Ui.WaitFor(Of frm_em_salary_slip_ad)()
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Assert.Equal("กรุณาเลือรายชื่อพนักงาน !", Ui.AnswerMessage())
-        Ui.Post(Sub() f.txt_Name_Last.PerformClick(f.txt_Name_Last.Properties.Buttons(0)))
-        Dim pick = Ui.WaitFor(Of frm_em_select)()
+        Dim pickEmployeeAndSalary = Sub()
+                                        Ui.Post(Sub() f.txt_Name_Last.PerformClick(f.txt_Name_Last.Properties.Buttons(0)))
+                                        Dim pick = Ui.WaitFor(Of frm_em_select)()
+                                        Ui.Run(Sub()
+                                                   pick.Txt_Search.Text = tag
+                                                   pick.Btn_Search.PerformClick()
+                                                   Dim col = pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index
+                                                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick.DataGridView1, {New DataGridViewCellEventArgs(col, 0)})
+                                               End Sub)
+                                        Ui.Run(Sub()
+                                                   If f.DataGridView1.Rows.Count = 0 Then f.Gridview1_adnew_rows()
+                                                   f.DataGridView1.Rows(0).Cells(3).Value = "เงินเดือน"
+                                                   f.DataGridView1.Rows(0).Cells(4).Value = "15000"
+                                                   f.Datagridview_Sum_Price()
+                                               End Sub)
+                                    End Sub
+        pickEmployeeAndSalary()
         Ui.Run(Sub()
-                   pick.Txt_Search.Text = tag
-                   pick.Btn_Search.PerformClick()
-                   Dim col = pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index
-                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick.DataGridView1, {New DataGridViewCellEventArgs(col, 0)})
-               End Sub)
-        Ui.Run(Sub()
-                   If f.DataGridView1.Rows.Count = 0 Then f.Gridview1_adnew_rows()
-                   f.DataGridView1.Rows(0).Cells(3).Value = "เงินเดือน"
-                   f.DataGridView1.Rows(0).Cells(4).Value = "15000"
-                   f.Datagridview_Sum_Price()
                    f.Combo_Book_Name.Focus()
                    f.Combo_Book_Name.SelectedItem = "บัญชี" & tag & " สาขา1"
                End Sub)
         Assert.Equal("15,000.00", Ui.Run(Function() f.Txt_total_income.Text))
         Dim slip = Ui.Run(Function() f.Txt_slip_id.Text)
+        ' A mistyped amount is warned of; saving then fails on the line and stores nothing of the slip.
+        Ui.Run(Sub() f.DataGridView1.Rows(0).Cells(4).Value = "15000 บาท")
+        Ui.Post(Sub() f.Datagridview_Sum_Price())
+        Assert.Equal("กรุณาระบุจำนวนเงินให้ถูกต้อง !", Ui.AnswerMessage())
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("ไม่สามารถบันทึกข้อมูล (รายการเงินได้) ได้ !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.DataGridView1.Rows(0).Cells(4).Value = "15000")
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", Ui.ClosePreview())
+        ' The next slip in the same window asks for the bank book again.
+        pickEmployeeAndSalary()
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Assert.Equal("กรุณาเลือกสมุดบัญชีบริษัท !", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
         Assert.Equal("ES" & tag, CStr(Behind.Scalar("select Em_id from TB_Emproyee_salary_bil where bil_id = @p0", slip)))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Emproyee_salary_bil where bil_id = @p0", slip)))
+        Assert.Equal(15000, CInt(Behind.Scalar("select sum(M_income) from TB_Emproyee_salary_sub where bil_id = @p0", slip)))
     End Sub
 
     Private Shared Sub CellClick(g As DataGridView, col As Integer, row As Integer)
