@@ -548,7 +548,9 @@ Public Class frm_em_salary_slip_ad
                 End If
 
             Catch ex As Exception
-
+                ' The old lines are still stored, so inserting would duplicate them.
+                msg_confirm("ไม่สามารถลบรายการเดิมได้ ! " & ex.Message, "แจ้งเตือน")
+                Exit Sub
             End Try
 
         End If
