@@ -26,6 +26,7 @@ Public Class frm_Vacation_ad
         Else
             Combo_Supervisor_name.Enabled = False
             ComboBox_Em_name.Enabled = False
+            ComboBox_Status.Items.Clear()
             ComboBox_Status.Items.Add("ขอลาหยุด")
             ComboBox_Status.Text = "ขอลาหยุด"
             ComboBox_Status.Enabled = False
@@ -63,6 +64,12 @@ Public Class frm_Vacation_ad
         Btn_Save.Text = "บันทึกข้อมูล"
         Btn_Save.ForeColor = Color.Blue
         ComboBox_Status.Items.Clear()
+        ComboBox_Status.Items.Add("ขอลาหยุด")
+        If M_permiss.HasPermission("chk_30") = True Then
+            ComboBox_Status.Items.Add("รออนุมัติ")
+            ComboBox_Status.Items.Add("อนุมัติ")
+        End If
+        ComboBox_Status.Text = "ขอลาหยุด"
 
         M_cd.Sql = "select CONCAT_WS(' ', FirstName, LastName) AS FullName,us.user_id,permiss_code
             from tb_User_Permission_access acc
@@ -247,6 +254,7 @@ Public Class frm_Vacation_ad
 
     Friend Sub Get_dt_Datagridview()
         Dim whereClause As String = "FORMAT(V_Vacation_date,'yyyy-MM-dd','EN') = '" & M_gn.GetdateStart(DateTimePicker1.Value) & "'"
+        Dim isOwnView As Boolean = False
 
         If M_permiss.Division = "กรรมการบริหาร" Or M_permiss.Division = "ผู้ช่วยกรรมการบริหาร" OrElse M_permiss.Division = "ผู้จัดการ" Then
             ' ผู้บริหาร
@@ -254,6 +262,7 @@ Public Class frm_Vacation_ad
         ElseIf M_permiss.Classified = "หัวหน้าควบคุมงาน" Then
             whereClause &= " AND V_supervisor_name = '" & Replace(Combo_Supervisor_name.Text, "'", "''") & "'"
         Else
+            isOwnView = True
             whereClause &= " AND V_em_name = '" & Replace(ComboBox_Em_name.Text, "'", "''") & "'"
         End If
 
@@ -270,8 +279,10 @@ Public Class frm_Vacation_ad
             .Rows.Clear()
             If dt.Rows.Count > 0 Then
                 DateTimePicker1.Value = dt.Rows(0)("V_Vacation_date").ToString
-                Combo_Supervisor_name.Text = dt.Rows(0)("V_supervisor_name").ToString
-                ComboBox_Em_name.Text = dt.Rows(0)("V_em_name").ToString
+                If isOwnView Then
+                    Combo_Supervisor_name.Text = dt.Rows(0)("V_supervisor_name").ToString
+                    ComboBox_Em_name.Text = dt.Rows(0)("V_em_name").ToString
+                End If
                 For i As Integer = 0 To dt.Rows.Count - 1
                     .Rows.Add(1)
                     .Rows(i).Height = 25
@@ -325,6 +336,7 @@ Public Class frm_Vacation_ad
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
+        If e.RowIndex < 0 Then Exit Sub
         With Me.DataGridView1
             Rows_id = .Rows(e.RowIndex).Cells(10).Value
             Detail = .Rows(e.RowIndex).Cells(6).Value
