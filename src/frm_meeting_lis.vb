@@ -367,7 +367,7 @@ Public Class frm_meeting_lis
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
             With DataGridView1
-                M_cd.Sql = String.Format("select * from TB_Meeting " &
+                M_cd.Sql = ("select * from TB_Meeting " &
                                          "Where Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' " &
                                          "AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND Meet_division Like '%" & Replace(Txt_Search.Text, "'", "''") & "%' " &
                                          "OR Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' " &
@@ -521,7 +521,7 @@ Public Class frm_meeting_lis
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         Dim rp As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
-        M_cd.Sql = String.Format("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* " &
+        M_cd.Sql = ("select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH, format(Meet_2,'dd MMM yyyy','TH') Meet_2_TH,* " &
                                          "from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id " &
                                          "Where T1.Meet_date Between '" & M_gn.GetdateStart(DateTimePicker1.Value) & "' " &
                                          "AND '" & M_gn.GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_division Like '%" & Replace(Txt_Search.Text, "'", "''") & "%' " &
