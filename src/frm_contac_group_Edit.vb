@@ -9,7 +9,7 @@ Public Class frm_contac_group_Edit
             Exit Sub
         End If
 
-        Dim ct_groupx As String = real_escape_string(txt_group_New.Text)
+        Dim ct_groupx As String = Replace(txt_group_New.Text, "'", "''")
 
         Sql = "select count (*) from TB_contac_group where ct_group = '" & ct_groupx & "'"
         If cmd_excuteScalar() > 0 Then
@@ -19,21 +19,21 @@ Public Class frm_contac_group_Edit
 
         If confirm("คุณต้องการแก้ไขข้อมูล ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
-        Sql = "UPDATE TB_contac_group SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & real_escape_string(txt_group_Old.Text) & "'"
+        Sql = "UPDATE TB_contac_group SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & Replace(txt_group_Old.Text, "'", "''") & "'"
 
         If cmd_excuteNonquery() = 0 Then
             msg_confirm("แก้ไข TB_contac_group ไม่สำเร็จ", "แจ้งเตือน")
             Exit Sub
         End If
 
-        Sql = "UPDATE TB_contac_group_user SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & real_escape_string(txt_group_Old.Text) & "'"
+        Sql = "UPDATE TB_contac_group_user SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & Replace(txt_group_Old.Text, "'", "''") & "'"
 
         If cmd_excuteNonquery() < 0 Then
             msg_confirm("แก้ไข TB_contac_group_user ไม่สำเร็จ", "แจ้งเตือน")
             Exit Sub
         End If
 
-        Sql = "UPDATE TB_contac SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & real_escape_string(txt_group_Old.Text) & "'"
+        Sql = "UPDATE TB_contac SET ct_group = '" & ct_groupx & "' WHERE ct_group='" & Replace(txt_group_Old.Text, "'", "''") & "'"
 
         If cmd_excuteNonquery() < 0 Then
             msg_confirm("แก้ไข TB_contac ไม่สำเร็จ", "แจ้งเตือน")
