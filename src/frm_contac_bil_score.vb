@@ -791,11 +791,11 @@ Public Class frm_contac_bil_score
                 bil.*,
 	            ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) AS Total_AVG_bill,
 	                CASE
-                    WHEN ISNULL(cl_b.Total_AVG_bill, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                    WHEN ISNULL(cl_b.Total_AVG_bill, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                    WHEN ISNULL(cl_b.Total_AVG_bill, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                    WHEN ISNULL(cl_b.Total_AVG_bill, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                    WHEN ISNULL(cl_b.Total_AVG_bill, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                    WHEN ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                    WHEN ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                    WHEN ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                    WHEN ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                    WHEN ROUND(ISNULL(cl_b.Total_AVG_bill, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                     ELSE N'ไม่สามารถประเมินได้'
                 END AS Evaluation_Result_bill,
                 ISNULL(us.FirstName, 'ยูเชอร์ถูกลบ') AS FirstName,
@@ -813,11 +813,11 @@ Public Class frm_contac_bil_score
                 cl_d.Total_score_detail,
 	            ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) AS Total_AVG_detail,
 		                CASE
-                    WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                    WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                    WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                    WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                    WHEN ISNULL(cl_d.Total_AVG_detail, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                    WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
+                    WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
+                    WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
+                    WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 3.51 AND 4.5 THEN N'มาก'
+                    WHEN ROUND(ISNULL(cl_d.Total_AVG_detail, 0), 2) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
                     ELSE N'ไม่สามารถประเมินได้'
                 END AS Evaluation_Result_detail,
 	            SF_Detail
