@@ -168,6 +168,17 @@ Public Class HrInfoTests
         Assert.StartsWith("บันทึกข้อมูล สำเร็จ รวม (", Ui.AnswerMessage())
         Assert.Equal("Pages: 1", Ui.ClosePreview())
         Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Work_Vacation where V_Type=@p0 and V_Status=@p1", kind, "ขอลาหยุด")))
+        ' The form stays open for another leave.
+        Ui.Run(Sub()
+                   f.Combo_Supervisor_name.Text = "ผู้ดูแล ระบบ"
+                   f.ComboBox_Em_name.Text = "ผู้ดูแล ระบบ"
+                   f.ComboBox_Type.Text = kind & " ข"
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Work_Vacation where V_Type=@p0 and V_Status=@p1", kind & " ข", "ขอลาหยุด")))
         Ui.Run(Sub() f.Close())
     End Sub
     <Fact>
@@ -175,6 +186,9 @@ Public Class HrInfoTests
         Behind.Seed()
         Dim why = "ธุระ " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim first = New DateTime(Today.Year, Today.Month, 1)
+        ' Another employee's leave comes first on that day.
+        Behind.Scalar("insert into TB_Work_Vacation (V_supervisor_name,V_em_name,V_Vacation_date,V_Vacation_date_end,V_Type,V_detail,V_Status,V_Remark) values (@p0,@p1,@p2,@p2,@p3,@p4,@p5,'')",
+                      "ผู้ดูแล ระบบ", "พนักงาน " & why, first, "ลาป่วย", "ไข้", "ขอลาหยุด")
         For d = 0 To 1
             Behind.Scalar("insert into TB_Work_Vacation (V_supervisor_name,V_em_name,V_Vacation_date,V_Vacation_date_end,V_Type,V_detail,V_Status,V_Remark) values (@p0,@p1,@p2,@p2,@p3,@p4,@p5,'')",
                           "ผู้ดูแล ระบบ", "ผู้ดูแล ระบบ", first.AddDays(d), "ลากิจ", why, "ขอลาหยุด")
@@ -200,6 +214,32 @@ Public Class HrInfoTests
         Ui.AnswerMessage("Yes")
         Assert.Equal("ลบข้อมูล สำเร็จ", Ui.AnswerMessage())
         Assert.Equal("อนุมัติ", Behind.Scalar("select V_Status from TB_Work_Vacation where V_detail=@p0", why))
+        Assert.Equal("ผู้ดูแล ระบบ", Behind.Scalar("select V_em_name from TB_Work_Vacation where V_detail=@p0", why))
+        Ui.Run(Sub() f.Close())
+    End Sub
+    <Fact>
+    Public Sub Meeting_solutions_are_recorded_without_a_responsible_person()
+        Dim topic = "แก้ไข " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CStr(Behind.Scalar("insert into TB_Meeting (Meet_date,Meet_division,Meet_topic) values (@p0,@p1,@p2); select SCOPE_IDENTITY()", Today, "ฝ่ายผลิต", topic))
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_hr.Expanded = True)
+        Ui.ClickElement(main, main.Btn_meeting)
+        Ui.Post(Sub() main.Btn_meeting_save.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_meeting_lis)()
+        Ui.Run(Sub()
+                   f.Txt_Search.Text = topic
+                   f.Btn_Search.PerformClick()
+               End Sub)
+        Ui.ClickCell(f.DataGridView1, 5, 0).WaitOne()
+        Ui.Run(Sub()
+                   f.DataGridView2.Rows(0).Cells(2).Value = "ซ่อมเครื่อง"
+                   f.DataGridView2.Rows(0).Cells(3).Value = Today.ToString("MM/MM/yyyy")
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save_meet_detail.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกเนื้อหาการประชุมสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("Pages: 1", Ui.ClosePreview())
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Meeting_sub where Meet_id=@p0 and Meet_1=@p1", id, "ซ่อมเครื่อง")))
         Ui.Run(Sub() f.Close())
     End Sub
     <Fact>
@@ -304,9 +344,17 @@ Public Class HrInfoTests
         Dim col = Ui.Run(Function() pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index)
         Ui.ClickCell(pick.DataGridView1, col, 0).WaitOne()
         Assert.Equal(id, Ui.Run(Function() sheet.lbl_ct_id.Text))
+        ' Another operator saves a sheet with the same new number first: that one stays, this one takes the next number.
+        Dim taken = Ui.Run(Function() sheet.Txt_Bil_QR_ID.Text)
+        Dim other = CStr(Behind.Scalar("insert into TB_contac (ct_group,ct_name,ct_add,ct_conect,ct_detail) values ('ทั่วไป',@p0,'ชลบุรี','0381235','');select SCOPE_IDENTITY()", n & " อื่น"))
+        Behind.Scalar("insert into TB_contac_bil (QR_ID,QR_Date,ct_id,QR_User,QR_Remark) values (@p0,@p1,@p2,'admin','')", taken, Today, other)
+        Ui.Post(Sub() sheet.Btn_ad_Query.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("เลขที่นี้ถูกใช้แล้ว", Ui.AnswerMessage())
         Ui.Post(Sub() sheet.Btn_ad_Query.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(other, CStr(Behind.Scalar("select ct_id from TB_contac_bil where QR_ID=@p0", taken)))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_contac_bil where ct_id=@p0", id)))
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_contac_Query_sub where ct_id=@p0 and SF_Detail=@p1", id, n & " คุณภาพ")))
         Ui.Run(Sub() f.Close())
