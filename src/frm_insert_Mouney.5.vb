@@ -364,8 +364,10 @@ Partial Public Class frm_insert_Mouney
     End Sub
 
     Private Sub Txt_Money_Leave(sender As Object, e As EventArgs) Handles Txt_Money.Leave
-        ' CDbl throws on empty or non-numeric text. For example, "1500" becomes "1,500.00".
-        Txt_Money.Text = CDbl(Txt_Money.Text).ToString("#,##0.00")
+        ' Empty or non-numeric text is left as typed. For example, "1500" becomes "1,500.00".
+        If IsNumeric(Txt_Money.Text) Then
+            Txt_Money.Text = CDbl(Txt_Money.Text).ToString("#,##0.00")
+        End If
     End Sub
 
     Private Sub Txt_Money_GotFocus(sender As Object, e As EventArgs) Handles Txt_Money.GotFocus
@@ -432,6 +434,7 @@ Partial Public Class frm_insert_Mouney
 
         Dim SearchByText As String = Combo_Detail.Text
         Dim searchedItem As ListViewItem = ListView2.FindItemWithText(SearchByText)
+        If searchedItem IsNot Nothing AndAlso searchedItem.SubItems(1).Text <> SearchByText Then searchedItem = Nothing
 
         If ListView2.Items.Count = 0 Then
 
@@ -487,7 +490,7 @@ Partial Public Class frm_insert_Mouney
             Dim ftext As String = ListView2.SelectedItems(0).SubItems(1).Text
             Dim Fmonney As String = ListView2.SelectedItems(0).SubItems(4).Text
             If confirm("  รายการ " & ftext & "  รวมยอดเงิน " & Fmonney & "   " & vbNewLine & vbNewLine & "คุณต้องการลบรายการนี้ ใช่หรือไม่ !", "ยืนยัน") = MsgBoxResult.Yes Then
-                ListView2.Items.Remove(ListView2.FocusedItem)
+                ListView2.Items.Remove(ListView2.SelectedItems(0))
                 PlaySoundEffect_Delete()
             End If
         Else
@@ -518,10 +521,10 @@ Partial Public Class frm_insert_Mouney
 
         ' Steps two rows per pass, giving alternating white and light-yellow rows. With an odd
         ' count the last row keeps its colour.
-        For i As Integer = 0 To ListView1.Items.Count - 2
+        For i As Integer = 0 To ListView2.Items.Count - 2
 
-            ListView1.Items(i).BackColor = Color.White
-            ListView1.Items(i + 1).BackColor = Color.LightYellow
+            ListView2.Items(i).BackColor = Color.White
+            ListView2.Items(i + 1).BackColor = Color.LightYellow
             i += 1
         Next
     End Sub
