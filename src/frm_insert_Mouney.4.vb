@@ -125,11 +125,11 @@ Partial Public Class frm_insert_Mouney
             Detail(6) = CDbl(Dt1.Rows(no)("Qty")).ToString("#,##0")
             Detail(7) = CDbl(Dt1.Rows(no)("M_RCV")).ToString("#,##0.00")
             Detail(8) = CDbl(Dt1.Rows(no)("M_Pay")).ToString("#,##0.00")
-            ' Totals are computed from the formatted text, so the quantity is already rounded to a
-            ' whole number and parsing relies on the current culture's separators. For example,
-            ' Qty 2 and M_RCV "1,250.50" give 2,501.00.
-            Dim Total_RV = CDbl(Detail(6)) * CDbl(Detail(7))
-            Dim Total_Pay = CDbl(Detail(6)) * CDbl(Detail(8))
+            ' Totals take Qty from the row and the amounts from the formatted text, so parsing
+            ' relies on the current culture's separators. For example, Qty 2 and M_RCV "1,250.50"
+            ' give 2,501.00. A fractional Qty is multiplied as stored.
+            Dim Total_RV = CDbl(Dt1.Rows(no)("Qty")) * CDbl(Detail(7))
+            Dim Total_Pay = CDbl(Dt1.Rows(no)("Qty")) * CDbl(Detail(8))
             Detail(9) = Total_RV.ToString("#,##0.00")
             Detail(10) = Total_Pay.ToString("#,##0.00")
             Detail(11) = CStr(Dt1.Rows(no)("Remark"))
