@@ -2,6 +2,7 @@ Imports System.ComponentModel
 
 Public Class frm_cash_bill_list
     Dim cash_id, cash_number As String
+    Private searchFailed As Boolean = False
     Private Sub frm_cash_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         M_cd.Sql = "select TOP(100) division_name from tbl_division Order by division_name ASC"
@@ -39,6 +40,10 @@ Public Class frm_cash_bill_list
     ''' close.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If searchFailed Then
+            searchFailed = False
+            Return
+        End If
         Search_Data_To_DataGridView1()
     End Sub
     Private Sub txt_suppiler_Name_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txt_suppiler_Name.ButtonClick
@@ -78,6 +83,7 @@ Public Class frm_cash_bill_list
     End Sub
     Friend Sub Search_Data_To_DataGridView1()
         Try
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
                 ' The filter text is put into the {0} placeholder of BillMain. The subtotals and
@@ -306,7 +312,9 @@ Public Class frm_cash_bill_list
                     .Rows(.Rows.Count - 1).Selected = True
                 End If
             End With
+            searchFailed = False
         Catch ex As Exception
+            searchFailed = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         Cursor.Current = Cursors.Default
