@@ -4,6 +4,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Alerter
 Imports DevExpress.XtraEditors.Controls
 Public Class frm_cash_detail
+    Private searchFailed As Boolean = False
     Private Sub frm_cost_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
@@ -64,6 +65,10 @@ Public Class frm_cash_detail
     ''' form regains focus.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If searchFailed Then
+            searchFailed = False
+            Return
+        End If
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -124,6 +129,7 @@ Public Class frm_cash_detail
 
     Friend Sub Search_Data_To_DataGridView1()
         Try
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
             With DataGridView1
@@ -346,7 +352,9 @@ Public Class frm_cash_detail
             End With
 
 
+            searchFailed = False
         Catch ex As Exception
+            searchFailed = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' This runs after both success and the error message, so the wait cursor is cleared either
