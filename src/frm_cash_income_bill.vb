@@ -3,6 +3,7 @@ Imports System.ComponentModel
 Public Class frm_cash_income_bill
     Dim income_id As String
     Dim income_number As String
+    Private searchFailed As Boolean = False
     Private Sub frm_cash_daily_budget_bill_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -29,6 +30,10 @@ Public Class frm_cash_income_bill
     ''' closes, so new changes show up.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If searchFailed Then
+            searchFailed = False
+            Return
+        End If
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -58,6 +63,7 @@ Public Class frm_cash_income_bill
 
     Friend Sub Search_Data_To_DataGridView1()
         Try
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
             Cursor.Current = Cursors.WaitCursor
 
             With DataGridView1
@@ -222,9 +228,11 @@ Public Class frm_cash_income_bill
                 End If
             End With
 
+            searchFailed = False
         Catch ex As Exception
             ' The grid was already cleared, so after an error it may be empty or only partly
             ' filled.
+            searchFailed = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
