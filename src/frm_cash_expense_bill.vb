@@ -1,4 +1,5 @@
 Public Class frm_cash_expense_bill
+    Private searchFailed As Boolean = False
     '===============================================*Load Form*==============================================='
     Private Sub frm_cash_expense_bill_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -37,11 +38,17 @@ Public Class frm_cash_expense_bill
 
     ''' <summary>
     ''' Activated also fires when a dialog opened from this form closes, so the list reloads after a
-    ''' create or edit. The house list is rebuilt at the same time, which resets the house filter to
-    ''' the all-items entry.
+    ''' create or edit, except the activation that follows a load error message. The house list is
+    ''' rebuilt at the same time and keeps the chosen house while it is still listed.
     ''' </summary>
     Private Sub frm_cash_expense_bill_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If searchFailed Then
+            searchFailed = False
+            Return
+        End If
+        Dim selectedHome As String = combo_H_Home.Text
         get_combo_homeName()
+        If combo_H_Home.FindStringExact(selectedHome) >= 0 Then combo_H_Home.Text = selectedHome
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -123,6 +130,7 @@ Public Class frm_cash_expense_bill
     '===============================================*SearchData2DataGridView1*==============================================='
     Friend Sub Search_Data_To_DataGridView1()
         Try
+            searchFailed = True ' Set until the search ends without an error, so an activation from an error message does not search again.
             Cursor.Current = Cursors.WaitCursor
 
             With DataGridView1
@@ -328,7 +336,9 @@ Public Class frm_cash_expense_bill
                 End If
             End With
 
+            searchFailed = False
         Catch ex As Exception
+            searchFailed = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
 
