@@ -163,6 +163,22 @@ Public Class CashTests
         Assert.Equal("Pages: 1", Ui.ClosePreview())
     End Sub
 
+    <Fact>
+    Public Sub Cash_ledger_balance_carries_the_receipts_before_the_chosen_days()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6), day = Today.AddDays(-New Random().Next(3000, 9000))
+        ' Two receipts as the receipt screen stores them, on the day before the chosen day and on it.
+        Behind.Scalar("insert into tbl_cash_income_header (income_number, income_date, total_amount, created_by, remark) values (@p0, @p1, 400, @p2, ''), (@p3, @p4, 300, @p2, '')", "CR" & tag & "a", day.AddDays(-1), "ผู้ดูแล ระบบ", "CR" & tag & "b", day)
+        Dim ledger = OpenCash(Of frm_cash_balance_history)(Function(m) m.btn_cash_budget_balance)
+        Dim balance = Ui.Run(Function()
+                                 ledger.DateTimePicker1.Value = day
+                                 ledger.DateTimePicker2.Value = day
+                                 ledger.Search_Data_To_DataGridView1()
+                                 Return CDbl(ledger.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value) = "CR" & tag & "b").Cells(10).Value)
+                             End Function)
+        Dim expected = CDbl(Behind.Scalar("select isnull(sum(total_amount),0) from tbl_cash_income_header where income_date <= @p0", day)) - CDbl(Behind.Scalar("select isnull(sum(total_amount),0) from tbl_cash_expense_header where expense_date <= @p0", day))
+        Assert.Equal(expected, balance)
+    End Sub
+
     ''' <summary>A project of the user's with one closed-sale house: sale 1,000,000, cash spent 850,000.</summary>
     Private Shared Function ProfitProject() As String
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
