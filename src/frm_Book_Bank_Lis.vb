@@ -5,6 +5,7 @@ Public Class frm_Book_Bank_Lis
     ''' always acts on the last row clicked.
     ''' </summary>
     Dim Book_ID, Book_name, Total_income, Total_Expense As String
+    Dim loadFailed As Boolean
     Private Sub frm_Book_Bank_Lis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -39,6 +40,8 @@ Public Class frm_Book_Bank_Lis
     ''' full query and the grid shows their changes.
     ''' </summary>
     Private Sub frm_Book_Bank_Lis_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' After a load that failed, activation does not load again until a load succeeds.
+        If loadFailed Then Exit Sub
         'สร้าง DataGridView1 
         Get_Data_To_GridView1()
     End Sub
@@ -73,6 +76,7 @@ Public Class frm_Book_Bank_Lis
     End Sub
     Friend Sub Get_Data_To_GridView1()
         Cursor.Current = Cursors.WaitCursor
+        loadFailed = True ' Set until the load ends without an error, so an activation from an error message does not load again.
         ' The user name has its quotes doubled because it is concatenated into the SQL text.
         Dim Sql_Filter_Permiss = "Tbp.User_Permiss='" & Replace(Login_username, "'", "''") & "'"
         Dim Sql_Filter_Book_type = ""
@@ -439,6 +443,7 @@ Public Class frm_Book_Bank_Lis
         'สร้างกราฟ
         Chart1_Shows()
         Cursor.Current = Cursors.Default
+        loadFailed = False
     End Sub
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged
         ' Only user toggles redraw here, since Get_Data_To_GridView1 already calls Chart1_Shows
