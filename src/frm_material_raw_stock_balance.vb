@@ -285,7 +285,7 @@ Public Class frm_material_raw_stock_balance
                         OVER (ORDER BY MST.bill_date, MST.bill_receiv_order_number) AS total_balance
                 FROM 
                     tbl_material_stock MST
-                WHERE {0}  Order by MST.bill_date DESC", Str)
+                WHERE {0}  Order by MST.bill_date DESC, MST.bill_receiv_order_number DESC", Str)
 
 
                 Dim DT = cmd_excuteTeDataTable()
@@ -483,7 +483,7 @@ Public Class frm_material_raw_stock_balance
                         OVER (ORDER BY MST.bill_date, MST.bill_receiv_order_number) AS total_balance
                 FROM 
                     tbl_material_stock MST INNER JOIN tbl_material_raw MR ON MST.material_id=MR.material_id 
-                WHERE {0}  Order by MST.bill_date DESC", Str)
+                WHERE {0}  Order by MST.bill_date DESC, MST.bill_receiv_order_number DESC", Str)
             'ดึงไฟล์รายงาน
             Dim rpt As New Report_mat_stock_story
             'ดึงคำสั่ง SQL
