@@ -90,7 +90,7 @@ Public Class frm_material_raw_processed_select
                         ' "#,##0" rounds to a whole number with thousands separators, e.g. 1234.6
                         ' shows as 1,235.
                         .Rows(i).Cells(7).Value = CDbl(dt.Rows(i)("processed_width_mm")).ToString("#,##0")
-                        .Rows(i).Cells(8).Value = CDbl(dt.Rows(i)("processed_thickness_mm")).ToString("#,##0")
+                        .Rows(i).Cells(8).Value = CDbl(dt.Rows(i)("processed_thickness_mm")).ToString("#,##0.###")
                         .Rows(i).Cells(9).Value = CDbl(dt.Rows(i)("processed_weight_kg")).ToString("#,##0")
                         .Rows(i).Cells(10).Value = dt.Rows(i)("processed_remark").ToString
                         .Rows(i).Cells(3).Style.ForeColor = Color.Blue
