@@ -41,9 +41,11 @@ Public Class frm_material_received
             Try
                 ' If loading fails, the error is shown, and the previous picture, name and
                 ' button states remain.
+                Dim oldImage As Image = PictureBox1.Image
                 Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
                     PictureBox1.Image = New Bitmap(img)
                 End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
                 lbl_pictrue_name.Text = Path.GetFileName(OpenFileDialog1.FileName)
@@ -56,7 +58,9 @@ Public Class frm_material_received
     End Sub
 
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
 
@@ -121,17 +125,17 @@ Public Class frm_material_received
     Friend Sub genarate_Auto_number()
         Try
             ' The yyMM part comes from the server clock, not from DateTimePicker1. The sequence
-            ' only counts bills whose bill_date falls in that server month.
+            ' counts the bills whose number carries the prefix and that server month.
             M_cd.Sql = "Select material_receiv_bill_number, format(Getdate(),'yyMM','EN') as yyMM, format(Getdate(),'MM','EN') as MM from tbl_setting"
             Dim dt As DataTable = M_cd.cmd_excuteTeDataTable()
             Dim yyMM As String = dt.Rows(0)("yyMM")
             Dim MM As String = dt.Rows(0)("MM")
 
-            M_cd.Sql = "select count(bill_number) from tbl_material_received where format(bill_date, 'yyMM') = '" & yyMM & "'"
-            If M_cd.cmd_excuteScalar() > 0 Then
-                M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_material_received where format(bill_date, 'yyMM') = '" & yyMM & "' ORDER BY bill_number DESC"
-                Dim dt1 As DataTable = M_cd.cmd_excuteTeDataTable()
-                Dim Max_ID As String = dt1.Rows(0)("Max_ID")
+            Dim prefix As String = dt.Rows(0)("material_receiv_bill_number").ToString() & yyMM & "-%"
+            M_cd.Sql = "select count(bill_number) from tbl_material_received where bill_number like @prefix"
+            If Create_Param_Command("prefix", prefix).ExecuteScalar() > 0 Then
+                M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_material_received where bill_number like @prefix ORDER BY bill_number DESC"
+                Dim Max_ID As String = Create_Param_Command("prefix", prefix).ExecuteScalar()
 
                 ' Only the last three characters of the highest bill number are read as the
                 ' sequence. Those characters must stay numeric or CInt throws and the error
@@ -298,10 +302,16 @@ Public Class frm_material_received
                 Return
             End If
 
-            ' Stock and picture steps catch and report their own errors, then return normally.
-            ' Control reaches the success message even when one of them failed, and the bill
-            ' header stays saved.
-            Insert_update_stock()
+            ' Stock and picture steps catch and report their own errors. A failed stock step is
+            ' passed on, and the bill header is removed again. A failed picture step returns
+            ' normally, so control still reaches the success message.
+            Try
+                Insert_update_stock()
+            Catch
+                M_cd.Sql = "delete from tbl_material_received where bill_number=@bill_number"
+                Create_Param_Command("bill_number", txt_bill_number.Text).ExecuteNonQuery()
+                Return
+            End Try
 
             Insert_update_picture()
 
@@ -444,6 +454,7 @@ Public Class frm_material_received
 
         Catch ex As Exception
             M_cd.msg_confirm("อัพเดทจำนวนสต็อกผิดพลาด ! (tbl_material_stock)" & ex.Message, "แจ้งเตือน")
+            Throw
         End Try
     End Sub
 
@@ -469,11 +480,13 @@ Public Class frm_material_received
             ' vertically.
             g.DrawImage(bm, New Rectangle(0, 0, newWidth, newHeight), New Rectangle(0, 0, bm.Width, bm.Height), GraphicsUnit.Pixel)
         End Using
+        bm.Dispose()
 
         Using MS As New MemoryStream()
             resizedImage.Save(MS, Drawing.Imaging.ImageFormat.Jpeg)
             cmd.Parameters.AddWithValue(paramName, MS.ToArray())
         End Using
+        resizedImage.Dispose()
     End Sub
 
     Private Sub Insert_update_picture()
