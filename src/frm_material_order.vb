@@ -53,15 +53,16 @@ Public Class frm_material_order
             Dim DateSequence As String = dt.Rows(0)("yyMM")
             Dim MonthNow As String = dt.Rows(0)("MM")
 
-            ' Bills are grouped by the month of bill_date, but yyMM comes from the server clock. A
-            ' bill dated into another month does not count toward the current sequence.
-            M_cd.Sql = "select count(bill_number) from tbl_material_order where format(bill_date, 'yyMM') = '" & DateSequence & "'"
-            If M_cd.cmd_excuteScalar > 0 Then
+            ' Bills are grouped by the setting prefix and the server month in their number, so a
+            ' bill dated into another month still counts toward the current sequence.
+            M_cd.connect()
+            M_cd.cmd = New SqlClient.SqlCommand("select TOP(1) (bill_number) as Max_ID from tbl_material_order where bill_number like @prefix ORDER BY bill_number DESC", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+            M_cd.cmd.Parameters.AddWithValue("prefix", dt.Rows(0)("material_order_bill_number").ToString + DateSequence + "-%")
+            Dim Max_Id As Object = M_cd.cmd.ExecuteScalar()
+            M_cd.CloseConnect()
+            If Max_Id IsNot Nothing Then
                 ' The ORDER BY compares text, so it matches the numeric order only while every
-                ' bill in the month shares the prefix and a three-digit suffix.
-                M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_material_order where format(bill_date, 'yyMM') = '" & DateSequence & "' ORDER BY bill_number DESC"
-                Dim dt2 = M_cd.cmd_excuteTeDataTable()
-                Dim Max_Id As String = dt2.Rows(0)("Max_ID")
+                ' bill in the month has a three-digit suffix.
                 ' The next number is the setting prefix, then yyMM, a dash, and the last three
                 ' characters of this month's highest bill number plus one, padded to three digits.
                 ' If that bill ends in 2405-007, the new one ends in 2405-008.
