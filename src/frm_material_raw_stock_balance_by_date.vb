@@ -3,6 +3,8 @@ Imports System.Runtime.InteropServices
 
 Public Class frm_material_raw_stock_balance_by_date
 
+    Private isActivatedLoaded As Boolean = False
+
     Private Sub frm_material_raw_stock_balance_by_date_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = Today
 
@@ -20,6 +22,10 @@ Public Class frm_material_raw_stock_balance_by_date
     End Sub
 
     Private Sub frm_material_raw_stock_balance_by_date_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Only the first activation fills the locations and loads the report, so a later one keeps
+        ' the chosen location and does not reload.
+        If isActivatedLoaded Then Exit Sub
+        isActivatedLoaded = True
         Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         Combo_location.Items.Add("ทั้งหมด")
@@ -267,7 +273,7 @@ Public Class frm_material_raw_stock_balance_by_date
 
                 xlWorksheet.Columns.AutoFit()
 
-                xlWorkbook.SaveAs(filePath)
+                xlWorkbook.SaveAs(filePath, If(String.Equals(System.IO.Path.GetExtension(filePath), ".xls", StringComparison.OrdinalIgnoreCase), Microsoft.Office.Interop.Excel.XlFileFormat.xlExcel8, Microsoft.Office.Interop.Excel.XlFileFormat.xlOpenXMLWorkbook))
                 xlWorkbook.Close(False)
                 xlApp.Quit()
 

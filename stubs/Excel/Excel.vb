@@ -9,6 +9,11 @@ Namespace Microsoft.Office.Interop.Excel
         xlHAlignCenter = -4108
     End Enum
 
+    Public Enum XlFileFormat
+        xlOpenXMLWorkbook = 51
+        xlExcel8 = 56
+    End Enum
+
     <ProgId("Excel.Application")>
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
@@ -60,8 +65,8 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>Writes the workbook as an .xlsx package to Filename (whatever its extension).</summary>
-        Public Sub SaveAs(Filename As Object)
+        ''' <summary>Writes the workbook as an .xlsx package to Filename (whatever its extension or FileFormat: the stand-in writes no other format).</summary>
+        Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing)
             _path = Path.GetFullPath(CStr(Filename))
             Dim ms As New MemoryStream ' left open: the workbook reads it again when it is saved again
             Book.SaveAs(ms)
