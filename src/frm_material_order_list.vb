@@ -56,15 +56,17 @@ Public Class frm_material_order_list
 
     ''' <summary>
     ''' Runs every time the form regains focus, including when the order dialog closes, so the list
-    ''' refreshes after a save. It also resets the location filter to "ทั้งหมด" each time.
+    ''' refreshes after a save. It keeps the chosen location while that location is still listed.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        Dim selLocation As String = Combo_location.Text
         M_cd.Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         Call M_cd.cmd_excuteComboBoxAndListBox(Combo_location)
         ' "ทั้งหมด" is the no-filter choice and must match the text compared in
         ' Get_Data_To_GridView1 exactly.
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
 
         Call Get_Data_To_GridView1()
     End Sub
