@@ -44,16 +44,18 @@ Public Class frm_material_raw_processed_stock_balance
     End Sub
     ''' <summary>
     ''' This runs on every activation, including the return from the print preview dialog. Each time
-    ''' it reloads the grid and resets the location to "ทั้งหมด".
+    ''' it reloads the grid and keeps the chosen location while that location is still listed.
     ''' </summary>
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         ' "ทั้งหมด" must be added before Text is set, because a DropDownList combo only takes Text
         ' that matches an existing item. The same literal is checked in Get_Data_To_GridView1 and
         ' btn_print_stock_Click, so a change must be made in all three places.
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
