@@ -55,14 +55,17 @@ Public Class frm_material_raw_processed_stock_balance_coil
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Runs on every activation, so coming back from another window refills the locations and
-        ' reloads the grid, which also clears the history panel.
+        ' reloads the grid, which also clears the history panel. The chosen location is kept while
+        ' it is still listed.
+        Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         Combo_location.Items.Add("ทั้งหมด")
         ' "ทั้งหมด" must match the text tested in Get_Data_To_GridView1 and btn_print_stock_Click,
         ' and it means no location filter. The list is a DropDownList, so the item is added first
         ' so that setting Text can select it.
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
         Get_Data_To_GridView1()
     End Sub
 
