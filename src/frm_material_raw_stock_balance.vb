@@ -61,10 +61,12 @@ Public Class frm_material_raw_stock_balance
     ''' location filter.
     ''' </summary>
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
