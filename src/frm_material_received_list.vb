@@ -60,11 +60,13 @@ Public Class frm_material_received_list
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Dim selLocation As String = Combo_location.Text
         M_cd.Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_location) 'เพิ่มสถานที่เก็บวัตถุดิบ
 
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
 
         Get_Data_To_GridView1()
     End Sub
