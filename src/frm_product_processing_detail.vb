@@ -35,17 +35,19 @@ Public Class frm_product_processing_detail
     End Sub
     ''' <summary>
     ''' This runs every time the form is activated, so the lists are refilled and the grid is
-    ''' reloaded each time.
+    ''' reloaded each time. The chosen location is kept while it is still listed.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         '----------------ที่เก็บสินค้า-----------------------
+        Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct product_location from tbl_product_stock  Order by product_location ASC"
         ' Sql must be assigned before each helper call, because the helper takes no query
         ' argument.
         cmd_excuteComboBoxAndListBox(Combo_location)
         ' "ทั้งหมด" means no filter. The filter checks below compare against this exact text.
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
         '--------------------------Group กลุ่ม หมวดหมู่ต่างๆ----------
         Sql = "select Distinct product_group from tbl_product  Order by product_group ASC"
         cmd_excuteComboBoxAndListBox(Combo_group_name)
