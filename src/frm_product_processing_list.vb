@@ -60,17 +60,19 @@ Public Class frm_product_processing_list
 
     ''' <summary>
     ''' Activated also fires when the edit or create dialog closes, which refreshes the list. The
-    ''' location choice is reset to "ทั้งหมด" each time.
+    ''' location choice is kept while that location is still listed.
     ''' </summary>
     Private Sub frm_product_create_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
 
         ' The shared Sql field is read by the next cmd_ helper, so it must be assigned immediately
         ' before each call.
+        Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
         Combo_location.Items.Add("ทั้งหมด")
-        Combo_location.Text = "ทั้งหมด"
+        If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
+        Combo_location.Text = selLocation
         Get_Data_To_GridView1()
 
 
