@@ -68,4 +68,76 @@ Public Class MainTests
         Ui.Run(Sub() f.Close())
         Assert.True(pixel.R > 200 AndAlso pixel.G < 60, pixel.ToString())
     End Sub
+
+    <Fact>
+    Public Sub Raw_material_weight_typed_with_a_thousands_separator_is_saved()
+        Behind.OpenMain()
+        Dim code = "RW" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_material_raw_list
+                              x.Show()
+                              Return x
+                          End Function)
+        Ui.Post(Sub() list.Btn_Open_New.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_material_raw)()
+        Ui.Run(Sub()
+                   f.txt_material_code.Text = code
+                   f.txt_name.Text = "เหล็กม้วน"
+                   f.txt_spec_mat.Text = "SPHC"
+                   f.txt_size.Text = "2.0"
+                   f.txt_width_mm.Text = "1220"
+                   f.txt_weight_kg.Text = "1,500"
+                   f.txt_unit.Text = "ม้วน"
+                   f.txt_mat_source.Text = "ผู้ผลิต"
+                   f.txt_mat_supplier.Text = "ผู้ขาย"
+               End Sub)
+        Ui.Post(Sub() f.btn_confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.CloseDialog(f)
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(1500D, CDec(Behind.Scalar("select material_weight_kg from tbl_material_raw where material_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_bill_number_follows_a_bill_saved_this_month_with_an_earlier_date()
+        Behind.OpenMain()
+        If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (material_order_bill_number, material_receiv_bill_number) values ('MO', 'MR')")
+        Dim first = CStr(Behind.Scalar("select material_receiv_bill_number from tbl_setting")) & CStr(Behind.Scalar("select format(Getdate(),'yyMM','EN')")) & "-"
+        Dim lastMonth = New Date(Today.Year, Today.Month, 1).AddDays(-1)
+        Behind.Scalar("insert into tbl_material_received (bill_number, bill_date, delivery_number, Invoice_number) values (@p0, @p1, 'D1', 'I1')", first & "001", lastMonth)
+        Dim f = Ui.Run(Function()
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_material_received
+                           x.Show()
+                           x.txt_bill_number.PerformClick(x.txt_bill_number.Properties.Buttons(0))
+                           Return x
+                       End Function)
+        Dim number = Ui.Run(Function() f.txt_bill_number.Text)
+        Ui.Run(Sub() f.Close())
+        Behind.Scalar("delete from tbl_material_received where bill_number=@p0", first & "001")
+        Assert.Equal(first & "002", number)
+    End Sub
+
+    <Fact>
+    Public Sub Raw_stock_history_ends_with_the_chosen_end_date()
+        Dim main = Behind.OpenMain()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = CStr(Behind.Scalar("insert into tbl_material_raw (material_code, material_name, material_spec, material_size, material_width_mm, material_weight_kg) values (@p0, @p0, 'SPHC', '2.0', '1220', 1000); select SCOPE_IDENTITY()", "RS" & tag))
+        Behind.Scalar("insert into tbl_material_stock (bill_date, bill_receiv_order_number, material_id, coil_number, location, quantity_in, quantity_coil_in) values (@p0, @p1, @p2, @p3, 'Warehouse1', 1000, 1)", Today.AddDays(-1), "R" & tag, id, "C" & tag)
+        Behind.Scalar("insert into tbl_material_stock (bill_date, status, bill_receiv_order_number, material_id, coil_number, location, quantity_out, quantity_coil_out) values (@p0, 'order', @p1, @p2, @p3, 'Warehouse1', 300, 1)", Today, "O" & tag, id, "C" & tag)
+        Dim f = Ui.Run(Function()
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_material_raw_stock_balance
+                           x.MdiParent = main
+                           x.Show()
+                           x.DateTimePicker1.Value = Today.AddDays(-7)
+                           x.DateTimePicker2.Value = Today.AddDays(-1)
+                           x.Txt_Search.Text = "RS" & tag
+                           x.Btn_Search.PerformClick()
+                           Return x
+                       End Function)
+        Ui.ClickCell(f.DataGridView1, 3, 0).WaitOne()
+        Dim bills = Ui.Run(Function() f.DataGridView2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(4).Value)).ToList())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal({"R" & tag}, bills)
+    End Sub
 End Class
