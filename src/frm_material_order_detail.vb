@@ -1,4 +1,5 @@
 Public Class frm_material_order_detail
+    Private activating As Boolean = False
 
     Private Sub frm_material_order_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DateTimePicker1.Value = GetFirstDayOfMonth(Today)
@@ -32,6 +33,10 @@ Public Class frm_material_order_detail
     ''' reloaded every time.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Dim selLocation As String = Me.Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         Call cmd_excuteComboBoxAndListBox(Me.Combo_location) 'เรียกใช้ sub cmd_excuteComboBox
@@ -40,6 +45,7 @@ Public Class frm_material_order_detail
         If Not Me.Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
         Me.Combo_location.Text = selLocation
         Call Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
