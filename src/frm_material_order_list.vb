@@ -4,6 +4,7 @@
 ''' must stay as it is.
 ''' </summary>
 Public Class frm_material_order_list
+    Dim activating As Boolean = False
     ''' <summary>
     ''' Holds the id of the last clicked row. It is set in DataGridView1_CellMouseClick and read by
     ''' the print, edit and delete menu handlers.
@@ -59,6 +60,10 @@ Public Class frm_material_order_list
     ''' refreshes after a save. It keeps the chosen location while that location is still listed.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Dim selLocation As String = Combo_location.Text
         M_cd.Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         Call M_cd.cmd_excuteComboBoxAndListBox(Combo_location)
@@ -69,6 +74,7 @@ Public Class frm_material_order_list
         Combo_location.Text = selLocation
 
         Call Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
