@@ -1,4 +1,5 @@
 Public Class frm_material_raw_processed_list
+    Dim activating As Boolean = False
 
     Dim processed_id As String
     Dim currentPage As Integer = 1
@@ -48,7 +49,12 @@ Public Class frm_material_raw_processed_list
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
