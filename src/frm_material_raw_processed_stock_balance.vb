@@ -5,6 +5,7 @@ Imports Telerik.Reporting
 Imports Telerik.Reporting.Processing
 
 Public Class frm_material_raw_processed_stock_balance
+    Dim activating As Boolean = False
     Private Sub frm_material_raw_processed_stock_balance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -47,6 +48,10 @@ Public Class frm_material_raw_processed_stock_balance
     ''' it reloads the grid and keeps the chosen location while that location is still listed.
     ''' </summary>
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct processed_location from tbl_material_stock_processed  Order by processed_location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
@@ -57,6 +62,7 @@ Public Class frm_material_raw_processed_stock_balance
         If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
         Combo_location.Text = selLocation
         Get_Data_To_GridView1()
+        activating = False
     End Sub
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
         ' This reacts only when the user changes the combo. Filling the list and setting Text in
