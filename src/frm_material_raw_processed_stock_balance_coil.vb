@@ -4,6 +4,7 @@ Imports System.ComponentModel
 ''' DataGridView2 shows the dated history of the clicked row, and either can be printed.
 ''' </summary>
 Public Class frm_material_raw_processed_stock_balance_coil
+    Private activating As Boolean = False
     ''' <summary>
     ''' Set from the last clicked row in DataGridView1 and read by get_date_story and the history
     ''' report.
@@ -54,6 +55,10 @@ Public Class frm_material_raw_processed_stock_balance_coil
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         ' Runs on every activation, so coming back from another window refills the locations and
         ' reloads the grid, which also clears the history panel. The chosen location is kept while
         ' it is still listed.
@@ -67,6 +72,7 @@ Public Class frm_material_raw_processed_stock_balance_coil
         If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
         Combo_location.Text = selLocation
         Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
