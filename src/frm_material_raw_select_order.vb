@@ -1,5 +1,6 @@
 Imports DevExpress.XtraEditors
 Public Class frm_material_raw_select_order
+    Dim activating As Boolean = False
     '***************ประกาศตัวแปร****************
     Dim material_id, coil_number, location As String
     Private Sub frm_material_raw_select_order_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -27,7 +28,12 @@ Public Class frm_material_raw_select_order
     End Sub
 
     Private Sub frm_material_raw_select_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Call Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
