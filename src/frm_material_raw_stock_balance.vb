@@ -10,6 +10,7 @@ Imports Telerik.Reporting
 Imports Telerik.Reporting.Drawing
 Imports Telerik.Reporting.Processing
 Public Class frm_material_raw_stock_balance
+    Dim activating As Boolean = False
     Dim material_id As String
     Dim material_spec As String
     Dim material_size As String
@@ -61,6 +62,10 @@ Public Class frm_material_raw_stock_balance
     ''' location filter.
     ''' </summary>
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         cmd_excuteComboBoxAndListBox(Combo_location)
@@ -68,6 +73,7 @@ Public Class frm_material_raw_stock_balance
         If Not Combo_location.Items.Contains(selLocation) Then selLocation = "ทั้งหมด"
         Combo_location.Text = selLocation
         Get_Data_To_GridView1()
+        activating = False
     End Sub
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
         ' Reloading only when the combo has focus skips the programmatic Text change in the
