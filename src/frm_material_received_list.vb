@@ -1,6 +1,7 @@
 Imports System.IO
 
 Public Class frm_material_received_list
+    Dim activating As Boolean = False
 
     Dim bill_receiv_id, coil_number As String 'เลขที่เก็บในตาราง รับเข้า
     Private Sub frm_material_received_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -60,6 +61,10 @@ Public Class frm_material_received_list
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Dim selLocation As String = Combo_location.Text
         M_cd.Sql = "select Distinct location from tbl_material_stock  Order by location ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_location) 'เพิ่มสถานที่เก็บวัตถุดิบ
@@ -69,6 +74,7 @@ Public Class frm_material_received_list
         Combo_location.Text = selLocation
 
         Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
