@@ -2,6 +2,7 @@ Imports ElvoVio._0._0.M_cd
 Imports ElvoVio._0._0.M_gn
 
 Public Class frm_product_processing_detail
+    Private activating As Boolean = False
     Private Sub frm_product_processing_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range is the current month, from its first day to its last.
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
@@ -38,6 +39,10 @@ Public Class frm_product_processing_detail
     ''' reloaded each time. The chosen location is kept while it is still listed.
     ''' </summary>
     Private Sub frm_material_order_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         '----------------ที่เก็บสินค้า-----------------------
         Dim selLocation As String = Combo_location.Text
         Sql = "select Distinct product_location from tbl_product_stock  Order by product_location ASC"
@@ -54,6 +59,7 @@ Public Class frm_product_processing_detail
         Combo_group_name.Items.Add("ทั้งหมด")
         Combo_group_name.Text = "ทั้งหมด"
         Get_Data_To_GridView1()
+        activating = False
     End Sub
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
         ' The Focused check limits reloads to user picks. Changes made in code, such as the refill
