@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Public Class frm_product_processing_list
+    Dim activating As Boolean = False
     ''' <summary>
     ''' Set by CellMouseClick from the last clicked row. Print, edit and delete all act on this
     ''' value, not on the current selection.
@@ -63,6 +64,10 @@ Public Class frm_product_processing_list
     ''' location choice is kept while that location is still listed.
     ''' </summary>
     Private Sub frm_product_create_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
 
 
         ' The shared Sql field is read by the next cmd_ helper, so it must be assigned immediately
@@ -76,6 +81,7 @@ Public Class frm_product_processing_list
         Get_Data_To_GridView1()
 
 
+        activating = False
     End Sub
 
     Private Sub Combo_location_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_location.SelectedIndexChanged
