@@ -1,4 +1,5 @@
 Public Class frm_select_bill_RefereceNO_processing
+    Dim activating As Boolean = False
     Dim bill_number As String
     '-----------------------------------------------------------------------------------------------------------------
     Private Sub frm_select_bill_RefereceNO_processing_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -21,9 +22,14 @@ Public Class frm_select_bill_RefereceNO_processing
     End Sub
 
     Private Sub frm_select_bill_slit_RefereceNO_order_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         ' Runs on every activation, so the list reloads whenever the dialog regains focus, not
         ' only on search.
         Call Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
