@@ -1,6 +1,7 @@
 Imports DevExpress.XtraEditors
 
 Public Class frm_select_bill_slit_RefereceNO_order
+    Private activating As Boolean = False
 
 
     Private bill_number As String
@@ -31,7 +32,12 @@ Public Class frm_select_bill_slit_RefereceNO_order
     ''' then.
     ''' </summary>
     Private Sub frm_select_bill_slit_RefereceNO_order_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
