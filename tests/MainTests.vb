@@ -140,4 +140,22 @@ Public Class MainTests
         Ui.Run(Sub() f.Close())
         Assert.Equal({"R" & tag}, bills)
     End Sub
+
+    <Fact>
+    Public Sub Processed_material_list_shows_a_fractional_thickness()
+        Dim main = Behind.OpenMain()
+        Dim code = "PT" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into tbl_material_raw_processed (processed_code, processed_name, processed_spec, processed_size, processed_width_mm, processed_thickness_mm, processed_weight_kg, processed_unit, processed_store) values (@p0, @p0, 'SPHC', '1x2', '100', '1.2', 10, 'แถบ', 'Slit')", code)
+        Dim f = Ui.Run(Function()
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_material_raw_processed_list
+                           x.MdiParent = main
+                           x.Show()
+                           x.Txt_Search.Text = code
+                           x.Btn_Search.PerformClick()
+                           Return x
+                       End Function)
+        Dim thickness = Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(9).Value)).ToList())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal({"1.2"}, thickness)
+    End Sub
 End Class
