@@ -88,12 +88,15 @@ Public Class frm_product_processing
                 Dim NowYY As String = da.Rows(0)("yyMM")
                 Dim NowMM As String = da.Rows(0)("MM")
 
-                M_cd.Sql = "select count(bill_number) from tbl_product_order where format(bill_date, 'yyMM') = @yyMM"
-                If Create_Command(M_cd.Sql, "@yyMM", NowYY).ExecuteScalar > 0 Then
+                ' The month's bills are those whose number carries the prefix and yyMM, whatever
+                ' their bill date.
+                Dim prefix As String = da.Rows(0)("product_order_bill_number").ToString & NowYY & "-%"
+                M_cd.Sql = "select count(bill_number) from tbl_product_order where bill_number like @prefix"
+                If Create_Command(M_cd.Sql, "@prefix", prefix).ExecuteScalar > 0 Then
                     ' The ordering is by text, which gives the highest number only while the
                     ' running number keeps its three-digit zero padding.
-                    M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_order where format(bill_date, 'yyMM') = @yyMM ORDER BY bill_number DESC"
-                    Dim MX_incoming_number As String = Create_Command(M_cd.Sql, "@yyMM", NowYY).ExecuteScalar
+                    M_cd.Sql = "select TOP(1) (bill_number) as Max_ID from tbl_product_order where bill_number like @prefix ORDER BY bill_number DESC"
+                    Dim MX_incoming_number As String = Create_Command(M_cd.Sql, "@prefix", prefix).ExecuteScalar
 
                     ' The last three characters are the running number for the month. A highest
                     ' bill ending "-041" gives a new bill ending "-042".
