@@ -122,9 +122,10 @@ Public Class frm_Work_Plan
             ComboBox_Em_name.Enabled = False
 
             ' Btn_Save.Text was set to the insert caption above, so this branch enables the detail
-            ' box.
+            ' box and the perform date.
             If Btn_Save.Text = "บันทึกข้อมูล" Then
                 ComboBox_Detail.Enabled = True
+                DateTimePicker2.Enabled = True
             Else
                 ComboBox_Detail.Enabled = False
             End If
@@ -256,8 +257,7 @@ Public Class frm_Work_Plan
         If M_cd.cmd.ExecuteNonQuery() = 0 Then
             M_cd.msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
-            Get_dt_Datagridview()
-            Reset_Text()
+            ' The form is reset only after the extra inserts below, which read its inputs and ticks.
             ' These are default form instances, and they are refreshed only while visible.
             If frm_Calendar_Work.Visible = True Then
                 frm_Calendar_Work.Calendar_Reset_dt()
@@ -283,12 +283,16 @@ Public Class frm_Work_Plan
                         If checks > 0 Then
 
                             ' Answering No skips every extra insert.
-                            If M_cd.confirm("มีรายชื่อที่ถูกเลือกเพิ่ม ( " & checks & " ) คุณต้องการบันทึกรายการที่เลือใว้ด้วย  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
+                            If M_cd.confirm("มีรายชื่อที่ถูกเลือกเพิ่ม ( " & checks & " ) คุณต้องการบันทึกรายการที่เลือใว้ด้วย  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then
+                                Reset_Text()
+                                Exit Sub
+                            End If
 
                             For i As Integer = 0 To .Rows.Count - 1
                                 If .Rows(i).Cells(3).Value = True Then
                                     Dim fullname As String = .Rows(i).Cells(2).Value
 
+                                    M_cd.connect()
                                     M_cd.Sql = "insert into TB_Work_Plan (W_date,W_supervisor_name,W_em_name,W_Perform_date,W_Closing_date,W_detail,W_Status,W_success_date) values(@W_date,@W_supervisor_name,@W_em_name,@W_Perform_date,@W_Closing_date,@W_detail,@W_Status,@W_success_date)"
                                     If My.Settings.Swicht_ConnectionString_Control = "" Then
                                         M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn)
@@ -307,14 +311,13 @@ Public Class frm_Work_Plan
                                     M_cd.cmd.Parameters.AddWithValue("W_success_date", SqlDbType.DateTime).Value = DateTimePicker3.Value
 
                                     ' A failed extra insert is passed over silently. Each success
-                                    ' notifies that employee and reloads the grid.
+                                    ' notifies that employee.
                                     If M_cd.cmd.ExecuteNonQuery() = 0 Then
                                     Else
                                         Fuc_Line_Post_Messege(fullname)
 
                                         .CurrentCell = .Rows(i).Cells(2)
 
-                                        Get_dt_Datagridview()
                                     End If
                                 End If
                             Next
@@ -323,6 +326,7 @@ Public Class frm_Work_Plan
                     End If
                 End With
             End If
+            Reset_Text()
 
         End If
     End Sub
