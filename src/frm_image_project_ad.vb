@@ -83,9 +83,11 @@ Public Class frm_image_project_ad
                     Cursor.Current = Cursors.WaitCursor
 
                     If System.IO.File.Exists(.FileName) Then
+                        Dim oldImage As System.Drawing.Image = PictureBox1.Image
                         Using img As System.Drawing.Image = System.Drawing.Image.FromFile(.FileName)
                             PictureBox1.Image = New Bitmap(img)
                         End Using
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
                     Else
                         MessageBox.Show("ไม่พบไฟล์รูปภาพ!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
@@ -99,7 +101,9 @@ Public Class frm_image_project_ad
     End Sub
 
     Private Sub btn_Del_Pic_Click_1(sender As Object, e As EventArgs) Handles btn_Del_Pic.Click
+        Dim oldImage As System.Drawing.Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Check_Open_Btn_Pic()
     End Sub
 
@@ -181,7 +185,7 @@ Public Class frm_image_project_ad
             Dim data_check = M_upload_image_videos.Check_Limit_image_vdo(Me.Lbl_PJ_ID.Text)
             Dim count_image As Integer = data_check.Item2
             ' Item2 is treated as the number of photos still allowed. Zero or less blocks the
-            ' insert. Edits skip this check and the duplicate-name check.
+            ' insert. Edits skip this check.
             If count_image <= 0 Then
                 msg_confirm("ไม่สามารถเพิ่มรูปภาพได้อีก เพราะถึงจำนวนสูงสุดแล้ว !", "แจ้งเตือน")
                 Exit Sub
@@ -206,6 +210,22 @@ Public Class frm_image_project_ad
             End If
         Else
             '------------------- อัพเดทข้อมูล -------------------
+            ' The name is compared as it is stored, since it also names the picture's file.
+            connect()
+            Sql = "SELECT COUNT(*) FROM TB_Home_images WHERE image_name=@image_name AND image_id<>@image_id"
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
+                cmd = New SqlClient.SqlCommand(Sql, Cn)
+            Else
+                cmd = New SqlClient.SqlCommand(Sql, Cn2)
+            End If
+            cmd.Parameters.AddWithValue("@image_name", CleanTextinput(txt_imageName.Text))
+            cmd.Parameters.AddWithValue("@image_id", Me.Lbl_image_id.Text)
+            If CInt(cmd.ExecuteScalar()) > 0 Then
+                msg_confirm("ชื่อรูปภาพนี้มีแล้วในระบบ ไม่ควรตั้งชื่อที่ซ้ำกัน !", "แจ้งเตือน")
+                txt_imageName.Focus()
+                Exit Sub
+            End If
+
             If confirm("คุณต้องการแก้ไขข้อมูล ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
 
             'เรียกใช้ Sub อัพเดท รูปภาพ
