@@ -814,7 +814,7 @@ Public Class frm_image_project
             WHERE {pj_WHERE} {WHERE_teg} ORDER BY category_video, video_name"
         Dim dt As DataTable = cmd_excutedatatable()
 
-        FlowLayoutPanel3.Controls.Clear()
+        Clear_Panel(FlowLayoutPanel3)
 
         Dim Width As Integer = CInt(NumericUpDown_video_Width.Value)
         Dim Height As Integer = CInt(NumericUpDown_video_Height.Value)
@@ -874,7 +874,9 @@ Public Class frm_image_project
                         Dim imagePath As String = "D:\" & videoFileName.Replace("/", "\")
                         If File.Exists(imagePath) Then
                             Using stream As New FileStream(imagePath, FileMode.Open, FileAccess.Read)
-                                thumbnailImage = Image.FromStream(stream)
+                                Using img As Image = Image.FromStream(stream)
+                                    thumbnailImage = New Bitmap(img)
+                                End Using
                                 flatBtn.BackgroundImage = thumbnailImage
                             End Using
                         End If
