@@ -171,6 +171,7 @@ Public Class frm_plan_home_gantt_chart
                 rowNumberColumn.OptionsColumn.AllowEdit = False ' ไม่อนุญาตให้แก้ไขในคอลัมน์นี้
                 gridView.Columns.Insert(0, rowNumberColumn)
             End If
+            RemoveHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
             'ซ่อนคอลัมน์
