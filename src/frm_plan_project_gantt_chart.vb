@@ -388,8 +388,7 @@ Public Class frm_plan_project_gantt_chart
     End Sub
 
     Private Sub SearchControl2_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SearchControl2.ButtonClick
-        ' Loads without search text, so only the status filter applies.
-        Getdata_project_phase(projectId)
+        Getdata_project_phase(projectId, M_gn.CleanTextinput(SearchControl2.Text))
     End Sub
     Friend Sub Getdata_project_phase(projectId As String, Optional SearchText As String = Nothing)
         Cursor.Current = Cursors.WaitCursor
