@@ -222,6 +222,35 @@ Public Class PlanningTests
     End Sub
 
     <Fact>
+    Public Sub Work_plan_is_copied_to_a_ticked_extra_employee()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim day = Ui.Run(Function() New Date(Date.Today.Year, Date.Today.Month, 15))
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, N'ผู้ช่วย', N'ช่าง')", "wp" & u, Behind.ShopID, "ช่าง" & u)
+        Behind.Scalar("insert into TB_Work_Plan (W_date,W_supervisor_name,W_em_name,W_Perform_date,W_Closing_date,W_success_date,W_detail,W_Status) values(@p0,N'หัวหน้า',N'พนักงาน',@p0,@p0,@p0,@p1,N'รอดำเนินการ')", day.AddHours(8), "ก่อน" & u)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
+        Ui.ClickElement(main, main.AccordionControlElement30)
+        Dim cal = Ui.WaitFor(Of frm_Calendar_Work)()
+        Ui.Run(Sub() cal.Get_Date_Number(Ui.AllControls(cal).OfType(Of Label)().First(Function(l) l.Name = "15"), EventArgs.Empty))
+        Ui.Post(Sub() cal.Btn_Open_Work_Plan.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Work_Plan)()
+        Ui.Run(Sub()
+                   f.DateTimePicker2.Value = day.AddHours(9)
+                   f.DateTimePicker3.Value = day.AddDays(5).AddHours(17)
+                   f.Combo_Supervisor_name.Text = "หัวหน้า " & u
+                   f.ComboBox_Em_name.Text = "พนักงาน " & u
+                   f.ComboBox_Detail.Text = "เทปูน " & u
+                   f.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "ช่าง" & u & " ผู้ช่วย").Cells(3).Value = True
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.AnswerMessage("Yes")
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(day.AddDays(5).AddHours(17).ToString("yyyy-MM-dd HH:mm") & "|หัวหน้า " & u, CStr(Behind.Scalar("select format(W_Closing_date,'yyyy-MM-dd HH:mm','EN')+'|'+W_supervisor_name from TB_Work_Plan where W_detail=@p0 and W_em_name=@p1", "เทปูน " & u, "ช่าง" & u & " ผู้ช่วย")))
+    End Sub
+
+    <Fact>
     Public Sub Work_plan_list_updates_a_status_deletes_a_plan_and_prints()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         For Each d In {"A", "B"}
