@@ -364,6 +364,27 @@ Public Class ForemanTests
     End Sub
 
     <Fact>
+    Public Sub House_plan_is_deleted_from_the_Gantt_and_the_house_stays()
+        Dim k = MakeHouse()
+        Behind.Scalar("update TB_Home set H_Date_Start=@p1, H_Date_End=@p2, H_Status_plan=@p3 where H_ID=@p0", "H" & k, Today.AddDays(-1), Today.AddDays(30), "รอดำเนินการ")
+        Behind.Scalar("insert into tbl_plan_home_task (home_id, task_name, description, start_date, end_date, date_success) values (@p0, @p1, '', @p2, @p3, @p3)", "H" & k, "เทพื้น " & k, Today, Today.AddDays(3))
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_forman.Expanded = True)
+        Ui.ClickElement(main, main.btn_plan_home)
+        Dim f = Ui.WaitFor(Of frm_plan_home_gantt_chart)()
+        Ui.Run(Sub()
+                   f.SearchControl1.Text = "บ้าน " & k
+                   f.getdata_GridControl1()
+               End Sub)
+        Ui.Run(Sub() ClickGridRow(f.GridControl1, "บ้าน " & k))
+        Ui.Post(Sub() f.Btn_Delete_home.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการลบ (บ้าน " & k & ") สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("0|1", CStr(Behind.Scalar("select concat((select count(*) from tbl_plan_home_task where home_id=@p0), '|', (select count(*) from TB_Home where H_ID=@p0))", "H" & k)))
+    End Sub
+
+    <Fact>
     Public Sub House_task_is_planned_and_the_Gantt_prints()
         Dim k = MakeHouse()
         Behind.Scalar("update TB_Home set H_Date_Start=@p1, H_Date_End=@p2, H_Status_plan=@p3 where H_ID=@p0", "H" & k, Today.AddDays(-1), Today.AddDays(30), "รอดำเนินการ")
