@@ -433,6 +433,30 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Project_picture_is_not_renamed_to_the_name_of_another()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim folder = IO.Path.Combine(AppFixture.MediaData, "Images", "Home_images")
+        IO.Directory.CreateDirectory(folder)
+        For Each n In {"หน้าบ้าน", "ห้องนอน"}
+            Using b As New Bitmap(40, 30)
+                b.Save(IO.Path.Combine(folder, n & tag & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+            Behind.Scalar("insert into TB_Home_images (category_image, pj_id, image_name, image_path) values (@p0, @p1, @p2, @p3)", "ภาพ" & tag, "PM" & tag, n & tag, "Images/Home_images/" & n & tag & ".jpg")
+        Next
+        Dim id = CStr(Behind.Scalar("select image_id from TB_Home_images where image_name=@p0", "ห้องนอน" & tag))
+        Dim f = Open_Media(tag)
+        Ui.Run(Sub() f.FlowLayoutPanel2.Controls.Cast(Of Button)().Single(Function(b) b.Name = id).PerformClick())
+        Ui.Post(Sub() f.Btn_edit_image.PerformClick())
+        Dim im = Ui.WaitFor(Of frm_image_project_ad)()
+        Ui.Run(Sub() im.txt_imageName.Text = "หน้าบ้าน" & tag)
+        Ui.Post(Sub() im.Btn_Save.PerformClick())
+        Assert.Equal("ชื่อรูปภาพนี้มีแล้วในระบบ ไม่ควรตั้งชื่อที่ซ้ำกัน !", Ui.AnswerMessage())
+        Ui.CloseDialog(im)
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("ห้องนอน" & tag, Behind.Scalar("select image_name from TB_Home_images where image_id=@p0", CInt(id)))
+    End Sub
+
+    <Fact>
     Public Sub Project_video_and_picture_are_stored_on_the_media_server_shown_again_and_deleted()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim clip = IO.Path.Combine(IO.Path.GetTempPath(), "clip" & tag & ".mp4"), pic = IO.Path.Combine(IO.Path.GetTempPath(), "pic" & tag & ".png")
