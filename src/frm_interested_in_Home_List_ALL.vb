@@ -307,7 +307,7 @@ Public Class frm_interested_in_Home_List_ALL
                         .Rows(i).Cells(1).Value = dt.Rows(i).Item("Rows_ID").ToString
                         .Rows(i).Cells(2).Value = (i + 1)
                         .Rows(i).Cells(3).Value = dt.Rows(i).Item("Follo_DateTH").ToString
-                        .Rows(i).Cells(4).Value = dt.Rows(i).Item("ThemeName").ToString + " " + dt.Rows(i).Item("LastName").ToString
+                        .Rows(i).Cells(4).Value = dt.Rows(i).Item("ThemeName").ToString + " " + dt.Rows(i).Item("FirstName").ToString + " " + dt.Rows(i).Item("LastName").ToString
                         .Rows(i).Cells(5).Value = dt.Rows(i).Item("IR_GroupName").ToString + " " + dt.Rows(i).Item("IR_Home_Type").ToString
                         .Rows(i).Cells(6).Value = dt.Rows(i).Item("IR_Nic_Name").ToString + " " + dt.Rows(i).Item("IR_Contact").ToString
                         .Rows(i).Cells(7).Value = dt.Rows(i).Item("IR_Occupation").ToString + " " + SafeToDoubleString(dt.Rows(i).Item("IR_Income"), "#,##0.00")
