@@ -4,7 +4,7 @@ Partial Public Class frm_customer_preview
 
         SaveFileDialog1.Filter = "Image File (*.jpg, *.jpeg, *.JPG, *.JPEG)|*.jpg;*.jpeg;*.JPG;*.JPEG"
         ' Cancel writes nothing.
-        If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If PictureBox1.Image IsNot Nothing AndAlso SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PictureBox1.Image.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             Call M_cd.msg_ok("OK", "สำเร็จ")
         End If
