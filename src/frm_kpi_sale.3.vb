@@ -104,7 +104,7 @@ Partial Public Class frm_kpi_sale
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 60 THEN 'ปานกลาง'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 80 THEN 'มาก'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 500 THEN 'มากที่สุด'
-                        ELSE NULL
+                        ELSE 'มากที่สุด'
                     END AS Evaluation_Result,
                     D.Detail,
                     0 AS rows_order,
