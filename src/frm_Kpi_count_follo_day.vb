@@ -97,8 +97,8 @@ Public Class frm_Kpi_count_follo_day
             ' GROUP BY. Daily rows have rows_order 0, per-person summaries have rows_order 1, and
             ' the grand total has Is_Total_Row 1. The ORDER BY puts the grand total last and each
             ' person's daily rows before their summary. Example summary: target 10, 24 follow-ups
-            ' over 3 days gives 24 / (10 × 3) × 100 = 80, rated 'มาก'. A daily row above 500 %
-            ' gets a NULL rating, while summary rows rate anything above 80 as 'มากที่สุด'.
+            ' over 3 days gives 24 / (10 × 3) × 100 = 80, rated 'มาก'. Daily and summary rows
+            ' alike rate anything above 80 as 'มากที่สุด'.
             M_cd.Sql = $"
                 -- CTE 1: ดึงชื่อผู้ใช้งาน
             WITH CTE_Header AS (
@@ -175,7 +175,7 @@ Public Class frm_Kpi_count_follo_day
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 60 THEN 'ปานกลาง'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 80 THEN 'มาก'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 500 THEN 'มากที่สุด'
-                        ELSE NULL
+                        ELSE 'มากที่สุด'
                     END AS Evaluation_Result,
                     D.Detail,
                     0 AS rows_order,
