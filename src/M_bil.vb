@@ -1054,8 +1054,8 @@ LEFT JOIN Loan_Payment
     ''' <summary>
     ''' Builds the daily follow-up KPI report. Each day's percentage is Follo_Count /
     ''' target_value × 100, rounded to 2 places. Example: 3 follow-ups against a target of 5
-    ''' gives 60.00, which falls in the ≤60 band "ปานกลาง". Daily rows above 500 percent get a
-    ''' NULL evaluation. A target of 0 gives 0 percent and a NULL evaluation.
+    ''' gives 60.00, which falls in the ≤60 band "ปานกลาง"; anything above 80 is "มากที่สุด".
+    ''' A target of 0 gives 0 percent and a NULL evaluation.
     ''' </summary>
     Friend Function Fuc_Print_Report_Kpi_follo_day(searchText As String, status As String, employeeName As String, dateStart As Date, dateEnd As Date) As String
 
@@ -1176,7 +1176,7 @@ LEFT JOIN Loan_Payment
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 60 THEN 'ปานกลาง'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 80 THEN 'มาก'
                         WHEN ROUND((CAST(C.Follo_Count AS FLOAT) / T.target_value) * 100, 2) <= 500 THEN 'มากที่สุด'
-                        ELSE NULL
+                        ELSE 'มากที่สุด'
                     END AS Evaluation_Result,
                     D.Detail,
                     0 AS rows_order,
@@ -1281,7 +1281,7 @@ LEFT JOIN Loan_Payment
 
             ' The per-user summary row divides the summed count by target × number of distinct
             ' follow-up days. Example: 12 follow-ups over 4 days with a target of 5 gives 12 /
-            ' 20 = 60.00 percent. The summary bands have no 500 cap. Daily rows carry
+            ' 20 = 60.00 percent. Daily rows carry
             ' rows_order 0 and the summary carries 1, so each user's days print before that
             ' user's total. The summary's LastName holds the label "รวมติดตาม" and its
             ' FirstName is empty, so the label shows in the name column.
