@@ -229,7 +229,7 @@ Public Class frm_making_goasl
         Try
             Cursor.Current = Cursors.WaitCursor
             With Me.DataGridView1
-                Sql = String.Format($"select * from TB_Meeting Where Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Meet_division Like '%" & Txt_Search.Text.Replace("'", "''") & "%' OR Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY Meet_date ASC")
+                Sql = ($"select * from TB_Meeting Where Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Meet_division Like '%" & Txt_Search.Text.Replace("'", "''") & "%' OR Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY Meet_date ASC")
                 Dim DataTable As DataTable = cmd_excuteTeDataTable()
                 .Rows.Clear()
                 If DataTable.Rows.Count > 0 Then
@@ -335,7 +335,7 @@ Public Class frm_making_goasl
     Private Sub Btn_Print_Click(sender As Object, e As EventArgs) Handles Btn_Print.Click
         Cursor.Current = Cursors.WaitCursor
         Dim frm As frm_Repot_Print_Preview = My.Forms.frm_Repot_Print_Preview
-        Sql = String.Format($"select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_division Like '%" & Txt_Search.Text.Replace("'", "''") & "%' OR T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
+        Sql = ($"select format(Meet_date,'dd MMMM yyyy','TH') MeetdateTH,* from TB_Meeting T1 inner join TB_Meeting_sub T2 ON T1.Meet_id=T2.Meet_id Where T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_division Like '%" & Txt_Search.Text.Replace("'", "''") & "%' OR T1.Meet_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' AND T1.Meet_topic Like '%" & Txt_Search.Text.Replace("'", "''") & "%' ORDER BY T1.Meet_date ASC")
 
         'Declare Report and DataSource objects
         Dim R As New Roport_Meeting
