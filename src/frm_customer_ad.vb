@@ -162,7 +162,13 @@ Public Class frm_customer_ad
 
         ' ExecuteNonQuery returns the number of rows written. Zero means nothing was stored, and
         ' the fields are kept for another try.
-        Dim i As Integer = M_cd.cmd.ExecuteNonQuery
+        Dim i As Integer
+        Try
+            i = M_cd.cmd.ExecuteNonQuery
+        Catch ex As Exception
+            M_cd.msg_error("เพิ่มข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+            Exit Sub
+        End Try
         If i = 0 Then
             M_cd.msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
@@ -214,7 +220,13 @@ Public Class frm_customer_ad
         M_cd.cmd.Parameters.AddWithValue("CS_Birth", M_gn.GetdateStart(DateTime_Date_Of_Bridth.Value))
         M_cd.cmd.Parameters.AddWithValue("CS_Issue", M_gn.GetdateStart(DateTime_IssueDate.Value))
 
-        Dim i As Integer = M_cd.cmd.ExecuteNonQuery
+        Dim i As Integer
+        Try
+            i = M_cd.cmd.ExecuteNonQuery
+        Catch ex As Exception
+            M_cd.msg_error("แก้ไขข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+            Exit Sub
+        End Try
         If i = 0 Then
             M_cd.msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
