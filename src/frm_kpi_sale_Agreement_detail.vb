@@ -24,12 +24,12 @@ Public Class frm_kpi_sale_Agreement_detail
             Cursor.Current = Cursors.WaitCursor
             With DataGridView1
                 ' Filtering on T5 names drops agreements with no matching reservation or user, so
-                ' those left joins act as inner joins. An agreement with several receipts appears
-                ' once per receipt.
+                ' those left joins act as inner joins. Each agreement appears once, with at most one
+                ' matching receipt.
                 Sql = String.Format("SELECT Format(T1.Pu_date,'dd MMMM yy','TH')as Pu_DateTH, T1.*, T2.* , isnull(T3.Bil_Tax_ID,'')as Bil_Tax_ID, " _
                         & "T5.FirstName,T5.LastName FROM TB_Purchase_agreement T1 inner join TB_Customer T2 " _
                         & "ON T1.Cus_ID=T2.CS_ID " _
-                        & "Left join tbl_receipt T3 ON T1.Pu_ID=T3.Bil_Tax_SaleID " _
+                        & "OUTER APPLY (SELECT TOP 1 R.Bil_Tax_ID FROM tbl_receipt R WHERE R.Bil_Tax_SaleID=T1.Pu_ID ORDER BY R.Bil_Tax_ID) T3 " _
                         & "Left join TB_Reservation T4 ON T1.Re_ID=T4.Re_ID " _
                         & "Left join tb_User_Account T5 ON T4.User_EM=T5.Username " _
                         & "Where T1.Pu_date Between '" & GetdateStart(DateTimePicker1.Value) & "' AND '" & GetdateStart(DateTimePicker2.Value) & "' " _
