@@ -42,7 +42,7 @@ Partial Public Class frm_kpi_sale
                         SUM(ISNULL(Tiv.Bil_Tax_PriceSNext_Vat, 0)) AS Bil_Tax_PriceSNext_Vat, 
                         COUNT(*) AS Agreement_Count
                     FROM TB_Purchase_agreement TA 
-                        LEFT JOIN tbl_receipt Tiv ON TA.Pu_ID = Tiv.Bil_Tax_SaleID 
+                        LEFT JOIN (SELECT Bil_Tax_SaleID, SUM(Bil_Tax_PriceSNext_Vat) AS Bil_Tax_PriceSNext_Vat FROM tbl_receipt GROUP BY Bil_Tax_SaleID) Tiv ON TA.Pu_ID = Tiv.Bil_Tax_SaleID 
                         LEFT JOIN TB_Reservation Tre ON TA.Re_ID = Tre.Re_ID 
                         LEFT JOIN tb_User_Account Tus ON Tre.User_EM = Tus.Username
                     WHERE 
