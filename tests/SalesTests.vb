@@ -318,4 +318,71 @@ Public Class SalesTests
                          End Function)
         Assert.Equal({"2", "50.00 %"}, row)
     End Sub
+
+    <Fact>
+    Public Sub Saved_KPI_targets_stay_when_a_switched_off_status_has_no_number()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        For Each st In {"ก" & tag, "ข" & tag}
+            Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID, Follo_Date, Follo_Status) values (@p0, @p1, @p2)", "1", Today, "นัด" & st)
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_kpi_sale)
+        For Each value In {"7", ""}
+            Ui.Post(Sub() main.btn_kpi_sale_target.PerformClick())
+            Dim tg = Ui.WaitFor(Of frm_kpi_sale_Target)()
+            Ui.Run(Sub()
+                       Dim rows = tg.DataGridView1_Interested.Rows.Cast(Of DataGridViewRow)()
+                       If value = "7" Then
+                           rows.Single(Function(r) CStr(r.Cells(1).Value) = "นัดก" & tag).Cells(3).Value = "7"
+                           rows.Single(Function(r) CStr(r.Cells(1).Value) = "นัดก" & tag).Cells(4).Value = True
+                       Else
+                           ' The other status stays switched off; its number is cleared.
+                           rows.Single(Function(r) CStr(r.Cells(1).Value) = "นัดข" & tag).Cells(3).Value = ""
+                       End If
+                   End Sub)
+            Ui.Post(Sub() tg.Btn_Save.PerformClick())
+            If value = "7" Then
+                Ui.AnswerMessage("Yes")
+                Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+            Else
+                Assert.Contains("ตัวเลข", Ui.AnswerMessage())
+                Ui.CloseDialog(tg)
+            End If
+        Next
+        Assert.Equal(7D, CDec(Behind.Scalar("select target_value from TB_Home_Interested_target where target_id=@p0 and target_on_off=1", "นัดก" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Reservation_with_two_receipts_counts_once_on_the_KPI_dashboard_and_its_list()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Division) values (@p0, @p1, @p2, @p3, @p4)", "rd" & tag, Behind.ShopID, "จอง" & tag, "ขาย", "ฝ่ายขาย")
+        Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name) values (@p0, @p1)", "CR" & tag, "ลูกค้า " & tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Re_Price, User_EM, kpi_target_id) values (@p0, @p1, @p2, @p3, 1000, @p4, 'เปิดใบจอง')", Behind.ShopID, "RD" & tag, Today, "CR" & tag, "rd" & tag)
+        ' Two receipts for the reservation, as the receipt screen stores them.
+        For Each n In {1, 2}
+            Behind.Scalar("insert into tbl_receipt (Bil_Tax_ID, Bil_Tax_Date, Bil_Tax_CusID, Bil_Tax_Shop_ID, Bil_Tax_SaleID, Bil_Tax_PriceSNext_Vat) values (@p0, @p1, @p2, @p3, @p4, 500)", "RR" & tag & n, Today, "CR" & tag, Behind.ShopID, "RD" & tag)
+        Next
+        Dim main = Behind.OpenMain()
+        ' A dashboard left open by an earlier job shows its old rows: it is opened anew.
+        Ui.Run(Sub() Application.OpenForms.OfType(Of frm_kpi_sale)().ToList().ForEach(Sub(f) f.Close()))
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_kpi_sale)
+        Ui.Post(Sub() main.btn_kpi_sale_open.PerformClick())
+        Dim kpi As frm_kpi_sale
+        Do
+            Dim f = Ui.WaitFor(Function(x) TypeOf x Is frm_kpi_sale OrElse x.GetType().Name = "MessageBoxForm", "dashboard")
+            kpi = TryCast(f, frm_kpi_sale)
+            If kpi Is Nothing Then Ui.AnswerMessage()
+        Loop While kpi Is Nothing
+        Dim row = Ui.Run(Function() kpi.DataGridView3_Reservation.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = "จอง" & tag & " ขาย").Index)
+        Assert.Equal("1", Ui.Run(Function() CStr(kpi.DataGridView3_Reservation.Rows(row).Cells(4).Value)))
+        Ui.ClickCell(kpi.DataGridView3_Reservation, 4, row).WaitOne()
+        Ui.Post(Sub() kpi.btn_Shows_Reservation_detail.PerformClick())
+        Dim detail = Ui.WaitFor(Of frm_kpi_sale_Reservation_detail)()
+        Dim cells = Ui.Run(Function() detail.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(6).Value) & "|" & CStr(r.Cells(11).Value)).ToList())
+        Assert.Equal({"RD" & tag & "|1,000.00", "|1,000.00"}, cells)
+        Ui.CloseDialog(detail)
+        Ui.Run(Sub() kpi.Close())
+    End Sub
 End Class
