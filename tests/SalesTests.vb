@@ -385,4 +385,38 @@ Public Class SalesTests
         Ui.CloseDialog(detail)
         Ui.Run(Sub() kpi.Close())
     End Sub
+
+    <Fact>
+    Public Sub Picked_customer_lists_only_their_own_houses_when_another_has_the_same_name()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        ' Two customers whose names an edit made equal, each with a contract for a house and one instalment.
+        For Each c In {"A", "B"}
+            Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name) values (@p0, @p1)", "CN" & c & tag, "ชื่อซ้ำ " & tag)
+            Behind.Scalar("insert into TB_Home (H_ID, H_Name) values (@p0, @p1)", "HN" & c & tag, "บ้าน" & c & tag)
+            Behind.Scalar("insert into TB_Purchase_agreement (Pu_ID, Cus_ID, Home_ID, PJ_Name, Home_name, Home_Detail, Pu_instalment_Price) values (@p0, @p1, @p2, 'โครงการ ก', @p3, 'บ้านแฝด', 3500)", "PN" & c & tag, "CN" & c & tag, "HN" & c & tag, "บ้าน" & c & tag)
+            Behind.Scalar("insert into TB_Purchase_numofpay (Pu_ID, Num_of_Pay, Num_date_Pay, Num_instalment_Price) values (@p0, '1', GETDATE(), 3500)", "PN" & c & tag)
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_finance.Expanded = True
+                   main.AccordionControlElement3.Expanded = True
+                   main.AccordionControlElement2.Expanded = True
+                   main.btn_create_receipt.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, main.btn_instalment_num_Of_pay_lit)
+        Dim pay = Ui.WaitFor(Of frm_instalment_NumOfpay)()
+        Ui.Post(Sub() pay.Txt_Cus_Name.PerformClick(Nothing))
+        Dim cs = Ui.WaitFor(Of frm_customer_select)()
+        Ui.Run(Sub()
+                   cs.Txt_Search.Text = "CNA" & tag
+                   cs.Btn_Search.PerformClick()
+               End Sub)
+        Dim col = Ui.Run(Function() cs.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index)
+        ' A pick closes the window, so only the content click is raised, as FinanceTests does.
+        Ui.Post(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cs.DataGridView1, {New DataGridViewCellEventArgs(col, 0)}))
+        Ui.WaitUntil(Function() Not Ui.Run(Function() cs.Visible))
+        Assert.False(Ui.Run(Function() cs.Visible))
+        Assert.Equal({"บ้านA" & tag, "ทั้งหมด"}, Ui.Run(Function() pay.Combo_Home_Name.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToArray()))
+        Ui.Run(Sub() pay.Close())
+    End Sub
 End Class
