@@ -6,6 +6,7 @@ Public Class frm_invoice_AP_bill_list
     Private invoice_number As String
     Private payment_number As String
     Private skipActivatedReload As Boolean = False
+    Private italicCellFont As Font
     Private Sub frm_invoice_AP_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         combo_Status.Items.Clear()
@@ -390,7 +391,8 @@ Public Class frm_invoice_AP_bill_list
                         .Rows(a).Cells(18).Value = tb.Rows(a)("due_dateTH").ToString()
                         .Rows(a).Cells(20).Value = tb.Rows(a)("invoice_no").ToString() ' ตัวเอียงเลขเอกสารอ้างอิง
 
-                        .Rows(a).Cells(20).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                        If italicCellFont Is Nothing Then italicCellFont = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                        .Rows(a).Cells(20).Style.Font = italicCellFont
 
                         ' A row counts as paid only when it has both a payment number and the
                         ' status 'ชำระแล้ว'. An invoice already on a voucher with another status
