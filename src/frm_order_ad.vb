@@ -108,15 +108,15 @@ Public Class frm_order_ad
             Sql = "Select customer_order_bill_number, format(Getdate(),'yyMM','EN') as yyMM, format(Getdate(),'MM','EN') as MM from tbl_setting"
             Dim dt As DataTable = cmd_excuteTeDataTable()
             Dim CYYMM As String = dt.Rows(0)("yyMM")
-            Sql = "select count(order_number) from tbl_order_processing where format(order_date, 'yyMM', 'EN') = @yyMM"
+            Sql = "select count(order_number) from tbl_order_processing where left(order_number, len(@prefix)) = @prefix"
             cmd = Create_command(Sql)
-            cmd.Parameters.AddWithValue("yyMM", CYYMM)
+            cmd.Parameters.AddWithValue("prefix", dt.Rows(0)("customer_order_bill_number").ToString & CYYMM & "-")
             ' With no order yet this month the sequence starts at 001. Otherwise it continues from
             ' the highest existing number.
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                Sql = "select TOP(1) (order_number) as Max_ID from tbl_order_processing where format(order_date, 'yyMM', 'EN') = @yyMM ORDER BY order_number DESC"
+                Sql = "select TOP(1) (order_number) as Max_ID from tbl_order_processing where left(order_number, len(@prefix)) = @prefix ORDER BY order_number DESC"
                 cmd = Create_command(Sql)
-                cmd.Parameters.AddWithValue("yyMM", CYYMM)
+                cmd.Parameters.AddWithValue("prefix", dt.Rows(0)("customer_order_bill_number").ToString & CYYMM & "-")
                 Dim dt3 As DataTable = Fill_command(cmd)
                 Dim Max_ID As String = dt3.Rows(0)("Max_ID")
                 ' Takes the last three characters of the highest number this month and adds one,
