@@ -261,6 +261,33 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Supplier_invoice_takes_a_discount_typed_with_a_separator_and_saves_an_emptied_one()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        NewCreditPO(dealer)
+        Dim list = Open(Of frm_invoice_AP_check_bill_PO)(Function(m) m.btn_check_po_bill, Function(m) m.btn_AP_invoice_suppiler)
+        Dim row = RowOf(list.DataGridView1, 4, "PO" & dealer)
+        Ui.Post(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(ColOf(list.DataGridView1, "เลือก"), row)}))
+        Dim iv = Ui.WaitFor(Of frm_invoice_AP_create_bill)()
+        ' (2,000 − 1,000) + 7 % VAT.
+        Ui.Run(Sub()
+                   iv.txt_discountAmount.Focus()
+                   iv.txt_discountAmount.Text = "1,000"
+               End Sub)
+        Assert.Equal("1,070.00", Ui.Run(Function() iv.txt_total_price_Grand.Text))
+        Ui.Run(Sub()
+                   iv.txt_discountAmount.Text = ""
+                   iv.txt_DL_invoice_no.Text = "INV-" & dealer
+                   iv.txt_amount_due.Text = iv.txt_total_price_Grand.Text
+               End Sub)
+        Dim number = Ui.Run(Function() iv.Txt_bill_Number.Text)
+        Ui.Post(Sub() iv.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal("0.00|2140.00", CStr(Behind.Scalar("select format(discount_amount,'0.00')+'|'+format(total_amount,'0.00') from tbl_invoice_Header_ap where invoice_number=@p0", number)))
+    End Sub
+
+    <Fact>
     Public Sub Payment_voucher_pays_two_supplier_invoices_from_a_book()
         Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), book = NewBook("กระแสรายวัน")
         Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit,DL_BankName,DL_BookNumber,DL_BookName) values (@p0,@p1,'30','ออมสิน','123-4','ร้าน')", dealer, "ร้าน " & dealer)
