@@ -417,6 +417,25 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Supplier_invoice_on_two_vouchers_is_listed_and_totalled_once()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), number = "AP" & dealer
+        Behind.Scalar("insert into TB_Dealer (DL_ID,DL_Name,DL_Credit) values (@p0,@p1,'30')", dealer, "ร้าน " & dealer)
+        Dim iv = CInt(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,supplier_id,invoice_no,amount_due,due_date,total_amount) values (@p0,GETDATE(),@p1,@p0,2140,DATEADD(day,30,GETDATE()),2140); select SCOPE_IDENTITY()", number, dealer))
+        For Each status In {"รออนุมัติ", "ชำระแล้ว"}
+            Dim pm = CInt(Behind.Scalar("insert into tbl_payment_header (payment_number,payment_status) values (@p0,@p1); select SCOPE_IDENTITY()", "PM" & status & dealer, status))
+            Behind.Scalar("insert into tbl_payment_item (payment_id,invoice_id) values (@p0,@p1)", pm, iv)
+        Next
+        Dim list = Open(Of frm_invoice_AP_bill_list)(Function(m) m.btn_AP_invoice, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.Run(Sub()
+                   list.combo_dealer_Name.Text = "ร้าน " & dealer
+                   list.Search_Data_To_DataGridView1()
+               End Sub)
+        Dim rows = Ui.Run(Function() list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(5).Value) & "|" & CStr(r.Cells(6).Value) & "|" & CStr(r.Cells(16).Value)).ToList())
+        Assert.Equal({number & "|ร้าน " & dealer & "|2,140.00", "|รวมทั้งหมด |2,140.00"}, {rows.First(), rows.Last()})
+        Assert.Equal(1, rows.Where(Function(r) r.StartsWith(number)).Count())
+    End Sub
+
+    <Fact>
     Public Sub Cash_bill_prints_its_supplier_lines_and_totals()
         Behind.OpenMain()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 8), dl = CStr(New Random().Next(100000000, 999999999))
