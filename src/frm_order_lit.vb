@@ -1,5 +1,6 @@
 Public Class frm_order_lit
     Private order_id As String
+    Private skip_next_activated_reload As Boolean = False
 
     Private Sub frm_order_lit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = M_gn.GetFirstDayOfMonth(Today)
@@ -41,6 +42,9 @@ Public Class frm_order_lit
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' A load that fails (its message box also activates the form) stops these reloads until one succeeds.
+        If skip_next_activated_reload Then Exit Sub
+        skip_next_activated_reload = True
         Call Get_Data_To_GridView1()
     End Sub
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
@@ -154,6 +158,7 @@ Public Class frm_order_lit
                 Next
 
             End With
+            skip_next_activated_reload = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
