@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 Public Class frm_product_delivery_list
     Dim bill_delivery_id As String
+    Dim skip_next_activated_reload As Boolean = False
     Private Sub frm_product_delivery_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
         DateTimePicker2.Value = GetLastDayOfMonth(Today)
@@ -42,6 +43,9 @@ Public Class frm_product_delivery_list
     End Sub
 
     Private Sub frm_product_create_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' A load that fails (its message box also activates the form) stops these reloads until one succeeds.
+        If skip_next_activated_reload Then Exit Sub
+        skip_next_activated_reload = True
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -150,6 +154,7 @@ Public Class frm_product_delivery_list
 
 
             End With
+            skip_next_activated_reload = False
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
