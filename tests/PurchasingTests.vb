@@ -279,4 +279,34 @@ Public Class PurchasingTests
             Assert.Contains(part, text)
         Next
     End Sub
+
+    <Fact>
+    Public Sub Two_coils_of_one_product_ticked_together_are_refused_for_delivery_as_two_picks_are()
+        Dim code = Uid("PC")
+        Dim id = CInt(Behind.Scalar("insert into tbl_product (product_code,product_name,product_group,product_unit) values (@p0,@p1,'ท่อ','เส้น'); select SCOPE_IDENTITY()", code, "ท่อ " & code))
+        For Each coil In {"C1", "C2"}
+            Behind.Scalar("insert into tbl_product_stock (bill_number,product_date,coil_number,product_id,product_location,product_weight_unit,quantity_in,product_remark) values (@p0,GETDATE(),@p1,@p2,'A1',10,5,'')", "PP" & code, coil & code, CStr(id))
+        Next
+        Behind.OpenMain()
+        Dim dl = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_product_delivery)
+        Ui.Post(Sub()
+                    dl.Clear_datagriview()
+                    dl.ShowDialog()
+                End Sub)
+        Ui.WaitFor(Function(f) f Is dl, "delivery")
+        Ui.Post(Sub() dl.btn_admaterial_processed.PerformClick())
+        Dim sel = Ui.WaitFor(Of frm_product_select_delivery)()
+        Ui.Run(Sub()
+                   sel.Txt_Search.Text = code
+                   sel.Get_Data_To_GridView1()
+                   For r = 0 To 1
+                       sel.DataGridView1.Rows(r).Cells(10).Value = "2"
+                       sel.DataGridView1.Rows(r).Cells(11).Value = True
+                   Next
+               End Sub)
+        Ui.Post(Sub() sel.btn_confirm.PerformClick())
+        Assert.Equal("รายการ (ท่อ " & code & ") คุณได้เลือกใว้แล้ว !", Ui.AnswerMessage())
+        Ui.CloseDialog(sel)
+        Ui.CloseDialog(dl)
+    End Sub
 End Class
