@@ -309,4 +309,22 @@ Public Class PurchasingTests
         Ui.CloseDialog(sel)
         Ui.CloseDialog(dl)
     End Sub
+
+    <Fact>
+    Public Sub Delivery_bill_number_follows_a_bill_of_this_month_dated_in_the_month_before()
+        Behind.OpenMain()
+        If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (product_delivery_bill_number) values ('DL')")
+        Dim prefix = CStr(Behind.Scalar("select top(1) product_delivery_bill_number + format(GETDATE(),'yyMM','EN') + '-' from tbl_setting"))
+        Behind.Scalar("insert into tbl_product_delivery (bill_number,bill_date) values (@p0,GETDATE()),(@p1,DATEADD(month,-1,GETDATE()))", prefix & "997", prefix & "998")
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_product_delivery_list
+                              f.Show()
+                              Return f
+                          End Function)
+        Ui.Post(Sub() list.Btn_Open_New.PerformClick())
+        Dim dl = Ui.WaitFor(Of frm_product_delivery)()
+        Assert.Equal(prefix & "999", Ui.Run(Function() dl.txt_bill_number.Text))
+        Ui.CloseDialog(dl)
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
