@@ -1,4 +1,5 @@
 Public Class frm_product_delivery_detail
+    Private skip_next_activated_reload As Boolean = False
     Private Sub frm_product_delivery_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '----------------------   สร้าง datagrid
         With DateTimePicker1
@@ -33,10 +34,13 @@ Public Class frm_product_delivery_detail
     End Sub
 
     ''' <summary>
-    ''' This runs every time the form is activated, not just once. The combos are refilled and the
-    ''' grid is queried again each time the user returns to the form.
+    ''' This runs every time the form is activated, not just once, except after a grid query that
+    ''' failed (its message box also activates the form), until one succeeds. The combos are refilled
+    ''' and the grid is queried again each time the user returns to the form.
     ''' </summary>
     Private Sub frm_product_create_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If skip_next_activated_reload Then Exit Sub
+        skip_next_activated_reload = True
         M_cd.Sql = "select Distinct product_location from tbl_product_stock  Order by product_location ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_location)
         ' The "all" item is appended after the queried values. The search later compares against
@@ -207,6 +211,7 @@ Public Class frm_product_delivery_detail
                 Next
 
             End With
+            skip_next_activated_reload = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
