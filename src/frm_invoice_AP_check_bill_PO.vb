@@ -7,6 +7,7 @@ Public Class frm_invoice_AP_check_bill_PO
     ''' Holds the id of the most recently clicked order and is read by the query that loads it.
     ''' </summary>
     Private po_id As String
+    Private italicCellFont As Font
     Private Sub frm_invoice_AP_check_bill_PO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         Cursor.Current = Cursors.WaitCursor
@@ -266,7 +267,8 @@ Public Class frm_invoice_AP_check_bill_PO
                             .Rows(i).Cells(col_2) = New DataGridViewTextBoxCell() : If .Rows(i).Cells.Count > .Rows(i).DataGridView.ColumnCount Then .Rows(i).Cells.RemoveAt(col_2 + 1)
                             .Rows(i).Cells(col_2).Value = "ไม่สามารถเลือกได้"
                             .Rows(i).Cells(col_2).Style.ForeColor = Color.Gray
-                            .Rows(i).Cells(col_2).Style.Font = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                            If italicCellFont Is Nothing Then italicCellFont = New Font(.DefaultCellStyle.Font, FontStyle.Italic)
+                            .Rows(i).Cells(col_2).Style.Font = italicCellFont
                             .Rows(i).Cells(col_2).ReadOnly = True
                         End If
 
