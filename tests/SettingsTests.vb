@@ -50,9 +50,8 @@ Public Class SettingsTests
         Ui.Post(Sub() c.btn_create_new_database.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("ดำเนินการสร้างฐานข้อมูลและใส่ค่าพื้นฐานเรียบร้อยแล้ว", Ui.AnswerMessage())
-        ' Each copied table's source may be empty (an error each); the list of copied ones ends it.
-        Do
-        Loop Until Ui.AnswerMessage().StartsWith("คัดลอกตารางสำเร็จ")
+        ' A source table with no rows (no screen here fills tbl_program_config) is copied too.
+        Assert.Equal("คัดลอกตารางสำเร็จ: " & vbCrLf & String.Join(vbCrLf, {"TB_Product", "tb_User_Permission", "tbl_help_menu", "tbl_program_config"}), Ui.AnswerMessage())
         Ui.CloseDialogs()
         Assert.Equal("1234", CStr(Behind.Scalar("select Password from [Db" & tag & "].dbo.tb_User_Account where Username = 'admin' and Shop_ID = 'S01'")))
         Assert.Equal("สินค้า " & tag, CStr(Behind.Scalar("select Prd_Name from [Db" & tag & "].dbo.TB_Product where Prd_ID = @p0", "P" & tag)))
@@ -229,5 +228,20 @@ Public Class SettingsTests
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
         Assert.Equal("https://example.org/v", CStr(Behind.Scalar("select youtube_link from tbl_help_menu where menu_title = @p0", title)))
+    End Sub
+
+    <Fact>
+    Public Sub Help_link_of_a_topic_deleted_meanwhile_is_reported()
+        Dim title = "ลิงก์ " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = Behind.Scalar("insert into tbl_help_menu (menu_category, menu_title, youtube_link) values (@p0, @p1, @p2); select SCOPE_IDENTITY()", "การขาย", title, "https://example.org/h")
+        Open(main.group_menu_help, main.btn_open_help_menu)
+        Dim f = Ui.WaitFor(Of frm_help_menu)()
+        Dim row = Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(5).Value) = title).Index)
+        Ui.ClickCell(f.DataGridView1, 10, row).WaitOne()
+        ' Another user deletes the topic after this grid was loaded.
+        Behind.Scalar("delete from tbl_help_menu where menu_id = @p0", id)
+        Ui.Post(Sub() f.btn_Open_link.PerformClick())
+        Assert.Equal("ไม่พบข้อมูลรายการนี้ !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
     End Sub
 End Class
