@@ -3,6 +3,7 @@ Public Class frm_product_list
     Private currentPage As Integer = 1
     Private totalRows As Integer = 0
     Dim select_combo_items() As String = {"S1", "S2", "S3", "S4"}
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_product_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
@@ -41,6 +42,10 @@ Public Class frm_product_list
         End With
     End Sub
     Private Sub frm_product_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing its error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Sql = "select Distinct product_group from tbl_product  Order by product_group ASC"
         cmd_excuteComboBoxAndListBox(Combo_group_name)
         Combo_group_name.Items.Add("ทั้งหมด")
@@ -171,7 +176,9 @@ Public Class frm_product_list
                 End If
                 UpdatePaginationStatus()
             End With
+            LoadErrorShown = False
         Catch ex As Exception
+            LoadErrorShown = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
             totalRows = 0
             UpdatePaginationStatus()
