@@ -17,6 +17,7 @@ Public Class frm_payment_list
     ''' editing disabled.
     ''' </summary>
     Private SelectedRowIndex As Integer = -1
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub payment_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' When Chk(2) is "1", every account is listed plus "ทั้งหมด". Otherwise the box is locked
@@ -88,6 +89,10 @@ Public Class frm_payment_list
     ''' reloads after a create or edit. DataGridView2 is not refilled here.
     ''' </summary>
     Private Sub frm_Sale_bill_hist_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing its error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Filter_Date()
     End Sub
 
@@ -465,6 +470,7 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
         End With
 
         Cursor.Current = Cursors.Default
+        LoadErrorShown = False
 
     End Sub
 
