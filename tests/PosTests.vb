@@ -373,4 +373,23 @@ Public Class PosTests
         Ui.Run(Sub() f.Close())
         Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_Sale_Prd_SN where Prd_SN=@p0", "SN" & tag)))
     End Sub
+
+    <Fact>
+    Public Sub Invoice_list_finds_a_dealer_name_with_braces()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p1)", "D" & tag, "ร้าน {" & tag & "}")
+        Behind.Scalar("insert into TB_Out (Bil_ID, Bil_DL_ID, Bil_Price, Shop_ID) values (@p0, @p1, 500, @p2)", "O" & tag, "D" & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_invoice (Bil_ID, iv_id, IV_date) values (@p0, @p1, @p2)", "O" & tag, "IV" & tag, Today)
+        Dim f = Ui.Run(Function()
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_invoice_list
+                           x.Show()
+                           x.txt_Search.Text = "{" & tag & "}"
+                           Return x
+                       End Function)
+        Ui.Post(Sub() f.Btn_Search.PerformClick())
+        Dim ids = Eventually(Function() Ui.Run(Function() String.Join(",", f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(3).Value)).Where(Function(v) Not String.IsNullOrEmpty(v)))), "IV" & tag)
+        Ui.CloseDialogs()
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("IV" & tag, ids)
+    End Sub
 End Class
