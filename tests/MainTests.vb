@@ -103,6 +103,7 @@ Public Class MainTests
     Public Sub Receipt_bill_number_follows_a_bill_saved_this_month_with_an_earlier_date()
         Behind.OpenMain()
         If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (material_order_bill_number, material_receiv_bill_number) values ('MO', 'MR')")
+        Behind.Scalar("update tbl_setting set material_receiv_bill_number = 'MR' where material_receiv_bill_number is null") ' as frm_Programsetting saves it
         Dim first = CStr(Behind.Scalar("select material_receiv_bill_number from tbl_setting")) & CStr(Behind.Scalar("select format(Getdate(),'yyMM','EN')")) & "-"
         Dim lastMonth = New Date(Today.Year, Today.Month, 1).AddDays(-1)
         Behind.Scalar("insert into tbl_material_received (bill_number, bill_date, delivery_number, Invoice_number) values (@p0, @p1, 'D1', 'I1')", first & "001", lastMonth)

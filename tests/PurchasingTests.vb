@@ -314,6 +314,7 @@ Public Class PurchasingTests
     Public Sub Delivery_bill_number_follows_a_bill_of_this_month_dated_in_the_month_before()
         Behind.OpenMain()
         If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (product_delivery_bill_number) values ('DL')")
+        Behind.Scalar("update tbl_setting set product_delivery_bill_number = 'DL' where product_delivery_bill_number is null") ' as frm_Programsetting saves it
         Dim prefix = CStr(Behind.Scalar("select top(1) product_delivery_bill_number + format(GETDATE(),'yyMM','EN') + '-' from tbl_setting"))
         Behind.Scalar("insert into tbl_product_delivery (bill_number,bill_date) values (@p0,GETDATE()),(@p1,DATEADD(month,-1,GETDATE()))", prefix & "997", prefix & "998")
         Dim list = Ui.Run(Function()
