@@ -30,7 +30,7 @@ Partial Public Class frm_invoice_ad
         ' opens.
         If DT_iv Is Nothing OrElse DT_iv.Rows.Count = 0 Then
             Cursor.Current = Cursors.Default
-            msg_error("ไม่พบเลขบิล " & Txt_Bil_ID.Text & " !", "ผิดพลาด")
+            msg_confirm("ไม่พบเลขที่เอกสารนี้ !", "แจ้งเตือน")
             Exit Sub
         End If
         Dim Bil_Tax_PriceSNext_Vat As Double = DT_iv.Rows(0)("Bil_Tax_PriceSNext_Vat")

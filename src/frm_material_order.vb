@@ -271,11 +271,9 @@ Public Class frm_material_order
                 Else
                     ' Remove the rows this save wrote so the bill number can be saved again.
                     M_cd.connect()
-                    For Each target As String In {"tbl_material_stock_processed where bill_number", "tbl_material_stock where bill_receiv_order_number", "tbl_material_order where bill_number"}
-                        M_cd.cmd = New SqlClient.SqlCommand("delete from " & target & "=@bill_number", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
-                        M_cd.cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
-                        M_cd.cmd.ExecuteNonQuery()
-                    Next
+                    M_cd.cmd = New SqlClient.SqlCommand("delete from tbl_material_stock_processed where bill_number=@bill_number; delete from tbl_material_stock where bill_receiv_order_number=@bill_number; delete from tbl_material_order where bill_number=@bill_number", If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2))
+                    M_cd.cmd.Parameters.AddWithValue("bill_number", txt_bill_number.Text)
+                    M_cd.cmd.ExecuteNonQuery()
                     M_cd.msg_confirm(" not success บันทึกข้อมูลไม่สำเร็จ ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
                     Exit Sub
                 End If
