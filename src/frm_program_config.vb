@@ -815,7 +815,7 @@ Public Class frm_program_config
                 M_cd.cmd.Parameters.AddWithValue("config_category", If(currentRow.Cells(3).Value IsNot Nothing, currentRow.Cells(3).Value.ToString(), ""))
                 M_cd.cmd.Parameters.AddWithValue("config_key", If(currentRow.Cells(4).Value IsNot Nothing, currentRow.Cells(4).Value.ToString(), ""))
                 M_cd.cmd.Parameters.AddWithValue("config_description", If(currentRow.Cells(5).Value IsNot Nothing, currentRow.Cells(5).Value.ToString(), ""))
-                M_cd.cmd.Parameters.AddWithValue("config_value", currentRow.Cells(6).Value)
+                M_cd.cmd.Parameters.AddWithValue("config_value", If(currentRow.Cells(6).Value, 0))
                 M_cd.cmd.Parameters.AddWithValue("updated_by", M_permiss.Login_Fullname)
                 If M_cd.cmd.ExecuteNonQuery = 0 Then
                     M_cd.msg_confirm("บันทึกไม่สำเร็จ", "แจ้งเตือน")
