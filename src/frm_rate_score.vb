@@ -169,18 +169,17 @@ Public Class frm_rate_score
                 .Rows(c).Cells(7).Value = CDbl(DtPj.Rows(c)("Score5")).ToString("#,##0")
                 .Rows(c).Cells(8).Value = CDbl(DtPj.Rows(c)("Total_score")).ToString("#,##0")
                 .Rows(c).Cells(9).Value = CDbl(DtPj.Rows(c)("Total_AVG")).ToString("#,##0.00")
-                ' These bands match the legend labels. An average outside them, including one
-                ' between 1.50 and 1.51 such as 1.505, leaves cell 10 empty, and the painter then
-                ' makes only the white call for it.
+                ' These bands match the legend labels. An average outside 1 to 5 leaves cell 10
+                ' empty, and the painter then makes only the white call for it.
                 If CDbl(DtPj.Rows(c)("Total_AVG")) >= 1 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 1.5 Then
                     .Rows(c).Cells(10).Value = "น้อยที่สุด"
-                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) >= 1.51 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 2.5 Then
+                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) > 1.5 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 2.5 Then
                     .Rows(c).Cells(10).Value = "น้อย"
-                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) >= 2.51 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 3.5 Then
+                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) > 2.5 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 3.5 Then
                     .Rows(c).Cells(10).Value = "ปานกลาง"
-                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) >= 3.51 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 4.5 Then
+                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) > 3.5 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 4.5 Then
                     .Rows(c).Cells(10).Value = "มาก"
-                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) >= 4.51 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 5 Then
+                ElseIf CDbl(DtPj.Rows(c)("Total_AVG")) > 4.5 And CDbl(DtPj.Rows(c)("Total_AVG")) <= 5 Then
                     .Rows(c).Cells(10).Value = "มากที่สุด"
                 End If
             Next
@@ -195,7 +194,7 @@ Public Class frm_rate_score
             ' The result is a plain mean of the per-question averages, not weighted by answer
             ' counts. Example: averages 4.00 and 3.00 give 3.50, however many answers each
             ' question has.
-            Dim sumClaim7 As Double = CDbl(Sum_Column_DataGridView(DataGridView1, 9) / DataGridView1.Rows.Count)
+            Dim sumClaim7 As Double = If(DataGridView1.Rows.Count = 0, 0.0, CDbl(Sum_Column_DataGridView(DataGridView1, 9) / DataGridView1.Rows.Count))
             Dim dobFmt As String = "###,###,##0"
             '--------------------------------------------------------------------------------------------------------------------------------------------------
             Dim R As Integer
