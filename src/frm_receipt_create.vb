@@ -156,6 +156,7 @@ Public Class frm_receipt_create
                         End If
                         Calcurator_Gridview()
                     Catch ex As Exception
+                        M_cd.msg_confirm("เกิดข้อผิดพลาด ! " & ex.Message, "แจ้งเตือน")
                     End Try
                 End With
             End If
@@ -190,9 +191,9 @@ Public Class frm_receipt_create
         Dim V_PriceSExvat As Double = 0
         Dim Rows As Integer = DataGridView1.RowCount - 1
         For i As Integer = 0 To Rows
-            ' Each row's quantity goes through Convert.ToInt32, which rounds half to even, so 2.5
-            ' counts as 2 and 3.5 as 4 in the total quantity.
-            V_Y_PriceS = V_Y_PriceS + Convert.ToInt32(CDbl(DataGridView1.Rows.Item(i).Cells(4).Value)) ' จำนวน
+            ' Each row's quantity is summed as a Double, so fractional quantities count in full in
+            ' the total quantity.
+            V_Y_PriceS = V_Y_PriceS + Convert.ToDouble(CDbl(DataGridView1.Rows.Item(i).Cells(4).Value)) ' จำนวน
             V_S_PriceS = V_S_PriceS + Convert.ToDouble(CDbl(DataGridView1.Rows.Item(i).Cells(7).Value)) ' ส่วนลดสินค้า
             V_PriceSNext = V_PriceSNext + Convert.ToDouble(CDbl(DataGridView1.Rows.Item(i).Cells(8).Value)) ' ราคารวม เป็นเงิน
         Next
@@ -261,6 +262,11 @@ Public Class frm_receipt_create
             If Combo_EM_Money.Text = "" Then
                 Combo_EM_Money.Focus()
                 M_cd.msg_confirm("กรุณาลงชื่อผู้รับเงิน !", "แจ้งเตือน")
+                Exit Sub
+            End If
+            If IsNumeric(Combo_Vat_Persen.Text) = False Then
+                Combo_Vat_Persen.Focus()
+                M_cd.msg_confirm("กรุณาระบุภาษีเป็นตัวเลข !", "แจ้งเตือน")
                 Exit Sub
             End If
             'Check Cell Number
@@ -335,7 +341,7 @@ Public Class frm_receipt_create
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_Discount", CDbl(Txt_Total_Discount.Text))
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_PriceSNext", CDbl(Txt_Total_PriceNext.Text))
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_PriceSExvat", CDbl(Txt_Total_Ex_Vat.Text))
-        ' This line has no fallback to 7, so a non-numeric rate makes CDbl throw here.
+        ' This line has no fallback to 7; btn_Save_Click requires a numeric rate before saving.
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_Vat_Persen", CDbl(Combo_Vat_Persen.Text))
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_Vat", CDbl(Txt_Vat.Text))
         M_cd.cmd.Parameters.AddWithValue("Bil_Tax_PriceSNext_Vat", CDbl(Txt_Total_Next_vat.Text))
