@@ -57,7 +57,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
             With DataGridView1
                 ' Only the column whose header text is "เลือก" acts; clicks on other cells are
                 ' ignored. Renaming that header disables selection.
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
 
                     Dim Re_ID As String = .Rows(e.RowIndex).Cells(5).Value
                     'เช็คว่าใบหนี้นี้ได้ถูกสร้างไปเป็นใบเสร็จรับเงินแล้วหรือยัง
@@ -117,7 +117,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
                 End If
             End With
         Catch ex As Exception
-
+            M_cd.msg_confirm("เลือกรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
     Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
         Try
             With DataGridView2
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
 
                     ' The variable named Re_ID holds the agreement's Pu_ID here.
                     Dim Re_ID As String = .Rows(e.RowIndex).Cells(5).Value
@@ -234,7 +234,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
                 End If
             End With
         Catch ex As Exception
-
+            M_cd.msg_confirm("เลือกรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
     ''' <summary>
