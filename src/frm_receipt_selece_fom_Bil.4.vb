@@ -7,7 +7,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
     Private Sub DataGridView4_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
         Try
             With DataGridView4
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
 
                     Dim Bil_ID As String = CStr(.Rows(e.RowIndex).Cells(7).Value)
 
@@ -66,7 +66,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
                 End If
             End With
         Catch ex As Exception
-
+            msg_confirm(ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
