@@ -125,18 +125,18 @@ SELECT DepositDateOnly AS SortDate,
        FORMAT(DepositDateOnly, 'dd MMM yy', 'th-TH') AS Deposit_DateTH,
        CONVERT(nvarchar(20), Deposit_ID) AS Deposit_ID, SA_ID, Cus_ID, Cus_Name, Car_RegNo,
        Payment_Method, Payment_Ref, Deposit_Amount, Deposit_Status, Created_By, Deposit_Remark,
-       0 AS IsTotalRow, N'' AS TotalRowName
+       0 AS IsTotalRow, N'' AS TotalRowName, Deposit_ID AS SortDepositID
 FROM DepositBase
 UNION ALL
 SELECT DepositDateOnly, N'', N'', N'', N'', N'', N'', N'', N'', SUM(Deposit_Amount), N'', N'', N'',
-       1, N'รวม ' + FORMAT(DepositDateOnly, 'dd MMM yy', 'th-TH')
+       1, N'รวม ' + FORMAT(DepositDateOnly, 'dd MMM yy', 'th-TH'), 0
 FROM DepositBase
 GROUP BY DepositDateOnly
 UNION ALL
 SELECT CONVERT(date, '99991231'), N'', N'', N'', N'', N'', N'', N'', N'', ISNULL(SUM(Deposit_Amount), 0), N'', N'', N'',
-       2, N'ยอดรวมทั้งหมด'
+       2, N'ยอดรวมทั้งหมด', 0
 FROM DepositBase
-ORDER BY SortDate, IsTotalRow, Deposit_ID"
+ORDER BY SortDate, IsTotalRow, SortDepositID"
 
             Dim dt As New DataTable()
             Using com As New SqlCommand(sql, ActiveConnection())
