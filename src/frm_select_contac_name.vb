@@ -69,7 +69,7 @@ Public Class frm_select_contac_name
 
             With DataGridView1
 
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
 
                     Dim rowsid_ As String = Convert.ToString(.Rows(e.RowIndex).Cells(1).Value).Replace("'", "''")
                     M_cd.Sql = "select * from TB_contac Where Rowsid='" & rowsid_ & "'"
@@ -91,7 +91,7 @@ Public Class frm_select_contac_name
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
