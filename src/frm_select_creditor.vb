@@ -36,7 +36,7 @@ Public Class frm_select_creditor
 
         Try
             Dim text_Search As String = M_gn.CleanTextinput(Txt_Search.Text).Replace("'", "''")
-            Dim main_qr As String = "creditor_name Like '%" & text_Search & "%' OR phone Like '%" & text_Search & "%'"
+            Dim main_qr As String = "(creditor_name Like '%" & text_Search & "%' OR phone Like '%" & text_Search & "%')"
             Dim sta_qr As String = "AND is_active='1'"
 
             M_cd.Sql = String.Format("SELECT TOP(50) * FROM  dbo.tbl_loan_creditor WHERE {0} {1};", main_qr, sta_qr)
