@@ -15,7 +15,7 @@ Public Class frm_select_username
     End Sub
 
     Private Sub ComboEdit_Division_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboEdit_Division.SelectedIndexChanged
-        If ComboEdit_Division.Focus = True Then
+        If ComboEdit_Division.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
@@ -89,7 +89,7 @@ Public Class frm_select_username
             With DataGridView1
                 ' Selection is detected by the button column's header text, so renaming that
                 ' header stops every pick.
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
 
                     ' Cells(2) must stay the Username column, as the designer's column order sets
                     ' it.
@@ -112,7 +112,7 @@ Public Class frm_select_username
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
