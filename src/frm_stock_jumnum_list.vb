@@ -223,8 +223,8 @@ Public Class frm_stock_jumnum_list
         LEFT JOIN out_stock_count o
             ON i.Shop_ID = o.Shop_ID
             AND i.Prd_Name = o.Prd_Name
-            AND i.Prd_Bran = o.Prd_Bran
-            AND i.Prd_Stock = o.Prd_Stock
+            AND (i.Prd_Bran = o.Prd_Bran OR (i.Prd_Bran IS NULL AND o.Prd_Bran IS NULL))
+            AND (i.Prd_Stock = o.Prd_Stock OR (i.Prd_Stock IS NULL AND o.Prd_Stock IS NULL))
         WHERE 1 = 1
                     " & whereStock & "
                     " & whereSearch & "
