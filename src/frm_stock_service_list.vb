@@ -4,6 +4,7 @@ Public Class frm_stock_service_list
     Private pageSize As Integer = 100
     Private totalRows As Integer = 0
     Private isFormLoading As Boolean = True
+    Private lastSearchFailed As Boolean = False
 
     Private Sub frm_stock_service_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         M_cd.Sql = "select Distinct Prd_Bran from tb_Myservice Where Shop_ID ='" & EscapeSqlValue(Frm_main.StatusLbl_Shop_ID.Text) & "' Order by Prd_Bran ASC"
@@ -34,7 +35,11 @@ Public Class frm_stock_service_list
     End Sub
 
     Private Sub frm_stock_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        Searcth_data()
+        ' Skipped while a search runs or after one failed, so closing an error box does not search
+        ' again; the next search that succeeds turns it back on.
+        If lastSearchFailed Then Exit Sub
+        lastSearchFailed = True
+        Searcth_data(False)
     End Sub
 
     Private Sub Combo_brand_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_brand.SelectedIndexChanged
@@ -232,7 +237,9 @@ FETCH NEXT " & pageSize & " ROWS ONLY"
 
             DataGridView2.Rows.Clear()
             UpdatePagingInfo()
+            lastSearchFailed = False
         Catch ex As Exception
+            lastSearchFailed = True
             DataGridView1.Rows.Clear()
             DataGridView2.Rows.Clear()
             totalRows = 0
