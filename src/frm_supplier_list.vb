@@ -1,5 +1,6 @@
 Public Class frm_supplier_list
     Dim supplier_id As String
+    Dim skip_next_activate As Boolean = False
 
     Private Sub frm_supplier_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
@@ -44,6 +45,10 @@ Public Class frm_supplier_list
     End Sub
 
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If skip_next_activate Then Exit Sub
+        skip_next_activate = True
         Get_Data_To_GridView1()
     End Sub
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
@@ -92,7 +97,9 @@ Public Class frm_supplier_list
                 End If
 
             End With
+            skip_next_activate = False
         Catch ex As Exception
+            skip_next_activate = True
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         Cursor.Current = Cursors.Default
