@@ -119,6 +119,20 @@ Public Class frm_target_Chat
         FlowLayoutPanel2_message.FlowDirection = FlowDirection.TopDown
         FlowLayoutPanel2_message.AutoScroll = True
         FlowLayoutPanel2_message.WrapContents = False
+        While FlowLayoutPanel2_message.Controls.Count > 0
+            Dim oldCtrl As Control = FlowLayoutPanel2_message.Controls(0)
+            Dim oldFonts As New List(Of Font)
+            If TypeOf oldCtrl Is Label Then oldFonts.Add(oldCtrl.Font)
+            For Each oldChild As Control In oldCtrl.Controls
+                If TypeOf oldChild Is Label Then oldFonts.Add(oldChild.Font)
+            Next
+            Dim oldRegion As Region = oldCtrl.Region
+            oldCtrl.Dispose()
+            For Each oldFont As Font In oldFonts
+                oldFont.Dispose()
+            Next
+            If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        End While
         FlowLayoutPanel2_message.Controls.Clear()
 
         Dim count As Integer = dt.Rows.Count
@@ -133,7 +147,7 @@ Public Class frm_target_Chat
             Dim senderName As String = row("user_sender").ToString()
             Dim messageText As String = row("message_text").ToString()
             Dim messageTime As String = Convert.ToDateTime(row("message_datetime")).ToString("HH:mm")
-            Dim isMe As Boolean = (senderName = username1)
+            Dim isMe As Boolean = (senderName = Frm_main.Lbl_Username.Text.Trim)
 
             ' Headers are found by comparing formatted date strings, so the header row and the
             ' messages of the same day share one label.
@@ -189,22 +203,26 @@ Public Class frm_target_Chat
                 If index = count Then
                     ' The last bubble gets a 20-pixel bottom margin so it does not touch the panel
                     ' edge.
-                    msgPanel.Margin = New Padding(FlowLayoutPanel2_message.Width \ 2, 0, 10, 20)
+                    msgPanel.Margin = New Padding(If(isMe, FlowLayoutPanel2_message.Width \ 2, msgPanel.Margin.Left), 0, 10, 20)
                 ElseIf isMe Then
                     ' Own messages are pushed right by half the message area.
                     msgPanel.Margin = New Padding(FlowLayoutPanel2_message.Width \ 2, 0, 10, 10)
                 End If
 
-                ' The bubble shape is rebuilt on every paint, so it follows the panel's AutoSize
-                ' changes after the label wraps; isMe and msgPanel are declared inside the loop,
-                ' so each handler keeps its own values.
-                AddHandler msgPanel.Paint, Sub(senderObj As Object, eArgs As PaintEventArgs)
-                                               Dim g As Graphics = eArgs.Graphics
-                                               Dim rect As Rectangle = msgPanel.ClientRectangle
-                                               Dim radius As Integer = 15
-                                               Dim path As Drawing2D.GraphicsPath = GetChatBubblePath(rect, radius, isMe)
-                                               msgPanel.Region = New Region(path)
-                                           End Sub
+                ' The bubble shape is rebuilt on every size change, so it follows the panel's
+                ' AutoSize changes after the label wraps; isMe and msgPanel are declared inside the
+                ' loop, so each handler keeps its own values.
+                Dim applyShape As EventHandler = Sub(senderObj As Object, eArgs As EventArgs)
+                                                     Dim rect As Rectangle = msgPanel.ClientRectangle
+                                                     Dim radius As Integer = 15
+                                                     Using path As Drawing2D.GraphicsPath = GetChatBubblePath(rect, radius, isMe)
+                                                         Dim oldShape As Region = msgPanel.Region
+                                                         msgPanel.Region = New Region(path)
+                                                         If oldShape IsNot Nothing Then oldShape.Dispose()
+                                                     End Using
+                                                 End Sub
+                AddHandler msgPanel.SizeChanged, applyShape
+                applyShape(msgPanel, EventArgs.Empty)
 
                 FlowLayoutPanel2_message.Controls.Add(msgPanel)
                 ' Scrolling after each add leaves the view at the newest message.
