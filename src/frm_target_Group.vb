@@ -81,9 +81,9 @@ Public Class frm_target_Group
             msg_confirm("กรุณาระบุชื่อกลู่มหรือหมวดหมู่ !", "แจ้งเตือน")
             Exit Sub
         End If
-        ' The converted value is used for the duplicate check and both inserts, so they all
+        ' The entered value is used for the duplicate check and both inserts, so they all
         ' compare the same text.
-        Dim Group_name_Ad As String = real_escape_string(txt_group_ad.Text)
+        Dim Group_name_Ad As String = txt_group_ad.Text
         Sql = "select count (*) from TB_target_Group where Group_name = @Group_name"
         Dim count = Create_Command(Group_name_Ad).ExecuteScalar()
         If count > 0 Then
