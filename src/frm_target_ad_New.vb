@@ -87,7 +87,7 @@ Public Class frm_target_ad_New
 
         ' Plans shorter than one day are refused. This includes 0 for a same-day plan and any
         ' negative count.
-        If CInt(Txt_Amont_Day.Text) < 1 Then
+        If CInt(Txt_Amont_Day.Text) < 1 OrElse (DateTimePicker2_date_End.Value - DateTimePicker1_date_Start.Value).Days < 1 Then
             msg_confirm("ระยะการวางแผนงานควรมากกว่า 1 วัน !", "แจ้งเตือน")
             Exit Sub
         End If
