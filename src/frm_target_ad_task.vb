@@ -102,7 +102,7 @@ Public Class frm_target_ad_task
             Call M_cd.msg_confirm("วันเริ่มดำเนินการควรอยู่ภายในเดือนเดียวกันกับวันเริ่มแผนงาน !", "แจ้งเตือน")
             Exit Sub
         End If
-        If DateTimePicker4_End.Value.Year > DateTimePicker2_target_end.Value.Year OrElse DateTimePicker4_End.Value.Month > DateTimePicker2_target_end.Value.Month Then
+        If DateTimePicker4_End.Value.Year > DateTimePicker2_target_end.Value.Year OrElse (DateTimePicker4_End.Value.Year = DateTimePicker2_target_end.Value.Year AndAlso DateTimePicker4_End.Value.Month > DateTimePicker2_target_end.Value.Month) Then
             Call M_cd.msg_confirm("วันที่กำหนดเสร็จควรอยู่ภายในเดือนเดียวกันกับวันสิ้นสุดแผนงาน !", "แจ้งเตือน")
             Exit Sub
         End If
