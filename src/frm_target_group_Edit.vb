@@ -25,14 +25,14 @@ Public Class frm_target_group_Edit
     Private Sub Btn_Save_Edit_Click(sender As Object, e As EventArgs) Handles Btn_Save_Edit.Click
         Dim Group_name_Old As String
         Dim Group_name As String
-        ' The length is checked on the raw text before escaping, so spaces count toward the four
+        ' The length is checked on the raw text, so spaces count toward the four
         ' characters.
         If (txt_group_New.Text.Length < 4) Then
             msg_confirm("กรุณาระบุชื่อกลู่มหรือหมวดหมู่ !", "แจ้งเตือน")
             Exit Sub
         End If
         Group_name_Old = txt_group_Old.Text
-        Group_name = real_escape_string(txt_group_New.Text)
+        Group_name = txt_group_New.Text
         ' A new name equal to the old one also counts as taken, so it is rejected here.
         If (Count_Group_Name("TB_target_Group", Group_name) > 0) Then
             msg_confirm("ชื่อกลู่มหรือหมวดหมู่นี้มีอยู่แล้ว !", "แจ้งเตือน")
