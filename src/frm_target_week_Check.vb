@@ -631,7 +631,7 @@ Public Class frm_target_week_Check
                     If dt.Rows(I)("status").ToString() = "ดำเนินการสำเร็จ" Then
                         ' ตรวจสอบว่าคอลัมน์มีอยู่จริงหรือไม่
                         Dim dateColumnIndex_green As Integer = date_success.Day + columnIndex_color - 1
-                        If dateColumnIndex_green >= columnIndex_color And dateColumnIndex_green <= 34 Then
+                        If dateColumnIndex_green >= columnIndex_color And dateColumnIndex_green < .Columns.Count Then
                             .Rows(I).Cells(dateColumnIndex_green).Style.BackColor = Color.FromArgb(0, 230, 0)
                         End If
                     End If
@@ -704,10 +704,10 @@ Public Class frm_target_week_Check
                 For Each columnPart As DataGridViewColumn In DataGridView1.Columns
                     If columnPart.Index >= columnIndex_color Then
                         Dim monthNum As Integer = Integer.Parse(columnPart.Name.Replace("Month", ""))
-                        ' Month columns are read as months of Today.Year, whatever year the tasks
-                        ' fall in. The filler is that month's last day, e.g. "Month04" gives "30"
-                        ' and "Month02" gives "28" or "29".
-                        Dim yearNum As Integer = Today.Year
+                        ' Month columns start at January of the earliest task year, so every twelve
+                        ' columns move one year on. The filler is that month's last day, e.g.
+                        ' "Month04" gives "30" and "Month02" gives "28" or "29".
+                        Dim yearNum As Integer = CDate(dt.Rows(0)("min_start_date")).Year + (columnPart.Index - columnIndex_color) \ 12
                         Dim monthEnd As DateTime = New DateTime(yearNum, monthNum, 1).AddMonths(1).AddDays(-1)
                         .Rows(I).Cells(columnPart.Index).Value = monthEnd.ToString("dd")
                         .Rows(I).Cells(columnPart.Index).Style.ForeColor = Color.Gray
@@ -724,9 +724,9 @@ Public Class frm_target_week_Check
                         If columnPart.Index >= columnIndex_color Then
                             Dim monthNum As Integer = Integer.Parse(columnPart.Name.Replace("Month", ""))
                             ' A day gets a cell only when it falls inside one of these
-                            ' current-year months. Days outside every column are passed over and
+                            ' column months. Days outside every column are passed over and
                             ' leave the filler in place.
-                            Dim yearNum As Integer = Today.Year
+                            Dim yearNum As Integer = CDate(dt.Rows(0)("min_start_date")).Year + (columnPart.Index - columnIndex_color) \ 12
                             Dim monthStart As New DateTime(yearNum, monthNum, 1)
                             Dim monthEnd As DateTime = monthStart.AddMonths(1).AddDays(-1)
                             If currentDay >= monthStart AndAlso currentDay <= monthEnd Then
