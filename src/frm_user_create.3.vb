@@ -5,6 +5,8 @@ Imports DevExpress.XtraEditors.ViewInfo
 Partial Public Class frm_user_create
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private insert_failed As Boolean = False
+
     Private Sub btn_Save_CheckedChanged(sender As Object, e As EventArgs) Handles btn_Save.CheckedChanged
         PlaySoundEffect_Click()
         If txt_Username.Text = "" Then
@@ -65,7 +67,9 @@ Partial Public Class frm_user_create
             End If
 
             If confirm("คุณต้องการเพิ่มข้อมูล ใช่หรือไม่ ?", "ยืนยัน") = vbNo Then Exit Sub
+            insert_failed = False
             Insert_into_tb_User_Account()
+            If insert_failed Then Exit Sub
 
         Else ' แก้ไขข้อมูล
             Sql = "SELECT EM_ID FROM tb_User_Account WHERE Username='" & Replace(txt_Username.Text, "'", "''") & "'"
@@ -176,6 +180,7 @@ Partial Public Class frm_user_create
             msg_ok("เพิ่มข้อมูลและกำหนดสิทธิ์ผู้ใช้งาน สำเร็จ", "สำเร็จ")
             Claer_Textbox()
         Catch ex As Exception
+            insert_failed = True
             msg_confirm("การบันทึกผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
