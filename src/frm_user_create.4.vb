@@ -112,11 +112,11 @@ Partial Public Class frm_user_create
 
         Dim savedCount As Integer = 0
         Dim totalChecked As Integer = 0
+        Dim trans As SqlTransaction = Nothing
 
         Try
             M_cd.connect()
 
-            Dim trans As SqlTransaction
             If My.Settings.Swicht_ConnectionString_Control = "" Then
                 trans = M_cd.Cn.BeginTransaction()
             Else
@@ -166,7 +166,10 @@ Partial Public Class frm_user_create
             End If
 
         Catch ex As Exception
+            If trans IsNot Nothing AndAlso trans.Connection IsNot Nothing Then trans.Rollback()
             M_cd.msg_error("เกิดข้อผิดพลาด: " & ex.Message, "ผิดพลาด")
+        Finally
+            If trans IsNot Nothing Then trans.Dispose()
         End Try
 
     End Sub
