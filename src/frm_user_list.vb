@@ -151,6 +151,7 @@ Public Class frm_user_list
             ' --- จบส่วนความกว้าง ---
 
 
+            RemoveHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler gridView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
             ' --- จัดกลุ่ม ---
@@ -238,6 +239,7 @@ Public Class frm_user_list
             colEdit.ColumnEdit = BtnEdit
             ' เปิดใช้งาน CustomDrawCell เพื่อปรับแต่งแต่ละ Cell
 
+            RemoveHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
             AddHandler gridView.CustomDrawCell, AddressOf GridView_CustomDrawCell
         End If
 
@@ -297,14 +299,14 @@ Public Class frm_user_list
         If String.IsNullOrEmpty(select_id) Then
             Exit Sub
         End If
-        ' INNER JOIN returns rows only for accounts with a matching tb_Shop row. LEFT JOIN keeps
-        ' accounts without an employee link, and their Em_Name is then empty.
+        ' LEFT JOIN keeps accounts without a matching tb_Shop row or employee link, and their
+        ' Shop_Name or Em_Name is then empty.
         Sql = "select 
 	                sh.Shop_Name,
 	                em.Em_Name,
 	                us.* 
                 from tb_User_Account us 
-	                INNER JOIN tb_Shop sh ON us.Shop_ID = sh.Shop_ID 
+	                LEFT JOIN tb_Shop sh ON us.Shop_ID = sh.Shop_ID 
 	                LEFT JOIN TB_Emproyee em ON us.Em_ID=em.Em_ID 
                     where user_id='" & select_id.Replace("'", "''") & "'"
         Dim dt = cmd_excuteTeDataTable()
