@@ -222,10 +222,10 @@ Public Class frm_em_list
                         ISNULL(scr.Total_AVG, 0) AS Total_AVG,
                         CASE
                             WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.5 AND 2.5 THEN N'น้อย'
+                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.5 AND 3.5 THEN N'ปานกลาง'
+                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.5 AND 4.5 THEN N'มาก'
+                            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.5 AND 5.0 THEN N'มากที่สุด'
                             ELSE N''
                         END AS Evaluation_Result
                     FROM TB_Emproyee em 
@@ -274,10 +274,10 @@ Public Class frm_em_list
                     g.Grand_Total_AVG AS Total_AVG,
                     CASE
                         WHEN g.Grand_Total_AVG BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                        WHEN g.Grand_Total_AVG BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                        WHEN g.Grand_Total_AVG BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                        WHEN g.Grand_Total_AVG BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                        WHEN g.Grand_Total_AVG BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                        WHEN g.Grand_Total_AVG BETWEEN 1.5 AND 2.5 THEN N'น้อย'
+                        WHEN g.Grand_Total_AVG BETWEEN 2.5 AND 3.5 THEN N'ปานกลาง'
+                        WHEN g.Grand_Total_AVG BETWEEN 3.5 AND 4.5 THEN N'มาก'
+                        WHEN g.Grand_Total_AVG BETWEEN 4.5 AND 5.0 THEN N'มากที่สุด'
                         ELSE N'น้อยที่สุด'
                     END AS Evaluation_Result,
 	                2 AS SortOrder  -- ผลรวมอยู่ท้ายสุด
@@ -530,10 +530,10 @@ Public Class frm_em_list
                     ROUND(ISNULL(scr.Total_AVG, 0), 2) AS Total_AVG,
                     CASE
                         WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.5 AND 2.5 THEN N'น้อย'
+                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.5 AND 3.5 THEN N'ปานกลาง'
+                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.5 AND 4.5 THEN N'มาก'
+                        WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.5 AND 5.0 THEN N'มากที่สุด'
                         ELSE N'น้อยที่สุด'
                     END AS Evaluation_Result,
                     ROUND(T_avg.Total_AVG_Sum / NULLIF(T_avg.Count_id, 0), 2) AS Total_AVG_Sum,
@@ -1031,10 +1031,10 @@ Public Class frm_em_list
                     ISNULL(scr.Total_AVG, 0) AS Total_AVG,
 						CASE
 				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.5 AND 2.5 THEN N'น้อย'
+				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.5 AND 3.5 THEN N'ปานกลาง'
+				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.5 AND 4.5 THEN N'มาก'
+				            WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.5 AND 5.0 THEN N'มากที่สุด'
 				            ELSE N'น้อยที่สุด'
 			            END AS Evaluation_Result
                 FROM TB_Emproyee em
@@ -1131,10 +1131,10 @@ Public Class frm_em_list
 			ROUND(ISNULL(scr.Total_AVG, 0),2) AS Total_AVG,
 			CASE
 				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.0 AND 1.5 THEN N'น้อยที่สุด'
-				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.51 AND 2.5 THEN N'น้อย'
-				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.51 AND 3.5 THEN N'ปานกลาง'
-				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.51 AND 4.5 THEN N'มาก'
-				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.51 AND 5.0 THEN N'มากที่สุด'
+				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 1.5 AND 2.5 THEN N'น้อย'
+				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 2.5 AND 3.5 THEN N'ปานกลาง'
+				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 3.5 AND 4.5 THEN N'มาก'
+				WHEN ISNULL(scr.Total_AVG, 0) BETWEEN 4.5 AND 5.0 THEN N'มากที่สุด'
 				ELSE N'น้อยที่สุด'
 			END AS Evaluation_Result,
             Tem.Em_Name, 
