@@ -538,9 +538,7 @@ Public Class frm_Work_Plan_List
                 If Not IsDBNull(dt.Rows(Row)("over_day")) Then Sum_Column_DataGridView += CDbl(dt.Rows(Row)("over_day"))
             Next
         End If
-        ' With no rows this is 0 / 0 in Double, which gives NaN rather than an error, and the
-        ' report shows the NaN symbol.
-        AVG = Sum_Column_DataGridView / dt.Rows.Count
+        If dt.Rows.Count > 0 Then AVG = Sum_Column_DataGridView / dt.Rows.Count
 
         Dim Report As New Report_work_pan_lis
         Dim SqlDataSource As New Telerik.Reporting.SqlDataSource
