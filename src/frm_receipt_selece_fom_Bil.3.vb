@@ -110,13 +110,13 @@ Partial Public Class frm_receipt_selece_fom_Bil
     End Sub
 
     ''' <summary>
-    ''' Any error in this handler ends the click with no message.
+    ''' Any error in this handler ends the click with a message.
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         Try
             With Me.DataGridView3
                 ' Only clicks in the select column act. Clicks on other cells are ignored.
-                If .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
+                If e.RowIndex >= 0 AndAlso .Columns(e.ColumnIndex).HeaderText = "เลือก" Then
                     'เอาไว้ เรียก ใบเสร็จภายใน
 
                     If Not (.Rows(e.RowIndex).Cells(4).Value = "") Then 'เริ่ม CHECK งวดที่ต้องการ
@@ -129,7 +129,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
                         Dim Data_4 As DataTable = cmd_excuteTeDataTable()
 
                         ' Only the first row is checked. If the query returns no rows, Rows(0)
-                        ' throws and the empty Catch ends the click silently.
+                        ' throws and the Catch reports it.
                         If Not Data_4.Rows(0)("S_Bil_ID").ToString = "" Then
                             msg_confirm("กระบวนการได้(ปิดการขายแล้ว) !" & vbCrLf & vbCrLf & "ไม่สามารถดำเนินการได้", "แจ้งเตือน")
                             Exit Sub
@@ -218,7 +218,7 @@ Partial Public Class frm_receipt_selece_fom_Bil
                 End If
             End With
         Catch ex As Exception
-
+            msg_confirm("เลือกรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
 
