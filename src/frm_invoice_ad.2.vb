@@ -33,10 +33,9 @@ Partial Public Class frm_invoice_ad
         z_total_Ex_VAT = 0
 
         For i = 0 To DataGridView1.RowCount - 1
-            ' Each row's quantity is rounded to a whole number before it is added, with .5
-            ' rounding to the even neighbour. Two rows of 1.5 therefore total 4, and the total is
+            ' Each row's quantity is added as it is, so two rows of 1.5 total 3, and the total is
             ' then shown with two decimals.
-            z_qty += Convert.ToInt32(CDbl(DataGridView1.Rows(i).Cells(3).Value))
+            z_qty += Convert.ToDouble(CDbl(DataGridView1.Rows(i).Cells(3).Value))
             z_sumdiscountgrid += Convert.ToDouble(CDbl(DataGridView1.Rows(i).Cells(6).Value)) 'ส่วนลด
             z_sumpricegrid += Convert.ToDouble(CDbl(DataGridView1.Rows(i).Cells(7).Value)) 'สุทธิ
         Next i
@@ -131,6 +130,11 @@ Partial Public Class frm_invoice_ad
             msg_confirm("กรุณาลงชื่อผู้รับเงิน !", "แจ้งเตือน")
             Exit Sub
         End If
+        If IsNumeric(Combo_Vat_Persen.Text) = False Then
+            Combo_Vat_Persen.Focus()
+            msg_confirm("กรุณาระบุภาษีเป็นตัวเลข !", "แจ้งเตือน")
+            Exit Sub
+        End If
 
         ' Only quantity (3), price (5) and discount (6) are checked here, and the first
         ' non-numeric cell gets focus.
@@ -220,8 +224,8 @@ Partial Public Class frm_invoice_ad
         cmd.Parameters.AddWithValue("Bil_Tax_Discount", CDbl(Txt_Total_Discount.Text))
         cmd.Parameters.AddWithValue("Bil_Tax_PriceSNext", CDbl(Txt_Total_PriceNext.Text))
         cmd.Parameters.AddWithValue("Bil_Tax_PriceSExvat", CDbl(Txt_Total_Ex_Vat.Text))
-        ' Unlike Calcultor_Total, which falls back to 7, this reads the VAT rate text directly. A
-        ' non-numeric rate makes CDbl throw here.
+        ' Unlike Calcultor_Total, which falls back to 7, this reads the VAT rate text directly;
+        ' btn_Save_Click requires a numeric rate before saving.
         cmd.Parameters.AddWithValue("Bil_Tax_Vat_Persen", CDbl(Combo_Vat_Persen.Text))
         cmd.Parameters.AddWithValue("Bil_Tax_Vat", CDbl(Txt_Vat.Text))
         cmd.Parameters.AddWithValue("Bil_Tax_PriceSNext_Vat", CDbl(Txt_Total_Next_vat.Text))
