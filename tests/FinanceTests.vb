@@ -459,4 +459,40 @@ Public Class FinanceTests
             Assert.Contains(part, text)
         Next
     End Sub
+    <Fact>
+    Public Sub Receipt_keeps_a_quantity_of_two_and_a_half_and_asks_for_a_numeric_VAT_rate()
+        Dim cus = NewCustomer(), book = NewBook("ออมทรัพย์"), re = "RE" & cus
+        Behind.Scalar("insert into TB_Reservation (Re_ID,Re_date,Cus_ID,PJ_Name,Home_name,Home_Detail,Re_Price) values (@p0,GETDATE(),@p1,'โครงการ ก','A-2','บ้านเดี่ยว',1000)", re, cus)
+        Dim list = Open(Of frm_receipt_Bil_List)(Function(m) m.btn_create_receipt_lit, Function(m) m.btn_create_receipt)
+        Ui.Post(Sub() list.Btn_Open.PerformClick())
+        Dim rc = Ui.WaitFor(Of frm_receipt_create)()
+        Ui.Post(Sub() rc.Txt_Cus_ID.PerformClick(Nothing))
+        PickCustomer(cus)
+        Ui.WaitFor(Function(f) f Is rc AndAlso Ui.Run(Function() rc.Txt_Cus_ID.Text) = cus, "customer")
+        Ui.Post(Sub() rc.Txt_Bil_ID_Form_Service.PerformClick(Nothing))
+        Dim sb = Ui.WaitFor(Of frm_receipt_selece_fom_Bil)()
+        ClickCell(sb.DataGridView1, ColOf(sb.DataGridView1, "เลือก"), RowOf(sb.DataGridView1, 5, re))
+        Ui.WaitFor(Function(f) f Is rc AndAlso Ui.Run(Function() rc.Txt_Bil_ID_Form_Service.Text) = re, "bill")
+        ' The user types 2.5 into the line's quantity and empties the VAT rate box.
+        Ui.Run(Sub()
+                   rc.DataGridView1.Rows(0).Cells(4).Value = "2.5"
+                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rc.DataGridView1, {New DataGridViewCellEventArgs(4, 0)})
+                   If rc.Txt_Bil_ID.Text = "" Then rc.Txt_Bil_ID.PerformClick(Nothing)
+                   rc.Combo_EM_Money.Text = "ผู้ดูแล ระบบ"
+                   rc.Combo_Book_Name.Focus()
+                   rc.Combo_Book_Name.SelectedIndex = rc.Combo_Book_Name.Items.IndexOf("บัญชี " & book & " บางนา")
+                   rc.Combo_Vat_Persen.Text = ""
+                   rc.CheckEdit_Print_Poppy.Checked = False
+               End Sub)
+        Assert.Equal("2.50", Ui.Run(Function() rc.Txt_Total_Qty.Text))
+        Ui.Post(Sub() rc.btn_Save.PerformClick())
+        Assert.Equal("กรุณาระบุภาษีเป็นตัวเลข !", Ui.AnswerMessage())
+        Ui.Run(Sub() rc.Combo_Vat_Persen.Text = "7")
+        Dim bil = Ui.Run(Function() rc.Txt_Bil_ID.Text)
+        Ui.Post(Sub() rc.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal(2.5D, CDec(Behind.Scalar("select Bil_Tax_Qty from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, re)))
+    End Sub
 End Class
