@@ -367,4 +367,45 @@ Public Class PlanningTests
         Ui.Run(Sub() If f.Visible Then f.Close())
         Assert.Equal("เป้า " & u, CStr(Behind.Scalar("select w.tg_name from TB_taget_week_sub s join TB_taget_week w on w.tg_id=s.tg_id where s.detail=@p0", "โทรหาลูกค้า " & u)))
     End Sub
+    <Fact>
+    Public Sub Plan_category_name_with_an_underscore_is_stored_as_typed_when_added_and_renamed()
+        Dim name = "หมวด_" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
+        Ui.ClickElement(main, main.btn_Traget_main)
+        Ui.Post(Sub() main.btn_target_group.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_target_Group)()
+        Ui.Run(Sub() f.txt_group_ad.Text = name)
+        Ui.Post(Sub() f.Btn_Save_ad.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกสำเร็จ", Ui.AnswerMessage())
+        Assert.Equal("1|1", CStr(Behind.Scalar("select cast(count(*) as nvarchar(9))+'|'+(select cast(count(*) as nvarchar(9)) from TB_taget_permiss where Group_name=@p0) from TB_target_Group where Group_name=@p0", name)))
+        Dim row = Ui.Run(Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = name).Index)
+        Ui.ClickCell(f.DataGridView1, 2, row).WaitOne(5000)
+        Ui.Post(Sub() f.btn_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Of frm_target_group_Edit)()
+        Ui.Run(Sub() ed.txt_group_New.Text = name & "_2")
+        Ui.Post(Sub() ed.Btn_Save_Edit.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("1|1", CStr(Behind.Scalar("select cast(count(*) as nvarchar(9))+'|'+(select cast(count(*) as nvarchar(9)) from TB_taget_permiss where Group_name=@p0) from TB_target_Group where Group_name=@p0", name & "_2")))
+    End Sub
+
+    <Fact>
+    Public Sub Okr_goal_chat_keeps_the_newest_message_of_the_other_user_on_the_left()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName) values (@p0, @p1, @p2, @p3)", "cl" & u, Behind.ShopID, "แชท" & u, "ซ้าย")
+        Dim wk = OpenGoal("ซ้าย " & u, "ตอบ " & u, u)
+        Dim tg = Behind.Scalar("select tg_id from TB_taget_week where tg_name=@p0", "ตอบ " & u)
+        Behind.Scalar("insert into TB_taget_chat_msg (tg_id, user_sender, user_receiver, message_text) values (@p0, @p1, @p2, @p3)", tg, "cl" & u, Behind.UserName, "สวัสดีครับ " & u)
+        Ui.Post(Sub() wk.btn_post_message.PerformClick())
+        Dim chat = Ui.WaitFor(Of frm_target_Chat)()
+        Dim lefts = Ui.Run(Function()
+                               Ui.AllControls(chat.FlowLayoutPanel1).OfType(Of Button)().First(Function(b) b.Name = "cl" & u).PerformClick()
+                               Return {chat.FlowLayoutPanel2_message.Controls.OfType(Of Panel)().Single().Margin.Left, chat.FlowLayoutPanel2_message.Width \ 2}
+                           End Function)
+        Ui.Run(Sub() chat.Close())
+        Assert.True(lefts(0) < lefts(1), "the other user's bubble starts at " & lefts(0))
+    End Sub
 End Class
