@@ -213,13 +213,13 @@ Public Class frm_rate_score
             .Rows(R).Cells(9).Value = Format(sumClaim7, "###,###,##0.00")
             If sumClaim7 >= 1 And sumClaim7 <= 1.5 Then
                 .Rows(R).Cells(10).Value = "น้อยที่สุด"
-            ElseIf sumClaim7 >= 1.51 And sumClaim7 <= 2.5 Then
+            ElseIf sumClaim7 > 1.5 And sumClaim7 <= 2.5 Then
                 .Rows(R).Cells(10).Value = "น้อย"
-            ElseIf sumClaim7 >= 2.51 And sumClaim7 <= 3.5 Then
+            ElseIf sumClaim7 > 2.5 And sumClaim7 <= 3.5 Then
                 .Rows(R).Cells(10).Value = "ปานกลาง"
-            ElseIf sumClaim7 >= 3.51 And sumClaim7 <= 4.5 Then
+            ElseIf sumClaim7 > 3.5 And sumClaim7 <= 4.5 Then
                 .Rows(R).Cells(10).Value = "มาก"
-            ElseIf sumClaim7 >= 4.51 And sumClaim7 <= 5 Then
+            ElseIf sumClaim7 > 4.5 And sumClaim7 <= 5 Then
                 .Rows(R).Cells(10).Value = "มากที่สุด"
             End If
 
