@@ -302,6 +302,8 @@ Public Class PlanningTests
         Ui.Post(Sub() f.Btn_Save_taget.PerformClick())
         Assert.Equal("ระยะการวางแผนงานควรมากกว่า 1 วัน !", Ui.AnswerMessage())
         Dim em = Ui.Run(Function()
+                            ' Typed as a user does, in the focused box, so the end date moves with the count.
+                            f.Txt_Amont_Day.Focus()
                             f.Txt_Amont_Day.Text = "5"
                             Return f.Combo_EmName.Text
                         End Function)
@@ -407,5 +409,32 @@ Public Class PlanningTests
                            End Function)
         Ui.Run(Sub() chat.Close())
         Assert.True(lefts(0) < lefts(1), "the other user's bubble starts at " & lefts(0))
+    End Sub
+
+    <Fact>
+    Public Sub Okr_goal_whose_start_is_moved_past_its_end_is_refused()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "ฝ่าย " & u)
+        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "ฝ่าย " & u)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
+        Ui.ClickElement(main, main.btn_Traget_main)
+        Ui.Post(Sub() main.btn_Traget_check.PerformClick())
+        Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
+        Ui.Post(Sub() wk.btn_ad_target_name.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_target_ad_New)()
+        Ui.Run(Sub()
+                   f.Combo_group_Name.Text = "ฝ่าย " & u
+                   f.combo_taget_name.Text = "ยอดขาย " & u
+                   f.Combo_EmName.SelectedItem = "ผู้ดูแล ระบบ"
+                   f.Txt_Amont_Day.Focus()
+                   f.Txt_Amont_Day.Text = "5"
+                   ' The start is then picked a week later, after the end the count gave.
+                   f.DateTimePicker1_date_Start.Value = f.DateTimePicker1_date_Start.Value.AddDays(7)
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save_taget.PerformClick())
+        Assert.Equal("ระยะการวางแผนงานควรมากกว่า 1 วัน !", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_taget_week where Group_name=@p0", "ฝ่าย " & u)))
     End Sub
 End Class
