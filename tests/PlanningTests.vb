@@ -437,4 +437,40 @@ Public Class PlanningTests
         Ui.Run(Sub() f.Close())
         Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_taget_week where Group_name=@p0", "ฝ่าย " & u)))
     End Sub
+
+    <Fact>
+    Public Sub Kpi_action_due_in_december_of_a_goal_ending_in_january_is_saved()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim y = Today.Year
+        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "ทีม " & u)
+        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "ทีม " & u)
+        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(@p0,@p1,@p1,@p2,@p3,N'ผู้ดูแล ระบบ')", New Date(y, 12, 1), New Date(y + 1, 1, 31), "ทีม " & u, "เป้า " & u)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
+        Ui.ClickElement(main, main.btn_Traget_main)
+        Ui.Post(Sub() main.btn_Traget_check.PerformClick())
+        Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
+        Ui.Run(Sub()
+                   wk.DateTimePicker1.Value = New Date(y, 12, 1)
+                   wk.DateTimePicker2.Value = New Date(y, 12, 31)
+                   wk.SearchControl1.Text = u
+                   wk.Btn_Search.PerformClick()
+               End Sub)
+        Dim hit = Ui.Run(Function()
+                             Dim g = Ui.AllControls(wk.GridControl1).OfType(Of DataGridView)().First()
+                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "เป้า " & u)).Index)
+                         End Function)
+        Ui.ClickCell(hit.Item1, 1, hit.Item2).WaitOne(5000)
+        Ui.Post(Sub() wk.Btn_ad_task.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_target_ad_task)()
+        Ui.Run(Sub()
+                   f.Txt_detail.Text = "ปิดยอด " & u
+                   f.DateTimePicker4_End.Value = New Date(y, 12, 20)
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save_taget.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกการดำเนินงานสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() If f.Visible Then f.Close())
+        Assert.Equal(y & "-12-20", CStr(Behind.Scalar("select format(date_end,'yyyy-MM-dd','EN') from TB_taget_week_sub where detail=@p0", "ปิดยอด " & u)))
+    End Sub
 End Class
