@@ -473,4 +473,32 @@ Public Class PlanningTests
         Ui.Run(Sub() If f.Visible Then f.Close())
         Assert.Equal(y & "-12-20", CStr(Behind.Scalar("select format(date_end,'yyyy-MM-dd','EN') from TB_taget_week_sub where detail=@p0", "ปิดยอด " & u)))
     End Sub
+
+    <Fact>
+    Public Sub Kpi_action_finished_on_the_28th_shows_its_finish_day_green()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u, u)
+        Dim d = New Date(Today.Year - 1, 12, 28)
+        Behind.Scalar("insert into TB_taget_week_sub (tg_id,detail,date_start,date_end,date_success,status) select tg_id,@p1,@p2,@p3,@p3,N'ดำเนินการสำเร็จ' from TB_taget_week where tg_name=@p0", "เป้า " & u, "ตรวจรับ " & u, d.AddDays(-8), d)
+        Dim back = Ui.Run(Function()
+                              wk.LoadDataToGrid()
+                              Return wk.DataGridView1.Rows(0).Cells(wk.DataGridView1.Columns("Day1228").Index).Style.BackColor
+                          End Function)
+        Assert.Equal(Color.FromArgb(0, 230, 0), back)
+    End Sub
+
+    <Fact>
+    Public Sub Kpi_action_across_new_year_is_drawn_in_the_months_of_its_own_years()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u, u)
+        Dim y = Today.Year
+        Behind.Scalar("insert into TB_taget_week_sub (tg_id,detail,date_start,date_end,date_success) select tg_id,@p1,@p2,@p3,@p3 from TB_taget_week where tg_name=@p0", "เป้า " & u, "ติดตั้ง " & u, New Date(y - 1, 11, 1), New Date(y, 2, 10))
+        ' The February columns of both years: the earlier keeps its last day, the later shows the task's last day.
+        Dim shown = Ui.Run(Function()
+                               wk.LoadDataToGrid()
+                               Dim g = wk.DataGridView1
+                               Return {y - 1, y}.Select(Function(n) CStr(g.Rows(0).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = New Date(n, 2, 1).ToString("MMM yy")).Index).Value)).ToArray()
+                           End Function)
+        Assert.Equal({Date.DaysInMonth(y - 1, 2).ToString(), "10"}, shown)
+    End Sub
 End Class
