@@ -25,9 +25,7 @@ Public Class frm_interres_select_user_Theme
         Reset()
     End Sub
     Private Sub ComboEdit_Division_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboEdit_Division.SelectedIndexChanged
-        ' Focus() tries to move focus here and returns whether it worked; the reload runs only
-        ' when it does.
-        If ComboEdit_Division.Focus = True Then
+        If ComboEdit_Division.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
