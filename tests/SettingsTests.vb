@@ -244,4 +244,58 @@ Public Class SettingsTests
         Assert.Equal("ไม่พบข้อมูลรายการนี้ !", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
     End Sub
+
+    <Fact>
+    Public Sub Program_setting_row_added_unticked_is_saved_as_off()
+        Dim key = "k" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        ' A setting the database came with, so the grid has a row whose menu adds another.
+        Behind.Scalar("insert into tbl_program_config (config_category, config_key, config_description, config_value) values (@p0, @p1, @p2, '1')", "ทั่วไป", "s" & key, "ค่าที่มีอยู่")
+        Open(main.group_menu_config, main.Btn_ProgramSetting)
+        Dim f = Ui.WaitFor(Of frm_program_config)()
+        Dim clickMenuCell = Sub(row As Integer)
+                                Dim g = f.DataGridView1
+                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                            End Sub
+        ' The new row's setting box is left unticked.
+        Ui.Run(Sub()
+                   clickMenuCell(0)
+                   f.btn_ad.PerformClick()
+                   Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
+                   r.Cells(3).Value = "ทั่วไป"
+                   r.Cells(4).Value = key
+                   r.Cells(5).Value = "ปิดไว้ก่อน"
+                   f.DataGridView1.CurrentCell = r.Cells(3)
+                   clickMenuCell(r.Index)
+               End Sub)
+        Ui.Post(Sub() f.btn_ad.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("0", CStr(Behind.Scalar("select config_value from tbl_program_config where config_key = @p0", key)))
+    End Sub
+
+    <Fact>
+    Public Sub User_whose_shop_was_deleted_opens_for_editing()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        ' The account's shop has since been deleted in the shop list.
+        Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF) values (@p0, @p1, @p2, @p3, '0')", "u" & tag, "X" & tag, "ชื่อ" & tag, "ใจดี")
+        Open(main.group_menu_config, main.Btn_UserLogin)
+        Dim list = Ui.WaitFor(Of frm_user_list)()
+        Ui.Run(Sub()
+                   list.SearchControl1.Text = tag
+                   list.SearchControl1.PerformClick(list.SearchControl1.Properties.Buttons.OfType(Of DevExpress.XtraEditors.Repository.SearchButton)().First())
+               End Sub)
+        Dim cell = Ui.Run(Function()
+                              Dim g = Ui.AllControls(list.GridControl1).OfType(Of DataGridView)().First()
+                              Dim colOf = Function(n As String) g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) TypeOf c.Tag Is DevExpress.XtraGrid.Columns.GridColumn AndAlso CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = n).Index
+                              Dim user = colOf("Username")
+                              Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(user).FormattedValue) = "u" & tag).Index, colOf("btn_edit"))
+                          End Function)
+        Ui.ClickCell(cell.Item1, cell.Item3, cell.Item2).WaitOne()
+        Ui.Post(Sub() list.Btn_Edit.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_user_create)()
+        Assert.Equal("u" & tag, Ui.Run(Function() f.txt_Username.Text))
+        Ui.CloseDialog(f)
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
