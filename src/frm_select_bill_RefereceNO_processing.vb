@@ -41,11 +41,11 @@ Public Class frm_select_bill_RefereceNO_processing
             Cursor.Current = Cursors.WaitCursor
 
             Dim search1 As String = GetdateStart(DateTimePicker1.Value)
-            Dim search2 As String = GetdateStart(DateTimePicker2.Value)
+            Dim search2 As String = GetdateStart(DateTimePicker2.Value.AddDays(1))
 
             Dim Filter As String
-            ' The column names refer to the CTE output. BETWEEN includes both end values.
-            Filter = "product_date Between '" & search1 & "' AND '" & search2 & "'"
+            ' The column names refer to the CTE output. The end bound is the start of the day after the last chosen day.
+            Filter = "product_date >= '" & search1 & "' AND product_date < '" & search2 & "'"
 
             With DataGridView1
                 'Sql
@@ -155,10 +155,6 @@ Public Class frm_select_bill_RefereceNO_processing
                     PT.product_unit
                 FROM 
                     dbo.tbl_product_order AS POR 
-                    LEFT OUTER JOIN dbo.tbl_material_stock_processed AS MSTP 
-                        ON POR.bill_number = MSTP.bill_number 
-                    LEFT OUTER JOIN dbo.tbl_material_raw_processed AS MRP 
-                        ON MSTP.processed_id = MRP.processed_id 
                     LEFT OUTER JOIN dbo.tbl_product_stock AS PST 
                         ON POR.bill_number = PST.bill_number 
                     LEFT OUTER JOIN dbo.tbl_product AS PT 
