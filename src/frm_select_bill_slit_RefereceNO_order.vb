@@ -49,9 +49,10 @@ Public Class frm_select_bill_slit_RefereceNO_order
             Cursor.Current = Cursors.WaitCursor
 
             Dim date_start As String = M_gn.GetdateStart(DateTimePicker1.Value)
-            Dim date_end As String = M_gn.GetdateStart(DateTimePicker2.Value)
-            ' The range filter sits on the outer query, so it applies after the join.
-            Dim txt_where As String = "processed_date Between '" & date_start & "' AND '" & date_end & "'"
+            Dim date_end As String = M_gn.GetdateStart(DateTimePicker2.Value.AddDays(1))
+            ' The range filter sits on the outer query, so it applies after the join. The end bound is
+            ' the start of the day after the last chosen day.
+            Dim txt_where As String = "processed_date >= '" & date_start & "' AND processed_date < '" & date_end & "'"
 
             With DataGridView1
                 ' The CTE collapses stock lines to one row per received voucher and date. The LEFT
