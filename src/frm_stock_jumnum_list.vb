@@ -44,11 +44,11 @@ Public Class frm_stock_jumnum_list
     End Sub
 
     ''' <summary>
-    ''' This runs whenever the form regains focus. resetPage defaults to True, so returning to the
-    ''' form goes back to page 1.
+    ''' This runs whenever the form regains focus. It keeps the current page rather than going back
+    ''' to page 1.
     ''' </summary>
     Private Sub frm_stock_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        Call Searcth_data()
+        Call Searcth_data(False)
     End Sub
 
     Private Sub Combo_brand_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_brand.SelectedIndexChanged
