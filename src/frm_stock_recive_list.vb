@@ -37,8 +37,8 @@ Public Class frm_stock_recive_list
     End Sub
     Private Sub frm_stock_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Activated fires after Load and again whenever the form regains focus. Each activation
-        ' reloads from page 1 and clears the detail grid.
-        Searcth_data()
+        ' reloads on the current page and clears the detail grid.
+        Searcth_data(False)
 
     End Sub
     Private Sub Combo_brand_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_brand.SelectedIndexChanged
