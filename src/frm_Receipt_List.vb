@@ -27,6 +27,7 @@ Public Class frm_Receipt_List
     Private TotalRecords As Integer = 0
     '=เก็บยอดรวมราคาทั้งหมดหลังกรอง ใช้สำหรับบรรทัดสรุปยอดรวม=
     Private FilteredTotalPrice As Double = 0
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Receipt_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = GetFirstDayOfMonth(Today)
         DateTimePicker2.Value = GetLastDayOfMonth(Today)
@@ -65,8 +66,12 @@ Public Class frm_Receipt_List
 
     Private Sub frm_invoice_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Activated fires each time the form regains focus, including after its own dialogs close.
-        ' Each time it re-queries and returns to page 1.
-        Get_Data_To_GridView1()
+        ' Each time it re-queries and stays on the current page. It is skipped while a load runs or
+        ' after one failed, so closing its error box does not load again; the next load that
+        ' succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
+        Get_Data_To_GridView1(False)
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
@@ -111,7 +116,7 @@ Public Class frm_Receipt_List
         ShowCurrentPage()
     End Sub
 
-    Friend Sub Get_Data_To_GridView1()
+    Friend Sub Get_Data_To_GridView1(Optional resetPage As Boolean = True)
         Try
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
@@ -190,12 +195,14 @@ AND rcp.Re_date < DATEADD(DAY, 1, '" & GetdateStart(DateTimePicker2.Value) & "')
             Dim dtSummary As DataTable = GetDataTable(sql, New SqlClient.SqlParameter("@SearchText", PagedSearchText))
             TotalRecords = CInt(dtSummary.Rows(0)("TotalRecords"))
             FilteredTotalPrice = CDbl(dtSummary.Rows(0)("TotalPrice"))
-            ' Every new query starts on page 1, because the old page number may not exist under
-            ' the new filter.
-            CurrentPage = 1
+            ' A new search starts on page 1; ShowCurrentPage clamps a kept page that no longer exists
+            ' under the filter.
+            If resetPage Then CurrentPage = 1
             ShowCurrentPage()
+            LoadErrorShown = False
 
         Catch ex As Exception
+            LoadErrorShown = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         Finally
             Cursor.Current = System.Windows.Forms.Cursors.Default
