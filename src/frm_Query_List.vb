@@ -9,6 +9,7 @@ Public Class frm_Query_List
 
     Dim CL_ID As String
     Dim QR_ID As String
+    Dim LoadErrorShown As Boolean = False
     ''' <summary>
     ''' Rows(0) assumes the logged-in username has an account row. Division and Classified decide
     ''' who may cancel scores in the context menu.
@@ -57,6 +58,10 @@ Public Class frm_Query_List
     ''' closes, so the red marks stay current. On first show it loads once in Load and again here.
     ''' </summary>
     Private Sub frm_Bil_Claim_List_CheckPay_Load_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing its error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -164,7 +169,9 @@ Public Class frm_Query_List
 
                 Next
             End With
+            LoadErrorShown = False
         Catch ex As Exception
+            LoadErrorShown = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         Cursor.Current = Cursors.Default
