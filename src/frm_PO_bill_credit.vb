@@ -5,6 +5,7 @@ Public Class frm_PO_bill_credit
     Private po_number As String
     Private po_status As String
     Private invoice_number As String
+    Dim LoadErrorShown As Boolean = False
     '//KEY EVENT
     Private Sub frm_PO_bill_credit_Load(sender As Object, e As EventArgs) Handles Me.Load
         Cursor.Current = Cursors.WaitCursor
@@ -49,7 +50,11 @@ Public Class frm_PO_bill_credit
     '//AUTO
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' This runs each time the form is activated, including when the edit dialog closes. The
-        ' grid reloads, and get_combo_homeName sets the house filter back to "ทั้งหมด".
+        ' grid reloads, and get_combo_homeName sets the house filter back to "ทั้งหมด". Skipped while
+        ' a load runs or after one failed, so closing its error box does not load again; the next
+        ' load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         get_combo_homeName()
         Search_Data_To_DataGridView1()
     End Sub
@@ -450,7 +455,9 @@ Public Class frm_PO_bill_credit
                     .Rows(0).Height = 28
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
+            LoadErrorShown = True
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
         ' This line sits outside the Try, so the cursor is restored after an error too.
