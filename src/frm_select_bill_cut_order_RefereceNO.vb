@@ -3,6 +3,7 @@
 ''' frm_product_processing refers to: "เลือก" or a double click sends its order_number back.
 ''' </summary>
 Public Class frm_select_bill_cut_order_RefereceNO
+    Private activating As Boolean = False
 
     Private Sub frm_select_bill_cut_order_RefereceNO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -19,7 +20,12 @@ Public Class frm_select_bill_cut_order_RefereceNO
     End Sub
 
     Private Sub frm_select_bill_cut_order_RefereceNO_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Closing a message box shown during this reload re-activates the form; that activation
+        ' does not reload again.
+        If activating Then Exit Sub
+        activating = True
         Get_Data_To_GridView1()
+        activating = False
     End Sub
 
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
