@@ -146,8 +146,13 @@ Public Class frm_Payment_select_bill_invoice
 	                    LEFT JOIN BillItemTotal i ON iv.invoice_id = i.invoice_id
 	                    LEFT JOIN TB_Project pj ON iv.pj_id = pj.PJ_ID
 	                    LEFT JOIN TB_Home h ON iv.h_id = h.H_ID
-						LEFT JOIN tbl_payment_item pmi ON iv.invoice_id=pmi.invoice_id
-						LEFT JOIN tbl_payment_header pm ON pmi.payment_id=pm.payment_id
+						OUTER APPLY (
+							SELECT TOP 1 ph.payment_number
+							FROM tbl_payment_item pmi
+							INNER JOIN tbl_payment_header ph ON pmi.payment_id=ph.payment_id
+							WHERE pmi.invoice_id=iv.invoice_id
+							ORDER BY CASE WHEN ph.payment_status = N'ชำระแล้ว' THEN 0 ELSE 1 END, ph.payment_id DESC
+						) pm
                         WHERE {0}
                         ORDER BY invoice_number
                 ", sqlWhereTB_po_ho)
