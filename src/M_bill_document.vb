@@ -517,14 +517,19 @@ Module M_bill_document
 	                LEFT JOIN TB_Home h ON iv.h_id = h.H_ID
 				    LEFT JOIN tbl_PO_Header po ON iv.po_id=po.po_id
 				    LEFT JOIN BillItemTotal itotal ON iv.invoice_id=itotal.invoice_id
-					LEFT JOIN tbl_payment_item pmi ON iv.invoice_id = pmi.invoice_id
-	                LEFT JOIN tbl_payment_header pm ON pmi.payment_id = pm.payment_id
+					OUTER APPLY (
+						SELECT TOP 1 ph.payment_number, ph.payment_status
+						FROM tbl_payment_item pmi
+						INNER JOIN tbl_payment_header ph ON pmi.payment_id = ph.payment_id
+						WHERE pmi.invoice_id = iv.invoice_id
+						ORDER BY CASE WHEN ph.payment_status = N'ชำระแล้ว' THEN 0 ELSE 1 END, ph.payment_id DESC
+					) pm
             WHERE iv.invoice_id = '{Replace(invoice_id, "'", "''")}';"
 
-            ' Payments are joined through tbl_payment_item, so each item row repeats once for
-            ' every payment line linked to the invoice. payment_status_text shows the paid text
-            ' only when a payment exists and its status holds exactly that text. Otherwise it
-            ' shows the unpaid text.
+            ' One payment is taken per invoice, a paid one first, so each item row shows once
+            ' however many payment lines are linked to the invoice. payment_status_text shows the
+            ' paid text only when a payment exists and its status holds exactly that text.
+            ' Otherwise it shows the unpaid text.
             Dim report As New Print_Preview_invoice_AP_bill
             Dim sqlData As New Telerik.Reporting.SqlDataSource()
             If My.Settings.Swicht_ConnectionString_Control = "" Then
