@@ -495,4 +495,22 @@ Public Class FinanceTests
         Ui.ClosePreview()
         Assert.Equal(2.5D, CDec(Behind.Scalar("select Bil_Tax_Qty from tbl_receipt where Bil_Tax_ID=@p0 and Bil_Tax_SaleID=@p1", bil, re)))
     End Sub
+
+    <Fact>
+    Public Sub Supplier_invoice_on_two_vouchers_prints_each_line_once()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), number = "AP" & dealer
+        Dim po = NewCreditPO(dealer)
+        Dim iv = CInt(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,created_by,po_id,supplier_id,invoice_no,amount_due,due_date,remark,discount_amount,vat_type,vat_percent,vat_amount,total_amount) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,2140,DATEADD(day,30,GETDATE()),'',0,0,7,140,2140); select SCOPE_IDENTITY()",
+                                    number, "ผู้ดูแล ระบบ", po, dealer, "INV-" & dealer))
+        Behind.Scalar("insert into tbl_invoice_item_ap (invoice_id,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount) select @p0,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount from tbl_PO_item where po_id=@p1", iv, po)
+        For Each status In {"รออนุมัติ", "ชำระแล้ว"}
+            Dim pm = CInt(Behind.Scalar("insert into tbl_payment_header (payment_number,payment_status) values (@p0,@p1); select SCOPE_IDENTITY()", "PM" & status & dealer, status))
+            Behind.Scalar("insert into tbl_payment_item (payment_id,invoice_id) values (@p0,@p1)", pm, iv)
+        Next
+        Dim list = Open(Of frm_invoice_AP_bill_list)(Function(m) m.btn_AP_invoice, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.ClickCell(list.DataGridView1, 2, RowWith(list.DataGridView1, number)).WaitOne()
+        Ui.Post(Sub() list.Btn_po_Print.PerformClick())
+        Dim text = ReportsTests.PreviewText(), line = Join({"P1", "", "", "2.00", "500.00", "0.00", "0.00", "1,000.00"}, vbLf)
+        Assert.Equal(1, (text.Length - text.Replace(line, "").Length) \ line.Length)
+    End Sub
 End Class

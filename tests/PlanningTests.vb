@@ -501,4 +501,31 @@ Public Class PlanningTests
                            End Function)
         Assert.Equal({Date.DaysInMonth(y - 1, 2).ToString(), "10"}, shown)
     End Sub
+
+    <Fact>
+    Public Sub Loan_contract_lender_pick_leaves_out_a_switched_off_lender_found_by_name()
+        Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
+        For Each active In {1, 0}
+            Behind.Scalar("insert into tbl_loan_creditor (creditor_code,creditor_name,interest_rate,is_active) values(@p0,@p1,5,@p2)", "CR" & (CInt("&H" & u) * 10 + active), "ผู้ให้กู้ " & active & u, active)
+        Next
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub()
+                   main.group_menu_loan_contract.Expanded = True
+                   main.btn_loan.Expanded = True
+               End Sub)
+        Ui.ClickElement(main, main.btn_loan_contract)
+        Dim list = Ui.WaitFor(Of frm_Loan_list)()
+        Ui.Post(Sub() list.Btn_Open_ad.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Loan_create)()
+        Ui.Post(Sub() f.txt_creditor_code.PerformClick(f.txt_creditor_code.Properties.Buttons(0)))
+        Dim d = Ui.WaitFor(Of frm_select_creditor)()
+        Dim names = Ui.Run(Function()
+                               d.Txt_Search.Text = u
+                               d.Get_Data_To_GridView1()
+                               Return d.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToList()
+                           End Function)
+        Ui.CloseDialog(d)
+        Ui.CloseDialog(f)
+        Assert.Equal({"ผู้ให้กู้ 1" & u}, names)
+    End Sub
 End Class
