@@ -1,4 +1,5 @@
 Public Class frm_over_max_price
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_over_max_price_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         M_cd.Sql = "select Distinct TOP(500) P_GrName from TB_Product Order by P_GrName ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_category)
@@ -24,6 +25,10 @@ Public Class frm_over_max_price
     ''' on every return to the form.
     ''' </summary>
     Private Sub frm_Comparison_prd_price_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -154,6 +159,7 @@ Public Class frm_over_max_price
             End If
 
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
