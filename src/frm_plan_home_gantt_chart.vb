@@ -13,6 +13,7 @@ Public Class frm_plan_home_gantt_chart
     Dim statusList As String() = New String() {"รอดำเนินการ", "ดำเนินการแล้ว", "ดำเนินการสำเร็จ", "ทั้งหมด"}
     Dim isAdmin As Boolean = (M_permiss.Division = "กรรมการบริหาร" OrElse M_permiss.Division = "ผู้จัดการ" OrElse M_permiss.Division = "Admin")
     Dim User_Permiss As String = Frm_main.Lbl_Username.Text
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_plan_home_gantt_chart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GetComboProjectName()
@@ -47,6 +48,10 @@ Public Class frm_plan_home_gantt_chart
     End Sub
 
     Private Sub frm_plan_home_gantt_chart_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         getdata_GridControl1()
     End Sub
 
@@ -264,6 +269,7 @@ Public Class frm_plan_home_gantt_chart
         End If
 
         DataGridView1.Rows.Clear()
+        LoadErrorShown = False
         ' End if the loagding times
         Cursor.Current = Cursors.Default
     End Sub
