@@ -26,6 +26,7 @@ Public Class frm_plan_project_gantt_chart
     ''' The user name is read from the main form when this instance is created.
     ''' </summary>
     Dim User_Permiss As String = Frm_main.Lbl_Username.Text
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_plan_project_gantt_chart_Load(sender As Object, e As EventArgs) Handles Me.Load
         GetComboCategory_project()
@@ -65,6 +66,10 @@ Public Class frm_plan_project_gantt_chart
     ''' list reloads after edits. Each reload also clears the phase timeline.
     ''' </summary>
     Private Sub frm_plan_project_gantt_chart_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         getdata_GridControl1()
     End Sub
     Private Sub ComboCategory_project_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboCategory_project.SelectedIndexChanged
@@ -281,6 +286,7 @@ Public Class frm_plan_project_gantt_chart
         End If
         ' *** List View Clear ***
         DataGridView1.Rows.Clear()
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
