@@ -8,6 +8,7 @@ Public Class frm_receipt_Bil_List
     ''' These hold the row picked with "..." and are read by every menu action.
     ''' </summary>
     Dim Bil_ID, Cus_name As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_invoice_Bil_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'การชำระ
@@ -42,6 +43,10 @@ Public Class frm_receipt_Bil_List
     ''' every save without an explicit refresh call.
     ''' </summary>
     Private Sub frm_invoice_Bil_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
     Private Sub Btn_Open_Click(sender As Object, e As EventArgs) Handles Btn_Open.Click
@@ -255,6 +260,7 @@ Public Class frm_receipt_Bil_List
             End If
 
         End With
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
