@@ -28,6 +28,7 @@ Public Class frm_target_week_Check
     Dim Sells_status_colum As Integer = 8
     Dim Rowsid As String
     Dim Detailtask As String
+    Dim LoadErrorShown As Boolean = False
 
     ''' <summary>
     ''' Sets the range to the current month and fills the group list with only the groups the login
@@ -68,6 +69,10 @@ Public Class frm_target_week_Check
     ''' </summary>
     Private Sub frm_target_week_Check_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
+        ' Skipped while a load runs or after one failed, so closing an error box does not load
+        ' again; the next load that succeeds turns it back on.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call getdata_GridControl1()
 
     End Sub
@@ -282,6 +287,7 @@ Public Class frm_target_week_Check
         SearchControl2.Text = ""
         ComboBox_status.Text = "ทั้งหมด"
         DataGridView1.Rows.Clear()
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
 
     End Sub
