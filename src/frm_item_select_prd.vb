@@ -3,6 +3,7 @@ Imports Telerik.ReportViewer.WinForms
 Imports Telerik.ReportViewer.Common
 Public Class frm_item_select_prd
     Private material_id As String
+    Private LoadErrorShown As Boolean = False
 
     Private Sub frm_item_select_prd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -34,6 +35,10 @@ Public Class frm_item_select_prd
     Private Sub frm_material_raw_select_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         With DataGridView1
             If .Rows.Count = 0 Then
+                ' Skipped while a load runs or after one failed, so closing an error box does not
+                ' load again; the next load that succeeds turns it back on.
+                If LoadErrorShown Then Exit Sub
+                LoadErrorShown = True
                 Get_Data_To_GridView1()
             End If
 
@@ -95,6 +100,7 @@ Public Class frm_item_select_prd
                     Next
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
