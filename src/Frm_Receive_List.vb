@@ -16,6 +16,7 @@ Public Class Frm_Receive_List
     Dim Chk_4 As String
     Dim Bil_R_ID As String
     Dim Status As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub Frm_Receive_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Check permission
         M_cd.Sql = "select (FirstName+' '+LastName)as Name_Lastname , * from tb_User_Account where Username='" & Replace(Frm_main.StatusLabel_Username.Text, "'", "''") & "'"
@@ -52,6 +53,8 @@ Public Class Frm_Receive_List
     ''' manual refresh.
     ''' </summary>
     Private Sub Frm_Receive_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Searcth_Listview()
     End Sub
     Private Sub Btn_Open_New_Click(sender As Object, e As EventArgs) Handles Btn_Open_New.Click
@@ -222,6 +225,7 @@ Public Class Frm_Receive_List
                 .Rows(ROW_Cellcolor).Cells(17).Style.ForeColor = Color.Blue
             End If
         End With
+        LoadErrorShown = False
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
     End Sub
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
