@@ -4,6 +4,7 @@ Public Class Frm_Recive_Money_List
     Dim GFS_BilPay_ID As String
     Dim Date_CountDown As String
     Dim GFS_Cycle As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Shared Function SqlLiteral(value As String) As String
         Return If(value, "").Replace("'", "''")
@@ -25,6 +26,8 @@ Public Class Frm_Recive_Money_List
     End Sub
 
     Private Sub Frm_Recive_Money_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -130,6 +133,7 @@ Public Class Frm_Recive_Money_List
         For col As Integer = 0 To ListView1.Columns.Count - 1 Step 1
             lvItem_Sum.SubItems(col).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
