@@ -24,6 +24,7 @@ Public Class Frm_Sale_List
     ''' </summary>
     Dim Bil_S_ID As String
     Dim Bil_R_ID As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub Frm_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim s As String
         s = ""
@@ -80,6 +81,8 @@ Public Class Frm_Sale_List
     ''' reloaded after a bill is added or edited.
     ''' </summary>
     Private Sub Frm_Receive_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Searcth_Listview()
     End Sub
     Private Sub Btn_Open_New_Click(sender As Object, e As EventArgs) Handles Btn_Open_New.Click
@@ -210,6 +213,7 @@ Public Class Frm_Sale_List
                 .Rows(n).Cells(14).Style.ForeColor = Color.Blue
             End If
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
