@@ -12,6 +12,7 @@ Public Class frm_Bil_Claim_List
     ''' </summary>
     Dim CL_ID As String
     Dim ref_number As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Bil_Claim_List_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.Icon = My.Resources.Resources.Home_icon
@@ -52,6 +53,8 @@ Public Class frm_Bil_Claim_List
     ''' closes.
     ''' </summary>
     Private Sub frm_Bil_Claim_List_Load_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_PJ_Name.SelectedIndexChanged
@@ -212,6 +215,7 @@ Public Class frm_Bil_Claim_List
                 Next
 
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
