@@ -1,6 +1,7 @@
 Imports System.Runtime.InteropServices
 Imports Telerik.Reporting.Processing
 Public Class frm_Bil_Recive_List
+    Dim LoadErrorShown As Boolean = False
     ''' <summary>
     ''' Doubles every single quote so the value can sit inside a '...' SQL literal; a Nothing value
     ''' becomes an empty string, so it gives an empty literal rather than failing.
@@ -44,6 +45,8 @@ Public Class frm_Bil_Recive_List
     ''' receive dialog once it closes.
     ''' </summary>
     Private Sub frm_Bil_Recive_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -148,6 +151,7 @@ Public Class frm_Bil_Recive_List
         For h As Integer = 0 To Me.ListView1.Columns.Count - 1
             lvtot.SubItems(h).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
