@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Public Class frm_Bil_Sale_List
     Private cancellingBill As Boolean
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Bil_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -36,6 +37,8 @@ Public Class frm_Bil_Sale_List
     ''' closes.
     ''' </summary>
     Private Sub frm_Bil_Sale_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
     Private Sub Btn_Open_Click(sender As Object, e As EventArgs) Handles Btn_Open.Click
@@ -243,6 +246,7 @@ Public Class frm_Bil_Sale_List
         For index As Integer = 0 To ListView1.Columns.Count - 1
             lvm2.SubItems(index).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
