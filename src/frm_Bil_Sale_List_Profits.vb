@@ -4,6 +4,7 @@ Public Class frm_Bil_Sale_List_Profits
     ''' per-user flags from tb_User_Account: "1" unlocks the shop picker and shows the cost column.
     ''' </summary>
     Dim Bil_ID, Chk_12, Chk_15 As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Bil_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
@@ -44,6 +45,8 @@ Public Class frm_Bil_Sale_List_Profits
     ''' is lost.
     ''' </summary>
     Private Sub frm_Bil_Sale_List_Profits_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -210,6 +213,7 @@ Public Class frm_Bil_Sale_List_Profits
             Total.SubItems(i).BackColor = Color.LightGray
         Next
         '-----------List End--------------
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub Txt_Shop_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Txt_Shop_Name.SelectedIndexChanged
