@@ -5,6 +5,7 @@ Public Class frm_Bil_Tranfer_List2
     Dim Chk_12 As String
     Dim Chk_15 As String
     Dim Chk_17 As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Bil_Tranfer_List2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -45,6 +46,8 @@ Public Class frm_Bil_Tranfer_List2
     Private Sub frm_Bil_Tranfer_List2_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
         ' Runs every time the form regains focus, so the list refreshes after the receive dialog
         ' closes.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Search_Data()
     End Sub
 
@@ -172,6 +175,7 @@ Public Class frm_Bil_Tranfer_List2
         For C As Integer = 0 To (ListView1.Columns.Count - 1)
             SumItem.SubItems(C).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
