@@ -6,6 +6,7 @@ Public Class frm_Cancle_List
     Dim CL_ID As String
     Dim Cus_name As String
     Dim Skip_Next_Activated As Boolean = False
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Cancle_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         With DataGridView1
@@ -35,14 +36,16 @@ Public Class frm_Cancle_List
 
 
     ''' <summary>
-    ''' This reloads every time the form gains focus, except once when the error box of a failed
-    ''' load closes, so the list refreshes after the approval dialog closes.
+    ''' This reloads every time the form gains focus, except after a failed load until one
+    ''' succeeds, so the list refreshes after the approval dialog closes.
     ''' </summary>
     Private Sub frm_Cancle_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         If Skip_Next_Activated Then
             Skip_Next_Activated = False
             Exit Sub
         End If
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -131,6 +134,7 @@ Public Class frm_Cancle_List
                 End With
 
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             Skip_Next_Activated = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
