@@ -1,4 +1,5 @@
 Public Class frm_Comparison_prd_price
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Comparison_prd_price_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         M_cd.Sql = "select Distinct TOP(500) P_GrName from TB_Product Order by P_GrName ASC"
         M_cd.cmd_excuteComboBoxAndListBox(Combo_category)
@@ -23,6 +24,8 @@ Public Class frm_Comparison_prd_price
     ''' Load handler.
     ''' </summary>
     Private Sub frm_Comparison_prd_price_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -173,6 +176,7 @@ Public Class frm_Comparison_prd_price
                 Next
             End If
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
