@@ -16,6 +16,7 @@ Public Class frm_Cut_Stock_List
     Private PagedQuerySql As String = String.Empty
     Private TotalRecords As Integer = 0
     Private FilteredTotalPrice As Double = 0
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Cut_Stock_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -51,6 +52,8 @@ Public Class frm_Cut_Stock_List
     ''' page, and shows changes made in those dialogs.
     ''' </summary>
     Private Sub frm_Cut_Stock_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -206,6 +209,7 @@ Public Class frm_Cut_Stock_List
         ' A new filter starts again at page 1; a reload of the same filter keeps the page.
         If PagedQuerySql <> Old_PagedQuerySql Then CurrentPage = 1
         ShowCurrentPage()
+        LoadErrorShown = False
     End Sub
 
     Private Function GetTotalPages() As Integer
