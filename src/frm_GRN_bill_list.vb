@@ -12,6 +12,7 @@ Public Class frm_GRN_bill_list
     Dim grn_id As String
     Dim grn_number As String
     Dim invoice_number As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_GRN_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -69,6 +70,8 @@ Public Class frm_GRN_bill_list
     ''' creating, editing or choosing a supplier.
     ''' </summary>
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -437,6 +440,7 @@ Public Class frm_GRN_bill_list
                 End If
 
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
