@@ -6,6 +6,7 @@ Imports System.Windows.Forms.DataVisualization.Charting
 ''' CheckEdit1 to CheckEdit8 and to table columns 2 to 9.
 ''' </summary>
 Public Class frm_GrapInterestSummary
+    Dim LoadErrorShown As Boolean = False
 
     ''' <summary>
     ''' The date pickers are set before the combo boxes are filled. Setting a drop-down list's Text
@@ -44,6 +45,8 @@ Public Class frm_GrapInterestSummary
     ''' table follows the branch shown on the main form.
     ''' </summary>
     Private Sub frm_GrapInterestSummary_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Filter_Data()
 
     End Sub
@@ -400,6 +403,7 @@ Public Class frm_GrapInterestSummary
         Next
 
         Show_Grafth()
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
 
