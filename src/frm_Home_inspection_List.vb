@@ -13,6 +13,7 @@ Public Class frm_Home_inspection_List
     ''' does not reload the grid again.
     ''' </summary>
     Dim skip_next_activation As Boolean
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Home_inspection_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range runs from the first day of the month one year back to the last day of
@@ -116,6 +117,8 @@ Public Class frm_Home_inspection_List
             skip_next_activation = False
             Exit Sub
         End If
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -306,6 +309,7 @@ Public Class frm_Home_inspection_List
 
                 Next
             End With
+            LoadErrorShown = False
 
 
         Catch ex As Exception
