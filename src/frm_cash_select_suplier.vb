@@ -109,6 +109,7 @@ Public Class frm_cash_select_suplier
                     view.Columns.Insert(0, colRowNumber)
                 End If
 
+                RemoveHandler view.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
                 AddHandler view.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
                 ' Auto width would override the fixed widths set below.
@@ -214,6 +215,7 @@ Public Class frm_cash_select_suplier
                 btn.Buttons(0).Appearance.Options.UseForeColor = True
 
                 ' เปลี่ยนเคอเซอร์เป็นมือตอนเอาเมาส์ไปชี้ที่คอลัมน์ btn_select
+                RemoveHandler view.MouseMove, AddressOf gridView_MouseMove
                 AddHandler view.MouseMove, AddressOf gridView_MouseMove
 
                 ' 3. ClickRow
