@@ -125,6 +125,7 @@ Public Class frm_cash_select_project_home
             End If
 
             ' ตั้งค่าลำดับอัตโนมัติ
+            RemoveHandler MainView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler MainView.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
 
             ' กำหนดความกว้างคอลัมน์
@@ -230,6 +231,7 @@ Public Class frm_cash_select_project_home
             btnEdit.Buttons(0).Appearance.ForeColor = Color.Red
             btnEdit.Buttons(0).Appearance.Options.UseForeColor = True
 
+            RemoveHandler MainView.MouseMove, AddressOf gridView_MouseMove
             AddHandler MainView.MouseMove, AddressOf gridView_MouseMove
             AddHandler btnEdit.ButtonClick, AddressOf BtnEdit_Click
             GridControl1.RepositoryItems.Add(btnEdit)
