@@ -178,6 +178,7 @@ Public Class frm_Home_List
                 colRowNumber.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
                 gv.Columns.Insert(0, colRowNumber)
             End If
+            RemoveHandler gv.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             AddHandler gv.CustomUnboundColumnData, AddressOf gridView_CustomUnboundColumnData
             ' 2. จัดการ Column Visibility และ GroupBy 
             gv.Columns("PJ_ID").Visible = False
