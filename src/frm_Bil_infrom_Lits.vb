@@ -49,13 +49,12 @@ Public Class frm_Bil_infrom_Lits
         Get_Data_To_GridView1()
     End Sub
     ''' <summary>
-    ''' Focus is called here as a method. It moves focus to the combo and returns False when the
-    ''' combo cannot take focus, as during Load before the form is shown. That way the Text
-    ''' assignments made in Load do not run a query here.
+    ''' Only a pick made in the combo itself, which then holds focus, runs a query here. The Text
+    ''' assignments made in Load and by the project handler do not.
     ''' </summary>
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Project_Name.SelectedIndexChanged
         'เช็ิตสิทธ์การใช้แสดงข้อมูล------
-        If Combo_Project_Name.Focus Then
+        If Combo_Project_Name.ContainsFocus Then
             ' ======================================================================
             If Combo_Project_Name.Text = "ทั้งหมด" Then
                 ' Rebuild the house list for the chosen project and reset it to "ทั้งหมด", so a
@@ -77,7 +76,7 @@ Public Class frm_Bil_infrom_Lits
     End Sub
     Private Sub Combo_H_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_H_Name.SelectedIndexChanged
         'เช็ิตสิทธ์การใช้แสดงข้อมูล------
-        If Combo_H_Name.Focus Then
+        If Combo_H_Name.ContainsFocus Then
             Get_Data_To_GridView1()
         End If
     End Sub
