@@ -66,9 +66,9 @@ Public Class frm_rate_score
 
 #Region "ComboBox selct search"
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Project_Name.SelectedIndexChanged
-        ' Focus() is a call, not a test. It moves focus to the box and returns False while the
-        ' form is not yet shown, so the list changes made in Load do not reload the grid.
-        If Combo_Project_Name.Focus = True Then
+        ' Only a pick made in the box itself, which then holds focus, reloads the grid. The list
+        ' changes made in Load and here for the house box do not.
+        If Combo_Project_Name.ContainsFocus = True Then
 
             ' Choosing "ทั้งหมด" restores every house name. Any other project narrows the house
             ' list to that project's houses. Both paths reset the house filter to "ทั้งหมด".
@@ -92,7 +92,7 @@ Public Class frm_rate_score
         End If
     End Sub
     Private Sub Combo_H_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_H_Name.SelectedIndexChanged
-        If Combo_H_Name.Focus = True Then
+        If Combo_H_Name.ContainsFocus = True Then
             Get_Data_To_GridView1() 'โหลดข้อมูล
         End If
     End Sub
