@@ -58,10 +58,9 @@ Public Class frm_Bil_Claim_List
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_PJ_Name.SelectedIndexChanged
-        ' Focus() returns False while the form is not yet shown, so setting the combo text during
-        ' Load does not rebuild the house list or reload the grid. Once shown, the call also moves
-        ' focus to the combo.
-        If combo_PJ_Name.Focus = True Then
+        ' Only a pick made in the combo itself, which then holds focus, rebuilds the house list
+        ' and reloads the grid. Setting the combo text during Load does not.
+        If combo_PJ_Name.ContainsFocus = True Then
             ' The house filter is reset to all so a house from a previously chosen project cannot
             ' stay selected.
             If combo_PJ_Name.Text = "ทั้งหมด" Then
@@ -79,7 +78,7 @@ Public Class frm_Bil_Claim_List
         End If
     End Sub
     Private Sub Combo_H_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_H_Home.SelectedIndexChanged
-        If combo_H_Home.Focus = True Then
+        If combo_H_Home.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
