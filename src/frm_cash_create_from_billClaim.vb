@@ -56,9 +56,9 @@ Public Class frm_cash_create_from_billClaim
 
 
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_PJ_Name.SelectedIndexChanged
-        ' Focus() returns False while the form is not yet visible. This keeps the selections made
-        ' in Load from starting extra reloads.
-        If combo_PJ_Name.Focus = True Then
+        ' Only a pick made in the combo itself, which then holds focus, passes. This keeps the
+        ' selections made in Load from starting extra reloads.
+        If combo_PJ_Name.ContainsFocus = True Then
             If combo_PJ_Name.Text = "ทั้งหมด" Then
                 Sql = "select Distinct H_Name from TB_Home Order by H_Name ASC"
                 cmd_excuteComboBoxAndListBox(combo_H_Home)
@@ -77,7 +77,7 @@ Public Class frm_cash_create_from_billClaim
     End Sub
 
     Private Sub Combo_H_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_H_Home.SelectedIndexChanged
-        If combo_H_Home.Focus = True Then
+        If combo_H_Home.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
