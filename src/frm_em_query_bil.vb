@@ -114,7 +114,7 @@ Public Class frm_em_query_bil
 
 #End Region
     Private Sub Combo_Division_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_category.SelectedIndexChanged
-        If Combo_category.Focus() Then
+        If Combo_category.ContainsFocus Then
             Get_Data_To_GridView1()
         End If
     End Sub
