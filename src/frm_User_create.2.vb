@@ -120,7 +120,7 @@ Partial Public Class frm_user_create
     End Sub
 
     Private Sub Combo_catgory_permission_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_catgory_permission.SelectedIndexChanged
-        If Combo_catgory_permission.Focus() = True Then
+        If Combo_catgory_permission.ContainsFocus = True Then
             Get_data_permission()
         End If
     End Sub
