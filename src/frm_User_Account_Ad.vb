@@ -126,7 +126,7 @@ Public Class frm_User_Account_Ad
 
     Private Sub Combo_catgory_permission_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_catgory_permission.SelectedIndexChanged
         ' เช็คว่าผู้ใช้เลือก ComboBox นี้จริง ก่อนดึงข้อมูล
-        If Combo_catgory_permission.Focus Then
+        If Combo_catgory_permission.ContainsFocus Then
             Get_data_permission()
         End If
     End Sub
