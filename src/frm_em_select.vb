@@ -48,9 +48,9 @@ Public Class frm_em_select
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Division.SelectedIndexChanged
-        ' Focus() moves focus to the combo and returns whether it could. Before the form is shown
-        ' it returns False, so filling the list during Load does not start a query.
-        If Combo_Division.Focus Then
+        ' Only a pick made in the combo itself, which then holds focus, starts a query. Filling
+        ' the list during Load does not.
+        If Combo_Division.ContainsFocus Then
             Get_Data_To_GridView1()
         End If
 
