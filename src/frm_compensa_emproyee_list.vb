@@ -59,11 +59,11 @@ Public Class frm_compensa_emproyee_list
     End Sub
 
     ''' <summary>
-    ''' Setting Text in Get_combo raises this during Load, before the form is visible, when Focus()
-    ''' returns False, so no query runs then.
+    ''' Setting Text in Get_combo raises this during Load, when the combo does not hold focus, so
+    ''' no query runs then.
     ''' </summary>
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Division.SelectedIndexChanged
-        If Combo_Division.Focus Then
+        If Combo_Division.ContainsFocus Then
             Get_Data_To_GridView1()
         End If
 
