@@ -193,10 +193,9 @@ Public Class frm_Prd_Claim
 
     'Event ค้นหา
     Private Sub Combo_Group_Prd_Search_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Group_Prd_Search.SelectedIndexChanged
-        ' Focus() also moves focus and returns False while the form is not yet shown. The
-        ' selection made during load therefore skips the reload, and load calls Get_datagridview
-        ' itself.
-        If Combo_Group_Prd_Search.Focus = True Then
+        ' The selection made during load does not hold focus, so it skips the reload, and load
+        ' calls Get_datagridview itself.
+        If Combo_Group_Prd_Search.ContainsFocus = True Then
             Get_datagridview()
         End If
     End Sub
