@@ -26,7 +26,7 @@ Public Class frmPipeProduct_search_prd_AddTo_pipe
     End Sub
 
     Private Sub Combo_group_name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_group_name.SelectedIndexChanged
-        If Combo_group_name.Focus = True Then
+        If Combo_group_name.ContainsFocus = True Then
             Call Get_Data_To_GridView1()
         End If
     End Sub
