@@ -86,7 +86,7 @@ Public Class frmPipeProduct_search_select
         PreferredPipeType = ""
     End Sub
     Private Sub Combo_group_name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_category.SelectedIndexChanged
-        If Combo_category.Focus Then Get_Data_To_GridView1()
+        If Combo_category.ContainsFocus Then Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_pipe_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_pipe_type.SelectedIndexChanged
         ' The focus check limits reloads to user changes. Selections made during Load do not fire
