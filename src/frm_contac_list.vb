@@ -76,9 +76,9 @@ Public Class frm_contac_list
         Combo_Group_con.Text = "ทั้งหมด"
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Group_con.SelectedIndexChanged
-        ' Focus returns False while the form is not yet shown, so Get_combo setting Text during
-        ' Load does not trigger a second reload here. Load calls Get_Data_To_GridView1 itself.
-        If Combo_Group_con.Focus = True Then
+        ' Get_combo setting Text during Load does not hold focus, so it does not trigger a second
+        ' reload here. Load calls Get_Data_To_GridView1 itself.
+        If Combo_Group_con.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
