@@ -47,13 +47,12 @@ Public Class frm_em_Responsibility
     End Sub
 
     Private Sub Combo_status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_status.SelectedIndexChanged
-        ' Focus returns False while the form is not yet shown, so setting Text in Get_combo during
-        ' Load does not run a query. Focus also moves focus to the combo.
-        If Combo_status.Focus Then Get_Data_To_GridView1()
+        ' Setting Text in Get_combo during Load does not hold focus, so it does not run a query.
+        If Combo_status.ContainsFocus Then Get_Data_To_GridView1()
     End Sub
 
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_category_division.SelectedIndexChanged
-        If Combo_category_division.Focus Then Get_Data_To_GridView1()
+        If Combo_category_division.ContainsFocus Then Get_Data_To_GridView1()
     End Sub
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
