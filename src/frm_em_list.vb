@@ -125,10 +125,10 @@ Public Class frm_em_list
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_status.SelectedIndexChanged
-        If Combo_status.Focus = True Then Get_Data_To_GridView1()
+        If Combo_status.ContainsFocus = True Then Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_category_division.SelectedIndexChanged
-        If Combo_category_division.Focus = True Then Get_Data_To_GridView1()
+        If Combo_category_division.ContainsFocus = True Then Get_Data_To_GridView1()
 
     End Sub
     Private Sub Txt_Search_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Search.KeyPress
