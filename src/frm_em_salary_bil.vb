@@ -33,8 +33,8 @@ Public Class frm_em_salary_bil
 
         End With
 
-        ' The combo Text assignments in Get_combo run before the form is shown. Focus therefore
-        ' returns False and the change handlers do not query; the first load comes from Activated.
+        ' The combo Text assignments in Get_combo do not hold focus, so the change handlers do not
+        ' query; the first load comes from Activated.
         Get_combo()
 
     End Sub
@@ -98,15 +98,15 @@ Public Class frm_em_salary_bil
     End Sub
 
     Private Sub Combo_status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_status.SelectedIndexChanged
-        ' Focus() only succeeds once the form is visible, so the programmatic selection in
-        ' Get_combo does not trigger a reload.
-        If Combo_status.Focus = True Then
+        ' Only a pick made in the combo itself, which then holds focus, reloads, so the
+        ' programmatic selection in Get_combo does not trigger a reload.
+        If Combo_status.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
 
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Division.SelectedIndexChanged
-        If Combo_Division.Focus = True Then
+        If Combo_Division.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
