@@ -53,10 +53,9 @@ Public Class frm_em_salary_detail
     End Sub
 
     Private Sub Combo_status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Type.SelectedIndexChanged
-        ' Focus() tries to move focus and returns whether it worked. While the form is loading
-        ' it is not yet shown, so this returns False and the selection set in Get_combo does
-        ' not start a query. Later picks by the user pass through.
-        If Not Combo_Type.Focus Then Exit Sub
+        ' Only a pick made in the combo itself, which then holds focus, passes, so the selection
+        ' set in Get_combo during Load does not start a query.
+        If Not Combo_Type.ContainsFocus Then Exit Sub
         Get_Data_To_GridView1()
     End Sub
 
@@ -64,7 +63,7 @@ Public Class frm_em_salary_detail
 
         ' Same guard as the type combo: no query runs while Get_combo fills and selects this
         ' list during Load.
-        If Not Combo_Division.Focus Then Exit Sub
+        If Not Combo_Division.ContainsFocus Then Exit Sub
         Get_Data_To_GridView1()
     End Sub
 
