@@ -65,9 +65,8 @@ Public Class frm_Home_Sale_List
     End Sub
 
     Private Sub Combo_EM_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_EM_Name.SelectedIndexChanged
-        ' Focus returns False while the form is still loading, so setting Text in Load does not
-        ' start a query on its own.
-        If Combo_EM_Name.Focus() = True Then
+        ' Setting Text in Load does not hold focus, so it does not start a query on its own.
+        If Combo_EM_Name.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
