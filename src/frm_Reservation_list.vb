@@ -69,9 +69,9 @@ Public Class frm_Reservation_list
     End Sub
 
     Private Sub Combo_EM_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_EM_Name.SelectedIndexChanged
-        ' Focus returns False while the form is not yet shown, so the Text changes made in Load do
-        ' not start a query. Only a selection by the user reloads the grid.
-        If Combo_EM_Name.Focus Then
+        ' The Text changes made in Load do not hold focus, so they do not start a query. Only a
+        ' selection by the user reloads the grid.
+        If Combo_EM_Name.ContainsFocus Then
             Get_Data_To_GridView1()
         End If
     End Sub
