@@ -62,9 +62,9 @@ Public Class frm_Purchase_Agreement_List
     End Sub
     '------------------------------------------------------------------------------------------------------------------------------
     Private Sub Combo_EM_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_EM_Name.SelectedIndexChanged
-        ' Focus() returns False while the form is not yet shown, so selections made in code during
-        ' Load do not start a query. Activated does the first load.
-        If Combo_EM_Name.Focus() = False Then Exit Sub
+        ' Selections made in code during Load do not hold focus, so they do not start a query.
+        ' Activated does the first load.
+        If Combo_EM_Name.ContainsFocus = False Then Exit Sub
         Get_Data_To_GridView1()
     End Sub
     '------------------------------------------------------------------------------------------------------------------------------
