@@ -77,9 +77,9 @@ Public Class frm_target_week_Check
 
     End Sub
     Private Sub Combo_group_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_group_Name.SelectedIndexChanged
-        ' Focus() moves focus to the combo and returns whether it succeeded. During Load the form
-        ' is not visible yet, so it returns False and the Text assignment there does not query.
-        If Combo_group_Name.Focus Then
+        ' Only a pick made in the combo itself, which then holds focus, queries. The Text
+        ' assignment in Load does not.
+        If Combo_group_Name.ContainsFocus Then
             Call getdata_GridControl1()
         End If
     End Sub
