@@ -66,10 +66,9 @@ Public Class frm_Query_List
     End Sub
 
     Private Sub Combo_Project_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Project_Name.SelectedIndexChanged
-        ' Focus() returns False while the form is not yet visible, so setting the "ทั้งหมด" item
-        ' during Load does not reload the grid here. When it returns True it also moves focus to
-        ' this combo.
-        If Combo_Project_Name.Focus() = True Then
+        ' Only a pick made in the combo itself, which then holds focus, reloads the grid here; the
+        ' "ทั้งหมด" item set during Load does not.
+        If Combo_Project_Name.ContainsFocus = True Then
 
             ' Each branch rebuilds the house list and resets it to "ทั้งหมด", so the house filter
             ' never keeps a house from a different project.
@@ -89,7 +88,7 @@ Public Class frm_Query_List
         End If
     End Sub
     Private Sub Combo_H_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_H_Name.SelectedIndexChanged
-        If Combo_H_Name.Focus() = True Then
+        If Combo_H_Name.ContainsFocus = True Then
             Get_Data_To_GridView1()
         End If
     End Sub
