@@ -32,10 +32,8 @@ Public Class frm_Loan_list
     ''' edit and payment dialogs close.
     ''' </summary>
     Private Sub frm_Loan_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If skip_activated_reload Then
-            skip_activated_reload = False
-            Exit Sub
-        End If
+        If skip_activated_reload Then Exit Sub
+        skip_activated_reload = True
         Get_Data_To_GridView1()
     End Sub
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
@@ -226,6 +224,7 @@ Public Class frm_Loan_list
                 Next
 
             End With
+            skip_activated_reload = False
         Catch ex As Exception
             ' The exception text is appended so the user can report the actual database error.
             skip_activated_reload = True
