@@ -24,10 +24,8 @@ Public Class frm_Loan_paid_list
     End Sub
 
     Private Sub frm_Loan_paid_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        If skip_next_activated Then
-            skip_next_activated = False
-            Exit Sub
-        End If
+        If skip_next_activated Then Exit Sub
+        skip_next_activated = True
         Get_Data_To_GridView1()
     End Sub
     '-----Effect ปุ่ม-----
@@ -142,6 +140,7 @@ Public Class frm_Loan_paid_list
                 Next
 
             End With
+            skip_next_activated = False
 
         Catch ex As Exception
             skip_next_activated = True
