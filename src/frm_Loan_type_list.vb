@@ -30,10 +30,8 @@ Public Class frm_Loan_type_list
     ''' list and totals reload after every change.
     ''' </summary>
     Private Sub frm_Loan_Contract_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If skip_reload_on_activate Then
-            skip_reload_on_activate = False
-            Exit Sub
-        End If
+        If skip_reload_on_activate Then Exit Sub
+        skip_reload_on_activate = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -171,6 +169,7 @@ ORDER BY lt.loan_type_id;
                     .Rows(i_Footer).Cells(colIndex).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)
                 Next
             End With
+            skip_reload_on_activate = False
         Catch ex As Exception
             skip_reload_on_activate = True
             M_cd.msg_confirm("เรียกข้อมูลผิดพลาด !" & ex.Message, "แจ้งเตือน")
