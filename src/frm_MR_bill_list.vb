@@ -2,6 +2,7 @@ Public Class frm_MR_bill_list
     Dim mr_id As String
     Dim po_numbers As String
     Dim mr_status As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_MR_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -66,6 +67,8 @@ Public Class frm_MR_bill_list
     ''' saved changes show up. It also resets the house filter to "ทั้งหมด" each time.
     ''' </summary>
     Private Sub frm_MR_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         get_combo_homeName()
         Get_Data_To_GridView1()
     End Sub
@@ -348,6 +351,7 @@ Public Class frm_MR_bill_list
             Next
 
         End With
+        LoadErrorShown = False
 
         ' คืนค่า Cursor กลับเป็น Default
         Cursor.Current = Cursors.Default
