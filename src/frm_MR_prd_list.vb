@@ -1,4 +1,5 @@
 Public Class frm_MR_prd_list
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_CheckStatus_Bil_PR_Forman_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         '---------COMBO STATUS-------------------*
@@ -59,6 +60,8 @@ Public Class frm_MR_prd_list
     ''' filter to "ทั้งหมด", so a chosen house is lost on each activation.
     ''' </summary>
     Private Sub frm_MR_prd_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         get_combo_homeName()
         Get_Data_To_GridView1()
     End Sub
@@ -342,6 +345,7 @@ cte_po_number AS (
             Next
 
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub DataGridView1_CellClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
