@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 
 Public Class frm_Menu_Service_Claim
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Project_Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         Lbl_PJ_ID.Text = ""
@@ -12,6 +13,8 @@ Public Class frm_Menu_Service_Claim
     ''' closes.
     ''' </summary>
     Private Sub frm_Project_Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Dim Sel_PJ_ID As String = Lbl_PJ_ID.Text
         Dim Sel_PJ_Name As String = Lbl_PJ_Name.Text
         Project_Name()
@@ -268,6 +271,7 @@ Public Class frm_Menu_Service_Claim
 
         Next
         Cn.Close()
+        LoadErrorShown = False
     End Sub
     Dim Btn_H_ID As String
     Dim Btn_H_Name As String
