@@ -4,6 +4,7 @@ Public Class frm_Money_Total_Home
     End Enum
     Private pj_id As String
     Private status_home As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Money_Total_Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Me.combo_Status.Items.Add("ก่อสร้าง")
@@ -38,6 +39,8 @@ Public Class frm_Money_Total_Home
     ''' including first display.
     ''' </summary>
     Private Sub frm_Money_Total_Home_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_Gridview()
     End Sub
     Private Sub Btn_Search_Click(sender As Object, e As EventArgs) Handles Btn_Search.Click
@@ -410,6 +413,7 @@ Public Class frm_Money_Total_Home
                 .Rows(R1).Cells(13).Style.ForeColor = Color.Green
             Next
         End With
+        LoadErrorShown = False
     End Sub
     Private Sub DataGridView1_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles DataGridView1.CellPainting
         Try
