@@ -4,6 +4,7 @@ Imports ElvoVio._0._0.M_home_sale
 Imports DevExpress.XtraBars.Docking2010.Customization
 
 Public Class frm_Money_Total_Project
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Cut_Stock_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
 
@@ -45,6 +46,8 @@ Public Class frm_Money_Total_Project
     ''' On first open, Load and Activated both query.
     ''' </summary>
     Private Sub frm_Money_Total_Project_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
     Private Sub Txt_Status_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_PJ_Name.KeyPress
@@ -175,6 +178,7 @@ Public Class frm_Money_Total_Project
 
             Next
         End With
+        LoadErrorShown = False
     End Sub
 
     Private Sub DataGridView1_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles DataGridView1.CellPainting
