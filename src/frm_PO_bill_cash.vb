@@ -8,6 +8,7 @@ Public Class frm_PO_bill_cash
     Dim po_number As String
     Dim po_status As String
     Dim invoice_number As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_PO_bill_cash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -52,6 +53,8 @@ Public Class frm_PO_bill_cash
     ''' grid reflects saved changes. It also resets the house filter to "ทั้งหมด".
     ''' </summary>
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call get_combo_homeName()
         Call Search_Data_To_DataGridView1()
     End Sub
@@ -402,6 +405,7 @@ Public Class frm_PO_bill_cash
                 End If
 
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
