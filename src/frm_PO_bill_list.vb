@@ -7,6 +7,7 @@ Public Class frm_PO_bill_list
     Private po_number As String
     Private po_status As String
     Private invoice_number As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_PO_bill_list_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -62,6 +63,8 @@ Public Class frm_PO_bill_list
     ''' new or edited POs appear. It also resets the house filter to "ทั้งหมด" each time.
     ''' </summary>
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
 
         get_combo_homeName()
         Search_Data_To_DataGridView1()
@@ -533,6 +536,7 @@ Public Class frm_PO_bill_list
                     .Rows(0).Height = 28
                 End If
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             ' Errors are reported to the user and leave the grid in whatever state it reached.
