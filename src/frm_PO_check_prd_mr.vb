@@ -8,6 +8,7 @@ Public Class frm_PO_check_prd_mr
     ''' designer columns changes this index and every Cells(n) below.
     ''' </summary>
     Private CheckBox As Integer = 13
+    Dim LoadErrorShown As Boolean = False
 
     Public Class RowData
         Public Property mr_id As String
@@ -76,6 +77,8 @@ Public Class frm_PO_check_prd_mr
     ''' and all ticks are reset.
     ''' </summary>
     Private Sub frm_PO_check_prd_mr_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
 
         With frm_PO_Create_bill
             'Value from POI_to_PO
@@ -302,6 +305,7 @@ cte_po_number AS (
 
             Next
         End With
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
