@@ -4,6 +4,7 @@ Public Class frm_PO_prd_list
     Private po_id As String
     Private po_number As String
     Private po_status As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_PO_prd_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -41,6 +42,8 @@ Public Class frm_PO_prd_list
 
     End Sub
     Private Sub frm_PR_prd_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Dim selHome As String = combo_H_Home.Text
         get_combo_homeName()
         If combo_H_Home.Items.Contains(selHome) Then combo_H_Home.Text = selHome
@@ -358,6 +361,7 @@ Public Class frm_PO_prd_list
                 End If
             Next
         End With
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
 
