@@ -2,6 +2,7 @@ Imports ElvoVio._0._0.CommonFunctions
 
 Public Class frm_PO_select_prd_fromPR
     Private pr_id As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_PO_select_prd_fromPR_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
         Cursor.Current = Cursors.WaitCursor
@@ -57,6 +58,8 @@ Public Class frm_PO_select_prd_fromPR
     ''' closes.
     ''' </summary>
     Private Sub frm_PR_bill_list_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Search_Data_To_DataGridView1()
     End Sub
 
@@ -273,6 +276,7 @@ Public Class frm_PO_select_prd_fromPR
                 End If
 
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
