@@ -5,6 +5,7 @@ Public Class frm_PR_bill_list
     ''' These are set by CellClick and used by the context menu actions.
     ''' </summary>
     Private pr_id, po_number, status As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Bil_Request_Dealer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
@@ -59,6 +60,8 @@ Public Class frm_PR_bill_list
     ''' Activated follows it.
     ''' </summary>
     Private Sub frm_PR_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -406,6 +409,7 @@ Public Class frm_PR_bill_list
                 End If
 
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
