@@ -1,4 +1,5 @@
 Public Class frm_PR_detail
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_PR_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         SetSearchPlaceholder(txt_search, "ค้นหา")
@@ -60,6 +61,8 @@ Public Class frm_PR_detail
     ''' the supplier dialog closes.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_DataGridView1()
     End Sub
     Private Sub txt_suppiler_Name_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txt_suppiler_Name.ButtonClick
@@ -350,6 +353,7 @@ Public Class frm_PR_detail
                     .Rows(.Rows.Count - 1).Selected = True
                 End If
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
