@@ -1,5 +1,6 @@
 Public Class frm_PR_suppiler_select
     Dim supplier_id As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_PR_suppiler_select_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -30,6 +31,8 @@ Public Class frm_PR_suppiler_select
         End If
     End Sub
     Private Sub frm_supplier_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -79,6 +82,7 @@ Public Class frm_PR_suppiler_select
                 End If
 
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
