@@ -2,6 +2,7 @@ Public Class frm_Payment_bill_list
     Dim payment_id As String
     Dim payment_number As String
     Dim payment_status As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Payment_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         '============================================
@@ -33,6 +34,8 @@ Public Class frm_Payment_bill_list
     End Sub
 
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -239,6 +242,7 @@ Public Class frm_Payment_bill_list
                     Next
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             M_cd.msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
