@@ -63,10 +63,8 @@ Public Class frm_Payment_credit_detail
     ''' modal supplier picker closes. The grid reloads with whatever filters are set at that moment.
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If skip_next_activated Then
-            skip_next_activated = False
-            Exit Sub
-        End If
+        If skip_next_activated Then Exit Sub
+        skip_next_activated = True
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -443,6 +441,7 @@ Public Class frm_Payment_credit_detail
                 End If
 
             End With
+            skip_next_activated = False
 
         Catch ex As Exception
             ' An exception partway through leaves the rows added so far in the grid.
