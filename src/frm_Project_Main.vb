@@ -6,6 +6,7 @@ Public Class frm_Project_Main
     ''' </summary>
     Dim Btn_Project_ID, Btn_Project_Name As String
     Dim Btn_H_ID, Btn_H_Name As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Project_Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Resources.Home_icon
@@ -19,6 +20,8 @@ Public Class frm_Project_Main
     ''' opened from here show on return.
     ''' </summary>
     Private Sub frm_Project_Main_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Dim pjId As String = Lbl_PJ_ID.Text
         Dim pjName As String = Lbl_PJ_Name.Text
         Project_Name()
@@ -279,6 +282,7 @@ Public Class frm_Project_Main
 
         Next
         cn.Close()
+        LoadErrorShown = False
     End Sub
     ''' <summary>
     ''' The house ID and name are stored before Show, because Show raises Opening, which reads them
