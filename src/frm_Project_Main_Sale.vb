@@ -9,6 +9,7 @@ Public Class frm_Project_Main_Sale
 
     Dim Btn_H_ID As String
     Dim Btn_H_Name As String
+    Dim LoadErrorShown As Boolean = False
 #Region "Project Panel และ Home Layve"
 
     Private Sub frm_Project_Main_Sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -327,6 +328,7 @@ Public Class frm_Project_Main_Sale
 
         Next i
         Cn.Close()
+        LoadErrorShown = False
     End Sub
 
     ''' <summary>
@@ -585,6 +587,8 @@ Public Class frm_Project_Main_Sale
     ''' opened from the context menu closes, so statuses and totals reflect what that dialog saved.
     ''' </summary>
     Private Sub frm_Project_Main_Sale_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Dim Sel_PJ_ID As String = Lbl_PJ_ID.Text
         Dim Sel_PJ_Name As String = Lbl_PJ_Name.Text
         Project_Name()
