@@ -3,6 +3,7 @@ Public Class frm_Purchase_Agreement_List
     Dim Not_Money As Integer
     Dim Pu_ID As String
     Dim Cus_name As String
+    Dim LoadErrorShown As Boolean = False
     '------------------------------------------------------------------------------------------------------------------------------
     Private Sub frm_Purchase_Agreement_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -47,6 +48,8 @@ Public Class frm_Purchase_Agreement_List
     Private Sub frm_Purchase_Agreement_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Runs on every activation, so the list reloads when a print, edit or cancel dialog
         ' closes.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Call Get_Data_To_GridView1()
     End Sub
     '------------------------------------------------------------------------------------------------------------------------------
@@ -176,6 +179,7 @@ Public Class frm_Purchase_Agreement_List
                     .Rows(count).Cells(x).Style.BackColor = Color.LightGray
                 Next
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
