@@ -49,11 +49,10 @@ Public Class frm_Reservation_list
 
     Private Sub frm_Reservation_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' The grid reloads on every activation, so changes made in forms opened from the menu
-        ' appear on return. The activation that follows the load error dialog does not reload.
-        If Skip_Activated_Reload Then
-            Skip_Activated_Reload = False
-            Exit Sub
-        End If
+        ' appear on return. It is skipped while a load runs or after one failed, so closing its
+        ' error box does not load again; the next load that succeeds turns it back on.
+        If Skip_Activated_Reload Then Exit Sub
+        Skip_Activated_Reload = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -189,6 +188,7 @@ Public Class frm_Reservation_list
                     .Rows(row).Cells(j).Style.BackColor = Color.LightGray
                 Next
             End With
+            Skip_Activated_Reload = False
         Catch ex As Exception
             Skip_Activated_Reload = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
