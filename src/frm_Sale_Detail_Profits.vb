@@ -13,6 +13,7 @@ Public Class frm_Sale_Detail_Profits
     ''' are shrunk to zero width.
     ''' </summary>
     Private Chk_15 As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Sale_Detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -47,6 +48,8 @@ Public Class frm_Sale_Detail_Profits
     ''' on Search.
     ''' </summary>
     Private Sub frm_Sale_Detail_Profits_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
     Private Sub Txt_Shop_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Txt_Shop_Name.SelectedIndexChanged
@@ -215,6 +218,7 @@ Public Class frm_Sale_Detail_Profits
         For j = 0 To ListView1.Columns.Count - 1
             LvItem.SubItems(j).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
