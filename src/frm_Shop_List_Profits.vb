@@ -4,6 +4,7 @@ Public Class frm_Shop_List_Profits
     Dim Chk_15 As String
     Dim shopid As String
     Dim shopName As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Bil_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Me.Icon = My.Resources.Home_icon
@@ -70,6 +71,8 @@ Public Class frm_Shop_List_Profits
     ''' dialog closes.
     ''' </summary>
     Private Sub frm_Shop_List_Profits_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
     Private Sub Txt_Shop_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Txt_Shop_Name.SelectedIndexChanged
@@ -274,6 +277,7 @@ Public Class frm_Shop_List_Profits
             .Cells(11).Style.ForeColor = Color.Green
             .Cells(12).Style.ForeColor = Color.Green
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
