@@ -5,6 +5,7 @@
 Public Class frm_Tranfer_Detail
     Private Chk_12 As String
     Private Chk_15 As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Tranfer_Detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Icon = My.Resources.Home_icon
@@ -47,6 +48,8 @@ Public Class frm_Tranfer_Detail
     Private Sub frm_Tranfer_Detail_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Activated fires every time the form regains focus, so the list is rebuilt and the
         ' current selection is lost.
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -210,6 +213,7 @@ Public Class frm_Tranfer_Detail
         For j As Integer = 0 To ListView1.Columns.Count - 1
             lvttsum.SubItems(j).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
