@@ -1,6 +1,7 @@
 Public Class frm_Tranfer_Detail2
     Dim Chk_12 As String
     Dim Chk_15 As String
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Tranfer_Detail2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -35,6 +36,8 @@ Public Class frm_Tranfer_Detail2
     End Sub
 
     Private Sub frm_Tranfer_Detail2_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data()
     End Sub
 
@@ -169,6 +172,7 @@ Public Class frm_Tranfer_Detail2
         For I As Integer = 0 To ListView1.Columns.Count - 1
             lvi2.SubItems(I).BackColor = Color.LightGray
         Next
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
