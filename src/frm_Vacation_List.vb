@@ -6,6 +6,7 @@ Public Class frm_Vacation_List
     ''' </summary>
     Dim Rows_id As String
     Dim V_Type As String
+    Dim LoadErrorShown As Boolean = False
 
     ''' <summary>
     ''' Single quotes are doubled so the value stays inside one quoted SQL literal. For example,
@@ -59,6 +60,8 @@ Public Class frm_Vacation_List
     ''' closes, so edits made there show without a manual search.
     ''' </summary>
     Private Sub frm_Vacation_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_dt_Datagridview()
     End Sub
 
@@ -180,6 +183,7 @@ Public Class frm_Vacation_List
 
             End If
         End With
+        LoadErrorShown = False
 
     End Sub
 
