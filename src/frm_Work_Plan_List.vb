@@ -1,4 +1,5 @@
 Public Class frm_Work_Plan_List
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Work_Plan_List_Load(sender As Object, e As EventArgs) Handles Me.Load
         Combo_Status.Properties.Items.Add("รอดำเนินการ")
@@ -62,6 +63,8 @@ Public Class frm_Work_Plan_List
     ''' status dialog or the print preview closes.
     ''' </summary>
     Private Sub frm_Work_Plan_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_dt_Datagridview()
     End Sub
 
@@ -259,6 +262,7 @@ Public Class frm_Work_Plan_List
                     Next
                 End If
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             M_cd.msg_confirm("ผิดพลาด " & ex.Message, "แจ้งเตือน")
