@@ -27,8 +27,8 @@ Public Class frm_contac_bil_score
     Private QR_id As String
 
     ''' <summary>
-    ''' Set when a list reload shows its error message, so the activation that follows the message
-    ''' does not start the same reload again.
+    ''' Set while a list reload runs and kept after one fails, so closing its error message does not
+    ''' start the same reload again; the next reload that succeeds clears it.
     ''' </summary>
     Private skip_activated_reload As Boolean
 
@@ -118,10 +118,8 @@ Public Class frm_contac_bil_score
     ''' so the list always reloads after a change.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        If skip_activated_reload Then
-            skip_activated_reload = False
-            Return
-        End If
+        If skip_activated_reload Then Return
+        skip_activated_reload = True
         Get_Data_To_GridView1()
 
     End Sub
@@ -250,6 +248,7 @@ Public Class frm_contac_bil_score
                     Next
                 End If
             End With
+            skip_activated_reload = False
 
         Catch ex As Exception
             skip_activated_reload = True
