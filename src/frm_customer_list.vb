@@ -1,6 +1,7 @@
 Public Class frm_customer_list
     Dim Cus_ID As String
     Dim Cus_name As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_customer_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -21,6 +22,8 @@ Public Class frm_customer_list
     ''' dialog closes.
     ''' </summary>
     Private Sub frm_customer_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -67,6 +70,7 @@ Public Class frm_customer_list
                 .Rows(i).Cells(6).Value = Format(table.Rows(i).Item("CS_date_time_ad"), "dd-MM-yyyy").ToString
             Next
         End With
+        LoadErrorShown = False
         Cursor.Current = Cursors.Default
     End Sub
 
