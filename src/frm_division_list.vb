@@ -2,6 +2,7 @@ Imports System.ComponentModel
 
 Public Class frm_division_list
     Dim division_id, division_name As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_division_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         btn_delete.Visible = False
 
@@ -31,6 +32,8 @@ Public Class frm_division_list
     ''' shows added or edited departments.
     ''' </summary>
     Private Sub frm_categories_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Search_Data_To_DataGridView1()
     End Sub
 
@@ -111,6 +114,7 @@ Public Class frm_division_list
                     addNew_row(DataGridView1)
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
