@@ -8,6 +8,7 @@ Public Class frm_em_Responsibility
     ''' print actions act on these values and not on the current selection.
     ''' </summary>
     Dim EM_id, Em_name, EM_Division, Responsi_id As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_em_Responsibility_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular) 'ตัวอักษรใน Cell
@@ -43,6 +44,8 @@ Public Class frm_em_Responsibility
     ''' dialog or print preview closes. That reload also clears the responsibility grid.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -159,6 +162,7 @@ Public Class frm_em_Responsibility
                     Next
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
