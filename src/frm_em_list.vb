@@ -27,6 +27,7 @@ Public Class frm_em_list
     Dim Em_name As String
     Dim EM_Division As String
     Dim Responsi_id As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_em_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '--ปรับรูปแบบ Gridview1 Main
         With DataGridView1
@@ -122,6 +123,8 @@ Public Class frm_em_list
     ''' salary dialogs close and this form becomes active again.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
     Private Sub Combo_status_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_status.SelectedIndexChanged
@@ -333,6 +336,7 @@ Public Class frm_em_list
                     Next
                 End If
             End With
+            LoadErrorShown = False
 
         Catch ex As Exception
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
