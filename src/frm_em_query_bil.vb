@@ -11,6 +11,7 @@ Public Class frm_em_query_bil
         ResultColumn2 = 8
     End Enum
     Private QR_bill As String
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_em_bil_score_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
 
@@ -49,6 +50,8 @@ Public Class frm_em_query_bil
     ''' view in full are listed. ทั้งหมด is added after them and selected.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         M_cd.Sql = "
         DECLARE @current_user_id INT = " & CInt(M_permiss.Login_userid) & ";
         SELECT 
@@ -317,6 +320,7 @@ Public Class frm_em_query_bil
                     Next
                 End If
             End With
+            LoadErrorShown = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
