@@ -3,6 +3,7 @@ Imports System.IO
 Imports System.ComponentModel
 
 Public Class frm_em_salary_bil
+    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_em_salary_bil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -90,6 +91,8 @@ Public Class frm_em_salary_bil
     End Sub
 
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
 
         ' Runs on every activation, including when the modal add or edit dialog closes, so the
         ' list shows saved changes without a manual refresh.
@@ -297,6 +300,7 @@ Public Class frm_em_salary_bil
                 Btn_Print.Enabled = False
 
             End If
+            LoadErrorShown = False
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
         End Try
