@@ -1,6 +1,7 @@
 Imports DevExpress.XtraEditors
 
 Public Class frm_em_salary_detail
+    Dim LoadErrorShown As Boolean = False
     Private Sub frm_em_salary_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The range defaults to the current month, from its first day to its last.
         DateTimePicker1.Value = M_gn.GetFirstDayOfMonth(Today)
@@ -49,6 +50,8 @@ Public Class frm_em_salary_detail
     ''' closes, so the grid reloads each time.
     ''' </summary>
     Private Sub frm_interested_in_Home_List_ALL_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        If LoadErrorShown Then Exit Sub
+        LoadErrorShown = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -212,6 +215,7 @@ Public Class frm_em_salary_detail
             Else
                 Btn_Print.Enabled = False
             End If
+            LoadErrorShown = False
 
         Catch ex As Exception
             M_cd.msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
