@@ -6,6 +6,7 @@ Public Class frm_invoice_AP_bill_list
     Private invoice_number As String
     Private payment_number As String
     Private skipActivatedReload As Boolean = False
+    Dim LoadErrorShown As Boolean = False
     Private italicCellFont As Font
     Private Sub frm_invoice_AP_bill_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -63,6 +64,8 @@ Public Class frm_invoice_AP_bill_list
     ''' </summary>
     Private Sub frm_invoice_AP_bill_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         If skipActivatedReload Then Return
+        If LoadErrorShown Then Return
+        LoadErrorShown = True
         get_combo_homeName()
         Search_Data_To_DataGridView1()
 
@@ -503,6 +506,7 @@ Public Class frm_invoice_AP_bill_list
                 Next
             End If
         End With
+        LoadErrorShown = False
 
         Cursor.Current = Cursors.Default
     End Sub
