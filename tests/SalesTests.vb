@@ -345,6 +345,7 @@ Public Class SalesTests
             If value = "7" Then
                 Ui.AnswerMessage("Yes")
                 Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+                Ui.WaitUntil(Function() Not Ui.Run(Function() tg.Modal))
             Else
                 Assert.Contains("ตัวเลข", Ui.AnswerMessage())
                 Ui.CloseDialog(tg)
