@@ -6,7 +6,6 @@ Public Class frm_Cancle_List
     Dim CL_ID As String
     Dim Cus_name As String
     Dim Skip_Next_Activated As Boolean = False
-    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Cancle_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         With DataGridView1
@@ -40,12 +39,8 @@ Public Class frm_Cancle_List
     ''' succeeds, so the list refreshes after the approval dialog closes.
     ''' </summary>
     Private Sub frm_Cancle_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If Skip_Next_Activated Then
-            Skip_Next_Activated = False
-            Exit Sub
-        End If
-        If LoadErrorShown Then Exit Sub
-        LoadErrorShown = True
+        If Skip_Next_Activated Then Exit Sub
+        Skip_Next_Activated = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -134,11 +129,10 @@ Public Class frm_Cancle_List
                 End With
 
             End With
-            LoadErrorShown = False
+            Skip_Next_Activated = False
         Catch ex As Exception
             Skip_Next_Activated = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")
-            Skip_Next_Activated = False
         End Try
 
         ' The wait cursor set by callers is reset here, whether or not the load failed.

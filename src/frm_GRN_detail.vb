@@ -3,7 +3,6 @@ Imports DevExpress.XtraEditors.Controls
 
 Public Class frm_GRN_detail
     Private skipNextActivatedSearch As Boolean = False
-    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_GRN_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
@@ -70,12 +69,8 @@ Public Class frm_GRN_detail
     ''' the supplier dialog closes, except after a failed search until one succeeds.
     ''' </summary>
     Private Sub frm_PO_bill_list_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        If skipNextActivatedSearch Then
-            skipNextActivatedSearch = False
-            Exit Sub
-        End If
-        If LoadErrorShown Then Exit Sub
-        LoadErrorShown = True
+        If skipNextActivatedSearch Then Exit Sub
+        skipNextActivatedSearch = True
         Call Search_Data_To_DataGridView1()
     End Sub
 
@@ -398,7 +393,7 @@ Public Class frm_GRN_detail
                     End If
                 End If
             End With
-            LoadErrorShown = False
+            skipNextActivatedSearch = False
         Catch ex As Exception
             skipNextActivatedSearch = True
             msg_confirm("แสดงรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")

@@ -9,7 +9,6 @@ Public Class frm_Home_Sale_List
     Dim S_Bil_ID As String
     Dim Cus_name As String
     Dim Skip_Reload As Boolean
-    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Home_Sale_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With DataGridView1
             .Font = New Font("Tahoma", 10, FontStyle.Regular)
@@ -41,12 +40,8 @@ Public Class frm_Home_Sale_List
     ''' a cancel finishes, but not after a failed load until one succeeds.
     ''' </summary>
     Private Sub frm_Home_Sale_List_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If Skip_Reload Then
-            Skip_Reload = False
-            Exit Sub
-        End If
-        If LoadErrorShown Then Exit Sub
-        LoadErrorShown = True
+        If Skip_Reload Then Exit Sub
+        Skip_Reload = True
 
         Get_Data_To_GridView1()
     End Sub
@@ -149,7 +144,7 @@ Public Class frm_Home_Sale_List
                 .Rows(rn).Cells(10).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)
                 .Rows(rn).Cells(11).Style.Font = New Font("Tahoma", 10, FontStyle.Bold)
             End With
-            LoadErrorShown = False
+            Skip_Reload = False
         Catch ex As Exception
             Skip_Reload = True
             msg_confirm("รีเซ็ตรายการผิดพลาด !" & ex.Message, "แจ้งเตือน")

@@ -13,7 +13,6 @@ Public Class frm_Home_inspection_List
     ''' does not reload the grid again.
     ''' </summary>
     Dim skip_next_activation As Boolean
-    Dim LoadErrorShown As Boolean = False
 
     Private Sub frm_Home_inspection_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range runs from the first day of the month one year back to the last day of
@@ -113,12 +112,8 @@ Public Class frm_Home_inspection_List
     ''' edit and message dialogs. This is what refreshes the grid after those dialogs close.
     ''' </summary>
     Private Sub frm_Home_inspection_List_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        If skip_next_activation Then
-            skip_next_activation = False
-            Exit Sub
-        End If
-        If LoadErrorShown Then Exit Sub
-        LoadErrorShown = True
+        If skip_next_activation Then Exit Sub
+        skip_next_activation = True
         Get_Data_To_GridView1()
     End Sub
 
@@ -309,7 +304,7 @@ Public Class frm_Home_inspection_List
 
                 Next
             End With
-            LoadErrorShown = False
+            skip_next_activation = False
 
 
         Catch ex As Exception

@@ -12,7 +12,6 @@ Public Class frm_Loan_creditor_list
     Dim creditor_id As String
     Dim creditor_name As String
     Dim skip_next_reload As Boolean
-    Dim LoadErrorShown As Boolean = False
     Private Sub frm_Loan_creditor_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
@@ -43,9 +42,8 @@ Public Class frm_Loan_creditor_list
     ''' create or edit dialog closes. That reload is what makes saved changes show up in the list.
     ''' </summary>
     Private Sub frm_Loan_creditor_list_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        If skip_next_reload Then skip_next_reload = False : Return
-        If LoadErrorShown Then Exit Sub
-        LoadErrorShown = True
+        If skip_next_reload Then Return
+        skip_next_reload = True
         Call Get_Data_To_GridView1()
     End Sub
 
@@ -203,7 +201,7 @@ Public Class frm_Loan_creditor_list
                 Next
 
             End With
-            LoadErrorShown = False
+            skip_next_reload = False
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             skip_next_reload = True
