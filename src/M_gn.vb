@@ -1277,7 +1277,7 @@ NextIteration:
     ''' <summary>
     ''' Empties a panel that a screen fills with built controls, and frees each control with what
     ''' it was given: its own font (not one inherited from the panel), its pictures (a button's
-    ''' and the background) and a ToolTip kept in its Tag. Controls inside a control are freed the same way.
+    ''' and the background), its shape (Region) and a ToolTip kept in its Tag. Controls inside a control are freed the same way.
     ''' </summary>
     Friend Sub Clear_Panel(panel As Control)
         For Each c As Control In panel.Controls.Cast(Of Control)().ToArray()
@@ -1287,11 +1287,13 @@ NextIteration:
             Dim img As Image = If(TypeOf c Is ButtonBase, DirectCast(c, ButtonBase).Image, Nothing)
             Dim back As Image = c.BackgroundImage
             Dim tip As ToolTip = TryCast(c.Tag, ToolTip)
+            Dim shape As Region = c.Region
             c.Dispose()
             If own_font Then fnt.Dispose()
             If img IsNot Nothing Then img.Dispose()
             If back IsNot Nothing Then back.Dispose()
             If tip IsNot Nothing Then tip.Dispose()
+            If shape IsNot Nothing Then shape.Dispose()
         Next
     End Sub
 End Module

@@ -119,20 +119,7 @@ Public Class frm_target_Chat
         FlowLayoutPanel2_message.FlowDirection = FlowDirection.TopDown
         FlowLayoutPanel2_message.AutoScroll = True
         FlowLayoutPanel2_message.WrapContents = False
-        While FlowLayoutPanel2_message.Controls.Count > 0
-            Dim oldCtrl As Control = FlowLayoutPanel2_message.Controls(0)
-            Dim oldFonts As New List(Of Font)
-            If TypeOf oldCtrl Is Label Then oldFonts.Add(oldCtrl.Font)
-            For Each oldChild As Control In oldCtrl.Controls
-                If TypeOf oldChild Is Label Then oldFonts.Add(oldChild.Font)
-            Next
-            Dim oldRegion As Region = oldCtrl.Region
-            oldCtrl.Dispose()
-            For Each oldFont As Font In oldFonts
-                oldFont.Dispose()
-            Next
-            If oldRegion IsNot Nothing Then oldRegion.Dispose()
-        End While
+        Clear_Panel(FlowLayoutPanel2_message)
         FlowLayoutPanel2_message.Controls.Clear()
 
         Dim count As Integer = dt.Rows.Count
