@@ -87,9 +87,8 @@ Public Class frm_receipt_Bil_List
 
             'สร้าง Gridview
             With .DataGridView1
-                ' Rows left from the shared form's last use are cleared, so the new row is the first. Its number in
+                ' The new row goes after any rows already in the shared form's grid. Its number in
                 ' cell 2 is its index plus one.
-                .Rows.Clear()
                 Dim Rows As Integer = .Rows.Count
                 .Rows.Add()
                 .Rows(Rows).Height = 30
@@ -110,7 +109,6 @@ Public Class frm_receipt_Bil_List
                 Where Book_Status='เปิดใช้' AND (Activate1='1' OR Activate2='1' OR Activate3='1' OR Activate4='1')
                 Order by Book_Name ASC"
             cmd_excuteComboBoxAndListBox(.Combo_Book_Name)
-            .Combo_Book_Name.Enabled = True
 
             'ปุ่มบันทีก
             .btn_Save.Text = "บันทึกข้อมูล"
