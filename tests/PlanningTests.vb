@@ -333,16 +333,21 @@ Public Class PlanningTests
     End Sub
 
     ''' <summary>A goal of a group the user may see, picked on the goal check screen opened from the menu.</summary>
-    Private Function OpenGoal(group As String, goal As String, search As String) As frm_target_week_Check
+    Private Function OpenGoal(group As String, goal As String, search As String, Optional first As Date = Nothing, Optional last As Date = Nothing) As frm_target_week_Check
         Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", group)
         Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", group)
-        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", group, goal)
+        If first = Nothing Then
+            Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(cast(getdate() as date),dateadd(day,1,cast(getdate() as date)),cast(getdate() as date),@p0,@p1,N'ผู้ดูแล ระบบ')", group, goal)
+        Else
+            Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(@p0,@p1,@p1,@p2,@p3,N'ผู้ดูแล ระบบ')", first, last, group, goal)
+        End If
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.group_menu_paln.Expanded = True)
         Ui.ClickElement(main, main.btn_Traget_main)
         Ui.Post(Sub() main.btn_Traget_check.PerformClick())
         Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
         Ui.Run(Sub()
+                   If first <> Nothing Then wk.DateTimePicker1.Value = first : wk.DateTimePicker2.Value = first.AddMonths(1).AddDays(-1)
                    wk.SearchControl1.Text = search
                    wk.Btn_Search.PerformClick()
                End Sub)
@@ -442,25 +447,7 @@ Public Class PlanningTests
     Public Sub Kpi_action_due_in_december_of_a_goal_ending_in_january_is_saved()
         Dim u = Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim y = Today.Year
-        Behind.Scalar("insert into TB_target_Group (Group_name) values(@p0)", "ทีม " & u)
-        Behind.Scalar("insert into TB_taget_permiss (Group_name,User_Permiss) values(@p0,'admin')", "ทีม " & u)
-        Behind.Scalar("insert into TB_taget_week (tg_date_start,tg_date_End,tg_date_Success,Group_name,tg_name,W_em_name) values(@p0,@p1,@p1,@p2,@p3,N'ผู้ดูแล ระบบ')", New Date(y, 12, 1), New Date(y + 1, 1, 31), "ทีม " & u, "เป้า " & u)
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub() main.group_menu_paln.Expanded = True)
-        Ui.ClickElement(main, main.btn_Traget_main)
-        Ui.Post(Sub() main.btn_Traget_check.PerformClick())
-        Dim wk = Ui.WaitFor(Of frm_target_week_Check)()
-        Ui.Run(Sub()
-                   wk.DateTimePicker1.Value = New Date(y, 12, 1)
-                   wk.DateTimePicker2.Value = New Date(y, 12, 31)
-                   wk.SearchControl1.Text = u
-                   wk.Btn_Search.PerformClick()
-               End Sub)
-        Dim hit = Ui.Run(Function()
-                             Dim g = Ui.AllControls(wk.GridControl1).OfType(Of DataGridView)().First()
-                             Return Tuple.Create(g, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "เป้า " & u)).Index)
-                         End Function)
-        Ui.ClickCell(hit.Item1, 1, hit.Item2).WaitOne(5000)
+        Dim wk = OpenGoal("ทีม " & u, "เป้า " & u, u, New Date(y, 12, 1), New Date(y + 1, 1, 31))
         Ui.Post(Sub() wk.Btn_ad_task.PerformClick())
         Dim f = Ui.WaitFor(Of frm_target_ad_task)()
         Ui.Run(Sub()
