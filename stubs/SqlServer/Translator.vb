@@ -596,7 +596,6 @@ Public Class Translator
         If qs Is Nothing Then Throw New TdsError(102, "APPLY with this table source is not supported by the stand-in.")
         Dim kind = If(j.UnqualifiedJoinType = UnqualifiedJoinType.OuterApply, " LEFT JOIN ", " JOIN ")
         ' The applied query runs once per outer row: each output column becomes a correlated scalar subquery.
-        Dim outerScope = Scopes.LastOrDefault()
         Dim cols = QueryColumns(qs)
         Dim names = cols.Select(Function(c) c.Name).ToList()
         Dim single_ = qs.TopRowFilter IsNot Nothing OrElse qs.FromClause Is Nothing OrElse qs.GroupByClause Is Nothing AndAlso qs.SelectElements.OfType(Of SelectScalarExpression)().Any(Function(e) IsAggregate(e.Expression))
@@ -604,7 +603,6 @@ Public Class Translator
             ' a multi-row apply: LATERAL is not available; join the derived rows on a key-free match
             Return left & kind & Gen(d) & " ON 1"
         End If
-        Dim sb As New StringBuilder()
         Dim parts As New List(Of String)
         For i = 0 To qs.SelectElements.Count - 1
             Dim e = TryCast(qs.SelectElements(i), SelectScalarExpression)
@@ -910,9 +908,8 @@ Public Class Translator
         Try
             If u.FromClause IsNot Nothing Then
                 ' T-SQL names the target by its alias in FROM; SQLite wants it out of FROM.
-                Dim refs = u.FromClause.TableReferences.ToList()
                 Dim rest As New List(Of String)
-                For Each r In refs
+                For Each r In u.FromClause.TableReferences
                     rest.Add(RemoveTarget(r, targetName, table, alias_, extraWhere))
                 Next
                 rest = rest.Where(Function(x) x <> "").ToList()
