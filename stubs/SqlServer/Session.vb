@@ -648,7 +648,7 @@ Public Class Session
         Dim cols As New List(Of ColInfo)
         Dim createSql = CStr(If(Run("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = " & Translator.Lit(table) & " COLLATE NOCASE").Rows.FirstOrDefault()?(0), ""))
         For Each r In Run("SELECT name, type, ""notnull"", dflt_value, pk, hidden FROM pragma_table_xinfo(" & Translator.Lit(table) & ")").Rows
-            Dim c = New ColInfo With {.Name = CStr(r(0)), .Type = CStr(r(1)), .NotNull = CLng(r(2)) <> 0, .DefaultSql = If(r(3) Is Nothing, Nothing, CStr(r(3))), .Pk = CInt(CLng(r(4)))}
+            Dim c = New ColInfo With {.Name = CStr(r(0)), .Type = CStr(r(1)), .NotNull = CLng(r(2)) <> 0, .DefaultSql = If(r(3) Is Nothing, Nothing, CStr(r(3))), .Pk = CInt(r(4))}
             If CLng(r(5)) <> 0 Then
                 ' a generated (computed) column keeps its definition and is not copied
                 c.Raw = System.Text.RegularExpressions.Regex.Match(createSql, System.Text.RegularExpressions.Regex.Escape(Translator.Q(c.Name)) & " [^""]*? GENERATED ALWAYS AS \(.*?\) (VIRTUAL|STORED)").Value

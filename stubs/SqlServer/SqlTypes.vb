@@ -153,7 +153,7 @@ Public Class TType
                     Return Convert.ToDouble(If(TypeOf v Is String, ParseDouble(CStr(v)), v))
                 Case TKind.Decimal, TKind.Money
                     Dim dv = If(TypeOf v Is String, ParseDouble(CStr(v)), Convert.ToDouble(v))
-                    If TypeOf v Is Long Then Return CDec(CLng(v))
+                    If TypeOf v Is Long Then Return CDec(v)
                     Return CDec(dv)
                 Case TKind.Date, TKind.DateTime, TKind.DateTime2
                     Dim d = ToDate(v)
@@ -233,7 +233,7 @@ Public Class TType
         If TypeOf v Is Guid Then Return v.ToString()
         If TypeOf v Is TimeSpan Then Return CType(v, TimeSpan).ToString("hh\:mm\:ss")
         If TypeOf v Is Integer OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then Return Convert.ToInt64(v)
-        If TypeOf v Is Single Then Return CDbl(CSng(v))
+        If TypeOf v Is Single Then Return CDbl(v)
         Return v
     End Function
 
