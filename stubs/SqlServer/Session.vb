@@ -159,8 +159,8 @@ Public Class Session
         cols = New List(Of ResultColumn)
         Dim schema = If(prefix = "", "", If(prefix = "temp.", ", 'temp'", ", " & Translator.Lit(db)))
         For Each r In Run("SELECT name, type, pk, hidden FROM pragma_table_xinfo(" & Translator.Lit(table) & schema & ")").Rows
-            Dim id = CLng(r(2)) = 1 AndAlso CStr(r(1)) = "INTEGER"
-            cols.Add(New ResultColumn With {.Name = CStr(r(0)), .Type = TType.Parse(CStr(r(1))), .Identity = id, .NotInsertable = id OrElse CLng(r(3)) <> 0})
+            Dim isId = CLng(r(2)) = 1 AndAlso CStr(r(1)) = "INTEGER"
+            cols.Add(New ResultColumn With {.Name = CStr(r(0)), .Type = TType.Parse(CStr(r(1))), .Identity = isId, .NotInsertable = isId OrElse CLng(r(3)) <> 0})
         Next
         ColCache(prefix & table) = cols
         Return cols
