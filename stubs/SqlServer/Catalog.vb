@@ -53,7 +53,7 @@ Public Module Catalog
         Dim r As New List(Of ResultColumn)
         For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(sql.Substring(0, sql.IndexOf(" FROM ") + If(sql.Contains(" FROM "), 0, sql.Length)), " AS (""?\w+""?)")
             Dim name = m.Groups(1).Value.Trim(""""c)
-            Dim isInt = name.EndsWith("_id") OrElse name.StartsWith("is_") OrElse name.StartsWith("has_") OrElse name.EndsWith("_POSITION") OrElse name = "max_length" OrElse name = "CHARACTER_MAXIMUM_LENGTH" OrElse name = "type" AndAlso False
+            Dim isInt = name.EndsWith("_id") OrElse name.StartsWith("is_") OrElse name.StartsWith("has_") OrElse name.EndsWith("_POSITION") OrElse name = "max_length" OrElse name = "CHARACTER_MAXIMUM_LENGTH"
             r.Add(New ResultColumn With {.Name = name, .Type = If(isInt, TType.Of(TKind.Int), TType.Str(128))})
         Next
         Return r

@@ -797,7 +797,6 @@ Public Class Translator
             Case "MIN", "MAX", "ABS", "ROUND", "CEILING", "FLOOR", "ISNULL", "NULLIF", "FIRST_VALUE", "LAST_VALUE", "LAG", "LEAD"
                 Dim t = a0()
                 If t.Kind = TKind.Unknown AndAlso ps.Count > 1 AndAlso c.FunctionName.Value.ToUpperInvariant() = "ISNULL" Then t = Infer(ps(1))
-                If t.Kind = TKind.Bit AndAlso {"MIN", "MAX"}.Contains(c.FunctionName.Value.ToUpperInvariant()) Then Return t
                 Return t
             Case "COALESCE"
                 Dim t = TType.Unknown
