@@ -119,8 +119,7 @@ Public Class BudgetTests
 
         ' Delete the second.
         Ui.ClickCell(list.DataGridView1, 0, RowOf(list.DataGridView1, 2, ids(1)))
-        Dim texts = Click(list.Btn_Delete, "Yes", "OK")
-        Assert.Equal("ลบข้อมูล สำเร็จ", texts(1))
+        Assert.Equal("ลบข้อมูล สำเร็จ", Click(list.Btn_Delete, "Yes", "OK")(1))
         Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Project where PJ_ID=@p0", ids(1))))
     End Sub
 

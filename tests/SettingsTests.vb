@@ -166,8 +166,7 @@ Public Class SettingsTests
                    f.Combo_Brodt_Master_CEO.Text = "พนักงาน" & tag
                    f.Combo_manage.Text = "พนักงาน" & tag
                    f.Combo_supervisor.Text = "พนักงาน" & tag
-                   Dim row = f.DataGridView_permission.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "chk_" & tag)
-                   row.Cells(3).Value = True
+                   f.DataGridView_permission.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "chk_" & tag).Cells(3).Value = True
                End Sub)
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Assert.Equal("รหัสผ่าน ต้องเป็นตัวเลขเท่านั้น !", Ui.AnswerMessage())
@@ -209,8 +208,7 @@ Public Class SettingsTests
         Dim title = "วิธีออกบิล " & Guid.NewGuid().ToString("N").Substring(0, 6)
         ' A click on a row's "..." cell opens the row menu (add a row on a saved row, save on a new one).
         Dim clickMenuCell = Sub(row As Integer)
-                                Dim g = f.DataGridView1
-                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
                             End Sub
         Ui.Run(Sub()
                    clickMenuCell(0)
@@ -253,8 +251,7 @@ Public Class SettingsTests
         Open(main.group_menu_config, main.Btn_ProgramSetting)
         Dim f = Ui.WaitFor(Of frm_program_config)()
         Dim clickMenuCell = Sub(row As Integer)
-                                Dim g = f.DataGridView1
-                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
                             End Sub
         ' The new row's setting box is left unticked.
         Ui.Run(Sub()
