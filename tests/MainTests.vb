@@ -104,9 +104,9 @@ Public Class MainTests
         Behind.OpenMain()
         If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (material_order_bill_number, material_receiv_bill_number) values ('MO', 'MR')")
         Behind.Scalar("update tbl_setting set material_receiv_bill_number = 'MR' where material_receiv_bill_number is null") ' as frm_Programsetting saves it
-        Dim first = CStr(Behind.Scalar("select material_receiv_bill_number from tbl_setting")) & CStr(Behind.Scalar("select format(Getdate(),'yyMM','EN')")) & "-"
+        Dim prefix = CStr(Behind.Scalar("select material_receiv_bill_number from tbl_setting")) & CStr(Behind.Scalar("select format(Getdate(),'yyMM','EN')")) & "-"
         Dim lastMonth = New Date(Today.Year, Today.Month, 1).AddDays(-1)
-        Behind.Scalar("insert into tbl_material_received (bill_number, bill_date, delivery_number, Invoice_number) values (@p0, @p1, 'D1', 'I1')", first & "001", lastMonth)
+        Behind.Scalar("insert into tbl_material_received (bill_number, bill_date, delivery_number, Invoice_number) values (@p0, @p1, 'D1', 'I1')", prefix & "001", lastMonth)
         Dim f = Ui.Run(Function()
                            Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_material_received
                            x.Show()
@@ -115,8 +115,8 @@ Public Class MainTests
                        End Function)
         Dim number = Ui.Run(Function() f.txt_bill_number.Text)
         Ui.Run(Sub() f.Close())
-        Behind.Scalar("delete from tbl_material_received where bill_number=@p0", first & "001")
-        Assert.Equal(first & "002", number)
+        Behind.Scalar("delete from tbl_material_received where bill_number=@p0", prefix & "001")
+        Assert.Equal(prefix & "002", number)
     End Sub
 
     <Fact>

@@ -130,13 +130,13 @@ Public Class PlanningTests
         Ui.Post(open)
         Dim d = Ui.WaitFor(Function(x) x.Name.StartsWith("frm_select_"), "pick-up")
         Dim grid = Ui.Run(Function() Ui.AllControls(d).OfType(Of DataGridView)().First())
-        Dim rc = Ui.Run(Function()
+        Dim at = Ui.Run(Function()
                             d.Controls.Find("Txt_Search", True)(0).Text = word
                             d.GetType().GetMethod("Get_Data_To_GridView1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, Nothing)
                             Return {grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index,
                                     grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.Value) Like "*" & word)).Index}
                         End Function)
-        Ui.ClickCell(grid, rc(0), rc(1)).WaitOne(5000)
+        Ui.ClickCell(grid, at(0), at(1)).WaitOne(5000)
     End Sub
 
     <Fact>

@@ -185,13 +185,13 @@ Public Class SalesTests
         Ui.Run(Sub() Click_Cell(theme.DataGridView1, 3, row))
         Ui.Post(Sub() theme.btn_user_access.PerformClick())
         Dim access = Ui.WaitFor(Of frm_interested_user_access)()
-        Dim urow = Ui.Run(Function()
+        Dim hits = Ui.Run(Function()
                               access.Text_Search.Text = "ทีม" & tag
                               access.Get_Data_To_GridView1()
                               Click_Cell(access.DataGridView1, 5, 0)
                               Return access.DataGridView1.Rows.Count
                           End Function)
-        Assert.Equal(1, urow)
+        Assert.Equal(1, hits)
         Ui.Post(Sub() access.Btn_ad_name_access.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
