@@ -1,4 +1,0 @@
-Partial Class Frm_main
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class Preview_Emproyee
-    Inherits Telerik.Reporting.Report
-
-End Class

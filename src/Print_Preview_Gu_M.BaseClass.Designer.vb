@@ -1,4 +1,0 @@
-Partial Class Print_Preview_Gu_M
-    Inherits Telerik.Reporting.Report
-
-End Class

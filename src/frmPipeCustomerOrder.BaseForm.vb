@@ -1,4 +1,0 @@
-Partial Public Class frmPipeCustomerOrder
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_New_Billing_Note
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

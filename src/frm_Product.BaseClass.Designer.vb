@@ -1,4 +1,0 @@
-Partial Class frm_Product
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_Sale
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_Save_Money
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

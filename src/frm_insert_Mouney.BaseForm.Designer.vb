@@ -1,4 +1,0 @@
-Partial Class frm_insert_Mouney
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
