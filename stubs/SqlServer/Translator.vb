@@ -654,7 +654,6 @@ Public Class Translator
                     Dim se = CType(e, SelectScalarExpression)
                     Dim name = If(se.ColumnName?.Value, If(TypeOf se.Expression Is ColumnReferenceExpression AndAlso CType(se.Expression, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing, CType(se.Expression, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value, ""))
                     Dim t = TypeOfExpr(se.Expression)
-                    If qs.ForClause IsNot Nothing Then t = TType.Str(-1)
                     r.Add(New ResultColumn With {.Name = name, .Type = t})
                 ElseIf TypeOf e Is SelectSetVariable Then
                     r.Add(New ResultColumn With {.Name = CType(e, SelectSetVariable).Variable.Name, .Type = TypeOfExpr(CType(e, SelectSetVariable).Expression)})
