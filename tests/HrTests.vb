@@ -145,7 +145,7 @@ Public Class HrTests
                                                    pick.Txt_Search.Text = tag
                                                    pick.Btn_Search.PerformClick()
                                                    Dim col = pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index
-                                                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick.DataGridView1, {New DataGridViewCellEventArgs(col, 0)})
+                                                   CellClick(pick.DataGridView1, col, 0)
                                                End Sub)
                                         Ui.Run(Sub()
                                                    If f.DataGridView1.Rows.Count = 0 Then f.Gridview1_adnew_rows()
