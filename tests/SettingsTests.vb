@@ -12,6 +12,11 @@ Public Class SettingsTests
         Ui.ClickElement(main, element)
     End Sub
 
+    ''' <summary>A user's click on a grid row's "..." cell (column 1), which opens the row menu.</summary>
+    Private Shared Sub ClickMenuCell(grid As DataGridView, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+    End Sub
+
     <Fact>
     Public Sub Connect_database_lists_the_catalogs_and_saves_the_connection()
         Open(main.group_menu_config, main.Btn_ConnectDatabase)
@@ -207,11 +212,8 @@ Public Class SettingsTests
         Dim f = Ui.WaitFor(Of frm_help_menu)()
         Dim title = "วิธีออกบิล " & Guid.NewGuid().ToString("N").Substring(0, 6)
         ' A click on a row's "..." cell opens the row menu (add a row on a saved row, save on a new one).
-        Dim clickMenuCell = Sub(row As Integer)
-                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-                            End Sub
         Ui.Run(Sub()
-                   clickMenuCell(0)
+                   ClickMenuCell(f.DataGridView1, 0)
                    f.btn_ad.PerformClick()
                    Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
                    r.Cells(3).Value = "การขาย"
@@ -219,7 +221,7 @@ Public Class SettingsTests
                    r.Cells(5).Value = title
                    r.Cells(11).Value = "https://example.org/v"
                    f.DataGridView1.CurrentCell = r.Cells(3)
-                   clickMenuCell(r.Index)
+                   ClickMenuCell(f.DataGridView1, r.Index)
                End Sub)
         Ui.Post(Sub() f.btn_ad.PerformClick())
         Ui.AnswerMessage("Yes")
@@ -250,19 +252,16 @@ Public Class SettingsTests
         Behind.Scalar("insert into tbl_program_config (config_category, config_key, config_description, config_value) values (@p0, @p1, @p2, '1')", "ทั่วไป", "s" & key, "ค่าที่มีอยู่")
         Open(main.group_menu_config, main.Btn_ProgramSetting)
         Dim f = Ui.WaitFor(Of frm_program_config)()
-        Dim clickMenuCell = Sub(row As Integer)
-                                GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-                            End Sub
         ' The new row's setting box is left unticked.
         Ui.Run(Sub()
-                   clickMenuCell(0)
+                   ClickMenuCell(f.DataGridView1, 0)
                    f.btn_ad.PerformClick()
                    Dim r = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
                    r.Cells(3).Value = "ทั่วไป"
                    r.Cells(4).Value = key
                    r.Cells(5).Value = "ปิดไว้ก่อน"
                    f.DataGridView1.CurrentCell = r.Cells(3)
-                   clickMenuCell(r.Index)
+                   ClickMenuCell(f.DataGridView1, r.Index)
                End Sub)
         Ui.Post(Sub() f.btn_ad.PerformClick())
         Ui.AnswerMessage("Yes")
