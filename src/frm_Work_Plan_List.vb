@@ -541,8 +541,8 @@ Public Class frm_Work_Plan_List
             For Row As Integer = 0 To dt.Rows.Count - 1
                 If Not IsDBNull(dt.Rows(Row)("over_day")) Then Sum_Column_DataGridView += CDbl(dt.Rows(Row)("over_day"))
             Next
+            AVG = Sum_Column_DataGridView / dt.Rows.Count
         End If
-        If dt.Rows.Count > 0 Then AVG = Sum_Column_DataGridView / dt.Rows.Count
 
         Dim Report As New Report_work_pan_lis
         Dim SqlDataSource As New Telerik.Reporting.SqlDataSource
