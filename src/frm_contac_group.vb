@@ -76,8 +76,6 @@ Public Class frm_contac_group
             Exit Sub
         End If
 
-        Dim Group_ad As String = txt_group_ad.Text
-
         If Execute_Scalar_Param("select count (*) from TB_contac_group where ct_group = @p0", txt_group_ad.Text) > 0 Then
             msg_confirm("ชื่อกลู่มหรือหมวดหมู่นี้มีอยู่แล้ว !", "แจ้งเตือน")
             Exit Sub
@@ -100,7 +98,7 @@ Public Class frm_contac_group
         End If
 
         cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("ct_group", Group_ad)
+        cmd.Parameters.AddWithValue("ct_group", txt_group_ad.Text)
 
         ' If the group row was not written, the method stops before the user link is added.
         If cmd.ExecuteNonQuery() = 0 Then
@@ -122,7 +120,7 @@ Public Class frm_contac_group
         End If
 
         cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("ct_group", Group_ad)
+        cmd.Parameters.AddWithValue("ct_group", txt_group_ad.Text)
         cmd.Parameters.AddWithValue("ct_username", Frm_main.Lbl_Username.Text)
         If cmd.ExecuteNonQuery() = 0 Then
             msg_confirm("บันทึก TB_contac_group_user ไม่สำเร็จ", "แจ้งเตือน")
