@@ -632,15 +632,13 @@ Public Class frm_em_salary_bil
 
                         .Rows(i).Cells(4).Style.ForeColor = Color.Red
                     Next
-
-                    ' Called again after the deduction grid is filled, since the first call ran
-                    ' before these lines were loaded.
-                    frm_em_salary_slip_ad.Datagridview_Sum_Price()
                 Else
                     frm_em_salary_slip_ad.Gridview2_adnew_rows()
-                    frm_em_salary_slip_ad.Datagridview_Sum_Price()
 
                 End If
+                ' Called again after the deduction grid is filled, since the first call ran
+                ' before these lines were loaded.
+                frm_em_salary_slip_ad.Datagridview_Sum_Price()
             End With
 
             M_cd.Sql = "select Distinct (Book_Name+' '+Book_Loca)as Book_Name from TB_Book_Bank Where Book_Status='เปิดใช้' AND Activate7='1' Order by Book_Name ASC"
