@@ -89,12 +89,8 @@ Public Class frm_create_New_db
         Return flag
     End Function
     Private Sub Drop_new_database(newDbName As String)
-        Try
-            Sql = $"USE master; IF DB_ID(N'{Replace(newDbName, "'", "''")}') IS NOT NULL DROP DATABASE [{Replace(newDbName, "]", "]]")}];"
-            cmd_excuteNonquery()
-        Catch ex As Exception
-            M_cn.msg_error(ex.Message, "ผิดพลาด")
-        End Try
+        Sql = $"USE master; IF DB_ID(N'{Replace(newDbName, "'", "''")}') IS NOT NULL DROP DATABASE [{Replace(newDbName, "]", "]]")}];"
+        cmd_excuteNonquery()
     End Sub
     ''' <summary>
     ''' Creates the database with the Thai_CI_AS collation. It then copies every table in
