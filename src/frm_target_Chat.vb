@@ -120,7 +120,6 @@ Public Class frm_target_Chat
         FlowLayoutPanel2_message.AutoScroll = True
         FlowLayoutPanel2_message.WrapContents = False
         Clear_Panel(FlowLayoutPanel2_message)
-        FlowLayoutPanel2_message.Controls.Clear()
 
         Dim count As Integer = dt.Rows.Count
         Dim index As Integer = 0
