@@ -498,7 +498,7 @@ Public Class frm_plan_home_gantt_chart
                 If tsk_star_date.Month = tsk_end_date.Month Then
                     ' ถ้าเริ่มต้นและสิ้นสุดอยู่ในเดือนเดียวกัน
                     While currentDate <= tsk_end_date
-                        Dim columnIndex As Integer = (currentDate.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
+                        Dim columnIndex As Integer = (currentDate.Date - GetFirstDayOfMonth(min_start_date)).Days + columnIndex_color
                         If columnIndex >= columnIndex_color And columnIndex < .Columns.Count Then
 
                             ' สร้าง cell แบบ link เเละใส่ข้อมูล color
@@ -531,7 +531,7 @@ Public Class frm_plan_home_gantt_chart
 
                     ' ใส่สีบ้านที่เสร็จเเล้ว วันเสร็จ
                     If dt.Rows(i)("status").ToString() = "ดำเนินการสำเร็จ" Then
-                        Dim columnIndex_date_success As Integer = (tsk_date_success.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
+                        Dim columnIndex_date_success As Integer = (tsk_date_success.Date - GetFirstDayOfMonth(min_start_date)).Days + columnIndex_color
                         If columnIndex_date_success >= columnIndex_color And columnIndex_date_success < .Columns.Count Then
                             .Rows(i).Cells(columnIndex_date_success).Style.BackColor = Color.FromArgb(0, 230, 0)
                         End If
@@ -539,7 +539,7 @@ Public Class frm_plan_home_gantt_chart
                 Else
                     ' ถ้าเริ่มต้นและสิ้นสุดอยู่ต่างเดือนกัน
                     While currentDate.Month = tsk_star_date.Month AndAlso currentDate <= tsk_end_date
-                        Dim columnIndex As Integer = (currentDate.Date - New Date(min_start_date.Year, min_start_date.Month, 1)).Days + columnIndex_color
+                        Dim columnIndex As Integer = (currentDate.Date - GetFirstDayOfMonth(min_start_date)).Days + columnIndex_color
                         If columnIndex >= columnIndex_color And columnIndex < .Columns.Count Then
                             ' สร้าง cell แบบ link เเละใส่ข้อมูล color
                             Dim linkCell As New DataGridViewLinkCell()
