@@ -592,9 +592,6 @@ Public Class frm_plan_home_gantt_chart
                 ' เฟเเต่ line สีเทา
                 For Each column As DataGridViewColumn In DataGridView1.Columns
                     If column.Index >= columnIndex_color Then
-                        ' Parse the month index from the column name
-                        Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
-
                         ' Create a DateTime object for the first day of the current month
                         Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
 
@@ -610,9 +607,6 @@ Public Class frm_plan_home_gantt_chart
                 While currentDate <= tsk_end_date
                     For Each column As DataGridViewColumn In DataGridView1.Columns
                         If column.Index >= columnIndex_color Then
-
-                            ' Parse the month index from the column name
-                            Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
 
                             ' Create a DateTime object for the first day of the current month
                             Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
@@ -665,9 +659,6 @@ Public Class frm_plan_home_gantt_chart
                 If dt.Rows(i)("status").ToString() = "ดำเนินการสำเร็จ" Then
                     For Each column As DataGridViewColumn In DataGridView1.Columns
                         If column.Index >= columnIndex_color Then
-
-                            ' Parse the month index from the column name
-                            Dim monthIndex As Integer = Integer.Parse(column.Name.Replace("Month", ""))
 
                             ' Create a DateTime object for the first day of the current month
                             Dim firstDayOfMonth As DateTime = New DateTime(Convert.ToDateTime(dt.Rows(0)("min_start_date")).Year, 1, 1).AddMonths(column.Index - columnIndex_color)
