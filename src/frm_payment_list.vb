@@ -362,18 +362,6 @@ ORDER BY yyyyMM, IsTotalRow, SortOrder, SA_ID
                         DtStart.Rows(i)("SA_Status").ToString()
                     )
 
-                    If Check_columEx.Checked = True Then
-                        For colIndex As Integer = 4 To 10
-                            DataGridView1.Columns(colIndex).Visible = True
-
-                        Next
-                    Else
-                        For colIndex As Integer = 4 To 10
-                            DataGridView1.Columns(colIndex).Visible = False
-
-                        Next
-                    End If
-
                     ' SortOrder is 1 only on month summary rows. The comparison relies on VB
                     ' converting the string to a number.
                     If DtStart.Rows(i)("SortOrder").ToString = 1 Then
