@@ -292,6 +292,29 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Delivery_note_list_turns_its_order_with_the_sort_button()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Seed_Setting()
+        For Each bill In {"D" & tag & "1", "D" & tag & "2"}
+            Seed_Bill(bill, pid, "DELIVERY NOTE")
+            Behind.Scalar("update tb_Sale set SA_Total_SaleNex=200 where SA_ID=@p0", bill)
+            Behind.Scalar("insert into tb_Delivery_Note (SA_Date, FT_Date, SA_ID, Cus_ID, Cus_Name, SA_Status, Shop_ID) values (@p0, @p0, @p1, '0', '-', 'DELIVERY Note', @p2)", Today, bill, Behind.ShopID)
+        Next
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Delivery_Note)
+        Dim first = Function() Ui.Run(Function() f.ListView1.Items(0).SubItems(2).Text)
+        Ui.Run(Sub()
+                   f.Show()
+                   f.txt_Search.Text = tag
+                   f.Btn_Search.PerformClick()
+               End Sub)
+        Assert.Equal("D" & tag & "1", first())
+        Ui.Run(Sub() f.Btn_AZ.PerformClick())
+        Assert.Equal("D" & tag & "2", first())
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
     Public Sub Tax_invoice_is_saved_with_its_lines_and_totals()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim pid = Seed_Product(tag)
