@@ -526,16 +526,22 @@ Public Class Frm_Receive_New
 
         ' A row already stored under this txt_Bil_ID for the shop is deleted first, so saving the
         ' same bill again replaces it instead of adding a second row. The key here is txt_Bil_ID,
-        ' not the txt_Bil_ID_2 number checked above.
+        ' not the txt_Bil_ID_2 number checked above. The delete runs in a transaction that the
+        ' insert below joins, so the stored row comes back (closing the connection rolls back)
+        ' when the insert fails.
         M_cd.Sql = "select count(Bil_R_ID) from tb_Receive Where Bil_R_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+        Dim tran As SqlTransaction = Nothing
         If M_cd.cmd_excuteScalar > 0 Then
             Try
                 '' delete_data
                 M_cd.Sql = "delete from tb_Receive Where Bil_R_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
-                If M_cd.cmd_excuteNonquery() = -1 Then
+                If Not M_cd.connect() Then
                     Return
                 End If
+                tran = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2).BeginTransaction()
+                Call New SqlCommand(M_cd.Sql, tran.Connection, tran).ExecuteNonQuery()
             Catch ex As Exception
+                M_cd.CloseConnect()
                 M_cd.msg_confirm("กระบวนการ insert_into_tb_Receive ผิดพลาด !" & ex.Message, "แจ้งเตือน")
                 Return
             End Try
@@ -556,6 +562,7 @@ Public Class Frm_Receive_New
         Else
             M_cd.cmd = New SqlCommand(M_cd.Sql, M_cd.Cn2)
         End If
+        M_cd.cmd.Transaction = tran
 
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("Bil_R_ID", txt_Bil_ID.Text)
@@ -609,10 +616,20 @@ Public Class Frm_Receive_New
 
         ' The LINE message reads the saved row back from the database, so it must run after this
         ' insert. Printing and closing follow it.
-        If M_cd.cmd.ExecuteNonQuery = 0 Then
+        Dim i As Integer
+        Try
+            i = M_cd.cmd.ExecuteNonQuery
+        Catch ex As Exception
+            M_cd.CloseConnect()
+            M_cd.msg_error("ไม่สามารถ insert into tb_Receive ได้ ! " & ex.Message, "ผิดพลาด")
+            Return
+        End Try
+        If i = 0 Then
+            M_cd.CloseConnect()
             M_cd.msg_error("ไม่สามารถ insert into tb_Receive ได้ !", "ผิดพลาด")
             Return
         Else
+            If tran IsNot Nothing Then tran.Commit()
             Frm_Receive_List.Searcth_Listview()
             Line_Post_Messege3()
             M_cd.msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
