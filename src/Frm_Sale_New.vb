@@ -479,22 +479,30 @@ Public Class Frm_Sale_New
 
 
         'เช็ค Bil_ID  
+        ' The stored row is deleted in a transaction that the insert below joins, so it comes back
+        ' (closing the connection rolls back) when the insert is not made.
         M_cd.Sql = "Select count(Bil_S_ID) from tb_Sale Where Bil_S_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
+        Dim tran As SqlClient.SqlTransaction = Nothing
         If M_cd.cmd_excuteScalar > 0 Then
             Try
                 M_cd.Sql = "delete from tb_Sale Where Bil_S_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
-                Dim check As Integer = M_cd.cmd_excuteNonquery
+                M_cd.connect()
+                tran = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2).BeginTransaction()
+                Dim check As Integer = New SqlClient.SqlCommand(M_cd.Sql, tran.Connection, tran).ExecuteNonQuery
                 If check = 0 Then
 
                 End If
 
             Catch ex As Exception
+                M_cd.CloseConnect()
                 M_cd.msg_confirm("กระบวนการ insert_into_tb_Sale ผิดพลาด !" & ex.Message, "แจ้งเตือน")
                 Exit Sub
             End Try
         End If
 
         M_cd.connect()
+        Dim i As Integer
+        Try
 
             If PictureBox1.Image Is Nothing Then
 
@@ -508,6 +516,7 @@ Public Class Frm_Sale_New
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
+            M_cd.cmd.Transaction = tran
             M_cd.cmd.Parameters.Clear()
 
             M_cd.cmd.Parameters.AddWithValue("Bil_S_ID", txt_Bil_ID.Text)
@@ -565,10 +574,18 @@ Public Class Frm_Sale_New
             M_cd.cmd.Parameters.AddWithValue("Bil_R_ID", Txt_R_id.Text)
             M_cd.cmd.Parameters.AddWithValue("Bil_Status", Txt_Status.Text)
             M_cd.cmd.Parameters.AddWithValue("Prd_Price_cost", CDbl(Txt_Price_Cost.Text))
-            If M_cd.cmd.ExecuteNonQuery = 0 Then
+            i = M_cd.cmd.ExecuteNonQuery
+        Catch ex As Exception
+            M_cd.CloseConnect()
+            M_cd.msg_error("ไม่สามารถ insert into tb_Sale ได้ ! " & ex.Message, "ผิดพลาด")
+            Exit Sub
+        End Try
+            If i = 0 Then
+                M_cd.CloseConnect()
                 M_cd.msg_error("ไม่สามารถ insert into tb_Sale ได้ !", "ผิดพลาด")
                 Exit Sub
             Else
+                If tran IsNot Nothing Then tran.Commit()
                 If Txt_R_id.Text <> "" Then
                     'ค้นหาเลขบิลรับเข้า ถ้ามี updateสถานะ
                     M_cd.Sql = "Select count(Bil_R_ID) from tb_Receive Where Bil_R_ID='" & Txt_R_id.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
