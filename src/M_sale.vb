@@ -580,13 +580,15 @@ Module M_sale
                         Displaytmp(1) = "*" & dtt.Rows(i).Item("Waranty_Detail").ToString & "*"
                         FormatString_fnt_Normal_Red(e.Graphics, Displaytmp(1), CollumX(4), HeightLineWaranty, StringAlignment.Near)
                     Next
+                    HeightLine2 = HeightLineWaranty
                 End If
             End If
             ' Button Price
             HeightLine2 = HeightLine2 + 25
-            ' The footer is anchored at a fixed y of 770 whatever the number of rows above it. The
-            ' remark sits 30 above that.
-            Dim HeightLine3 = 770
+            ' The footer starts at a y of 770, or lower when the rows and warranty lines above
+            ' reach past it, so that the remark, which sits 30 above that, starts 25 below the
+            ' last line.
+            Dim HeightLine3 = Math.Max(770, HeightLine2 + 30)
             Dim Note = dt.Rows(0)("SA_Remark").ToString
             ' ถ้ามีหมายเหตุ ให้แสดงพร้อมหัวข้อ
             If Not String.IsNullOrWhiteSpace(Note) AndAlso Note <> "-" Then

@@ -415,4 +415,25 @@ Public Class PosTests
         Ui.Run(Sub() f.Close())
         Assert.Equal("IV" & tag, ids)
     End Sub
+
+    <Fact>
+    Public Sub A4_receipt_of_twenty_five_lines_prints_its_totals_below_them()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim pid = Seed_Product(tag)
+        Ui.Run(Sub() M_uptable.EnsureSaleDepositTables())
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & tag, "ลูกค้า " & tag)
+        Behind.Scalar("insert into tb_Car (Car_Vin, Cus_ID) values (@p0, @p1)", "V" & tag, "C" & tag)
+        Behind.Scalar("insert into tb_Sale (SA_ID, Shop_ID, Cus_ID, Car_Vin, SA_Qty, SA_Total_Sale, SaleEx_Vat, vat_type) values (@p0, @p1, @p2, @p3, 25, 2500, 2500, 'no vat')", "B" & tag, Behind.ShopID, "C" & tag, "V" & tag)
+        For n = 1 To 25
+            Behind.Scalar("insert into tb_Sale_Detail (SA_ID, Shop_ID, Prd_ID, Prd_Qty, Prd_Sale, prd_Discount) values (@p0, @p1, @p2, 1, 100, 0)", "B" & tag, Behind.ShopID, pid)
+        Next
+        Ui.Post(Sub() Call New M_sale.PrinterSaleReceiptA4().Preview("B" & tag, "ใบส่งของ/ใบแจ้งหนี้"))
+        Dim dlg = Ui.WaitFor(Of PrintPreviewDialog)()
+        Dim doc = Ui.Run(Function() dlg.Document)
+        Ui.CloseDialog(dlg)
+        Dim page = Ui.DrawPage(doc)
+        ' Under the totals' rule (the third across the page) the number column stays empty: no product row runs into the totals.
+        Dim totals = Ui.Rules(page, 50, 780)(2)
+        Assert.False(Ui.Inked(page, New Rectangle(50, totals + 1, 18, 30)), "a product row is drawn over the totals at " & totals)
+    End Sub
 End Class

@@ -186,4 +186,27 @@ Public Module Ui
             Threading.Thread.Sleep(50)
         Loop
     End Sub
+
+    ''' <summary>A print document's first page as its PrintPage handler draws it, on a white A4 bitmap of one pixel per page unit (a preview needs a printer, and there is none here).</summary>
+    Public Function DrawPage(doc As Printing.PrintDocument) As Bitmap
+        Dim page As New Bitmap(827, 1169)
+        Run(Sub()
+                Using g = Graphics.FromImage(page)
+                    g.Clear(Color.White)
+                    GetType(Printing.PrintDocument).GetMethod("OnPrintPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(doc, {New Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)})
+                End Using
+            End Sub)
+        Return page
+    End Function
+
+    ''' <summary>The y of each horizontal rule drawn unbroken from x0 to x1 on a page, top down.</summary>
+    Public Function Rules(page As Bitmap, x0 As Integer, x1 As Integer) As List(Of Integer)
+        Dim full = Function(y As Integer) Enumerable.Range(x0, x1 - x0 + 1).All(Function(x) page.GetPixel(x, y).GetBrightness() < 0.5)
+        Return Enumerable.Range(1, page.Height - 1).Where(Function(y) full(y) AndAlso Not full(y - 1)).ToList()
+    End Function
+
+    ''' <summary>Whether anything is drawn inside the rectangle of a page.</summary>
+    Public Function Inked(page As Bitmap, r As Rectangle) As Boolean
+        Return Enumerable.Range(r.Top, r.Height).Any(Function(y) Enumerable.Range(r.Left, r.Width).Any(Function(x) page.GetPixel(x, y).GetBrightness() < 0.5))
+    End Function
 End Module
