@@ -7,9 +7,11 @@ Partial Public Class Service_Ad_New
 
     'ใบเสนอราคา
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' One page holds everything. HasMorePages is never set, so each print job ends after this
-        ' page. With the A4 setting, the original fills the top half and a copy shifted 550 down
-        ' fills the bottom half. Any other setting value, including empty, prints the narrow slip.
+        ' Everything is drawn on one page. HasMorePages is never set, so each print job ends after
+        ' this page. With the A4 setting, the original fills the top half and a copy shifted 550
+        ' down fills the bottom half. Item rows past the fifth push the original's totals, and the
+        ' copy with them, down by 22 a row, so from about seven rows on the end of the copy runs
+        ' past the sheet. Any other setting value, including empty, prints the narrow slip.
         If My.Settings.Print_Receipt = "กระดาษA4" Then
             ' These are the horizontal positions in page units for the A4 layout, and index 0 is
             ' unused. They are used by index rather than in order: X(11) is 600 but X(10) is 640.
@@ -165,10 +167,11 @@ Partial Public Class Service_Ad_New
                 FormatString(e.Graphics, DD(6), X(15), PmsY2, StringAlignment.Far)
             Next
 
-            PmsY2 = PmsY2 + 25
-            ' The totals start at a fixed 380, not after the last row. Rows land at 267, 289, 311,
-            ' 333 and 355, so about five fit above this rule. The sixth row reaches 377.
-            Dim PmsY3 As Integer = 380
+            PmsY2 = Math.Max(380, PmsY2 + 25)
+            ' The totals start at 380, or 25 below the last row when the rows reach past it. Rows
+            ' land at 267, 289, 311, 333 and 355, so five fit above 380. A sixth row, at 377, moves
+            ' the totals to 402, and the cut line and the copy move down with them.
+            Dim PmsY3 As Integer = PmsY2
 
             e.Graphics.DrawLine(Pens.Black, X(1), PmsY3, 780, PmsY3)
 
@@ -234,12 +237,13 @@ Partial Public Class Service_Ad_New
                     FormatString_total(e.Graphics, "หมายเหตุ : " & Txt_Bil_Remark.Text, X(1), PmsY3, StringAlignment.Near)
             End Select
 
-            ' This is the cut line between original and copy. It runs from 0 (X(1) minus 60) to
-            ' 850, wider than the table rules that end at 780.
-            e.Graphics.DrawLine(Pens.Black, X(1) - 60, 560, 850, 560)
+            ' This is the cut line between original and copy, 180 below the start of the totals
+            ' (560 when they start at 380). It runs from 0 (X(1) minus 60) to 850, wider than the
+            ' table rules that end at 780.
+            e.Graphics.DrawLine(Pens.Black, X(1) - 60, PmsY2 + 180, 850, PmsY2 + 180)
 
             'กำหนดบรรทัด
-            Dim PmsYNew As Integer = 550
+            Dim PmsYNew As Integer = PmsY2 + 170
             e.Graphics.DrawString("สำเนา", font2, Brushes.Gray, X(13), PmsYNew + 20)
             e.Graphics.DrawString("ใบเสนอราคา", font, Brushes.Black, X(11) + 20, PmsYNew + 40)
             Dim PmsYNew1 As Integer = PmsYNew + 50
@@ -298,7 +302,7 @@ Partial Public Class Service_Ad_New
             PmsY0New = PmsY0New + 20
             e.Graphics.DrawString("Tel : " & DT_Shop.Rows(0)("Cus_Phone").ToString & "", font15, Brushes.Black, X(1), PmsY0New)
 
-            ' This is 780, the original's 230 plus the 550 offset.
+            ' This is the original's 230 plus the copy's offset, 780 when the offset is 550.
             Dim PmsY1New As Integer = PmsYNew + 230
 
             e.Graphics.DrawLine(Pens.Black, X(1), PmsY1New, 780, PmsY1New)
@@ -340,11 +344,12 @@ Partial Public Class Service_Ad_New
                 FormatString(e.Graphics, DD(6), X(15), PmsY2New, StringAlignment.Far)
             Next
 
-            PmsY2New = PmsY2New + 25
-            ' The copy's totals start at a fixed 930, which is the original's 380 plus the 550
-            ' offset. Any change to the original's layout has to be repeated in the copy with that
+            PmsY2New = Math.Max(PmsYNew + 380, PmsY2New + 25)
+            ' The copy's totals start as the original's do: at the original's 380 plus the copy's
+            ' offset (930 when the offset is 550), or 25 below the last row when the rows reach
+            ' past it. Any change to the original's layout has to be repeated in the copy with that
             ' offset.
-            Dim PmsY3New As Integer = 930
+            Dim PmsY3New As Integer = PmsY2New
 
             e.Graphics.DrawLine(Pens.Black, X(1), PmsY3New, 780, PmsY3New)
 

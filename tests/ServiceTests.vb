@@ -189,4 +189,39 @@ Public Class ServiceTests
         Assert.DoesNotContain("CLB" & k, ids)
         Assert.DoesNotContain("CLC" & k, ids)
     End Sub
+
+    <Fact>
+    Public Sub A4_quotation_of_six_lines_prints_its_totals_below_them()
+        Dim k = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.StatusLbl_Shop_ID.Text = Behind.ShopID)
+        Behind.Scalar("update tb_Shop set Zis_Pic_X=90, Zis_Pic_Y=90, Shop_Tax_ID='' where Shop_ID=@p0", Behind.ShopID)
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & k, "ลูกค้า " & k)
+        Behind.Scalar("insert into tb_Myservice (Bil_ID, Shop_ID, Cus_ID, Date_Bil, EM_Name) values (@p0, @p1, @p2, @p3, @p4)", "Q" & k, Behind.ShopID, "C" & k, Today, Behind.UserName)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.Service_Ad_New)
+        Ui.Run(Sub()
+                   f.txt_Bil_ID.Text = "Q" & k
+                   f.Txt_Type_Vat.Text = "NonVat"
+                   f.Txt_Total_Price.Text = "600"
+                   f.Txt_Discount.Text = "0"
+                   f.Txt_Total_Price_Vat_Next.Text = "600"
+                   f.ListView1.Items.Clear()
+                   For n = 1 To 6
+                       f.ListView1.Items.Add(New ListViewItem({CStr(n), "", "P" & n, "ค่าบริการ " & n, "1", "", "100.00", "100.00"}))
+                   Next
+               End Sub)
+        Dim paper = ElvoVio._0._0.My.MySettings.Default.Print_Receipt
+        ElvoVio._0._0.My.MySettings.Default.Print_Receipt = "กระดาษA4"
+        Dim page As Bitmap
+        Try
+            page = Ui.DrawPage(f.PrintDocument1)
+        Finally
+            ElvoVio._0._0.My.MySettings.Default.Print_Receipt = paper
+        End Try
+        ' The totals' rules of the original and of the copy below it (the third and the seventh across the page): the number column under each stays empty.
+        Dim rules = Ui.Rules(page, 60, 780)
+        For Each totals In {rules(2), rules(6)}
+            Assert.False(Ui.Inked(page, New Rectangle(60, totals + 1, 30, 30)), "an item row is drawn over the totals at " & totals)
+        Next
+    End Sub
 End Class
