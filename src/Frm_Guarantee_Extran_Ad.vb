@@ -399,7 +399,7 @@ Public Class Frm_Guarantee_Extran_Ad
     Private Sub Update_Table()
         Cursor.Current = Cursors.WaitCursor
 
-        Dim Sum_PriceS_Net As Double = M_listview.Sum_Column_Currency(ListView2, 3)
+        Dim Sum_PriceS_Net As Double = M_listview.Sum_Column_Currency(ListView2, 4)
 
         connect()
         ' Rows are matched by EX_ID and Shop_ID. RowsID and EX_ID themselves are never changed by

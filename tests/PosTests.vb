@@ -436,4 +436,46 @@ Public Class PosTests
         Dim totals = Ui.Rules(page, 50, 780)(2)
         Assert.False(Ui.Inked(page, New Rectangle(50, totals + 1, 18, 30)), "a product row is drawn over the totals at " & totals)
     End Sub
+
+    ''' <summary>A customer, seller/witness and place of the guarantee screens, with the shop's user allowed to edit (Chk_12).</summary>
+    Private Sub Seed_Parties(tag As String)
+        Behind.OpenMain()
+        Behind.Scalar("update tb_User_Account set Chk_12='1' where Username=@p0", Behind.UserName)
+        Behind.Scalar("insert into TB_Customer (CS_ID, CS_Name) values (@p0, @p1)", "C" & tag, "ลูกค้า " & tag)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, Shop_ID) values (@p0, @p1, @p2)", "E" & tag, "พนักงาน " & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_AddPurchase (AD_ID, AD_ad1) values (@p0, N'สาขา')", "A" & tag)
+    End Sub
+
+    <Fact>
+    Public Sub Debt_agreement_edit_keeps_the_outstanding_amount_as_its_original_debt()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8), ex = "EX" & tag
+        Seed_Parties(tag)
+        ' A sale contract of 20,000 whose two instalments of 1,500 left were taken into the agreement.
+        Behind.Scalar("insert into TB_Guarantee_Ful (GF_ID, GF_Date, GF_CusID, GF_Product, GF_PriceS, Shop_ID) values (@p0, @p1, @p2, N'โทรศัพท์', 20000, @p3)", "G" & tag, Today, "C" & tag, Behind.ShopID)
+        For n = 1 To 2
+            Behind.Scalar("insert into TB_Guarantee_Ful_Sub (GFS_ID, GFS_Cycle, GFS_CycleDate, GFS_PriceCycle, GFS_Status, EX_ID, Shop_ID) values (@p0, @p1, @p2, 1500, N'รับสภาพหนี้', @p3, @p4)", "G" & tag, CStr(n), Today.AddMonths(n), ex, Behind.ShopID)
+        Next
+        Behind.Scalar("insert into TB_Guarantee_EX (RowsID, EX_ID, EX_AddID, EX_Date, EX_CusID, EX_SaleID, EX_SaleID2, EX_SaleID3, EX_PriceS, EX_PriceS_Net, EX_Type_Cycle, EX_Amount_Day, EX_Cycle, EX_Price_Cycle, EX_ChageM, UserName, Shop_ID) values ('1', @p0, @p1, @p2, @p3, @p4, @p4, @p4, 3000, 3000, N'รายเดือน', 30, 3, 1000, 0, 'admin', @p5)",
+                      ex, "A" & tag, Today, "C" & tag, "E" & tag, Behind.ShopID)
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.Frm_Guarantee_Extran_list
+                              x.Show()
+                              x.txt_Search.Text = ex
+                              x.Btn_Search.PerformClick()
+                              x.ListView1.Items(0).Selected = True
+                              x.ListView1.Items(0).Focused = True
+                              Return x
+                          End Function)
+        Ui.Post(Sub() list.Btn_Return_Edit.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Dim ed = Ui.WaitFor(Of Frm_Guarantee_Extran_Ad)()
+        Ui.Run(Sub() ed.Btn_Reset_Cycle.PerformClick())
+        Ui.Post(Sub() ed.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ใขข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Ui.CloseDialog(ed)
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(3000D, CDec(Behind.Scalar("select EX_PriceS from TB_Guarantee_EX where EX_ID=@p0", ex)))
+    End Sub
 End Class
