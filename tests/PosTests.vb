@@ -478,4 +478,32 @@ Public Class PosTests
         Ui.Run(Sub() list.Close())
         Assert.Equal(3000D, CDec(Behind.Scalar("select EX_PriceS from TB_Guarantee_EX where EX_ID=@p0", ex)))
     End Sub
+
+    <Fact>
+    Public Sub Paid_loan_instalment_opens_for_edit_with_its_cashier()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "GU" & tag, pay = "PB" & tag
+        Seed_Parties(tag)
+        Behind.Scalar("insert into tb_User_Account (Username, Password, Shop_ID, FirstName, LastName, Status) values (@p0, '1234', @p1, N'แคชเชียร์', @p2, N'ทำงาน')", "U" & tag, Behind.ShopID, tag)
+        ' A loan contract with one instalment paid by a bill, as the payment screen stores it (the cashier's name in Pay_EM_Money).
+        Behind.Scalar("insert into TB_Gumoney (GF_ID, GF_AddID, GF_Date, GF_CusID, GF_SaleID, GF_SaleID2, GF_SaleID3, GF_Product, Shop_ID) values (@p0, @p1, @p2, @p3, @p4, @p4, @p4, N'เงินกู้', @p5)", gf, "A" & tag, Today, "C" & tag, "E" & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_Gumoney_Sub (GFS_ID, GFS_Cycle, GFS_CycleDate, GFS_PriceS, GFS_PriceCycle, GFS_PriceS_Net, GFS_Date_Over, GFS_Bath_Chage, GFS_Bath_Flo1, GFS_Bath_Flo2, GFS_TPriceCycle, GFS_Status, GFS_BilPay_ID, Shop_ID) values (@p0, 1, @p1, 3000, 1000, 2000, 0, 0, 0, 0, 1000, N'ชำระแล้ว', @p2, @p3)", gf, Today, pay, Behind.ShopID)
+        Behind.Scalar("insert into TB_Bil_Pay (RowsID, Pay_Bil_ID, Pay_Date, Pay_EM_Money, Pay_ShopID, UserName, Pay_SlipID) values ('1', @p0, @p1, @p2, @p3, 'admin', '')", pay, Today, "แคชเชียร์ " & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Shop_ID) values (@p0, @p1, @p2)", "B" & tag, "บัญชี " & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_Book_Bank_Sub (Book_ID, Bil_Number, Bil_ID, Shop_ID) values (@p0, @p1, @p2, @p3)", "B" & tag, pay, "BB" & tag, Behind.ShopID)
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.Frm_Recive_Money_GU_List
+                              x.Show()
+                              x.txt_Search.Text = gf
+                              x.Btn_Search.PerformClick()
+                              x.ListView1.Items(0).Selected = True
+                              x.ListView1.Items(0).Focused = True
+                              Return x
+                          End Function)
+        Ui.Post(Sub() list.Btn_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Of Frm_Recive_Money_GU)()
+        Dim cashier = Ui.Run(Function() ed.Combo1_EM_Money.Text)
+        Ui.CloseDialog(ed)
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("แคชเชียร์ " & tag, cashier)
+    End Sub
 End Class

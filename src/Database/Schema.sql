@@ -1044,7 +1044,7 @@ CREATE TABLE [dbo].[TB_Bil_Pay] (
     [DateTimeNow] datetime NULL,
     [Pay_Bil_ID] nvarchar(255) NULL,
     [Pay_Date] datetime NULL,
-    [Pay_EM_Money] decimal(18,2) NULL,
+    [Pay_EM_Money] nvarchar(255) NULL,
     [Pay_ShopID] nvarchar(255) NULL,
     [Pay_SlipID] nvarchar(255) NULL,
     [RowsID] nvarchar(255) NULL,
