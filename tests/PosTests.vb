@@ -315,6 +315,34 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Sale_of_a_phone_is_listed_with_its_profit()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Product(tag)
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & tag, "ลูกค้า " & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.Frm_Sale_New)
+        Ui.Run(Sub()
+                   f.Show()
+                   f.txt_Bil_ID.Text = "S" & tag
+                   f.txt_Bil_ID_2.Text = "S" & tag
+                   f.txt_Cus_ID.Text = "C" & tag
+                   f.Txt_Prd_id.Text = "P" & tag
+                   f.Txt_Prd_IMEI_Serieal.Text = "I" & tag
+                   f.Txt_Prd_Name_Model.Text = "โทรศัพท์"
+                   f.Txt_Prd_Bran.Text = "-" : f.Txt_Prd_Type.Text = "-" : f.Txt_Prd_Stock.Text = "-"
+                   f.Txt_EM_Name.Text = "cashier"
+                   f.Txt_Status.Text = "New"
+                   f.Txt_Price_Cost.Text = "100.00"
+                   f.Txt_Price_Sale.Text = "300.00"
+               End Sub)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() f.Close())
+        Dim list = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.Frm_Sale_List)
+        Assert.Contains("200.00", Ui.Run(Function() list.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(3).Value) = "S" & tag).Select(Function(r) CStr(r.Cells(15).Value)).ToList()))
+    End Sub
+
+    <Fact>
     Public Sub Tax_invoice_is_saved_with_its_lines_and_totals()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim pid = Seed_Product(tag)

@@ -383,7 +383,7 @@ CREATE TABLE [dbo].[tb_Sale] (
     [Bil_R_ID] nvarchar(255) NULL,
     [Bil_S_ID] nvarchar(255) NULL,
     [Bil_S_ID2] nvarchar(255) NULL,
-    [Bil_Sale_Profit] decimal(18,2) NULL,
+    [Bil_Sale_Profit] AS (ISNULL([Prd_Price_sale],0)-ISNULL([Prd_Price_cost],0)),
     [Bil_Status] nvarchar(255) NULL,
     [Car_Date_RV] datetime NULL DEFAULT (GETDATE()),
     [Car_Mile] decimal(18,2) NULL DEFAULT (0),
