@@ -494,6 +494,7 @@ Public Class PosTests
                               x.ListView1.Items(0).Focused = True
                               Return x
                           End Function)
+        Assert.Equal("ลูกค้า " & tag, Ui.Run(Function() list.ListView1.Items(0).SubItems(3).Text))
         Ui.Post(Sub() list.Btn_Return_Edit.PerformClick())
         Ui.AnswerMessage("Yes")
         Dim ed = Ui.WaitFor(Of Frm_Guarantee_Extran_Ad)()

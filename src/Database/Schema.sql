@@ -1403,9 +1403,7 @@ CREATE TABLE [dbo].[TB_Guarantee_EX] (
     [RowsID] nvarchar(255) NULL,
     [Shop_ID] nvarchar(255) NULL,
     [UserName] nvarchar(255) NULL,
-    [DateTimeNow] datetime NULL,
-    [CS_Name] nvarchar(255) NULL,
-    [EM_Name] nvarchar(255) NULL
+    [DateTimeNow] datetime NULL
 );
 GO
 
