@@ -1022,7 +1022,8 @@ CREATE TABLE [dbo].[TB_Gumoney] (
     [GF_TypeDok] nvarchar(255) NULL,
     [RowsID] nvarchar(255) NULL,
     [Shop_ID] nvarchar(255) NULL,
-    [UserName] nvarchar(255) NULL
+    [UserName] nvarchar(255) NULL,
+    [DateTimeNow] datetime NULL
 );
 GO
 
