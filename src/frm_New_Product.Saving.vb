@@ -87,8 +87,8 @@ Partial Public Class frm_New_Product
                 Exit Sub
             End If
 
-            ' A box quantity above 1 is reset to 1. Values of 1 or less are kept as typed.
-            If CDbl(Txt_Qty_Inbox.Text) > 1 Then
+            ' A box quantity below 1 is raised to 1. Values of 1 or more are kept as typed.
+            If CDbl(Txt_Qty_Inbox.Text) < 1 Then
                 Txt_Qty_Inbox.Text = "1"
             End If
         End If
