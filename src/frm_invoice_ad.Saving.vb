@@ -51,10 +51,10 @@ Partial Public Class frm_invoice_ad
         Txt_Total_PriceNext.Text = z_sumpricegrid.ToString("#,##0.00")
         'สินค้ารวมภาษี
         If Combo_Type_Vat_Name.Text = "สินค้ารวมภาษี" Then
-            ' For prices that include VAT, the VAT is taken out of the net total using a fixed
-            ' divisor of 107. At 7%, a net of 1,070 gives 70 VAT, 1,000 before VAT and 1,070 in
-            ' total.
-            z_total_vat = z_sumpricegrid * (Total_vat / (107))
+            ' For prices that include VAT, the VAT is taken out of the net total using a divisor
+            ' of 100 plus the rate. At 7%, a net of 1,070 gives 70 VAT, 1,000 before VAT and 1,070
+            ' in total.
+            z_total_vat = z_sumpricegrid * (Total_vat / (100 + Total_vat))
             z_total_Ex_VAT = z_sumpricegrid - z_total_vat
             ' Before-VAT plus VAT equals the net again, so the total with VAT matches the net
             ' total.
