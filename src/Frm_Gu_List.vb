@@ -682,7 +682,7 @@ Public Class Frm_Gu_List
     ''' <summary>
     ''' Deletion order matters. Installment rows are read first because the pay bill IDs only live
     ''' on them. Then come the pay bills, the installments, the bank-book rows for the contract and
-    ''' for the first pay bill. The contract header goes last. Each step swallows its own errors, so
+    ''' for each pay bill. The contract header goes last. Each step swallows its own errors, so
     ''' a failure does not stop the later steps. Only a successful header delete refreshes the list
     ''' and reports success.
     ''' </summary>
@@ -731,16 +731,18 @@ Public Class Frm_Gu_List
             Catch ex As Exception
             End Try
 
-            Try
-                ' Only the first installment's pay bill ID is used here. With no installment rows,
-                ' Rows(0) throws and the empty Catch moves on to the header delete.
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(0)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
+            ' Every installment's pay bill ID is used here. With no installment rows, nothing is
+            ' deleted and the header delete follows.
+            For n As Integer = 0 To dt.Rows.Count - 1
+                Try
+                    Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text.Replace("'", "''") & "' AND Bil_Number='" & dt.Rows(n)("GFS_BilPay_ID").ToString.Replace("'", "''") & "'"
 
-                If cmd_excuteNonquery() = 0 Then
+                    If cmd_excuteNonquery() = 0 Then
 
-                End If
-            Catch ex As Exception
-            End Try
+                    End If
+                Catch ex As Exception
+                End Try
+            Next
             '-------------------------TB_Gumoney
 
             Try
