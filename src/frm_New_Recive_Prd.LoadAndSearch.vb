@@ -78,7 +78,7 @@ Partial Public Class frm_New_Recive_Prd
         Try
 
 
-            Sql = "select count(LineID) from tb_Recive Where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
+            Sql = "select isnull(max(cast(right(Rcv_ID,6) as int)),0) from tb_Recive Where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text & "'"
 
             If cmd_excuteScalar() > 0 Then
                 Dim Y1 As String = CInt(Date.Now.Year) + 543
