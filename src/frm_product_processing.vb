@@ -247,10 +247,9 @@ Public Class frm_product_processing
                         M_cd.msg_confirm("กรุณาระบุน้ำหนัก/ชิ้นให้ถูกต้อง !", "แจ้งเตือน")
                         Exit Sub
                     End If
-                    ' Weight per piece is rounded to whole kg before the row total is computed.
-                    ' For example, 10 pieces at 2.6 shows as 3, so the row total becomes 30, not
-                    ' 26.
-                    .Rows(i).Cells(11).Value = CDbl(.Rows(i).Cells(11).Value).ToString("#,##0")
+                    ' Weight per piece keeps two decimals before the row total is computed.
+                    ' For example, 10 pieces at 2.6 shows as 2.60, so the row total becomes 26.
+                    .Rows(i).Cells(11).Value = CDbl(.Rows(i).Cells(11).Value).ToString("#,##0.00")
                     'รวมน้ำหนัก (kg)
                     .Rows(i).Cells(12).Value = ((CDbl(.Rows(i).Cells(10).Value) * CDbl(.Rows(i).Cells(11).Value))).ToString("#,##0")
                 Next
