@@ -144,6 +144,8 @@ Public Class PosTests
                    n.txt_Price_Cos.Text = "40.00"
                    n.txt_Price_Sale.Text = "55.50"
                    n.Combo_Grub_Name.Text = "กลุ่ม" & tag
+                   n.Chk_Prd_Stock_Min.Checked = False
+                   n.Txt_Qty_Inbox.Text = "12"
                End Sub)
         Ui.Post(Sub() n.btn_Ad_Save.PerformClick())
         Ui.AnswerMessage("Yes")
@@ -151,6 +153,7 @@ Public Class PosTests
         Ui.Run(Sub() n.Close())
         Ui.Run(Sub() f.Close())
         Assert.Equal(55.5D, CDec(Behind.Scalar("select Prd_Sale from tb_Product where Prd_ID=@p0 and Shop_ID=@p1 and Prd_Cos=40 and Prd_Unit=@p2", "N" & tag, Behind.ShopID, "กล่อง" & tag)))
+        Assert.Equal(12D, CDec(Behind.Scalar("select Prd_QtyInbox from tb_Product where Prd_ID=@p0 and Shop_ID=@p1", "N" & tag, Behind.ShopID)))
     End Sub
 
     <Fact>
@@ -218,6 +221,11 @@ Public Class PosTests
         Dim pid = Seed_Product(tag)
         Seed_Setting()
         Behind.Scalar("insert into tb_Dealer (DL_ID, DL_Name) values (@p0, @p1)", "D" & tag, "ผู้ขาย " & tag)
+        ' The shop's last receipt came after one that was deleted, so its number is one more than the count of receipts.
+        Dim used = Behind.ShopID & "-" & CStr(Behind.Scalar("select RV from Tb_Program_Setting where Shop_ID=@p0", Behind.ShopID)) & ((Today.Year + 543) Mod 100).ToString("00") &
+                   (CInt(Behind.Scalar("select count(*) from tb_Recive where Shop_ID=@p0", Behind.ShopID)) + 2).ToString("000000")
+        Behind.Scalar("insert into tb_Recive (Rcv_Date, FT_Date, Rcv_ID, DL_ID, DL_Name, Rcv_Qty, Rcv_Total_Cos, Rcv_Status, Rcv_OrderID, Rcv_DL_inv_ID, Shop_ID, Discount, Ex_Vat, C_Vat, RCV_Remark) values (@p0, @p0, @p1, @p2, @p3, 1, 60, 'RECIVE', '', '', @p4, 0, 0, 0, '')",
+                      Today, used, "E" & tag, "ผู้ขาย " & tag, Behind.ShopID)
         Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Recive_Prd)
         Ui.Post(Sub() f.ShowDialog())
         Ui.WaitFor(Of frm_New_Recive_Prd)()
@@ -362,12 +370,15 @@ Public Class PosTests
                               Return f.Txt_Bil_ID.Text
                           End Function)
         Assert.Equal({"ลูกค้า " & tag, "300.00", "19.63"}, Ui.Run(Function() {f.Txt_CusName.Text, f.Txt_Total_Next_vat.Text, f.Txt_Vat.Text}))
+        Ui.Run(Sub() f.Combo_Vat_Persen.Text = "10")
+        Assert.Equal({"272.73", "27.27"}, Ui.Run(Function() {f.Txt_Total_Ex_Vat.Text, f.Txt_Vat.Text}))
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Close_Preview(Of frm_Repot_Print_Preview)()
         Ui.Run(Sub() f.Close())
         Assert.Equal(300D, CDec(Behind.Scalar("select Bil_Tax_PriceSNext_Vat from TB_Bil_Taxinvoice where Bil_Tax_ID=@p0 and Bil_Tax_CusID=@p1", bill, "C" & tag)))
+        Assert.Equal(27.27D, CDec(Behind.Scalar("select Bil_Tax_Vat from TB_Bil_Taxinvoice where Bil_Tax_ID=@p0", bill)))
         Assert.Equal(3D, CDec(Behind.Scalar("select BilS_Qty from TB_Bil_Taxinvoice_Sub where BilS_Tax_ID=@p0 and BilS_Prd_ID=@p1", bill, pid)))
     End Sub
 
@@ -534,5 +545,49 @@ Public Class PosTests
         Ui.CloseDialog(ed)
         Ui.Run(Sub() list.Close())
         Assert.Equal("แคชเชียร์ " & tag, cashier)
+    End Sub
+
+    <Fact>
+    Public Sub Deleted_loan_contract_takes_the_bank_book_rows_of_all_its_pay_bills()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "GU" & tag
+        Seed_Parties(tag)
+        ' A loan contract whose two instalments were paid on two pay bills, each with its bank-book row, as the payment screen stores them.
+        Behind.Scalar("insert into TB_Gumoney (GF_ID, GF_AddID, GF_Date, GF_CusID, GF_SaleID, GF_SaleID2, GF_SaleID3, GF_Product, GF_PriceS_Net, GF_Type_Cycle, GF_Cycle, GF_Price_Cycle, Shop_ID) values (@p0, @p1, @p2, @p3, @p4, @p4, @p4, N'เงินกู้', 2000, N'รายเดือน', 2, 1000, @p5)", gf, "A" & tag, Today, "C" & tag, "E" & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Shop_ID) values (@p0, @p1, @p2)", "B" & tag, "บัญชี " & tag, Behind.ShopID)
+        For n = 1 To 2
+            Behind.Scalar("insert into TB_Gumoney_Sub (GFS_ID, GFS_Cycle, GFS_CycleDate, GFS_PriceS, GFS_PriceCycle, GFS_PriceS_Net, GFS_Dok, GFS_Date_Over, GFS_Bath_Chage, GFS_Bath_Flo1, GFS_Bath_Flo2, GFS_TPriceCycle, GFS_Status, GFS_BilPay_ID, Shop_ID) values (@p0, @p1, @p2, 2000, 1000, 1000, 0, 0, 0, 0, 0, 1000, N'ชำระแล้ว', @p3, @p4)", gf, n, Today.AddMonths(n), "PB" & n & tag, Behind.ShopID)
+            Behind.Scalar("insert into TB_Bil_Pay (RowsID, Pay_Bil_ID, Pay_Date, Pay_EM_Money, Pay_ShopID, UserName, Pay_SlipID) values (@p0, @p1, @p2, N'ผู้ดูแล ระบบ', @p3, 'admin', '')", CStr(n), "PB" & n & tag, Today, Behind.ShopID)
+            Behind.Scalar("insert into TB_Book_Bank_Sub (Shop_ID, Date1, Type1, Book_ID, Cus_ID, Bil_ID, Bil_Number, Bil_Detail, RCV) values (@p0, @p1, N'รายรับ', @p2, @p3, @p4, @p5, N'สัญญาเงินกู้', 1000)", Behind.ShopID, Today, "B" & tag, "C" & tag, "BB" & n & tag, "PB" & n & tag)
+        Next
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.Frm_Gu_List
+                              x.Show()
+                              x.txt_Search.Text = gf
+                              x.Btn_Search.PerformClick()
+                              x.ListView1.Items(0).Selected = True
+                              x.ListView1.Items(0).Focused = True
+                              Return x
+                          End Function)
+        Ui.Post(Sub() list.Btn_Delete.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการลบข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Book_Bank_Sub where Bil_Number in (@p0, @p1)", "PB1" & tag, "PB2" & tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Processing_bill_keeps_a_fractional_weight_per_piece()
+        Behind.OpenMain()
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_product_processing)
+        Ui.Run(Sub()
+                   f.Show()
+                   f.DataGridView1.Rows.Add()
+                   f.DataGridView1.Rows(0).Cells(10).Value = "10"
+                   f.DataGridView1.Rows(0).Cells(11).Value = "2.6"
+                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(11, 0)})
+               End Sub)
+        Dim shown = Ui.Run(Function() {CStr(f.DataGridView1.Rows(0).Cells(11).Value), CStr(f.DataGridView1.Rows(0).Cells(12).Value), f.txt_total_weight.Text})
+        Ui.Run(Sub() f.Close())
+        Assert.Equal({"2.60", "26", "26"}, shown)
     End Sub
 End Class
