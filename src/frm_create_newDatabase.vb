@@ -140,8 +140,9 @@ Public Class frm_create_newDatabase
         Return True
     End Function
     ''' <summary>
-    ''' One batch that needs every table from Create_new_database to exist. Defaults and foreign
-    ''' keys are added here because SELECT INTO did not carry them over. Constraint names are unique
+    ''' One batch that needs every table from Create_new_database to exist. Defaults, foreign keys
+    ''' and the two primary keys those reference are added here because SELECT INTO did not carry
+    ''' them over. Constraint names are unique
     ''' within a database, so running this twice on the same database fails on the first duplicate.
     ''' copy_tables_with_check later drops and recreates tb_User_Permission, tbl_help_menu and
     ''' tbl_program_config, so anything added here to those three tables is replaced. The permission
@@ -429,12 +430,16 @@ ALTER TABLE [dbo].[tbl_loan_contract] ADD  CONSTRAINT [DF__tbl_loan___statu__4B6
 
 ALTER TABLE [dbo].[tbl_loan_contract] ADD  CONSTRAINT [DF__tbl_loan___creat__4C5715F6]  DEFAULT (getdate()) FOR [created_at]
 
+ALTER TABLE [dbo].[tbl_loan_type] ADD  CONSTRAINT [PK_tbl_loan_type] PRIMARY KEY ([loan_type_id])
+
 ALTER TABLE [dbo].[tbl_loan_contract]  WITH CHECK ADD  CONSTRAINT [FK_contract_loan_type] FOREIGN KEY([loan_type_id])
 REFERENCES [dbo].[tbl_loan_type] ([loan_type_id])
 
 ALTER TABLE [dbo].[tbl_loan_contract] CHECK CONSTRAINT [FK_contract_loan_type]
 
 ALTER TABLE [dbo].[tbl_loan_payment] ADD  CONSTRAINT [DF__tbl_loan___creat__4F3382A1]  DEFAULT (getdate()) FOR [created_at]
+
+ALTER TABLE [dbo].[tbl_loan_contract] ADD  CONSTRAINT [PK_tbl_loan_contract] PRIMARY KEY ([contract_id])
 
 ALTER TABLE [dbo].[tbl_loan_payment]  WITH CHECK ADD  CONSTRAINT [FK_payment_contract] FOREIGN KEY([contract_id])
 REFERENCES [dbo].[tbl_loan_contract] ([contract_id])
