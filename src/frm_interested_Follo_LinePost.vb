@@ -373,7 +373,13 @@ Public Class frm_interested_Follo_LinePost
                                                                           "เบอร์โทร : " & rows("IR_Contact").ToString & Environment.NewLine &
                                                                           "ติดตามล่าสุด : " & rows("Follo_Detail").ToString)
                                     Dim SendStatus As String = M_gn.line_messaging_api(Line_Userid, message, Line_Token)
-
+                                    ' An empty answer (the call failed or was refused) or the
+                                    ' "Error:" of no connection means nothing was delivered, so
+                                    ' the count stays and the next row is tried.
+                                    If SendStatus = "" OrElse SendStatus.StartsWith("Error") Then
+                                        M_cd.msg_error("เกิดความผิดพลาดในการส่งข้อมูลทางไลน์! " & SendStatus, "ผิดพลาด")
+                                        Continue For
+                                    End If
 
                                     ' This is the detail row's RowsID, not the enquiry's Rows_ID.
                                     ' The send count is kept per follow-up entry.

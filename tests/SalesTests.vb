@@ -125,6 +125,34 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Appointment_reminder_refused_by_LINE_is_reported_and_not_counted()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        ' A salesperson switched on for LINE whose token was left empty, which LINE refuses.
+        Dim uid = Behind.Scalar("insert into tb_User_Account (Username, Shop_ID, FirstName, LastName, Line_Post_ON_OFF, Line_Token, Line_Userid) values (@p0, @p1, @p2, 'ขาย', '1', '', @p3); select SCOPE_IDENTITY()", "nt" & tag, Behind.ShopID, "นัด" & tag, "U" & tag & "0123456789")
+        Dim rid = Behind.Scalar("insert into TB_Home_Interested (IR_Date, IR_GroupName, IR_Nic_Name, IR_Contact, IR_user_id) values (@p0, @p1, @p2, @p3, @p4); select SCOPE_IDENTITY()", Today, "พื้นที่", "ร" & tag, "05" & tag, CStr(uid))
+        Behind.Scalar("insert into TB_Home_Interested_Detail (IR_ID, Follo_Date, Follo_Detail, Follo_Appointment, Follo_Appointment_date) values (@p0, @p1, @p2, @p3, @p4)", CStr(rid), Today, "โทรคุย", "ดูบ้าน", Today.AddDays(1))
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.group_menu_sale.Expanded = True)
+        Ui.ClickElement(main, main.btn_Customer_interested)
+        Ui.Run(Sub() main.btn_Interested.PerformClick())
+        Dim list = Ui.WaitFor(Of frm_interested_in_Home_List_ALL)()
+        Ui.Post(Sub() list.btn_Line_Post.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_interested_Follo_LinePost)()
+        Ui.Run(Sub()
+                   f.DateTimePicker1.Value = Today.AddDays(-1)
+                   f.DateTimePicker2.Value = Today.AddDays(1)
+                   f.Get_datagridview()
+                   f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(4).Value).Contains("ร" & tag)).Cells(10).Value = True
+               End Sub)
+        Ui.Post(Sub() f.Btn_Line_Post.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("เกิดความผิดพลาดในการส่งข้อมูลทางไลน์!", Ui.AnswerMessage())
+        Ui.CloseDialog(f)
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("0", CStr(Behind.Scalar("select Follo_LinePost from TB_Home_Interested_Detail where IR_ID = @p0", CStr(rid))))
+    End Sub
+
+    <Fact>
     Public Sub Home_type_picklist_name_is_deleted_from_the_follow_up_screen()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim admin = CStr(Behind.Scalar("select user_id from tb_User_Account where Username='admin'"))
