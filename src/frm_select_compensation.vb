@@ -1,6 +1,8 @@
 Imports DevExpress.XtraEditors
 
 Public Class frm_select_compensation
+    ''' <summary>The transaction btn_Save_Click replaces the records in; Nothing otherwise.</summary>
+    Private tran As SqlClient.SqlTransaction
 
     Private Sub frm_select_compensation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -166,6 +168,12 @@ Public Class frm_select_compensation
 
                 ' All earlier records for this employee are deleted first. The checked rows are
                 ' then inserted one by one, so the stored set ends up matching the checked rows.
+                ' The delete and the inserts share one transaction, committed only when every
+                ' checked row is saved; otherwise closing the connection rolls it back and the
+                ' earlier records stay.
+                M_cd.connect()
+                tran = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2).BeginTransaction()
+                Try
                 Delete_compensation_record()
 
                 For i = 0 To .Rows.Count - 1
@@ -194,6 +202,7 @@ Public Class frm_select_compensation
                         Else
                             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                         End If
+                        M_cd.cmd.Transaction = tran
                         M_cd.cmd.Parameters.Clear()
                         M_cd.cmd.Parameters.AddWithValue("@Em_ID", lbl_em_id.Text)
                         M_cd.cmd.Parameters.AddWithValue("@Compensation_ID", Compensation_ID)
@@ -203,7 +212,8 @@ Public Class frm_select_compensation
 
                         Dim rowsAffected As Integer = M_cd.cmd.ExecuteNonQuery()
                         ' If a row is not inserted, value_saved falls short of value_chk. The
-                        ' refresh and close below are then skipped and the form stays open.
+                        ' transaction is then rolled back, and the refresh and close below are
+                        ' skipped and the form stays open.
                         If rowsAffected = 0 Then
                             M_cd.msg_confirm("รายการ (" & Detail & ") ไม่ถูกบันทึก !", "แจ้งเตือน")
                         Else
@@ -212,6 +222,14 @@ Public Class frm_select_compensation
 
                     End If
                 Next
+                Catch ex As Exception
+                    M_cd.CloseConnect()
+                    tran = Nothing
+                    M_cd.msg_error("บันทึกข้อมูล ไม่สำเร็จ ! " & ex.Message, "ผิดพลาด")
+                    Exit Sub
+                End Try
+                If value_saved = value_chk Then tran.Commit() Else M_cd.CloseConnect()
+                tran = Nothing
 
             Else
                 If M_cd.confirm("จำนวนรายการที่ถูกเลือก ( " & value_chk & " )" & vbCrLf &
@@ -252,9 +270,9 @@ Public Class frm_select_compensation
     Private Function Create_command(Sql As String) As SqlClient.SqlCommand
         M_cd.connect()
         If My.Settings.Swicht_ConnectionString_Control = "" Then
-            Return New SqlClient.SqlCommand(Sql, M_cd.Cn)
+            Return New SqlClient.SqlCommand(Sql, M_cd.Cn, tran)
         End If
-        Return New SqlClient.SqlCommand(Sql, M_cd.Cn2)
+        Return New SqlClient.SqlCommand(Sql, M_cd.Cn2, tran)
     End Function
 
 End Class

@@ -255,6 +255,43 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub Compensation_save_that_fails_on_a_row_keeps_the_employees_earlier_items()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายขนส่ง" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "EK" & tag, "พนักงาน" & tag, catId)
+        Dim item = Behind.Scalar("insert into TB_Emproyee_compensation (Division, Detail) values (@p0, @p1); select SCOPE_IDENTITY()", cat, "ค่าเดินทาง" & tag)
+        Behind.Scalar("insert into TB_Emproyee_compensation (Division, Detail) values (@p0, @p1)", cat, "ค่าอาหาร" & tag)
+        ' What an earlier save from this screen stored.
+        Behind.Scalar("insert into TB_Emproyee_compensation_record (Em_ID, Compensation_ID, Amount, Remark) values (@p0, @p1, 1500, '')", "EK" & tag, CStr(CInt(item)))
+        ClickItem(main.btn_compensation_em)
+        Dim list = Ui.WaitFor(Of frm_compensa_emproyee_list)()
+        Ui.Run(Sub()
+                   list.Txt_Search.Text = tag
+                   list.Btn_Search.PerformClick()
+                   CellClick(list.DataGridView1, 4, 0)
+               End Sub)
+        ClickItem(list.Btn_ad_com)
+        Dim f = Ui.WaitFor(Of frm_em_ad_compensation)()
+        ClickItem(f.Btn_ad_com)
+        Dim pick = Ui.WaitFor(Of frm_select_compensation)()
+        Ui.Run(Sub()
+                   Dim r = pick.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(3).Value) = "ค่าอาหาร" & tag)
+                   r.Cells(4).Value = "700"
+                   r.Cells(5).Value = True
+                   ' The user cleared the row's remark, which leaves the cell DBNull.
+                   r.Cells(6).Value = DBNull.Value
+               End Sub)
+        Ui.Post(Sub() pick.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("บันทึกข้อมูล ไม่สำเร็จ !", Ui.AnswerMessage())
+        Ui.CloseDialog(pick)
+        Ui.Run(Sub() f.Close())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(1500, CInt(Behind.Scalar("select sum(Amount) from TB_Emproyee_compensation_record where Em_ID = @p0", "EK" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub Evaluation_criterion_is_saved_once_and_renamed()
         Dim tag = Unique("")
         Dim cat = "ฝ่ายประเมิน" & tag
