@@ -153,9 +153,13 @@ Public Class frm_Emproyee_ad_score
         If M_cd.confirm("คุณต้องการบันทึกข้อมูล  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         ' Saving an existing bill number deletes its header first, so a re-save replaces it rather
-        ' than duplicating it. Delete errors are swallowed and the insert still runs.
+        ' than duplicating it. Delete errors are swallowed and the insert still runs. A new bill
+        ' (the number box is enabled; editing disables it) whose number another user has saved
+        ' since it was generated takes the next number instead, so that bill is not replaced.
         M_cd.Sql = "select count (*) from TB_Emproyee_Query_bil Where QR_bill='" & Txt_Bil_QR_ID.Text.Replace("'", "''") & "'"
-        If M_cd.cmd_excuteScalar() > 0 Then
+        If Txt_Bil_QR_ID.Enabled AndAlso M_cd.cmd_excuteScalar() > 0 Then
+            genarate_ID_Auto()
+        ElseIf M_cd.cmd_excuteScalar() > 0 Then
             Try
                 M_cd.Sql = "delete from TB_Emproyee_Query_bil Where QR_bill='" & Txt_Bil_QR_ID.Text.Replace("'", "''") & "'"
                 If M_cd.cmd_excuteNonquery() = 0 Then

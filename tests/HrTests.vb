@@ -372,6 +372,42 @@ Public Class HrTests
     End Sub
 
     <Fact>
+    Public Sub Score_bill_whose_number_another_user_saved_meanwhile_keeps_both()
+        Dim tag = Unique("")
+        Dim cat = "ฝ่ายประเมิน" & tag
+        Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
+        Behind.Scalar("insert into TB_Emproyee (EM_ID, EM_Name, category_id) values (@p0, @p1, @p2)", "ES" & tag, "ประเมิน" & tag, catId)
+        Dim uid = Behind.Scalar("insert into tb_User_Account (Username, EM_ID, Shop_ID) values (@p0, @p1, 'S01'); select SCOPE_IDENTITY()", "s" & tag, "ES" & tag)
+        Behind.Scalar("insert into TB_Emproyee_Category_access (category_id, user_id, can_view_all) values (@p0, @p1, 1)", catId, CInt(M_permiss.Login_userid))
+        Dim qid = Behind.Scalar("insert into TB_Emproyee_Query_default (QR_Group, QR_Detail, Row_Order) values (@p0, @p1, 1); select SCOPE_IDENTITY()", cat, "ตรงเวลา" & tag)
+        ClickItem(main.btn_query_bill_em)
+        Dim list = Ui.WaitFor(Of frm_em_query_bil)()
+        Ui.Post(Sub() list.Btn_ad_score_em.PerformClick())
+        Dim f = Ui.WaitFor(Of frm_Emproyee_ad_score)()
+        Ui.Post(Sub() f.txt_Name_Last.PerformClick(f.txt_Name_Last.Properties.Buttons(0)))
+        Dim pick = Ui.WaitFor(Of frm_em_select)()
+        Ui.Post(Sub()
+                    pick.Txt_Search.Text = "ประเมิน" & tag
+                    pick.Btn_Search.PerformClick()
+                    CellClick(pick.DataGridView1, pick.DataGridView1.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = "เลือก").Index, 0)
+                End Sub)
+        Dim bill = Ui.Run(Function()
+                              f.DataGridView1.Rows(0).Cells(4).Value = True
+                              Return f.Txt_Bil_QR_ID.Text
+                          End Function)
+        ' Another user, whose form was given the same number, saves first.
+        Behind.Scalar("insert into TB_Emproyee_Query_bil (QR_bill, QR_date, QR_em_id, user_id, userid_recorde, QR_Remark) values (@p0, @p1, @p2, @p3, '1', @p4)", bill, Today, "ES" & tag, CInt(uid), "อีกคน" & tag)
+        Behind.Scalar("insert into TB_Emproyee_Query_sub (QR_em_id, QR_bill, QR_ID, SF_score1, SF_score2, SF_score3, SF_score4, SF_score5) values (@p0, @p1, @p2, 1, 0, 0, 0, 0)", "ES" & tag, bill, CInt(qid))
+        Ui.Post(Sub() f.Btn_ad_Query.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal("อีกคน" & tag, CStr(Behind.Scalar("select QR_Remark from TB_Emproyee_Query_bil where QR_bill = @p0", bill)))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Emproyee_Query_sub where QR_bill = @p0 and SF_score1 = 1", bill)))
+        Assert.Equal(2, CInt(Behind.Scalar("select count(*) from TB_Emproyee_Query_bil where QR_em_id = @p0", "ES" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub Salary_income_and_deduction_items_are_set_for_an_employee()
         Dim tag = Unique("")
         Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่ายเงินเดือน" & tag)
