@@ -9,6 +9,11 @@ Public Class frm_order_ad
     ''' message and whether printing happens.
     ''' </summary>
     Private save_success As Boolean
+    ''' <summary>
+    ''' The transaction a save runs in, from the header write to the last slit row. Create_command
+    ''' and the row inserts join it, so a failure anywhere rolls back the whole order.
+    ''' </summary>
+    Private tran As SqlTransaction
 
     Private Sub frm_order_ad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
@@ -84,11 +89,11 @@ Public Class frm_order_ad
     Private Function Create_command(ByVal query As String) As SqlCommand
         connect()
         ' An empty setting selects Cn, any other value selects Cn2. The same choice is repeated
-        ' wherever a SqlCommand is built directly.
+        ' wherever a SqlCommand is built directly. The command joins the save's transaction.
         If My.Settings.Swicht_ConnectionString_Control = "" Then
-            Return New SqlCommand(query, Cn)
+            Return New SqlCommand(query, Cn, tran)
         Else
-            Return New SqlCommand(query, Cn2)
+            Return New SqlCommand(query, Cn2, tran)
         End If
     End Function
 
@@ -486,6 +491,8 @@ Public Class frm_order_ad
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            tran = cmd.Connection.BeginTransaction()
+            cmd.Transaction = tran
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("order_number", txt_bill_number.Text)
             cmd.Parameters.AddWithValue("order_date", GetdateStart(DateTimePicker1.Value))
@@ -494,6 +501,7 @@ Public Class frm_order_ad
             cmd.Parameters.AddWithValue("order_machine", Combo_machine.Text)
             cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_User_Ful_Name.Text)
             If cmd.ExecuteNonQuery = 0 Then
+                CloseConnect()
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
             End If
@@ -502,15 +510,18 @@ Public Class frm_order_ad
             cmd = Create_command(Sql)
             cmd.Parameters.AddWithValue("order_number", txt_bill_number.Text)
             Dim dt2 As DataTable = Fill_command(cmd)
-            ' Rows(0) throws when nothing comes back. The Catch below shows the message and the
-            ' details are not saved.
+            ' Rows(0) throws when nothing comes back. The Catch below shows the message, the
+            ' details are not saved and the header insert is rolled back.
             lbl_order_id.Text = dt2.Rows(0)("order_id").ToString()
             If lbl_order_id.Text = "" Then
+                CloseConnect()
                 msg_confirm("order_id ไม่พร้อมสำหรับบันทึกรายการ สินค้าที่สั่ง และวัตถุดิบ !", "แจ้งเตือน")
                 Exit Sub
             End If
             Call Insert_update_tbl_order_processing_prd()
             Call Insert_update_tbl_order_processing_slit()
+            ' Closing the connection rolls back the header and the rows written so far.
+            If save_success = True Then tran.Commit() Else CloseConnect()
             If frm_order_lit.Visible = True Then
                 frm_order_lit.Get_Data_To_GridView1()
             End If
@@ -526,6 +537,7 @@ Public Class frm_order_ad
             Call Clear_TextBox()
             Me.Close()
         Catch ex As Exception
+            CloseConnect()
             msg_confirm("บันทึกข้อมูลผิดพลาด ! (tbl_order_processing)" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
@@ -542,6 +554,8 @@ Public Class frm_order_ad
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            tran = cmd.Connection.BeginTransaction()
+            cmd.Transaction = tran
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("order_id", lbl_order_id.Text)
             cmd.Parameters.AddWithValue("order_date", GetdateStart(DateTimePicker1.Value))
@@ -550,6 +564,7 @@ Public Class frm_order_ad
             cmd.Parameters.AddWithValue("order_machine", Combo_machine.Text)
             cmd.Parameters.AddWithValue("order_user", Frm_main.Lbl_User_Ful_Name.Text)
             If cmd.ExecuteNonQuery() = 0 Then
+                CloseConnect()
                 msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
                 Exit Sub
             End If
@@ -558,11 +573,13 @@ Public Class frm_order_ad
             ' Here the list form is refreshed only after success. Insert_into refreshes it before
             ' checking save_success.
             If save_success = True Then
+                tran.Commit()
                 If frm_order_lit.Visible = True Then
                     frm_order_lit.Get_Data_To_GridView1()
                 End If
                 msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
             Else
+                CloseConnect()
                 msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ ! ( " & txt_bill_number.Text & " )", "แจ้งเตือน")
                 Exit Sub
             End If
@@ -570,6 +587,7 @@ Public Class frm_order_ad
             Call Clear_TextBox()
             Me.Close()
         Catch ex As Exception
+            CloseConnect()
             msg_confirm("แก้ไขข้อมูลผิดพลาด ! (tbl_order_processing)" & ex.Message, "แจ้งเตือน")
         End Try
     End Sub
@@ -609,6 +627,7 @@ Public Class frm_order_ad
                     Else
                         cmd = New SqlCommand(Sql, Cn2)
                     End If
+                    cmd.Transaction = tran
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("order_id", lbl_order_id.Text)
                     cmd.Parameters.AddWithValue("product_id", product_id)
@@ -664,6 +683,7 @@ Public Class frm_order_ad
                         Else
                             cmd = New SqlCommand(Sql, Cn2)
                         End If
+                        cmd.Transaction = tran
                         cmd.Parameters.Clear()
                         cmd.Parameters.AddWithValue("order_id", lbl_order_id.Text)
                         cmd.Parameters.AddWithValue("order_material_id", material_id)
