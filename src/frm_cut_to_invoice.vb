@@ -109,11 +109,16 @@ Public Class frm_cut_to_invoice
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        ' The status update and the invoice insert share one transaction; closing the connection
+        ' when the insert fails rolls the status back.
+        Dim tran As SqlClient.SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Bil_ID", Lbl_sale_id.Text)
         cmd.Parameters.AddWithValue("Bil_Status", "ใบแจ้งหนี้")
         ' Zero rows means no bill matches Lbl_sale_id, so no invoice row is inserted.
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_confirm("update TB_Out ใบแจ้งหนี้ ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         End If
@@ -127,16 +132,27 @@ Public Class frm_cut_to_invoice
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
 
         cmd.Parameters.AddWithValue("iv_id", Txt_invoice_ID.Text)
         cmd.Parameters.AddWithValue("iv_date", GetdateStart(DateTimePicker1.Value)).ToString()
         cmd.Parameters.AddWithValue("Bil_ID", Lbl_sale_id.Text)
 
-        If cmd.ExecuteNonQuery = 0 Then
+        Dim i As Integer
+        Try
+            i = cmd.ExecuteNonQuery
+        Catch ex As Exception
+            CloseConnect()
+            msg_confirm("บันทึกข้อมูล ไม่สำเร็จ ! " & ex.Message, "แจ้งเตือน")
+            Exit Sub
+        End Try
+        If i = 0 Then
+            CloseConnect()
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         End If
+        tran.Commit()
         If frm_Cut_Stock_List.Visible = True Then frm_Cut_Stock_List.Search_Data()
 
         msg_ok("บันทึกข้อมูล สำเร็จ", "สำเร็จ")
