@@ -482,8 +482,10 @@ Public Class frm_Recive_List
 
             M_cd.connect()
             ' Each line's received quantity is subtracted from product stock, one statement per
-            ' line. If an update matches no product, the loop stops. Subtractions already made
-            ' stay in place, and neither status is changed.
+            ' line. If an update matches no product, the loop stops. The stock and status updates
+            ' share one transaction, so closing the connection there rolls back the subtractions
+            ' already made, and neither status is changed.
+            Dim tran As SqlClient.SqlTransaction = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2).BeginTransaction()
             For Row = 0 To Dt.Rows.Count - 1
                 M_cd.Sql = "update tb_product set P_Qty-=@P_Qtyin Where P_id=@P_ID"
                 If My.Settings.Swicht_ConnectionString_Control = "" Then
@@ -491,9 +493,11 @@ Public Class frm_Recive_List
                 Else
                     M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
                 End If
+                M_cd.cmd.Transaction = tran
                 M_cd.cmd.Parameters.AddWithValue("@P_Qtyin", CDbl(Dt.Rows(Row)!P_Qtyin))
                 M_cd.cmd.Parameters.AddWithValue("@P_ID", Dt.Rows(Row)!P_ID.ToString)
                 If M_cd.cmd.ExecuteNonQuery = 0 Then
+                    M_cd.CloseConnect()
                     M_cd.msg_error("Dow_Stock_tb_Product สินค้าไม่สำเร็จ", "ผิดพลาด")
                     Exit Sub
                 End If
@@ -508,10 +512,12 @@ Public Class frm_Recive_List
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
+            M_cd.cmd.Transaction = tran
             M_cd.cmd.Parameters.AddWithValue("@Bil_ID", Bil_ID)
             ' If the bill has no rows in TB_In_Out_Sub, this updates zero rows and the header
             ' keeps its "รับเข้า" status.
             If M_cd.cmd.ExecuteNonQuery = 0 Then
+                M_cd.CloseConnect()
                 M_cd.msg_error("Return_Stock_tb_Product สินค้าไม่สำเร็จ", "ผิดพลาด")
                 Exit Sub
             End If
@@ -523,11 +529,14 @@ Public Class frm_Recive_List
             Else
                 M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
             End If
+            M_cd.cmd.Transaction = tran
             M_cd.cmd.Parameters.AddWithValue("@Bil_ID", Bil_ID)
             If M_cd.cmd.ExecuteNonQuery = 0 Then
+                M_cd.CloseConnect()
                 M_cd.msg_error("ปรับ Status BiLL ผิดพลาด !", "ผิดพลาด")
                 Exit Sub
             End If
+            tran.Commit()
 
             ' The list is reloaded so the reverted bill shows as NEW and the totals are refreshed.
             Search_Data()

@@ -328,4 +328,28 @@ Public Class PurchasingTests
         Ui.CloseDialog(dl)
         Ui.Run(Sub() list.Close())
     End Sub
+
+    <Fact>
+    Public Sub Returning_a_receipt_with_a_line_of_a_deleted_product_leaves_the_stock_of_its_other_lines()
+        Behind.OpenMain()
+        Dim dl = Uid("DL"), bil = Uid("RC"), kept = Uid("P"), gone = Uid("P")
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p0)", dl)
+        Behind.Scalar("insert into TB_Product (P_ID, P_Name, P_Qty) values (@p0, @p0, 10)", kept)
+        Behind.Scalar("insert into TB_In (Bil_ID, Bil_date, Bil_DL_ID, Bil_Qty, Bil_Price, Bil_Status, Shop_ID) values (@p0, @p1, @p2, 6, 60, @p3, @p4)", bil, Today, dl, "รับเข้า", Behind.ShopID)
+        For Each prd In {kept, gone} ' gone: its product was deleted after the receipt
+            Behind.Scalar("insert into TB_In_Out_Sub (Bil_ID, P_ID, P_Qtyin, P_Price, P_T_Price, P_Status) values (@p0, @p1, 3, 10, 30, @p2)", bil, prd, "รับเข้า")
+        Next
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Recive_List
+                              f.Show()
+                              Return f
+                          End Function)
+        Ui.ClickCell(list.DataGridView1, 3, RowOf(list.DataGridView1, 3, bil)).WaitOne()
+        Ui.Post(Sub() list.Btn_Return.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.AnswerMessage()
+        Assert.Equal(10D, CDec(Behind.Scalar("select P_Qty from TB_Product where P_ID=@p0", kept)))
+        Assert.Equal("รับเข้า", CStr(Behind.Scalar("select Bil_Status from TB_In where Bil_ID=@p0", bil)))
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
