@@ -283,7 +283,7 @@ Public Class frm_MR_bill_list
                 .Rows(ix).Cells(3).Value = dt.Rows(ix)("PJ_Name").ToString()
                 .Rows(ix).Cells(4).Value = dt.Rows(ix)("H_Name").ToString()
                 .Rows(ix).Cells(5).Value = dt.Rows(ix)("mr_number").ToString()
-                .Rows(ix).Cells(6).Value = CDbl(dt.Rows(ix)("quantity")).ToString("#,##0")
+                .Rows(ix).Cells(6).Value = M_gn.SafeToDoubleString(dt.Rows(ix)("quantity"), "#,##0")
 
                 .Rows(ix).Cells(7).Value = M_gn.SafeToDoubleString(dt.Rows(ix)("total_price"), "#,##0.00")
                 .Rows(ix).Cells(8).Value = M_gn.SafeToDoubleString(dt.Rows(ix)("total_service_cost"), "#,##0.00")

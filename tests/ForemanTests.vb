@@ -189,6 +189,24 @@ Public Class ForemanTests
     End Sub
 
     <Fact>
+    Public Sub Requisition_without_lines_is_listed()
+        Dim k = MakeHouse()
+        ' A header with no item rows yet: its quantity is NULL in the list's query.
+        Dim id = CInt(Behind.Scalar("insert into tbl_MR_Header (mr_number, mr_date, request_date, pj_id, h_id, request_by, approved_by, mr_status) values (@p0, @p1, @p1, @p2, @p3, 'a', 'b', @p4); select SCOPE_IDENTITY()", "MR" & k, Today, "PJ" & k, "H" & k, "รออนุมัติ"))
+        Try
+            Dim list = OpenRequisitions(Of frm_MR_bill_list)(Function(m) m.btn_mr_bil)
+            Dim shown = Ui.Run(Function()
+                                   list.Btn_Search.PerformClick()
+                                   Return CStr(list.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Tag IsNot Nothing AndAlso CType(x.Tag, Tuple(Of String, String, String)).Item1 = CStr(id)).Cells(6).Value)
+                               End Function)
+            Assert.Equal("0", shown)
+            Ui.Run(Sub() list.Close())
+        Finally
+            Behind.Scalar("delete from tbl_MR_Header where mr_id=@p0", id)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub House_picture_is_stored_from_the_dashboard()
         Dim k = MakeHouse()
         Dim dash = OpenHouse(k)
