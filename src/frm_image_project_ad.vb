@@ -355,17 +355,7 @@ Public Class frm_image_project_ad
         ' row.
         Dim imagePath As String = dt.Rows(0)("image_path").ToString
 
-        ' เช็คว่าใช้ที่ไหน
-        If My.Settings.Swicht_ConnectionString_Control = "" Then
-            ' 🔸 ลบไฟล์ภาพภายใน
-            M_upload_image_videos.DeleteImageMediaFile_Local(imagePath, PictureBox1)
-        Else
-            '🔹 ลบภาพออกจาก Server
-            M_upload_image_videos.DeleteImage_Server(imagePath)
-        End If
-
-        ' The old file is deleted before the new one is written, so it is already gone if the save
-        ' or upload below fails.
+        ' The old file is deleted below, only once the row points to the new one.
         Dim imageName As String = CleanTextinput(txt_imageName.Text)
         Dim image = PictureBox1.Image
 
@@ -391,6 +381,20 @@ Public Class frm_image_project_ad
                 End If
             Else
                 MessageBox.Show("ไม่พบชื่อเซิร์ฟเวอร์สำหรับเก็บภาพ กรุณาระบุชื่อที่หน้าตั้งค่าโปรแกรม", "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+
+        ' A failed save leaves the row on the old path, and an unchanged name has just been
+        ' overwritten in place; in both cases the old file stays.
+        Sql = $"SELECT image_path FROM TB_Home_images WHERE {where_clause}"
+        If cmd_excuteTeDataTable().Rows(0)("image_path").ToString <> imagePath Then
+            ' เช็คว่าใช้ที่ไหน
+            If My.Settings.Swicht_ConnectionString_Control = "" Then
+                ' 🔸 ลบไฟล์ภาพภายใน
+                M_upload_image_videos.DeleteImageMediaFile_Local(imagePath, PictureBox1)
+            Else
+                '🔹 ลบภาพออกจาก Server
+                M_upload_image_videos.DeleteImage_Server(imagePath)
             End If
         End If
 

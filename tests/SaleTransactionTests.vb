@@ -455,6 +455,31 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Project_picture_keeps_its_file_when_its_replacement_is_not_uploaded()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim folder = IO.Path.Combine(AppFixture.MediaData, "Images", "Home_images")
+        IO.Directory.CreateDirectory(folder)
+        Using b As New Bitmap(40, 30)
+            b.Save(IO.Path.Combine(folder, "ห้องครัว" & tag & ".jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Behind.Scalar("insert into TB_Home_images (category_image, pj_id, image_name, image_path) values (@p0, @p1, @p2, @p3)", "ภาพ" & tag, "PM" & tag, "ห้องครัว" & tag, "Images/Home_images/ห้องครัว" & tag & ".jpg")
+        Dim id = CStr(Behind.Scalar("select image_id from TB_Home_images where image_name=@p0", "ห้องครัว" & tag))
+        Dim f = Open_Media(tag)
+        Ui.Run(Sub() f.FlowLayoutPanel2.Controls.Cast(Of Button)().Single(Function(b) b.Name = id).PerformClick())
+        Ui.Post(Sub() f.Btn_edit_image.PerformClick())
+        Dim im = Ui.WaitFor(Of frm_image_project_ad)()
+        ' A name of spaces passes the form's check but names no file, so the server copy is refused.
+        Ui.Run(Sub() im.txt_imageName.Text = "   ")
+        Ui.Post(Sub() im.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("อัปโหลดภาพไม่สำเร็จ กรุณาตรวจสอบเซิร์ฟเวอร์", Ui.AnswerMessage())
+        Ui.CloseDialog(im)
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("Images/Home_images/ห้องครัว" & tag & ".jpg", Behind.Scalar("select image_path from TB_Home_images where image_id=@p0", CInt(id)))
+        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "ห้องครัว" & tag & ".jpg")))
+    End Sub
+
+    <Fact>
     Public Sub Project_video_and_picture_are_stored_on_the_media_server_shown_again_and_deleted()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Dim clip = IO.Path.Combine(IO.Path.GetTempPath(), "clip" & tag & ".mp4"), pic = IO.Path.Combine(IO.Path.GetTempPath(), "pic" & tag & ".png")
