@@ -177,22 +177,21 @@ Public Class frm_Home_inspection_ad_image
                 ' An empty setting means local file storage with connection Cn. Anything else
                 ' means the server with Cn2. Save_image and SaveName_file_Path make the same
                 ' choice, so all three branches must stay in step.
-                If My.Settings.Swicht_ConnectionString_Control = "" Then
-                    ' The old file is deleted first, and Save_image runs only if the delete
-                    ' returns True.
-                    If M_upload_image_videos.DeleteImageMediaFile_Local(image_path, Nothing) Then
-                        Call Save_image()
-
+                ' Save_image runs first. The old file is deleted only once the row points to
+                ' another path, so a failed save or upload keeps it, and a file saved again under
+                ' the same path is not removed.
+                Call Save_image()
+                M_cd.Sql = String.Format("SELECT image_id,image_path FROM TB_Home_inspection_images WHERE {0}", queryFilter)
+                If M_cd.cmd_excuteTeDataTable().Rows(0)("image_path").ToString() <> image_path Then
+                    If My.Settings.Swicht_ConnectionString_Control = "" Then
+                        If Not M_upload_image_videos.DeleteImageMediaFile_Local(image_path, Nothing) Then
+                            MessageBox.Show("ลบรูปภาพเดิมออกไม่สำเร็จ กรุณาตรวจ", "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End If
                     Else
-                        MessageBox.Show("ลบรูปภาพเดิมออกไม่สำเร็จ กรุณาตรวจ", "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End If
-                Else
 
-                    If M_upload_image_videos.DeleteImage_Server(image_path) Then
-                        Call Save_image()
-
-                    Else
-                        MessageBox.Show("ลบรูปภาพเดิมออกไม่สำเร็จ กรุณาตรวจสอบเซิร์ฟเวอร์", "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        If Not M_upload_image_videos.DeleteImage_Server(image_path) Then
+                            MessageBox.Show("ลบรูปภาพเดิมออกไม่สำเร็จ กรุณาตรวจสอบเซิร์ฟเวอร์", "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End If
                     End If
                 End If
 
