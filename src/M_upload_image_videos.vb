@@ -209,7 +209,8 @@ Module M_upload_image_videos
             ' ✅ **โหลดภาพจากไฟล์ชั่วคราวไปแสดงใน PictureBox**
             If File.Exists(tempFile) Then
                 Using fs As New FileStream(tempFile, FileMode.Open, FileAccess.Read)
-                    pictureBox.Image = Image.FromStream(fs)
+                    ' A Bitmap copy, as for a local file, so the image no longer needs fs.
+                    pictureBox.Image = New Bitmap(Image.FromStream(fs))
                 End Using
                 Debug.WriteLine("🖼️ โหลดภาพสำเร็จ")
                 Return True
