@@ -484,8 +484,8 @@ Public Class frm_Reservation_ad
             M_cd.msg_ok("แก้ไขข้อมูล สำเร็จ", "สำเร็จ")
             Print_Preview() 'Print Preview Report
             ' This check uses the customer and price read before the update. The receipt edit
-            ' window opens only when one of them changed.
-            If Cus_ID_1 <> Txt_Cus_ID.Text Or CDbl(Re_Price_1) <> CDbl(Txt_Price.Text) Then 'Use Value Check Edit
+            ' window opens only when one of them changed and the reservation has a receipt.
+            If (Cus_ID_1 <> Txt_Cus_ID.Text Or CDbl(Re_Price_1) <> CDbl(Txt_Price.Text)) And Bil_Tax_ID <> "" Then 'Use Value Check Edit
                 Open_Bil_invoice_Edit()
             End If
             Clear_TextBox()

@@ -211,6 +211,26 @@ Public Class SaleTransactionTests
     End Sub
 
     <Fact>
+    Public Sub Reservation_without_a_receipt_is_saved_with_a_new_price()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Dim hid = Seed_House(tag)
+        Behind.Scalar("insert into TB_Reservation (Shop_ID, Re_ID, Re_date, Cus_ID, Home_ID, Home_name, PJ_Name, Re_Day1, Re_Day2, Re_Price, User_EM) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 7, 30, @p7, @p8)", Behind.ShopID, "RP" & tag, Today, "CS" & tag, hid, "บ้าน " & tag, "โครงการ " & tag, 5000, "sale" & tag)
+        Behind.Scalar("insert into TB_Reservation_Extra_Free (Re_ID, Extra_Free, Extra_Price) values (@p0, @p1, @p2)", "RP" & tag, "แอร์", 12000)
+        Dim list = Open_List(Of frm_Reservation_list)(Function(m) m.btn_reservation_list, "RP" & tag, "RP" & tag)
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        Dim re = Ui.WaitFor(Of frm_Reservation_ad)()
+        Ui.Run(Sub() re.Txt_Price.Text = "6,000.00")
+        Ui.Post(Sub() re.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        ' There is no receipt to open for editing, so the form closes.
+        Ui.WaitUntil(Function() Not Ui.Run(Function() re.Visible))
+        Assert.False(Ui.Run(Function() re.Visible))
+        Assert.Equal(6000D, CDec(Behind.Scalar("select Re_Price from TB_Reservation where Re_ID=@p0", "RP" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub Extra_free_items_are_searched_by_a_name_with_braces()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Behind.OpenMain()
