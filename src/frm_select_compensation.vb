@@ -182,7 +182,7 @@ Public Class frm_select_compensation
                         Dim Compensation_ID As String = .Rows(i).Cells(1).Value
                         Dim Detail As String = .Rows(i).Cells(3).Value
                         Dim Amount As Double = .Rows(i).Cells(4).Value
-                        Dim Remark As String = .Rows(i).Cells(6).Value
+                        Dim Remark As String = .Rows(i).Cells(6).Value.ToString
 
                         M_cd.connect()
                         M_cd.Sql = "insert into TB_Emproyee_compensation_record (

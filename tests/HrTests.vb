@@ -255,7 +255,7 @@ Public Class HrTests
     End Sub
 
     <Fact>
-    Public Sub Compensation_save_that_fails_on_a_row_keeps_the_employees_earlier_items()
+    Public Sub Compensation_row_whose_remark_was_cleared_is_saved_beside_the_earlier_items()
         Dim tag = Unique("")
         Dim cat = "ฝ่ายขนส่ง" & tag
         Dim catId = Behind.Scalar("insert into TB_Emproyee_Category (category_name) values (@p0); select SCOPE_IDENTITY()", cat)
@@ -284,11 +284,11 @@ Public Class HrTests
                End Sub)
         Ui.Post(Sub() pick.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
-        Assert.StartsWith("บันทึกข้อมูล ไม่สำเร็จ !", Ui.AnswerMessage())
-        Ui.CloseDialog(pick)
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
         Ui.Run(Sub() f.Close())
         Ui.Run(Sub() list.Close())
-        Assert.Equal(1500, CInt(Behind.Scalar("select sum(Amount) from TB_Emproyee_compensation_record where Em_ID = @p0", "EK" & tag)))
+        Assert.Equal(2200, CInt(Behind.Scalar("select sum(Amount) from TB_Emproyee_compensation_record where Em_ID = @p0", "EK" & tag)))
+        Assert.Equal("", CStr(Behind.Scalar("select Remark from TB_Emproyee_compensation_record where Em_ID = @p0 and Amount = 700", "EK" & tag)))
     End Sub
 
     <Fact>
