@@ -162,7 +162,7 @@ Public Module ServiceReceiptPrinter
 
                     ' The tax ID is drawn on the phone line, at the same y, but shifted right, so
                     ' it must stay short enough to fit beside the phone.
-                    If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                    If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                         e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(5), SteemY)
                     End If
                 Catch ex As Exception
@@ -174,7 +174,7 @@ Public Module ServiceReceiptPrinter
                     SteemY += 20
                     e.Graphics.DrawString("Tel : " & Dat.Rows(0)("Shop_Phone").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(1), SteemY)
 
-                    If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                    If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                         e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(4), SteemY)
                     End If
                 End Try
@@ -187,7 +187,7 @@ Public Module ServiceReceiptPrinter
                 SteemY += 20
                 e.Graphics.DrawString("Tel : " & Dat.Rows(0)("Shop_Phone").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(1), SteemY)
 
-                If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                     e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(4), SteemY)
                 End If
             End If
@@ -346,7 +346,7 @@ Public Module ServiceReceiptPrinter
                     Tic += 20
                     e.Graphics.DrawString("Tel : " & Dat.Rows(0)("Shop_Phone").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(3), Tic)
 
-                    If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                    If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                         e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(5), Tic)
                     End If
                 Catch ex As Exception
@@ -358,7 +358,7 @@ Public Module ServiceReceiptPrinter
                     Tic += 20
                     e.Graphics.DrawString("Tel : " & Dat.Rows(0)("Shop_Phone").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(1), Tic)
 
-                    If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                    If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                         e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(4), Tic)
                     End If
                 End Try
@@ -371,7 +371,7 @@ Public Module ServiceReceiptPrinter
                 Tic += 20
                 e.Graphics.DrawString("Tel : " & Dat.Rows(0)("Shop_Phone").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(1), Tic)
 
-                If Dat.Rows(0)("Shop_Tax_ID") <> "" Then
+                If Dat.Rows(0)("Shop_Tax_ID").ToString() <> "" Then
                     e.Graphics.DrawString("เลขผู้เสียภาษี : " & Dat.Rows(0)("Shop_Tax_ID").ToString() & "", Bil_Font_14, Brushes.Black, ArrX(4), Tic)
                 End If
             End If

@@ -224,4 +224,33 @@ Public Class ServiceTests
             Assert.False(Ui.Inked(page, New Rectangle(60, totals + 1, 30, 30)), "an item row is drawn over the totals at " & totals)
         Next
     End Sub
+
+    <Fact>
+    Public Sub A4_service_receipt_is_drawn_for_a_shop_saved_without_a_Shop_Tax_ID()
+        Dim k = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Behind.OpenMain()
+        ' A shop as frm_Shop saves it: its tax number goes to Shop_Taxid, and Shop_Tax_ID stays NULL.
+        Behind.Scalar("insert into tb_Shop (Shop_ID, Shop_Name, Shop_Phone, Zis_Pic_X, Zis_Pic_Y, Shop_Taxid) values (@p0, @p1, '021234567', 90, 90, '0105551234567')", "SV" & k, "ร้าน " & k)
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last) values (@p0, @p1)", "C" & k, "ลูกค้า " & k)
+        Behind.Scalar("insert into tb_Myservice (Bil_ID, Shop_ID, Cus_ID, Date_Bil, Date_Rcv, EM_Name, Status_Waranty, Qty_Waranty, Date_End_Waranty, Type_Vat, Total_Price, Total_Discount, Total_Price_Next, Total_Vat, Total_Price_Vat_Next, Status_Bil) values (@p0, @p1, @p2, @p3, @p3, @p4, 'อยู่ในประกัน', 30, @p3, 'NonVat', 500, 0, 500, 0, 500, @p5)", "SR" & k, "SV" & k, "C" & k, Today, Behind.UserName, ServiceReceiptPrinter.ReturnedStatus)
+        Behind.Scalar("insert into tb_Myservice_Sub (Bil_ID, Shop_ID, Prd_ID, Detail_List, Qty_List, Price_Sale, Price_Sale_Next) values (@p0, @p1, 'P1', 'ค่าซ่อม', 1, 500, 500)", "SR" & k, "SV" & k)
+        ' The rows ShowPreview loads for the bill, then its page as DrawReceipt draws it.
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
+        Dim load = Function(q As String) DirectCast(GetType(ServiceReceiptPrinter).GetMethod("LoadReceiptTable", flags).Invoke(Nothing, {q, "SR" & k, "SV" & k}), DataTable)
+        Dim dat = load("SELECT FORMAT(TBM.Date_Rcv, 'dd MMMM yyyy', 'TH') AS Date_Rcv_TH, TBM.*, TBS.*, TBC.* FROM tb_Myservice TBM INNER JOIN tb_Shop TBS ON TBM.Shop_ID = TBS.Shop_ID INNER JOIN tb_Customer TBC ON TBM.Cus_ID = TBC.Cus_ID WHERE TBM.Bil_ID = @Bil_ID AND TBM.Shop_ID = @Shop_ID")
+        Dim items = load("SELECT * FROM tb_Myservice_Sub WHERE Bil_ID = @Bil_ID AND Shop_ID = @Shop_ID")
+        Dim paper = ElvoVio._0._0.My.MySettings.Default.Print_Receipt
+        ElvoVio._0._0.My.MySettings.Default.Print_Receipt = "กระดาษA4"
+        Dim page As Bitmap
+        Try
+            Using doc As New Printing.PrintDocument()
+                AddHandler doc.PrintPage, Sub(s, e) GetType(ServiceReceiptPrinter).GetMethod("DrawReceipt", flags).Invoke(Nothing, {e, dat, items})
+                page = Ui.DrawPage(doc)
+            End Using
+        Finally
+            ElvoVio._0._0.My.MySettings.Default.Print_Receipt = paper
+        End Try
+        ' The copy below the original is drawn too.
+        Assert.True(Ui.Inked(page, New Rectangle(60, 600, 700, 300)))
+    End Sub
 End Class
