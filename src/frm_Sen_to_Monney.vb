@@ -164,12 +164,19 @@ Public Class frm_Sen_to_Monney
         End If
 
         Sql = "insert into tb_Book_Bank values(@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_s,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)"
-        ' An empty setting selects Cn, otherwise Cn2. Both inserts make the same choice.
+        ' An empty setting selects Cn, otherwise Cn2. Both inserts make the same choice, and they
+        ' and the bill number queries between them run in one transaction on that open connection.
+        If Not connect() Then
+            Exit Sub
+        End If
+        Dim tran As SqlTransaction = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2).BeginTransaction()
+        Try
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         ' Du1 is reused by the second insert, so both entries carry the same date.
         Dim Du1 As String = Format(DateTimePicker1.Value, "yyyy-MM-dd")
@@ -195,9 +202,10 @@ Public Class frm_Sen_to_Monney
         cmd.Parameters.AddWithValue("EM_Pay", "-")
         cmd.Parameters.AddWithValue("Cus_id", "0")
 
-        ' The two inserts run as separate commands. If this second stage stops, the outgoing entry
-        ' from the first insert stays recorded.
+        ' If either insert fails or throws, closing the connection rolls back the transaction, so
+        ' the outgoing entry is not kept without the incoming one.
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_error("เพิ่มข้อมูลชุดบัญชีต้นทาง ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
@@ -207,12 +215,12 @@ Public Class frm_Sen_to_Monney
         Txt_Bills.Text = ""
 
         Sql = "select Count(LineID) from tb_Book_Bank"
-        Dim H3 As Integer = cmd_excuteScalar() + 1
+        Dim H3 As Integer = New SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() + 1
         Txt_Bills.Text = Date.Now.Year + 543 & "-" & H3.ToString.PadLeft(7, "0")
         Sql = "select count (Bills) from tb_Book_Bank where Bills='" & Txt_Bills.Text & "'"
-        If cmd_excuteScalar() > 0 Then
+        If New SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() > 0 Then
             Sql = "select Max(LineID) from tb_Book_Bank"
-            Dim H4 As Integer = cmd_excuteScalar() + 1
+            Dim H4 As Integer = New SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() + 1
             Txt_Bills.Text = Date.Now.Year + 543 & "-" & H4.ToString.PadLeft(7, "0")
         End If
         Sql = "insert into tb_Book_Bank values(@Date,@FT_Date,@Bills,@Book_ID,@Book_Name,@Book_s,@Type,@Detail,@Qty,@M_RCV,@M_Pay,@T_M_RCV,@T_M_Pay,@M_Total_Next,@Shop_ID,@Remark,@EM_RCV,@EM_Pay,@Cus_id)"
@@ -221,6 +229,7 @@ Public Class frm_Sen_to_Monney
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Date", Du1)
         cmd.Parameters.AddWithValue("FT_Date", GetdateStart(DateTimePicker1.Value))
@@ -243,9 +252,15 @@ Public Class frm_Sen_to_Monney
         cmd.Parameters.AddWithValue("Cus_id", "0")
 
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_error("เพิ่มข้อมูลชุดบัญชีปลายทาง ไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
+        tran.Commit()
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
 
         msg_ok("บันทึกข้อมูลการโอนเงินสำเร็จ สำเร็จ", "สำเร็จ")
         Sql = "select * from Tb_Program_Setting Where Shop_ID='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
