@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Moves an amount from a source book to a chosen destination book. It writes one payment row and
-''' one receipt row to tb_Book_ACC.
+''' one receipt row to tb_Book_ACC, in one transaction.
 ''' </summary>
 Public Class frm_Book_Money_Tranfer
     Dim MoneyOnl As Double = 0
@@ -46,22 +46,28 @@ Public Class frm_Book_Money_Tranfer
     End Sub
     Dim Bill_ID As String
     ''' <summary>
+    ''' The transaction of the two inserts while it is open; the numbering between them reads
+    ''' through it, as M_cd's helpers cannot join it.
+    ''' </summary>
+    Dim tran As SqlClient.SqlTransaction = Nothing
+    ''' <summary>
     ''' Sets Bill_ID to yyMMdd-NNNNNN, one above the highest running part already in tb_Book_ACC.
     ''' </summary>
     Friend Sub genarate_Grp_Prd_ID()
         ' The date prefix comes from the database server clock, not from DateTimePicker1.
         M_cd.Sql = "select getdate()as To_day,format(Getdate(),'yyMMdd')as YMD"
-        Dim dt As DataTable = M_cd.cmd_excuteTeDataTable
+        Dim dt As New DataTable
+        If tran Is Nothing Then dt = M_cd.cmd_excuteTeDataTable Else Call New SqlClient.SqlDataAdapter(New SqlClient.SqlCommand(M_cd.Sql, tran.Connection, tran)).Fill(dt)
         Dim YMD As String = dt.Rows(0).Item("YMD")
         Try
             M_cd.Sql = "select count(LineID) from tb_Book_ACC"
             ' When the table is empty, numbering starts at 000001.
-            If M_cd.cmd_excuteScalar > 0 Then
+            If If(tran Is Nothing, M_cd.cmd_excuteScalar, New SqlClient.SqlCommand(M_cd.Sql, tran.Connection, tran).ExecuteScalar) > 0 Then
                 ' Takes everything after the first '-' as the running part. The text sort only
                 ' matches numeric order because every number is padded to six digits. For example,
                 ' "210601-000005" gives 5 and the next number is 210601-000006.
                 M_cd.Sql = "select Top(1) SUBSTRING(Number,CHARINDEX('-',Number)+1,10)as Maxid from tb_Book_ACC Order by Maxid DESC"
-                Dim Runid As Integer = CInt(M_cd.cmd_excuteScalar)
+                Dim Runid As Integer = CInt(If(tran Is Nothing, M_cd.cmd_excuteScalar, New SqlClient.SqlCommand(M_cd.Sql, tran.Connection, tran).ExecuteScalar))
                 ' The running part never restarts per day; only the yyMMdd prefix changes. If
                 ' yesterday ended at 000005, today's first entry is 210602-000006.
                 Dim ID_Now As Integer = Runid + 1
@@ -120,15 +126,23 @@ Public Class frm_Book_Money_Tranfer
         ' Bill_ID must be set before Insert_Data_Pay runs, because both inserts read the field and
         ' not a parameter.
         Call genarate_Grp_Prd_ID() 'เรียก ระบบ runid มา 1 ชุดเช่น 210601-000005
-        Call Insert_Data_Pay()
+        Try
+            Call Insert_Data_Pay()
+        Finally
+            ' Closing the connection rolls back a transaction that Insert_Data_RCV did not commit.
+            M_cd.CloseConnect()
+            tran = Nothing
+        End Try
     End Sub
 
     ''' <summary>
-    ''' Writes the payment row for the source book, then hands over to the receipt insert.
+    ''' Writes the payment row for the source book, then hands over to the receipt insert. Both
+    ''' run in the transaction begun here.
     ''' </summary>
     Private Sub Insert_Data_Pay()
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         M_cd.connect()
+        tran = If(My.Settings.Swicht_ConnectionString_Control = "", M_cd.Cn, M_cd.Cn2).BeginTransaction()
         M_cd.Sql = "insert into tb_Book_ACC (Date,FT_Date,Number,Book_Acc,Type_M,Detail,Qty,Money_RCV,Money_Pay,Remark,EM_RCV,EM_Pay,Remark_Bil,Cus_id,Group_Detail,Book_Number,Shop_ID,Price_Vat,Price_Vat_N,Type_Vat,Vat_Persen,Chk_Vat_N,Vat_N_Persen,Unit,Username,Bill_Status) values (@Date,@FT_Date,@Number,@Book_Acc,@Type_M,@Detail,@Qty,@Money_RCV,@Money_Pay,@Remark,@EM_RCV,@EM_Pay,@Remark_Bil,@Cus_id,@Group_Detail,@Book_Number,@Shop_ID,@Price_Vat,@Price_Vat_N,@Type_Vat,@Vat_Persen,@Chk_Vat_N,@Vat_N_Persen,@Unit,@Username,@Bill_Status)"
         ' An empty CN_Type uses Cn, anything else uses Cn2. Both inserts make the same choice, so
         ' they go to the same connection.
@@ -137,6 +151,7 @@ Public Class frm_Book_Money_Tranfer
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
         End If
+        M_cd.cmd.Transaction = tran
 
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("Date", M_gn.GetdateStart_EN(DateTimePicker1.Value)).ToString
@@ -192,6 +207,7 @@ Public Class frm_Book_Money_Tranfer
         Else
             M_cd.cmd = New SqlClient.SqlCommand(M_cd.Sql, M_cd.Cn2)
         End If
+        M_cd.cmd.Transaction = tran
 
         M_cd.cmd.Parameters.Clear()
         M_cd.cmd.Parameters.AddWithValue("Date", M_gn.GetdateStart_EN(DateTimePicker1.Value)).ToString
@@ -225,6 +241,7 @@ Public Class frm_Book_Money_Tranfer
             Call M_cd.msg_error("รับโอนไม่สำเร็จ !", "ผิดพลาด")
             Exit Sub
         End If
+        tran.Commit()
 
         'เมื่อบันทึกเสร็จแล้ว
         If frm_Book_List.Visible Then
