@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Takes payment for the bill whose ID is in Lbl_Bil_id, marks its lines and header as receipted,
-''' adds a TB_Receipt row, then prints.
+''' adds a TB_Receipt row, all in one transaction, then prints.
 ''' </summary>
 Public Class frm_RCV_Money
     ''' <summary>
@@ -12,6 +12,10 @@ Public Class frm_RCV_Money
     ''' option.
     ''' </summary>
     Private Chk_5 As String
+    ''' <summary>
+    ''' The transaction of Confirm_OK's two updates and Create_Receipt's insert.
+    ''' </summary>
+    Private tran As SqlClient.SqlTransaction
     Private Sub frm_RCV_Money_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Home_icon
 
@@ -145,6 +149,8 @@ Public Class frm_RCV_Money
         End If
 
         M_cd.connect()
+        tran = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2).BeginTransaction()
+        Try
         '============ ปรับสถานะ In out sub ============
         Sql = "update TB_In_Out_Sub set P_Status='ใบเสร็จรับเงิน' Where Bil_ID=@Bil_ID"
         ' Every write in this form picks Cn or Cn2 by this same setting, so all three reach the
@@ -154,12 +160,14 @@ Public Class frm_RCV_Money
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.AddWithValue("Bil_ID", Lbl_Bil_id.Text)
 
-        ' The three writes are separate commands; stopping after this one leaves the lines already
-        ' marked while the bill is not.
+        ' The three writes share the transaction, committed by Create_Receipt; when one fails or
+        ' throws, closing the connection rolls back the writes before it.
         Dim dark As Integer = cmd.ExecuteNonQuery
         If dark = 0 Then
+            M_cd.CloseConnect()
             M_cd.msg_error("ปรับสถานะใบเสร็จรับเงิน ผิดพลาด !", "ผิดพลาด")
             Exit Sub
         End If
@@ -174,6 +182,7 @@ Public Class frm_RCV_Money
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Bil_ID", Lbl_Bil_id.Text)
         cmd.Parameters.AddWithValue("Bil_Status", "ใบเสร็จรับเงิน")
@@ -202,6 +211,7 @@ Public Class frm_RCV_Money
 
         Dim Completemsg = cmd.ExecuteNonQuery
         If Completemsg = 0 Then
+            M_cd.CloseConnect()
             M_cd.msg_error("อัพเดทการรับเงิน ผิดพลาด !", "ผิดพลาด")
             Exit Sub
         Else
@@ -227,6 +237,10 @@ Public Class frm_RCV_Money
             reset_fm = Nothing
             Me.Close()
         End If
+        Catch ex As Exception
+            M_cd.CloseConnect()
+            Throw
+        End Try
     End Sub
 
     Private Sub Create_Receipt()
@@ -238,6 +252,7 @@ Public Class frm_RCV_Money
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Re_id", Txt_Receipt_ID.Text)
         ' Re_date comes from DateTimePicker1, while the number's date part comes from Today, so
@@ -247,9 +262,11 @@ Public Class frm_RCV_Money
 
         Dim dark_2 As Integer = cmd.ExecuteNonQuery
         If dark_2 = 0 Then
+            M_cd.CloseConnect()
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
             Exit Sub
         End If
+        tran.Commit()
         '=========================================
     End Sub
 
