@@ -298,15 +298,23 @@ Partial Public Class Ad_New_Jumnum
             '---ค้นหา และ เช็คสถานะ ความซ้ำกันของ บิล
             Sql = "select count(Bil_ID) from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID='" & .txt_Count_Level_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
             ' A term row for the same bill, level and shop is replaced: it is deleted first, then
-            ' inserted below. A delete that removes no rows is ignored.
+            ' inserted below. A delete that removes no rows is ignored. The delete runs in a
+            ' transaction that the insert joins, so the old row comes back (closing the connection
+            ' rolls back) when the insert is not made.
+            Dim tran As SqlTransaction = Nothing
             If cmd_excuteScalar() > 0 Then
                 '---- ถ้าซ้ำกัน ให้ ลบ ข้อมูล และ สัญญาเก่า
                 Try
                     Sql = "delete from tb_Jumnum_Sub Where Bil_ID='" & txt_Bil_ID.Text.Replace("'", "''") & "' AND Level_ID='" & .txt_Count_Level_ID.Text.Replace("'", "''") & "' AND Shop_ID ='" & Frm_main.StatusLbl_Shop_ID.Text.Replace("'", "''") & "'"
-                    If cmd_excuteNonquery() = 0 Then
+                    If Not connect() Then
+                        Exit Sub
+                    End If
+                    tran = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2).BeginTransaction()
+                    If New SqlCommand(Sql, tran.Connection, tran).ExecuteNonQuery() = 0 Then
                     End If
                 Catch ex As Exception
                     ' If the delete fails, the insert is skipped.
+                    CloseConnect()
                     msg_confirm("กระบวนการ insert_into_tb_Jumnum_Sub ผิดพลาด !", "แจ้งเตือน")
                     Exit Sub
                 End Try
@@ -320,7 +328,10 @@ Partial Public Class Ad_New_Jumnum
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            cmd.Transaction = tran
 
+            Dim i As Integer
+            Try
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("Bil_ID", txt_Bil_ID.Text)
             cmd.Parameters.AddWithValue("Level_ID", .txt_Count_Level_ID.Text)
@@ -352,10 +363,17 @@ Partial Public Class Ad_New_Jumnum
             cmd.Parameters.AddWithValue("Dok_Bath", 0)
             cmd.Parameters.AddWithValue("Qty_Gmail_Post", 0)
 
-            If cmd.ExecuteNonQuery = 0 Then
+            i = cmd.ExecuteNonQuery
+            Catch ex As Exception
+                CloseConnect()
+                Throw
+            End Try
+            If i = 0 Then
+                CloseConnect()
                 msg_error("ไม่สามารถ insert into tb_Jumnum ได้ !", "ผิดพลาด")
                 Return
             Else
+                If tran IsNot Nothing Then tran.Commit()
                 Reset_Listview()
                 If Jumnum_List_Bil.Visible = True Then
                     Jumnum_List_Bil.Searcth_Listview(True)

@@ -513,4 +513,20 @@ Public Class FinanceTests
         Dim text = ReportsTests.PreviewText(), line = Join({"P1", "", "", "2.00", "500.00", "0.00", "0.00", "1,000.00"}, vbLf)
         Assert.Equal(1, (text.Length - text.Replace(line, "").Length) \ line.Length)
     End Sub
+
+    <Fact>
+    Public Sub Pawn_term_saved_again_with_an_empty_price_keeps_its_stored_row()
+        Dim main = Behind.OpenMain()
+        Ui.Run(Sub() main.StatusLbl_Shop_ID.Text = Behind.ShopID)
+        Dim bil = "J" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Behind.Scalar("insert into tb_Jumnum_Sub (Bil_ID, Level_ID, Shop_ID, Prd_Price) values (@p0, '1', @p1, 500)", bil, Behind.ShopID)
+        Ui.Run(Sub()
+                   ElvoVio._0._0.My.MyProject.Forms.Ad_New_Jumnum.txt_Bil_ID.Text = bil
+                   ElvoVio._0._0.My.MyProject.Forms.Ad_New_Jumnum_Level.txt_Count_Level_ID.Text = "1"
+                   ElvoVio._0._0.My.MyProject.Forms.Ad_New_Jumnum_Level.Txt_Prd_Price.Text = ""
+               End Sub)
+        ' The save stops on the empty price, and the term row it was to replace stays.
+        Assert.ThrowsAny(Of Exception)(Sub() Ui.Run(Sub() ElvoVio._0._0.My.MyProject.Forms.Ad_New_Jumnum.insert_into_tb_Jumnum_Sub()))
+        Assert.Equal(500D, CDec(Behind.Scalar("select Prd_Price from tb_Jumnum_Sub where Bil_ID=@p0", bil)))
+    End Sub
 End Class
