@@ -352,4 +352,74 @@ Public Class PurchasingTests
         Assert.Equal("รับเข้า", CStr(Behind.Scalar("select Bil_Status from TB_In where Bil_ID=@p0", bil)))
         Ui.Run(Sub() list.Close())
     End Sub
+
+    ''' <summary>A user's edit of a grid cell: the value typed, then CellEndEdit as the grid raises it.</summary>
+    Private Shared Sub Edit(grid As DataGridView, row As Integer, col As Integer, value As String)
+        Ui.Run(Sub()
+                   grid.Rows(row).Cells(col).Value = value
+                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_request_is_saved_with_its_lines_and_edited_without_duplicating_them()
+        Behind.OpenMain()
+        Dim tag = Uid("")
+        Dim supplier = CInt(Behind.Scalar("insert into tbl_supplier (supplier_code, supplier_name) values (@p0, @p1); select SCOPE_IDENTITY()", "SP" & tag, "ร้าน " & tag))
+        Dim division = CInt(Behind.Scalar("insert into tbl_division (division_name) values (@p0); select SCOPE_IDENTITY()", "ฝ่าย " & tag))
+        Dim category = CInt(Behind.Scalar("insert into tbl_expense_category (category_name) values (@p0); select SCOPE_IDENTITY()", "หมวด " & tag))
+        For Each item In {"ปูน", "ทราย"}
+            Behind.Scalar("insert into tbl_expense_category_item (category_id, item_code, item_name, item_unit) values (@p0, @p1, @p2, @p3)", category, item & tag, item & " " & tag, "ถุง")
+        Next
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_PR_bill_list
+                              f.Show()
+                              Return f
+                          End Function)
+        Ui.Post(Sub() list.Btn_Open_OR.PerformClick())
+        Dim pr = Ui.WaitFor(Of frm_PR_Create_bill)()
+        Dim number = Ui.Run(Function() pr.Txt_bill_Number.Text)
+        ' The supplier and division as frm_PR_suppiler_select and frm_division_select set them.
+        Ui.Run(Sub()
+                   pr.supplier_id = supplier : pr.txt_suppiler_code.Text = "SP" & tag : pr.txt_suppiler_name.Text = "ร้าน " & tag
+                   pr.division_id = division : pr.txt_division_name.Text = "ฝ่าย " & tag
+               End Sub)
+        Pick(pr.combo_Status, "รออนุมัติ")
+        Ui.Post(Sub() pr.Btn_Open_ad.PerformClick())
+        Dim sel = Ui.WaitFor(Of frm_PR_category_item_select)()
+        Ui.ClickCell(sel.DataGridView1, 2, RowOf(sel.DataGridView1, 2, "หมวด " & tag)).WaitOne()
+        Ui.Run(Sub()
+                   For r = 0 To 1
+                       sel.DataGridView2.Rows(r).Cells(6).Value = True
+                   Next
+               End Sub)
+        Ui.Post(Sub() sel.btn_Confirm.PerformClick())
+        Ui.WaitUntil(Function() Not Ui.Run(Function() sel.Visible))
+        Dim grid = pr.DataGridView1_insertPR
+        Dim line = Function(name As String) Column(grid, 5).IndexOf(name & " " & tag)
+        Edit(grid, line("ปูน"), 8, "2")
+        Edit(grid, line("ปูน"), 9, "150")
+        Edit(grid, line("ทราย"), 8, "3")
+        Edit(grid, line("ทราย"), 9, "20")
+        Ui.Post(Sub() pr.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Dim lines = Function() CInt(Behind.Scalar("select count(*) from tbl_PR_item i join tbl_PR_Header h on h.pr_id=i.pr_id where h.pr_number=@p0", number)) & " " &
+                               CDec(Behind.Scalar("select sum(i.quantity*i.unit_price) from tbl_PR_item i join tbl_PR_Header h on h.pr_id=i.pr_id where h.pr_number=@p0", number)).ToString("0.00")
+        Assert.Equal("2 360.00", lines())
+        ' Edit: the request's lines are replaced by the grid's, not added to.
+        Ui.Run(Sub() list.Search_Data_To_DataGridView1())
+        Ui.ClickCell(list.DataGridView1, 2, RowOf(list.DataGridView1, 5, number)).WaitOne()
+        Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
+        pr = Ui.WaitFor(Of frm_PR_Create_bill)()
+        Ui.WaitUntil(Function() line("ปูน") >= 0)
+        Edit(grid, line("ปูน"), 8, "4")
+        Ui.Post(Sub() pr.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal("2 660.00", lines())
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
