@@ -787,10 +787,10 @@ CREATE TABLE [dbo].[tbl_material_stock_processed] (
     [processed_location] nvarchar(255) NULL,
     [processed_remark] nvarchar(255) NULL,
     [processed_tap_qty] decimal(18,2) NULL,
-    [processed_tap_qty_balance] decimal(18,2) NULL,
+    [processed_tap_qty_balance] AS (ISNULL([processed_tap_qty],0)-ISNULL([processed_tap_qty_out],0)),
     [processed_tap_qty_out] decimal(18,2) NULL,
     [processed_weight_unit] decimal(18,2) NULL,
-    [quantity_balance] decimal(18,2) NULL,
+    [quantity_balance] AS (ISNULL([quantity_in],0)-ISNULL([quantity_out],0)),
     [quantity_in] decimal(18,2) NULL,
     [quantity_out] decimal(18,2) NULL,
     [status] nvarchar(255) NULL
@@ -2416,7 +2416,7 @@ CREATE TABLE [dbo].[tbl_order_processing_slit] (
     [order_material_id] nvarchar(255) NULL,
     [order_processed_id] nvarchar(255) NULL,
     [order_quantity_tab] decimal(18,2) NULL,
-    [order_total_weight] decimal(18,2) NULL,
+    [order_total_weight] AS (ISNULL([order_quantity_tab],0)*ISNULL([order_weight_tab],0)),
     [order_weight_tab] decimal(18,2) NULL,
     [product_id] nvarchar(255) NULL
 );
