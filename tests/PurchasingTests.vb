@@ -422,4 +422,71 @@ Public Class PurchasingTests
         Assert.Equal("2 660.00", lines())
         Ui.Run(Sub() list.Close())
     End Sub
+
+    <Fact>
+    Public Sub Production_order_is_saved_with_its_product_and_slit_rows_and_edited_without_duplicating_them()
+        Behind.OpenMain()
+        If CInt(Behind.Scalar("select count(*) from tbl_setting")) = 0 Then Behind.Scalar("insert into tbl_setting (customer_order_bill_number) values ('OR')")
+        Behind.Scalar("update tbl_setting set customer_order_bill_number = 'OR' where customer_order_bill_number is null") ' as frm_Programsetting saves it
+        Dim tag = Uid("")
+        Dim customer = CInt(Behind.Scalar("insert into tbl_customer (customer_code, customer_name, customer_phone) values (@p0, @p1, '0800000000'); select SCOPE_IDENTITY()", "C" & tag, "ลูกค้า " & tag))
+        Behind.Scalar("insert into tbl_product (product_code, product_name, product_group, product_size, product_unit) values (@p0, @p1, 'ท่อ', '1 นิ้ว', 'เส้น')", "PC" & tag, "ท่อ " & tag)
+        Dim processed = CInt(Behind.Scalar("insert into tbl_material_raw_processed (processed_code, processed_name, processed_spec, processed_size, processed_width_mm) values (@p0, @p1, @p2, '1.2', '100'); select SCOPE_IDENTITY()", "SL" & tag, "สลิต " & tag, "SPEC" & tag))
+        ' A slit coil of 4 strips, 400 kg, as frm_material_order receives it.
+        Behind.Scalar("insert into tbl_material_stock_processed (bill_number, processed_date, coil_number, material_id, processed_id, processed_location, processed_tap_qty, processed_weight_unit, quantity_in, processed_remark) values (@p0, GETDATE(), @p1, @p2, @p3, 'A1', 4, 100, 400, '')", "MO" & tag, "CO" & tag, "M" & tag, processed)
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_order_lit
+                              f.Show()
+                              Return f
+                          End Function)
+        Ui.Post(Sub() list.Btn_Open_New.PerformClick())
+        Dim od = Ui.WaitFor(Of frm_order_ad)()
+        Dim number = Ui.Run(Function() od.txt_bill_number.Text)
+        ' The customer as the list's edit sets it: no picker fills it on this form.
+        Ui.Run(Sub()
+                   od.lbl_customer_id.Text = CStr(customer) : od.txt_customer_code.Text = "C" & tag : od.txt_customer_name.Text = "ลูกค้า " & tag
+               End Sub)
+        Ui.Post(Sub() od.btn_ad_prd.PerformClick())
+        Dim prd = Ui.WaitFor(Of frm_product_select_order)()
+        Ui.Run(Sub()
+                   prd.Txt_Search.Text = "PC" & tag
+                   prd.Get_Data_To_GridView1()
+               End Sub)
+        Ui.ClickCell(prd.DataGridView1, 11, RowOf(prd.DataGridView1, 4, "PC" & tag)).WaitOne()
+        Ui.WaitUntil(Function() Not Ui.Run(Function() prd.Visible))
+        Edit(od.DataGridView1, 0, 7, "5")
+        ' The product's slit row: its "..." menu, then the coil.
+        Ui.ClickCell(od.DataGridView2, 3, 0).WaitOne()
+        Ui.Post(Sub() od.btn_ad_coil_number.PerformClick())
+        Dim slit = Ui.WaitFor(Of frm_product_select_slit_order)()
+        Ui.Run(Sub()
+                   slit.Txt_Search.Text = "CO" & tag
+                   slit.Get_Data_To_GridView1()
+               End Sub)
+        Ui.ClickCell(slit.DataGridView1, 12, RowOf(slit.DataGridView1, 3, "CO" & tag)).WaitOne()
+        Ui.WaitUntil(Function() Not Ui.Run(Function() slit.Visible))
+        Ui.Post(Sub() od.btn_confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Dim rows = Function() String.Join(" ", {"prd", "slit"}.Select(Function(t) CStr(Behind.Scalar("select cast(count(*) as nvarchar) + ' ' + cast(cast(isnull(sum(" & If(t = "prd", "d.order_prd_qty", "d.order_quantity_tab*d.order_weight_tab") & "),0) as int) as nvarchar) from tbl_order_processing_" & t & " d join tbl_order_processing o on o.order_id=d.order_id where o.order_number=@p0", number))))
+        Assert.Equal("1 5 1 400", rows())
+        ' Edit: the order's rows are replaced by the grids', not added to.
+        Ui.Run(Sub() list.Get_Data_To_GridView1())
+        Ui.ClickCell(list.DataGridView1, 4, RowOf(list.DataGridView1, 4, number)).WaitOne()
+        Ui.Post(Sub() list.btn_edit.PerformClick())
+        od = Ui.WaitFor(Of frm_order_ad)()
+        Edit(od.DataGridView1, 0, 7, "6")
+        Ui.Post(Sub() od.btn_confirm.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal("1 6 1 400", rows())
+        ' The next order takes the next number.
+        Ui.Post(Sub() list.Btn_Open_New.PerformClick())
+        od = Ui.WaitFor(Of frm_order_ad)()
+        Assert.Equal(number.Substring(0, number.Length - 3) & (CInt(number.Substring(number.Length - 3)) + 1).ToString("000"), Ui.Run(Function() od.txt_bill_number.Text))
+        Ui.CloseDialog(od)
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
