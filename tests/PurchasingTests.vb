@@ -489,4 +489,33 @@ Public Class PurchasingTests
         Ui.CloseDialog(od)
         Ui.Run(Sub() list.Close())
     End Sub
+
+    <Fact>
+    Public Sub Cut_stock_bill_is_turned_into_an_invoice_from_the_bill_list()
+        Behind.OpenMain()
+        Dim dl = Uid("DL"), bil = Uid("CT"), prd = Uid("P")
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p0)", dl)
+        Behind.Scalar("insert into TB_Product (P_ID, P_Name, P_Unit, P_Price, P_PriceS) values (@p0, @p0, 'ถุง', 80, 100)", prd)
+        ' A bill of 3 bags as frm_Cut_Stock_ad saves it.
+        Behind.Scalar("insert into TB_Out (Line_ID, Bil_ID, Bil_date, Bil_DL_ID, Bil_EM_Name, Bil_Qty, Bil_Price, Bil_Remark, Bil_Status, Shop_ID, Bil_EM_Delivery, Bil_EM_Delivery_Phone) values ('0', @p0, @p1, @p2, @p3, 3, 300, '', @p4, @p5, '', '')", bil, Today, dl, "ผู้ดูแล ระบบ", "ส่งออก", Behind.ShopID)
+        Behind.Scalar("insert into TB_In_Out_Sub (Line_ID, Bil_ID, P_ID, P_Lotdate, P_dateEnd, P_Lotid, P_Location, P_Storage, P_Qtyin, P_Qtyout, P_Price, P_T_Price, P_Status, P_PriceS, P_T_PriceS) values ('0', @p0, @p1, @p2, @p2, 'L1', '1', 'A', 0, 3, 80, 240, @p3, 100, 300)", bil, prd, Today, "ส่งออก")
+        Dim list = Ui.Run(Function()
+                              Dim f = ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_List
+                              f.Show()
+                              f.txt_Search.Text = bil
+                              f.Search_Data()
+                              Return f
+                          End Function)
+        Ui.ClickCell(list.DataGridView1, 3, RowOf(list.DataGridView1, 3, bil)).WaitOne()
+        Ui.Post(Sub() list.Btn_Create_invoice.PerformClick())
+        Dim iv = Ui.WaitFor(Of frm_cut_to_invoice)()
+        Dim number = Ui.Run(Function() iv.Txt_invoice_ID.Text)
+        Ui.Post(Sub() iv.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal("ใบแจ้งหนี้", CStr(Behind.Scalar("select Bil_Status from TB_Out where Bil_ID=@p0", bil)))
+        Assert.Equal(number, CStr(Behind.Scalar("select iv_id from TB_invoice where Bil_ID=@p0", bil)))
+        Ui.Run(Sub() list.Close())
+    End Sub
 End Class
