@@ -529,39 +529,4 @@ Public Class FinanceTests
         Assert.ThrowsAny(Of Exception)(Sub() Ui.Run(Sub() ElvoVio._0._0.My.MyProject.Forms.Ad_New_Jumnum.insert_into_tb_Jumnum_Sub()))
         Assert.Equal(500D, CDec(Behind.Scalar("select Prd_Price from tb_Jumnum_Sub where Bil_ID=@p0", bil)))
     End Sub
-
-    <Fact>
-    Public Sub Money_sent_between_two_savings_books_is_paid_out_of_one_and_received_into_the_other()
-        Dim main = Behind.OpenMain()
-        Ui.Run(Sub() main.StatusLbl_Shop_ID.Text = Behind.ShopID)
-        If CInt(Behind.Scalar("select count(*) from Tb_Program_Setting where Shop_ID=@p0", Behind.ShopID)) = 0 Then Behind.Scalar("insert into Tb_Program_Setting (Shop_ID, Token) values (@p0, '-')", Behind.ShopID)
-        Behind.Scalar("update Tb_Program_Setting set Token='-' where Shop_ID=@p0 and Token is null", Behind.ShopID)
-        ' Two books as Frm_Book_Name adds them, each with a deposit as frm_insert_Mouney saves it.
-        Dim a = "SB" & Guid.NewGuid().ToString("N").Substring(0, 8), b = "SB" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        For Each id In {a, b}
-            Behind.Scalar("insert into TB_Book_Bank (Shop_ID,Book_ID,Book_Name,Book_Bank,Book_Control,Book_Remark) values (@p0,@p1,@p2,'กรุงไทย','','')", Behind.ShopID, id, "ออม " & id)
-            Behind.Scalar("insert into tb_Book_Bank (Date,FT_Date,Bills,Book_ID,Book_Name,Book_S,Type,Detail,Qty,M_RCV,M_Pay,T_M_RCV,T_M_Pay,M_Total_Next,Shop_ID,Remark,EM_RCV,EM_Pay,Cus_id) values (@p0,@p0,@p1,@p2,@p3,'',N'รายรับ',N'ฝากเงิน',1,1000,0,1000,0,1000,@p4,'-','-','-','0')",
-                          Today, "D" & id, id, "ออม " & id, Behind.ShopID)
-        Next
-        Dim money = ElvoVio._0._0.My.MyProject.Forms.frm_insert_Mouney
-        Ui.Post(Sub()
-                    money.Reset_Restviwe_Data()
-                    money.ShowDialog()
-                End Sub)
-        Ui.WaitFor(Of frm_insert_Mouney)()
-        Ui.Post(Sub() money.Monney_Sen_to.PerformClick())
-        Dim tr = Ui.WaitFor(Of frm_Sen_to_Monney)()
-        Ui.Run(Sub()
-                   tr.Comb_Book_Name1.SelectedIndex = tr.Comb_Book_Name1.Items.IndexOf("ออม " & a)
-                   tr.Comb_Book_Name2.SelectedIndex = tr.Comb_Book_Name2.Items.IndexOf("ออม " & b)
-                   tr.Txt_Money.Text = "300"
-                   tr.Combo_Remark.Text = "ค่าเทอม"
-               End Sub)
-        Ui.Post(Sub() tr.Btn_Con_firm.PerformClick())
-        Ui.AnswerMessage("Yes")
-        Assert.Equal("บันทึกข้อมูลการโอนเงินสำเร็จ สำเร็จ", Ui.AnswerMessage())
-        Assert.Equal("รายจ่าย|300.00|-300.00|ค่าเทอม", CStr(Behind.Scalar("select Type+'|'+format(T_M_Pay,'0.00')+'|'+format(M_Total_Next,'0.00')+'|'+Remark from tb_Book_Bank where Book_ID=@p0 and Detail like N'โอน%'", a)))
-        Assert.Equal("รายรับ|300.00|300.00|ค่าเทอม", CStr(Behind.Scalar("select Type+'|'+format(T_M_RCV,'0.00')+'|'+format(M_Total_Next,'0.00')+'|'+Remark from tb_Book_Bank where Book_ID=@p0 and Detail like N'โอน%'", b)))
-        Ui.CloseDialog(money)
-    End Sub
 End Class

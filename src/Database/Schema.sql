@@ -262,7 +262,6 @@ CREATE TABLE [dbo].[tb_Book_Bank] (
     [T_M_Pay] decimal(18,2) NULL,
     [M_Total_Next] decimal(18,2) NULL,
     [Shop_ID] nvarchar(255) NULL,
-    [Remark] nvarchar(255) NULL,
     [EM_RCV] nvarchar(255) NULL,
     [EM_Pay] nvarchar(255) NULL,
     [Cus_ID] nvarchar(255) NULL,
