@@ -157,9 +157,10 @@ Public Class frm_Emproyee_ad_score
         ' (the number box is enabled; editing disables it) whose number another user has saved
         ' since it was generated takes the next number instead, so that bill is not replaced.
         M_cd.Sql = "select count (*) from TB_Emproyee_Query_bil Where QR_bill='" & Txt_Bil_QR_ID.Text.Replace("'", "''") & "'"
-        If Txt_Bil_QR_ID.Enabled AndAlso M_cd.cmd_excuteScalar() > 0 Then
+        Dim stored As Boolean = M_cd.cmd_excuteScalar() > 0
+        If Txt_Bil_QR_ID.Enabled AndAlso stored Then
             genarate_ID_Auto()
-        ElseIf M_cd.cmd_excuteScalar() > 0 Then
+        ElseIf stored Then
             Try
                 M_cd.Sql = "delete from TB_Emproyee_Query_bil Where QR_bill='" & Txt_Bil_QR_ID.Text.Replace("'", "''") & "'"
                 If M_cd.cmd_excuteNonquery() = 0 Then
