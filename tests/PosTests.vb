@@ -583,9 +583,8 @@ Public Class PosTests
                    f.Show()
                    f.DataGridView1.Rows.Add()
                    f.DataGridView1.Rows(0).Cells(10).Value = "10"
-                   f.DataGridView1.Rows(0).Cells(11).Value = "2.6"
-                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(11, 0)})
                End Sub)
+        Ui.EditCell(f.DataGridView1, 0, 11, "2.6")
         Dim shown = Ui.Run(Function() {CStr(f.DataGridView1.Rows(0).Cells(11).Value), CStr(f.DataGridView1.Rows(0).Cells(12).Value), f.txt_total_weight.Text})
         Ui.Run(Sub() f.Close())
         Assert.Equal({"2.60", "26", "26"}, shown)

@@ -353,14 +353,6 @@ Public Class PurchasingTests
         Ui.Run(Sub() list.Close())
     End Sub
 
-    ''' <summary>A user's edit of a grid cell: the value typed, then CellEndEdit as the grid raises it.</summary>
-    Private Shared Sub Edit(grid As DataGridView, row As Integer, col As Integer, value As String)
-        Ui.Run(Sub()
-                   grid.Rows(row).Cells(col).Value = value
-                   GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub Purchase_request_is_saved_with_its_lines_and_edited_without_duplicating_them()
         Behind.OpenMain()
@@ -397,10 +389,10 @@ Public Class PurchasingTests
         Ui.WaitUntil(Function() Not Ui.Run(Function() sel.Visible))
         Dim grid = pr.DataGridView1_insertPR
         Dim line = Function(name As String) Column(grid, 5).IndexOf(name & " " & tag)
-        Edit(grid, line("ปูน"), 8, "2")
-        Edit(grid, line("ปูน"), 9, "150")
-        Edit(grid, line("ทราย"), 8, "3")
-        Edit(grid, line("ทราย"), 9, "20")
+        Ui.EditCell(grid, line("ปูน"), 8, "2")
+        Ui.EditCell(grid, line("ปูน"), 9, "150")
+        Ui.EditCell(grid, line("ทราย"), 8, "3")
+        Ui.EditCell(grid, line("ทราย"), 9, "20")
         Ui.Post(Sub() pr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
@@ -414,7 +406,7 @@ Public Class PurchasingTests
         Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
         pr = Ui.WaitFor(Of frm_PR_Create_bill)()
         Ui.WaitUntil(Function() line("ปูน") >= 0)
-        Edit(grid, line("ปูน"), 8, "4")
+        Ui.EditCell(grid, line("ปูน"), 8, "4")
         Ui.Post(Sub() pr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
@@ -454,7 +446,7 @@ Public Class PurchasingTests
                End Sub)
         Ui.ClickCell(prd.DataGridView1, 11, RowOf(prd.DataGridView1, 4, "PC" & tag)).WaitOne()
         Ui.WaitUntil(Function() Not Ui.Run(Function() prd.Visible))
-        Edit(od.DataGridView1, 0, 7, "5")
+        Ui.EditCell(od.DataGridView1, 0, 7, "5")
         ' The product's slit row: its "..." menu, then the coil.
         Ui.ClickCell(od.DataGridView2, 3, 0).WaitOne()
         Ui.Post(Sub() od.btn_ad_coil_number.PerformClick())
@@ -476,7 +468,7 @@ Public Class PurchasingTests
         Ui.ClickCell(list.DataGridView1, 4, RowOf(list.DataGridView1, 4, number)).WaitOne()
         Ui.Post(Sub() list.btn_edit.PerformClick())
         od = Ui.WaitFor(Of frm_order_ad)()
-        Edit(od.DataGridView1, 0, 7, "6")
+        Ui.EditCell(od.DataGridView1, 0, 7, "6")
         Ui.Post(Sub() od.btn_confirm.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูล สำเร็จ", Ui.AnswerMessage())

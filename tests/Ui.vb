@@ -122,6 +122,14 @@ Public Module Ui
         Return done
     End Function
 
+    ''' <summary>A user's edit of a grid cell: the value typed, then CellEndEdit as the grid raises it.</summary>
+    Public Sub EditCell(grid As DataGridView, row As Integer, col As Integer, value As String)
+        Run(Sub()
+                grid.Rows(row).Cells(col).Value = value
+                GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+            End Sub)
+    End Sub
+
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
