@@ -119,6 +119,7 @@ Public Class Frm_Guarantee_Ful_list
         If ListView1.SelectedItems.Count > 0 Then
             Dim selectedIndex As Integer = ListView1.FocusedItem.Index
             Dim Bil_ID As String = ListView1.Items.Item(selectedIndex).SubItems(2).Text
+            If Bil_ID = "" Then Exit Sub
 
 
             With Frm_Guarantee_Ful_Ad

@@ -520,6 +520,27 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Sale_contract_list_totals_row_double_clicked_opens_no_contract()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "G" & tag
+        Seed_Parties(tag)
+        Behind.Scalar("insert into TB_Guarantee_Ful (GF_ID, GF_Date, GF_CusID, GF_Product, GF_PriceC, GF_Persen, GF_PriceS, GF_Money_Dow, GF_PriceS_Net, GF_Type_Cycle, GF_Cycle, GF_Price_Cycle, Shop_ID) values (@p0, @p1, @p2, N'โทรศัพท์', 20000, 10, 22000, 2000, 20000, N'รายเดือน', 10, 2000, @p3)", gf, Today, "C" & tag, Behind.ShopID)
+        ' The list shows the contract and, below it, the totals row, which the user double-clicks.
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.Frm_Guarantee_Ful_list
+                              x.Show()
+                              x.txt_Search.Text = gf
+                              x.Btn_Search.PerformClick()
+                              x.ListView1.Items(1).Selected = True
+                              x.ListView1.Items(1).Focused = True
+                              Return x
+                          End Function)
+        Raise(list.ListView1, "OnDoubleClick")
+        Dim opened = Ui.Run(Function() Application.OpenForms.OfType(Of Frm_Guarantee_Ful_Ad)().Any(Function(f) f.Visible))
+        Ui.Run(Sub() list.Close())
+        Assert.False(opened)
+    End Sub
+
+    <Fact>
     Public Sub Paid_loan_instalment_opens_for_edit_with_its_cashier()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "GU" & tag, pay = "PB" & tag
         Seed_Parties(tag)
