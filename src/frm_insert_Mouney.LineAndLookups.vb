@@ -16,13 +16,17 @@ Partial Public Class frm_insert_Mouney
             msg_error("ยังไม่มีการสมัครรหัส Token Line !", "ผิดพลาด")
         Else
             Try
-                Dim dttl = executeSql("select sum(T_M_RCV)as Total_RCV,sum(T_M_Pay)as Total_Pay from tb_Book_Bank Where Book_Name ='" & Combo_BK_Name.Text.Replace("'", "''") & "'")
+                Dim dttl As New DataTable
+                Using da As New SqlClient.SqlDataAdapter("select sum(T_M_RCV)as Total_RCV,sum(T_M_Pay)as Total_Pay from tb_Book_Bank Where Book_Name ='" & Combo_BK_Name.Text.Replace("'", "''") & "' AND Shop_ID=@Shop_ID", If(My.Settings.Swicht_ConnectionString_Control = "", Cn_Report, Cn_Report2))
+                    da.SelectCommand.Parameters.AddWithValue("@Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
+                    da.Fill(dttl)
+                End Using
                 ' If the account has no entries, the sums come back as DBNull and CDbl throws,
                 ' which lands in the Catch below.
                 Dim T_Monney_RCV = CDbl(dttl(0)("Total_RCV"))
                 Dim Total_Monney_Pay = CDbl(dttl(0)("Total_Pay"))
-                ' The balance is everything received minus everything paid. For example, 5000
-                ' received and 1200 paid gives 3800, shown as "3,800.00".
+                ' The balance is everything the shop's book received minus everything it paid. For
+                ' example, 5000 received and 1200 paid gives 3800, shown as "3,800.00".
                 Dim Total_ALL_Monney = T_Monney_RCV - Total_Monney_Pay
 
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.Line_Notify_Url)

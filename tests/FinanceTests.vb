@@ -515,6 +515,28 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Book_entry_notify_sends_the_balance_of_the_shops_own_book()
+        Dim main = Behind.OpenMain()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8), shop = "S" & tag, book = "บัญชี " & tag
+        Behind.Scalar("insert into Tb_Program_Setting (Shop_ID, Token) values (@p0, @p1)", shop, "tok" & tag)
+        ' The shop's book took 5,000.25 and paid 1,200; another shop has a book of the same name that took 1,000.
+        Behind.Scalar("insert into tb_Book_Bank (Bills, Book_Name, Type, T_M_RCV, T_M_Pay, Shop_ID) values (@p0, @p1, N'รายรับ', 5000.25, 0, @p2), (@p3, @p1, N'รายจ่าย', 0, 1200, @p2), (@p4, @p1, N'รายรับ', 1000, 0, 'S_other')",
+                      "R" & tag, book, shop, "P" & tag, "O" & tag)
+        Dim f = Ui.Run(Function()
+                           main.StatusLbl_Shop_ID.Text = shop
+                           Dim x = ElvoVio._0._0.My.MyProject.Forms.frm_insert_Mouney
+                           x.Combo_BK_Name.Text = book
+                           Return x
+                       End Function)
+        Ui.Post(Sub() f.Save_Monney_ToolStripMenuItem.PerformClick())
+        Ui.WaitUntil(Function() IO.File.Exists(AppFixture.LineLog) AndAlso IO.File.ReadAllText(AppFixture.LineLog).Contains("token=tok" & tag), 30)
+        Ui.Run(Sub() main.StatusLbl_Shop_ID.Text = Behind.ShopID)
+        Dim sent = IO.File.ReadAllText(AppFixture.LineLog)
+        Assert.Contains("token=tok" & tag, sent)
+        Assert.Contains("ยอดเงินคงเหลือ> 3,800.25 บาท", sent.Substring(sent.IndexOf("token=tok" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub Pawn_term_saved_again_with_an_empty_price_keeps_its_stored_row()
         Dim main = Behind.OpenMain()
         Ui.Run(Sub() main.StatusLbl_Shop_ID.Text = Behind.ShopID)
