@@ -562,14 +562,16 @@ Public Class Frm_Guarantee_Ful_list
             '---------------------------------------------------------------------------------------------------
             ' 4.ลบเปิดบิลในทะเบียนเลขที่บิล ตัวชำระ
             '---------------------------------------------------------------------------------------------------
-            Try
-                Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & DT.Rows(0).Item("GFS_BilPay_ID").ToString & "'"
-                Dim NumChk2 As Integer = cmd_excuteNonquery()
-                If NumChk2 = 0 Then
-                End If
-            Catch ex As Exception
+            For ii As Integer = 0 To DT.Rows.Count - 1
+                Try
+                    Sql = "delete from TB_Book_Bank_Sub Where Shop_ID='" & Frm_main.Lbl_ShopID.Text & "' AND Bil_Number='" & DT.Rows(ii).Item("GFS_BilPay_ID").ToString & "'"
+                    Dim NumChk2 As Integer = cmd_excuteNonquery()
+                    If NumChk2 = 0 Then
+                    End If
+                Catch ex As Exception
 
-            End Try
+                End Try
+            Next
             '---------------------------------------------------------------------------------------------------
             ' 5. ลบบิลสัญญาซื้อขาย
             '---------------------------------------------------------------------------------------------------

@@ -541,6 +541,34 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Deleted_sale_contract_takes_the_bank_book_rows_of_all_its_pay_bills()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "G" & tag
+        Seed_Parties(tag)
+        ' A sale contract whose two instalments were paid on two pay bills, each with its bank-book row, as the payment screen stores them.
+        Behind.Scalar("insert into TB_Guarantee_Ful (GF_ID, GF_Date, GF_CusID, GF_Product, GF_PriceC, GF_Persen, GF_PriceS, GF_Money_Dow, GF_PriceS_Net, GF_Type_Cycle, GF_Cycle, GF_Price_Cycle, Shop_ID) values (@p0, @p1, @p2, N'โทรศัพท์', 2000, 0, 2000, 0, 2000, N'รายเดือน', 2, 1000, @p3)", gf, Today, "C" & tag, Behind.ShopID)
+        Behind.Scalar("insert into TB_Book_Bank (Book_ID, Book_Name, Shop_ID) values (@p0, @p1, @p2)", "B" & tag, "บัญชี " & tag, Behind.ShopID)
+        For n = 1 To 2
+            Behind.Scalar("insert into TB_Guarantee_Ful_Sub (GFS_ID, GFS_Cycle, GFS_CycleDate, GFS_PriceS, GFS_PriceCycle, GFS_PriceS_Net, GFS_Status, GFS_BilPay_ID, Shop_ID) values (@p0, @p1, @p2, 2000, 1000, 1000, N'ชำระแล้ว', @p3, @p4)", gf, CStr(n), Today.AddMonths(n), "PB" & n & tag, Behind.ShopID)
+            Behind.Scalar("insert into TB_Bil_Pay (RowsID, Pay_Bil_ID, Pay_Date, Pay_EM_Money, Pay_ShopID, UserName, Pay_SlipID) values (@p0, @p1, @p2, N'ผู้ดูแล ระบบ', @p3, 'admin', '')", CStr(n), "PB" & n & tag, Today, Behind.ShopID)
+            Behind.Scalar("insert into TB_Book_Bank_Sub (Shop_ID, Date1, Type1, Book_ID, Cus_ID, Bil_ID, Bil_Number, Bil_Detail, RCV) values (@p0, @p1, N'รายรับ', @p2, @p3, @p4, @p5, N'สัญญาซื้อขาย', 1000)", Behind.ShopID, Today, "B" & tag, "C" & tag, "BB" & n & tag, "PB" & n & tag)
+        Next
+        Dim list = Ui.Run(Function()
+                              Dim x = ElvoVio._0._0.My.MyProject.Forms.Frm_Guarantee_Ful_list
+                              x.Show()
+                              x.txt_Search.Text = gf
+                              x.Btn_Search.PerformClick()
+                              x.ListView1.Items(0).Selected = True
+                              x.ListView1.Items(0).Focused = True
+                              Return x
+                          End Function)
+        Ui.Post(Sub() list.Btn_Delete.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("ดำเนินการลบข้อมูล สำเร็จ", Ui.AnswerMessage())
+        Ui.Run(Sub() list.Close())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Book_Bank_Sub where Bil_Number in (@p0, @p1)", "PB1" & tag, "PB2" & tag)))
+    End Sub
+
+    <Fact>
     Public Sub Paid_loan_instalment_opens_for_edit_with_its_cashier()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8), gf = "GU" & tag, pay = "PB" & tag
         Seed_Parties(tag)
