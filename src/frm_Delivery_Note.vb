@@ -54,7 +54,7 @@ Public Class frm_Delivery_Note
                 Dim Sum_Nex_vat = CDbl(Arr(8)) + vat
                 Arr(10) = Sum_Nex_vat.ToString("#,##0.00")
             Else
-                Dim Sum_Nex = CDbl(Arr(8)) / 1.07
+                Dim Sum_Nex = CDbl(Arr(8)) * 100 / (100 + Vat_Ount)
                 Dim vat = CDbl(Arr(8)) - Sum_Nex
                 Arr(8) = Sum_Nex.ToString("#,##0.00")
                 Arr(9) = vat.ToString("#,##0.00")

@@ -319,6 +319,14 @@ Public Class PosTests
         Assert.Equal("D" & tag & "1", first())
         Ui.Run(Sub() f.Btn_AZ.PerformClick())
         Assert.Equal("D" & tag & "2", first())
+        ' Prices include VAT here: at a shop rate of 10 percent the 200 splits into 181.82 and 18.18.
+        Behind.Scalar("update Tb_Program_Setting set Vat_Per=10 where Shop_ID=@p0", Behind.ShopID)
+        Try
+            Ui.Run(Sub() f.Btn_Search.PerformClick())
+            Assert.Equal({"181.82", "18.18", "200.00"}, Ui.Run(Function() {f.ListView1.Items(0).SubItems(8).Text, f.ListView1.Items(0).SubItems(9).Text, f.ListView1.Items(0).SubItems(10).Text}))
+        Finally
+            Behind.Scalar("update Tb_Program_Setting set Vat_Per=7 where Shop_ID=@p0", Behind.ShopID)
+        End Try
         Ui.Run(Sub() f.Close())
     End Sub
 
