@@ -247,12 +247,23 @@ Partial Public Class frm_invoice_ad
             End If
         End With
 
-        ' Lines are written only after the header row has been stored. If the header stores
-        ' nothing, the form keeps its contents.
-        If cmd.ExecuteNonQuery = 0 Then
+        ' Lines are written only after the header row has been stored, in one transaction with
+        ' it. If the header or a line stores nothing, the transaction is rolled back and the form
+        ' keeps its contents.
+        Dim tran As SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
+        Dim n As Integer
+        Try
+            n = cmd.ExecuteNonQuery
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
+        If n = 0 Then
+            CloseConnect()
             msg_confirm("เพิ่มข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
-        Else
-            Insert_TB_Bil_Taxinvoice_Sub()
+        ElseIf Insert_TB_Bil_Taxinvoice_Sub(tran) Then
+            tran.Commit()
             If frm_invoice_Bil_List.Visible = True Then
                 frm_invoice_Bil_List.Search_Data()
             End If
@@ -332,10 +343,21 @@ Partial Public Class frm_invoice_ad
             End If
         End With
 
-        If cmd.ExecuteNonQuery = 0 Then
+        ' As in Insert_into, the header and its lines share one transaction.
+        Dim tran As SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
+        Dim n As Integer
+        Try
+            n = cmd.ExecuteNonQuery
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
+        If n = 0 Then
+            CloseConnect()
             msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
-        Else
-            Insert_TB_Bil_Taxinvoice_Sub()
+        ElseIf Insert_TB_Bil_Taxinvoice_Sub(tran) Then
+            tran.Commit()
             If frm_invoice_Bil_List.Visible = True Then
                 frm_invoice_Bil_List.Search_Data()
             End If
@@ -346,23 +368,25 @@ Partial Public Class frm_invoice_ad
     End Sub
     ''' <summary>
     ''' Replaces all lines of the bill: any existing rows for this bill number are deleted, then
-    ''' every grid row is inserted again. Errors from the delete are swallowed.
+    ''' every grid row is inserted again. Errors from the delete are swallowed. Every statement
+    ''' joins the caller's transaction tran.
     ''' </summary>
-    Private Sub Insert_TB_Bil_Taxinvoice_Sub()
+    Private Function Insert_TB_Bil_Taxinvoice_Sub(tran As SqlTransaction) As Boolean
         Cursor.Current = Cursors.WaitCursor
-        Sql = "select count (*) from TB_Bil_Taxinvoice_Sub Where BilS_Tax_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
-        If cmd_excuteScalar() > 0 Then
-            Try
-                Sql = "delete from TB_Bil_Taxinvoice_Sub Where BilS_Tax_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
-                If cmd_excuteNonquery() = 0 Then
-                End If
-            Catch ex As Exception
-
-            End Try
-        End If
-        ' The header is already saved when this runs. If one insert fails, the rest are skipped
-        ' and only a message is shown, so the header keeps the rows inserted before the failure.
         Try
+            Sql = "select count (*) from TB_Bil_Taxinvoice_Sub Where BilS_Tax_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+            If New SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() > 0 Then
+                Try
+                    Sql = "delete from TB_Bil_Taxinvoice_Sub Where BilS_Tax_ID='" & Replace(Txt_Bil_ID.Text, "'", "''") & "'"
+                    If New SqlCommand(Sql, tran.Connection, tran).ExecuteNonQuery() = 0 Then
+                    End If
+                Catch ex As Exception
+
+                End Try
+            End If
+            ' The header is already written in tran when this runs. If one insert fails, the rest
+            ' are skipped, the connection is closed, which rolls back the header and the old lines
+            ' too, a message is shown and False is returned.
             connect()
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 Sql = "insert into TB_Bil_Taxinvoice_Sub (BilS_Tax_Shop_ID,BilS_Tax_ID,BilS_Prd_ID,BilS_Prd_Name,BilS_Prd_Unit,BilS_Qty,BilS_Price,BilS_Discount,BilS_PriceNet) values(@BilS_Tax_Shop_ID,@BilS_Tax_ID,@BilS_Prd_ID,@BilS_Prd_Name,@BilS_Prd_Unit,@BilS_Qty,@BilS_Price,@BilS_Discount,@BilS_PriceNet)"
@@ -371,6 +395,7 @@ Partial Public Class frm_invoice_ad
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
                 End If
+                cmd.Transaction = tran
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("BilS_Tax_Shop_ID", Txt_Shop_ID.Text)
                 cmd.Parameters.AddWithValue("BilS_Tax_ID", Txt_Bil_ID.Text)
@@ -386,9 +411,12 @@ Partial Public Class frm_invoice_ad
                 End If
             Next
         Catch ex As Exception
+            CloseConnect()
             Call msg_confirm("ไม่สามารถบันทึกข้อมูล TB_Bil_Taxinvoice_Sub ได้ ! " & ex.Message, "แจ้งเตือน")
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub Clear_TextBox()
         DateTimePicker1.Value = Today

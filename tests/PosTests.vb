@@ -380,6 +380,13 @@ Public Class PosTests
         Assert.Equal({"ลูกค้า " & tag, "300.00", "19.63"}, Ui.Run(Function() {f.Txt_CusName.Text, f.Txt_Total_Next_vat.Text, f.Txt_Vat.Text}))
         Ui.Run(Sub() f.Combo_Vat_Persen.Text = "10")
         Assert.Equal({"272.73", "27.27"}, Ui.Run(Function() {f.Txt_Total_Ex_Vat.Text, f.Txt_Vat.Text}))
+        ' A line whose amount the user cleared cannot be written: the save says so, keeps no header and leaves the bill on the form.
+        Ui.EditCell(f.DataGridView1, 0, 7, "")
+        Ui.Post(Sub() f.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("ไม่สามารถบันทึกข้อมูล", Ui.AnswerMessage())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Bil_Taxinvoice where Bil_Tax_ID=@p0", bill)))
+        Ui.EditCell(f.DataGridView1, 0, 7, "300.00")
         Ui.Post(Sub() f.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
