@@ -4,6 +4,13 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public Class frm_New_Quotation_prd
     Inherits DevExpress.XtraEditors.XtraForm
 
+    ''' <summary>
+    ''' The transaction a save runs in, from the first stock deduction to the last line.
+    ''' CreateCommand and the commands the save builds directly join it, so a failure that closes
+    ''' the connection rolls back the whole issue.
+    ''' </summary>
+    Private tran As SqlTransaction
+
     '=== บันทึกข้อมูล Finish The Job ====
     Private Sub Btn_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Save.Click
         M_gn.PlaySoundEffect_Click()
@@ -49,6 +56,7 @@ Partial Public Class frm_New_Quotation_prd
 
             Sql = "select count (*) from tb_Quotation where Shop_ID=@Shop_ID AND Qt_ID=@Qt_ID"
             connect()
+            tran = If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2).BeginTransaction()
             cmd = CreateCommand(Sql)
             ' The shop ID from the main form scopes every read and write, so the same issue ID can
             ' exist in other shops.
@@ -56,20 +64,21 @@ Partial Public Class frm_New_Quotation_prd
             cmd.Parameters.AddWithValue("Qt_ID", txt_Qt_ID.Text)
             ' An existing issue ID means this is an update. Stock is deducted in both branches
             ' before the header and lines are written, because the line insert reads the remaining
-            ' stock afterwards.
+            ' stock afterwards. A deduction that fails stops the save with nothing written.
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                Cus_Stock_Produck()
+                If Not Cus_Stock_Produck() Then Exit Sub
                 Update_tb_Quotation()
                 '===ลบรายการ ใน tb_Quotation_Detail======
                 Call Delete_tb_Quotation_Detail()
                 Call Insert_into_tb_Quotation_Detail()
             Else
-                Cus_Stock_Produck()
+                If Not Cus_Stock_Produck() Then Exit Sub
                 '=== บันทึก Main 
                 Call Insert_into_tb_Quotation()
                 '=== บันทึกรายการสนค้า-บริการ 
                 Call Insert_into_tb_Quotation_Detail()
             End If
+            tran.Commit()
 
             ' The list form is refreshed before the preview so it shows the saved issue.
             Frm_Quotation.Search_Data()
@@ -88,7 +97,7 @@ Partial Public Class frm_New_Quotation_prd
         End If
     End Sub
     '=============== Stock Prduck ลดสต็อกสินค้า==============
-    Friend Sub Cus_Stock_Produck()
+    Friend Function Cus_Stock_Produck() As Boolean
         '1***===ตัดสินค้าปกติก่อน
         For r = 0 To ListView1.Items.Count - 1
             connect()
@@ -115,16 +124,19 @@ Partial Public Class frm_New_Quotation_prd
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            cmd.Transaction = tran
             cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
             cmd.Parameters.AddWithValue("Prd_ID", prd_id)
             ' Qty is added only for the deduct statement, because the service statement has no
             ' @Qty.
             If Prd_Srv = 0 Then cmd.Parameters.AddWithValue("Qty", CDbl(ListView1.Items(r).SubItems(4).Text))
-            ' Zero rows means no product matched. Exit Sub then skips the remaining lines, the
-            ' bundle components and the serial numbers.
+            ' Zero rows means no product matched. Closing the connection rolls back the lines
+            ' already deducted, and False skips the remaining lines, the bundle components, the
+            ' serial numbers and the caller's save.
             If cmd.ExecuteNonQuery = 0 Then
+                CloseConnect()
                 msg_error("Update_Cus_Stock_tb_Product สินค้าไม่สำเร็จ", "ผิดพลาด")
-                Exit Sub
+                Return False
             End If
         Next
         '===ตัดสินค้าปกติก่อน
@@ -165,6 +177,7 @@ Partial Public Class frm_New_Quotation_prd
                         Else
                             cmd = New SqlCommand(Sql, Cn2)
                         End If
+                        cmd.Transaction = tran
                         cmd.Parameters.AddWithValue("Qty", sumall)
                         cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
                         cmd.Parameters.AddWithValue("Prd_ID", Link_ID)
@@ -208,6 +221,7 @@ Partial Public Class frm_New_Quotation_prd
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
                 End If
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("QT_ID", txt_Qt_ID.Text)
                 cmd.Parameters.AddWithValue("Prd_ID", Prd_ID)
                 cmd.Parameters.AddWithValue("prd_Name", Prd_Name)
@@ -215,8 +229,9 @@ Partial Public Class frm_New_Quotation_prd
                 cmd.Parameters.AddWithValue("FT_Date", Date_Start)
                 cmd.Parameters.AddWithValue("Shop_ID", Shop_ID)
                 If cmd.ExecuteNonQuery = 0 Then
+                    CloseConnect()
                     msg_error("ไม่สามารถบันทึกรายการได้ tb_Quotation_Prd_Serieal !", "ผิดพลาด")
-                    Exit Sub
+                    Return False
                 End If
         Next
         '==========================================================================
@@ -228,6 +243,7 @@ Partial Public Class frm_New_Quotation_prd
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            cmd.Transaction = tran
             cmd.Parameters.Clear()
             ' Every listed serial gets this status.
             ' The value is stored exactly as spelled.
@@ -250,8 +266,8 @@ Partial Public Class frm_New_Quotation_prd
             End If
         Catch ex As Exception
         End Try
-
-    End Sub
+        Return True
+    End Function
 
     '===== บันทึกรายการ ใหม่========
     Private Sub Insert_into_tb_Quotation()
@@ -263,6 +279,7 @@ Partial Public Class frm_New_Quotation_prd
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Qt_Date", GetdateStart(DateTimePicker1.Value))
         cmd.Parameters.AddWithValue("Qt_ID", txt_Qt_ID.Text)
@@ -338,6 +355,7 @@ Partial Public Class frm_New_Quotation_prd
             Else
                 cmd = New SqlCommand(Sql, Cn2)
             End If
+            cmd.Transaction = tran
             cmd.Parameters.AddWithValue("Prd_Qty_After", Prd_Qty_After)
             cmd.Parameters.AddWithValue("Shop_ID", Frm_main.StatusLbl_Shop_ID.Text)
             cmd.Parameters.AddWithValue("Qt_ID", txt_Qt_ID.Text)
@@ -358,6 +376,7 @@ Partial Public Class frm_New_Quotation_prd
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         '= Main 
         cmd.Parameters.AddWithValue("Qt_Date", GetdateStart(DateTimePicker1.Value))
@@ -462,13 +481,14 @@ Partial Public Class frm_New_Quotation_prd
 
     ''' <summary>
     ''' An empty switch setting means the LocalDB file connection Cn. Anything else means the server
-    ''' connection Cn2. Commands built directly with New SqlCommand repeat this rule.
+    ''' connection Cn2. Commands built directly with New SqlCommand repeat this rule. The command
+    ''' joins the save's transaction tran.
     ''' </summary>
     Private Function CreateCommand(ByVal commandText As String) As SqlCommand
         If My.Settings.Swicht_ConnectionString_Control = "" Then
-            Return New SqlCommand(commandText, Cn)
+            Return New SqlCommand(commandText, Cn, tran)
         Else
-            Return New SqlCommand(commandText, Cn2)
+            Return New SqlCommand(commandText, Cn2, tran)
         End If
     End Function
 

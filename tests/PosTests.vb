@@ -422,12 +422,35 @@ Public Class PosTests
                End Sub)
         Dim qt = Ui.Run(Function() f.txt_Qt_ID.Text)
         Assert.Equal("2", Ui.Run(Function() f.ListView1.Items(0).SubItems(4).Text))
+        ' A second line whose product is deleted before the save: the save stops with no stock taken and no issue stored.
+        Dim pid2 = Seed_Product(tag & "2")
+        Ui.Run(Sub()
+                   f.XtraTabControl2.SelectedTabPage = f.XtraTabPage4
+                   f.txt_Search.Text = pid2
+                   f.Btn_Search.PerformClick()
+                   f.ListView_Prd.Items(0).Focused = True
+               End Sub)
+        Ui.Post(Sub() Raise(f.ListView_Prd, "OnDoubleClick"))
+        p = Ui.WaitFor(Of frm_New_Quotation_Prc_Selec)()
+        Ui.Run(Sub()
+                   p.txt_Prd_Qty.Text = "2"
+                   p.btn_Confirm.PerformClick()
+               End Sub)
+        Behind.Scalar("delete from tb_Product where Prd_ID=@p0", pid2)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("ไม่สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(10D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from tb_Quotation where Qt_ID=@p0", qt)))
+        ' The product back in place, the same save goes through and takes each line's stock once.
+        Seed_Product(tag & "2")
         Ui.Post(Sub() f.Btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Contains("สำเร็จ", Ui.AnswerMessage())
         Close_Preview(Of PrintPreviewDialog)()
         Ui.Run(Sub() f.Close())
         Assert.Equal(8D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid)))
+        Assert.Equal(8D, CDec(Behind.Scalar("select Prd_Qty from tb_Product where Prd_ID=@p0", pid2)))
         Assert.Equal(2D, CDec(Behind.Scalar("select Prd_Qty from tb_Quotation_Detail where Qt_ID=@p0 and Prd_ID=@p1", qt, pid)))
     End Sub
 
