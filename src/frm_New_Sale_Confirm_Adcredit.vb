@@ -70,6 +70,10 @@ Public Class frm_New_Sale_Confirm_Adcredit
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        ' The card and the sale customer are updated in one transaction; closing the connection
+        ' on a failure rolls back the card update too.
+        Dim tran As SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         ' The card balance comes from txt_Mouney_Credit as text, so it must already hold the
         ' reduced remainder when saved.
@@ -78,20 +82,27 @@ Public Class frm_New_Sale_Confirm_Adcredit
 
         ' If no card row matched, stop here so the sale customer's balance is left unchanged.
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             Exit Sub
         End If
-        Mouney_Card = CDbl(txt_Mouney_Credit.Text)
 
-        Update_Cus_Credit_Adcredit()
+        Try
+            Update_Cus_Credit_Adcredit(tran)
+        Catch ex As Exception
+            CloseConnect()
+            msg_error("Update_tb_Customer อับเดทบัตรลูกค้าใบที่ 2 ไม่สำเร็จ " & ex.Message, "ผิดพลาด")
+        End Try
     End Sub
     ''' <summary>
     ''' Adds the amount used to the balance of the customer on frm_New_Sale, not the card looked up
-    ''' here: 200 + 400 = 600.
+    ''' here: 200 + 400 = 600. Runs in the card update's transaction tran and commits it; when the
+    ''' update matches no row the connection is closed, which rolls back the card too.
     ''' </summary>
-    Private Sub Update_Cus_Credit_Adcredit()
+    Private Sub Update_Cus_Credit_Adcredit(tran As SqlTransaction)
         '----------------ยอดหลัก--------------------
         Sql = "select * from tb_Customer where Cus_ID='" & Replace(frm_New_Sale.txt_Cus_ID.Text, "'", "''") & "'"
-        Dim dt As DataTable = cmd_excuteTeDataTable()
+        Dim dt As New DataTable
+        Call New SqlDataAdapter(New SqlCommand(Sql, tran.Connection, tran)).Fill(dt)
         Dim Mouney_ol As Double = dt.Rows(0)("Cus_Mouney")
 
 
@@ -106,12 +117,17 @@ Public Class frm_New_Sale_Confirm_Adcredit
         Else
             cmd = New SqlClient.SqlCommand(Sql, Cn2)
         End If
+        cmd.Transaction = tran
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Cus_Mouney", Mouney_New)
         cmd.Parameters.AddWithValue("Cus_ID", frm_New_Sale.txt_Cus_ID.Text)
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_error("Update_tb_Customer อับเดทบัตรลูกค้าใบที่ 2 ไม่สำเร็จ", "ผิดพลาด")
         Else
+            tran.Commit()
+            ' The card's balance is kept only once both updates are committed.
+            Mouney_Card = CDbl(txt_Mouney_Credit.Text)
             Me.Close()
             frm_New_Sale.Check_Customer_Nomal_Credit()
             frm_New_Sale_Confirm_Dilevery_Adcredit.Close()

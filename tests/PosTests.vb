@@ -187,6 +187,34 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Second_card_keeps_its_credit_when_the_sale_customer_is_not_credited()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Seed_Product(tag)
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last, Cus_Credit, Cus_Mouney) values (@p0, @p1, 1, 1000)", "K" & tag, "บัตร " & tag)
+        ' The sale's customer is gone (deleted by another user) when the second card's credit is moved to it.
+        Dim sale = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Sale)
+        Dim was = Ui.Run(Function() sale.txt_Cus_ID.Text)
+        Ui.Run(Sub() sale.txt_Cus_ID.Text = "C" & tag)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_New_Sale_Confirm_Adcredit)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_New_Sale_Confirm_Adcredit)()
+        Ui.Run(Sub() f.txt_Cus_ID.Text = "K" & tag)
+        Raise(f.txt_Cus_ID, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Ui.Run(Sub() f.txt_Mouney_Credit_Pay.Text = "400")
+        Ui.Post(Sub() f.btn_Ad_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Contains("ไม่สำเร็จ", Ui.AnswerMessage())
+        Assert.Equal(1000D, CDec(Behind.Scalar("select Cus_Mouney from tb_Customer where Cus_ID=@p0", "K" & tag)))
+        ' The customer back, the same move goes through once.
+        Behind.Scalar("insert into tb_Customer (Cus_ID, Cus_Name_Last, Cus_Credit, Cus_Mouney) values (@p0, @p1, 1, 200)", "C" & tag, "ลูกค้า " & tag)
+        Ui.Post(Sub() f.btn_Ad_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Ui.WaitUntil(Function() Not Ui.Run(Function() f.Modal))
+        Ui.Run(Sub() sale.txt_Cus_ID.Text = was)
+        Assert.Equal({600D, 600D}, {CDec(Behind.Scalar("select Cus_Mouney from tb_Customer where Cus_ID=@p0", "K" & tag)), CDec(Behind.Scalar("select Cus_Mouney from tb_Customer where Cus_ID=@p0", "C" & tag))})
+    End Sub
+
+    <Fact>
     Public Sub Bill_list_cancels_a_new_bill()
         Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
         Seed_Bill("B" & tag, Seed_Product(tag), "NEW")
