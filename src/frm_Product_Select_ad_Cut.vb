@@ -90,9 +90,11 @@ Public Class frm_Product_Select_ad_Cut
         If Txt_P_LT_ID.Text <> "0" Then
 
             ''#################### เช็คจำนวน ช่องเก็บคงเหลือที่เท่าไหร่ ####################
-            M_cd.Sql = "Select P_LT_ID, P_ID, SUM(QtyBalanch)as QtyBalanch from View1_TBLS_TBIO_TBP_Group Where P_LT_ID='" & Txt_P_LT_ID.Text.Replace("'", "''") & "' AND P_ID='" & Txt_Prd_ID.Text.Replace("'", "''") & "' GROUP BY P_LT_ID, P_ID"
-            ' A slot ID of "0" skips this check entirely. Otherwise the balance is the sum over
-            ' every lot of this product in the slot, so 30 and 20 left in two lots give 50.
+            M_cd.Sql = "Select P_LT_ID, P_ID, SUM(QtyBalanch)as QtyBalanch from View1_TBLS_TBIO_TBP_Group Where P_LT_ID='" & Txt_P_LT_ID.Text.Replace("'", "''") & "' AND P_ID='" & Txt_Prd_ID.Text.Replace("'", "''") & "'" & If(btn_OK.Text = "ตกลง", " AND P_Lotid='" & Txt_Lot_ID.Text.Replace("'", "''") & "'", "") & " GROUP BY P_LT_ID, P_ID"
+            ' A slot ID of "0" skips this check entirely. When adding, the balance is that of the
+            ' chosen lot of this product in the slot, so 30 and 20 left in two lots give 20 for the
+            ' second. An edit keeps the sum over every lot in the slot (50), as a line picked in
+            ' frm_Product_Select_Cut holds the slot ID where the lot would be.
             Dim DT_xx As DataTable = M_cd.cmd_excuteTeDataTable()
             Dim _Qty As Double = DT_xx.Rows(0)("QtyBalanch")
             Dim _Qty_chk As Double = Txt_Qty.Text

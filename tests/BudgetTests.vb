@@ -389,4 +389,30 @@ Public Class BudgetTests
         Assert.Equal({"M1-" & tag & " 3.00", "M2-" & tag & " 2.00"}, Ui.Run(Function() cut.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(5).Text).ToArray()))
         Ui.Run(Sub() cut.ListView1.Items.Clear())
     End Sub
+
+    <Fact>
+    Public Sub Withdrawal_from_a_lot_is_refused_beyond_what_that_lot_holds()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim lt = CStr(Behind.Scalar("insert into TB_Location_Store (PST1, PST7, PSTLimit) values ('A', @p0, 100); select SCOPE_IDENTITY()", tag))
+        Dim p = "M-" & tag
+        Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_Price, P_PriceS, P_Price_max) values (0, @p0, @p0, 'ถุง', 0, 0, 0)", p)
+        Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
+        Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L2', 3, 0, 'รับเข้า')", p, lt)
+        Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
+        Ui.Run(Sub() cut.ListView1.Items.Clear())
+        Ui.Post(Sub() ElvoVio._0._0.My.MyProject.Forms.frm_Product_Select_ad_Cut.ShowDialog())
+        Dim pick = Ui.WaitFor(Of frm_Product_Select_ad_Cut)()
+        Ui.Run(Sub()
+                   pick.Txt_Prd_ID.Text = p
+                   pick.Txt_Lot_ID.Text = "L2"
+                   pick.Txt_P_LT_ID.Text = lt
+                   pick.Txt_P_LT_Name.Text = "A-" & tag
+                   pick.Txt_Qty.Text = "5"
+                   pick.Txt_Price.Text = "5"
+               End Sub)
+        ' The slot holds 13, but lot L2 only 3: taking 5 from L2 is refused and nothing is listed.
+        Assert.Equal({"ช่องเก็บมีจำนวนคงเหลือ 3" & vbCrLf & vbCrLf & "คุณไม่สามารถตัดเบิกเกินจำนวนที่มีอยู่ได้ ! "}, Click(pick.btn_OK, "OK"))
+        Assert.Equal(0, Ui.Run(Function() cut.ListView1.Items.Count))
+        Ui.CloseDialog(pick)
+    End Sub
 End Class
