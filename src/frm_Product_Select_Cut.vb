@@ -13,7 +13,7 @@ Public Class frm_Product_Select_Cut
         ' Expects at least one account row for the logged-in username; with none, Rows(0) throws
         ' before the form shows. The grid stays empty until a search runs, since Load does not
         ' fill it.
-        Chk_10 = dt.Rows(0).Item("Chk_10")
+        Chk_10 = dt.Rows(0).Item("Chk_10").ToString
 
     End Sub
 
@@ -218,13 +218,18 @@ Public Class frm_Product_Select_Cut
     End Sub
     Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
 
-        ' This checks the quantity column whichever cell was edited. Non-numeric input is reset to
-        ' "0.00" so the conversion to Double on OK does not fail.
+        ' This checks the quantity and price columns whichever cell was edited. Non-numeric input,
+        ' or a price left blank by the database, is reset to "0.00" so the conversion to Double on
+        ' OK does not fail.
         If IsNumeric(DataGridView1.Item(8, e.RowIndex).Value) = False Then
             DataGridView1.Item(8, e.RowIndex).Value = "0.00"
             M_cd.msg_confirm("กรุณาใส่จำนวนตัดเบิก เป็นตัวเลข !", "แจ้งเตือน")
 
             Exit Sub
+        End If
+        If IsNumeric(DataGridView1.Item(9, e.RowIndex).Value) = False Then
+            DataGridView1.Item(9, e.RowIndex).Value = "0.00"
+            M_cd.msg_confirm("กรุณาใส่ราคาขาย/หน่วย เป็นตัวเลข !", "แจ้งเตือน")
         End If
 
     End Sub

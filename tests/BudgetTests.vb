@@ -415,4 +415,37 @@ Public Class BudgetTests
         Assert.Equal(0, Ui.Run(Function() cut.ListView1.Items.Count))
         Ui.CloseDialog(pick)
     End Sub
+
+    <Fact>
+    Public Sub Withdrawal_picker_takes_a_material_without_a_sale_price_at_zero()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim lt = CStr(Behind.Scalar("insert into TB_Location_Store (PST1, PST2, PST7, PSTLimit) values ('A', '1', @p0, 100); select SCOPE_IDENTITY()", tag))
+        Dim p = "M-" & tag
+        ' No sale price (P_PriceS), so the picker's price cell is blank.
+        Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_Price, P_Price_max) values (0, @p0, @p0, 'ถุง', 0, 0)", p)
+        Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
+        Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
+        Ui.Run(Sub() cut.ListView1.Items.Clear())
+        ' The withdrawal form is not shown, so its button is clicked through OnClick.
+        Ui.Post(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cut.Btn_Search_prd, {EventArgs.Empty}))
+        Dim pick = Ui.WaitFor(Of frm_Product_Select_Cut)()
+        Ui.Run(Sub()
+                   pick.txt_Search.Text = p
+                   pick.Get_Data_To_GridView1()
+                   pick.DataGridView1.Rows(0).Cells(0).Value = True
+               End Sub)
+        ' Typing the quantity sets the blank price to 0.00 with a message, and OK lists the line.
+        Dim edit As New Threading.ManualResetEvent(False)
+        Ui.Post(Sub()
+                    Try
+                        Ui.EditCell(pick.DataGridView1, 0, 8, "2")
+                    Finally
+                        edit.Set()
+                    End Try
+                End Sub)
+        Assert.Equal({"กรุณาใส่ราคาขาย/หน่วย เป็นตัวเลข !"}, Answer(edit, "OK"))
+        Click(pick.btn_OK)
+        Assert.Equal({p & " 2.00 0.00 0.00"}, Ui.Run(Function() cut.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(5).Text & " " & i.SubItems(8).Text & " " & i.SubItems(9).Text).ToArray()))
+        Ui.Run(Sub() cut.ListView1.Items.Clear())
+    End Sub
 End Class
