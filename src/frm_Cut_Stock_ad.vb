@@ -676,22 +676,24 @@ Public Class frm_Cut_Stock_ad
         End If
     End Sub
     ''' <summary>
-    ''' Chooses insert or update by exact button text. Any other text saves nothing.
+    ''' Chooses insert or update by exact button text and returns whether the bill was saved. Any
+    ''' other text saves nothing and returns False.
     ''' </summary>
-    Friend Sub Clik_OK()
+    Friend Function Clik_OK() As Boolean
         If btn_Save.Text = "บันทึกข้อมูล" Then
-            Insert_into()
+            Return Insert_into()
         ElseIf btn_Save.Text = "แก้ใขข้อมูล" Then
-            Update_Table()
+            Return Update_Table()
         End If
-    End Sub
+        Return False
+    End Function
 
     Private Sub Btn_Save_1_Click(sender As Object, e As EventArgs) Handles Btn_Save_1.Click
         If (confirm("คุณต้องการ " & Btn_Save_1.Text & "  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No) Then
             Return
         Else
             Status_Bill = "ส่งออก"
-            Clik_OK()
+            If Not Clik_OK() Then Return
             ' The print must run before Clear_Textbox, which empties Txt_Bil_ID and generates the
             ' next bill number.
             Fuc_Print_Cutstock(Txt_Bil_ID.Text)
@@ -707,11 +709,11 @@ Public Class frm_Cut_Stock_ad
         End With
     End Sub
     ''' <summary>
-    ''' Sets the invoice status, saves, then clears the form.
+    ''' Sets the invoice status, saves, then clears the form. A failed save leaves the form as it was.
     ''' </summary>
     Friend Sub Create_invoice()
         Status_Bill = "ใบแจ้งหนี้"
-        Clik_OK()
+        If Not Clik_OK() Then Return
         Clear_Textbox()
     End Sub
 
@@ -776,19 +778,24 @@ Public Class frm_Cut_Stock_ad
     ''' <summary>
     ''' Rewrites every detail row of the bill. Existing rows for Txt_Bil_ID are deleted first, then
     ''' one row is inserted per list item. Calling it again for the same bill does not duplicate
-    ''' lines.
+    ''' lines. Every statement joins the caller's transaction tran. On a failure the connection is
+    ''' closed, which rolls back the header and the old rows too, and False is returned.
     ''' </summary>
-    Private Sub Insert_into_Table_Sub()
+    Private Function Insert_into_Table_Sub(tran As SqlTransaction) As Boolean
         connect()
         Sql = "select count (*) from TB_In_Out_Sub where Bil_ID='" & Sql_Text(Txt_Bil_ID.Text) & "'"
-        If cmd_excuteScalar() > 0 Then
+        If New SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() > 0 Then
 
             Try
                 Sql = "delete from TB_In_Out_Sub where Bil_ID = '" & Sql_Text(Txt_Bil_ID.Text) & "'"
-                If cmd_excuteNonquery() = -1 Then
-                    Exit Sub
+                If New SqlCommand(Sql, tran.Connection, tran).ExecuteNonQuery() = -1 Then
+                    CloseConnect()
+                    Return False
                 End If
             Catch ex As Exception
+                CloseConnect()
+                msg_confirm("การบันทึกข้อมูลผิดพลาด ! " & ex.Message, "แจ้งเตือน")
+                Return False
             End Try
 
         End If
@@ -799,7 +806,8 @@ Public Class frm_Cut_Stock_ad
                 Dim P_ID As String = ListView1.Items(i).SubItems(1).Text
 
                 Sql = "select P_Type,P_Price from TB_Product Where P_ID='" & Sql_Text(P_ID) & "'"
-                Dim TBPro As DataTable = cmd_excuteTeDataTable()
+                Dim TBPro As New DataTable
+                Call New SqlDataAdapter(New SqlCommand(Sql, tran.Connection, tran)).Fill(TBPro)
                 Dim P_Type As String = TBPro.Rows(0)("P_Type").ToString
                 Dim Qty_out As Double = ListView1.Items(i).SubItems(5).Text
                 Dim P_LT_ID As String = ListView1.Items(i).SubItems(3).Text
@@ -818,6 +826,7 @@ Public Class frm_Cut_Stock_ad
                 Else
                     cmd = New SqlCommand(Sql, Cn2)
                 End If
+                cmd.Transaction = tran
 
 
                 cmd.Parameters.Clear()
@@ -846,31 +855,39 @@ Public Class frm_Cut_Stock_ad
                 cmd.Parameters.AddWithValue("P_PriceS", PriceS)
                 cmd.Parameters.AddWithValue("P_T_PriceS", P_T_PriceS)
                 ' A row that inserts nothing stops the loop with a message. Rows already written
-                ' for this bill stay in the table.
+                ' for this bill are rolled back with the header.
                 If cmd.ExecuteNonQuery = 0 Then
+                    CloseConnect()
                     msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! ", "แจ้งเตือน")
-                    Return
+                    Return False
                 End If
 
 
             Next
         Catch ex As Exception
+            CloseConnect()
             msg_confirm("การบันทึกข้อมูลผิดพลาด ! " & ex.Message, "แจ้งเตือน")
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
     ''' <summary>
     ''' The header row in TB_Out is written first. Detail rows are written only when the header
-    ''' insert affected a row.
+    ''' insert affected a row. Header and rows share one transaction, committed only when every row
+    ''' is written, and True is returned then.
     ''' </summary>
-    Private Sub Insert_into()
+    Private Function Insert_into() As Boolean
         Cursor.Current = Cursors.WaitCursor
-        connect()
+        If Not connect() Then Return False
         Sql = "insert into TB_Out (Line_ID,Bil_ID,Bil_date,Bil_DL_ID,Bil_EM_Name,Bil_Qty,Bil_Price,Bil_Remark,Bil_Status,Shop_ID,Bil_EM_Delivery,Bil_EM_Delivery_Phone) values(@Line_ID,@Bil_ID,@Bil_date,@Bil_DL_ID,@Bil_EM_Name,@Bil_Qty,@Bil_Price,@Bil_Remark,@Bil_Status,@Shop_ID,@Bil_EM_Delivery,@Bil_EM_Delivery_Phone)"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        Dim tran As SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
+        Try
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Line_ID", Lbl_Line_ID.Text)
         cmd.Parameters.AddWithValue("Bil_ID", Txt_Bil_ID.Text)
@@ -887,26 +904,35 @@ Public Class frm_Cut_Stock_ad
         cmd.Parameters.AddWithValue("Bil_EM_Delivery", Txt_EM_Delivery.Text)
         cmd.Parameters.AddWithValue("Bil_EM_Delivery_Phone", Txt_EM_Delivery_Phone.Text)
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
+            Return False
         Else
-            Insert_into_Table_Sub()
-
+            If Not Insert_into_Table_Sub(tran) Then Return False
+            tran.Commit()
         End If
-
-    End Sub
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
+        Return True
+    End Function
     ''' <summary>
     ''' Line_ID and Shop_ID are not changed. The bill is matched by Bil_ID alone, its detail rows
     ''' are rebuilt, and the form closes only on success.
     ''' </summary>
-    Private Sub Update_Table()
+    Private Function Update_Table() As Boolean
         Cursor.Current = Cursors.WaitCursor
-        connect()
+        If Not connect() Then Return False
         Sql = "Update TB_Out Set Bil_date=@Bil_date,Bil_DL_ID=@Bil_DL_ID,Bil_EM_Name=@Bil_EM_Name,Bil_Qty=@Bil_Qty,Bil_Price=@Bil_Price,Bil_Remark=@Bil_Remark,Bil_Status=@Bil_Status,Bil_EM_Delivery=@Bil_EM_Delivery,Bil_EM_Delivery_Phone=@Bil_EM_Delivery_Phone Where Bil_ID=@Bil_ID"
         If My.Settings.Swicht_ConnectionString_Control = "" Then
             cmd = New SqlCommand(Sql, Cn)
         Else
             cmd = New SqlCommand(Sql, Cn2)
         End If
+        Dim tran As SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
+        Try
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("Bil_ID", Txt_Bil_ID.Text)
         cmd.Parameters.AddWithValue("Bil_date", GetdateStart(DateTimePicker1.Value)).ToString
@@ -919,13 +945,21 @@ Public Class frm_Cut_Stock_ad
         cmd.Parameters.AddWithValue("Bil_EM_Delivery", Txt_EM_Delivery.Text)
         cmd.Parameters.AddWithValue("Bil_EM_Delivery_Phone", Txt_EM_Delivery_Phone.Text)
         If cmd.ExecuteNonQuery = 0 Then
+            CloseConnect()
             msg_confirm("แก้ใขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
+            Return False
         Else
-            Insert_into_Table_Sub()
+            If Not Insert_into_Table_Sub(tran) Then Return False
+            tran.Commit()
             msg_ok("แก้ใขข้อมูล สำเร็จ", "สำเร็จ")
             Me.Close()
         End If
-    End Sub
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
+        Return True
+    End Function
 
 
     ''' <summary>

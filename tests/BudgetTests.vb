@@ -448,4 +448,55 @@ Public Class BudgetTests
         Assert.Equal({p & " 2.00 0.00 0.00"}, Ui.Run(Function() cut.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(5).Text & " " & i.SubItems(8).Text & " " & i.SubItems(9).Text).ToArray()))
         Ui.Run(Sub() cut.ListView1.Items.Clear())
     End Sub
+
+    <Fact>
+    Public Sub Withdrawal_bill_whose_line_fails_is_neither_kept_nor_printed()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim lt = CStr(Behind.Scalar("insert into TB_Location_Store (PST1, PST7, PSTLimit) values ('A', @p0, 100); select SCOPE_IDENTITY()", tag))
+        Dim dl = "DL-" & tag, p1 = "M1-" & tag, p2 = "M2-" & tag
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p0)", dl)
+        Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_Price, P_PriceS, P_Price_max) values (0, @p0, @p0, 'ถุง', 4, 5, 0)", p1)
+        ' A material as frm_Prd_Import_Excel saves it, with no P_Price: its line cannot be written.
+        Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_PriceS) values (0, @p0, @p0, 'ถุง', 5)", p2)
+        Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
+        Dim bil = Ui.Run(Function()
+                             cut.ListView1.Items.Clear()
+                             cut.genarate_ID_Auto()
+                             cut.Txt_DL_ID.Text = dl
+                             cut.Txt_DL_Name.Text = dl
+                             cut.Txt_EM_Name.Text = "ผู้ดูแล ระบบ"
+                             cut.ListView1.Items.Add(New ListViewItem({"1", p1, p1, lt, "A-" & tag, "2.00", "ถุง", "L1", "5.00", "10.00"}))
+                             cut.ListView1.Items.Add(New ListViewItem({"2", p2, p2, lt, "A-" & tag, "1.00", "ถุง", "L1", "5.00", "5.00"}))
+                             cut.Calcultor_Total()
+                             Return cut.Txt_Bil_ID.Text
+                         End Function)
+        ' The save stops at the failed line: no header or line is kept, nothing printed, the form keeps its lines.
+        Assert.StartsWith("การบันทึกข้อมูลผิดพลาด !", Click(cut.Btn_Save_1, "Yes", "OK")(1))
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_Out where Bil_ID=@p0", bil)))
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from TB_In_Out_Sub where Bil_ID=@p0", bil)))
+        Assert.Equal({bil, "2"}, Ui.Run(Function() {cut.Txt_Bil_ID.Text, CStr(cut.ListView1.Items.Count)}))
+
+        ' The same lines saved over a stored bill of 3 of the first material: its line is kept, not replaced by a part.
+        For Each p In {p1, p2}
+            Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
+        Next
+        Dim stored = "CT-" & tag
+        Behind.Scalar("insert into TB_Out (Line_ID, Bil_ID, Bil_date, Bil_DL_ID, Bil_EM_Name, Bil_Qty, Bil_Price, Bil_Status, Shop_ID) values ('0', @p0, @p1, @p2, @p3, 3, 15, @p4, @p5)", stored, Today, dl, "ผู้ดูแล ระบบ", "ส่งออก", Behind.ShopID)
+        Behind.Scalar("insert into TB_In_Out_Sub (Line_ID, Bil_ID, P_ID, P_Lotid, P_Location, P_Storage, P_Qtyin, P_Qtyout, P_Price, P_T_Price, P_Status, P_PriceS, P_T_PriceS) values ('0', @p0, @p1, 'L1', @p2, @p3, 0, 3, 4, 12, @p4, 5, 15)", stored, p1, lt, "A-" & tag, "ส่งออก")
+        Ui.Run(Sub()
+                   cut.Txt_Bil_ID.Text = stored
+                   cut.btn_Save.Text = "แก้ใขข้อมูล"
+               End Sub)
+        Dim save As New Threading.ManualResetEvent(False)
+        Ui.Post(Sub()
+                    Try
+                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cut.btn_Save, {EventArgs.Empty})
+                    Finally
+                        save.Set()
+                    End Try
+                End Sub)
+        Assert.StartsWith("การบันทึกข้อมูลผิดพลาด !", Answer(save, "Yes", "OK")(1))
+        Assert.Equal(3D, CDec(Behind.Scalar("select sum(P_Qtyout) from TB_In_Out_Sub where Bil_ID=@p0", stored)))
+        Ui.Run(Sub() cut.Clear_Textbox())
+    End Sub
 End Class
