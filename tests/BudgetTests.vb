@@ -499,4 +499,45 @@ Public Class BudgetTests
         Assert.Equal(3D, CDec(Behind.Scalar("select sum(P_Qtyout) from TB_In_Out_Sub where Bil_ID=@p0", stored)))
         Ui.Run(Sub() cut.Clear_Textbox())
     End Sub
+
+    <Fact>
+    Public Sub Withdrawal_bill_is_saved_with_a_cash_receipt()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim lt = CStr(Behind.Scalar("insert into TB_Location_Store (PST1, PST7, PSTLimit) values ('A', @p0, 100); select SCOPE_IDENTITY()", tag))
+        Dim dl = "DL-" & tag, p = "M-" & tag
+        Behind.Scalar("insert into TB_Dealer (DL_ID, DL_Name) values (@p0, @p0)", dl)
+        Behind.Scalar("insert into TB_Product (Line_ID, P_ID, P_Name, P_Unit, P_Price, P_PriceS, P_Price_max) values (0, @p0, @p0, 'ถุง', 4, 5, 0)", p)
+        Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
+        Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
+        Dim bil = Ui.Run(Function()
+                             cut.Show()
+                             cut.ListView1.Items.Clear()
+                             cut.genarate_ID_Auto()
+                             cut.Txt_DL_ID.Text = dl
+                             cut.Txt_DL_Name.Text = dl
+                             cut.Txt_EM_Name.Text = "ผู้ดูแล ระบบ"
+                             cut.ListView1.Items.Add(New ListViewItem({"1", p, p, lt, "A-" & tag, "2.00", "ถุง", "L1", "5.00", "10.00"}))
+                             cut.Calcultor_Total()
+                             Return cut.Txt_Bil_ID.Text
+                         End Function)
+        Ui.Post(Sub() cut.Btn_Save_3.PerformClick())
+        Dim rcv = Ui.WaitFor(Of frm_RCV_Money)()
+        Ui.Run(Sub() rcv.Txt_Rcv_Cash.Text = "20")
+        Dim done As New Threading.ManualResetEvent(False)
+        Ui.Post(Sub()
+                    Try
+                        rcv.btn_Save.PerformClick()
+                    Finally
+                        done.Set()
+                    End Try
+                End Sub)
+        Ui.AnswerMessage("Yes")
+        Ui.ClosePreview()
+        Assert.True(done.WaitOne(20000), "the receipt did not return")
+        ' The bill, its line and the receipt are stored, paid in cash by the user with 10.00 change.
+        Assert.Equal("ใบเสร็จรับเงิน เงินสด ผู้ดูแล ระบบ 20.00 10.00", String.Join(" ", {"Bil_Status", "Bil_M_Pay", "Bil_EM_Money", "Bil_Rcv_M", "Bil_Thon_M"}.Select(Function(c) String.Format("{0}", Behind.Scalar("select " & c & " from TB_Out where Bil_ID=@p0", bil)))))
+        Assert.Equal("ใบเสร็จรับเงิน", CStr(Behind.Scalar("select P_Status from TB_In_Out_Sub where Bil_ID=@p0", bil)))
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from TB_Receipt where Bil_ID=@p0", bil)))
+        Ui.Run(Sub() cut.Close())
+    End Sub
 End Class
