@@ -235,8 +235,7 @@ Public Class frm_Group_Type
             Dim cmdCount As SqlCommand = Create_Command(M_cd.Sql)
             cmdCount.Parameters.AddWithValue("@GroupType", Txt_Group_Type.Text)
 
-            ' The duplicate check runs only on insert. A rename to a name that already exists is
-            ' not checked.
+            ' A rename is checked the same way below, against the other rows.
             If cmdCount.ExecuteScalar() > 0 Then
                 M_cd.msg_confirm("ข้อมูลนี้มีอยู่แล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
             Else
@@ -251,6 +250,14 @@ Public Class frm_Group_Type
                 M_cd.msg_confirm("คุณไม่ได้รับสิทธิ์ในการแก้ใขข้อมูล !", "แจ้งเตือน")
                 Exit Sub
             Else
+                M_cd.Sql = "select count (*) from tb_Gruoup_Type where GroupType=@GroupType and Rows_ID<>@Rows_ID"
+                Dim cmdCount As SqlCommand = Create_Command(M_cd.Sql)
+                cmdCount.Parameters.AddWithValue("@GroupType", Txt_Group_Type.Text)
+                cmdCount.Parameters.AddWithValue("@Rows_ID", Lbl_RowsID.Text)
+                If cmdCount.ExecuteScalar() > 0 Then
+                    M_cd.msg_confirm("ข้อมูลนี้มีอยู่แล้ว ไม่สามารถดำเนินการได้ !", "แจ้งเตือน")
+                    Exit Sub
+                End If
                 If M_cd.confirm("คุณต้องการ แก้ไขข้อมูลใหม่ ( " & Txt_Group_Type.Text & " )  ใช่หรือไม่ ?", "ยืนยัน") = MsgBoxResult.No Then Exit Sub
                 Call Update_Data()
             End If

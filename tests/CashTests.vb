@@ -218,4 +218,34 @@ Public Class CashTests
         Dim r = ReportRow(main, main.Btn_Project_Profit, Function(x) If(TypeOf x Is frm_Money_Total_Project, DirectCast(x, frm_Money_Total_Project).DataGridView1, Nothing), "PJ" & tag)
         Assert.Equal({"850,000.00", "1,000,000.00", "150,000.00", "15.00 %"}, {r(9), r(13), r(15), r(16)})
     End Sub
+
+    <Fact>
+    Public Sub Category_renamed_to_a_name_already_listed_is_refused()
+        Behind.OpenMain()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        For Each name In {"ก" & tag, "ข" & tag}
+            Behind.Scalar("insert into tb_Gruoup_Type (GroupType) values (@p0)", name)
+        Next
+        Behind.Scalar("insert into tb_Book_ACC (Number, Group_Detail, Shop_ID) values (@p0, @p1, @p2)", "AC" & tag, "ก" & tag, Behind.ShopID)
+        Dim f = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Group_Type)
+        Ui.Post(Sub() f.ShowDialog())
+        Ui.WaitFor(Of frm_Group_Type)()
+        Dim row = Ui.Run(Function()
+                             f.Txt_Search.Text = tag
+                             f.Search_Data()
+                             Return f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "ก" & tag).Index
+                         End Function)
+        Ui.ClickCell(f.DataGridView1, 2, row).WaitOne()
+        Ui.Run(Sub() f.Txt_Group_Type.Text = "ข" & tag)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Assert.Equal("ข้อมูลนี้มีอยู่แล้ว ไม่สามารถดำเนินการได้ !", Ui.AnswerMessage())
+        ' Saving the row under its own name (a new picture, say) is not a duplicate.
+        Ui.Run(Sub() f.Txt_Group_Type.Text = "ก" & tag)
+        Ui.Post(Sub() f.Btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ใขข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.CloseDialog(f)
+        Assert.Equal(1, CInt(Behind.Scalar("select count(*) from tb_Gruoup_Type where GroupType=@p0", "ข" & tag)))
+        Assert.Equal("ก" & tag, CStr(Behind.Scalar("select Group_Detail from tb_Book_ACC where Number=@p0", "AC" & tag)))
+    End Sub
 End Class
