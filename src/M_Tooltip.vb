@@ -9,8 +9,8 @@ Module M_Tooltip
     Private tooltipOpacity As Double = 0
 
     Sub InitializeTooltip(parentForm As Form)
-        ' Only the first form passed in receives the panel. Later calls return here, so every
-        ' tooltip is shown on that form.
+        ' Only the first form passed in receives the panel. Later calls return here, and
+        ' ShowTooltip moves the panel to the form of the control that asks for a tip.
         If tooltipPanel IsNot Nothing Then Exit Sub
 
         tooltipPanel = New Panel() With {
@@ -66,6 +66,15 @@ Module M_Tooltip
     Sub ShowTooltip(targetControl As Control, message As String, Optional link As String = Nothing, Optional txtName As String = Nothing)
         ' Does nothing until InitializeTooltip has run.
         If tooltipPanel Is Nothing Then Exit Sub
+        Dim parentForm = targetControl.FindForm()
+        ' A panel disposed with the form it sat on is built again on the target's form. Its timers
+        ' are stopped first, as new ones replace them.
+        If tooltipPanel.IsDisposed Then
+            fadeInTimer.Stop() : fadeOutTimer.Stop() : toolTipTimer.Stop()
+            tooltipPanel = Nothing
+            InitializeTooltip(parentForm)
+        End If
+        If tooltipPanel.Parent IsNot parentForm Then parentForm.Controls.Add(tooltipPanel)
 
         tooltipLabel.Text = "❓ " & message
 
@@ -81,7 +90,6 @@ Module M_Tooltip
         End If
 
         Dim screenPos = Cursor.Position
-        Dim parentForm = tooltipPanel.Parent
         Dim relativePos = parentForm.PointToClient(screenPos)
 
         ' The panel is placed 5 px right of and below the cursor, in the parent form's client

@@ -159,4 +159,25 @@ Public Class MainTests
         Ui.Run(Sub() f.Close())
         Assert.Equal({"1.2"}, thickness)
     End Sub
+
+    <Fact>
+    Public Sub Tooltip_is_shown_on_the_form_of_the_control_that_asks_for_it()
+        Dim parents = Ui.Run(Function()
+                                 Dim first As New Form(), second As New Form(), box1 As New TextBox(), box2 As New TextBox()
+                                 first.Controls.Add(box1)
+                                 second.Controls.Add(box2)
+                                 first.Show()
+                                 second.Show()
+                                 M_Tooltip.InitializeTooltip(first)
+                                 M_Tooltip.ShowTooltip(box2, "ช่องที่สอง")
+                                 Dim onSecond = second.Controls.OfType(Of Panel)().Any(Function(p) p.Visible)
+                                 ' Closing the form that holds the tip disposes it with the form.
+                                 second.Close()
+                                 M_Tooltip.ShowTooltip(box1, "ช่องแรก")
+                                 Dim onFirst = first.Controls.OfType(Of Panel)().Any(Function(p) p.Visible)
+                                 first.Close()
+                                 Return {onSecond, onFirst}
+                             End Function)
+        Assert.Equal({True, True}, parents)
+    End Sub
 End Class
