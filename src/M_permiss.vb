@@ -13,9 +13,10 @@ Module M_permiss
 
     ''' <summary>
     ''' Fills the module fields from the shop/user row, then rebuilds Permissions for that user.
-    ''' Errors are only shown in a message box and never raised to the caller.
+    ''' Errors are only shown in a message box and never raised to the caller, which gets False
+    ''' when no row matched or an error was shown.
     ''' </summary>
-    Sub LoadUserPermissions(shopID As String, username As String)
+    Function LoadUserPermissions(shopID As String, username As String) As Boolean
         Try
             '' โหลดบัญชีผู้ใช้งาน
             Sql = String.Format("SELECT 
@@ -46,7 +47,7 @@ Module M_permiss
 
             If dt_User.Rows.Count = 0 Then
                 Permissions.Clear()
-                Exit Sub
+                Return False
             End If
             Dim userId = dt_User.Rows(0)("user_id").ToString()
             ' โหลดสิทธิ์การใช้งาน
@@ -58,8 +59,8 @@ Module M_permiss
                 WHERE user_id = '" & userId.Replace("'", "''") & "'")
             Dim dt As DataTable = cmd_excuteTeDataTable()
 
-            ' Permissions is cleared only after the permission query returns. If that query
-            ' throws, the previous rights stay in place.
+            ' Permissions is cleared here once the permission query returns, or in the Catch when
+            ' either query throws, so no earlier rights stay in place.
             Permissions.Clear()
             For Each row As DataRow In dt.Rows
                 ' Keys get a "chk_" prefix, so code "A01" is looked up as "chk_A01".
@@ -69,10 +70,13 @@ Module M_permiss
                 ' stores False. A repeated code keeps its last row.
                 Permissions(key) = (value = "1" OrElse value.ToLower() = "true")
             Next
+            Return True
         Catch ex As Exception
+            Permissions.Clear()
             MessageBox.Show("เกิดข้อผิดพลาด: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
-    End Sub
+    End Function
 
     ' สถาณะการทำงานแต่ละหน้า
     Function HasPermission(permissionKey As String) As Boolean
