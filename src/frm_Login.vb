@@ -457,7 +457,8 @@ Public Class frm_Login
                     Else
                     End If
                     '############################################################
-                    M_permiss.LoadUserPermissions(table1.Rows(0)("Shop_ID").ToString(), table1.Rows(0)("Username").ToString())
+                    ' A user whose shop or permissions could not be loaded ends here, in the Catch below.
+                    If Not M_permiss.LoadUserPermissions(table1.Rows(0)("Shop_ID").ToString(), table1.Rows(0)("Username").ToString()) Then Throw New Exception("โหลดสิทธิ์การใช้งานไม่สำเร็จ")
 
                     .btn_menu_forman.Enabled = M_permiss.HasPermission("chk_1")
                     .btn_open_materail_mr.Enabled = M_permiss.HasPermission("chk_1")

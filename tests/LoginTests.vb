@@ -54,4 +54,25 @@ Public Class LoginTests
         Assert.Equal(errors, Ui.Errors.Count)
         Assert.False(Ui.Run(Function() login.Visible))
     End Sub
+
+    <Fact>
+    Public Sub Login_of_a_user_whose_shop_is_not_listed_is_not_reported_as_a_success()
+        Dim main = Behind.OpenMain()
+        Dim tag = DateTime.Now.Ticks.ToString().Substring(8)
+        Behind.Scalar("insert into tb_User_Account (Username, Password, Shop_ID, FirstName, LastName) values (@p0, '1234', @p1, N'ไม่มี', N'ร้าน')", "u" & tag, "X" & tag)
+        Dim login = ShowLogin()
+        Ui.Run(Sub()
+                   login.Txt_username1.Text = "u" & tag
+                   login.Txt_password1.Text = "1234"
+               End Sub)
+        Ui.Post(Sub() login.Btn_login.PerformClick())
+        Dim text = Ui.AnswerMessage()
+        Ui.Run(Sub()
+                   main.Lbl_ShopID.Text = Behind.ShopID
+                   main.Lbl_Username.Text = Behind.UserName
+                   main.Lbl_User_Ful_Name.Text = "ผู้ดูแล ระบบ"
+                   M_permiss.LoadUserPermissions(Behind.ShopID, Behind.UserName)
+               End Sub)
+        Assert.StartsWith("เกิดข้อผิดพลาดในการเข้าสู่ระบบ", text)
+    End Sub
 End Class
