@@ -73,10 +73,10 @@ Public Class frm_PO_check_prd_mr
     End Sub
 
     ''' <summary>
-    ''' This runs on every activation, including after the PO dialog closes, so the grid is reloaded
-    ''' and all ticks are reset.
+    ''' This runs once, when the form is first shown, so coming back to it keeps the filters and
+    ''' ticks. A saved PO reloads the grid itself through Get_Data_To_GridView1.
     ''' </summary>
-    Private Sub frm_PO_check_prd_mr_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub frm_PO_check_prd_mr_Activated(sender As Object, e As EventArgs) Handles Me.Shown
         If LoadErrorShown Then Exit Sub
         LoadErrorShown = True
 
@@ -465,7 +465,7 @@ cte_po_number AS (
                 Order by Book_Name ASC"
                 M_cd.cmd_excuteComboBoxAndListBox(.Combo_MybookName)
                 .PanelControl_bookName.Visible = False
-                ' Modal. When it closes, this form is activated again and reloads.
+                ' Modal. Saving it reloads this form's grid; closing it unsaved keeps the ticks.
                 .ShowDialog()
 
             End With

@@ -120,6 +120,9 @@ Public Class PurchasingTests
         Dim row = Column(check.DataGridView1_Select, 4).IndexOf(s.mr)
         Assert.True(row >= 0)
         Ui.Run(Sub() check.DataGridView1_Select.Rows(row).Cells(13).Value = True)
+        ' The user comes back to the screen, e.g. from another window (Windows raises Activated then; Mono does not for a tabbed child): the project and the tick stay.
+        Ui.Run(Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(check, {EventArgs.Empty}))
+        Assert.Equal(s.pj & " True", Ui.Run(Function() check.combo_PJ_Name.Text & " " & CStr(check.DataGridView1_Select.Rows(row).Cells(13).Value)))
         Ui.Post(Sub() check.Btn_Confirm.PerformClick())
         Ui.AnswerMessage("Yes")
         Dim po = Ui.WaitFor(Of frm_PO_Create_bill)()
