@@ -359,9 +359,9 @@ Public Class frm_PR_Create_bill
             ' ข้ามแถวที่เป็น "ยอดรวม"
             Dim hasTotalKeyword As Boolean = False
             For Each cell As DataGridViewCell In row.Cells
-                ' This is a substring test over every cell. Any row with the word in any cell is
-                ' skipped, and the sum row qualifies through its label in column 7.
-                If cell.Value IsNot Nothing AndAlso cell.Value.ToString().Trim().Contains("รวม") Then
+                ' Only the sum row's label, exactly "ยอดรวม" in column 7 as Calcultor_Total tests it,
+                ' skips a row, so an item whose name or remark holds the word is still checked.
+                If cell.ColumnIndex = 7 AndAlso cell.Value IsNot Nothing AndAlso cell.Value.ToString().Trim() = "ยอดรวม" Then
                     hasTotalKeyword = True
                     Exit For
                 End If

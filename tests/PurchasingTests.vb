@@ -409,6 +409,12 @@ Public Class PurchasingTests
         Ui.Post(Sub() list.Btn_Open_Edit.PerformClick())
         pr = Ui.WaitFor(Of frm_PR_Create_bill)()
         Ui.WaitUntil(Function() line("ปูน") >= 0)
+        ' A line whose remark holds the word of the sum row is still checked: its emptied quantity stops the save.
+        Ui.EditCell(grid, line("ปูน"), 7, "รวมค่าขนส่ง")
+        Ui.Post(Sub() Ui.EditCell(grid, line("ปูน"), 8, ""))
+        Ui.AnswerMessage()
+        Ui.Post(Sub() pr.btn_Save.PerformClick())
+        Assert.Equal("จำนวนและราคาไม่ถูกต้อง", Ui.AnswerMessage())
         Ui.EditCell(grid, line("ปูน"), 8, "4")
         Ui.Post(Sub() pr.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
