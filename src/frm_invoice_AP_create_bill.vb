@@ -504,16 +504,28 @@ FormatNumber(priceTotalWithVAT, 2)
         ' the 2-decimal rounding shown on screen.
         cmd.Parameters.AddWithValue("@vat_amount", CDbl(txt_vatAmount.Text))
         cmd.Parameters.AddWithValue("@total_amount", CDbl(txt_total_price_Grand.Text))
+        ' The header and its items are written in one transaction; closing the connection on a
+        ' failure rolls back all of them.
+        Dim tran As SqlClient.SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
 
-        Dim scalarResult As Object = cmd.ExecuteScalar()
+        Dim scalarResult As Object
+        Try
+            scalarResult = cmd.ExecuteScalar()
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
         Dim newId As Integer
         ' If SCOPE_IDENTITY yields no usable id, no item rows are written and the form stays open.
         If scalarResult Is Nothing OrElse Not Integer.TryParse(scalarResult.ToString(), newId) Then
+            CloseConnect()
             msg_confirm("บันทึกข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
             ' เก็บรหัส header ของบิลที่เพิ่ง insert
             newId = Convert.ToInt32(scalarResult)
-            Insert_into_detail(newId)
+            If Not Insert_into_detail(newId, tran) Then Exit Sub
+            tran.Commit()
 
             If frm_invoice_AP_bill_list.Visible = True Then
                 'รีเฟรชหน้าแรก เมื่อบันทึกเสร็จ
@@ -583,12 +595,24 @@ FormatNumber(priceTotalWithVAT, 2)
         cmd.Parameters.AddWithValue("@vat_percent", vat_percent)
         cmd.Parameters.AddWithValue("@vat_amount", CDbl(txt_vatAmount.Text))
         cmd.Parameters.AddWithValue("@total_amount", CDbl(txt_total_price_Grand.Text))
+        ' As in Insert_into, the header and its items share one transaction.
+        Dim tran As SqlClient.SqlTransaction = cmd.Connection.BeginTransaction()
+        cmd.Transaction = tran
+        Dim affected As Integer
+        Try
+            affected = cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            CloseConnect()
+            Throw
+        End Try
         ' Zero rows affected means no header has this invoice_id, and the item rows are left
         ' untouched.
-        If (cmd.ExecuteNonQuery() = 0) Then
+        If (affected = 0) Then
+            CloseConnect()
             msg_confirm("แก้ไขข้อมูล ไม่สำเร็จ !", "แจ้งเตือน")
         Else
-            Insert_into_detail(header_id)
+            If Not Insert_into_detail(header_id, tran) Then Exit Sub
+            tran.Commit()
 
             If frm_invoice_AP_bill_list.Visible = True Then
                 'รีเฟรชหน้าแรก เมื่อบันทึกเสร็จ
@@ -613,17 +637,19 @@ FormatNumber(priceTotalWithVAT, 2)
     ''' <summary>
     ''' Replaces the whole item set for the header. Existing rows for this invoice_id are deleted,
     ''' then one row is inserted for each grid row that has a po_item_id. Row totals from column 9
-    ''' are not stored, only quantity, prices and discount. An exception is caught and shown here,
-    ''' so the caller still goes on to refresh, print and close.
+    ''' are not stored, only quantity, prices and discount. Every statement joins the caller's
+    ''' transaction tran. An exception closes the connection, which rolls back the header and the
+    ''' old rows too, is shown here, and returns False so the caller stops before refreshing,
+    ''' printing and closing.
     ''' </summary>
-    Private Sub Insert_into_detail(invoice_id As Integer)
-        Sql = "select count (*) from tbl_invoice_item_ap Where invoice_id='" & invoice_id & "'"
-        If cmd_excuteScalar() > 0 Then
-            Sql = "delete from tbl_invoice_item_ap Where invoice_id='" & invoice_id & "'"
-            cmd_excuteNonquery()
-        End If
-
+    Private Function Insert_into_detail(invoice_id As Integer, tran As SqlClient.SqlTransaction) As Boolean
         Try
+            Sql = "select count (*) from tbl_invoice_item_ap Where invoice_id='" & invoice_id & "'"
+            If New SqlClient.SqlCommand(Sql, tran.Connection, tran).ExecuteScalar() > 0 Then
+                Sql = "delete from tbl_invoice_item_ap Where invoice_id='" & invoice_id & "'"
+                Call New SqlClient.SqlCommand(Sql, tran.Connection, tran).ExecuteNonQuery()
+            End If
+
             connect()
             With DataGridView1_insert_invoice
 
@@ -658,7 +684,7 @@ FormatNumber(priceTotalWithVAT, 2)
                         @unit_service_cost,
                         @discount_amount
                     )"
-                    cmd = New SqlClient.SqlCommand(Sql, If(My.Settings.Swicht_ConnectionString_Control = "", Cn, Cn2))
+                    cmd = New SqlClient.SqlCommand(Sql, tran.Connection, tran)
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@invoice_id", invoice_id)
                     cmd.Parameters.AddWithValue("@po_item_id", po_item_id)
@@ -671,11 +697,13 @@ FormatNumber(priceTotalWithVAT, 2)
                 Next
             End With
         Catch ex As Exception
+            CloseConnect()
             msg_confirm("ไม่สามารถบันทึกข้อมูลรายการได้ ! " & ex.Message, "แจ้งเตือน")
+            Return False
         End Try
 
-
-    End Sub
+        Return True
+    End Function
 #End Region
 
 

@@ -251,6 +251,14 @@ Public Class FinanceTests
                    iv.txt_amount_due.Text = iv.txt_total_price_Grand.Text
                End Sub)
         Dim number = Ui.Run(Function() iv.Txt_bill_Number.Text)
+        ' A line whose quantity the user emptied cannot be stored: the save stops and no invoice without lines is left.
+        Ui.Post(Sub() Ui.EditCell(iv.DataGridView1_insert_invoice, 0, 5, ""))
+        Ui.AnswerMessage()
+        Ui.Post(Sub() iv.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("ไม่สามารถบันทึกข้อมูลรายการได้ !", Ui.AnswerMessage())
+        Assert.Equal(0, CInt(Behind.Scalar("select count(*) from tbl_invoice_Header_ap where invoice_number=@p0", number)))
+        Ui.EditCell(iv.DataGridView1_insert_invoice, 0, 5, "2")
         Ui.Post(Sub() iv.btn_Save.PerformClick())
         Ui.AnswerMessage("Yes")
         Assert.Equal("บันทึกข้อมูลสำเร็จ", Ui.AnswerMessage())
@@ -414,6 +422,34 @@ Public Class FinanceTests
                           Join({"P2", "", "", "1.00", "1,000.00", "0.00", "0.00", "1,000.00"}, vbLf), "รวมเงิน" & vbLf & "2,000.00", "ภาษีมูลค่าเพิ่ม" & vbLf & "140.00", "ยอดสุทธิ" & vbLf & "2,140.00"}
             Assert.Contains(part, text)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Supplier_invoice_edited_with_an_emptied_quantity_keeps_its_stored_lines()
+        Dim dealer = "FD" & Guid.NewGuid().ToString("N").Substring(0, 8), number = "AP" & dealer
+        Dim po = NewCreditPO(dealer)
+        Dim iv = CInt(Behind.Scalar("insert into tbl_invoice_Header_ap (invoice_number,invoice_date,created_by,po_id,supplier_id,invoice_no,amount_due,due_date,remark,discount_amount,vat_type,vat_percent,vat_amount,total_amount) values (@p0,GETDATE(),@p1,@p2,@p3,@p4,2140,DATEADD(day,30,GETDATE()),'',0,0,7,140,2140); select SCOPE_IDENTITY()",
+                                    number, "ผู้ดูแล ระบบ", po, dealer, "INV-" & dealer))
+        Behind.Scalar("insert into tbl_invoice_item_ap (invoice_id,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount) select @p0,po_item_id,product_id,quantity,unit_price,unit_service_cost,discount_amount from tbl_PO_item where po_id=@p1", iv, po)
+        Dim list = Open(Of frm_invoice_AP_bill_list)(Function(m) m.btn_AP_invoice, Function(m) m.btn_AP_invoice_suppiler)
+        Ui.ClickCell(list.DataGridView1, 2, RowWith(list.DataGridView1, number)).WaitOne()
+        Ui.Post(Sub() list.Btn_po_Edit.PerformClick())
+        Dim ed = Ui.WaitFor(Of frm_invoice_AP_create_bill)()
+        Dim lines = Function() CInt(Behind.Scalar("select count(*) from tbl_invoice_item_ap where invoice_id=@p0", iv)) & " " & CDec(Behind.Scalar("select coalesce(sum(quantity),0) from tbl_invoice_item_ap where invoice_id=@p0", iv)).ToString("0.##")
+        ' The user empties the first line's quantity and saves: the save stops, the stored lines stay and the form stays open.
+        Ui.Post(Sub() Ui.EditCell(ed.DataGridView1_insert_invoice, 0, 5, ""))
+        Ui.AnswerMessage()
+        Ui.Post(Sub() ed.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.StartsWith("ไม่สามารถบันทึกข้อมูลรายการได้ !", Ui.AnswerMessage())
+        Assert.Equal("2 3", lines())
+        Assert.True(Ui.Run(Function() ed.Visible))
+        Ui.EditCell(ed.DataGridView1_insert_invoice, 0, 5, "3")
+        Ui.Post(Sub() ed.btn_Save.PerformClick())
+        Ui.AnswerMessage("Yes")
+        Assert.Equal("แก้ไขข้อมูลสำเร็จ", Ui.AnswerMessage())
+        Ui.ClosePreview()
+        Assert.Equal("2 4", lines())
     End Sub
 
     <Fact>
