@@ -426,8 +426,8 @@ Public Class BudgetTests
         Behind.Scalar("insert into TB_In_Out_Sub (P_ID, P_Location, P_Lotid, P_Qtyin, P_Qtyout, P_Status) values (@p0, @p1, 'L1', 10, 0, 'รับเข้า')", p, lt)
         Dim cut = Ui.Run(Function() ElvoVio._0._0.My.MyProject.Forms.frm_Cut_Stock_ad)
         Ui.Run(Sub() cut.ListView1.Items.Clear())
-        ' The withdrawal form is not shown, so its button is clicked through OnClick.
-        Ui.Post(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cut.Btn_Search_prd, {EventArgs.Empty}))
+        ' The withdrawal form is not shown, so its button is clicked through RaiseClick.
+        Ui.Post(Sub() Ui.RaiseClick(cut.Btn_Search_prd))
         Dim pick = Ui.WaitFor(Of frm_Product_Select_Cut)()
         Ui.Run(Sub()
                    pick.txt_Search.Text = p
@@ -490,7 +490,7 @@ Public Class BudgetTests
         Dim save As New Threading.ManualResetEvent(False)
         Ui.Post(Sub()
                     Try
-                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cut.btn_Save, {EventArgs.Empty})
+                        Ui.RaiseClick(cut.btn_Save)
                     Finally
                         save.Set()
                     End Try

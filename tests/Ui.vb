@@ -122,6 +122,11 @@ Public Module Ui
         Return done
     End Function
 
+    ''' <summary>A user's click on a control, raised as the control raises it, also on a form that is not shown (where PerformClick does nothing).</summary>
+    Public Sub RaiseClick(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>A user's edit of a grid cell: the value typed, then CellEndEdit as the grid raises it.</summary>
     Public Sub EditCell(grid As DataGridView, row As Integer, col As Integer, value As String)
         Run(Sub()
